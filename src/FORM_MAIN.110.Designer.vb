@@ -1,0 +1,39 @@
+Partial Class FORM_MAIN
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_UNINSTALL As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_INSTALL As Button
+    Friend WithEvents MetroSetLabel_MODS_MGR As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents SERVER_SETTINGS_LAUNCH_WEBGUI_BUTTON As Button
+    Friend WithEvents HOME_LAUNCH_MODELVIEWER As Button
+    Friend WithEvents HOME_LAUNCH_DED_SERVER_MODE As Button
+    Friend WithEvents HOME_LAUNCH_CLEAN As Button
+    Friend WithEvents HOME_LAUNCH_REPAIR As Button
+    Friend WithEvents HOME_LAUNCH_UPDATE As Button
+    Friend WithEvents HOME_LAUNCH_VR_OFF As Button
+    Friend WithEvents HOME_LAUNCH_VR_ON As Button
+    Friend WithEvents HOME_LAUNCH As Button
+    Friend WithEvents MODULES_MANAGER_UNINSTALL_UNLISTED_MODULES As Button
+    Friend WithEvents MODULES_MANAGER_INSTALL_UNLISTED_MODULES As Button
+    Friend WithEvents MODULES_MANAGER_UNINSTALL_MODULES As Button
+    Friend WithEvents MODULES_MANAGER_INSTALL_MODULES As Button
+    Friend WithEvents MODULES_MANAGER_SCAN_MODULES As Button
+    Friend WithEvents HOME_PROGRESS_BAR_01 As MetroSet_UI.Controls.MetroSetProgressBar
+    Friend WithEvents MODULES_UNLICENSED_UH60L_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_UNLICENSED_T45C_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_UNLICENSED_MB339A_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_UNLICENSED_A4EC_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_UTILITIES_TACVIEW_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_UTILITIES_SRS_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_DISCONTINUED_TRAIN_UH1H_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_DISCONTINUED_TRAIN_SU25T_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_DISCONTINUED_TRAIN_SU25A_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_DISCONTINUED_TRAIN_F15C_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_DISCONTINUED_TRAIN_A10A_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_DISCONTINUED_TRAIN_CORE_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_DISCONTINUED_HAWK_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_DISCONTINUED_TRAIN_KA50_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_MAIN As Button
+End Class

@@ -1,0 +1,32 @@
+Partial Class FORM_MAIN
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents MODULES_PROPELLER_I16_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_PROPELLER_FW190D9_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_PROPELLER_BF109K4_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F14_SAA_BUTTON_STEAM As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F14_SAA_CHECKBOX As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents MODULES_CAMPAIGNS_F14_SAA_BUTTON_SHOP As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F14_SAA_BUTTON_MANUALS As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F14_SAA_BUTTON_UNINSTALL As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F14_SAA_BUTTON_INSTALL As Button
+    Friend WithEvents MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_STEAM As Button
+    Friend WithEvents MODULES_CAMPAIGNS_AH64D_MAD_CHECKBOX As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_SHOP As Button
+    Friend WithEvents MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_MANUALS As Button
+    Friend WithEvents MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_UNINSTALL As Button
+    Friend WithEvents MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_INSTALL As Button
+    Friend WithEvents MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F14_SAA_BUTTON_MAIN As Button
+    Friend WithEvents ADV_LAUNCH_OPTIONS_RENDER_API As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents MODULES_JETS_AJS37_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_JETS_A10A_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_JETS_A10CV1_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_JETS_A10CV2_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_JETS_AV8B_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_JETS_C101_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_JETS_F14_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_JETS_F15C_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_JETS_F15E_BUTTON_MAIN As Button
+End Class

@@ -1,0 +1,54 @@
+Partial Class FORM_MAIN
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents MODULES_PANEL_DISCONTINUED_TRAIN_SU25A As Panel
+    Friend WithEvents MODULES_PANEL_DISCONTINUED_TRAIN_SU25T As Panel
+    Friend WithEvents MODULES_PANEL_DISCONTINUED_TRAIN_KA50 As Panel
+    Friend WithEvents MODULES_PANEL_DISCONTINUED_TRAIN_UH1H As Panel
+    Friend WithEvents FLOW_PANEL_GPS As FlowLayoutPanel
+    Friend WithEvents MODULES_PANEL_TECHNOLOGY_GPS_CORE As Panel
+    Friend WithEvents MODULES_PANEL_TECHNOLOGY_GPS_L39C As Panel
+    Friend WithEvents MODULES_PANEL_TECHNOLOGY_GPS_C101CC As Panel
+    Friend WithEvents MODULES_PANEL_TECHNOLOGY_GPS_C101EB As Panel
+    Friend WithEvents MODULES_PANEL_TECHNOLOGY_GPS_MI8MTV2 As Panel
+    Friend WithEvents MODULES_PANEL_TECHNOLOGY_GPS_SA342 As Panel
+    Friend WithEvents MODULE_FILTER_DEV_BST As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_DEV_AERGES As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_DEV_POLYCHOP As ToolStripMenuItem
+    Friend WithEvents FLOW_PANEL_ASSETPACKS As FlowLayoutPanel
+    Friend WithEvents MODULES_PANEL_ASSETPACK_COMBINED_ARMS As Panel
+    Friend WithEvents MODULES_PANEL_ASSETPACK_WWII As Panel
+    Friend WithEvents MODULES_PANEL_ASSETPACK_CVN As Panel
+    Friend WithEvents MODULE_FILTER_DEV_SEPARATOR_03 As ToolStripSeparator
+    Friend WithEvents MODULE_FILTER_DEV_UNL_VEAO As ToolStripMenuItem
+    Friend WithEvents MODULES_PANEL_THEATER_FALKLANDS As Panel
+    Friend WithEvents MODULES_PANEL_THEATER_MARIANAS_MODERN As Panel
+    Friend WithEvents FLOW_PANEL_THEATERS As FlowLayoutPanel
+    Friend WithEvents MODULES_PANEL_THEATER_CAUCASUS As Panel
+    Friend WithEvents MODULES_PANEL_THEATER_NEVADA As Panel
+    Friend WithEvents MODULES_PANEL_THEATER_NORMANDY As Panel
+    Friend WithEvents MODULES_PANEL_THEATER_PERSIAN_GULF As Panel
+    Friend WithEvents MODULES_PANEL_THEATER_THE_CHANNEL As Panel
+    Friend WithEvents MODULES_PANEL_THEATER_SYRIA As Panel
+    Friend WithEvents MODULE_FILTER_DEV_UGRA As ToolStripMenuItem
+    Friend WithEvents FLOW_PANEL_ROTARY As FlowLayoutPanel
+    Friend WithEvents MODULES_PANEL_HELICOPTERS_AH64D As Panel
+    Friend WithEvents MODULES_PANEL_HELICOPTERS_KA50_V2 As Panel
+    Friend WithEvents MODULES_PANEL_HELICOPTERS_KA50V3 As Panel
+    Friend WithEvents MODULES_PANEL_HELICOPTERS_MI24P As Panel
+    Friend WithEvents MODULES_PANEL_HELICOPTERS_MI8MTV2 As Panel
+    Friend WithEvents MODULES_PANEL_HELICOPTERS_SA342 As Panel
+    Friend WithEvents MODULES_PANEL_HELICOPTERS_UH1H As Panel
+    Friend WithEvents MODULE_FILTER_TYPE_ATTACK As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_TYPE_SCOUT As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_TYPE_GUNSHIP As ToolStripMenuItem
+    Friend WithEvents FLOW_PANEL_PROPELLER As FlowLayoutPanel
+    Friend WithEvents MODULES_PANEL_PROPELLER_BF109K4 As Panel
+    Friend WithEvents MODULES_PANEL_PROPELLER_CHRISTENEAGLEII As Panel
+    Friend WithEvents MODULES_PANEL_PROPELLER_FW190A8 As Panel
+    Friend WithEvents MODULES_PANEL_PROPELLER_FW190D9 As Panel
+    Friend WithEvents MODULES_PANEL_PROPELLER_I16 As Panel
+    Friend WithEvents MODULES_PANEL_PROPELLER_MOSQUITOFBVI As Panel
+    Friend WithEvents MODULES_PANEL_PROPELLER_P47D As Panel
+    Friend WithEvents MODULES_PANEL_PROPELLER_P51D As Panel
+End Class

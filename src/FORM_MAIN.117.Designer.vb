@@ -1,0 +1,51 @@
+Partial Class FORM_MAIN
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents MODULES_PANEL_PROPELLER_SPITFIRELFIX As Panel
+    Friend WithEvents MODULES_PANEL_PROPELLER_TF51D As Panel
+    Friend WithEvents MODULES_PANEL_PROPELLER_YAK52 As Panel
+    Friend WithEvents MODULE_FILTER_DEV_MAGNITUDE3 As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_DEV_OCTOPUSG As ToolStripMenuItem
+    Friend WithEvents CAMPAIGN_FILTER_DEVELOPER As ToolStripMenuItem
+    Friend WithEvents MODULES_PANEL_JETS_SU27 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_SU33 As Panel
+    Friend WithEvents FLOW_PANEL_JETS As FlowLayoutPanel
+    Friend WithEvents MODULES_PANEL_JETS_A10A As Panel
+    Friend WithEvents MODULES_PANEL_JETS_A10CV1 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_A10CV2 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_AJS37 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_AV8B As Panel
+    Friend WithEvents MODULES_PANEL_JETS_C101 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_F14AB As Panel
+    Friend WithEvents MODULES_PANEL_JETS_F15C As Panel
+    Friend WithEvents MODULES_PANEL_JETS_F15E As Panel
+    Friend WithEvents MODULES_PANEL_JETS_F16CM As Panel
+    Friend WithEvents MODULES_PANEL_JETS_F18C As Panel
+    Friend WithEvents MODULES_PANEL_JETS_F5E As Panel
+    Friend WithEvents MODULES_PANEL_JETS_F86F As Panel
+    Friend WithEvents MODULES_PANEL_JETS_FLAMINGCLIFFS As Panel
+    Friend WithEvents MODULES_PANEL_JETS_JF17 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_L39 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_MB339 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_MIRAGEF1 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_MIRAGE2000 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_MIG19 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_MIG21 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_MIG29 As Panel
+    Friend WithEvents MODULES_PANEL_JETS_SU25A As Panel
+    Friend WithEvents MODULES_PANEL_JETS_SU25T As Panel
+    Friend WithEvents MODULE_FILTER_DEV_AVIODEV As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_DEV_DEKA As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_DEV_HEATBLUR As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_DEV_UNL_DISCONTINUED As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_DEV_3RDPARTY As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_DEV_UNL_UNLICENSED As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_SEPARATOR_02 As ToolStripSeparator
+    Friend WithEvents MODULE_FILTER_CPNDEV_ED As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_CPNDEV_LAIVYNAS As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_CPNDEV_SEPARATOR_00 As ToolStripSeparator
+    Friend WithEvents MODULE_FILTER_CPNDEV_373 As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_CPNDEV_A600 As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_CPNDEV_ARM As ToolStripMenuItem
+    Friend WithEvents MODULE_FILTER_CPNDEV_B633 As ToolStripMenuItem
+End Class

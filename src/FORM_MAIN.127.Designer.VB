@@ -1,0 +1,49 @@
+Partial Class FORM_MAIN
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents PANELTEXTBOX_RENDER_WIDTH As Panel
+    Friend WithEvents PANELTEXTBOX_ADVLAUNCH_ARGS As Panel
+    Friend WithEvents PANELTEXTBOX_ADVLAUNCH_SCRIPTS As Panel
+    Friend WithEvents PANELTEXTBOX_ADVLAUNCH_AUTOEXEC As Panel
+    Friend WithEvents PANELTEXTBOX_SERVER_MAXPLYRS As Panel
+    Friend WithEvents PANELTEXTBOX_SERVER_MAXPING As Panel
+    Friend WithEvents PANELTEXTBOX_SERVER_CUSTWRITEFOLDER As Panel
+    Friend WithEvents PANELTEXTBOX_SERVER_NAME As Panel
+    Friend WithEvents PANELTEXTBOX_SERVER_PASSWORD As Panel
+    Friend WithEvents PANELTEXTBOX_SERVER_DESC As Panel
+    Friend WithEvents PANELTEXTBOX_SERVER_PORT As Panel
+    Friend WithEvents LOG_MENU_EXPAND As ToolStripMenuItem
+    Friend WithEvents OPTIONS_EDITOR_TERRAIN_USER_BIRDS_TRACKBAR As MetroSet_UI.Controls.MetroSetTrackBar
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_F10VIEW_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_F11VIEW_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_F5VIEW_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_HDTREXT_SWiTCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_SPCEXT_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_PLYEXT_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_EXTVIEWFX_COMBOBOX As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_STATUSBAR_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_RTBDA_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_MINIHUD_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_INPUT_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_CHAT_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_AVIONICS_LANG_COMBOBOX As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents SETTINGS_APP_COMPARE_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_PILOTPADLOCK_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_PILOTSNAPVIEWS_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_PILOTSTICK_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_PILOTBODY_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_PILOTHEAD_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_PILOTRECON_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_MAPDRAW_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_THEATERMEAS_COMBOBOX As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_THEATERCOORDS_COMBOBOX As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_UNITLABELS_COMBOBOX As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_THEATERICONS_COMBOBOX As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents OPTIONS_EDITOR_CAMERA_THEATERFILTER_COMBOBOX As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents OPTIONS_PRESET_EDITOR_PRESET_CHANGES As TextBox
+    Friend WithEvents MODULES_PANEL_CAMPAIGN_UH1H_TLS As Panel
+    Friend WithEvents MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_INSTALL As Button
+    Friend WithEvents MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_UNINSTALL As Button
+    Friend WithEvents MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_MANUALS As Button
+    Friend WithEvents MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_SHOP As Button
+End Class

@@ -1,0 +1,57 @@
+Partial Class FORM_MAIN
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents SERVER_SETTINGS_PLY_TAKEOFF As Label
+    Friend WithEvents SERVER_SETTINGS_PLY_CRASH As Label
+    Friend WithEvents SERVER_SETTINGS_PLY_KILL As Label
+    Friend WithEvents SERVER_SETTINGS_ALLOW_DYN_RADIO As Label
+    Friend WithEvents SERVER_SETTINGS_ALLOW_TRIAL As Label
+    Friend WithEvents SERVER_SETTINGS_ALLOW_POOL As Label
+    Friend WithEvents SERVER_SETTINGS_ALLOW_SCRSHOT As Label
+    Friend WithEvents SERVER_SETTINGS_ALLOW_BORT As Label
+    Friend WithEvents SERVER_SETTINGS_ALLOW_LIVERY As Label
+    Friend WithEvents SERVER_SETTINGS_ALLOW_OWNSHIP_EXPORT As Label
+    Friend WithEvents SERVER_SETTINGS_ALLOW_OBJECT_EXPORT As Label
+    Friend WithEvents SERVER_SETTINGS_ALLOW_SENSOR_EXPORT As Label
+    Friend WithEvents SERVER_SETTINGS_PAUSE_LOAD As Label
+    Friend WithEvents SERVER_SETTINGS_VOICE_ENABLED As Label
+    Friend WithEvents SERVER_SETTINGS_PUBLIC As Label
+    Friend WithEvents SERVER_SETTINGS_PAUSE_CLIENTS As Label
+    Friend WithEvents SERVER_SETTINGS_REQ_PURE_SCRIPTS As Label
+    Friend WithEvents SERVER_SETTINGS_REQ_PURE_TEXTURES As Label
+    Friend WithEvents SERVER_SETTINGS_REQ_PURE_MODELS As Label
+    Friend WithEvents SERVER_SETTINGS_REQ_PURE_CLIENTS As Label
+    Friend WithEvents SERVER_SETTINGS_MISSION_SHUFFLE As Label
+    Friend WithEvents SERVER_SETTINGS_MISSION_LOOP As Label
+    Friend WithEvents SERVER_SETTINGS_SERVER_PORT As Label
+    Friend WithEvents SERVER_SETTINGS_SERVER_NAME As Label
+    Friend WithEvents SERVER_SETTINGS_SERVER_DESCRIPTION As Label
+    Friend WithEvents SERVER_SETTINGS_SERVER_PASSWORD As Label
+    Friend WithEvents SERVER_SETTINGS_STANDARD_MODE As Label
+    Friend WithEvents SERVER_SETTINGS_RESUME_MODE As Label
+    Friend WithEvents SERVER_SETTINGS_MAX_PING As Label
+    Friend WithEvents SERVER_SETTINGS_MAX_PLAYERS As Label
+    Friend WithEvents SERVER_SETTINGS_VR_RENDERING As Label
+    Friend WithEvents SERVER_SETTINGS_3D_RENDER As Label
+    Friend WithEvents SERVER_SETTINGS_WRITE_FOLDER As Label
+    Friend WithEvents SERVER_SETTINGS_WEBGUI As Label
+    Friend WithEvents SERVER_SETTINGS_MODES As Label
+    Friend WithEvents SERVER_SETTINGS_ADDITIONAL_OPTIONS As Label
+    Friend WithEvents SERVER_SETTINGS_SERVER_INFORMATION As Label
+    Friend WithEvents SERVER_SETTINGS_PRESETS_MENU As ContextMenuStrip
+    Friend WithEvents SERVER_SETTINGS_PRESETS_MENU_MANAGE_HEADER As ToolStripMenuItem
+    Friend WithEvents SERVER_SETTINGS_PRESETS_MENU_REFRESH As ToolStripMenuItem
+    Friend WithEvents SERVER_SETTINGS_PRESETS_MENU_SAVE As ToolStripMenuItem
+    Friend WithEvents SERVER_SETTINGS_PRESETS_MENU_BACKUP As ToolStripMenuItem
+    Friend WithEvents SERVER_SETTINGS_PRESETS_MENU_SEPARATOR_00 As ToolStripSeparator
+    Friend WithEvents SERVER_SETTINGS_PRESETS_MENU_TEMPLATES As ToolStripMenuItem
+    Friend WithEvents SERVER_SETTINGS_PRESETS_MENU_TEMPLATES_DEF As ToolStripMenuItem
+    Friend WithEvents SERVER_SETTINGS_PRESETS_MENU_TEMPLATES_DED As ToolStripMenuItem
+    Friend WithEvents SERVER_SETTINGS_PRESETS_MENU_TEMPLATES_COM As ToolStripMenuItem
+    Friend WithEvents SERVER_SETTINGS_PRESETS_MENU_IMPORT As ToolStripMenuItem
+    Friend WithEvents SERVER_SETTINGS_PRESETS_MENU_GENERATE As ToolStripMenuItem
+    Friend WithEvents SERVER_SETTINGS_IMPORT_TEXTBOX As TextBox
+    Friend WithEvents PRESETS_MENU_PRESET_05 As ToolStripMenuItem
+    Friend WithEvents OPTIONS_SETTINGS_PRESETS_MENU As ContextMenuStrip
+    Friend WithEvents OPTIONS_SETTINGS_PRESETS_MENU_HEADER As ToolStripMenuItem
+End Class

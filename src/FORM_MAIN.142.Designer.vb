@@ -1,0 +1,49 @@
+Partial Class FORM_MAIN
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents ADV_UPD_OPTIONS_BRANCH_COMBOBOX As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents Button_MANUALLY_INIT_MERGED As Button
+    Friend WithEvents ADV_UPD_OPTIONS_SWITCH_BUILDS_HEADER As Label
+    Friend WithEvents ADV_UPD_OPTIONS_SWITCH_USERVER_HEADER As Label
+    Friend WithEvents ADV_UPD_OPTIONS_SWITCH_USERVER_INFO As Label
+    Friend WithEvents LOCAL_SOURCE_SETTINGS_MENU As ContextMenuStrip
+    Friend WithEvents LOCAL_SOURCE_SETTINGS_MENU_HEADER As ToolStripMenuItem
+    Friend WithEvents LOCAL_SOURCE_SETTINGS_MENU_SEPARATOR_00 As ToolStripSeparator
+    Friend WithEvents LOCAL_SOURCE_SETTINGS_MENU_SLOT01 As ToolStripMenuItem
+    Friend WithEvents LOCAL_SOURCE_SETTINGS_MENU_SLOT02 As ToolStripMenuItem
+    Friend WithEvents LOCAL_SOURCE_SETTINGS_MENU_SLOT03 As ToolStripMenuItem
+    Friend WithEvents LOCAL_SOURCE_SETTINGS_MENU_SLOT04 As ToolStripMenuItem
+    Friend WithEvents LOCAL_SOURCE_SETTINGS_MENU_SLOT05 As ToolStripMenuItem
+    Friend WithEvents LOCAL_SOURCE_SETTINGS_MENU_SLOT06 As ToolStripMenuItem
+    Friend WithEvents LOCAL_SOURCE_SETTINGS_MENU_SEPARATOR_01 As ToolStripSeparator
+    Friend WithEvents LOCAL_SOURCE_SETTINGS_MENU_CLEARALL As ToolStripMenuItem
+    Friend WithEvents ADV_UPD_OPTIONS_CUSTOM_BRANCH As Label
+    Friend WithEvents ADV_UPD_OPTIONS_CUSTOM_VERSION As Label
+    Friend WithEvents ADV_UPD_OPTIONS_LANGUAGES_LICENSES_HEADER As Label
+    Friend WithEvents ADV_UPD_OPTIONS_KA50_LICENCE As Label
+    Friend WithEvents ADV_UPD_OPTIONS_A10C_LICENCE As Label
+    Friend WithEvents ADV_UPD_OPTIONS_CURRENT_BUILD_LOCALE_LABEL As Label
+    Friend WithEvents ADV_UPD_OPTIONS_CHANGE_LOCALES_HEADER As Label
+    Friend WithEvents ADV_UPD_OPTIONS_TRAIN_LICENCE As Label
+    Friend WithEvents ADV_UPD_OPTIONS_CURRENT_BUILD_LOCALE_CODE As Label
+    Friend WithEvents ADV_UPD_OPTIONS_CURRENT_BUILD_LOCALE_NAME As Label
+    Friend WithEvents ADV_UPD_OPTIONS_CHANGETO_BUILD_LOCALE_CODE As Label
+    Friend WithEvents ADV_UPD_OPTIONS_CHANGETO_BUILD_LOCALE_NAME As Label
+    Friend WithEvents ADV_UPD_OPTIONS_CHANGETO_BUILD_LOCALE_LABEL As Label
+    Friend WithEvents ADV_UPD_OPTIONS_EXTRA_SETTINGS_LABEL_HEADER As Label
+    Friend WithEvents ADV_UPD_OPTIONS_UPDATER_SILENT_MODE As Label
+    Friend WithEvents ADV_UPD_OPTIONS_LAUNCH_AFTER_UPDATE As Label
+    Friend WithEvents ADV_UPD_OPTIONS_RECOM_SHADERS As Label
+    Friend WithEvents ADV_UPD_OPTIONS_PURGE_SHADERS As Label
+    Friend WithEvents ADV_UPD_OPTIONS_MANAGE_LOCAL_SOURCES As Button
+    Friend WithEvents ADV_UPD_OPTIONS_USE_LOCAL_SOURCES As Label
+    Friend WithEvents ADV_UPD_OPTIONS_MAN_INIT_BRANCH As Label
+    Friend WithEvents ADV_UPD_OPTIONS_MANUAL_INIT_LABEL_HEADER As Label
+    Friend WithEvents ADV_UPD_OPTIONS_MAN_INIT_BRANCH_STATUS As Label
+    Friend WithEvents ADV_UPD_OPTIONS_UPDATE_ALL_LABEL_HEADER As Label
+    Friend WithEvents ADV_UPD_OPTIONS_REFERENCES_LABEL_HEADER As Label
+    Friend WithEvents ADV_UPD_OPTIONS_EMBEDDED_SETTINGS_HEADER As Label
+    Friend WithEvents ADV_LAUNCH_OPTIONS_EXT_APPS_LABEL As Label
+    Friend WithEvents ADV_LAUNCH_OPTIONS_VR_RENDERING As Label
+    Friend WithEvents ADV_LAUNCH_OPTIONS_CUSTOM_ARGUMENTS As Label
+End Class

@@ -1,0 +1,43 @@
+Partial Class FORM_MAIN
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents ADV_LAUNCH_OPTIONS_FORCE_VR_PRESET_SWITCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT01 As Panel
+    Friend WithEvents HOME_UPDATE_AVAILABLE_LABEL_SLOT01 As Label
+    Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT02 As Panel
+    Friend WithEvents HOME_UPDATE_AVAILABLE_LABEL_SLOT02 As Label
+    Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT06 As Panel
+    Friend WithEvents HOME_UPDATE_AVAILABLE_LABEL_SLOT06 As Label
+    Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT05 As Panel
+    Friend WithEvents HOME_UPDATE_AVAILABLE_LABEL_SLOT05 As Label
+    Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT04 As Panel
+    Friend WithEvents HOME_UPDATE_AVAILABLE_LABEL_SLOT04 As Label
+    Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT03 As Panel
+    Friend WithEvents HOME_UPDATE_AVAILABLE_LABEL_SLOT03 As Label
+    Friend WithEvents THEMES_MENU_SEPARATOR_01 As ToolStripSeparator
+    Friend WithEvents THEMES_MENU_USAF_TB As ToolStripMenuItem
+    Friend WithEvents THEMES_MENU_SEPARATOR_02 As ToolStripSeparator
+    Friend WithEvents THEMES_MENU_SEPARATOR_03 As ToolStripSeparator
+    Friend WithEvents THEMES_MENU_SEPARATOR_04 As ToolStripSeparator
+    Friend WithEvents THEMES_MENU_SEPARATOR_05 As ToolStripSeparator
+    Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT12 As Panel
+    Friend WithEvents HOME_UPDATE_AVAILABLE_LABEL_SLOT12 As Label
+    Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT11 As Panel
+    Friend WithEvents HOME_UPDATE_AVAILABLE_LABEL_SLOT11 As Label
+    Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT10 As Panel
+    Friend WithEvents HOME_UPDATE_AVAILABLE_LABEL_SLOT10 As Label
+    Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT09 As Panel
+    Friend WithEvents HOME_UPDATE_AVAILABLE_LABEL_SLOT09 As Label
+    Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT08 As Panel
+    Friend WithEvents HOME_UPDATE_AVAILABLE_LABEL_SLOT08 As Label
+    Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT07 As Panel
+    Friend WithEvents HOME_UPDATE_AVAILABLE_LABEL_SLOT07 As Label
+    Friend WithEvents MASTER_BUILD_MENU_UPDATE_CUSTOM_SEPARATOR_01 As ToolStripSeparator
+    Friend WithEvents MASTER_BUILD_MENU_UPDATE_CUSTOM_LAUNCH As ToolStripMenuItem
+    Friend WithEvents MODULES_PANEL_CAMPAIGN_F18C_OGL As Panel
+    Friend WithEvents MODULES_CAMPAIGNS_F18C_OGL_LABEL_TITLE As Label
+    Friend WithEvents MODULES_CAMPAIGNS_F18C_OGL_BUTTON_INSTALL As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F18C_OGL_BUTTON_UNINSTALL As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F18C_OGL_BUTTON_MANUALS As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F18C_OGL_BUTTON_SHOP As Button
+End Class

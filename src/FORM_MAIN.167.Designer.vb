@@ -1,0 +1,37 @@
+Partial Class FORM_MAIN
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents MASTER_BUILD_MENU_PROFILE_PATH_NAVIGATE As ToolStripMenuItem
+    Friend WithEvents THEMES_MENU_EDLAUNCHER As ToolStripMenuItem
+    Friend WithEvents MASTER_BUILD_MENU_PROFILE_PATH_DCS_LOG_NAVIGATE As ToolStripMenuItem
+    Friend WithEvents MASTER_BUILD_MENU_PROFILE_PATH_SCREENSHOTS_NAVIGATE As ToolStripMenuItem
+    Friend WithEvents MASTER_BUILD_MENU_PROFILE_PATH_TRACKS_NAVIGATE As ToolStripMenuItem
+    Friend WithEvents MASTER_BUILD_MENU_PROFILE_PATH_LOGS_NAVIGATE As ToolStripMenuItem
+    Friend WithEvents MASTER_BUILD_MENU_PROFILE_PATH_SEPARATOR_00 As ToolStripSeparator
+    Friend WithEvents MODULES_PANEL_JETS_F5ERM As Panel
+    Friend WithEvents MODULES_JETS_F5ERM_LABEL_TITLE As Label
+    Friend WithEvents MODULES_JETS_F5ERM_CHECKBOX As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents MODULES_JETS_F5ERM_BUTTON_INSTALL As Button
+    Friend WithEvents MODULES_JETS_F5ERM_BUTTON_UNINSTALL As Button
+    Friend WithEvents MODULES_JETS_F5ERM_BUTTON_MANUALS As Button
+    Friend WithEvents MODULES_JETS_F5ERM_BUTTON_SHOP As Button
+    Friend WithEvents MODULES_JETS_F5ERM_BUTTON_STEAM As Button
+    Friend WithEvents MODULES_JETS_F5ERM_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_UNLISTED_CHECKBOX As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents MODULES_UNLISTED_INSTALL_BUTTON As Button
+    Friend WithEvents MODULES_UNLISTED_UNINSTALL_BUTTON As Button
+    Friend WithEvents MODULES_PANEL_ASSETPACK_HEAVYMETAL As Panel
+    Friend WithEvents MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE As Label
+    Friend WithEvents MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_PANEL_CAMPAIGN_F16C_LOWOS As Panel
+    Friend WithEvents MODULES_CAMPAIGNS_F16C_LOWOS_LABEL_TITLE As Label
+    Friend WithEvents MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_INSTALL As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_UNINSTALL As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_MANUALS As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_SHOP As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F16C_LOWOS_CHECKBOX As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_STEAM As Button
+    Friend WithEvents MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_MAIN As Button
+    Friend WithEvents MODULES_PANEL_CAMPAIGN_F18C_ATC As Panel
+    Friend WithEvents MODULES_CAMPAIGNS_F18C_ATC_LABEL_TITLE As Label
+End Class

@@ -1,0 +1,604 @@
+Imports System.ComponentModel
+Imports System.Data.SqlTypes
+Imports System.Reflection.Emit
+Imports System.Runtime.Remoting.Messaging
+Imports System.Windows.Forms.VisualStyles.VisualStyleElement
+
+Partial Public Class FORM_MAIN
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart34()
+        Dim resources As ComponentResourceManager = New ComponentResourceManager(GetType(FORM_MAIN))
+        '
+        'MODULES_PANEL_ASSETPACK_CHINESE
+        '
+        MODULES_PANEL_ASSETPACK_CHINESE.Tag = "DCS, Deka"
+        '
+        'MODULES_ASSETPACK_CHINESE_LABEL_TITLE
+        '
+        MODULES_ASSETPACK_CHINESE_LABEL_TITLE.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_CHINESE_LABEL_TITLE.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_CHINESE_LABEL_TITLE.Font = New Font("Segoe UI", 9.0!, FontStyle.Italic, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_CHINESE_LABEL_TITLE.Location = New Point(6, 244)
+        MODULES_ASSETPACK_CHINESE_LABEL_TITLE.Name = "MODULES_ASSETPACK_CHINESE_LABEL_TITLE"
+        MODULES_ASSETPACK_CHINESE_LABEL_TITLE.Size = New Size(182, 17)
+        MODULES_ASSETPACK_CHINESE_LABEL_TITLE.TabIndex = 1696
+        MODULES_ASSETPACK_CHINESE_LABEL_TITLE.Text = "CHINESE ASSET PACK"
+        MODULES_ASSETPACK_CHINESE_LABEL_TITLE.TextAlign = ContentAlignment.MiddleLeft
+        '
+        'MODULES_ASSETPACK_CHINESE_BUTTON_MAIN
+        '
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.BackgroundImage = My.Resources.Resources.MODULE_ASSETPACK_CHINESE_ASSETS
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.BackgroundImageLayout = ImageLayout.None
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.Font = New Font("Segoe UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.ForeColor = Color.Black
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.ImageAlign = ContentAlignment.MiddleRight
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.Location = New Point(2, 2)
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.Name = "MODULES_ASSETPACK_CHINESE_BUTTON_MAIN"
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.Size = New Size(190, 282)
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.TabIndex = 1484
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.TabStop = False
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.Tag = "MODULE"
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.Text = "- STATUS" & vbCrLf & "- DEVELOPER" & vbCrLf
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.TextAlign = ContentAlignment.TopLeft
+        MODULES_ASSETPACK_CHINESE_BUTTON_MAIN.UseVisualStyleBackColor = True
+        '
+        'MODULES_PANEL_ASSETPACK_CVN
+        '
+        Me.MODULES_PANEL_ASSETPACK_CVN.Controls.Add(MODULES_ASSETPACK_SUPERCARRIER_LABEL_TITLE)
+        Me.MODULES_PANEL_ASSETPACK_CVN.Controls.Add(MODULES_ASSETPACK_CVN_CHECKBOX)
+        Me.MODULES_PANEL_ASSETPACK_CVN.Controls.Add(Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL)
+        Me.MODULES_PANEL_ASSETPACK_CVN.Controls.Add(Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM)
+        Me.MODULES_PANEL_ASSETPACK_CVN.Controls.Add(MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL)
+        Me.MODULES_PANEL_ASSETPACK_CVN.Controls.Add(Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP)
+        Me.MODULES_PANEL_ASSETPACK_CVN.Controls.Add(Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS)
+        Me.MODULES_PANEL_ASSETPACK_CVN.Controls.Add(Me.MODULES_ASSETPACK_CVN_BUTTON_MAIN)
+        Me.MODULES_PANEL_ASSETPACK_CVN.Location = New System.Drawing.Point(807, 3)
+        Me.MODULES_PANEL_ASSETPACK_CVN.Name = "MODULES_PANEL_ASSETPACK_CVN"
+        Me.MODULES_PANEL_ASSETPACK_CVN.Size = New System.Drawing.Size(195, 286)
+        Me.MODULES_PANEL_ASSETPACK_CVN.TabIndex = 1487
+        Me.MODULES_PANEL_ASSETPACK_CVN.Tag = "DCS, Eagle Dynamics"
+        '
+        'MODULES_ASSETPACK_SUPERCARRIER_LABEL_TITLE
+        '
+        MODULES_ASSETPACK_SUPERCARRIER_LABEL_TITLE.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_SUPERCARRIER_LABEL_TITLE.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_SUPERCARRIER_LABEL_TITLE.Font = New Font("Segoe UI", 9.0!, FontStyle.Italic, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_SUPERCARRIER_LABEL_TITLE.Location = New Point(6, 244)
+        MODULES_ASSETPACK_SUPERCARRIER_LABEL_TITLE.Name = "MODULES_ASSETPACK_SUPERCARRIER_LABEL_TITLE"
+        MODULES_ASSETPACK_SUPERCARRIER_LABEL_TITLE.Size = New Size(182, 17)
+        MODULES_ASSETPACK_SUPERCARRIER_LABEL_TITLE.TabIndex = 1696
+        MODULES_ASSETPACK_SUPERCARRIER_LABEL_TITLE.Text = "SUPER CARRIER"
+        MODULES_ASSETPACK_SUPERCARRIER_LABEL_TITLE.TextAlign = ContentAlignment.MiddleLeft
+        '
+        'MODULES_ASSETPACK_CVN_CHECKBOX
+        '
+        MODULES_ASSETPACK_CVN_CHECKBOX.BackColor = Color.Transparent
+        MODULES_ASSETPACK_CVN_CHECKBOX.BackgroundColor = Color.White
+        MODULES_ASSETPACK_CVN_CHECKBOX.BorderColor = Color.FromArgb(CType(CType(155, Byte), Integer), CType(CType(155, Byte), Integer), CType(CType(155, Byte), Integer))
+        MODULES_ASSETPACK_CVN_CHECKBOX.Checked = False
+        MODULES_ASSETPACK_CVN_CHECKBOX.CheckSignColor = Color.FromArgb(CType(CType(65, Byte), Integer), CType(CType(177, Byte), Integer), CType(CType(225, Byte), Integer))
+        MODULES_ASSETPACK_CVN_CHECKBOX.CheckState = MetroSet_UI.Enums.CheckState.Unchecked
+        MODULES_ASSETPACK_CVN_CHECKBOX.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_CVN_CHECKBOX.DisabledBorderColor = Color.FromArgb(CType(CType(205, Byte), Integer), CType(CType(205, Byte), Integer), CType(CType(205, Byte), Integer))
+        MODULES_ASSETPACK_CVN_CHECKBOX.Font = New Font("Microsoft Sans Serif", 10.0!)
+        MODULES_ASSETPACK_CVN_CHECKBOX.IsDerivedStyle = True
+        MODULES_ASSETPACK_CVN_CHECKBOX.Location = New Point(9, 264)
+        MODULES_ASSETPACK_CVN_CHECKBOX.Name = "MODULES_ASSETPACK_CVN_CHECKBOX"
+        MODULES_ASSETPACK_CVN_CHECKBOX.SignStyle = MetroSet_UI.Enums.SignStyle.Sign
+        MODULES_ASSETPACK_CVN_CHECKBOX.Size = New Size(17, 16)
+        MODULES_ASSETPACK_CVN_CHECKBOX.Style = MetroSet_UI.Enums.Style.Light
+        MODULES_ASSETPACK_CVN_CHECKBOX.StyleManager = STYLE_MANAGER_MAIN
+        MODULES_ASSETPACK_CVN_CHECKBOX.TabIndex = 1185
+        MODULES_ASSETPACK_CVN_CHECKBOX.TabStop = False
+        MODULES_ASSETPACK_CVN_CHECKBOX.ThemeAuthor = "Narwin"
+        MODULES_ASSETPACK_CVN_CHECKBOX.ThemeName = "MetroLight"
+        TOOLTIPS_MAIN.SetToolTip(MODULES_ASSETPACK_CVN_CHECKBOX, "Select Module for Multiple Modules Install / Uninstall")
+        '
+        'MODULES_ASSETPACK_CVN_BUTTON_INSTALL
+        '
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.BackColor = System.Drawing.Color.White
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.BackgroundImage = CType(resources.GetObject("MODULES_ASSETPACK_CVN_BUTTON_INSTALL.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.FlatAppearance.BorderSize = 0
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.Location = New System.Drawing.Point(32, 264)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.Name = "MODULES_ASSETPACK_CVN_BUTTON_INSTALL"
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.TabIndex = 1194
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.TabStop = False
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL, "Install Module")
+        Me.MODULES_ASSETPACK_CVN_BUTTON_INSTALL.UseVisualStyleBackColor = False
+        '
+        'MODULES_ASSETPACK_CVN_BUTTON_STEAM
+        '
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.BackColor = System.Drawing.Color.White
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.BackgroundImage = CType(resources.GetObject("MODULES_ASSETPACK_CVN_BUTTON_STEAM.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.FlatAppearance.BorderSize = 0
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.Location = New System.Drawing.Point(122, 264)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.Name = "MODULES_ASSETPACK_CVN_BUTTON_STEAM"
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.TabIndex = 1321
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.TabStop = False
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM, "Module Steam Shop Page")
+        Me.MODULES_ASSETPACK_CVN_BUTTON_STEAM.UseVisualStyleBackColor = False
+        '
+        'MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL
+        '
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.BackColor = System.Drawing.Color.White
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.BackgroundImage = CType(resources.GetObject("MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.FlatAppearance.BorderSize = 0
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.Location = New System.Drawing.Point(54, 264)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.Name = "MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL"
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.TabIndex = 1195
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.TabStop = False
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL, "Uninstall Module")
+        Me.MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.UseVisualStyleBackColor = False
+        '
+        'MODULES_ASSETPACK_CVN_BUTTON_SHOP
+        '
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.BackColor = System.Drawing.Color.White
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.BackgroundImage = CType(resources.GetObject("MODULES_ASSETPACK_CVN_BUTTON_SHOP.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.FlatAppearance.BorderSize = 0
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.Location = New System.Drawing.Point(100, 264)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.Name = "MODULES_ASSETPACK_CVN_BUTTON_SHOP"
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.TabIndex = 1197
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.TabStop = False
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP, "Module ED E-Shop Page")
+        Me.MODULES_ASSETPACK_CVN_BUTTON_SHOP.UseVisualStyleBackColor = False
+        '
+        'MODULES_ASSETPACK_CVN_BUTTON_MANUALS
+        '
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.BackColor = System.Drawing.Color.White
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.BackgroundImage = CType(resources.GetObject("MODULES_ASSETPACK_CVN_BUTTON_MANUALS.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.FlatAppearance.BorderSize = 0
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.Location = New System.Drawing.Point(77, 264)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.Name = "MODULES_ASSETPACK_CVN_BUTTON_MANUALS"
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.TabIndex = 1196
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.TabStop = False
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS, "Module Manuals")
+        Me.MODULES_ASSETPACK_CVN_BUTTON_MANUALS.UseVisualStyleBackColor = False
+        '
+        'MODULES_ASSETPACK_CVN_BUTTON_MAIN
+        '
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.BackgroundImage = My.Resources.Resources.MODULE_ASSETPACK_SUPERCARRIER
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.BackgroundImageLayout = ImageLayout.None
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.Font = New Font("Segoe UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.ForeColor = Color.Black
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.ImageAlign = ContentAlignment.MiddleRight
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.Location = New Point(2, 2)
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.Name = "MODULES_ASSETPACK_CVN_BUTTON_MAIN"
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.Size = New Size(190, 282)
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.TabIndex = 1484
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.TabStop = False
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.Tag = "MODULE"
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.Text = "- STATUS" & vbCrLf & "- DEVELOPER" & vbCrLf
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.TextAlign = ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(MODULES_ASSETPACK_CVN_BUTTON_MAIN, "DCS: Super Carrier Nimitz Class Assests Pack")
+        MODULES_ASSETPACK_CVN_BUTTON_MAIN.UseVisualStyleBackColor = True
+        '
+        'MODULES_PANEL_ASSETPACK_KUZNETSOV
+        '
+        Me.MODULES_PANEL_ASSETPACK_KUZNETSOV.Controls.Add(MODULES_ASSETPACK_KUNETZOV_LABEL_TITLE)
+        Me.MODULES_PANEL_ASSETPACK_KUZNETSOV.Controls.Add(MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN)
+        Me.MODULES_PANEL_ASSETPACK_KUZNETSOV.Location = New Point(1008, 3)
+        Me.MODULES_PANEL_ASSETPACK_KUZNETSOV.Name = "MODULES_PANEL_ASSETPACK_KUZNETSOV"
+        Me.MODULES_PANEL_ASSETPACK_KUZNETSOV.Size = New Size(195, 286)
+        Me.MODULES_PANEL_ASSETPACK_KUZNETSOV.TabIndex = 1492
+        Me.MODULES_PANEL_ASSETPACK_KUZNETSOV.Tag = "DCS, Eagle Dynamics"
+        '
+        'MODULES_ASSETPACK_KUNETZOV_LABEL_TITLE
+        '
+        MODULES_ASSETPACK_KUNETZOV_LABEL_TITLE.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_KUNETZOV_LABEL_TITLE.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_KUNETZOV_LABEL_TITLE.Font = New Font("Segoe UI", 9.0!, FontStyle.Italic, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_KUNETZOV_LABEL_TITLE.Location = New Point(6, 244)
+        MODULES_ASSETPACK_KUNETZOV_LABEL_TITLE.Name = "MODULES_ASSETPACK_KUNETZOV_LABEL_TITLE"
+        MODULES_ASSETPACK_KUNETZOV_LABEL_TITLE.Size = New Size(182, 17)
+        MODULES_ASSETPACK_KUNETZOV_LABEL_TITLE.TabIndex = 1696
+        MODULES_ASSETPACK_KUNETZOV_LABEL_TITLE.Text = "KUZNETSOV CARRIER"
+        MODULES_ASSETPACK_KUNETZOV_LABEL_TITLE.TextAlign = ContentAlignment.MiddleLeft
+        '
+        'MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN
+        '
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.BackgroundImage = My.Resources.Resources.MODULE_ASSETPACK_KUZNETSOV
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.BackgroundImageLayout = ImageLayout.None
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.Font = New Font("Segoe UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.ForeColor = Color.Black
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.ImageAlign = ContentAlignment.MiddleRight
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.Location = New Point(2, 2)
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.Name = "MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN"
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.Size = New Size(190, 282)
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.TabIndex = 1484
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.TabStop = False
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.Tag = "MODULE"
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.Text = "- STATUS" & vbCrLf & "- DEVELOPER" & vbCrLf
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.TextAlign = ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN, "DCS: Super Carrier Nimitz Class Assests Pack")
+        MODULES_ASSETPACK_KUZNETSOV_BUTTON_MAIN.UseVisualStyleBackColor = True
+        '
+        'MODULES_PANEL_ASSETPACK_FALKLANDS
+        '
+        Me.MODULES_PANEL_ASSETPACK_FALKLANDS.Controls.Add(MODULES_ASSETPACK_FALKLANDS_LABEL_TITLE)
+        Me.MODULES_PANEL_ASSETPACK_FALKLANDS.Controls.Add(MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN)
+        Me.MODULES_PANEL_ASSETPACK_FALKLANDS.Location = New Point(3, 295)
+        Me.MODULES_PANEL_ASSETPACK_FALKLANDS.Name = "MODULES_PANEL_ASSETPACK_FALKLANDS"
+        Me.MODULES_PANEL_ASSETPACK_FALKLANDS.Size = New Size(195, 286)
+        Me.MODULES_PANEL_ASSETPACK_FALKLANDS.TabIndex = 1490
+        Me.MODULES_PANEL_ASSETPACK_FALKLANDS.Tag = "DCS, RAZBAM"
+        '
+        'MODULES_ASSETPACK_FALKLANDS_LABEL_TITLE
+        '
+        MODULES_ASSETPACK_FALKLANDS_LABEL_TITLE.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_FALKLANDS_LABEL_TITLE.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_FALKLANDS_LABEL_TITLE.Font = New Font("Segoe UI", 9.0!, FontStyle.Italic, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_FALKLANDS_LABEL_TITLE.Location = New Point(6, 244)
+        MODULES_ASSETPACK_FALKLANDS_LABEL_TITLE.Name = "MODULES_ASSETPACK_FALKLANDS_LABEL_TITLE"
+        MODULES_ASSETPACK_FALKLANDS_LABEL_TITLE.Size = New Size(182, 17)
+        MODULES_ASSETPACK_FALKLANDS_LABEL_TITLE.TabIndex = 1696
+        MODULES_ASSETPACK_FALKLANDS_LABEL_TITLE.Text = "SOUTH ATLANTIC ASSETS PACK"
+        MODULES_ASSETPACK_FALKLANDS_LABEL_TITLE.TextAlign = ContentAlignment.MiddleLeft
+        '
+        'MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN
+        '
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.BackgroundImage = My.Resources.Resources.MODULE_ASSETPACK_FALKLANDS_ASSETS
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.BackgroundImageLayout = ImageLayout.None
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.Font = New Font("Segoe UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.ForeColor = Color.Black
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.ImageAlign = ContentAlignment.MiddleRight
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.Location = New Point(2, 2)
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.Name = "MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN"
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.Size = New Size(190, 282)
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.TabIndex = 1484
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.TabStop = False
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.Tag = "MODULE"
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.Text = "- STATUS" & vbCrLf & "- DEVELOPER" & vbCrLf
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.TextAlign = ContentAlignment.TopLeft
+        MODULES_ASSETPACK_FALKLANDS_BUTTON_MAIN.UseVisualStyleBackColor = True
+        '
+        'MODULES_PANEL_ASSETPACK_HEAVYMETAL
+        '
+        Me.MODULES_PANEL_ASSETPACK_HEAVYMETAL.Controls.Add(MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE)
+        Me.MODULES_PANEL_ASSETPACK_HEAVYMETAL.Controls.Add(MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN)
+        Me.MODULES_PANEL_ASSETPACK_HEAVYMETAL.Location = New Point(204, 295)
+        Me.MODULES_PANEL_ASSETPACK_HEAVYMETAL.Name = "MODULES_PANEL_ASSETPACK_HEAVYMETAL"
+        Me.MODULES_PANEL_ASSETPACK_HEAVYMETAL.Size = New Size(195, 286)
+        Me.MODULES_PANEL_ASSETPACK_HEAVYMETAL.TabIndex = 1495
+        Me.MODULES_PANEL_ASSETPACK_HEAVYMETAL.Tag = "DCS, EagleDynamics"
+        '
+        'MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE
+        '
+        MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE.Font = New Font("Segoe UI", 9.0!, FontStyle.Italic, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE.Location = New Point(6, 244)
+        MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE.Name = "MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE"
+        MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE.Size = New Size(182, 17)
+        MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE.TabIndex = 1696
+        MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE.Text = "HEAVY METAL ASSET PACK"
+        MODULES_ASSETPACK_HEAVYMETAL_LABEL_TITLE.TextAlign = ContentAlignment.MiddleLeft
+        '
+        'MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN
+        '
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.BackgroundImage = My.Resources.Resources.MODULE_ASSETPACK_HEAVYMETAL
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.BackgroundImageLayout = ImageLayout.None
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.Font = New Font("Segoe UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.ForeColor = Color.Black
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.ImageAlign = ContentAlignment.MiddleRight
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.Location = New Point(2, 2)
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.Name = "MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN"
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.Size = New Size(190, 282)
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.TabIndex = 1484
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.TabStop = False
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.Tag = "MODULE"
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.Text = "- STATUS" & vbCrLf & "- DEVELOPER" & vbCrLf
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.TextAlign = ContentAlignment.TopLeft
+        MODULES_ASSETPACK_HEAVYMETAL_BUTTON_MAIN.UseVisualStyleBackColor = True
+        '
+        'MODULES_PANEL_ASSETPACK_WEAPONS
+        '
+        Me.MODULES_PANEL_ASSETPACK_WEAPONS.Controls.Add(MODULES_ASSETPACK_WEAPONS_LABEL_TITLE)
+        Me.MODULES_PANEL_ASSETPACK_WEAPONS.Controls.Add(MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN)
+        Me.MODULES_PANEL_ASSETPACK_WEAPONS.Location = New Point(405, 295)
+        Me.MODULES_PANEL_ASSETPACK_WEAPONS.Name = "MODULES_PANEL_ASSETPACK_WEAPONS"
+        Me.MODULES_PANEL_ASSETPACK_WEAPONS.Size = New Size(195, 286)
+        Me.MODULES_PANEL_ASSETPACK_WEAPONS.TabIndex = 1494
+        Me.MODULES_PANEL_ASSETPACK_WEAPONS.Tag = "DCS, Eagle Dynamics"
+        '
+        'MODULES_ASSETPACK_WEAPONS_LABEL_TITLE
+        '
+        MODULES_ASSETPACK_WEAPONS_LABEL_TITLE.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_WEAPONS_LABEL_TITLE.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_WEAPONS_LABEL_TITLE.Font = New Font("Segoe UI", 9.0!, FontStyle.Italic, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_WEAPONS_LABEL_TITLE.Location = New Point(6, 244)
+        MODULES_ASSETPACK_WEAPONS_LABEL_TITLE.Name = "MODULES_ASSETPACK_WEAPONS_LABEL_TITLE"
+        MODULES_ASSETPACK_WEAPONS_LABEL_TITLE.Size = New Size(182, 17)
+        MODULES_ASSETPACK_WEAPONS_LABEL_TITLE.TabIndex = 1696
+        MODULES_ASSETPACK_WEAPONS_LABEL_TITLE.Text = "VEHICLES AND WEAPONS PACK"
+        MODULES_ASSETPACK_WEAPONS_LABEL_TITLE.TextAlign = ContentAlignment.MiddleLeft
+        '
+        'MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN
+        '
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.BackgroundImage = My.Resources.Resources.MODULE_ASSETPACK_COREWEAPONS
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.BackgroundImageLayout = ImageLayout.None
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.Font = New Font("Segoe UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.ForeColor = Color.Black
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.ImageAlign = ContentAlignment.MiddleRight
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.Location = New Point(2, 2)
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.Name = "MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN"
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.Size = New Size(190, 282)
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.TabIndex = 1484
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.TabStop = False
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.Tag = "MODULE"
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.Text = "- STATUS" & vbCrLf & "- DEVELOPER" & vbCrLf
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.TextAlign = ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN, "DCS: Super Carrier Nimitz Class Assests Pack")
+        MODULES_ASSETPACK_WEAPONS_BUTTON_MAIN.UseVisualStyleBackColor = True
+        '
+        'MODULES_PANEL_ASSETPACK_MASSUN
+        '
+        Me.MODULES_PANEL_ASSETPACK_MASSUN.Controls.Add(MODULES_ASSETPACK_MASSUN_LABEL_TITLE)
+        Me.MODULES_PANEL_ASSETPACK_MASSUN.Controls.Add(MODULES_ASSETPACK_MASSUN_BUTTON_MAIN)
+        Me.MODULES_PANEL_ASSETPACK_MASSUN.Location = New Point(606, 295)
+        Me.MODULES_PANEL_ASSETPACK_MASSUN.Name = "MODULES_PANEL_ASSETPACK_MASSUN"
+        Me.MODULES_PANEL_ASSETPACK_MASSUN.Size = New Size(195, 286)
+        Me.MODULES_PANEL_ASSETPACK_MASSUN.TabIndex = 1491
+        Me.MODULES_PANEL_ASSETPACK_MASSUN.Tag = "DCS, MASSUN"
+        '
+        'MODULES_ASSETPACK_MASSUN_LABEL_TITLE
+        '
+        MODULES_ASSETPACK_MASSUN_LABEL_TITLE.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_MASSUN_LABEL_TITLE.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_MASSUN_LABEL_TITLE.Font = New Font("Segoe UI", 9.0!, FontStyle.Italic, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_MASSUN_LABEL_TITLE.Location = New Point(6, 244)
+        MODULES_ASSETPACK_MASSUN_LABEL_TITLE.Name = "MODULES_ASSETPACK_MASSUN_LABEL_TITLE"
+        MODULES_ASSETPACK_MASSUN_LABEL_TITLE.Size = New Size(182, 17)
+        MODULES_ASSETPACK_MASSUN_LABEL_TITLE.TabIndex = 1696
+        MODULES_ASSETPACK_MASSUN_LABEL_TITLE.Text = "MASSUN ASSETS PACK"
+        MODULES_ASSETPACK_MASSUN_LABEL_TITLE.TextAlign = ContentAlignment.MiddleLeft
+        '
+        'MODULES_ASSETPACK_MASSUN_BUTTON_MAIN
+        '
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.BackgroundImage = My.Resources.Resources.MODULE_ASSETPACK_MASSUN92_ASSETS
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.BackgroundImageLayout = ImageLayout.None
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.Cursor = Cursors.Hand
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.FlatStyle = FlatStyle.Flat
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.Font = New Font("Segoe UI", 8.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.ForeColor = Color.Black
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.ImageAlign = ContentAlignment.MiddleRight
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.Location = New Point(2, 2)
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.Name = "MODULES_ASSETPACK_MASSUN_BUTTON_MAIN"
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.Size = New Size(190, 282)
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.TabIndex = 1484
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.TabStop = False
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.Tag = "MODULE"
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.Text = "- STATUS" & vbCrLf & "- DEVELOPER" & vbCrLf
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.TextAlign = ContentAlignment.TopLeft
+        MODULES_ASSETPACK_MASSUN_BUTTON_MAIN.UseVisualStyleBackColor = True
+        '
+        'MODULES_PANEL_ASSETPACK_NEW_TEST
+        '
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Controls.Add(Me.MODULES_ASSETPACK_NEW_TEST_INSTALL)
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Controls.Add(Me.MODULES_ASSETPACK_NEW_TEST_STEAM)
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Controls.Add(Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL)
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Controls.Add(Me.MODULES_ASSETPACK_NEW_TEST_SHOP)
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Controls.Add(Me.MODULES_ASSETPACK_NEW_TEST_MANUAL)
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Controls.Add(Me.LABEL_CATEGORY_SUPERCARRIER)
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Controls.Add(Me.LABEL_TITLE_TEST3)
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Controls.Add(Me.MODULES_ASSETPACK_NEW_TEST)
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Location = New Point(807, 295)
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Name = "MODULES_PANEL_ASSETPACK_NEW_TEST"
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Size = New Size(195, 286)
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.TabIndex = 1488
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Tag = "TEST"
+        Me.MODULES_PANEL_ASSETPACK_NEW_TEST.Visible = False
+        '
+        'MODULES_ASSETPACK_NEW_TEST_INSTALL
+        '
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.BackColor = System.Drawing.Color.White
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.BackgroundImage = My.Resources.Resources.MODULE_FUNCTION_ICON_INSTALL
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.FlatAppearance.BorderSize = 0
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.Location = New System.Drawing.Point(9, 264)
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.Name = "MODULES_ASSETPACK_NEW_TEST_INSTALL"
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.TabIndex = 1489
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.TabStop = False
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(Me.MODULES_ASSETPACK_NEW_TEST_INSTALL, "Install Module")
+        Me.MODULES_ASSETPACK_NEW_TEST_INSTALL.UseVisualStyleBackColor = False
+        '
+        'MODULES_ASSETPACK_NEW_TEST_STEAM
+        '
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.BackColor = System.Drawing.Color.White
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.BackgroundImage = My.Resources.Resources.MODULE_FUNCTION_ICON_STEAM
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.FlatAppearance.BorderSize = 0
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.Location = New System.Drawing.Point(99, 264)
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.Name = "MODULES_ASSETPACK_NEW_TEST_STEAM"
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.TabIndex = 1493
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.TabStop = False
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(Me.MODULES_ASSETPACK_NEW_TEST_STEAM, "Module Steam Shop Page")
+        Me.MODULES_ASSETPACK_NEW_TEST_STEAM.UseVisualStyleBackColor = False
+        '
+        'MODULES_ASSETPACK_NEW_TEST_UNINSTALL
+        '
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.BackColor = System.Drawing.Color.White
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.BackgroundImage = My.Resources.Resources.MODULE_FUNCTION_ICON_UNINSTALL
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.FlatAppearance.BorderSize = 0
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.Location = New System.Drawing.Point(31, 264)
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.Name = "MODULES_ASSETPACK_NEW_TEST_UNINSTALL"
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.TabIndex = 1490
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.TabStop = False
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL, "Uninstall Module")
+        Me.MODULES_ASSETPACK_NEW_TEST_UNINSTALL.UseVisualStyleBackColor = False
+        '
+        'MODULES_ASSETPACK_NEW_TEST_SHOP
+        '
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.BackColor = System.Drawing.Color.White
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.BackgroundImage = My.Resources.Resources.MODULE_FUNCTION_ICON_SHOP
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.FlatAppearance.BorderSize = 0
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.Location = New System.Drawing.Point(77, 264)
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.Name = "MODULES_ASSETPACK_NEW_TEST_SHOP"
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.TabIndex = 1492
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.TabStop = False
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(Me.MODULES_ASSETPACK_NEW_TEST_SHOP, "Module ED E-Shop Page")
+        Me.MODULES_ASSETPACK_NEW_TEST_SHOP.UseVisualStyleBackColor = False
+        '
+        'MODULES_ASSETPACK_NEW_TEST_MANUAL
+        '
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.BackColor = System.Drawing.Color.White
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.BackgroundImage = My.Resources.Resources.MODULE_FUNCTION_ICON_MANUALS
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.FlatAppearance.BorderSize = 0
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.Location = New System.Drawing.Point(54, 264)
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.Name = "MODULES_ASSETPACK_NEW_TEST_MANUAL"
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.TabIndex = 1491
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.TabStop = False
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(Me.MODULES_ASSETPACK_NEW_TEST_MANUAL, "Module Manuals")
+        Me.MODULES_ASSETPACK_NEW_TEST_MANUAL.UseVisualStyleBackColor = False
+        '
+        'LABEL_CATEGORY_SUPERCARRIER
+        '
+        Me.LABEL_CATEGORY_SUPERCARRIER.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.LABEL_CATEGORY_SUPERCARRIER.Font = New System.Drawing.Font("Segoe UI", 8.5!)
+        Me.LABEL_CATEGORY_SUPERCARRIER.Location = New System.Drawing.Point(103, 226)
+        Me.LABEL_CATEGORY_SUPERCARRIER.Name = "LABEL_CATEGORY_SUPERCARRIER"
+        Me.LABEL_CATEGORY_SUPERCARRIER.Size = New System.Drawing.Size(87, 15)
+        Me.LABEL_CATEGORY_SUPERCARRIER.TabIndex = 1488
+        Me.LABEL_CATEGORY_SUPERCARRIER.Text = "UI TESTING"
+        Me.LABEL_CATEGORY_SUPERCARRIER.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'LABEL_TITLE_TEST3
+        '
+        Me.LABEL_TITLE_TEST3.AutoSize = True
+        Me.LABEL_TITLE_TEST3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.LABEL_TITLE_TEST3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LABEL_TITLE_TEST3.Location = New System.Drawing.Point(6, 245)
+        Me.LABEL_TITLE_TEST3.Name = "LABEL_TITLE_TEST3"
+        Me.LABEL_TITLE_TEST3.Size = New System.Drawing.Size(121, 15)
+        Me.LABEL_TITLE_TEST3.TabIndex = 1487
+        Me.LABEL_TITLE_TEST3.Text = "TEST MODULE PANEL"
+        Me.LABEL_TITLE_TEST3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'MODULES_ASSETPACK_NEW_TEST
+        '
+        Me.MODULES_ASSETPACK_NEW_TEST.BackgroundImage = My.Resources.Resources.MODULE_TEST
+        Me.MODULES_ASSETPACK_NEW_TEST.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.MODULES_ASSETPACK_NEW_TEST.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_ASSETPACK_NEW_TEST.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_ASSETPACK_NEW_TEST.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_ASSETPACK_NEW_TEST.ForeColor = System.Drawing.Color.Black
+        Me.MODULES_ASSETPACK_NEW_TEST.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_ASSETPACK_NEW_TEST.Location = New System.Drawing.Point(2, 2)
+        Me.MODULES_ASSETPACK_NEW_TEST.Name = "MODULES_ASSETPACK_NEW_TEST"
+        Me.MODULES_ASSETPACK_NEW_TEST.Size = New System.Drawing.Size(190, 282)
+        Me.MODULES_ASSETPACK_NEW_TEST.TabIndex = 1484
+        Me.MODULES_ASSETPACK_NEW_TEST.TabStop = False
+        Me.MODULES_ASSETPACK_NEW_TEST.Tag = "MODULE"
+        Me.MODULES_ASSETPACK_NEW_TEST.Text = "- STATUS" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "- DEVELOPER" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.MODULES_ASSETPACK_NEW_TEST.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        TOOLTIPS_MAIN.SetToolTip(Me.MODULES_ASSETPACK_NEW_TEST, "DCS: Super Carrier Nimitz Class Assests Pack")
+        Me.MODULES_ASSETPACK_NEW_TEST.UseVisualStyleBackColor = True
+        '
+        'TAB_CONTROL_MODULE_TECHNOLOGIES
+        '
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.BaseColor = System.Drawing.Color.White
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.Controls.Add(FLOW_PANEL_GPS)
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.Font = Nothing
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.ImageIndex = 0
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.ImageKey = Nothing
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.IsDerivedStyle = True
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.Location = New System.Drawing.Point(4, 42)
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.Name = "TAB_CONTROL_MODULE_TECHNOLOGIES"
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.Size = New System.Drawing.Size(1234, 586)
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.Style = MetroSet_UI.Enums.Style.Light
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.StyleManager = STYLE_MANAGER_MAIN
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.TabIndex = 4
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.Text = "GPS Technology"
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.ThemeAuthor = "Narwin"
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.ThemeName = "MetroLight"
+        Me.TAB_CONTROL_MODULE_TECHNOLOGIES.ToolTipText = Nothing
+        '
+        'FLOW_PANEL_GPS
+        '
+        Me.FLOW_PANEL_GPS.Controls.Add(Me.MODULES_PANEL_TECHNOLOGY_GPS_CORE)
+        Me.FLOW_PANEL_GPS.Controls.Add(Me.MODULES_PANEL_TECHNOLOGY_GPS_C101CC)
+        Me.FLOW_PANEL_GPS.Controls.Add(Me.MODULES_PANEL_TECHNOLOGY_GPS_C101EB)
+    End Sub
+
+End Class

@@ -1,0 +1,523 @@
+Imports MetroSet_UI.Forms
+Partial Public Class FORM_MAIN
+    Inherits MetroSetForm
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart37()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FORM_MAIN))
+        Me.MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_MAIN.Text = "- STATUS" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "- DEVELOPER" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_MAIN.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_MAIN, "DCS: NS-430 GPS Module For DCS: Mi-8MTV2")
+        Me.MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_MAIN.UseVisualStyleBackColor = True
+        '
+        'MODULES_PANEL_TECHNOLOGY_GPS_SA342
+        '
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.Controls.Add(Me.MODULES_TECHNOLOGY_NS430_SA342_LABEL_TITLE)
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.Controls.Add(Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX)
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.Controls.Add(Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL)
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.Controls.Add(Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL)
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.Controls.Add(Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS)
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.Controls.Add(Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP)
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.Controls.Add(Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM)
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.Controls.Add(Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN)
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.Location = New System.Drawing.Point(3, 295)
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.Name = "MODULES_PANEL_TECHNOLOGY_GPS_SA342"
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.Size = New System.Drawing.Size(195, 286)
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.TabIndex = 1492
+        Me.MODULES_PANEL_TECHNOLOGY_GPS_SA342.Tag = "DCS, Polychop"
+        '
+        'MODULES_TECHNOLOGY_NS430_SA342_LABEL_TITLE
+        '
+        Me.MODULES_TECHNOLOGY_NS430_SA342_LABEL_TITLE.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_TECHNOLOGY_NS430_SA342_LABEL_TITLE.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_TECHNOLOGY_NS430_SA342_LABEL_TITLE.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_TECHNOLOGY_NS430_SA342_LABEL_TITLE.Location = New System.Drawing.Point(6, 244)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_LABEL_TITLE.Name = "MODULES_TECHNOLOGY_NS430_SA342_LABEL_TITLE"
+        Me.MODULES_TECHNOLOGY_NS430_SA342_LABEL_TITLE.Size = New System.Drawing.Size(182, 17)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_LABEL_TITLE.TabIndex = 1695
+        Me.MODULES_TECHNOLOGY_NS430_SA342_LABEL_TITLE.Text = "NS430 NAVIGATION / SA-342"
+        Me.MODULES_TECHNOLOGY_NS430_SA342_LABEL_TITLE.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX
+        '
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.BackColor = System.Drawing.Color.Transparent
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.BackgroundColor = System.Drawing.Color.White
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.BorderColor = System.Drawing.Color.FromArgb(CType(CType(155, Byte), Integer), CType(CType(155, Byte), Integer), CType(CType(155, Byte), Integer))
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.Checked = False
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.CheckSignColor = System.Drawing.Color.FromArgb(CType(CType(65, Byte), Integer), CType(CType(177, Byte), Integer), CType(CType(225, Byte), Integer))
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.CheckState = MetroSet_UI.Enums.CheckState.Unchecked
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.DisabledBorderColor = System.Drawing.Color.FromArgb(CType(CType(205, Byte), Integer), CType(CType(205, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.IsDerivedStyle = True
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.Location = New System.Drawing.Point(9, 264)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.Name = "MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX"
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.SignStyle = MetroSet_UI.Enums.SignStyle.Sign
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.Size = New System.Drawing.Size(17, 16)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.Style = MetroSet_UI.Enums.Style.Light
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.StyleManager = Me.STYLE_MANAGER_MAIN
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.TabIndex = 1239
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.TabStop = False
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.ThemeAuthor = "Narwin"
+        Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.ThemeName = "MetroLight"
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX, "Select Module for Multiple Modules Install / Uninstall")
+        '
+        'MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL
+        '
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.BackColor = System.Drawing.Color.White
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.BackgroundImage = CType(resources.GetObject("MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.FlatAppearance.BorderSize = 0
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.Location = New System.Drawing.Point(32, 264)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.Name = "MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL"
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.TabIndex = 1260
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.TabStop = False
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL, "Install Module")
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.UseVisualStyleBackColor = False
+        '
+        'MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL
+        '
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.BackColor = System.Drawing.Color.White
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.BackgroundImage = CType(resources.GetObject("MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.FlatAppearance.BorderSize = 0
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.Location = New System.Drawing.Point(54, 264)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.Name = "MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL"
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.TabIndex = 1261
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.TabStop = False
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL, "Uninstall Module")
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.UseVisualStyleBackColor = False
+        '
+        'MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS
+        '
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.BackColor = System.Drawing.Color.White
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.BackgroundImage = CType(resources.GetObject("MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.FlatAppearance.BorderSize = 0
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.Location = New System.Drawing.Point(77, 264)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.Name = "MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS"
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.TabIndex = 1262
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.TabStop = False
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS, "Module Manuals")
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.UseVisualStyleBackColor = False
+        '
+        'MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP
+        '
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.BackColor = System.Drawing.Color.White
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.BackgroundImage = CType(resources.GetObject("MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.FlatAppearance.BorderSize = 0
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.Location = New System.Drawing.Point(100, 264)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.Name = "MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP"
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.TabIndex = 1263
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.TabStop = False
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP, "Module ED E-Shop Page")
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.UseVisualStyleBackColor = False
+        '
+        'MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM
+        '
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.BackColor = System.Drawing.Color.White
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.BackgroundImage = CType(resources.GetObject("MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.FlatAppearance.BorderSize = 0
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.Location = New System.Drawing.Point(122, 264)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.Name = "MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM"
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.TabIndex = 1327
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.TabStop = False
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM, "Module Steam Shop Page")
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.UseVisualStyleBackColor = False
+        '
+        'MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN
+        '
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.BackgroundImage = My.Resources.Resources.MODULE_TECH_NS430_SA342
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.ForeColor = System.Drawing.Color.Black
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.Location = New System.Drawing.Point(2, 2)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.Name = "MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN"
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.Size = New System.Drawing.Size(190, 282)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.TabIndex = 1486
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.TabStop = False
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.Tag = "MODULE"
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.Text = "- STATUS" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "- DEVELOPER" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN, "DCS: NS-430 GPS Module For DCS: SA-342")
+        Me.MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.UseVisualStyleBackColor = True
+        '
+        'TAB_CONTROL_MODULE_CAMPAIGNS
+        '
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.AutoScroll = True
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.AutoScrollMinSize = New System.Drawing.Size(0, 3515)
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.BaseColor = System.Drawing.Color.White
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.Controls.Add(Me.FLOW_PANEL_CAMPAIGNS)
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.Font = Nothing
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.ImageIndex = 0
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.ImageKey = Nothing
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.IsDerivedStyle = True
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.Location = New System.Drawing.Point(4, 42)
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.Name = "TAB_CONTROL_MODULE_CAMPAIGNS"
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.Size = New System.Drawing.Size(1234, 586)
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.Style = MetroSet_UI.Enums.Style.Light
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.StyleManager = Me.STYLE_MANAGER_MAIN
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.TabIndex = 7
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.Text = "Campaigns"
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.ThemeAuthor = "Narwin"
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.ThemeName = "MetroLight"
+        Me.TAB_CONTROL_MODULE_CAMPAIGNS.ToolTipText = Nothing
+        '
+        'FLOW_PANEL_CAMPAIGNS
+        '
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_SU27_TUA)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_KA50_TR)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_A10C_TEW)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F15C_RF162)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_A10C_RF162)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_A10C_BFT)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_P51D_HS)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_MULTI_TMR)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_A10C_OPFURY)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_A10C_AFT)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F5E_AGB)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_MI8_TB)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_A10C_SS)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F5E_AAM)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_UH1H_ARGO)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_MI8_TOF)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_A10C_TTQ)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_SPIT_OEP)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F15C_TGW)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_P51D_CHRN)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_AJS_RF162)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F15C_AGB)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_L39ZA_KUR)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_MIRAGE2000_RF162)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_MULTI_MOTH)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_SPIT_TBS)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_CAR_FLG)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_P51D_BNB)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_A10C_TEWv3)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18_AGB)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_BF109K4_JAG)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_UH1H_WA)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F86F_HOY)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_SH2)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_MI8_TC1)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_RO)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_FW190A8_HOR)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F14_ZN5)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_AV8B_SW)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_OPON)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F5E_BSR)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F16C_RF211)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_RS)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_A10C_OPFREEDOM)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_KA50_TP)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_P47D_TWP)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F14_FTB)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_ROTPL1)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_MIG21_CP)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_MIG21_BOK)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_A10C_IF1)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_UH1H_PL)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_OCN)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_MULTI_MAD)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_AV8B_OHF)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_A10C_OAS)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F14_OSW)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_SPIT_BWBW)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_JF17_MAD)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_RODF)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_ROTPL2)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_AH64D_MAD)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F14_SAA)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_MOS_VFV)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_AV8B_TKC)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_IR)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_FS)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_UH1H_TLS)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_MI24P_TBP)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F16C_FIWOS)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_KA50_MAD)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_P51D_DEBDEN)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F15C_AACM)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_OGL)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_OMB)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F16C_GAM)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_AH64D_TFH)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_UH1H_WASF)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_UH1H_PKL)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F4E_TMK)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F16C_TDF)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_AH64D_OPC)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F16C_LOWOS)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_ATC)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F16C_ATC)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_MOS_FFC)
+        Me.FLOW_PANEL_CAMPAIGNS.Controls.Add(Me.MODULES_PANEL_CAMPAIGN_F18C_RAM)
+        Me.FLOW_PANEL_CAMPAIGNS.Location = New System.Drawing.Point(0, 0)
+        Me.FLOW_PANEL_CAMPAIGNS.Name = "FLOW_PANEL_CAMPAIGNS"
+        Me.FLOW_PANEL_CAMPAIGNS.Size = New System.Drawing.Size(1211, 4380)
+        Me.FLOW_PANEL_CAMPAIGNS.TabIndex = 1802
+        '
+        'MODULES_PANEL_CAMPAIGN_SU27_TUA
+        '
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.Controls.Add(Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX)
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.Controls.Add(Me.MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE)
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.Controls.Add(Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL)
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.Controls.Add(Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL)
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.Controls.Add(Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS)
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.Controls.Add(Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP)
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.Controls.Add(Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM)
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.Controls.Add(Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN)
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.Location = New System.Drawing.Point(3, 3)
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.Name = "MODULES_PANEL_CAMPAIGN_SU27_TUA"
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.Size = New System.Drawing.Size(195, 286)
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.TabIndex = 1801
+        Me.MODULES_PANEL_CAMPAIGN_SU27_TUA.Tag = "FC3, SU27, CAUCASUS, Eagle Dynamics, Digital"
+        '
+        'MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX
+        '
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.BackColor = System.Drawing.Color.Transparent
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.BackgroundColor = System.Drawing.Color.White
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.BorderColor = System.Drawing.Color.FromArgb(CType(CType(155, Byte), Integer), CType(CType(155, Byte), Integer), CType(CType(155, Byte), Integer))
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.Checked = False
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.CheckSignColor = System.Drawing.Color.FromArgb(CType(CType(65, Byte), Integer), CType(CType(177, Byte), Integer), CType(CType(225, Byte), Integer))
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.CheckState = MetroSet_UI.Enums.CheckState.Unchecked
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.DisabledBorderColor = System.Drawing.Color.FromArgb(CType(CType(205, Byte), Integer), CType(CType(205, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.IsDerivedStyle = True
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.Location = New System.Drawing.Point(9, 264)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.Name = "MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX"
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.SignStyle = MetroSet_UI.Enums.SignStyle.Sign
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.Size = New System.Drawing.Size(17, 16)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.Style = MetroSet_UI.Enums.Style.Light
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.StyleManager = Me.STYLE_MANAGER_MAIN
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.TabIndex = 1245
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.TabStop = False
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.ThemeAuthor = "Narwin"
+        Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX.ThemeName = "MetroLight"
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_CAMPAIGNS_SU27_TUA_CHECKBOX, "Select Module for Multiple Modules Install / Uninstall")
+        '
+        'MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE
+        '
+        Me.MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.Location = New System.Drawing.Point(6, 244)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.Name = "MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE"
+        Me.MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.Size = New System.Drawing.Size(182, 17)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.TabIndex = 1691
+        Me.MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.Text = "THE ULTIMATE ARGUMENT"
+        Me.MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL
+        '
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.BackColor = System.Drawing.Color.White
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.BackgroundImage = CType(resources.GetObject("MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.FlatAppearance.BorderSize = 0
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.Location = New System.Drawing.Point(32, 264)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.Name = "MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL"
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.TabIndex = 1246
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.TabStop = False
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL, "Install Module")
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.UseVisualStyleBackColor = False
+        '
+        'MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL
+        '
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.BackColor = System.Drawing.Color.White
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.BackgroundImage = CType(resources.GetObject("MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.FlatAppearance.BorderSize = 0
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.Location = New System.Drawing.Point(54, 264)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.Name = "MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL"
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.TabIndex = 1247
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.TabStop = False
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL, "Uninstall Module")
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.UseVisualStyleBackColor = False
+        '
+        'MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS
+        '
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.BackColor = System.Drawing.Color.White
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.BackgroundImage = CType(resources.GetObject("MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.FlatAppearance.BorderSize = 0
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.Location = New System.Drawing.Point(77, 264)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.Name = "MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS"
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.TabIndex = 1248
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.TabStop = False
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS, "Module Manuals")
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.UseVisualStyleBackColor = False
+        '
+        'MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP
+        '
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.BackColor = System.Drawing.Color.White
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.BackgroundImage = CType(resources.GetObject("MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.FlatAppearance.BorderSize = 0
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.Location = New System.Drawing.Point(100, 264)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.Name = "MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP"
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.TabIndex = 1249
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.TabStop = False
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP, "Module ED E-Shop Page")
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.UseVisualStyleBackColor = False
+        '
+        'MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM
+        '
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.BackColor = System.Drawing.Color.White
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.BackgroundImage = CType(resources.GetObject("MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.FlatAppearance.BorderSize = 0
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.Location = New System.Drawing.Point(122, 264)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.Name = "MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM"
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.TabIndex = 1604
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.TabStop = False
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM, "Module Steam Shop Page")
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.UseVisualStyleBackColor = False
+        '
+        'MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN
+        '
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.BackColor = System.Drawing.SystemColors.Control
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.BackgroundImage = My.Resources.Resources.MODULE_AIRCRAFT_SU27
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.ForeColor = System.Drawing.Color.Black
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.Location = New System.Drawing.Point(2, 2)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.Name = "MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN"
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.Size = New System.Drawing.Size(190, 282)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.TabIndex = 1690
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.TabStop = False
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.Tag = "MODULE"
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.Text = "- STATUS" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "- DEVELOPER" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN, "DCS: The Ultimate Argument (SU-27) Campaign")
+        Me.MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.UseVisualStyleBackColor = False
+        '
+        'MODULES_PANEL_CAMPAIGN_KA50_TR
+        '
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.Controls.Add(Me.MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE)
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.Controls.Add(Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL)
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.Controls.Add(Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL)
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.Controls.Add(Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_MANUALS)
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.Controls.Add(Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_SHOP)
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.Controls.Add(Me.MODULES_CAMPAIGNS_KA50_TR_CHECKBOX)
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.Controls.Add(Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_STEAM)
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.Controls.Add(Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_MAIN)
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.Location = New System.Drawing.Point(204, 3)
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.Name = "MODULES_PANEL_CAMPAIGN_KA50_TR"
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.Size = New System.Drawing.Size(195, 286)
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.TabIndex = 1800
+        Me.MODULES_PANEL_CAMPAIGN_KA50_TR.Tag = "DCS, KA50, CAUCASUS, Eagle Dynamics, Digital"
+        '
+        'MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE
+        '
+        Me.MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE.Location = New System.Drawing.Point(6, 244)
+        Me.MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE.Name = "MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE"
+        Me.MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE.Size = New System.Drawing.Size(182, 17)
+        Me.MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE.TabIndex = 1692
+        Me.MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE.Text = "THE REPUBLIC"
+        Me.MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL
+        '
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.BackColor = System.Drawing.Color.White
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.BackgroundImage = CType(resources.GetObject("MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.FlatAppearance.BorderSize = 0
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.Location = New System.Drawing.Point(32, 264)
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.Name = "MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL"
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.Size = New System.Drawing.Size(16, 16)
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.TabIndex = 1252
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.TabStop = False
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TOOLTIPS_MAIN.SetToolTip(Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL, "Install Module")
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.UseVisualStyleBackColor = False
+        '
+        'MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL
+        '
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.BackColor = System.Drawing.Color.White
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.BackgroundImage = CType(resources.GetObject("MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.BackgroundImage"), System.Drawing.Image)
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.FlatAppearance.BorderSize = 0
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.Location = New System.Drawing.Point(54, 264)
+    End Sub
+
+End Class

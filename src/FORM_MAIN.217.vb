@@ -1,0 +1,208 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Security.Cryptography
+Imports Microsoft.Win32
+Imports MetroSet_UI.Forms
+Imports Newtonsoft.Json
+
+Partial Public Class FORM_MAIN
+    Inherits MetroSetForm
+
+#Region "Preload Routine"
+
+#End Region
+
+#Region "Version Check"
+
+#End Region
+
+#Region "Startup Routine"
+
+#End Region
+
+#Region "Left Menu"
+
+#End Region
+
+#Region "Top Menu"
+
+#End Region
+
+#Region "Startup Folder Select"
+
+#End Region
+
+#Region "Manual File/Folder  Select Routine"
+
+#End Region
+
+#Region "Threads"
+
+#End Region
+
+#Region "Updater Functions"
+
+#Region "Themed MSGBOX Replacement"
+
+#End Region
+
+#End Region
+
+#Region "AUTOMATIC NIGHTLY BUILD RELEASES"
+
+#End Region
+
+#Region "Options Menu"
+
+#End Region
+
+#Region "Updates Menu"
+
+#End Region
+
+#Region "Modules > Jets"
+
+#Region "Modules > Jets"
+
+#Region "MODULE INFO"
+#Region "F-15E"
+    ''' <summary>
+    ''' WithEvents lets any method with a Handles clause on this field receive the button's events.
+    ''' Assigning a new Button to the field moves those handlers onto the new instance. The field
+    ''' stays Nothing until something assigns it, so no handler fires before then.
+    ''' </summary>
+    Friend WithEvents MODULES_JETS_F15E_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Jets > F-15C"
+    Friend WithEvents MODULES_JETS_F15C_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Jets > C-101"
+#End Region
+
+#Region "Modules > Jets > AV-8B"
+#End Region
+
+#Region "Modules > Jets > AJS-37"
+    Friend WithEvents MODULES_JETS_AJS37_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Jets > A-10C Warthog 2"
+    Friend WithEvents MODULES_JETS_A10CV2_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Jets > A-10C Warthog 1"
+    Friend WithEvents MODULES_JETS_A10CV1_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Jets > A-10A"
+    Friend WithEvents MODULES_JETS_A10A_BUTTON_STEAM As Button
+#End Region
+
+#End Region
+
+#End Region
+
+#End Region
+
+#Region "Modules > Propeller"
+
+#Region "Modules > Propeller"
+
+#Region "MODULE INFO"
+
+#Region "Modules > Propeller > Yak-52"
+    ''' <summary>
+    ''' Each propeller button needs its own WithEvents field so that a Handles clause can name it.
+    ''' Renaming one of these fields breaks every Handles clause that refers to the old name.
+    ''' </summary>
+    Friend WithEvents MODULES_PROPELLER_YAK52_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Propeller > TF-51D"
+    Friend WithEvents MODULES_PROPELLER_TF51D_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Propeller > Supermarine Spitfire Mk IX"
+    Friend WithEvents MODULES_PROPELLER_SPITFIRE_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Propeller > P-51D"
+    Friend WithEvents MODULES_PROPELLER_P51D_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Propeller > P-47D-30"
+    Friend WithEvents MODULES_PROPELLER_P47D_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Propeller > Mosquito"
+    Friend WithEvents MODULES_PROPELLER_MOSQUITO_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Propeller > I-16"
+    Friend WithEvents MODULES_PROPELLER_I16_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Propeller > FW-190D9"
+    Friend WithEvents MODULES_PROPELLER_FW190D9_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Propeller > FW-190A8"
+    Friend WithEvents MODULES_PROPELLER_FW190A8_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Propeller > Christen Eagle II"
+    Friend WithEvents MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Propeller > BF-109K4"
+    Friend WithEvents MODULES_PROPELLER_BF109K4_BUTTON_STEAM As Button
+#End Region
+
+#End Region
+
+#End Region
+
+#End Region
+
+#Region "Modules > Theater"
+#Region "Modules > Theater"
+#Region "MODULES INFO"
+#Region "Modules > Theater > Falkands (ok)"
+    ''' <summary>
+    ''' Friend makes these fields reachable from anywhere in the assembly, not only from this form.
+    ''' The theater buttons follow the same WithEvents rules as the jet and propeller buttons.
+    ''' </summary>
+    Friend WithEvents MODULES_THEATER_FALKLANDS_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Theater > Marianas Modern"
+    Friend WithEvents MODULES_THEATER_MARIANAS_MODERN_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Theater > Balakavala Syria"
+    Friend WithEvents MODULES_THEATER_SYRIA_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Theater > The Channel"
+    Friend WithEvents MODULES_THEATER_THE_CHANNEL_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Theater > Persian Gulf EA"
+    Friend WithEvents MODULES_THEATER_PERSIAN_GULF_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Theater > Normandy"
+    Friend WithEvents MODULES_THEATER_NORMANDY_BUTTON_STEAM As Button
+#End Region
+
+#Region "Modules > Theater > Nevada"
+    Friend WithEvents MODULES_THEATER_NEVADA_BUTTON_STEAM As Button
+#End Region
+
+#End Region
+
+#End Region
+#End Region
+End Class

@@ -1,0 +1,1591 @@
+Imports MetroSet_UI.Forms
+Imports Microsoft.Win32
+Imports MetroSet_UI.Native
+Imports System.IO.Path
+Imports System.IO.Compression
+Imports System.Xml.Serialization
+Imports System.Data.DataTable
+Imports System.Security.Permissions
+Imports System.Runtime.InteropServices.Marshal
+Imports System.Management
+Imports Newtonsoft.Json
+
+
+Imports System.Windows.Forms.VisualStyles.VisualStyleElement
+
+Partial Public Class FORM_MAIN
+    Inherits MetroSetForm
+
+    ''' <summary>
+    ''' Scheduled update-all. One process check gates all twelve update-all slots, which then run
+    ''' strictly in order 1 to 12. This method sets form controls directly, so it has to run on the
+    ''' thread that owns the form.
+    ''' </summary>
+    Private Sub CHECK_AND_UPDATE_ALL_SCHEDULED_FUNCTION_SUB_FUNCTION_NEW_ORDER()
+
+
+        'Scheduled Update All Process
+        '1. Check that there are no running simulator or updater processes, if there are then it skips the update
+        'Added option to check if ED is running
+        'Check Logic for ED Being Open
+        'Check for ED ED_Updater MAC MAC_Updater ModelViewer or ModelViewer2
+        HOME_APP_STATUS.Text = "APP STATUS: START SCHEDULED UPDATE ALL"
+
+        ' These two lines are written before any process lookup, so the log shows a run was
+        ' attempted even when it is skipped below.
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Running Scheduled Automatic Update of all Builds.")
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Checking for Running ED Processes.")
+
+        ' GetProcessesByName takes the name without ".exe" and returns an empty array when nothing
+        ' matches, so each count below is zero rather than an error.
+        Dim DCS_PROCESS = Process.GetProcessesByName("DCS")
+        Dim MAC_PROCESS = Process.GetProcessesByName("MAC")
+        Dim DCS_UPDATER_PROCESS = Process.GetProcessesByName("DCS_Updater")
+        Dim MAC_UPDATER_PROCESS = Process.GetProcessesByName("MAC_Updater")
+        ' ED_Updater is looked up separately from DCS_Updater and MAC_Updater; it is a different
+        ' process name and needs its own entry.
+        Dim ED_UPDATER_PROCESS = Process.GetProcessesByName("ED_Updater")
+        ' ModelViewer and ModelViewer2 are separate exact names. Matching "ModelViewer" does not
+        ' also catch "ModelViewer2".
+        Dim ED_Model_Viewer_1_PROCESS = Process.GetProcessesByName("ModelViewer")
+        Dim ED_Model_Viewer_2_PROCESS = Process.GetProcessesByName("ModelViewer2")
+
+        ' Any single match blocks the whole run. For example, 1 DCS process plus 0 of every other
+        ' name gives 1, and all twelve slots are skipped. To watch another process, add its lookup
+        ' to this sum and to the log lines below.
+        Dim ALL_ED_PROCESS_COUNTER As Integer = DCS_PROCESS.Count + MAC_PROCESS.Count + DCS_UPDATER_PROCESS.Count + MAC_UPDATER_PROCESS.Count + ED_UPDATER_PROCESS.Count + ED_Model_Viewer_1_PROCESS.Count + ED_Model_Viewer_2_PROCESS.Count
+
+        ' The per-name counts are logged whether or not the run goes ahead, so a skipped run shows
+        ' which process caused the skip.
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "DCS Sim Processes Running: " & DCS_PROCESS.Count.ToString)
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "MAC Sim Processes Running: " & MAC_PROCESS.Count.ToString)
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "DCS Updater Processes Running: " & DCS_UPDATER_PROCESS.Count.ToString)
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "MAC Updater Processes Running: " & MAC_UPDATER_PROCESS.Count.ToString)
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "ED Updater Processes Running: " & ED_UPDATER_PROCESS.Count.ToString)
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "ED ModelViewer 1 Processes Running: " & ED_Model_Viewer_1_PROCESS.Count.ToString)
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "ED ModelViewer 2 Processes Running: " & ED_Model_Viewer_2_PROCESS.Count.ToString)
+
+        ' Zero is the only value that lets the update proceed. The counter is a sum of array
+        ' lengths, so it can never be negative.
+        If ALL_ED_PROCESS_COUNTER = 0 Then
+
+            ' From here on, nothing re-checks for running processes between slots.
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Auto Updating Routine Running")
+
+
+            'Code Here for the Update All Routine
+            'Start the Updater for the Slot
+            HOME_APP_STATUS.Text = "APP STATUS: SCHEDULED UPDATE ALL (1 Of 12)"
+            'CHECK IF WE HAVE TO DO ANYTHING WITH THE SLOT#01 BUTTON
+            If SLOT1_UPDATE_ALL_SOURCE_BUILD = "BUILD01" Then
+
+                ' The five SCHEDULED_UPDATER_ fields are shared by all slots and are read by
+                ' SCHEDULED_UPDATER_MAIN_FUNCTION. Each branch sets all five together so a run
+                ' never mixes paths from two builds.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT1_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT1_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT1_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT1_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT1_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT1_UPDATE_ALL_SOURCE_BUILD = "BUILD02" Then
+
+                ' An update-all slot may point at any build. Here update-all slot 1 takes build
+                ' 2's settings, and two update-all slots may name the same build, which then gets
+                ' updated twice.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT2_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT2_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT2_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT2_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT1_UPDATE_ALL_SOURCE_BUILD = "BUILD03" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT3_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT3_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT3_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT3_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT1_UPDATE_ALL_SOURCE_BUILD = "BUILD04" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT4_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT4_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT4_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT4_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT1_UPDATE_ALL_SOURCE_BUILD = "BUILD05" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT5_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT5_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT5_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT5_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT1_UPDATE_ALL_SOURCE_BUILD = "BUILD06" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT6_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT6_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT6_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT6_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT1_UPDATE_ALL_SOURCE_BUILD = "BUILD07" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT7_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT7_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT7_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT7_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT7_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT1_UPDATE_ALL_SOURCE_BUILD = "BUILD08" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT8_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT8_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT8_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT8_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT8_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT1_UPDATE_ALL_SOURCE_BUILD = "BUILD09" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT9_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT9_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT9_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT9_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT9_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT1_UPDATE_ALL_SOURCE_BUILD = "BUILD10" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT10_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT10_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT10_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT10_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT10_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT1_UPDATE_ALL_SOURCE_BUILD = "BUILD11" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT11_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT11_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT11_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT11_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT11_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT1_UPDATE_ALL_SOURCE_BUILD = "BUILD12" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT12_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT12_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT12_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT12_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT12_LOCAL_SOURCE_PATH
+
+            End If
+
+            ' Only the exact text "Not Configured" skips the slot. A value that matched none of
+            ' BUILD01 to BUILD12 above left the five fields as the previous slot or an earlier run
+            ' set them, and the updater still runs with those fields.
+            If Not SLOT1_UPDATE_ALL_SOURCE_BUILD = "Not Configured" Then
+
+                ' This log line comes before the call, so the log shows which slot was active if
+                ' the call does not return.
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "RUNNING UPDATE ALL SLOT #01")
+                ' The label is set before the call, alongside the five fields, so all six describe
+                ' the same slot when the updater starts.
+                SCHEDULED_UPDATER_SLOT = "UPDATE ALL SLOT #01"
+
+
+                ' The next step, and the next slot, begin only after this call returns. The slots
+                ' never overlap within this method.
+                SCHEDULED_UPDATER_MAIN_FUNCTION()
+
+                ' The switch is read again for every slot, and the cache is cleared after each
+                ' slot's update, not once at the end. With the switch on and all twelve slots
+                ' configured, the clearing runs twelve times.
+                If ADV_UPD_OPTIONS_ADV_UPDATER_CLEAR_CACHE.Switched = True Then
+
+                    DELETE_ALL_SHADERS_MULTI_THREAD()
+
+                End If
+
+            Else
+
+                ' Skipped slots are logged under CAT_SKP instead of CAT_APP, so they can be told
+                ' apart from slots that ran.
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SKP & "UPDATE ALL SLOT #01 NOT CONFIGURED, SKIPPING")
+
+            End If
+
+            'Slot #02
+
+            HOME_APP_STATUS.Text = "APP STATUS: SCHEDULED UPDATE ALL (2 Of 12)"
+            'CHECK IF WE HAVE TO DO ANYTHING WITH THE SLOT#02 BUTTON
+            If SLOT2_UPDATE_ALL_SOURCE_BUILD = "BUILD01" Then
+
+                ' Update-all slot 2 reads SLOT2_UPDATE_ALL_SOURCE_BUILD. The fields still hold
+                ' slot 1's values until one of these branches overwrites them.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT1_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT1_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT1_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT1_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT1_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT2_UPDATE_ALL_SOURCE_BUILD = "BUILD02" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT2_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT2_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT2_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT2_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT2_UPDATE_ALL_SOURCE_BUILD = "BUILD03" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT3_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT3_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT3_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT3_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT2_UPDATE_ALL_SOURCE_BUILD = "BUILD04" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT4_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT4_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT4_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT4_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT2_UPDATE_ALL_SOURCE_BUILD = "BUILD05" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT5_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT5_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT5_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT5_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT2_UPDATE_ALL_SOURCE_BUILD = "BUILD06" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT6_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT6_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT6_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT6_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT2_UPDATE_ALL_SOURCE_BUILD = "BUILD07" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT7_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT7_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT7_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT7_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT7_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT2_UPDATE_ALL_SOURCE_BUILD = "BUILD08" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT8_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT8_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT8_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT8_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT8_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT2_UPDATE_ALL_SOURCE_BUILD = "BUILD09" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT9_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT9_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT9_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT9_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT9_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT2_UPDATE_ALL_SOURCE_BUILD = "BUILD10" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT10_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT10_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT10_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT10_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT10_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT2_UPDATE_ALL_SOURCE_BUILD = "BUILD11" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT11_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT11_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT11_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT11_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT11_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT2_UPDATE_ALL_SOURCE_BUILD = "BUILD12" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT12_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT12_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT12_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT12_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT12_LOCAL_SOURCE_PATH
+
+            End If
+
+            ' Same gate as slot 1. An unmatched value here runs with whatever slot 1 left in the
+            ' fields.
+            If Not SLOT2_UPDATE_ALL_SOURCE_BUILD = "Not Configured" Then
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "RUNNING UPDATE ALL SLOT #02")
+                SCHEDULED_UPDATER_SLOT = "UPDATE ALL SLOT #02"
+
+
+                ' The cache clearing for slot 1, if it ran, has already finished before this
+                ' update starts.
+                SCHEDULED_UPDATER_MAIN_FUNCTION()
+                If ADV_UPD_OPTIONS_ADV_UPDATER_CLEAR_CACHE.Switched = True Then
+
+                    DELETE_ALL_SHADERS_MULTI_THREAD()
+
+                End If
+
+            Else
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SKP & "UPDATE ALL SLOT #02 NOT CONFIGURED, SKIPPING")
+
+            End If
+
+            'Slot #03
+            HOME_APP_STATUS.Text = "APP STATUS: SCHEDULED UPDATE ALL (3 Of 12)"
+            'CHECK IF WE HAVE TO DO ANYTHING WITH THE SLOT#03 BUTTON
+            If SLOT3_UPDATE_ALL_SOURCE_BUILD = "BUILD01" Then
+
+                ' Update-all slot 3. BUILD01 to BUILD12 keep the same mapping to the SLOT1_ to
+                ' SLOT12_ settings as in every other slot.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT1_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT1_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT1_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT1_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT1_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT3_UPDATE_ALL_SOURCE_BUILD = "BUILD02" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT2_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT2_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT2_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT2_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT3_UPDATE_ALL_SOURCE_BUILD = "BUILD03" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT3_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT3_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT3_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT3_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT3_UPDATE_ALL_SOURCE_BUILD = "BUILD04" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT4_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT4_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT4_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT4_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT3_UPDATE_ALL_SOURCE_BUILD = "BUILD05" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT5_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT5_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT5_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT5_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT3_UPDATE_ALL_SOURCE_BUILD = "BUILD06" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT6_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT6_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT6_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT6_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT3_UPDATE_ALL_SOURCE_BUILD = "BUILD07" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT7_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT7_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT7_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT7_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT7_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT3_UPDATE_ALL_SOURCE_BUILD = "BUILD08" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT8_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT8_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT8_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT8_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT8_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT3_UPDATE_ALL_SOURCE_BUILD = "BUILD09" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT9_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT9_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT9_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT9_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT9_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT3_UPDATE_ALL_SOURCE_BUILD = "BUILD10" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT10_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT10_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT10_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT10_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT10_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT3_UPDATE_ALL_SOURCE_BUILD = "BUILD11" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT11_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT11_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT11_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT11_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT11_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT3_UPDATE_ALL_SOURCE_BUILD = "BUILD12" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT12_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT12_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT12_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT12_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT12_LOCAL_SOURCE_PATH
+
+            End If
+
+            ' Only "Not Configured" skips. Any other value runs the updater.
+            If Not SLOT3_UPDATE_ALL_SOURCE_BUILD = "Not Configured" Then
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "RUNNING UPDATE ALL SLOT #03")
+                SCHEDULED_UPDATER_SLOT = "UPDATE ALL SLOT #03"
+
+
+                SCHEDULED_UPDATER_MAIN_FUNCTION()
+                If ADV_UPD_OPTIONS_ADV_UPDATER_CLEAR_CACHE.Switched = True Then
+
+                    DELETE_ALL_SHADERS_MULTI_THREAD()
+
+                End If
+
+            Else
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SKP & "UPDATE ALL SLOT #03 NOT CONFIGURED, SKIPPING")
+
+            End If
+
+
+            'Slot #04
+            HOME_APP_STATUS.Text = "APP STATUS: SCHEDULED UPDATE ALL (4 Of 12)"
+            'CHECK IF WE HAVE TO DO ANYTHING WITH THE SLOT#04 BUTTON
+            If SLOT4_UPDATE_ALL_SOURCE_BUILD = "BUILD01" Then
+
+                ' Update-all slot 4 uses the same mapping. When a maintainer adds a field to
+                ' SCHEDULED_UPDATER_, it has to be set in all twelve branches of all twelve slots,
+                ' or a slot will carry the previous slot's value for it.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT1_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT1_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT1_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT1_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT1_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT4_UPDATE_ALL_SOURCE_BUILD = "BUILD02" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT2_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT2_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT2_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT2_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT4_UPDATE_ALL_SOURCE_BUILD = "BUILD03" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT3_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT3_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT3_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT3_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT4_UPDATE_ALL_SOURCE_BUILD = "BUILD04" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT4_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT4_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT4_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT4_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT4_UPDATE_ALL_SOURCE_BUILD = "BUILD05" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT5_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT5_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT5_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT5_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT4_UPDATE_ALL_SOURCE_BUILD = "BUILD06" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT6_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT6_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT6_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT6_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT4_UPDATE_ALL_SOURCE_BUILD = "BUILD07" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT7_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT7_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT7_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT7_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT7_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT4_UPDATE_ALL_SOURCE_BUILD = "BUILD08" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT8_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT8_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT8_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT8_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT8_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT4_UPDATE_ALL_SOURCE_BUILD = "BUILD09" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT9_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT9_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT9_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT9_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT9_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT4_UPDATE_ALL_SOURCE_BUILD = "BUILD10" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT10_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT10_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT10_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT10_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT10_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT4_UPDATE_ALL_SOURCE_BUILD = "BUILD11" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT11_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT11_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT11_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT11_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT11_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT4_UPDATE_ALL_SOURCE_BUILD = "BUILD12" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT12_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT12_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT12_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT12_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT12_LOCAL_SOURCE_PATH
+
+            End If
+
+            ' Same gate as the earlier slots.
+            If Not SLOT4_UPDATE_ALL_SOURCE_BUILD = "Not Configured" Then
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "RUNNING UPDATE ALL SLOT #04")
+                SCHEDULED_UPDATER_SLOT = "UPDATE ALL SLOT #04"
+
+
+                SCHEDULED_UPDATER_MAIN_FUNCTION()
+                If ADV_UPD_OPTIONS_ADV_UPDATER_CLEAR_CACHE.Switched = True Then
+
+                    DELETE_ALL_SHADERS_MULTI_THREAD()
+
+                End If
+
+            Else
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SKP & "UPDATE ALL SLOT #04 NOT CONFIGURED, SKIPPING")
+
+            End If
+
+            'Slot #05
+            HOME_APP_STATUS.Text = "APP STATUS: SCHEDULED UPDATE ALL (5 Of 12)"
+            'CHECK IF WE HAVE TO DO ANYTHING WITH THE SLOT#05 BUTTON
+
+            If SLOT5_UPDATE_ALL_SOURCE_BUILD = "BUILD01" Then
+
+                ' Update-all slot 5 uses the same mapping.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT1_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT1_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT1_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT1_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT1_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT5_UPDATE_ALL_SOURCE_BUILD = "BUILD02" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT2_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT2_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT2_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT2_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT5_UPDATE_ALL_SOURCE_BUILD = "BUILD03" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT3_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT3_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT3_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT3_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT5_UPDATE_ALL_SOURCE_BUILD = "BUILD04" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT4_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT4_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT4_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT4_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT5_UPDATE_ALL_SOURCE_BUILD = "BUILD05" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT5_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT5_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT5_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT5_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT5_UPDATE_ALL_SOURCE_BUILD = "BUILD06" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT6_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT6_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT6_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT6_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT5_UPDATE_ALL_SOURCE_BUILD = "BUILD07" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT7_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT7_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT7_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT7_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT7_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT5_UPDATE_ALL_SOURCE_BUILD = "BUILD08" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT8_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT8_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT8_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT8_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT8_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT5_UPDATE_ALL_SOURCE_BUILD = "BUILD09" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT9_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT9_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT9_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT9_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT9_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT5_UPDATE_ALL_SOURCE_BUILD = "BUILD10" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT10_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT10_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT10_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT10_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT10_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT5_UPDATE_ALL_SOURCE_BUILD = "BUILD11" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT11_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT11_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT11_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT11_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT11_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT5_UPDATE_ALL_SOURCE_BUILD = "BUILD12" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT12_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT12_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT12_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT12_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT12_LOCAL_SOURCE_PATH
+
+            End If
+
+            ' Same gate as the earlier slots.
+            If Not SLOT5_UPDATE_ALL_SOURCE_BUILD = "Not Configured" Then
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "RUNNING UPDATE ALL SLOT #05")
+                SCHEDULED_UPDATER_SLOT = "UPDATE ALL SLOT #05"
+
+
+                SCHEDULED_UPDATER_MAIN_FUNCTION()
+                If ADV_UPD_OPTIONS_ADV_UPDATER_CLEAR_CACHE.Switched = True Then
+
+                    DELETE_ALL_SHADERS_MULTI_THREAD()
+
+                End If
+
+            Else
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SKP & "UPDATE ALL SLOT #05 NOT CONFIGURED, SKIPPING")
+
+            End If
+
+            'Slot #06
+            HOME_APP_STATUS.Text = "APP STATUS: SCHEDULED UPDATE ALL (6 Of 12)"
+            'CHECK IF WE HAVE TO DO ANYTHING WITH THE SLOT#06 BUTTON
+            If SLOT6_UPDATE_ALL_SOURCE_BUILD = "BUILD01" Then
+
+                ' Update-all slot 6 uses the same mapping.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT1_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT1_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT1_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT1_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT1_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT6_UPDATE_ALL_SOURCE_BUILD = "BUILD02" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT2_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT2_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT2_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT2_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT6_UPDATE_ALL_SOURCE_BUILD = "BUILD03" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT3_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT3_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT3_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT3_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT6_UPDATE_ALL_SOURCE_BUILD = "BUILD04" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT4_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT4_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT4_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT4_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT6_UPDATE_ALL_SOURCE_BUILD = "BUILD05" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT5_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT5_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT5_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT5_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT6_UPDATE_ALL_SOURCE_BUILD = "BUILD06" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT6_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT6_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT6_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT6_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT6_UPDATE_ALL_SOURCE_BUILD = "BUILD07" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT7_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT7_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT7_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT7_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT7_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT6_UPDATE_ALL_SOURCE_BUILD = "BUILD08" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT8_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT8_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT8_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT8_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT8_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT6_UPDATE_ALL_SOURCE_BUILD = "BUILD09" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT9_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT9_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT9_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT9_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT9_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT6_UPDATE_ALL_SOURCE_BUILD = "BUILD10" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT10_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT10_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT10_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT10_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT10_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT6_UPDATE_ALL_SOURCE_BUILD = "BUILD11" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT11_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT11_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT11_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT11_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT11_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT6_UPDATE_ALL_SOURCE_BUILD = "BUILD12" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT12_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT12_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT12_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT12_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT12_LOCAL_SOURCE_PATH
+
+            End If
+
+            ' Same gate as the earlier slots.
+            If Not SLOT6_UPDATE_ALL_SOURCE_BUILD = "Not Configured" Then
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "RUNNING UPDATE ALL SLOT #06")
+                SCHEDULED_UPDATER_SLOT = "UPDATE ALL SLOT #06"
+
+
+                SCHEDULED_UPDATER_MAIN_FUNCTION()
+                If ADV_UPD_OPTIONS_ADV_UPDATER_CLEAR_CACHE.Switched = True Then
+
+                    DELETE_ALL_SHADERS_MULTI_THREAD()
+
+                End If
+
+            Else
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SKP & "UPDATE ALL SLOT #06 NOT CONFIGURED, SKIPPING")
+
+            End If
+
+            'Slot #07
+            HOME_APP_STATUS.Text = "APP STATUS: SCHEDULED UPDATE ALL (7 Of 12)"
+            'CHECK IF WE HAVE TO DO ANYTHING WITH THE SLOT#07 BUTTON
+            If SLOT7_UPDATE_ALL_SOURCE_BUILD = "BUILD01" Then
+
+                ' Update-all slot 7 uses the same mapping.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT1_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT1_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT1_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT1_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT1_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT7_UPDATE_ALL_SOURCE_BUILD = "BUILD02" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT2_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT2_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT2_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT2_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT7_UPDATE_ALL_SOURCE_BUILD = "BUILD03" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT3_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT3_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT3_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT3_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT7_UPDATE_ALL_SOURCE_BUILD = "BUILD04" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT4_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT4_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT4_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT4_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT7_UPDATE_ALL_SOURCE_BUILD = "BUILD05" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT5_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT5_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT5_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT5_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT7_UPDATE_ALL_SOURCE_BUILD = "BUILD06" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT6_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT6_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT6_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT6_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT7_UPDATE_ALL_SOURCE_BUILD = "BUILD07" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT7_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT7_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT7_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT7_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT7_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT7_UPDATE_ALL_SOURCE_BUILD = "BUILD08" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT8_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT8_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT8_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT8_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT8_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT7_UPDATE_ALL_SOURCE_BUILD = "BUILD09" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT9_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT9_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT9_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT9_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT9_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT7_UPDATE_ALL_SOURCE_BUILD = "BUILD10" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT10_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT10_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT10_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT10_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT10_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT7_UPDATE_ALL_SOURCE_BUILD = "BUILD11" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT11_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT11_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT11_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT11_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT11_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT7_UPDATE_ALL_SOURCE_BUILD = "BUILD12" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT12_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT12_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT12_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT12_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT12_LOCAL_SOURCE_PATH
+
+            End If
+
+            ' Same gate as the earlier slots.
+            If Not SLOT7_UPDATE_ALL_SOURCE_BUILD = "Not Configured" Then
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "RUNNING UPDATE ALL SLOT #07")
+                SCHEDULED_UPDATER_SLOT = "UPDATE ALL SLOT #07"
+
+
+                SCHEDULED_UPDATER_MAIN_FUNCTION()
+                If ADV_UPD_OPTIONS_ADV_UPDATER_CLEAR_CACHE.Switched = True Then
+
+                    DELETE_ALL_SHADERS_MULTI_THREAD()
+
+                End If
+
+            Else
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SKP & "UPDATE ALL SLOT #07 NOT CONFIGURED, SKIPPING")
+
+            End If
+
+            'Slot #08
+            HOME_APP_STATUS.Text = "APP STATUS: SCHEDULED UPDATE ALL (8 Of 12)"
+
+            'CHECK IF WE HAVE TO DO ANYTHING WITH THE SLOT#08 BUTTON
+            If SLOT8_UPDATE_ALL_SOURCE_BUILD = "BUILD01" Then
+
+                ' Update-all slot 8 uses the same mapping.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT1_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT1_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT1_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT1_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT1_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT8_UPDATE_ALL_SOURCE_BUILD = "BUILD02" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT2_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT2_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT2_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT2_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT8_UPDATE_ALL_SOURCE_BUILD = "BUILD03" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT3_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT3_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT3_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT3_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT8_UPDATE_ALL_SOURCE_BUILD = "BUILD04" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT4_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT4_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT4_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT4_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT8_UPDATE_ALL_SOURCE_BUILD = "BUILD05" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT5_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT5_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT5_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT5_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT8_UPDATE_ALL_SOURCE_BUILD = "BUILD06" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT6_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT6_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT6_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT6_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT8_UPDATE_ALL_SOURCE_BUILD = "BUILD07" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT7_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT7_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT7_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT7_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT7_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT8_UPDATE_ALL_SOURCE_BUILD = "BUILD08" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT8_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT8_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT8_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT8_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT8_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT8_UPDATE_ALL_SOURCE_BUILD = "BUILD09" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT9_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT9_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT9_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT9_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT9_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT8_UPDATE_ALL_SOURCE_BUILD = "BUILD10" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT10_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT10_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT10_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT10_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT10_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT8_UPDATE_ALL_SOURCE_BUILD = "BUILD11" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT11_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT11_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT11_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT11_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT11_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT8_UPDATE_ALL_SOURCE_BUILD = "BUILD12" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT12_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT12_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT12_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT12_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT12_LOCAL_SOURCE_PATH
+
+            End If
+
+            ' Same gate as the earlier slots.
+            If Not SLOT8_UPDATE_ALL_SOURCE_BUILD = "Not Configured" Then
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "RUNNING UPDATE ALL SLOT #08")
+                SCHEDULED_UPDATER_SLOT = "UPDATE ALL SLOT #08"
+
+
+                SCHEDULED_UPDATER_MAIN_FUNCTION()
+                If ADV_UPD_OPTIONS_ADV_UPDATER_CLEAR_CACHE.Switched = True Then
+
+                    DELETE_ALL_SHADERS_MULTI_THREAD()
+
+                End If
+
+            Else
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SKP & "UPDATE ALL SLOT #08 NOT CONFIGURED, SKIPPING")
+
+            End If
+
+            'Slot #09
+            HOME_APP_STATUS.Text = "APP STATUS: SCHEDULED UPDATE ALL (9 Of 12)"
+
+            'CHECK IF WE HAVE TO DO ANYTHING WITH THE SLOT#09 BUTTON
+            If SLOT9_UPDATE_ALL_SOURCE_BUILD = "BUILD01" Then
+
+                ' Update-all slot 9 uses the same mapping.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT1_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT1_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT1_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT1_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT1_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT9_UPDATE_ALL_SOURCE_BUILD = "BUILD02" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT2_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT2_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT2_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT2_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT9_UPDATE_ALL_SOURCE_BUILD = "BUILD03" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT3_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT3_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT3_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT3_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT9_UPDATE_ALL_SOURCE_BUILD = "BUILD04" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT4_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT4_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT4_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT4_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT9_UPDATE_ALL_SOURCE_BUILD = "BUILD05" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT5_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT5_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT5_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT5_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT9_UPDATE_ALL_SOURCE_BUILD = "BUILD06" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT6_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT6_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT6_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT6_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT9_UPDATE_ALL_SOURCE_BUILD = "BUILD07" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT7_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT7_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT7_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT7_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT7_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT9_UPDATE_ALL_SOURCE_BUILD = "BUILD08" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT8_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT8_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT8_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT8_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT8_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT9_UPDATE_ALL_SOURCE_BUILD = "BUILD09" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT9_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT9_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT9_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT9_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT9_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT9_UPDATE_ALL_SOURCE_BUILD = "BUILD10" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT10_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT10_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT10_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT10_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT10_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT9_UPDATE_ALL_SOURCE_BUILD = "BUILD11" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT11_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT11_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT11_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT11_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT11_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT9_UPDATE_ALL_SOURCE_BUILD = "BUILD12" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT12_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT12_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT12_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT12_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT12_LOCAL_SOURCE_PATH
+
+            End If
+
+            ' Same gate as the earlier slots.
+            If Not SLOT9_UPDATE_ALL_SOURCE_BUILD = "Not Configured" Then
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "RUNNING UPDATE ALL SLOT #09")
+                SCHEDULED_UPDATER_SLOT = "UPDATE ALL SLOT #09"
+
+
+                SCHEDULED_UPDATER_MAIN_FUNCTION()
+                If ADV_UPD_OPTIONS_ADV_UPDATER_CLEAR_CACHE.Switched = True Then
+
+                    DELETE_ALL_SHADERS_MULTI_THREAD()
+
+                End If
+
+            Else
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SKP & "UPDATE ALL SLOT #09 NOT CONFIGURED, SKIPPING")
+
+            End If
+
+            'Slot #10
+            HOME_APP_STATUS.Text = "APP STATUS: SCHEDULED UPDATE ALL (10 Of 12)"
+            'CHECK IF WE HAVE TO DO ANYTHING WITH THE SLOT#10 BUTTON
+            If SLOT10_UPDATE_ALL_SOURCE_BUILD = "BUILD01" Then
+
+                ' Update-all slot 10 uses the same mapping.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT1_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT1_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT1_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT1_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT1_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT10_UPDATE_ALL_SOURCE_BUILD = "BUILD02" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT2_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT2_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT2_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT2_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT10_UPDATE_ALL_SOURCE_BUILD = "BUILD03" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT3_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT3_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT3_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT3_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT10_UPDATE_ALL_SOURCE_BUILD = "BUILD04" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT4_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT4_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT4_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT4_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT10_UPDATE_ALL_SOURCE_BUILD = "BUILD05" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT5_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT5_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT5_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT5_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT10_UPDATE_ALL_SOURCE_BUILD = "BUILD06" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT6_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT6_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT6_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT6_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT10_UPDATE_ALL_SOURCE_BUILD = "BUILD07" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT7_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT7_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT7_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT7_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT7_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT10_UPDATE_ALL_SOURCE_BUILD = "BUILD08" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT8_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT8_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT8_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT8_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT8_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT10_UPDATE_ALL_SOURCE_BUILD = "BUILD09" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT9_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT9_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT9_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT9_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT9_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT10_UPDATE_ALL_SOURCE_BUILD = "BUILD10" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT10_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT10_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT10_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT10_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT10_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT10_UPDATE_ALL_SOURCE_BUILD = "BUILD11" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT11_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT11_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT11_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT11_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT11_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT10_UPDATE_ALL_SOURCE_BUILD = "BUILD12" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT12_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT12_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT12_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT12_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT12_LOCAL_SOURCE_PATH
+
+            End If
+
+            ' Same gate as the earlier slots.
+            If Not SLOT10_UPDATE_ALL_SOURCE_BUILD = "Not Configured" Then
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "RUNNING UPDATE ALL SLOT #10")
+                SCHEDULED_UPDATER_SLOT = "UPDATE ALL SLOT #10"
+
+
+                SCHEDULED_UPDATER_MAIN_FUNCTION()
+                If ADV_UPD_OPTIONS_ADV_UPDATER_CLEAR_CACHE.Switched = True Then
+
+                    DELETE_ALL_SHADERS_MULTI_THREAD()
+
+                End If
+
+            Else
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SKP & "UPDATE ALL SLOT #10 NOT CONFIGURED, SKIPPING")
+
+            End If
+
+            'Slot #11
+            HOME_APP_STATUS.Text = "APP STATUS: SCHEDULED UPDATE ALL (11 Of 12)"
+            'CHECK IF WE HAVE TO DO ANYTHING WITH THE SLOT#11 BUTTON
+            If SLOT11_UPDATE_ALL_SOURCE_BUILD = "BUILD01" Then
+
+                ' Update-all slot 11 uses the same mapping.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT1_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT1_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT1_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT1_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT1_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT11_UPDATE_ALL_SOURCE_BUILD = "BUILD02" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT2_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT2_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT2_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT2_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT11_UPDATE_ALL_SOURCE_BUILD = "BUILD03" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT3_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT3_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT3_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT3_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT11_UPDATE_ALL_SOURCE_BUILD = "BUILD04" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT4_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT4_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT4_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT4_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT11_UPDATE_ALL_SOURCE_BUILD = "BUILD05" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT5_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT5_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT5_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT5_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT11_UPDATE_ALL_SOURCE_BUILD = "BUILD06" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT6_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT6_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT6_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT6_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT11_UPDATE_ALL_SOURCE_BUILD = "BUILD07" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT7_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT7_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT7_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT7_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT7_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT11_UPDATE_ALL_SOURCE_BUILD = "BUILD08" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT8_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT8_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT8_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT8_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT8_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT11_UPDATE_ALL_SOURCE_BUILD = "BUILD09" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT9_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT9_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT9_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT9_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT9_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT11_UPDATE_ALL_SOURCE_BUILD = "BUILD10" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT10_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT10_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT10_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT10_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT10_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT11_UPDATE_ALL_SOURCE_BUILD = "BUILD11" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT11_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT11_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT11_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT11_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT11_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT11_UPDATE_ALL_SOURCE_BUILD = "BUILD12" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT12_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT12_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT12_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT12_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT12_LOCAL_SOURCE_PATH
+
+            End If
+
+            ' Same gate as the earlier slots.
+            If Not SLOT11_UPDATE_ALL_SOURCE_BUILD = "Not Configured" Then
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "RUNNING UPDATE ALL SLOT #11")
+                SCHEDULED_UPDATER_SLOT = "UPDATE ALL SLOT #11"
+
+
+                SCHEDULED_UPDATER_MAIN_FUNCTION()
+                If ADV_UPD_OPTIONS_ADV_UPDATER_CLEAR_CACHE.Switched = True Then
+
+                    DELETE_ALL_SHADERS_MULTI_THREAD()
+
+                End If
+
+            Else
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SKP & "UPDATE ALL SLOT #11 NOT CONFIGURED, SKIPPING")
+
+            End If
+
+            'Slot #12
+            HOME_APP_STATUS.Text = "APP STATUS: SCHEDULED UPDATE ALL (12 Of 12)"
+            'CHECK IF WE HAVE TO DO ANYTHING WITH THE SLOT#12 BUTTON
+            If SLOT12_UPDATE_ALL_SOURCE_BUILD = "BUILD01" Then
+
+                ' Update-all slot 12, the last one, uses the same mapping. After it the fields
+                ' keep slot 12's values, or the last value set, until the next run.
+                SCHEDULED_UPDATER_BUILDPATH = SLOT1_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT1_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT1_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT1_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT1_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT12_UPDATE_ALL_SOURCE_BUILD = "BUILD02" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT2_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT2_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT2_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT2_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT12_UPDATE_ALL_SOURCE_BUILD = "BUILD03" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT3_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT3_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT3_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT3_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT12_UPDATE_ALL_SOURCE_BUILD = "BUILD04" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT4_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT4_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT4_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT4_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT12_UPDATE_ALL_SOURCE_BUILD = "BUILD05" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT5_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT5_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT5_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT5_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT12_UPDATE_ALL_SOURCE_BUILD = "BUILD06" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT6_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT6_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT6_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT6_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT12_UPDATE_ALL_SOURCE_BUILD = "BUILD07" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT7_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT7_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT7_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT7_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT7_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT12_UPDATE_ALL_SOURCE_BUILD = "BUILD08" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT8_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT8_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT8_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT8_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT8_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT12_UPDATE_ALL_SOURCE_BUILD = "BUILD09" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT9_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT9_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT9_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT9_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT9_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT12_UPDATE_ALL_SOURCE_BUILD = "BUILD10" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT10_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT10_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT10_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT10_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT10_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT12_UPDATE_ALL_SOURCE_BUILD = "BUILD11" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT11_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT11_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT11_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT11_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT11_LOCAL_SOURCE_PATH
+
+            ElseIf SLOT12_UPDATE_ALL_SOURCE_BUILD = "BUILD12" Then
+
+                SCHEDULED_UPDATER_BUILDPATH = SLOT12_BUILDPATH
+                SCHEDULED_UPDATER_BUILDNAME = SLOT12_BUILDNAME
+                SCHEDULED_UPDATER_UPDATER = SLOT12_UPDATER
+                SCHEDULED_UPDATER_SAVEDGAMES = SLOT12_SGPATH
+                SCHEDULED_UPDATER_LOCAL_SOURCE = SLOT12_LOCAL_SOURCE_PATH
+
+            End If
+
+            ' Same gate as the earlier slots.
+            If Not SLOT12_UPDATE_ALL_SOURCE_BUILD = "Not Configured" Then
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "RUNNING UPDATE ALL SLOT #12")
+                SCHEDULED_UPDATER_SLOT = "UPDATE ALL SLOT #12"
+
+
+                SCHEDULED_UPDATER_MAIN_FUNCTION()
+                If ADV_UPD_OPTIONS_ADV_UPDATER_CLEAR_CACHE.Switched = True Then
+
+                    ' When the switch is on, this is the last cache clearing of the run, and it
+                    ' finishes before the finish status is shown.
+                    DELETE_ALL_SHADERS_MULTI_THREAD()
+
+                End If
+
+            Else
+
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SKP & "UPDATE ALL SLOT #12 NOT CONFIGURED, SKIPPING")
+
+            End If
+
+            ' The status bar shows each slot's "(n Of 12)" even for skipped slots, so reaching
+            ' this line means all twelve were visited, not that all twelve were updated.
+            HOME_APP_STATUS.Text = "APP STATUS: FINISH SCHEDULED UPDATE ALL"
+
+            ' The flag is cleared only on this path, after all twelve slots. The skip branch below
+            ' leaves it as it was.
+            SCHEDULED_UPDATER_ALL_STATUS = False
+
+        ElseIf ALL_ED_PROCESS_COUNTER > 0 Then
+            ' The skip is logged only once, under CAT_APP. The per-name counts logged above show
+            ' which process caused it.
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "An ED Process is Running, Skipping Scheduled Update All")
+
+        End If
+
+    End Sub
+End Class

@@ -1,0 +1,30 @@
+Partial Class FORM_MAIN
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents MODULES_THEATER_NORMANDY_BUTTON_SHOP As Button
+    Friend WithEvents MODULES_THEATER_NORMANDY_BUTTON_MANUALS As Button
+    Friend WithEvents MODULES_THEATER_NORMANDY_BUTTON_UNINSTALL As Button
+    Friend WithEvents MODULES_THEATER_NORMANDY_BUTTON_INSTALL As Button
+    Friend WithEvents MODULES_THEATER_NEVADA_BUTTON_SHOP As Button
+    Friend WithEvents MODULES_THEATER_NEVADA_BUTTON_MANUALS As Button
+    Friend WithEvents MODULES_THEATER_NEVADA_BUTTON_UNINSTALL As Button
+    Friend WithEvents MODULES_THEATER_NEVADA_BUTTON_INSTALL As Button
+    Friend WithEvents MODULES_THEATER_CAUCASUS_CHECKBOX As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents MODULES_THEATER_CAUCASUS_BUTTON_SHOP As Button
+    Friend WithEvents MODULES_THEATER_CAUCASUS_BUTTON_MANUALS As Button
+    Friend WithEvents MODULES_THEATER_CAUCASUS_BUTTON_UNINSTALL As Button
+    Friend WithEvents MODULES_THEATER_CAUCASUS_BUTTON_INSTALL As Button
+    Friend WithEvents MODULES_THEATER_SYRIA_CHECKBOX As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents MODULES_THEATER_THE_CHANNEL_CHECKBOX As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents MODULES_THEATER_PERSIAN_GULF_CHECKBOX As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents MODULES_THEATER_NORMANDY_CHECKBOX As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents MODULES_THEATER_NEVADA_CHECKBOX As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents MODULES_UNLICENSED_UH60L_BUTTON_SHOP As Button
+    Friend WithEvents MODULES_UNLICENSED_UH60L_BUTTON_MANUALS As Button
+    Friend WithEvents MODULES_UNLICENSED_T45C_BUTTON_SHOP As Button
+    Friend WithEvents MODULES_UNLICENSED_T45C_BUTTON_MANUALS As Button
+    Friend WithEvents MODULES_UNLICENSED_MB339A_BUTTON_SHOP As Button
+    Friend WithEvents MODULES_UNLICENSED_MB339A_BUTTON_MANUALS As Button
+    Friend WithEvents MODULES_UNLICENSED_A4EC_BUTTON_SHOP As Button
+    Friend WithEvents MODULES_PROPELLER_MOSQUITO_BUTTON_SHOP As Button
+End Class

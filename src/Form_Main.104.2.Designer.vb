@@ -1,0 +1,52 @@
+Partial Class Form_Main
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents MetroSetLabel5MetroSetLabel_PRESETEDITOR_HANDCONTROLLERSTK As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_USER_VR_HANDCON_DEBUG As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_PRESETEDITOR_HANDCONTROLLERDEBUG As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_USER_VR_HANDCON_ENABLE As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_PRESETEDITOR_HANDCONTROLLERSENABLE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_USER_VR_HMDAUDIO As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_PRESETEDITOR_BUILTINAUDIO As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_USER_VR_HANDCON_GRIPONLY As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_PRESETEDITOR_GRIP As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_MIRROROPTIONS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HEADSETOPTIONS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_MOUSEOPTIONS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_USER_VR_BOXMOUSE As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_PRESETEDITOR_BOXCURSOR As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_USER_VR_HANDCON_JOINTTHROTTLE As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_PRESETEDITOR_HANDCONTROLLERJOINT As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HANDCONOPTIONS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetComboBox_HANDCONTROLLER_POINTER As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents MetroSetLabel_PRESETEDITOR_HANDCONTROLLERPOINTER As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_LIGHTING As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_POSTPROCESS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_SCREENSPACE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_RENDERING As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_TEXTURE_RENDERING As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_TERRAIN_RENDERING As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_TERRAIN_DENSITY As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_TERRAIN_QUALITY As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents Button_TEST_COLOR_PICKER As Button
+    Friend WithEvents ColorDialog1 As ColorDialog
+    Friend WithEvents THEME_TEAMRED_ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MetroSetLabel_HANDCONTR_YOFF_VALUE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetTrackBar_HANDCONTR_YOFFSET As MetroSet_UI.Controls.MetroSetTrackBar
+    Friend WithEvents MetroSetLabel_HANDCONTR_YOFF As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HANDCONTR_XOFF_VALUE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetTrackBar_HANDCONTR_XOFFSET As MetroSet_UI.Controls.MetroSetTrackBar
+    Friend WithEvents MetroSetLabel_HANDCONTR_XOFF As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HANDCONTR_ZOFF_VALUE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetTrackBar_HANDCONTR_ZOFFSET As MetroSet_UI.Controls.MetroSetTrackBar
+    Friend WithEvents MetroSetLabel_HANDCONTR_ZOFF As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetTrackBar_USER_FONTSCALE As MetroSet_UI.Controls.MetroSetTrackBar
+    Friend WithEvents MetroSetLabel_SCALEFONT_VALUE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_FONTSCALE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents PANELTEXTBOX_ASPECTRATIO As Panel
+    Friend WithEvents PANELTEXTBOX_HEIGHT As Panel
+    Friend WithEvents PANELTEXTBOX_WIDTH As Panel
+    Friend WithEvents PANELTEXTBOX_NEWINSTALL_CUSTOMBRANCH As Panel
+    Friend WithEvents PANELTEXTBOX_USRSPEC_CUSTOMVERSION As Panel
+    Friend WithEvents PANELTEXTBOX_USRSPEC_CUSTOMBRANCH As Panel
+End Class

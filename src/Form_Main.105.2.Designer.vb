@@ -1,0 +1,52 @@
+Partial Class Form_Main
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents PANELTEXTBOX_MAXPLYRS As Panel
+    Friend WithEvents PANELTEXTBOX_MAXPING As Panel
+    Friend WithEvents Button_APP_SETTINGS_FOLDER As Button
+    Friend WithEvents Button_APP_SETTINGS_SAVE As Button
+    Friend WithEvents MetroSetLabel_SETTINGS_MANAGE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_USER_BIRDS_VALUE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetTrackBar_USER_BIRDS As MetroSet_UI.Controls.MetroSetTrackBar
+    Friend WithEvents MetroSetLabel_PRESETEDITOR_TERRAIN_BIRDPOPULATION As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_EXTERNALVIEWS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERAS_EXTCONTROLS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_NEARESTAC As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_EXTVIEWTRACKIR As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_SPECTATOREXTVIEWS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_FREEVIEW As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_AWACS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_EXTERNALFX As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_CAMERA_F10VIEW As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_F11VIEW As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_F5VIEW As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_HDTREXT As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_SPCEXT As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_PLYEXT As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetComboBox_CAMERA_EXTVIEWFX As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents MetroSetSwitch_CAMERA_STATUSBAR As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_RTBDA As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_MINIHUD As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_INPUT As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_CHAT As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_CAMERA_AVIONICS_LANG As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_STATUSBAR As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_RBDAI As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_MINIHUD As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_INPUTWIN As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_CHATWIN As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_WINDOWS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetComboBox_CAMERA_AVIONICS_LANG As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents MetroSetSwitch_APP_COMPARE As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_APP_COMPARE_FILE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_CAMERA_PILOTPADLOCK As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_PILOTSNAPVIEWS As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_PILOTSTICK As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_PILOTBODY As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_PILOTHEAD As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_CAMERA_PILOTRECON As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_CAMERA_PILOTSNAPVIEWS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_PILOTPADLOCK As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_PILOTSTICK As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CAMERA_PILOTBODY As MetroSet_UI.Controls.MetroSetLabel
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form_Main
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents MetroSetLabel_ADV_UPD_USER_SPEC_NOTE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetComboBox_BRANCH As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents MetroSetLabel_ADV_UPD_USER_SPEC As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_ADV_UPD_BRANCHES As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_ADV_UPD_USER_SPEC_DESC As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_ADV_UPD_SILENTMODE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_UPDATER_SILENT As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_ADV_UPD_LAUNCHAFTERUPDATE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_UPDATER_LAUNCH As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_ADV_UPD_SELECT_LOCAL_SOURCE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_LOCALSOURCE As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents ContextMenuStrip_LOCALSOURCE As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem_SELECT As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem2_SLOT1 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2_SLOT2 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2_SLOT3 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2_SLOT4 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2_SLOT5 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2_SLOT6 As ToolStripMenuItem
+    Friend WithEvents MetroSetComboBox_LOCALIZATIONS As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents MetroSetLabel_CHANGETO_LOCALE_NAME As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_LOCALIZATION_NAME As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CHANGETO_LOCALE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_LOCALIZATION_VAL As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CHANGETO As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CURRENT_BUILD_LOC As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_ADV_UPD_LOCALE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_ADV_UPD_OPTIONS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_ADV_UPD_LICENSES As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_ADV_UPD_TRAIN_LICENSE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_ADV_UPD_KA50_LICENSE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_ADV_UPD_A10C_LICENSE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetComboBox_Train_LANG As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents MetroSetComboBox_KA50_License As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents MetroSetComboBox_A10C_License As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents MetroSetComboBox_NEWINSTBRANCH As MetroSet_UI.Controls.MetroSetComboBox
+    Friend WithEvents MetroSetLabel_ADV_UPD_MAN_03 As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_ADV_UPD_MAN_INIT As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_GRAPHICS_01 As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_GRAPHICS_02 As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_GRAPHICS_04 As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_GRAPHICS_03 As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HOME_PROCESSES As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HOME_VERSIONS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_SETTINGS_LATEST_REL As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_LATEST_APP_BUILD As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_APPLATEST_VERSION As MetroSet_UI.Controls.MetroSetLabel
+End Class

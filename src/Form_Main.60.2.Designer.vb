@@ -1,0 +1,52 @@
+Partial Class Form_Main
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents MetroSetLabel_UPDATER_VER As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_SETTINGS_LATEST_ALPHA As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_SETTINGS_LATEST_BETA As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HOME_MODULES As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HOME_PROP As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HOME_TOTAL As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HOME_FC_MAC As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HOME_TECH As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HOME_ASSET As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HOME_THEATER As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HOME_CAMP As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HOME_ROTARY As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_HOME_JETS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_JTMODS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_TOTMODS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_MACMODS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_THMODS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_APMODS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_TRMODS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_CPMODS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_RWMODS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_PRMODS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_DEDSERV_CUSTWRITE As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_DEDSERV_WEBGUIMODE As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_DEDSERV_VRRENDERING As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_DEDSERV_3DRENDERING As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetSwitch_DEDSERV_STD As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents Button_SHOP_SUPERCARRIER As Button
+    Friend WithEvents Button_MANUAL_SUPERCARRIER As Button
+    Friend WithEvents Button_UNINSTALL_SUPERCARRIER As Button
+    Friend WithEvents Button_INSTALL_SUPERCARRIER As Button
+    Friend WithEvents Button_SHOP_WWII_ASSETS As Button
+    Friend WithEvents Button_MANUAL_WWII_ASSETS As Button
+    Friend WithEvents Button_UNINSTALL_WWII_ASSETS As Button
+    Friend WithEvents Button_INSTALL_WWII_ASSETS As Button
+    Friend WithEvents MetroSetCheckBox_CA As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents Button_SHOP_CA As Button
+    Friend WithEvents Button_MANUAL_CA As Button
+    Friend WithEvents Button_UNINSTALL_CA As Button
+    Friend WithEvents Button_INSTALL_CA As Button
+    Friend WithEvents MetroSetCheckBox_SUPERCARRIER As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents MetroSetCheckBox_WWII_ASSETS As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents Button_SHOP_NS430_SA342 As Button
+    Friend WithEvents Button_MANUAL_NS430_SA342 As Button
+    Friend WithEvents Button_UNINSTALL_NS430_SA342 As Button
+    Friend WithEvents Button_INSTALL_NS430_SA342 As Button
+    Friend WithEvents Button_SHOP_NS430_MI8MTV2 As Button
+    Friend WithEvents Button_MANUAL_NS430_MI8MTV2 As Button
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form_Main
+    Inherits MetroSet_UI.Forms.MetroSetForm
+
+    Friend WithEvents MetroSetSwitch_SERV_EXPORT_SHIP As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_SERV_OWNSHIP_EXPORT As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_SERV_TAIL As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_SERV_CHNG_TAIL As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_SERV_PURETX As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_SERV_PURETXT As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents TextBox_SERVER_OPTIONS_B As Windows.Forms.TextBox
+    Friend WithEvents TextBox_SERVER_OPTIONS_A As Windows.Forms.TextBox
+    Friend WithEvents Button_SERVER_OPTIONS_BACKUP As Windows.Forms.Button
+    Friend WithEvents Button_SERVER_OPTIONS_SAVE As Windows.Forms.Button
+    Friend WithEvents Button_SERVER_OPTIONS_REFRESH As Windows.Forms.Button
+    Friend WithEvents TextBox_SERVER_CLEAN As Windows.Forms.TextBox
+    Friend WithEvents TextBox_IMPORT_OLD As Windows.Forms.TextBox
+    Friend WithEvents TextBox_IMPORT_RAW As Windows.Forms.TextBox
+    Friend WithEvents MetroSetLabel_SERV_MAX_PLYRS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_SERV_PAUSECLIENT As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_SERV_PAUSE_CLIENTS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetSwitch_SERV_MSNSHFL As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_SERV_MSN_SHUFFLE As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents TextBox_SERVER_SETTINGS_GENERATE_DEFAULT As Windows.Forms.TextBox
+    Friend WithEvents TextBox_WRITE_FOLDER As Windows.Forms.TextBox
+    Friend WithEvents TextBox_SERVER_NAME As Windows.Forms.TextBox
+    Friend WithEvents TextBox_SERVER_DESC As Windows.Forms.TextBox
+    Friend WithEvents TextBox_SERVER_PLAYERS As Windows.Forms.TextBox
+    Friend WithEvents TextBox_SERVER_PING As Windows.Forms.TextBox
+    Friend WithEvents TextBox_SERVER_PORT As Windows.Forms.TextBox
+    Friend WithEvents TextBox_SERVER_PASS As Windows.Forms.TextBox
+    Friend WithEvents TextBox_LAUNCH_SCRIPTS As Windows.Forms.TextBox
+    Friend WithEvents MetroSetSwitch_LAUNCH_SCRIPTS As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_LAUNCH_SCRIPTS As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents TextBox_LAUNCH_AUTOEXEC As Windows.Forms.TextBox
+    Friend WithEvents MetroSetSwitch_LAUNCH_AUTOEXEC As MetroSet_UI.Controls.MetroSetSwitch
+    Friend WithEvents MetroSetLabel_LAUNCH_AUTOEXEC As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents ToolStripSeparator3 As Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator9 As Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator12 As Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator13 As Windows.Forms.ToolStripSeparator
+    Friend WithEvents MetroSetLabel_LOG_LABEL As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents MetroSetLabel_GRAPHICS_05 As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents TextBox_NEW_INSTALL_BRANCH As Windows.Forms.TextBox
+    Friend WithEvents TextBox_VERSION As Windows.Forms.TextBox
+    Friend WithEvents TextBox_BRANCH As Windows.Forms.TextBox
+    Friend WithEvents MetroSetLabel_PILOT_LOGBOOK_01 As MetroSet_UI.Controls.MetroSetLabel
+    Friend WithEvents Button_SHOP_KA50v3 As Windows.Forms.Button
+    Friend WithEvents Button_MANUAL_KA50v3 As Windows.Forms.Button
+    Friend WithEvents Button_UNINSTALL_KA50v3 As Windows.Forms.Button
+    Friend WithEvents Button_INSTALL_KA50v3 As Windows.Forms.Button
+    Friend WithEvents MetroSetCheckBox_KA50v3 As MetroSet_UI.Controls.MetroSetCheckBox
+    Friend WithEvents Button_SHOP_F15ES4 As Windows.Forms.Button
+    Friend WithEvents Button_MANUAL_F15ES4 As Windows.Forms.Button
+    Friend WithEvents Button_UNINSTALL_F15ES4 As Windows.Forms.Button
+End Class
