@@ -17,36 +17,18 @@ Partial Public Class FORM_MAIN
     Friend WithEvents MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_STEAM As Button
     Friend WithEvents MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_STEAM As Button
 
-    Dim ModuleDEV As Object
 
-    Dim ModuleID As Object
 
-    Dim ModuleBOXART As Object
 
-    Dim ModuleOPER As Object
 
-    Dim ModulePDFPATH As Object
-    Dim ModulePROD_PAGE As Object
-    Dim ModuleSTEAM_PAGE As Object
 
-    Dim ModuleCHECKBOX As Object
 
-    Dim ModuleINT As Object
 
-    Dim ModuleCAT As Object
 
-    Dim ModuleSUM As Object
 
-    Dim ModuleREL As Object
-    Dim ModuleICN As Object
-    Dim ModuleVID As Object
 
-    Dim ModuleSRV As Object
-    Dim ModulePRO As Object
 
-    Dim ModuleRLE As Object
 
-    Dim ModuleMFG As Object
 
 #Disable Warning BC42105 ' Function doesn't return a value on all code paths
     ''' <summary>

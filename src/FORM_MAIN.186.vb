@@ -1,9 +1,6 @@
 Partial Public Class FORM_MAIN
     Inherits MetroSet_UI.Forms.MetroSetForm
 
-    Dim ModuleNAME, ModuleDEV, ModuleID, ModuleBOXART, ModuleOPER, ModulePDFPATH, ModulePROD_PAGE, ModuleSTEAM_PAGE,
-            ModuleCHECKBOX, ModuleINT, ModuleCAT, ModuleSUM, ModuleREL, ModuleICN, ModuleVID, ModuleSRV, ModulePRO,
-            ModuleRLE, ModuleMFG, THEATER_CAMPAIGN_MODULE, BUILD
 
 #Region "DCS: Rotary Wing Aircraft : Helicopters"
 

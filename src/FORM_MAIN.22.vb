@@ -294,7 +294,7 @@ Partial Public Class FORM_MAIN
 
             NETWORK_LOCAL = "Network Connection Status:" + Environment.NewLine + ">> Local Network: Connected"
 
-            Dim PING_SENDER As New NetworkInformation.Ping
+            Dim PING_SENDER As New Ping
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine + CUR_DATE + TIME + CAT_NET + "Pinging Local Network")
 
             Try

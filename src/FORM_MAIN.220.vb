@@ -1,6 +1,5 @@
 Imports System.ComponentModel
 Imports System.Management
-Imports System.Reflection.Emit
 Imports DCS_Updater_GUI_Utility.Nodes_FileLinkXML
 Imports MetroSet_UI.Components
 Imports Newtonsoft.Json

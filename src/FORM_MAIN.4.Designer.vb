@@ -412,7 +412,7 @@ Partial Class FORM_MAIN
         Me.THEMES_MENU_SEPARATOR_03 = New System.Windows.Forms.ToolStripSeparator()
         Me.THEMES_MENU_TEAMRED = New System.Windows.Forms.ToolStripMenuItem()
         Me.THEMES_MENU_SEPARATOR_04 = New System.Windows.Forms.ToolStripSeparator()
-        Me.THEMES_MENU_EVVOLIO = New System.Windows.Forms.ToolStripMenuItem()
+        Me.THEMES_MENU_MASTERCHIEF117 = New System.Windows.Forms.ToolStripMenuItem()
         Me.THEMES_MENU_SEPARATOR_05 = New System.Windows.Forms.ToolStripSeparator()
         Me.THEMES_MENU_TRON = New System.Windows.Forms.ToolStripMenuItem()
         Me.THEMES_MENU_THEMATRIX = New System.Windows.Forms.ToolStripMenuItem()

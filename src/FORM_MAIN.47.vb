@@ -190,7 +190,7 @@ Partial Public Class FORM_MAIN
         PING_ED_MASTER()
     End Sub
 
-    Private Sub HOME_SZS_VERSIONS_DATA_Click(sender As Object, e As EventArgs) Handles HOME_SZS_VERSIONS_DATA.Click
+    Private Sub HOME_SZS_VERSIONS_DATA_Click(sender As Object, e As EventArgs) Handles HOME_TELDEVIK_VERSIONS_DATA.Click
         PING_SZS_SERVER()
     End Sub
 

@@ -39,8 +39,8 @@ Partial Class FORM_MAIN
     Friend WithEvents DONATE_LINKS_MENU_YOUTUBE As ToolStripMenuItem
     Friend WithEvents DONATE_LINKS_MENU_SEPARATOR_02 As ToolStripSeparator
     Friend WithEvents TAB_CONTROL_VERSIONS_SERVERS_CONNECTIONS As MetroSet_UI.Child.MetroSetSetTabPage
-    Friend WithEvents HOME_SZS_VERSIONS_DATA As Label
-    Friend WithEvents HOME_SZS_SERVERS_DATA As Label
+    Friend WithEvents HOME_TELDEVIK_VERSIONS_DATA As Label
+    Friend WithEvents HOME_TELDEVIK_SERVERS_DATA As Label
     Friend WithEvents OPTIONS_EDITOR_SHADERS_USER_SSAO_COMBOBOX As MetroSet_UI.Controls.MetroSetComboBox
     Friend WithEvents HOME_BUILDS_RESCAN As Button
     Friend WithEvents HOME_UPDATE_AVAILABLE_PANEL_SLOT02_UPDATER As Panel

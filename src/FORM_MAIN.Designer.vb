@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FORM_MAIN
     Inherits MetroSet_UI.Forms.MetroSetForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -116,10 +132,10 @@ Partial Class FORM_MAIN
         HOME_SLOT7_BUTTON = New Button()
         TAB_CONTROL_VERSIONS_SERVERS = New MetroSet_UI.Controls.MetroSetTabControl()
         TAB_CONTROL_VERSIONS_SERVERS_VERSIONS = New MetroSet_UI.Child.MetroSetSetTabPage()
-        HOME_SZS_VERSIONS_DATA = New Label()
+        HOME_TELDEVIK_VERSIONS_DATA = New Label()
         HOME_VERSIONS_DATA = New Label()
         TAB_CONTROL_VERSIONS_SERVERS_CONNECTIONS = New MetroSet_UI.Child.MetroSetSetTabPage()
-        HOME_SZS_SERVERS_DATA = New Label()
+        HOME_TELDEVIK_SERVERS_DATA = New Label()
         HOME_SERVERS_DATA = New Label()
         TAB_CONTROL_VERSIONS_SERVERS_CONSOLE = New MetroSet_UI.Child.MetroSetSetTabPage()
         HOME_LOG_TEXTBOX = New TextBox()

@@ -84,12 +84,12 @@ Partial Public Class FORM_MINI
         'Run Upon Left Click.
         If e.Button = Windows.Forms.MouseButtons.Left Then
             'Do not allow Data Scan to Run If a Build is Being Scanned Already
-            If Not FORM_MAIN.COMM_RADAR.IsAlive _
-                Or FORM_MAIN.CONVERT_V2_COMM_RADAR.IsAlive _
-                Or FORM_MAIN.CONVERT_LN_COMM_LANGUAGE_RESOURCE_PACK_INSTALLER.IsAlive _
-                Or FORM_MAIN.PATREON_COMM_RADAR.IsAlive _
-                Or FORM_MAIN.COMM_USER_INTERFACE.IsAlive _
-                Or FORM_MAIN.COMM_PROFILE_MANAGEMENT_TOOL_PROFILE_BROWSER.IsAlive Then
+            If Not (FORM_MAIN.T1.IsAlive _
+                Or FORM_MAIN.T2.IsAlive _
+                Or FORM_MAIN.T3.IsAlive _
+                Or FORM_MAIN.T4.IsAlive _
+                Or FORM_MAIN.T5.IsAlive _
+                Or FORM_MAIN.T6.IsAlive) Then
 
                 ' DirectoryExists returns False for an empty, null or nonexistent path, so an
                 ' unconfigured slot is logged and skipped here.

@@ -3254,5 +3254,1255 @@ Namespace My.Resources
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property CAUCASUS_BoxArt() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("CAUCASUS_BoxArt", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ED_DEFAULT_BOX_ART() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ED_DEFAULT_BOX_ART", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ED_DEFAULT_ICON() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ED_DEFAULT_ICON", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ICON_OLYMPUS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ICON_OLYMPUS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ICON_SYSTRAY_CASHAPP() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ICON_SYSTRAY_CASHAPP", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ICON_SYSTRAY_CHAT() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ICON_SYSTRAY_CHAT", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ICON_SYSTRAY_FACEBOOK() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ICON_SYSTRAY_FACEBOOK", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ICON_SYSTRAY_GAME() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ICON_SYSTRAY_GAME", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ICON_SYSTRAY_HELP() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ICON_SYSTRAY_HELP", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ICON_SYSTRAY_MANUAL() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ICON_SYSTRAY_MANUAL", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ICON_SYSTRAY_OLYMPUS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ICON_SYSTRAY_OLYMPUS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ICON_SYSTRAY_PAYPAL() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ICON_SYSTRAY_PAYPAL", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ICON_SYSTRAY_SAVE() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ICON_SYSTRAY_SAVE", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property ICON_SYSTRAY_VIDEO() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ICON_SYSTRAY_VIDEO", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MARIANAS_MODERN_BoxArt() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MARIANAS_MODERN_BoxArt", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MENU_ICONS_INSTALL() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MENU_ICONS_INSTALL", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MENU_ICONS_MANUALS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MENU_ICONS_MANUALS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MENU_ICONS_SHOP() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MENU_ICONS_SHOP", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MENU_ICONS_STEAM() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MENU_ICONS_STEAM", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MENU_ICONS_UNINSTALL() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MENU_ICONS_UNINSTALL", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MENU_ICONS_YOUTUBE() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MENU_ICONS_YOUTUBE", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_A10A() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_A10A", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_A10CV1() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_A10CV1", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_A10CV2() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_A10CV2", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_A4E() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_A4E", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_AH64D() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_AH64D", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_AJS37() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_AJS37", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_AV8B() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_AV8B", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_BF109() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_BF109", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_C101() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_C101", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_CH47F() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_CH47F", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_CHRISTENEAGLEII() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_CHRISTENEAGLEII", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_F14AB() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_F14AB", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_F15C() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_F15C", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_F15E() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_F15E", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_F16C() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_F16C", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_F18C() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_F18C", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_F4E() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_F4E", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_F5E() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_F5E", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_F86F() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_F86F", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_FC24() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_FC24", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_FC3() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_FC3", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_FW190A8() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_FW190A8", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_FW190D9() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_FW190D9", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_HAWKT1A() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_HAWKT1A", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_I16() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_I16", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_JF17() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_JF17", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_KA50V2() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_KA50V2", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_KA50V3() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_KA50V3", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_L39CZA() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_L39CZA", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MB339() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MB339", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MI24P() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MI24P", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MI8MTV2() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MI8MTV2", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MIG15() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MIG15", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MIG19P() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MIG19P", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MIG21() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MIG21", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MIG29() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MIG29", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MIRAGE2000() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MIRAGE2000", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MIRAGEF1() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MIRAGEF1", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MOSQUITOFBVI() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MOSQUITOFBVI", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MULTI_01() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MULTI_01", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MULTI_02() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MULTI_02", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_MULTI_03() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_MULTI_03", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_OH58D() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_OH58D", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_P47D() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_P47D", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_P51D() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_P51D", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_SA342() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_SA342", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_SPITFIRELFIX() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_SPITFIRELFIX", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_SU25A() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_SU25A", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_SU25T() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_SU25T", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_SU27() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_SU27", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_SU33() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_SU33", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_T45C() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_T45C", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_TF51D() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_TF51D", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_UH1H() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_UH1H", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_UH60L() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_UH60L", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_AIRCRAFT_YAK52() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_AIRCRAFT_YAK52", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_ASSETPACK_CHINESE_ASSETS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_ASSETPACK_CHINESE_ASSETS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_ASSETPACK_COMBINEDARMS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_ASSETPACK_COMBINEDARMS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_ASSETPACK_COREWEAPONS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_ASSETPACK_COREWEAPONS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_ASSETPACK_FALKLANDS_ASSETS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_ASSETPACK_FALKLANDS_ASSETS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_ASSETPACK_HEAVYMETAL() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_ASSETPACK_HEAVYMETAL", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_ASSETPACK_KUZNETSOV() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_ASSETPACK_KUZNETSOV", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_ASSETPACK_MASSUN92_ASSETS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_ASSETPACK_MASSUN92_ASSETS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_ASSETPACK_RAILWAYS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_ASSETPACK_RAILWAYS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_ASSETPACK_SUPERCARRIER() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_ASSETPACK_SUPERCARRIER", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_ASSETPACK_WWII_ASSETS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_ASSETPACK_WWII_ASSETS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_FUNCTION_ICON_INSTALL() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_FUNCTION_ICON_INSTALL", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_FUNCTION_ICON_MANUALS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_FUNCTION_ICON_MANUALS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_FUNCTION_ICON_SHOP() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_FUNCTION_ICON_SHOP", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_FUNCTION_ICON_STEAM() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_FUNCTION_ICON_STEAM", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_FUNCTION_ICON_UNINSTALL() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_FUNCTION_ICON_UNINSTALL", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_TECH_NS430_C101() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_TECH_NS430_C101", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_TECH_NS430_CHRISTENEAGLEII() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_TECH_NS430_CHRISTENEAGLEII", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_TECH_NS430_CORE() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_TECH_NS430_CORE", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_TECH_NS430_L39C() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_TECH_NS430_L39C", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_TECH_NS430_MI8MTV2() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_TECH_NS430_MI8MTV2", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_TECH_NS430_SA342() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_TECH_NS430_SA342", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_TEST() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_TEST", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_THEATER_AFGHANISTAN() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_THEATER_AFGHANISTAN", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_THEATER_CAUCASUS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_THEATER_CAUCASUS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_THEATER_CHANNEL() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_THEATER_CHANNEL", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_THEATER_FALKLANDS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_THEATER_FALKLANDS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_THEATER_IRAQ() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_THEATER_IRAQ", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_THEATER_KOLA() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_THEATER_KOLA", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_THEATER_MARIANAS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_THEATER_MARIANAS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_THEATER_NEVADA() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_THEATER_NEVADA", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_THEATER_NORMANDY() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_THEATER_NORMANDY", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_THEATER_PERSIAN_GULF() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_THEATER_PERSIAN_GULF", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_THEATER_SINAI() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_THEATER_SINAI", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_THEATER_SYRIA() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_THEATER_SYRIA", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_UTILITY_OLYMPUS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_UTILITY_OLYMPUS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_UTILITY_SRS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_UTILITY_SRS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property MODULE_UTILITY_TACVIEW() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("MODULE_UTILITY_TACVIEW", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property PRESET_ACTIVE_TPS() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("PRESET_ACTIVE_TPS", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property SPLASH_BACKGROUND_2023_001() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("SPLASH_BACKGROUND_2023_001", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property SPLASH_BACKGROUND_2023_002() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("SPLASH_BACKGROUND_2023_002", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property SPLASH_BACKGROUND_2023_003() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("SPLASH_BACKGROUND_2023_003", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property SPLASH_BACKGROUND_2023_004() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("SPLASH_BACKGROUND_2023_004", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property SPLASH_BACKGROUND_2023_005() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("SPLASH_BACKGROUND_2023_005", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property SPLASH_BACKGROUND_2023_006() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("SPLASH_BACKGROUND_2023_006", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property SU25T_BoxArt() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("SU25T_BoxArt", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property SYSTEM_TRAY_BACKGROUND() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("SYSTEM_TRAY_BACKGROUND", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property TELDEVIK_2023_LOGO() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("TELDEVIK_2023_LOGO", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Public ReadOnly Property TF51D_BoxArt() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("TF51D_BoxArt", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
