@@ -10,13 +10,92 @@ Partial Public Class FORM_MAIN
 
 #Region "Preload Routine"
 
+    Private Sub FORM_MAIN_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        APP_STARTUP = "True"
+        BUILD_SELECTED = "False"
+        ' The log file lives in this folder, and a log line that can't be written logs again.
+        If My.Computer.FileSystem.DirectoryExists(USER_PROFILE_APP_PATH) = False Then
+            My.Computer.FileSystem.CreateDirectory(USER_PROFILE_APP_PATH)
+        End If
+        If My.Computer.FileSystem.DirectoryExists(USER_PROFILE_APP_PATH & "\Backup") = False Then
+            My.Computer.FileSystem.CreateDirectory(USER_PROFILE_APP_PATH & "\Backup")
+        End If
+        HOME_LOG_TEXTBOX.Text = CUR_DATE & TIME & CAT_APP & "DCS Updater GUI Utility - Log Start"
+        UpdateUI()
+        If SETTINGS_UserP_CUSTOM_SWITCH.Switched = True And USER_PROFILE_CUSTOM_PATH <> "" Then CUS_PROFILE_CHECK()
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "[[ Session Start | " & Format(Now, "MM/dd/yyy") & " | " & TIME & " Local Time ]]")
+        If THEME = "" Then THEME = "Light"
+        THEME_APPLY_FUNCTION()
+        APP_SETTINGS_SCALE = My.Settings.APP_SETTING_USER_SCALING
+        If APP_SETTINGS_SCALE <> "" And APP_SETTINGS_SCALE <> "1.00" Then
+            NEWSCALE = APP_SETTINGS_SCALE
+            APP_SCALE_APPLY()
+        End If
+        STARTUP_HARDWARE_SCAN()
+        STARTUP_VERSION_CHECK()
+        STARTUP_ROUTINE()
+        APP_STARTUP = "False"
+    End Sub
+
+    Private Sub STARTUP_HARDWARE_SCAN()
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "[[-- HARDWARE  --|-- SYSTEM --|-- INFORMATION ---------]]")
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "CPU Cores: " & GET_CPU_LOG_CORE() & ", Speed: " & GET_CPU_SPEED() & " MHz, Max Speed: " & GET_CPU_MAX_SPEED() & " MHz")
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "GPU #1: " & GET_GPU00_MFG() & " " & GET_GPU00_NAME())
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "GPU #2: " & GET_GPU01_MFG() & " " & GET_GPU01_NAME())
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "GPU #3: " & GET_GPU02_MFG() & " " & GET_GPU02_NAME())
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "[[---------------|------------|------------------------]]")
+        MONITOR_SETUP_SCAN()
+    End Sub
+
 #End Region
 
 #Region "Version Check"
 
+    Private Sub STARTUP_VERSION_CHECK()
+        APP_HOME_HEADER_LABEL.Text = "DCS Updater / Launcher GUI Utility, Version: " & APPVERSION & ", Build: " & GetFileVersionInfo(My.Application.Info.DirectoryPath & "\DCS Updater GUI Utility.exe").ToString
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Application Version: " & APPVERSION)
+        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Application Build: " & GetFileVersionInfo(My.Application.Info.DirectoryPath & "\DCS Updater GUI Utility.exe").ToString)
+        NEWNET_DETECT()
+    End Sub
+
 #End Region
 
 #Region "Startup Routine"
+
+    Private Sub STARTUP_ROUTINE()
+        Try
+            CHECK_LOCALIZATION()
+        Catch ex As Exception
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Localization Not Detected")
+        End Try
+        BUILD_NAMES_UPDATE()
+        PRESET_NAMES()
+        Try
+            CHECK_SIM_PRESETS()
+            RESTORE_SIM_PRESETS()
+        Catch ex As Exception
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Sim Presets Not Restored")
+        End Try
+        EXTERNAL_APPS_TEAMSPEAK_CHECK()
+        EXTERNAL_APPS_TRACKIR_CHECK()
+        EXTERNAL_APPS_TACVIEW_CHECK()
+        EXTERNAL_APPS_OCULUS_CHECK()
+        EXTERNAL_APPS_SRS_CHECK()
+        EXTERNAL_APPS_OPENXRTOOLKIT_CHECK()
+        EXTERNAL_APPS_STEAMVR_CHECK()
+        EXTERNAL_APPS_CUS_01_CHECK()
+        EXTERNAL_APPS_CUS_02_CHECK()
+        EXTERNAL_APPS_CUS_03_CHECK()
+        EXTERNAL_APPS_CUS_04_CHECK()
+        EXTERNAL_APPS_CUS_05_CHECK()
+        CHECK_DCS_RUNNING()
+        CHECK_MDL_VWR_RUNNING()
+        CHECK_UPDATER_RUNNING()
+        CHECK_SERVER_RUNNING()
+        CHECK_APP_THREADS()
+        FOLDER_SCAN_AND_VERIFY()
+        MASTER_CLOCK_TIMER.Start()
+    End Sub
 
 #End Region
 

@@ -22,7 +22,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateSplashScreen()
-            Me.SplashScreen = Global.DCS_Updater_GUI_Utility.Splash_Form
+            Me.SplashScreen = Global.DCS_Updater_GUI_Utility.FORM_SPLASH
         End Sub
     End Class
 End Namespace

@@ -34,9 +34,16 @@ Partial Friend Class MyApplication
     Private Function LoadMetroSetUI(ByVal sender As Object, ByVal args As System.ResolveEventArgs) As System.Reflection.Assembly
 
         Dim dllAssembly = New AssemblyName(args.Name)
-        dllAssembly.Name = "MetroSet_UI"
+
+        If dllAssembly.Name = "MetroSet_UI" Then
 
             Return Reflection.Assembly.Load(My.Resources.MetroSet_UI)
+
+        Else
+
+            Return Nothing
+
+        End If
 
     End Function
 End Class

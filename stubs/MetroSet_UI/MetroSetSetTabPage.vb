@@ -12,6 +12,10 @@ Namespace MetroSet_UI.Child
         Public Property ThemeName As String = ""
         Public Property IsDerivedStyle As Boolean = True
 
+        ''' <summary>Kept here: the tab control draws no images, and Mono's TabPage throws on an image key
+        ''' while its tab control has no image list.</summary>
+        Public Shadows Property ImageKey As String
+
         ''' <summary>The page's background colour.</summary>
         Public Property BaseColor As Color
             Get
