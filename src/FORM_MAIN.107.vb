@@ -57,10 +57,7 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Unable to Launch Sim, No Build at specified path")
         End Try
     End Sub
-    ''' <summary>
-    ''' Clicking the update-available label also runs the default-channel update.
-    ''' </summary>
-    Private Sub MASTER_BUILD_MENU_UPDATE_DEFAULT_Click(sender As Object, e As EventArgs) Handles MASTER_BUILD_MENU_UPDATE_DEFAULT.Click, HOME_UPDATE_AVAILABLE_LABEL_SLOT09.Click
+    Private Sub MASTER_BUILD_MENU_UPDATE_DEFAULT_Click(sender As Object, e As EventArgs) Handles MASTER_BUILD_MENU_UPDATE_DEFAULT.Click
         SELECTED_BUILDPATH_NOW = MASTER_BUILD_SELECTION_SIM_PATH
         SELECTED_UPDATER_NOW = MASTER_BUILD_SELECTION_UPDATER
         SELECTED_LOCAL_SOURCE_NOW = MASTER_BUILD_SELECTION_LOCALSOURCE_PATH

@@ -209,6 +209,8 @@ Partial Public Class FORM_MAIN
             HOME_PRESETS.Text = PRESETS_MENU_PRESET_03.Text
         ElseIf PRESETS_MENU_PRESET_04.Checked = True Then
             HOME_PRESETS.Text = PRESETS_MENU_PRESET_04.Text
+        ElseIf PRESETS_MENU_PRESET_05.Checked = True Then
+            HOME_PRESETS.Text = PRESETS_MENU_PRESET_05.Text
         End If
     End Sub
 

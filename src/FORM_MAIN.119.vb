@@ -11,9 +11,9 @@ Partial Public Class FORM_MAIN
 
     Private Sub SERVER_OPTIONS_EDITOR_SCAN()
         Try
-            ' The existence check uses the path built from SELECTED_SAVEGPATH, while every read
-            ' below uses SERVER_OPTIONS_EDITOR_SERVERSCANFILE. Both must name the same file for
-            ' this check to guard the reads.
+            ' Every read below uses SERVER_OPTIONS_EDITOR_SERVERSCANFILE, set here to the file the
+            ' existence check looks at.
+            SERVER_OPTIONS_EDITOR_SERVERSCANFILE = SELECTED_SAVEGPATH & "\Config\serverSettings.lua"
             If My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\serverSettings.lua") = True Then
                 'Start Up App Status
                 HOME_APP_STATUS.Text = "APP STATUS: SCANNING SERVER VALUES..."

@@ -135,7 +135,7 @@ Partial Public Class FORM_MAIN
     End Sub
 
     Private Sub EDITOR_GENERATE_Click(sender As Object, e As EventArgs) Handles OPTIONS_SETTINGS_PRESETS_MENU_GENERATE.Click
-        PRESET_EDITOR_SAVE_PRESET()
+        GENERATE_PRESET_SETTINGS_FILE()
         Me.ActiveControl = TAB_CONTROL_MAIN_PRESET_EDITOR_GUI
     End Sub
 
@@ -160,6 +160,9 @@ Partial Public Class FORM_MAIN
                 ElseIf PRESETS_MENU_PRESET_04.Checked Then
                     GAME_OPTIONS_EDITOR_EDITORPRESETFILE = SELECTED_SAVEGPATH & "\Config\Presets\Preset04\Options.lua"
                     GAME_OPTIONS_EDITOR_EDITORPRESETFOLDER = SELECTED_SAVEGPATH & "\Config\Presets\Preset04"
+                ElseIf PRESETS_MENU_PRESET_05.Checked Then
+                    GAME_OPTIONS_EDITOR_EDITORPRESETFILE = SELECTED_SAVEGPATH & "\Config\Presets\Preset05\Options.lua"
+                    GAME_OPTIONS_EDITOR_EDITORPRESETFOLDER = SELECTED_SAVEGPATH & "\Config\Presets\Preset05"
                 ElseIf PRESETS_MENU_PRESET_VR.Checked Then
                     GAME_OPTIONS_EDITOR_EDITORPRESETFILE = SELECTED_SAVEGPATH & "\Config\Presets\PresetVR\Options.lua"
                     GAME_OPTIONS_EDITOR_EDITORPRESETFOLDER = SELECTED_SAVEGPATH & "\Config\Presets\PresetVR"

@@ -27,11 +27,11 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Public APP_SCALING_CHANGE As Boolean = False
     ''' <summary>
-    ''' Uses the same text format as APP_SETTINGS_SCALE, so the same invariant-culture rule applies
-    ''' when it becomes a number. Comparing the two scales as text treats "1.0" and "1.00" as
-    ''' different values even though they are the same number.
+    ''' The factor APP_SCALE_APPLY multiplies sizes by. It is a number, so the sizes scale alike in
+    ''' every culture; text from APP_SETTINGS_SCALE is parsed with the invariant culture before it
+    ''' is stored here. Outside a scale change it holds the window's scale, 1.25 at 1.25x.
     ''' </summary>
-    Public NEWSCALE As String = ""
+    Public NEWSCALE As Double = 1.0
 
     ' DCS UPDATER MASTER LOGGING VARIABLES 
     Public CAT_APP As String = " | APP      | " '<APP MASTER FUNCTION> | CATEGORY | <FUNCTION> | <ACTION> | <STATUS> |  
@@ -1070,14 +1070,13 @@ Partial Public Class FORM_MAIN
     ''' These control references are Nothing until assigned. A member call on one before then throws
     ''' NullReferenceException. They refer to existing controls and do not copy them.
     ''' </summary>
-    Public SELECTED_MODULE_CHECKBOX As CheckBox = Nothing
+    Public SELECTED_MODULE_CHECKBOX As MetroSet_UI.Controls.MetroSetCheckBox = Nothing
     Public SELECTED_MODULE_INSTALL_BUTTON As Button = Nothing
     Public SELECTED_MODULE_UNINSTALL_BUTTON As Button = Nothing
     ''' <summary>
-    ''' SELECTED_MODULE_NAME is typed Button, not String. The name itself is in the Text property of
-    ''' the button it refers to.
+    ''' The display name of the module being scanned, written into the scan log lines.
     ''' </summary>
-    Public SELECTED_MODULE_NAME As Button = Nothing
+    Public SELECTED_MODULE_NAME As String = Nothing
     Public SELECTED_MODULE_ELIGIBLE As Boolean = False
     ''' <summary>
     ''' Uses the same "No Data" placeholder as SELECTED_MODULE_SIZE, with the same rule about

@@ -18,7 +18,7 @@ Partial Public Class FORM_MAIN
     Public Sub DCS_HTML_VERSIONS_CHECK()
         Try
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Retrieving DCS Versions")
-            Dim FORUM_MAIN_PAGE As String = "http://updates.digitalcombatsimulator.com"
+            Dim FORUM_MAIN_PAGE As String = "http://" & My.Settings.NETWORK_EDMASTER_HOST
             Dim FORUM_MAIN_VERSIONS As String = ""
 
             Dim DCSVRSNRequest As System.Net.WebRequest = System.Net.WebRequest.Create(FORUM_MAIN_PAGE)

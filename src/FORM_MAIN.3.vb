@@ -2,6 +2,10 @@ Partial Public Class FORM_MAIN
     Inherits MetroSet_UI.Forms.MetroSetForm
 
     Sub APP_SCALE_APPLY()
+        ' The four font sizes are the designer sizes of the controls each one is given (9, 10, 8
+        ' and 12 points) at the window's scale.
+        Dim APP_SCALE As Double = Double.Parse(APP_SETTINGS_SCALE, Globalization.CultureInfo.InvariantCulture)
+        APP_FONT_SIZE_A = 9 * APP_SCALE : APP_FONT_SIZE_B = 10 * APP_SCALE : APP_FONT_SIZE_C = 8 * APP_SCALE : APP_FONT_SIZE_D = 12 * APP_SCALE
         If Not CBool(APP_STARTUP) Then Me.Hide()
         SetContainer = Me
         For Each HomeMain As Control In SetContainer.Controls

@@ -169,7 +169,7 @@ Partial Public Class FORM_MAIN
 
         EXTERNAL_APPS_MENU_CUS03_WORKDIR.ToolTipText = "Current Working Directory: " & EXTERNAL_APPS_CUS_03_WORKDIR
     End Sub
-    Public Sub EXTERNAL_APPS_CUS_03_WORKDIR_CLR_Click(sender As Object, e As EventArgs)
+    Public Sub EXTERNAL_APPS_CUS_03_WORKDIR_CLR_Click(sender As Object, e As EventArgs) Handles EXTERNAL_APPS_MENU_CUS03_WORKDIR_CLEAR.Click
         EXTERNAL_APPS_CUS_03_WORKDIR = ""
     End Sub
     Private Sub EXTERNAL_APPS_HOME_C03_LAUNCH_Click(sender As Object, e As EventArgs) Handles HOME_C03_LAUNCH.Click

@@ -308,12 +308,12 @@ Partial Public Class FORM_MAIN
             End If
 
 
-            If NEW_INSTALL_PATH = "Not Configured" Then
-                NEW_INSTALL_PATH = ""
+            If USER_PROFILE_CUSTOM_PATH = "Not Configured" Then
+                USER_PROFILE_CUSTOM_PATH = ""
             End If
             My.Settings.UserP_CUSTOM = USER_PROFILE_CUSTOM_PATH
             My.Settings.Save()
-            If NEW_INSTALL_PATH = "" Then
+            If USER_PROFILE_CUSTOM_PATH = "" Then
                 SETTINGS_USER_PROFILE_PATH.Text = "User Profile Path: Disabled"
             Else
                 SETTINGS_USER_PROFILE_PATH.Text = "User Profile Path: " & USER_PROFILE_CUSTOM_PATH

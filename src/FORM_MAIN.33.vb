@@ -266,6 +266,14 @@ Partial Public Class FORM_MAIN
         EXTERNAL_APPS_MENU_CUS04.Checked = My.Settings.CUS04_CHK
         EXTERNAL_APPS_MENU_CUS05.Checked = My.Settings.CUS05_CHK
 
+        ' The launch order slots use the custom app names loaded above.
+        EXTERNAL_APPS_ORDER_LOAD()
+
+        'APP OPACITY
+        APP_OPACITY_VALUE = My.Settings.APP_SETTING_OPACITY
+        SETTINGS_APP_OPACITY_TRACKBAR.Value = APP_OPACITY_VALUE * 100
+        APP_OPACITY_APPLY()
+
         ADV_LAUNCH_OPTIONS_RENDER_API.SelectedItem = My.Settings.RENDER_API
         ' The mirror size choice and the width and height fields below are restored separately, so
         ' a stored choice and stored numbers can disagree.
@@ -292,6 +300,20 @@ Partial Public Class FORM_MAIN
         ' The master update mode is only stored in a field here; no control is set from it in this
         ' method.
         UPDATE_MASTER_MODE = My.Settings.UPDATE_ALL_MASTER_MODE
+        ' The update-all order is stored as build tags only; UPDATE_ALL_NAMES_UPDATE fills the names
+        ' and paths from them.
+        SLOT1_UPDATE_ALL_SOURCE_BUILD = My.Settings.APP_SETTING_SLOT1_UPDATE_ALL_SOURCE_BUILD
+        SLOT2_UPDATE_ALL_SOURCE_BUILD = My.Settings.APP_SETTING_SLOT2_UPDATE_ALL_SOURCE_BUILD
+        SLOT3_UPDATE_ALL_SOURCE_BUILD = My.Settings.APP_SETTING_SLOT3_UPDATE_ALL_SOURCE_BUILD
+        SLOT4_UPDATE_ALL_SOURCE_BUILD = My.Settings.APP_SETTING_SLOT4_UPDATE_ALL_SOURCE_BUILD
+        SLOT5_UPDATE_ALL_SOURCE_BUILD = My.Settings.APP_SETTING_SLOT5_UPDATE_ALL_SOURCE_BUILD
+        SLOT6_UPDATE_ALL_SOURCE_BUILD = My.Settings.APP_SETTING_SLOT6_UPDATE_ALL_SOURCE_BUILD
+        SLOT7_UPDATE_ALL_SOURCE_BUILD = My.Settings.APP_SETTING_SLOT7_UPDATE_ALL_SOURCE_BUILD
+        SLOT8_UPDATE_ALL_SOURCE_BUILD = My.Settings.APP_SETTING_SLOT8_UPDATE_ALL_SOURCE_BUILD
+        SLOT9_UPDATE_ALL_SOURCE_BUILD = My.Settings.APP_SETTING_SLOT9_UPDATE_ALL_SOURCE_BUILD
+        SLOT10_UPDATE_ALL_SOURCE_BUILD = My.Settings.APP_SETTING_SLOT10_UPDATE_ALL_SOURCE_BUILD
+        SLOT11_UPDATE_ALL_SOURCE_BUILD = My.Settings.APP_SETTING_SLOT11_UPDATE_ALL_SOURCE_BUILD
+        SLOT12_UPDATE_ALL_SOURCE_BUILD = My.Settings.APP_SETTING_SLOT12_UPDATE_ALL_SOURCE_BUILD
         ADV_UPD_OPTIONS_UPDATER_LAUNCH.Switched = My.Settings.UPDATER_LAUNCH
         ADV_UPD_OPTIONS_LAUNCH_MODE.SelectedItem = My.Settings.UPDATER_LAUNCH_MODE
         ADV_UPD_OPTIONS_UPDATER_SILENT.Switched = My.Settings.UPDATER_SILENT

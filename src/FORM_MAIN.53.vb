@@ -15,8 +15,8 @@ Partial Public Class FORM_MAIN
         Try
             If ADV_UPD_OPTIONS_LOCALSOURCE.Switched Then
                 ' "Not Configured" marks that no local source was chosen. In that case, any
-                ' existing file is handed to BACKUP_LOCAL_SOURCE.
-                If Not SELECTED_LOCAL_SOURCE = "Not Configured" Then
+                ' existing file is handed to BACKUP_LOCAL_SOURCE_NOW.
+                If Not SELECTED_LOCAL_SOURCE_NOW = "Not Configured" Then
                     If My.Computer.FileSystem.DirectoryExists(SELECTED_LOCAL_SOURCE_NOW) Then
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking Build Local Source File")
@@ -44,11 +44,11 @@ Partial Public Class FORM_MAIN
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Local Source Directly Doesnt Exist")
                         If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\dcs_local_source.txt") Then
 
-                            BACKUP_LOCAL_SOURCE()
+                            BACKUP_LOCAL_SOURCE_NOW()
                         End If
                     End If
                 Else
-                    BACKUP_LOCAL_SOURCE()
+                    BACKUP_LOCAL_SOURCE_NOW()
                 End If
             Else
                 If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\dcs_local_source.txt") Then

@@ -18,8 +18,8 @@ Partial Public Class FORM_MAIN
 
     ''' <summary>
     ''' Scheduled update-all. One process check gates all twelve update-all slots, which then run
-    ''' strictly in order 1 to 12. This method sets form controls directly, so it has to run on the
-    ''' thread that owns the form.
+    ''' strictly in order 1 to 12. It runs on T11, started by CHECK_AND_UPDATE_ALL_SCHEDULED, and
+    ''' sets form controls directly, as the other worker threads do.
     ''' </summary>
     Private Sub CHECK_AND_UPDATE_ALL_SCHEDULED_FUNCTION_SUB_FUNCTION_NEW_ORDER()
 
@@ -1576,14 +1576,14 @@ Partial Public Class FORM_MAIN
             ' this line means all twelve were visited, not that all twelve were updated.
             HOME_APP_STATUS.Text = "APP STATUS: FINISH SCHEDULED UPDATE ALL"
 
-            ' The flag is cleared only on this path, after all twelve slots. The skip branch below
-            ' leaves it as it was.
+            ' Clearing the flag ends MASTER_UPDATE_ALL_TIMER; the skip branch below clears it too.
             SCHEDULED_UPDATER_ALL_STATUS = False
 
         ElseIf ALL_ED_PROCESS_COUNTER > 0 Then
             ' The skip is logged only once, under CAT_APP. The per-name counts logged above show
             ' which process caused it.
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "An ED Process is Running, Skipping Scheduled Update All")
+            SCHEDULED_UPDATER_ALL_STATUS = False
 
         End If
 

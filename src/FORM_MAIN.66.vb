@@ -27,7 +27,7 @@ Partial Public Class FORM_MAIN
         If SERVER_SETTINGS_DEDSERV_VRRENDERING_SWITCH.Switched = False Then
             LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " --force_disable_VR"
         End If
-        If SERVER_SETTINGS_DEDSERV_WEBGUIMODE_SWITCH.Switched = False Then
+        If SERVER_SETTINGS_DEDSERV_WEBGUIMODE_SWITCH.Switched = True Then
             LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " --webgui"
         End If
         If SERVER_SETTINGS_DEDSERV_CUSTWRITE_SWITCH.Switched = True Then
@@ -125,7 +125,7 @@ Partial Public Class FORM_MAIN
         If SERVER_SETTINGS_DEDSERV_VRRENDERING_SWITCH.Switched = False Then
             LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " --force_disable_VR"
         End If
-        If SERVER_SETTINGS_DEDSERV_WEBGUIMODE_SWITCH.Switched = False Then
+        If SERVER_SETTINGS_DEDSERV_WEBGUIMODE_SWITCH.Switched = True Then
             LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " --webgui"
         End If
         If SERVER_SETTINGS_DEDSERV_CUSTWRITE_SWITCH.Switched = True Then
@@ -207,21 +207,20 @@ Partial Public Class FORM_MAIN
                 DCS_Server_Launcher.StartInfo.Arguments = Nothing
             End If
 
-            ' FileName comes from SELECTED_SIM_LAUNCHER_MT or SELECTED_SIM_LAUNCHER_ST. The _NOW
-            ' probes above only choose the arguments and which timer starts. Any mode other than
+            ' FileName is the build path joined with the _NOW probe above. Any mode other than
             ' "Enabled" uses the single-thread launcher from bin.
             If SELECTED_SIM_LAUNCHER_MT_MODE = "Enabled" Then
-                DCS_Server_Launcher.StartInfo.FileName = SELECTED_SIM_LAUNCHER_MT
+                DCS_Server_Launcher.StartInfo.FileName = SELECTED_BUILDPATH_NOW & SELECTED_SIM_LAUNCHER_MT_NOW
                 If DCS_WORLD_MULTI_THREAD_ONLY = True Then
                     DCS_Server_Launcher.StartInfo.WorkingDirectory = SELECTED_BUILDPATH_NOW & "\bin\"
                 Else
                     DCS_Server_Launcher.StartInfo.WorkingDirectory = SELECTED_BUILDPATH_NOW & "\bin-mt\"
                 End If
             ElseIf SELECTED_SIM_LAUNCHER_MT_MODE = "Not Set" Then
-                DCS_Server_Launcher.StartInfo.FileName = SELECTED_SIM_LAUNCHER_ST
+                DCS_Server_Launcher.StartInfo.FileName = SELECTED_BUILDPATH_NOW & SELECTED_SIM_LAUNCHER_ST_NOW
                 DCS_Server_Launcher.StartInfo.WorkingDirectory = SELECTED_BUILDPATH_NOW & "\bin\"
             Else
-                DCS_Server_Launcher.StartInfo.FileName = SELECTED_SIM_LAUNCHER_ST
+                DCS_Server_Launcher.StartInfo.FileName = SELECTED_BUILDPATH_NOW & SELECTED_SIM_LAUNCHER_ST_NOW
                 DCS_Server_Launcher.StartInfo.WorkingDirectory = SELECTED_BUILDPATH_NOW & "\bin\"
             End If
 

@@ -132,6 +132,10 @@ for m in P-51D FA-18C F-16C A-10C; do
     printf 'Stand-in manual for %s\n' "$m" > "$INSTALL/Mods/aircraft/$m/Doc/manual.txt"
     png "$INSTALL/DemoMods/aircraft/$m/Skins/1/icon.png"
 done
+# The module scan and the manuals spell the folder \Mods\Aircraft\<x>\ (from the tiles' manual
+# paths) while build management reads \Mods\aircraft; Linux file names are case-sensitive and
+# Mono's MONO_IOMAP no longer folds case, so both spellings must exist.
+ln -sfn aircraft "$INSTALL/Mods/Aircraft"
 T="$INSTALL/Mods/terrains/Caucasus"
 mkdir -p "$T/misc/metacache" "$T/misc/shadercache"
 printf 'stand-in manifest Caucasus\n' > "$T/dcs_manifest.bin"
@@ -148,7 +152,8 @@ done
 mkdir -p "$SG/Config/OptionsPresets" "$SG/MissionEditor" "$SG/Logs"
 
 # Options.lua: each key the options editor looks up appears once (the lookup takes the first
-# line containing ["key"]); VR comes first, so its ["enable"] is the first one.
+# line containing ["key"]); VR comes first, so its ["enable"] is the first one. Values are in
+# the forms the editor reads and writes (switches true/false or 0/1, lists by index).
 cat > "$SG/Config/Options.lua" <<'EOF'
 options = {
 	["VR"] = {
@@ -171,6 +176,8 @@ options = {
 		["mirror_source"] = 0,
 		["mirror_use_DCS_resolution"] = false,
 		["msaaMaskSize"] = 0.42,
+		["openxr_eye_gaze"] = false,
+		["openxr_quad_views"] = false,
 		["pixel_density"] = 1,
 		["pointer_use_type"] = 0,
 		["prefer_built_in_audio"] = true,
@@ -178,24 +185,40 @@ options = {
 	},
 	["difficulty"] = {
 		["RBDAI"] = true,
+		["autoTrimmer"] = false,
 		["avionicsLanguage"] = "native",
 		["cockpitStatusBarAllowed"] = false,
 		["cockpitVisualRM"] = false,
+		["easyCommunication"] = true,
+		["easyFlight"] = false,
 		["externalViews"] = true,
+		["fuel"] = false,
+		["geffect"] = "realistic",
 		["hideStick"] = false,
 		["iconsTheme"] = "nato",
+		["immortal"] = false,
 		["labels"] = 0,
 		["miniHUD"] = false,
 		["optionsView"] = "optview_all",
 		["padlock"] = true,
+		["permitCrash"] = true,
+		["radio"] = false,
+		["randomFailures"] = false,
+		["reports"] = true,
+		["setGlobal"] = true,
 		["spectatorExternalViews"] = true,
+		["tips"] = true,
 		["units"] = "imperial",
+		["unrestrictedSATNAV"] = false,
 		["userMarks"] = true,
 		["userSnapView"] = true,
+		["wakeTurbulence"] = false,
+		["weapons"] = false,
 	},
 	["graphics"] = {
 		["AA"] = "MSAA",
 		["BlurFlatShadows"] = 1,
+		["ColorGradingLUT"] = "LUT_OFF",
 		["DLSS_PerfQuality"] = 1,
 		["DOF"] = 0,
 		["LODmult"] = 1,
@@ -207,13 +230,13 @@ options = {
 		["ScreenshotExt"] = "jpg",
 		["Scaling"] = 1,
 		["Sharpening"] = 0,
-		["Upscaling"] = 0,
+		["Upscaling"] = "OFF",
 		["anisotropy"] = 4,
 		["aspect"] = 1.7777777777778,
 		["avionics"] = 0,
 		["birds"] = 0,
 		["chimneySmokeDensity"] = 5,
-		["civTraffic"] = "medium",
+		["civTraffic"] = 2,
 		["clouds"] = 1,
 		["clutterMaxDistance"] = 1000,
 		["cockpitGI"] = 1,
@@ -225,14 +248,14 @@ options = {
 		["heatBlr"] = 1,
 		["height"] = 1080,
 		["messagesFontScale"] = 1,
-		["mirrors"] = 0,
+		["mirrors"] = false,
 		["motionBlur"] = 0,
 		["motionBlurAmount"] = 1,
 		["multiMonitorSetup"] = "1camera",
 		["outputGamma"] = 2.2,
 		["preloadRadius"] = 100000,
-		["rainDroplets"] = 1,
-		["reflections"] = 0,
+		["rainDroplets"] = true,
+		["reflections"] = false,
 		["scaleGui"] = 1,
 		["sceneryDetailsFactor"] = 1,
 		["secondaryShadows"] = 0,
@@ -249,13 +272,43 @@ options = {
 		["Coordinate_Display"] = "Lat Long",
 		["F2_view_effects"] = 1,
 		["TrackIR_external_views"] = true,
+		["allow_server_screenshots"] = false,
+		["autologin"] = true,
+		["autosave"] = true,
+		["autosave_interval"] = 10,
 		["chat_window_at_start"] = true,
+		["collect_stat"] = false,
 		["controlsIndicator"] = true,
 		["f10_awacs"] = true,
 		["f11_free_camera"] = true,
 		["f5_nearest_ac"] = true,
+		["force_feedback_enabled"] = true,
 		["headmove"] = false,
+		["launcher"] = true,
+		["overlay_aircraft_mode"] = false,
+		["overlay_compass_tape"] = false,
+		["overlay_tactical_map"] = false,
 		["show_pilot_body"] = true,
+		["synchronize_controls"] = false,
+	},
+	["sound"] = {
+		["FakeAfterburner"] = false,
+		["GBreathEffect"] = true,
+		["cockpit"] = 100,
+		["gui"] = 100,
+		["headphones"] = 100,
+		["headphones_on_external_views"] = true,
+		["hear_in_helmet"] = true,
+		["microphone_use"] = 2,
+		["muteAll"] = false,
+		["music"] = 50,
+		["radioSpeech"] = true,
+		["subtitles"] = true,
+		["switches"] = 100,
+		["voice_chat"] = true,
+		["voice_chat_turn_server"] = true,
+		["volume"] = 80,
+		["world"] = 100,
 	},
 	["format"] = 1,
 }

@@ -3,7 +3,7 @@
 # fresh home folder (the program keeps its settings and log under it).
 set -euo pipefail
 cd "$(dirname "$0")/.."
-out="$PWD/tests/out"
+out="${TESTS_OUT:-$PWD/tests/out}"
 dotnet build tests/DCSUpdaterGUIUtility.Tests/DCSUpdaterGUIUtility.Tests.vbproj -o "$out" -nologo -v quiet
 runner="$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/nunit.consolerunner/3.16.3/tools)/nunit3-console.exe"
 home="$(mktemp -d)"

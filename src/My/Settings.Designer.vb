@@ -1421,6 +1421,54 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public Property NETWORK_CDNMASTER_HOST() As String
+            Get
+                Return CType(Me("NETWORK_CDNMASTER_HOST"),String)
+            End Get
+            Set
+                Me("NETWORK_CDNMASTER_HOST") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public Property NETWORK_EDMASTER_HOST() As String
+            Get
+                Return CType(Me("NETWORK_EDMASTER_HOST"),String)
+            End Get
+            Set
+                Me("NETWORK_EDMASTER_HOST") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public Property NETWORK_EXTERNAL_HOST() As String
+            Get
+                Return CType(Me("NETWORK_EXTERNAL_HOST"),String)
+            End Get
+            Set
+                Me("NETWORK_EXTERNAL_HOST") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public Property NETWORK_TELDEVIK_HOST() As String
+            Get
+                Return CType(Me("NETWORK_TELDEVIK_HOST"),String)
+            End Get
+            Set
+                Me("NETWORK_TELDEVIK_HOST") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
         Public Property OCULUSVRPATH() As String
             Get

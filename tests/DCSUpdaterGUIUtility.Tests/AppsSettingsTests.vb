@@ -1,0 +1,434 @@
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports System.Text
+Imports System.Threading
+Imports DCS_Updater_GUI_Utility
+
+''' <summary>
+''' External apps and their launch order (J18), the network and versions panel (J21), the settings
+''' tab (J22), the tray menu (J23), the log console (J24), the mini window (J25) and the links (J26).
+''' The servers the panel pings and reads are set to this machine (127.0.0.1); nothing leaves it.
+''' </summary>
+<TestFixture>
+Public Class AppsSettingsTests
+
+    ''' <summary>Points the four server settings at this machine; runs inside Start's configure.</summary>
+    Private Shared Sub LocalServers()
+        For Each name In {"NETWORK_EXTERNAL_HOST", "NETWORK_EDMASTER_HOST", "NETWORK_CDNMASTER_HOST", "NETWORK_TELDEVIK_HOST"}
+            Settings()(name) = "127.0.0.1"
+        Next
+    End Sub
+
+    ''' <summary>Starts the window with local servers, the given settings, and no saved app order.</summary>
+    Private Shared Function StartWith(Optional configure As Action = Nothing) As FORM_MAIN
+        Return Start(Sub()
+                         Settings().Reset()
+                         LocalServers()
+                         If configure IsNot Nothing Then configure()
+                     End Sub)
+    End Function
+
+    ''' <summary>Slot 1 holds the stand-in install; the window is started and slot 1 selected.</summary>
+    Private Shared Function StartWithSlot1(install As StandIn, Optional configure As Action = Nothing) As FORM_MAIN
+        Dim main = StartWith(Sub()
+                                 Settings()("SLOT1_NAME") = "Stand-in"
+                                 Settings()("SLOT1_MN_PATH") = install.Install
+                                 Settings()("SLOT1_SG_PATH") = install.SavedGames
+                                 If configure IsNot Nothing Then configure()
+                             End Sub)
+        CallOn(main, "SLOT1_BUILD_SELECT")
+        Assert.IsTrue(WaitFor(Function() main.BUILD_SELECTED = "True", 30), "slot 1 not selected")
+        Return main
+    End Function
+
+    ''' <summary>A copy of the stand-in under another name in the install's bin folder, as an external app.</summary>
+    Private Shared Function AppIn(install As StandIn, name As String) As String
+        Dim app = Path.Combine(install.Install, "bin", name)
+        File.Copy(Path.Combine(install.Install, "bin", "DCS_updater.exe"), app, True)
+        Return app
+    End Function
+
+    Private Shared Sub Click(item As ToolStripItem)
+        OnUi(Sub() item.PerformClick())
+    End Sub
+
+    Private Shared Sub Click(button As Control)
+        OnUi(Sub() CType(button, Button).PerformClick())
+    End Sub
+
+    Private Shared Function Names(lines As String()) As String()
+        Return lines.Select(Function(l) l.Split(ControlChars.Tab)(1)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Serves the given bodies, by request path, to plain HTTP requests on 127.0.0.1 at the given port
+    ''' until the returned listener is stopped. Returns the paths requested.
+    ''' </summary>
+    Private Shared Function Serve(port As Integer, bodies As Dictionary(Of String, String), requested As List(Of String)) As TcpListener
+        Dim listener As New TcpListener(IPAddress.Loopback, port)
+        listener.Start()
+        Dim worker As New Thread(Sub()
+                                     Try
+                                         Do
+                                             Using client = listener.AcceptTcpClient(), stream = client.GetStream()
+                                                 Dim reader As New StreamReader(stream, Encoding.ASCII)
+                                                 Dim first = reader.ReadLine()
+                                                 Do While reader.ReadLine() <> ""
+                                                 Loop
+                                                 Dim target = first.Split(" "c)(1)
+                                                 SyncLock requested
+                                                     requested.Add(target)
+                                                 End SyncLock
+                                                 Dim body = If(bodies.ContainsKey(target), bodies(target), "")
+                                                 Dim status = If(bodies.ContainsKey(target), "200 OK", "404 Not Found")
+                                                 Dim bytes = Encoding.ASCII.GetBytes("HTTP/1.0 " & status & vbCrLf & "Content-Length: " & Encoding.ASCII.GetByteCount(body) & vbCrLf & "Connection: close" & vbCrLf & vbCrLf & body)
+                                                 stream.Write(bytes, 0, bytes.Length)
+                                             End Using
+                                         Loop
+                                     Catch ex As Exception
+                                     End Try
+                                 End Sub)
+        worker.IsBackground = True
+        worker.Start()
+        Return listener
+    End Function
+
+    '==================================================================================== J18
+
+    <Test>
+    Public Sub J18_ExternalAppsLaunchInTheSavedOrderAroundTheSim()
+        Dim install = NewInstall()
+        Dim first = AppIn(install, "FirstApp.exe")
+        Dim last = AppIn(install, "LastApp.exe")
+        Dim main = StartWithSlot1(install, Sub()
+                                               Settings()("CUS_01_NAME") = "First App"
+                                               Settings()("CUS_01_PATH") = first
+                                               Settings()("CUS01_PARAM") = "--first"
+                                               Settings()("CUS_01_WORKDIR") = install.SavedGames
+                                               Settings()("CUS_02_NAME") = "Last App"
+                                               Settings()("CUS_02_PATH") = last
+                                               Settings()("APP_SETTING_EXTERNAL_APPS_ORDER_SLOT01") = "CUSTOM01"
+                                               Settings()("APP_SETTING_EXTERNAL_APPS_ORDER_SLOT02") = "SIMULATOR"
+                                               Settings()("APP_SETTING_EXTERNAL_APPS_ORDER_SLOT03") = "CUSTOM02"
+                                               Settings()("APP_SETTING_EXTERNAL_APPS_DELAY") = "500"
+                                               Settings()("EXT_APP_LAUNCH") = "True"
+                                           End Sub)
+
+        Click(main.HOME_LAUNCH)
+
+        Dim lines = StandInLines(install.Install, "LastApp.exe", 20)
+        CollectionAssert.AreEqual({"FirstApp.exe", "DCS.exe", "LastApp.exe"}, Names(lines).Where(Function(n) n <> "DCS_updater.exe").ToArray())
+        Dim firstLine = lines.First(Function(l) l.Contains("FirstApp.exe")).Split(ControlChars.Tab)
+        StringAssert.Contains("--first", firstLine(2))
+        Assert.AreEqual(install.SavedGames, firstLine(3))
+        StringAssert.Contains("Launching App in Slot 3", LogText(main))
+        ' The loaded order shows in the launch order menu.
+        StringAssert.EndsWith("First App", OnUi(Function() main.EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT01.Text))
+    End Sub
+
+    '==================================================================================== J21
+
+    <Test>
+    Public Sub J21_TheVersionsPanelPingsTheServersAndReadsTheVersionsTheyPublish()
+        Dim page As New StringBuilder()
+        For line = 0 To 60
+            page.Append(If(line = 51, "<p>Latest stable version is 2.9.10.4160</p>", If(line = 56, "<p>Latest released DCS_updater is 2.9.10.100</p>", "<div>" & line & "</div>")) & vbLf)
+        Next
+        Dim bodies As New Dictionary(Of String, String) From {
+            {"/", page.ToString()},
+            {"/DCS%20Updater%20Utility/Updater_Versions.txt", "4.5.6.7" & vbLf & "99.0.0.0" & vbLf & "changes"}}
+        Dim requested As New List(Of String)
+        Dim main = StartWith()
+        Dim server = Serve(80, bodies, requested)
+        Try
+            OnUi(Sub() main.HOME_SERVERS_DATA.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.HOME_SERVERS_DATA, {EventArgs.Empty}))
+            OnUi(Sub() main.HOME_VERSIONS_DATA.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.HOME_VERSIONS_DATA, {EventArgs.Empty}))
+            OnUi(Sub() main.HOME_TELDEVIK_VERSIONS_DATA.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.HOME_TELDEVIK_VERSIONS_DATA, {EventArgs.Empty}))
+        Finally
+            server.Stop()
+        End Try
+
+        Dim servers = OnUi(Function() main.HOME_SERVERS_DATA.Text)
+        StringAssert.Contains(">> Local Network: Connected", servers)
+        StringAssert.Contains(">> External Network: Online", servers)
+        StringAssert.Contains(">> ED Master Update Server: Online", servers)
+        StringAssert.Contains(">> CDN Update Server: Online", servers)
+        StringAssert.Contains(">> TELDEVIK Server: Online", OnUi(Function() main.HOME_TELDEVIK_SERVERS_DATA.Text))
+        StringAssert.Contains(">> DCS World: 2.9.10.4160", OnUi(Function() main.HOME_VERSIONS_DATA.Text))
+        StringAssert.Contains("64-Bit Version: 2.9.10.100", OnUi(Function() main.HOME_VERSIONS_DATA.Text))
+        StringAssert.Contains("Utility Version: 99.0.0.0", OnUi(Function() main.HOME_TELDEVIK_VERSIONS_DATA.Text))
+        StringAssert.Contains("Utility Build: 4.5.6.7", OnUi(Function() main.HOME_TELDEVIK_VERSIONS_DATA.Text))
+        StringAssert.Contains("* Update Available: Latest Version: 99.0.0.0 *", OnUi(Function() main.APP_HOME_HEADER_LABEL.Text))
+        CollectionAssert.AreEquivalent({"/", "/DCS%20Updater%20Utility/Updater_Versions.txt"}, requested)
+    End Sub
+
+    '==================================================================================== J22
+
+    <Test>
+    Public Sub J22_TheSettingsTabAppliesThemeScaleOpacityAndProfileFolder()
+        Dim main = StartWith()
+        Dim appDir = main.USER_PROFILE_APP_PATH.Replace("\", "/")
+
+        Click(main.THEMES_MENU_DARK)
+        Assert.IsTrue(WaitFor(Function() main.Visible, 10))
+        Assert.AreEqual("Selected Theme: Dark", OnUi(Function() main.SETTINGS_APP_THEME.Text))
+        StringAssert.Contains("Dark", File.ReadAllText(Path.Combine(appDir, "THEME.XML")))
+
+        Dim width = OnUi(Function() main.HOME_LAUNCH.Width)
+        Click(main.APP_SCALE_MENU_125)
+        Assert.AreEqual(CInt(width * 1.25), OnUi(Function() main.HOME_LAUNCH.Width), 1)
+        Assert.IsTrue(OnUi(Function() main.APP_SCALE_MENU_125.Checked AndAlso Not main.APP_SCALE_MENU_100.Checked))
+
+        OnUi(Sub()
+                 main.SETTINGS_APP_OPACITY_TRACKBAR.Value = 80
+                 main.SETTINGS_APP_OPACITY_TRACKBAR.GetType().GetMethod("SetValueFromMouse", BindingFlags.NonPublic Or BindingFlags.Instance) _
+                     .Invoke(main.SETTINGS_APP_OPACITY_TRACKBAR, {CInt(main.SETTINGS_APP_OPACITY_TRACKBAR.Width * 0.7)})
+             End Sub)
+        Dim percent = OnUi(Function() main.SETTINGS_APP_OPACITY_TRACKBAR.Value)
+        Assert.AreEqual(percent / 100, OnUi(Function() main.Opacity), 0.01)
+
+        Dim custom = Path.Combine(Path.GetTempPath(), "apps-profile-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        SetValue(main, "USER_PROFILE_CUSTOM_PATH", custom)
+        CallOn(main, "CUS_PROFILE_CHECK")
+        Assert.IsTrue(Directory.Exists(Path.Combine(custom, "Backup")))
+        Assert.AreEqual(custom & "\", main.USER_PROFILE_APP_PATH)
+        Assert.AreEqual("User Profile Path: " & custom, OnUi(Function() main.SETTINGS_USER_PROFILE_PATH.Text))
+
+        CallOn(main, "FORM_MASTER_SAVE_SETTINGS")
+        Assert.AreEqual("1.25", Settings()("APP_SETTING_USER_SCALING"))
+        Assert.AreEqual(percent / 100, CDbl(Settings()("APP_SETTING_OPACITY")), 0.01)
+        Assert.AreEqual("Dark", Settings()("THEME_MODE"))
+        Assert.AreEqual(custom, Settings()("UserP_CUSTOM"))
+    End Sub
+
+    '==================================================================================== J23
+
+    <Test>
+    Public Sub J23_TrayItemsReachTheirJobs()
+        Dim install = NewInstall()
+        Dim main = StartWithSlot1(install)
+
+        Click(main.SYSTEM_TRAY_LAUNCH_SIM)
+        StringAssert.Contains("--launcher", String.Join(vbLf, StandInLines(install.Install, "DCS.exe", 20)))
+
+        Dim notifications = OnUi(Function() main.SETTINGS_NOTIFICATIONS_SWITCH.Switched)
+        Click(main.SYSTEM_TRAY_APP_NOTIFICATION)
+        Assert.AreEqual(Not notifications, OnUi(Function() main.SETTINGS_NOTIFICATIONS_SWITCH.Switched))
+
+        Dim ext = OnUi(Function() main.EXTERNAL_APPS_LAUNCH_SETTINGS_LAUNCH_ENABLE.Checked)
+        Click(main.SYSTEM_TRAY_EXTERNAL_APPS)
+        Assert.AreEqual(Not ext, OnUi(Function() main.EXTERNAL_APPS_LAUNCH_SETTINGS_LAUNCH_ENABLE.Checked))
+
+        Click(main.SYSTEM_TRAY_APP_UI)
+        Assert.IsTrue(OnUi(Function() Mini().Visible AndAlso Not main.Visible))
+        Click(main.SYSTEM_TRAY_APP_UI)
+        Assert.IsTrue(OnUi(Function() main.Visible AndAlso Not Mini().Visible))
+    End Sub
+
+    '==================================================================================== J24
+
+    <Test>
+    Public Sub J24_TheLogRollsOverAndItsMenuSavesClearsCopiesExpandsAndHides()
+        Dim main = StartWith()
+        Dim logFile = Path.Combine(main.USER_PROFILE_APP_PATH.Replace("\", "/"), "ED Updater Utility v2.log")
+        Dim oldLog = Path.Combine(main.USER_PROFILE_APP_PATH.Replace("\", "/"), "ED Updater Utility v2.old.log")
+        If File.Exists(oldLog) Then File.Delete(oldLog)
+        StringAssert.Contains("Log Start", File.ReadAllText(logFile))
+
+        ' More than 10,000 lines: the file is moved to the .old.log and a new session file begins.
+        OnUi(Sub() main.HOME_LOG_TEXTBOX.Text = String.Join(Environment.NewLine, Enumerable.Range(1, 10001).Select(Function(i) "line " & i)))
+        StringAssert.Contains("Log Start", File.ReadAllText(oldLog))
+        StringAssert.Contains("SESSION LOG FILE CREATED", File.ReadAllText(logFile))
+        Assert.AreEqual("", LogText(main))
+
+        OnUi(Sub() main.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & "a line to save"))
+        Click(main.LOG_MENU_LOGSAVE)
+        StringAssert.Contains("a line to save", File.ReadAllText(logFile))
+
+        Click(main.LOG_MENU_SELECTALL)
+        Click(main.LOG_MENU_COPYALL)
+        StringAssert.Contains("a line to save", OnUi(Function() Clipboard.GetText()))
+
+        Click(main.LOG_MENU_EXPAND)
+        Assert.IsTrue(OnUi(Function() main.HOME_LOG_TEXTBOX_LARGE.Visible))
+        StringAssert.Contains("a line to save", OnUi(Function() main.HOME_LOG_TEXTBOX_LARGE.Text))
+
+        Click(main.LOG_MENU_LOGCLEAR)
+        StringAssert.EndsWith("Log Screen Cleared", LogText(main))
+        StringAssert.DoesNotContain("a line to save", LogText(main))
+
+        Click(main.LOG_MENU_HIDE)
+        Assert.IsFalse(OnUi(Function() main.HOME_LOG_TEXTBOX.Visible))
+    End Sub
+
+    '==================================================================================== J25
+
+    <Test>
+    Public Sub J25_TheMiniWindowLaunchesTheChosenSlotAndReturnsToTheMainWindow()
+        Dim install = NewInstall()
+        Dim main = StartWithSlot1(install)
+
+        Click(main.HOME_MINI_BUTTON)
+        Assert.IsTrue(OnUi(Function() Mini().Visible AndAlso Not main.Visible))
+
+        OnUi(Sub() MiniButton("MINI_HOME_LAUNCH_BUTTON").PerformClick())
+        StringAssert.Contains("--launcher", String.Join(vbLf, StandInLines(install.Install, "DCS.exe", 20)))
+
+        OnUi(Sub() MiniButton("MINI_HOME_MINI_BUTTON").PerformClick())
+        Assert.IsTrue(OnUi(Function() main.Visible AndAlso Not Mini().Visible))
+    End Sub
+
+    '==================================================================================== J26
+
+    <Test>
+    Public Sub J26_HelpDonateAndProductLinksOpenTheirPagesThroughTheShell()
+        Dim main = StartWith()
+        Dim opened = ShellOpens(Sub()
+                                    Click(main.HELP_MENU_MANUAL)
+                                    Click(main.DONATE_LINKS_MENU_YOUTUBE)
+                                End Sub)
+        CollectionAssert.AreEqual({"https://manual.example/user-guide", "https://www.youtube.com/@TellaToSimulations"}, opened)
+    End Sub
+
+    '==================================================================================== faults
+
+    <Test>
+    Public Sub AThemeChosenInTheMenuIsKeptByTheSaveItMakes()
+        Dim main = StartWith()
+        Click(main.THEMES_MENU_DARK)
+        Assert.AreEqual("Dark", Settings()("THEME_MODE"))
+    End Sub
+
+    <Test>
+    Public Sub TheProfileFolderPromptLeavesTheNewInstallPathAlone()
+        Dim main = StartWith()
+        Dim custom = Path.Combine(Path.GetTempPath(), "apps-profile-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        SetValue(main, "NEW_INSTALL_PATH", "Not Configured")
+        AnswerInputBox(custom)
+        CallOn(main, "Button_UserP_CUST_FOLDER_BUTTON_MouseDown", main.SETTINGS_UserP_CUST_FOLDER_BUTTON, New MouseEventArgs(MouseButtons.Right, 1, 1, 1, 0))
+        Assert.AreEqual("Not Configured", GetValue(main, "NEW_INSTALL_PATH"))
+        Assert.AreEqual(custom, Settings()("UserP_CUSTOM"))
+        Assert.IsTrue(Directory.Exists(custom))
+    End Sub
+
+    <Test>
+    Public Sub ALaunchOrderChosenInTheMenuIsLoadedAtTheNextStart()
+        Dim install = NewInstall()
+        Dim app = AppIn(install, "OrderApp.exe")
+        Dim main = StartWith(Sub()
+                                 Settings()("CUS_02_NAME") = "Order App"
+                                 Settings()("CUS_02_PATH") = app
+                             End Sub)
+        CallOn(main, "EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT04_MouseHover", main.EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT04, EventArgs.Empty)
+        Click(main.EXTERNAL_APPS_LAUNCH_ITEMS_CUSTOM02)
+        CallOn(main, "FORM_MASTER_SAVE_SETTINGS")
+        CallOn(main, "HOME_CLOSE_BUTTON_Click", main.HOME_CLOSE_BUTTON, EventArgs.Empty)
+        OnUi(Sub() Settings().Reload())
+
+        main = Start(AddressOf LocalServers)
+        Assert.AreEqual("CUSTOM02", GetValue(main, "EXTERNAL_APPS_ORDER_SLOT04"))
+        StringAssert.EndsWith("Order App", OnUi(Function() main.EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT04.Text))
+        ' Hovering the slot ticks its app, and only that app, in the items menu.
+        CallOn(main, "EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT04_MouseHover", main.EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT04, EventArgs.Empty)
+        Dim ticked = OnUi(Function() main.EXTERNAL_APPS_LAUNCH_ITEMS.Items.OfType(Of ToolStripMenuItem)().Where(Function(i) i.Checked).Select(Function(i) i.Name).ToArray())
+        CollectionAssert.AreEqual({"EXTERNAL_APPS_LAUNCH_ITEMS_CUSTOM02"}, ticked)
+        CallOn(main, "EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT05_MouseHover", main.EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT05, EventArgs.Empty)
+        Assert.IsTrue(OnUi(Function() main.EXTERNAL_APPS_LAUNCH_ITEMS_CLEAR_SLOT.Checked))
+    End Sub
+
+    <Test>
+    Public Sub ClearingTheThirdCustomAppsWorkingFolderClearsIt()
+        Dim main = StartWith(Sub() Settings()("CUS_03_WORKDIR") = "/tmp")
+        Click(main.EXTERNAL_APPS_MENU_CUS03_WORKDIR_CLEAR)
+        Assert.AreEqual("", GetValue(main, "EXTERNAL_APPS_CUS_03_WORKDIR"))
+    End Sub
+
+    <Test>
+    Public Sub ScalingUsesTheScaleNumberWhateverTheCultureAndGivesFontsASize()
+        Dim main = StartWith()
+        Dim culture = OnUi(Function() Thread.CurrentThread.CurrentCulture)
+        Dim width = OnUi(Function() main.HOME_LAUNCH.Width)
+        Try
+            OnUi(Sub() Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE"))
+            Click(main.APP_SCALE_MENU_125)
+        Finally
+            OnUi(Sub() Thread.CurrentThread.CurrentCulture = culture)
+        End Try
+        Assert.AreEqual(CInt(width * 1.25), OnUi(Function() main.HOME_LAUNCH.Width), 1)
+        Assert.AreEqual(12.5, OnUi(Function() main.HOME_LAUNCH.Font.Size), 0.01)
+    End Sub
+
+    <Test>
+    Public Sub AScaleSavedEarlierIsAppliedAtStart()
+        Dim designWidth = OnUi(Function() StartWith().HOME_LAUNCH.Width)
+        Dim main = StartWith(Sub() Settings()("APP_SETTING_USER_SCALING") = "1.50")
+        Assert.AreEqual(CInt(designWidth * 1.5), OnUi(Function() main.HOME_LAUNCH.Width), 1)
+        Assert.AreEqual(15.0, OnUi(Function() main.HOME_LAUNCH.Font.Size), 0.01)
+    End Sub
+
+    <Test>
+    Public Sub TheExpandedLogShowsLinesAddedWhileItIsOpen()
+        Dim main = StartWith()
+        Click(main.LOG_MENU_EXPAND)
+        OnUi(Sub() main.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & "added while expanded"))
+        StringAssert.Contains("added while expanded", OnUi(Function() main.HOME_LOG_TEXTBOX_LARGE.Text))
+    End Sub
+
+    '==================================================================================== helpers
+
+    ''' <summary>The mini window (FORM_MINI's default instance).</summary>
+    Private Shared Function Mini() As Form
+        Dim project = GetType(FORM_MAIN).Assembly.GetType("DCS_Updater_GUI_Utility.My.MyProject")
+        Dim forms = project.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty("FORM_MINI").GetValue(forms), Form)
+    End Function
+
+    Private Shared Function MiniButton(name As String) As Button
+        Return CType(Mini().GetType().GetProperty(name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Mini()), Button)
+    End Function
+
+    ''' <summary>Answers the next input box on the UI thread with the given text and OK.</summary>
+    Private Shared Sub AnswerInputBox(text As String)
+        OnUi(Sub()
+                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+                 AddHandler timer.Tick, Sub()
+                                            For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                If open.GetType().Name.Contains("InputBox") Then
+                                                    timer.Stop()
+                                                    open.Controls.OfType(Of TextBox)().First().Text = text
+                                                    open.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                                End If
+                                            Next
+                                        End Sub
+                 timer.Start()
+             End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the actions with the stand-in's shell wrappers first on PATH and returns what they were
+    ''' asked to open.
+    ''' </summary>
+    Private Shared Function ShellOpens(actions As Action) As String()
+        Dim root = Path.Combine(Path.GetTempPath(), "apps-shell-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim info As New ProcessStartInfo("bash") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+        info.Arguments = String.Join(" ", {Path.Combine(RepoDir, "stubs", "make-standin.sh"), Path.Combine(root, "sim"), Path.Combine(root, "sg"), Path.Combine(root, "wrap")}.Select(Function(a) """" & a & """"))
+        info.EnvironmentVariables("STANDIN_EXE") = Path.Combine(TestDir, "Simulator.exe")
+        Using p = Process.Start(info)
+            p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+        End Using
+        Dim oldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(root, "wrap") & ":" & oldPath)
+        Try
+            actions()
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+        End Try
+        Dim log = Path.Combine(root, "wrap", "standin.log")
+        Thread.Sleep(3000)
+        If Not File.Exists(log) Then Return New String() {}
+        Return File.ReadAllLines(log).Select(Function(l) l.Split(ControlChars.Tab)(2)).ToArray()
+    End Function
+
+End Class

@@ -1,0 +1,148 @@
+Imports DCS_Updater_GUI_Utility
+
+''' <summary>
+''' Module catalogue (job J15): scan and status filters, install and uninstall through the selected
+''' build's updater, several checked tiles in one call, manuals and shop. Slot 1 points at a release
+''' stand-in, which has P-51D, FA-18C, F-16C, A-10C and the Caucasus installed.
+''' </summary>
+<TestFixture>
+Public Class ModulesTests
+
+    Private Release As StandIn
+
+    <OneTimeSetUp>
+    Public Sub MakeInstall()
+        Release = NewInstall("release")
+    End Sub
+
+    ''' <summary>Starts the window with slot 1 selected; selecting a build runs the module scan on T1.</summary>
+    Private Function StartSelected() As FORM_MAIN
+        Dim main = Start(Sub()
+                             Dim s = Settings()
+                             s("SLOT1_MN_PATH") = Release.Install
+                             s("SLOT1_SG_PATH") = Release.SavedGames
+                             s("SLOT1_NAME") = "Release Build"
+                         End Sub)
+        CallOn(main, "MASTER_BUILD_MENU_SLOT01_INFO", main.HOME_SLOT1_BUTTON, Mouse(MouseButtons.Left))
+        Assert.IsTrue(WaitFor(Function() Not main.T1.IsAlive, 60))
+        Return main
+    End Function
+
+    Private Shared Function Mouse(button As MouseButtons) As MouseEventArgs
+        Return New MouseEventArgs(button, 1, 0, 0, 0)
+    End Function
+
+    Private Shared Function Tile(main As FORM_MAIN, name As String) As Control
+        Return main.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>Selects every tab page above the control, so its own Visible state shows.</summary>
+    Private Shared Sub ShowPage(control As Control)
+        OnUi(Sub()
+                 Dim c = control
+                 Do While c IsNot Nothing
+                     If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+                     c = c.Parent
+                 Loop
+             End Sub)
+    End Sub
+
+    Private Function UpdaterCalls(args As String) As String()
+        Return StandInLines(Release.Install, args).Where(Function(l) l.Split(ControlChars.Tab)(1) = "DCS_updater.exe" AndAlso l.Split(ControlChars.Tab)(2) = args).ToArray()
+    End Function
+
+    <Test>
+    Public Sub TheScanMarksInstalledAndMissingModulesAndTheStatusFiltersShowThem()
+        Dim main = StartSelected()
+        For Each installed In {"MODULES_PANEL_JETS_F16CM", "MODULES_PANEL_JETS_F18C", "MODULES_PANEL_JETS_A10CV1", "MODULES_PANEL_PROPELLER_P51D", "MODULES_PANEL_THEATER_CAUCASUS"}
+            StringAssert.EndsWith(", IS_INSTALLED", OnUi(Function() CStr(Tile(main, installed).Tag)), installed)
+        Next
+        For Each missing In {"MODULES_PANEL_JETS_F15C", "MODULES_PANEL_THEATER_NEVADA", "MODULES_PANEL_HELICOPTERS_MI8MTV2"}
+            StringAssert.EndsWith(", NOT_INSTALLED", OnUi(Function() CStr(Tile(main, missing).Tag)), missing)
+        Next
+        StringAssert.Contains("• INSTALLED", OnUi(Function() main.MODULES_JETS_F16C_BUTTON_MAIN.Text))
+        StringAssert.Contains("• NOT INSTALLED", OnUi(Function() main.MODULES_THEATER_NEVADA_BUTTON_MAIN.Text))
+        ' The counters the module chart draws: three jets, one propeller aircraft, one theater.
+        Assert.AreEqual({"3", "1", "1", "5"}, {GetValue(main, "JTMODS"), GetValue(main, "PRMODS"), GetValue(main, "TRMODS"), GetValue(main, "TOTALMODS")})
+        StringAssert.Contains("Module Scan Complete", LogText(main))
+
+        Dim f16 = Tile(main, "MODULES_PANEL_JETS_F16CM")
+        Dim nevada = Tile(main, "MODULES_PANEL_THEATER_NEVADA")
+        ShowPage(f16)
+        OnUi(Sub() main.MODULE_FILTER_STATUS_NOTINSTALLED.Checked = False)
+        Assert.IsTrue(OnUi(Function() f16.Visible))
+        ShowPage(nevada)
+        Assert.IsFalse(OnUi(Function() nevada.Visible))
+        OnUi(Sub() main.MODULE_FILTER_STATUS_NOTINSTALLED.Checked = True)
+        OnUi(Sub() main.MODULE_FILTER_STATUS_INSTALLED.Checked = False)
+        Assert.IsTrue(OnUi(Function() nevada.Visible))
+        ShowPage(f16)
+        Assert.IsFalse(OnUi(Function() f16.Visible))
+        OnUi(Sub() main.MODULE_FILTER_STATUS_INSTALLED.Checked = True)
+    End Sub
+
+    <Test>
+    Public Sub ATilesInstallAndUninstallStartTheUpdaterWithItsId()
+        Dim main = StartSelected()
+        ' The UH-1H tile's fields, then its menu items.
+        CallOn(main, "MODULES_ROTARYWING_UH1H_MODULE_INFO", main.MODULES_ROTARYWING_UH1H_BUTTON_MAIN, Mouse(MouseButtons.Left))
+        CallOn(main, "MODULE_MENU_INSTALL_Click", main.MODULE_MENU_INSTALL, EventArgs.Empty)
+        CallOn(main, "MODULE_MENU_UNINSTALL_Click", main.MODULE_MENU_UNINSTALL, EventArgs.Empty)
+        Dim install = UpdaterCalls("install UH-1H")
+        Assert.IsNotEmpty(install)
+        StringAssert.EndsWith("bin", install(0).Split(ControlChars.Tab)(3).TrimEnd("\"c, "/"c))
+        Assert.IsNotEmpty(UpdaterCalls("uninstall UH-1H"))
+        ' The Caucasus and Nevada tiles' own buttons: the handler acts for the focused one.
+        ShowPage(main.MODULES_THEATER_CAUCASUS_BUTTON_INSTALL)
+        OnUi(Sub() main.MODULES_THEATER_CAUCASUS_BUTTON_INSTALL.Focus())
+        CallOn(main, "MODULES_THEATER_CAUCASUS_MODULE_INFO", main.MODULES_THEATER_CAUCASUS_BUTTON_INSTALL, Mouse(MouseButtons.Left))
+        Assert.IsNotEmpty(UpdaterCalls("install CAUCASUS_terrain"))
+        OnUi(Sub() main.MODULES_THEATER_NEVADA_BUTTON_UNINSTALL.Focus())
+        CallOn(main, "MODULES_THEATER_NEVADA_MODULE_INFO", main.MODULES_THEATER_NEVADA_BUTTON_UNINSTALL, Mouse(MouseButtons.Left))
+        Assert.IsNotEmpty(UpdaterCalls("uninstall NEVADA_terrain"))
+        StringAssert.Contains("Un-Installing DCS: Nevada / NTTR Theater", LogText(main))
+    End Sub
+
+    <Test>
+    Public Sub SeveralCheckedTilesGoToTheUpdaterInOneCall()
+        Dim main = StartSelected()
+        ' Nothing checked: nothing starts.
+        CallOn(main, "MODULES_MANAGER_INSTALL_MODULES_Click", main.MODULES_MANAGER_INSTALL_MODULES, EventArgs.Empty)
+        StringAssert.Contains("No Module(s) Selected", LogText(main))
+        OnUi(Sub()
+                 main.MODULES_JETS_F16C_CHECKBOX.Checked = True
+                 main.MODULES_THEATER_NEVADA_CHECKBOX.Checked = True
+                 main.MODULES_THEATER_NORMANDY_CHECKBOX.Checked = True
+             End Sub)
+        Assert.AreEqual(GetValue(main, "THEME_HIGHLIGHTED_CONTROL"), OnUi(Function() main.MODULES_THEATER_NORMANDY_BUTTON_MAIN.FlatAppearance.BorderColor))
+        CallOn(main, "MODULES_MANAGER_INSTALL_MODULES_Click", main.MODULES_MANAGER_INSTALL_MODULES, EventArgs.Empty)
+        CallOn(main, "MODULES_MANAGER_UNINSTALL_MODULES_Click", main.MODULES_MANAGER_UNINSTALL_MODULES, EventArgs.Empty)
+        Dim lines = StandInLines(Release.Install, "uninstall ")
+        Assert.AreEqual(1, lines.Count(Function(l) l.Contains(ControlChars.Tab & "install F-16C ")), String.Join(vbLf, lines))
+        Dim args = lines.First(Function(l) l.Contains(ControlChars.Tab & "install F-16C ")).Split(ControlChars.Tab)(2)
+        CollectionAssert.AreEquivalent({"install", "F-16C", "NORMANDY_terrain", "NEVADA_terrain"}, args.Split(" "c))
+        Assert.IsTrue(lines.Any(Function(l) l.Split(ControlChars.Tab)(2).StartsWith("uninstall ") AndAlso l.Contains("NEVADA_terrain")), String.Join(vbLf, lines))
+    End Sub
+
+    <Test>
+    Public Sub ManualsOpenTheDocFolderOrSayItIsMissing()
+        Dim main = StartSelected()
+        CallOn(main, "MODULES_JETS_F16C_MODULE_INFO", main.MODULES_JETS_F16C_BUTTON_MAIN, Mouse(MouseButtons.Left))
+        CallOn(main, "MODULE_MENU_MANUALS_Click", main.MODULE_MENU_MANUALS, EventArgs.Empty)
+        StringAssert.DoesNotContain("No Manuals For DCS: F-16CM Viper", LogText(main))
+        ' The stand-in Caucasus has no Doc folder.
+        CallOn(main, "MODULES_THEATER_CAUCASUS_MODULE_INFO", main.MODULES_THEATER_CAUCASUS_BUTTON_MAIN, Mouse(MouseButtons.Left))
+        CallOn(main, "MODULE_MENU_MANUALS_Click", main.MODULE_MENU_MANUALS, EventArgs.Empty)
+        StringAssert.Contains("No Manuals For DCS: Caucasus Theater", LogText(main))
+    End Sub
+
+    <Test>
+    Public Sub TheShopOpensTheTilesProductPage()
+        Dim main = StartSelected()
+        CallOn(main, "MODULES_THEATER_NEVADA_MODULE_INFO", main.MODULES_THEATER_NEVADA_BUTTON_MAIN, Mouse(MouseButtons.Left))
+        CallOn(main, "MODULE_MENU_ESHOP_Click", main.MODULE_MENU_EDSTORE, EventArgs.Empty)
+        StringAssert.Contains("Opening DCS: Nevada / NTTR Theater E-Shop", LogText(main))
+        StringAssert.DoesNotContain("Error Check Network/Browser", LogText(main))
+    End Sub
+
+End Class

@@ -1,0 +1,295 @@
+Imports System.Threading
+Imports DCS_Updater_GUI_Utility
+
+''' <summary>
+''' Dedicated server, server settings editor, logbook, build management, advanced launch options and
+''' dxdiag (jobs J10, J11, J14, J16, J17, J27): slot 1 points at a new stand-in install and profile,
+''' selected by a left click on its button.
+''' </summary>
+<TestFixture>
+Public Class ServerAndToolsTests
+
+    Private Si As StandIn
+
+    <SetUp>
+    Public Sub MakeInstall()
+        Si = NewInstall()
+    End Sub
+
+    Private Function StartOnSlot1() As FORM_MAIN
+        Dim main = Start(Sub()
+                             Dim s = Settings()
+                             s("SLOT1_MN_PATH") = Si.Install
+                             s("SLOT1_SG_PATH") = Si.SavedGames
+                         End Sub)
+        CallOn(main, "MASTER_BUILD_MENU_SLOT01_INFO", main.HOME_SLOT1_BUTTON, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        WaitFor(Function() Not main.T1.IsAlive, 60)
+        Assert.AreEqual("True", GetValue(main, "BUILD_SELECTED"))
+        OnUi(Sub()
+                 main.EXTERNAL_APPS_LAUNCH_SETTINGS_LAUNCH_ENABLE.Checked = False
+                 main.ADV_LAUNCH_OPTIONS_LAUNCH_SCRIPTS_SWITCH.Switched = False
+             End Sub)
+        Return main
+    End Function
+
+    Private Function SgFile(ParamArray parts() As String) As String
+        Return Path.Combine({Si.SavedGames}.Concat(parts).ToArray())
+    End Function
+
+    Private Shared Function Text(main As FORM_MAIN, control As String) As String
+        Return OnUi(Function() main.Controls.Find(control, True)(0).Text)
+    End Function
+
+    Private Shared Sub SelectMainTab(main As FORM_MAIN, page As String)
+        OnUi(Sub() main.TAB_CONTROL_MAIN.SelectedTab = CType(main.Controls.Find(page, True)(0), TabPage))
+    End Sub
+
+    ' ------------------------------------------------------------------ J10 dedicated server
+
+    <Test>
+    Public Sub TheServerStartsWithTheArgumentsItsSwitchesBuild()
+        Dim main = StartOnSlot1()
+        OnUi(Sub()
+                 main.SERVER_SETTINGS_DEDSERV_STD_SWITCH.Switched = True
+                 main.SERVER_SETTINGS_DEDSERV_3DRENDERING_SWITCH.Switched = False
+                 main.SERVER_SETTINGS_DEDSERV_VRRENDERING_SWITCH.Switched = False
+                 main.SERVER_SETTINGS_DEDSERV_WEBGUIMODE_SWITCH.Switched = True
+                 main.SERVER_SETTINGS_DEDSERV_CUSTWRITE_SWITCH.Switched = False
+             End Sub)
+        CallOn(main, "HOME_DEDICATEDSERVER_Click", main.HOME_LAUNCH_DED_SERVER_MODE, EventArgs.Empty)
+        Dim expected = ControlChars.Tab & "DCS.exe" & ControlChars.Tab & "--server --norender --force_disable_VR --webgui" & ControlChars.Tab
+        Dim lines = StandInLines(Si.Install, expected)
+        Assert.IsTrue(lines.Any(Function(l) l.Contains(expected)), String.Join(vbLf, lines))
+    End Sub
+
+    <Test>
+    Public Sub TheBuildMenuStartsTheServerOfItsSlot()
+        ' The build menu's launch probes <install>\bin itself and starts the file it found there.
+        Dim main = StartOnSlot1()
+        OnUi(Sub()
+                 main.SERVER_SETTINGS_DEDSERV_STD_SWITCH.Switched = True
+                 main.SERVER_SETTINGS_DEDSERV_3DRENDERING_SWITCH.Switched = True
+                 main.SERVER_SETTINGS_DEDSERV_VRRENDERING_SWITCH.Switched = True
+                 main.SERVER_SETTINGS_DEDSERV_WEBGUIMODE_SWITCH.Switched = False
+                 main.SERVER_SETTINGS_DEDSERV_CUSTWRITE_SWITCH.Switched = False
+                 main.HOME_MT_MODE_TOGGLE.Checked = False
+             End Sub)
+        CallOn(main, "MASTER_BUILD_MENU_SLOT01_INFO", main.HOME_SLOT1_BUTTON, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
+        CallOn(main, "MASTER_BUILD_MENU_LAUNCH_SERVER_Click", main.MASTER_BUILD_MENU_LAUNCH_SERVER, EventArgs.Empty)
+        Dim expected = ControlChars.Tab & "DCS.exe" & ControlChars.Tab & "--server" & ControlChars.Tab
+        Dim lines = StandInLines(Si.Install, expected)
+        Assert.IsTrue(lines.Any(Function(l) l.Contains(expected)), String.Join(vbLf, lines) & vbLf & LogText(main))
+    End Sub
+
+    <Test, Explicit("Under Mono, Process.Start of a file through the shell does not reach xdg-open yet")>
+    Public Sub TheWebGuiButtonOpensTheInstallsWebGuiPage()
+        Dim main = StartOnSlot1()
+        CallOn(main, "HOME_DEDICATEDSERVER_GUI_Click", main.HOME_LAUNCH_DED_SERVER_GUI, EventArgs.Empty)
+        Dim log = LogText(main)
+        StringAssert.Contains("Launch ED Dedicated Server WebGUI", log)
+        StringAssert.DoesNotContain("WebGUI is Missing Or Corrupt", log)
+    End Sub
+
+    ' ------------------------------------------------------------------ J11 server settings editor
+
+    <Test>
+    Public Sub TheServerEditorShowsSavesBacksUpGeneratesAndImports()
+        Dim main = StartOnSlot1()
+        Dim settingsFile = SgFile("Config", "serverSettings.lua")
+        Dim backups = Function() Directory.GetFiles(SgFile("Config"), "serverSettings_*.lua")
+
+        ' Shown: the tab reads the existing file.
+        SelectMainTab(main, "TAB_CONTROL_MAIN_SERVER_SETTINGS")
+        Assert.AreEqual("Stand-in Server", OnUi(Function() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
+        Assert.AreEqual("16", OnUi(Function() main.SERVER_SETTINGS_SERVER_PLAYERS_TEXTBOX.Text))
+
+        ' Saved: the changed value goes into the file, the old file into a backup.
+        OnUi(Sub() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text = "Renamed Server")
+        CallOn(main, "SERVER_OPTIONS_SAVE_Click", main.SERVER_SETTINGS_PRESETS_MENU_SAVE, EventArgs.Empty)
+        StringAssert.Contains("    [""name""] = ""Renamed Server"",", File.ReadAllText(settingsFile))
+        StringAssert.Contains("""maxPlayers""] = ""16"",", File.ReadAllText(settingsFile))
+        Assert.AreEqual(1, backups().Length)
+        StringAssert.Contains("""Stand-in Server""", File.ReadAllText(backups()(0)))
+
+        ' Backed up: a copy of the current file.
+        Thread.Sleep(1100)
+        CallOn(main, "SERVER_OPTIONS_BACKUP_Click", main.SERVER_SETTINGS_PRESETS_MENU_BACKUP, EventArgs.Empty)
+        Assert.AreEqual(2, backups().Length)
+        Assert.IsTrue(backups().Any(Function(b) File.ReadAllText(b) = File.ReadAllText(settingsFile)))
+
+        ' Generated: the default text replaces the file and the editor shows it.
+        Thread.Sleep(1100)
+        CallOn(main, "SERVER_OPTIONS_GENERATE_Click", main.SERVER_SETTINGS_PRESETS_MENU_GENERATE, EventArgs.Empty)
+        Dim defaults = OnUi(Function() main.SERVER_SETTINGS_GENERATE_DEFAULT_TEXTBOX.Text)
+        Assert.AreEqual(defaults & Environment.NewLine, File.ReadAllText(settingsFile))
+        Assert.AreEqual(3, backups().Length)
+        Dim defaultName = defaults.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).First(Function(l) l.Contains("[""name""]")).Trim()
+        defaultName = defaultName.Replace("[""name""] = ", "").Replace("""", "").Replace(",", "")
+        Assert.AreEqual(defaultName, OnUi(Function() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
+
+        ' Imported: the file picked before (the dialog is cancelled this time) fills the editor.
+        Dim imported = Path.Combine(Si.SavedGames, "imported.lua")
+        File.WriteAllText(imported, File.ReadAllText(backups().OrderBy(Function(b) b).First()).Replace("Stand-in Server", "Imported Server"))
+        SetValue(main, "GAME_OPTIONS_EDITOR_USER_SELECTED_FILE", imported)
+        Using CancelFileDialogs(main)
+            CallOn(main, "SERVER_PRESET_USER_BROWSE_BUTTON_Click", main.SERVER_SETTINGS_PRESETS_MENU_IMPORT, EventArgs.Empty)
+        End Using
+        Assert.AreEqual("Imported Server", OnUi(Function() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
+        StringAssert.Contains("Imported Server", OnUi(Function() main.SERVER_SETTINGS_IMPORT_TEXTBOX.Text))
+    End Sub
+
+    ''' <summary>Answers the program's file dialogs with Cancel until disposed.</summary>
+    Private Shared Function CancelFileDialogs(main As FORM_MAIN) As IDisposable
+        Dim timer = OnUi(Function()
+                             Dim t As New System.Windows.Forms.Timer With {.Interval = 200}
+                             AddHandler t.Tick, Sub()
+                                                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                        If open.GetType().FullName.Contains("FileDialog") Then open.DialogResult = DialogResult.Cancel
+                                                    Next
+                                                End Sub
+                             t.Start()
+                             Return t
+                         End Function)
+        Return New Disposer(Sub() OnUi(Sub() timer.Dispose()))
+    End Function
+
+    Private Class Disposer
+        Implements IDisposable
+        Private ReadOnly Action As Action
+        Public Sub New(action As Action)
+            Me.Action = action
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Action()
+        End Sub
+    End Class
+
+    ' ------------------------------------------------------------------ J14 logbook
+
+    <Test>
+    Public Sub TheLogbookShowsThePilotAndFlightFiguresAndRereadsThemAfterAChange()
+        Dim main = StartOnSlot1()
+        Dim pilot = Text(main, "HOME_LOGBOOK_PILOT_DATA")
+        StringAssert.Contains("Pilot Name: Stand-in Pilot", pilot)
+        StringAssert.Contains("Pilot Nation: United States", pilot)
+        StringAssert.Contains("Pilot Callsign: Standin", pilot)
+        StringAssert.Contains("Pilot Rank: Captain", pilot)
+        Dim flight = Text(main, "HOME_LOGBOOK_FLIGHT_DATA")
+        StringAssert.Contains("Total Flight Time (Hrs): 12.5 Hour(s)", flight)
+        StringAssert.Contains("Total Missions Flown: 12", flight)
+        StringAssert.Contains("Landings: 10 / Ejections: 1", flight)
+        StringAssert.Contains("Air To Air Kills: 7", Text(main, "HOME_LOGBOOK_MISSION_DATA"))
+
+        Dim logbook = SgFile("MissionEditor", "logbook.lua")
+        File.WriteAllText(logbook, File.ReadAllText(logbook).Replace("Stand-in Pilot", "Second Pilot").Replace("[""missionsCount""] = 12", "[""missionsCount""] = 13"))
+        OnUi(Sub() main.TAB_CONTROL_INFORMATION.SelectedTab = main.TAB_CONTROL_INFORMATION_PRESETS)
+        OnUi(Sub() main.SETTINGS_AUTOSCAN_SWITCH.Switched = False)
+        OnUi(Sub() main.TAB_CONTROL_INFORMATION.SelectedTab = main.TAB_CONTROL_INFORMATION_LOGBOOK)
+        StringAssert.Contains("Pilot Name: Second Pilot", Text(main, "HOME_LOGBOOK_PILOT_DATA"))
+        StringAssert.Contains("Total Missions Flown: 13", Text(main, "HOME_LOGBOOK_FLIGHT_DATA"))
+        Assert.IsFalse(File.Exists(SgFile("MissionEditor", "logbook_temp.lua")))
+    End Sub
+
+    ' ------------------------------------------------------------------ J16 build and profile management
+
+    <Test>
+    Public Sub FolderSizesShowABackupCopiesAProfileFolderAndADeleteRemovesIt()
+        Dim main = StartOnSlot1()
+        OnUi(Sub() main.BUILD_MANAGEMENT_DCS_INSTALL_SIZE.Text = "")
+        CallOn(main, "Button_SCAN_DETAILS_Click", main.BUILD_MANAGE_SCAN_DETAILS, EventArgs.Empty)
+        Assert.IsTrue(WaitFor(Function() Not main.T3.IsAlive AndAlso main.BUILD_MANAGEMENT_DCS_INSTALL_SIZE.Text <> "", 30))
+        Assert.AreEqual("0 GB", Text(main, "BUILD_MANAGEMENT_DCS_INSTALL_SIZE"))
+        StringAssert.Contains("BUILD STATISTICS CHART RENDER COMPLETE", LogText(main))
+        CallOn(main, "Button_SCANSG_DETAILS_Click", main.BUILD_MANAGEMENT_SCANSG_DETAILS, EventArgs.Empty)
+        Assert.IsTrue(WaitFor(Function() Not main.T4.IsAlive, 30))
+        StringAssert.Contains("USER PROFILE STATISTICS CHART RENDER COMPLETE", LogText(main))
+
+        ' The backup folder is what the folder dialog would have set.
+        Dim backupFolder = Path.Combine(Path.GetTempPath(), "sg-backup-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(backupFolder)
+        SetValue(main, "SG_BACKUP_FOLDER", backupFolder)
+        CallOn(main, "SG_TRACKS_BU_Click", main.BUILD_MANAGEMENT_MENU_TRACKS_BACKUP, EventArgs.Empty)
+        Assert.IsTrue(WaitFor(Function() Not main.T5.IsAlive, 30))
+        Dim copies = Directory.GetDirectories(backupFolder, "Tracks_*")
+        Assert.AreEqual(1, copies.Length, LogText(main))
+        Assert.AreEqual("stand-in content of Tracks" & vbLf, File.ReadAllText(Path.Combine(copies(0), "stand-in.txt")))
+
+        CallOn(main, "SG_TRACKS_DEL_Click", main.BUILD_MANAGEMENT_MENU_TRACKS_DELETE, EventArgs.Empty)
+        Assert.IsTrue(WaitFor(Function() Not main.T6.IsAlive, 30))
+        Assert.IsFalse(Directory.Exists(SgFile("Tracks")), LogText(main))
+        Assert.IsTrue(Directory.Exists(SgFile("Config")))
+    End Sub
+
+    ' ------------------------------------------------------------------ J17 advanced launch options
+
+    <Test>
+    Public Sub AutoexecAndScriptsShowSaveAndBackUp()
+        Dim main = StartOnSlot1()
+        SelectMainTab(main, "TAB_CONTROL_MAIN_ADV_LAUNCH_OPTIONS")
+        StringAssert.Contains("options.graphics.maxfps = 120", OnUi(Function() main.ADV_LAUNCH_OPTIONS_LAUNCH_AUTOEXEC_TEXTBOX.Text))
+        StringAssert.Contains("rem DCS Updater Custom Scripts", OnUi(Function() main.ADV_LAUNCH_OPTIONS_LAUNCH_SCRIPTS_TEXTBOX.Text))
+
+        Dim autoexec = SgFile("Config", "autoexec.cfg")
+        Dim before = File.ReadAllText(autoexec)
+        CallOn(main, "ADV_LAUNCH_OPTIONS_AUTOEXEC_BACKUP_BUTTON_Click", main.ADV_LAUNCH_OPTIONS_AUTOEXEC_BACKUP_BUTTON, EventArgs.Empty)
+        Dim autoexecBackups = Directory.GetFiles(SgFile("Config"), "autoexec_*.cfg")
+        Assert.AreEqual(1, autoexecBackups.Length)
+        Assert.AreEqual(before, File.ReadAllText(autoexecBackups(0)))
+        OnUi(Sub() main.ADV_LAUNCH_OPTIONS_LAUNCH_AUTOEXEC_TEXTBOX.Text = "options.graphics.maxfps = 90")
+        CallOn(main, "ADV_LAUNCH_OPTIONS_AUTOEXEC_SAVE_BUTTON_Click", main.ADV_LAUNCH_OPTIONS_AUTOEXEC_SAVE_BUTTON, EventArgs.Empty)
+        Assert.AreEqual("options.graphics.maxfps = 90", File.ReadAllText(autoexec))
+
+        Dim scripts = SgFile("DCS Updater Custom Scripts.bat")
+        OnUi(Sub() main.ADV_LAUNCH_OPTIONS_LAUNCH_SCRIPTS_TEXTBOX.Text = "echo saved")
+        CallOn(main, "ADV_LAUNCH_OPTIONS_SCRIPTS_SAVE_BUTTON_Click", main.ADV_LAUNCH_OPTIONS_SCRIPTS_SAVE_BUTTON, EventArgs.Empty)
+        Assert.AreEqual("echo saved", File.ReadAllText(scripts))
+        Dim appDir = main.USER_PROFILE_APP_PATH.Replace("\", "/")
+        Dim old = Directory.GetFiles(appDir, "DCS Updater Custom Scripts_*.bat")
+        CallOn(main, "ADV_LAUNCH_OPTIONS_SCRIPTS_BACKUP_BUTTON_Click", main.ADV_LAUNCH_OPTIONS_SCRIPTS_BACKUP_BUTTON, EventArgs.Empty)
+        Dim added = Directory.GetFiles(appDir, "DCS Updater Custom Scripts_*.bat").Except(old).ToArray()
+        Assert.AreEqual(1, added.Length, LogText(main))
+        Assert.AreEqual("echo saved", File.ReadAllText(added(0)))
+    End Sub
+
+    <Test>
+    Public Sub TheRenderApiChoiceReachesTheVrLaunchArguments()
+        Dim main = StartOnSlot1()
+        OnUi(Sub()
+                 main.HOME_MT_MODE_TOGGLE.Checked = False
+                 main.ADV_LAUNCH_OPTIONS_RENDER_API.SelectedItem = "Steam VR Runtimes"
+             End Sub)
+        CallOn(main, "HOME_LAUNCH_VR_ON_Click", main.HOME_LAUNCH_VR_ON, EventArgs.Empty)
+        Dim expected = ControlChars.Tab & "--no-launcher --force_enable_VR --force_steam_VR"
+        Dim lines = StandInLines(Si.Install, expected)
+        Assert.IsTrue(lines.Any(Function(l) l.Contains(expected)), String.Join(vbLf, lines))
+    End Sub
+
+    ' ------------------------------------------------------------------ J27 dxdiag
+
+    <Test, Explicit("Under Mono, Process.Start of the report through the shell throws on the worker thread until it reaches xdg-open")>
+    Public Sub DxdiagWritesItsReportThroughTheStandIn()
+        ' dxdiag is a host program: the stand-in serves under that name from a wrapper first on PATH.
+        Dim wrappers = Path.Combine(Path.GetTempPath(), "wrappers-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim info As New ProcessStartInfo("bash") With {.UseShellExecute = False}
+        info.Arguments = """" & Path.Combine(RepoDir, "stubs", "make-standin.sh") & """ """ & Path.Combine(wrappers, "sim") & """ """ & Path.Combine(wrappers, "sg") & """ """ & wrappers & """"
+        info.EnvironmentVariables("STANDIN_EXE") = Path.Combine(TestDir, "Simulator.exe")
+        Using p = Process.Start(info)
+            p.WaitForExit()
+        End Using
+        Dim oldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", wrappers & ":" & oldPath)
+        Try
+            Dim main = StartOnSlot1()
+            Dim report = Path.Combine(main.USER_PROFILE_APP_PATH.Replace("\", "/"), "dxdiag.txt")
+            File.WriteAllText(report, "old report")
+            CallOn(main, "Button_DXDIAG_GEN_Click", main.ADV_UPD_OPTIONS_DXDIAG_GEN_BUTTON, EventArgs.Empty)
+            Assert.IsTrue(WaitFor(Function() Not main.T7.IsAlive, 30))
+            StringAssert.Contains("(written by the dxdiag stand-in)", File.ReadAllText(report))
+            StringAssert.Contains("Opening DXDIAG file", LogText(main))
+            Assert.AreEqual("APP STATUS: IDLE", OnUi(Function() main.HOME_APP_STATUS.Text))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+        End Try
+    End Sub
+
+End Class

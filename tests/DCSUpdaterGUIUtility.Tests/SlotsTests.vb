@@ -1,0 +1,173 @@
+Imports DCS_Updater_GUI_Utility
+
+''' <summary>
+''' Slots, build selection, launch, process monitor and model viewer (jobs J2, J3, J4, J19, J20):
+''' slot 1 points at a release stand-in, slot 2 at an open beta one, slot 3 has no path.
+''' </summary>
+<TestFixture>
+Public Class SlotsTests
+
+    Private Release As StandIn
+    Private Beta As StandIn
+
+    <OneTimeSetUp>
+    Public Sub MakeInstalls()
+        Release = NewInstall("release")
+        Beta = NewInstall("openbeta")
+    End Sub
+
+    Private Function StartWithSlots() As FORM_MAIN
+        Return Start(Sub()
+                         Dim s = Settings()
+                         s("SLOT1_MN_PATH") = Release.Install
+                         s("SLOT1_SG_PATH") = Release.SavedGames
+                         s("SLOT1_NAME") = "Release Build"
+                         s("SLOT2_MN_PATH") = Beta.Install
+                         s("SLOT2_SG_PATH") = Beta.SavedGames
+                         s("SLOT2_NAME") = "Beta Build"
+                         s("SLOT3_MN_PATH") = "Not Configured"
+                         s("SLOT3_SG_PATH") = "Not Configured"
+                     End Sub)
+    End Function
+
+    ''' <summary>The compact window's default instance (My.Forms.FORM_MINI).</summary>
+    Private Shared Function Mini() As FORM_MINI
+        Dim project = GetType(FORM_MAIN).Assembly.GetType("DCS_Updater_GUI_Utility.My.MyProject")
+        Dim myForms = project.GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Return CType(myForms.GetType().GetProperty("FORM_MINI").GetValue(myForms), FORM_MINI)
+    End Function
+
+    Private Shared Function Mouse(button As MouseButtons) As MouseEventArgs
+        Return New MouseEventArgs(button, 1, 0, 0, 0)
+    End Function
+
+    Private Shared Function StandInCalls(install As String, name As String, args As String) As String()
+        Return StandInLines(install, args).Where(Function(l) l.Split(ControlChars.Tab)(1) = name AndAlso l.Split(ControlChars.Tab)(2) = args).ToArray()
+    End Function
+
+    Private Function SelectSlot(main As FORM_MAIN, n As Integer) As FORM_MAIN
+        CallOn(main, "MASTER_BUILD_MENU_SLOT0" & n & "_INFO", main.Controls.Find("HOME_SLOT" & n & "_BUTTON", True)(0), Mouse(MouseButtons.Left))
+        WaitFor(Function() Not main.T1.IsAlive, 60)
+        Return main
+    End Function
+
+    <Test>
+    Public Sub TheScanShowsEachSlotsVersionAndBranchOnItsButton()
+        Dim main = StartWithSlots()
+        Dim slot1 = OnUi(Function() main.HOME_SLOT1_BUTTON.Text)
+        Dim slot2 = OnUi(Function() main.HOME_SLOT2_BUTTON.Text)
+        StringAssert.Contains("Release Build", slot1)
+        StringAssert.Contains("Branch: Release Branch", slot1)
+        StringAssert.Contains("Sim Version : 2.9.10.4160", slot1)
+        StringAssert.Contains("Branch: Open Beta Branch", slot2)
+        StringAssert.Contains("Version: 2.9.10.4160", OnUi(Function() Mini().MINI_HOME_SLOT2_BUTON.Text))
+        Assert.AreEqual("\bin\DCS.exe", GetValue(main, "SLOT2_LAUNCHER"))
+        Assert.AreEqual("\bin\DCS_updater.exe", GetValue(main, "SLOT2_UPDATER"))
+        Assert.AreEqual("\bin\ModelViewer2.exe", GetValue(main, "SLOT2_MODELVIEWER"))
+        StringAssert.Contains("Branch: Not Detected", OnUi(Function() main.HOME_SLOT3_BUTTON.Text))
+    End Sub
+
+    <Test>
+    Public Sub ALeftClickOnASlotSelectsItsBuild()
+        Dim main = SelectSlot(StartWithSlots(), 2)
+        Assert.AreEqual("True", GetValue(main, "BUILD_SELECTED"))
+        Assert.AreEqual(Beta.Install, CStr(GetValue(main, "SELECTED_BUILDPATH")))
+        Assert.AreEqual(Beta.SavedGames, CStr(GetValue(main, "SELECTED_SAVEGPATH")))
+        Assert.AreEqual(Beta.Install & "\bin\DCS.exe", CStr(GetValue(main, "SELECTED_LAUNCHER")))
+        Assert.AreEqual(Beta.Install & "\bin\DCS_updater.exe", CStr(GetValue(main, "SELECTED_UPDATER")))
+        Assert.AreEqual(Beta.Install & "\bin\ModelViewer2.exe", CStr(GetValue(main, "SELECTED_MODELVIEWER")))
+        Assert.AreEqual("2.9.10.4160", GetValue(main, "SELECTED_BUILDVERS"))
+        Assert.IsTrue(OnUi(Function() main.BUILDS_MENU_SLOT_02.Checked AndAlso Not main.BUILDS_MENU_SLOT_01.Checked))
+        Assert.IsTrue(OnUi(Function() main.HOME_BUILD_HIGHLIGHT_LEFT_CLIENT.Visible))
+        Assert.AreEqual(OnUi(Function() main.HOME_SLOT2_BUTTON.Top - 2), OnUi(Function() main.HOME_BUILD_HIGHLIGHT_LEFT_CLIENT.Top))
+        Assert.IsTrue(OnUi(Function() main.HOME_LAUNCH.Visible))
+        StringAssert.Contains("Beta Build", OnUi(Function() main.SYSTEM_TRAY_SELECTED_BUILD.Text))
+        Assert.AreEqual("MT_ENABLED", OnUi(Function() CStr(main.HOME_MT_MODE_TOGGLE.Tag)))
+    End Sub
+
+    <Test>
+    Public Sub LaunchVrOnAndVrOffStartTheSelectedBuildsSim()
+        Dim main = SelectSlot(StartWithSlots(), 1)
+        ' Multi-threading off: the single-thread DCS.exe in bin.
+        OnUi(Sub() main.HOME_MT_MODE_TOGGLE.Checked = False)
+        Assert.AreEqual("Disabled", GetValue(main, "SLOT1_MT_MODE"))
+        CallOn(main, "HOME_LAUNCH_Click", main.HOME_LAUNCH, EventArgs.Empty)
+        Assert.IsNotEmpty(StandInCalls(Release.Install, "DCS.exe", "--launcher"))
+        CallOn(main, "HOME_LAUNCH_VR_OFF_Click", main.HOME_LAUNCH_VR_OFF, EventArgs.Empty)
+        Assert.IsNotEmpty(StandInCalls(Release.Install, "DCS.exe", "--no-launcher --force_disable_VR"))
+        CallOn(main, "HOME_LAUNCH_VR_ON_Click", main.HOME_LAUNCH_VR_ON, EventArgs.Empty)
+        Dim vr = StandInLines(Release.Install, "--force_enable_VR").Where(Function(l) l.Contains(ControlChars.Tab & "--no-launcher --force_enable_VR")).ToArray()
+        Assert.IsNotEmpty(vr)
+        StringAssert.EndsWith("bin", vr.Last().Split(ControlChars.Tab)(3).TrimEnd("\"c, "/"c))
+    End Sub
+
+    <Test>
+    Public Sub TheBuildMenuLaunchItemsStartTheirOwnSlot()
+        Dim main = SelectSlot(StartWithSlots(), 1)
+        ' The build menu of slot 2, while slot 1 stays selected.
+        CallOn(main, "MASTER_BUILD_MENU_SLOT02_INFO", main.HOME_SLOT2_BUTTON, Mouse(MouseButtons.Right))
+        CallOn(main, "MASTER_BUILD_MENU_LAUNCH_VROFF_Click", main.MASTER_BUILD_MENU_LAUNCH_VROFF, EventArgs.Empty)
+        CallOn(main, "MASTER_BUILD_MENU_LAUNCH_LAUNCHER_Click", main.MASTER_BUILD_MENU_LAUNCH_LAUNCHER, EventArgs.Empty)
+        CallOn(main, "MASTER_BUILD_MENU_LAUNCH_VRON_Click", main.MASTER_BUILD_MENU_LAUNCH_VRON, EventArgs.Empty)
+        Dim lines = StandInLines(Beta.Install, "--force_enable_VR")
+        Assert.IsTrue(lines.Any(Function(l) l.Contains(ControlChars.Tab & "--no-launcher --force_disable_VR" & ControlChars.Tab)), String.Join(vbLf, lines))
+        Assert.IsTrue(lines.Any(Function(l) l.Contains(ControlChars.Tab & "--launcher" & ControlChars.Tab)), String.Join(vbLf, lines))
+        Assert.IsTrue(lines.Any(Function(l) l.Contains(ControlChars.Tab & "--no-launcher --force_enable_VR")), String.Join(vbLf, lines))
+        Assert.IsFalse(File.Exists(Path.Combine(Release.Install, "standin.log")) AndAlso
+                       File.ReadAllLines(Path.Combine(Release.Install, "standin.log")).Any(Function(l) l.Contains("--force_enable_VR")))
+    End Sub
+
+    <Test>
+    Public Sub TheModelViewerStartsModelViewer2()
+        Dim main = SelectSlot(StartWithSlots(), 2)
+        ' From the build menu of slot 1, then for the selected build (slot 2).
+        CallOn(main, "MASTER_BUILD_MENU_SLOT01_INFO", main.HOME_SLOT1_BUTTON, Mouse(MouseButtons.Right))
+        CallOn(main, "MASTER_BUILD_MENU_LAUNCH_MDLVWR_Click", main.MASTER_BUILD_MENU_LAUNCH_MDLVWR, EventArgs.Empty)
+        Assert.IsTrue(StandInLines(Release.Install, "ModelViewer2.exe").Any(Function(l) l.Contains(ControlChars.Tab & "ModelViewer2.exe" & ControlChars.Tab)))
+        CallOn(main, "HOME_MODELVIEWER_Click", main.HOME_LAUNCH_MODELVIEWER, EventArgs.Empty)
+        Assert.IsTrue(StandInLines(Beta.Install, "ModelViewer2.exe").Any(Function(l) l.Contains(ControlChars.Tab & "ModelViewer2.exe" & ControlChars.Tab)))
+    End Sub
+
+    <Test>
+    Public Sub ASlotWithNoPathIsRefused()
+        Dim main = SelectSlot(StartWithSlots(), 1)
+        CallOn(main, "MASTER_BUILD_MENU_SLOT03_INFO", main.HOME_SLOT3_BUTTON, Mouse(MouseButtons.Left))
+        StringAssert.Contains("Build Path Not Configured, Skipping", LogText(main))
+        Assert.AreEqual(Release.Install, CStr(GetValue(main, "SELECTED_BUILDPATH")))
+        ' Picked from the builds menu instead, the slot's missing launcher clears the selection.
+        CallOn(main, "BUILDS_MENU_SLOT_03_Click", main.BUILDS_MENU_SLOT_03, EventArgs.Empty)
+        StringAssert.Contains("ED Sim Not Detected", LogText(main))
+        Assert.AreEqual("False", GetValue(main, "BUILD_SELECTED"))
+        Assert.IsFalse(OnUi(Function() main.BUILDS_MENU_SLOT_03.Checked))
+    End Sub
+
+    <Test>
+    Public Sub TheProcessMonitorReportsTheSimProcesses()
+        Dim main = StartWithSlots()
+        CallOn(main, "PROCESSES_SIM_RESCAN_Click", main.PROCESSES_SIM_RESCAN, EventArgs.Empty)
+        ' Under Mono the stand-ins run as mono-sgen, so no DCS process is seen by name.
+        StringAssert.Contains("ED Sim Not Running", LogText(main))
+        Assert.AreEqual("ED SIM | 0 Processes", OnUi(Function() main.HOME_PROCESS_DCS_BUTTON.Text))
+        Assert.AreEqual("APP STATUS: IDLE", OnUi(Function() main.HOME_APP_STATUS.Text))
+    End Sub
+
+    <Test>
+    Public Sub ParametersTypedInABuildMenuGoToThatSlot()
+        Dim main = SelectSlot(StartWithSlots(), 1)
+        OnUi(Sub() main.ADV_LAUNCH_OPTIONS_LAUNCH_PARAMS_TEXTBOX.Text = "--from-advanced-tab")
+        CallOn(main, "MASTER_BUILD_MENU_SLOT01_INFO", main.HOME_SLOT1_BUTTON, Mouse(MouseButtons.Right))
+        OnUi(Sub() main.MASTER_BUILD_MENU_LAUNCH_PARAMETERS_VALUE.Text = "--from-build-menu")
+        Assert.AreEqual("--from-build-menu", GetValue(main, "SLOT01_PARAMS"))
+    End Sub
+
+    <Test>
+    Public Sub RenameAndRestoreChangeTheSlotName()
+        Dim main = StartWithSlots()
+        CallOn(main, "MASTER_BUILD_MENU_SLOT02_INFO", main.HOME_SLOT2_BUTTON, Mouse(MouseButtons.Right))
+        CallOn(main, "MASTER_BUILD_MENU_RESTORE_Click", main.MASTER_BUILD_MENU_RESTORE, EventArgs.Empty)
+        Assert.AreEqual("SIM BUILD SLOT #02", GetValue(main, "SLOT2_BUILDNAME"))
+        StringAssert.StartsWith("   SIM BUILD SLOT #02", OnUi(Function() main.HOME_SLOT2_BUTTON.Text))
+        Assert.AreEqual("SIM BUILD SLOT #02", OnUi(Function() main.BUILDS_MENU_SLOT_02.Text))
+    End Sub
+
+End Class
