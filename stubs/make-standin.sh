@@ -1,5 +1,5 @@
 #!/bin/bash
-# Stand-in for the simulator (DCS World), a host program that this project does not rebuild.
+# Stand-in for the flight simulator, a host program that this project does not rebuild.
 # This script builds the stand-in console program (stubs/Simulator) and lays out:
 #   - a stand-in install: copies of the stand-in under each name the program starts, plus the
 #     files the program reads in an install (version/branch files, language, monitor setups,

@@ -1,4 +1,4 @@
-' Stand-in for the simulator (DCS World), a host program that this project does not rebuild.
+' Stand-in for the flight simulator, a host program that this project does not rebuild.
 ' The same program also stands in for the other host programs the jobs start: the updater and
 ' the model viewer of an install, dxdiag, the external apps, and xdg-open (through which Mono
 ' hands URLs, folders and files given to Process.Start with the shell).
