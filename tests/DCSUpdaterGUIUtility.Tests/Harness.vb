@@ -79,14 +79,19 @@ Public Module Harness
     End Sub
 
     ''' <summary>Runs code on the UI thread and returns its result.</summary>
+    ''' A UI thread that doesn't answer within two minutes (a window left modal) fails the test.
     Public Function OnUi(Of T)(code As Func(Of T)) As T
         EnsureUi()
-        Return CType(Host.Invoke(code), T)
+        Dim pending = Host.BeginInvoke(code)
+        If Not pending.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The UI thread did not answer")
+        Return CType(Host.EndInvoke(pending), T)
     End Function
 
     Public Sub OnUi(code As Action)
-        EnsureUi()
-        Host.Invoke(code)
+        OnUi(Function()
+                 code()
+                 Return True
+             End Function)
     End Sub
 
     Private Function Forms() As Object
