@@ -84,11 +84,13 @@ Partial Public Class FORM_MAIN
         ' this name is running.
         If Process.GetProcessesByName("DCS Updater GUI Utility").Count <= 1 Then
             Dim RecentLogEntry As String = HOME_LOG_TEXTBOX.Text
-            Dim LineCounter As Integer = Me.HOME_LOG_TEXTBOX.Lines.Count
+            ' Lines is read once: under Mono two reads in a row can differ in length.
+            Dim LOG_LINES As String() = Me.HOME_LOG_TEXTBOX.Lines
+            Dim LineCounter As Integer = LOG_LINES.Count
             ' Each log line is appended as NewLine plus entry, so the last line holds only the
             ' newest entry. With one line, the whole text is that entry.
             If LineCounter > 1 Then
-                RecentLogEntry = HOME_LOG_TEXTBOX.Lines(HOME_LOG_TEXTBOX.Lines.Length - 1)
+                RecentLogEntry = LOG_LINES(LOG_LINES.Length - 1)
             End If
             Try
                 If My.Computer.FileSystem.FileExists(USER_PROFILE_APP_PATH & "\ED Updater Utility v2.log") = True Then

@@ -237,7 +237,9 @@ Partial Public Class FORM_MAIN
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening " & ModuleNAME & " Manuals")
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Developer: " & ModuleDEV)
         Try
-            ' A missing Doc folder makes the shell start throw, and that is reported below.
+            ' A missing Doc folder is reported below, like a failed start. Checked first because a
+            ' shell that is not Explorer may take a missing path without an error.
+            If Not Directory.Exists(SELECTED_BUILDPATH & ModulePDFPATH) Then Throw New DirectoryNotFoundException(SELECTED_BUILDPATH & ModulePDFPATH)
             Process.Start(SELECTED_BUILDPATH & ModulePDFPATH)
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "No Manuals For " & ModuleNAME)

@@ -260,7 +260,7 @@ Partial Public Class FORM_MAIN
             p.StartInfo.UseShellExecute = True
             p.StartInfo.Arguments = "update @" & NEW_INSTALL_BRANCH
             p.StartInfo.FileName = NEW_INSTALL_UPDATER
-            p.StartInfo.WorkingDirectory = NEW_INSTALL_PATH & "\bin\"
+            p.StartInfo.WorkingDirectory = NEW_INSTALL_PATH & "\bin"
             p.Start()
             p.WaitForExit()
             NEW_INSTALL_INIT_STAGE3_STATUS = "Complete"

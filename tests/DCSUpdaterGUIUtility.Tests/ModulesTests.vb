@@ -117,32 +117,79 @@ Public Class ModulesTests
         Assert.AreEqual(GetValue(main, "THEME_HIGHLIGHTED_CONTROL"), OnUi(Function() main.MODULES_THEATER_NORMANDY_BUTTON_MAIN.FlatAppearance.BorderColor))
         CallOn(main, "MODULES_MANAGER_INSTALL_MODULES_Click", main.MODULES_MANAGER_INSTALL_MODULES, EventArgs.Empty)
         CallOn(main, "MODULES_MANAGER_UNINSTALL_MODULES_Click", main.MODULES_MANAGER_UNINSTALL_MODULES, EventArgs.Empty)
-        Dim lines = StandInLines(Release.Install, "uninstall ")
-        Assert.AreEqual(1, lines.Count(Function(l) l.Contains(ControlChars.Tab & "install F-16C ")), String.Join(vbLf, lines))
-        Dim args = lines.First(Function(l) l.Contains(ControlChars.Tab & "install F-16C ")).Split(ControlChars.Tab)(2)
-        CollectionAssert.AreEquivalent({"install", "F-16C", "NORMANDY_terrain", "NEVADA_terrain"}, args.Split(" "c))
-        Assert.IsTrue(lines.Any(Function(l) l.Split(ControlChars.Tab)(2).StartsWith("uninstall ") AndAlso l.Contains("NEVADA_terrain")), String.Join(vbLf, lines))
+        For Each verb In {"install", "uninstall"}
+            Dim expected = {verb, "F-16C", "NEVADA_terrain", "NORMANDY_terrain"}
+            Dim calls As String() = {}
+            For i = 1 To 50
+                calls = StandInLines(Release.Install).Select(Function(l) l.Split(ControlChars.Tab)).
+                    Where(Function(f) f(1) = "DCS_updater.exe" AndAlso f(2).Split(" "c).OrderBy(Function(a) a).SequenceEqual(expected.OrderBy(Function(a) a))).
+                    Select(Function(f) f(2)).ToArray()
+                If calls.Length > 0 Then Exit For
+                Threading.Thread.Sleep(200)
+            Next
+            Assert.AreEqual(1, calls.Length, verb & vbLf & String.Join(vbLf, StandInLines(Release.Install)))
+            StringAssert.StartsWith(verb & " ", calls(0))
+        Next
     End Sub
 
     <Test>
-    Public Sub ManualsOpenTheDocFolderOrSayItIsMissing()
+    Public Sub AMissingManualFolderIsReported()
         Dim main = StartSelected()
-        CallOn(main, "MODULES_JETS_F16C_MODULE_INFO", main.MODULES_JETS_F16C_BUTTON_MAIN, Mouse(MouseButtons.Left))
-        CallOn(main, "MODULE_MENU_MANUALS_Click", main.MODULE_MENU_MANUALS, EventArgs.Empty)
-        StringAssert.DoesNotContain("No Manuals For DCS: F-16CM Viper", LogText(main))
         ' The stand-in Caucasus has no Doc folder.
-        CallOn(main, "MODULES_THEATER_CAUCASUS_MODULE_INFO", main.MODULES_THEATER_CAUCASUS_BUTTON_MAIN, Mouse(MouseButtons.Left))
-        CallOn(main, "MODULE_MENU_MANUALS_Click", main.MODULE_MENU_MANUALS, EventArgs.Empty)
+        Dim opened = ShellOpens(Sub()
+                                    CallOn(main, "MODULES_THEATER_CAUCASUS_MODULE_INFO", main.MODULES_THEATER_CAUCASUS_BUTTON_MAIN, Mouse(MouseButtons.Left))
+                                    CallOn(main, "MODULE_MENU_MANUALS_Click", main.MODULE_MENU_MANUALS, EventArgs.Empty)
+                                End Sub)
         StringAssert.Contains("No Manuals For DCS: Caucasus Theater", LogText(main))
+        CollectionAssert.IsEmpty(opened)
     End Sub
 
-    <Test>
+    <Test, Explicit("Under Mono, Process.Start of a folder or URL through the shell does not reach xdg-open yet")>
+    Public Sub ManualsOpenTheModulesDocFolder()
+        Dim main = StartSelected()
+        Dim opened = ShellOpens(Sub()
+                                    CallOn(main, "MODULES_JETS_F16C_MODULE_INFO", main.MODULES_JETS_F16C_BUTTON_MAIN, Mouse(MouseButtons.Left))
+                                    CallOn(main, "MODULE_MENU_MANUALS_Click", main.MODULE_MENU_MANUALS, EventArgs.Empty)
+                                End Sub)
+        StringAssert.DoesNotContain("No Manuals For DCS: F-16CM Viper", LogText(main))
+        CollectionAssert.AreEqual({Release.Install & "\Mods\Aircraft\F-16C\Doc"}, opened)
+    End Sub
+
+    <Test, Explicit("Under Mono, Process.Start of a folder or URL through the shell does not reach xdg-open yet")>
     Public Sub TheShopOpensTheTilesProductPage()
         Dim main = StartSelected()
-        CallOn(main, "MODULES_THEATER_NEVADA_MODULE_INFO", main.MODULES_THEATER_NEVADA_BUTTON_MAIN, Mouse(MouseButtons.Left))
-        CallOn(main, "MODULE_MENU_ESHOP_Click", main.MODULE_MENU_EDSTORE, EventArgs.Empty)
+        Dim opened = ShellOpens(Sub()
+                                    CallOn(main, "MODULES_THEATER_NEVADA_MODULE_INFO", main.MODULES_THEATER_NEVADA_BUTTON_MAIN, Mouse(MouseButtons.Left))
+                                    CallOn(main, "MODULE_MENU_ESHOP_Click", main.MODULE_MENU_EDSTORE, EventArgs.Empty)
+                                End Sub)
         StringAssert.Contains("Opening DCS: Nevada / NTTR Theater E-Shop", LogText(main))
-        StringAssert.DoesNotContain("Error Check Network/Browser", LogText(main))
+        CollectionAssert.AreEqual({"https://www.digitalcombatsimulator.com/en/shop/terrains/nttr_terrain/"}, opened)
     End Sub
+
+    ''' <summary>
+    ''' Runs the actions with the stand-in's shell wrappers (xdg-open) first on PATH and returns what
+    ''' they were asked to open.
+    ''' </summary>
+    Private Shared Function ShellOpens(actions As Action) As String()
+        Dim root = Path.Combine(Path.GetTempPath(), "modules-shell-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim info As New ProcessStartInfo("bash") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+        info.Arguments = String.Join(" ", {Path.Combine(RepoDir, "stubs", "make-standin.sh"), Path.Combine(root, "sim"), Path.Combine(root, "sg"), Path.Combine(root, "wrap")}.Select(Function(a) """" & a & """"))
+        info.EnvironmentVariables("STANDIN_EXE") = Path.Combine(TestDir, "Simulator.exe")
+        Using p = Process.Start(info)
+            p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+        End Using
+        Dim oldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(root, "wrap") & ":" & oldPath)
+        Try
+            actions()
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+        End Try
+        Dim log = Path.Combine(root, "wrap", "standin.log")
+        Threading.Thread.Sleep(3000)
+        If Not File.Exists(log) Then Return New String() {}
+        Return File.ReadAllLines(log).Select(Function(l) l.Split(ControlChars.Tab)(2)).ToArray()
+    End Function
 
 End Class

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Threading
 Imports DCS_Updater_GUI_Utility
 
@@ -18,23 +17,17 @@ Public Class OptionsEditorTests
         End Get
     End Property
 
-    Private Shared Function AppSettings() As Object
-        Dim type = GetType(FORM_MAIN).Assembly.GetType("DCS_Updater_GUI_Utility.My.MySettings")
-        Return type.GetProperty("Default", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-    End Function
-
     ''' <summary>Starts the window with slot 1 on a new stand-in and selects that slot.</summary>
     Private Sub StartOnSlot1(Optional setPreset As String = "Default")
         SI = NewInstall()
         Main = Start(Sub()
-                         Dim s As Object = AppSettings()
-                         s.SLOT1_MN_PATH = SI.Install
-                         s.SLOT1_SG_PATH = SI.SavedGames
-                         s.SLOT1_SET_PRESET = setPreset
-                         s.SLOT1_PRESET01_NAME = "Preset #1"
-                         s.SLOT1_PRESET05_NAME = "Preset #5"
-                         s.PRESET_COMPARE_PROMPT = "False"
-                         s.COMPARE_SETTINGS = "False"
+                         Settings()("SLOT1_MN_PATH") = SI.Install
+                         Settings()("SLOT1_SG_PATH") = SI.SavedGames
+                         Settings()("SLOT1_SET_PRESET") = setPreset
+                         Settings()("SLOT1_PRESET01_NAME") = "Preset #1"
+                         Settings()("SLOT1_PRESET05_NAME") = "Preset #5"
+                         Settings()("PRESET_COMPARE_PROMPT") = "False"
+                         Settings()("COMPARE_SETTINGS") = "False"
                      End Sub)
         CallOn(Main, "SLOT1_BUILD_SELECT")
         Assert.AreEqual("True", CStr(GetValue(Main, "BUILD_SELECTED")), LogText(Main))
@@ -181,10 +174,10 @@ Public Class OptionsEditorTests
         Click("MASTER_PRESET_MENU_RENAME_Click", Main.MASTER_PRESET_MENU_RENAME)
         Assert.AreEqual("Night", OnUi(Function() Main.HOME_PRESET_01.Text))
         Assert.AreEqual("Night", OnUi(Function() Main.PRESETS_MENU_PRESET_01.Text))
-        Assert.AreEqual("Night", CStr(AppSettings().SLOT1_PRESET01_NAME))
+        Assert.AreEqual("Night", CStr(OnUi(Function() Settings()("SLOT1_PRESET01_NAME"))))
         Click("MASTER_PRESET_MENU_RESTORE_Click", Main.MASTER_PRESET_MENU_RESTORE)
         Assert.AreEqual("Preset #1", OnUi(Function() Main.HOME_PRESET_01.Text))
-        Assert.AreEqual("Preset #1", CStr(AppSettings().SLOT1_PRESET01_NAME))
+        Assert.AreEqual("Preset #1", CStr(OnUi(Function() Settings()("SLOT1_PRESET01_NAME"))))
     End Sub
 
     <Test>

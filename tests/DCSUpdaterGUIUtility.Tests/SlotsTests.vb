@@ -45,6 +45,10 @@ Public Class SlotsTests
         Return StandInLines(install, args).Where(Function(l) l.Split(ControlChars.Tab)(1) = name AndAlso l.Split(ControlChars.Tab)(2) = args).ToArray()
     End Function
 
+    Private Shared Function Lines(install As StandIn) As String
+        Return install.Install & vbLf & String.Join(vbLf, StandInLines(install.Install, "", 0))
+    End Function
+
     Private Function SelectSlot(main As FORM_MAIN, n As Integer) As FORM_MAIN
         CallOn(main, "MASTER_BUILD_MENU_SLOT0" & n & "_INFO", main.Controls.Find("HOME_SLOT" & n & "_BUTTON", True)(0), Mouse(MouseButtons.Left))
         WaitFor(Function() Not main.T1.IsAlive, 60)
@@ -92,12 +96,12 @@ Public Class SlotsTests
         OnUi(Sub() main.HOME_MT_MODE_TOGGLE.Checked = False)
         Assert.AreEqual("Disabled", GetValue(main, "SLOT1_MT_MODE"))
         CallOn(main, "HOME_LAUNCH_Click", main.HOME_LAUNCH, EventArgs.Empty)
-        Assert.IsNotEmpty(StandInCalls(Release.Install, "DCS.exe", "--launcher"))
+        Assert.IsNotEmpty(StandInCalls(Release.Install, "DCS.exe", "--launcher"), Lines(Release))
         CallOn(main, "HOME_LAUNCH_VR_OFF_Click", main.HOME_LAUNCH_VR_OFF, EventArgs.Empty)
-        Assert.IsNotEmpty(StandInCalls(Release.Install, "DCS.exe", "--no-launcher --force_disable_VR"))
+        Assert.IsNotEmpty(StandInCalls(Release.Install, "DCS.exe", "--no-launcher --force_disable_VR"), Lines(Release))
         CallOn(main, "HOME_LAUNCH_VR_ON_Click", main.HOME_LAUNCH_VR_ON, EventArgs.Empty)
         Dim vr = StandInLines(Release.Install, "--force_enable_VR").Where(Function(l) l.Contains(ControlChars.Tab & "--no-launcher --force_enable_VR")).ToArray()
-        Assert.IsNotEmpty(vr)
+        Assert.IsNotEmpty(vr, Lines(Release))
         StringAssert.EndsWith("bin", vr.Last().Split(ControlChars.Tab)(3).TrimEnd("\"c, "/"c))
     End Sub
 
