@@ -271,6 +271,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_LIGHT_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_LIGHT.Click
 
         THEME = "Light"
+        My.Settings.THEME_MODE = THEME
         ' Settings are saved before the restyle, so they are written even if applying the theme
         ' throws.
         My.Settings.Save()
@@ -283,6 +284,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_DARK_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_DARK.Click
 
         THEME = "Dark"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 
@@ -293,6 +295,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_EDLAUNCHER_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_EDLAUNCHER.Click
 
         THEME = "ED_LAUNCHER"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
         THEME_APPLY_FUNCTION()
@@ -302,6 +305,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_ARMY_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_ARMY.Click
 
         THEME = "Army"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 
@@ -315,6 +319,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_BAJT_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_BAJT.Click
 
         THEME = "Navy"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 
@@ -325,6 +330,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_TRON_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_TRON.Click
 
         THEME = "TRON"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 
@@ -335,6 +341,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_USAF_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_USAF.Click
 
         THEME = "USAF"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
         THEME_APPLY_FUNCTION()
@@ -344,6 +351,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_THEMATRIX_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_THEMATRIX.Click
 
         THEME = "MATRIX"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 
@@ -354,6 +362,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_MISSIONEDITOR_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_MISSIONEDITOR.Click
 
         THEME = "ED MSN EDITOR"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 
@@ -364,6 +373,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_SOFTBLUE_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_SOFTBLUE.Click
 
         THEME = "SOFT BLUE"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 
@@ -374,6 +384,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_STEEL_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_STEEL.Click
 
         THEME = "STEEL"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 
@@ -384,6 +395,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_TPSGREY_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_TPSGREY.Click
 
         THEME = "TPS"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 
@@ -394,6 +406,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_USAF_TB_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_USAF_TB.Click
 
         THEME = "THUNDERBIRDS"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 
@@ -404,6 +417,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_CLASSICUSNF_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_CLASSICUSNF.Click
 
         THEME = "USNF"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 
@@ -414,6 +428,7 @@ Partial Public Class FORM_MAIN
     Private Sub THEMES_MENU_TEAMRED_Click(sender As Object, e As EventArgs) Handles THEMES_MENU_TEAMRED.Click
 
         THEME = "TEAM RED"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 
@@ -425,6 +440,7 @@ Partial Public Class FORM_MAIN
         Handles THEMES_MENU_MASTERCHIEF117.Click
 
         THEME = "MASTERCHIEF 117"
+        My.Settings.THEME_MODE = THEME
         My.Settings.Save()
 
 

@@ -105,8 +105,7 @@ Partial Public Class FORM_MAIN
                     My.Computer.FileSystem.WriteAllText(USER_PROFILE_APP_PATH & "\ED Updater Utility v2.log", CUR_DATE & TIME & CAT_USI & "NEW LOG FILE CREATED" & NewLine, True)
                 End If
 
-                If HOME_LOG_TEXTBOX_LARGE.Visible = True _
-            And HOME_LOG_TEXTBOX_LARGE.Width = 1220 Then
+                If HOME_LOG_TEXTBOX_LARGE.Visible = True Then
                     HOME_LOG_TEXTBOX_LARGE.AppendText(NewLine & RecentLogEntry)
                 End If
             Catch ex As Exception

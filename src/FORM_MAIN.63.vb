@@ -18,8 +18,8 @@ Partial Public Class FORM_MAIN
 
     ''' <summary>
     ''' Scheduled update-all. One process check gates all twelve update-all slots, which then run
-    ''' strictly in order 1 to 12. It runs on T11, started by CHECK_AND_UPDATE_ALL_SCHEDULED, and
-    ''' sets form controls directly, as the other worker threads do.
+    ''' strictly in order 1 to 12. This method sets form controls directly, so it has to run on the
+    ''' thread that owns the form.
     ''' </summary>
     Private Sub CHECK_AND_UPDATE_ALL_SCHEDULED_FUNCTION_SUB_FUNCTION_NEW_ORDER()
 

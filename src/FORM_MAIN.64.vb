@@ -106,8 +106,11 @@ Partial Public Class FORM_MAIN
             End Try
 
 
-            ' Waits with no timeout, so "Update Complete" is logged only after the updater exits.
-            p.WaitForExit()
+            ' Waits with no timeout, so "Update Complete" is logged only after the updater exits. The
+            ' run is on the window's thread, so the wait keeps its messages (timers, paint) moving.
+            Do Until p.WaitForExit(200)
+                Application.DoEvents()
+            Loop
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & SCHEDULED_UPDATER_SLOT & " Update Complete")
         Else
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & SCHEDULED_UPDATER_SLOT & " Empty, Skipping")

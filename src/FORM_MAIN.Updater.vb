@@ -1,33 +1,31 @@
 Imports System.IO
-Imports System.Threading
 
 Partial Public Class FORM_MAIN
     Inherits MetroSet_UI.Forms.MetroSetForm
 
 #Region "UPDATE ALL"
     ''' <summary>
-    ''' Starts an update of all builds on T11, in the order set in the update-all menu, and times
-    ''' it with MASTER_UPDATE_ALL_TIMER. The worker clears SCHEDULED_UPDATER_ALL_STATUS when it is
-    ''' done, which ends the timer. FORM_MINI calls this as FORM_MAIN.CHECK_AND_UPDATE_ALL_SCHEDULED.
+    ''' Runs an update of all builds, in the order set in the update-all menu, and times it with
+    ''' MASTER_UPDATE_ALL_TIMER. The run sets form controls directly, so it stays on the window's
+    ''' thread (T11 is not used); its updater waits keep the window's messages moving. The run
+    ''' clears SCHEDULED_UPDATER_ALL_STATUS when it ends, which ends the timer. FORM_MINI calls this
+    ''' as FORM_MAIN.CHECK_AND_UPDATE_ALL_SCHEDULED.
     ''' </summary>
     Public Sub CHECK_AND_UPDATE_ALL_SCHEDULED()
-        If T11.IsAlive = False Then
-            SCHEDULED_UPDATER_ALL_STATUS = True
-            sec_upd = 0
-            min_upd = 0
-            hr_upd = 0
-            day_upd = 0
-            ' A finished Thread cannot be restarted, so each run gets a new one.
-            T11 = New Thread(AddressOf CHECK_AND_UPDATE_ALL_SCHEDULED_FUNCTION_SUB_FUNCTION_NEW_ORDER)
-            Timer_SCAN_RESET()
-            T11.Start()
-            MASTER_UPDATE_ALL_TIMER.Start()
+        If SCHEDULED_UPDATER_ALL_STATUS = True Then
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Update All Builds is Active")
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Please Wait for Update All to finish")
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "################################")
             Return
         End If
 
-        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Update All Builds is Active")
-        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Please Wait for Update All to finish")
-        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "################################")
+        SCHEDULED_UPDATER_ALL_STATUS = True
+        sec_upd = 0
+        min_upd = 0
+        hr_upd = 0
+        day_upd = 0
+        MASTER_UPDATE_ALL_TIMER.Start()
+        CHECK_AND_UPDATE_ALL_SCHEDULED_FUNCTION_SUB_FUNCTION_NEW_ORDER()
     End Sub
 
     Private Sub ADV_UPD_OPTIONS_UPDATE_ALL_BUTTON_Click(sender As Object, e As EventArgs) Handles ADV_UPD_OPTIONS_UPDATE_ALL_BUTTON.Click
@@ -205,17 +203,17 @@ Partial Public Class FORM_MAIN
     ''' local source. Stage 1 puts a copy of the updater in the destination's bin folder, stage 2
     ''' writes the local source file, stage 3 runs the copied updater on the chosen branch and waits
     ''' for it. UPDATER_MANUAL_INIT_STATUS leaves "In Progress" on every path, which stops
-    ''' MASTER_CUST_INSTALL_TIMER.
+    ''' MASTER_CUST_INSTALL_TIMER. The log and the status label are written on the window's thread.
     ''' </summary>
     Private Sub INITILIZE_INSTALL_MERGED_MULTI_THREAD()
-        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Initializing New DCS Install")
+        NEW_INSTALL_LOG(CAT_APP, "Initializing New DCS Install")
         NEW_INSTALL_INIT_STAGE1_STATUS = "Pending"
         NEW_INSTALL_INIT_STAGE2_STATUS = "Pending"
         NEW_INSTALL_INIT_STAGE3_STATUS = "Pending"
         NEW_INSTALL_STATUS_UPDATE()
 
         If NEW_INSTALL_INIT_UPDATER_STATUS = "Not Set" Or NEW_INSTALL_INIT_NEWPATH_STATUS = "Not Set" Or NEW_INSTALL_INIT_BRANCH_STATUS = "Not Set" Then
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Updater Path, New Install Path or Branch Not Set, Initialization Cancelled")
+            NEW_INSTALL_LOG(CAT_ERR, "Updater Path, New Install Path or Branch Not Set, Initialization Cancelled")
             UPDATER_MANUAL_INIT_STATUS = "Failed"
             Exit Sub
         End If
@@ -235,25 +233,25 @@ Partial Public Class FORM_MAIN
 
         Dim NEW_INSTALL_UPDATER As String = NEW_INSTALL_PATH & "\bin\" & Path.GetFileName(CStr(UPDATER_PATH))
         Try
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Initialization Stage 1: Copying Updater to " & NEW_INSTALL_PATH & "\bin")
+            NEW_INSTALL_LOG(CAT_APP, "Initialization Stage 1: Copying Updater to " & NEW_INSTALL_PATH & "\bin")
             NEW_INSTALL_INIT_STAGE1_STATUS = "In Progress"
             NEW_INSTALL_STATUS_UPDATE()
             My.Computer.FileSystem.CreateDirectory(NEW_INSTALL_PATH & "\bin")
             My.Computer.FileSystem.CopyFile(CStr(UPDATER_PATH), NEW_INSTALL_UPDATER, True)
             NEW_INSTALL_INIT_STAGE1_STATUS = "Complete"
 
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Initialization Stage 2: Local Source")
+            NEW_INSTALL_LOG(CAT_APP, "Initialization Stage 2: Local Source")
             NEW_INSTALL_INIT_STAGE2_STATUS = "In Progress"
             NEW_INSTALL_STATUS_UPDATE()
             If NEW_INSTALL_SOURCE <> "Not Configured" Then
                 My.Computer.FileSystem.WriteAllText(NEW_INSTALL_PATH & "\dcs_local_source.txt", CStr(NEW_INSTALL_SOURCE), False)
-                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Local Source TXT Generated")
+                NEW_INSTALL_LOG(CAT_NFO, "Local Source TXT Generated")
             Else
-                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "No Local Source Selected")
+                NEW_INSTALL_LOG(CAT_NFO, "No Local Source Selected")
             End If
             NEW_INSTALL_INIT_STAGE2_STATUS = "Complete"
 
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Initialization Stage 3: Running Updater, Target Branch: " & NEW_INSTALL_BRANCH)
+            NEW_INSTALL_LOG(CAT_APP, "Initialization Stage 3: Running Updater, Target Branch: " & NEW_INSTALL_BRANCH)
             NEW_INSTALL_INIT_STAGE3_STATUS = "In Progress"
             NEW_INSTALL_STATUS_UPDATE()
             Dim p As New Process
@@ -265,11 +263,11 @@ Partial Public Class FORM_MAIN
             p.WaitForExit()
             NEW_INSTALL_INIT_STAGE3_STATUS = "Complete"
 
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "New DCS Install Initialized: " & NEW_INSTALL_PATH)
+            NEW_INSTALL_LOG(CAT_APP, "New DCS Install Initialized: " & NEW_INSTALL_PATH)
             UPDATER_MANUAL_INIT_STATUS = "Complete"
         Catch ex As Exception
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "New DCS Install Initialization Failed")
+            NEW_INSTALL_LOG(CAT_ERR, "#### EXCEPTION ####")
+            NEW_INSTALL_LOG(CAT_ERR, "New DCS Install Initialization Failed")
             If NEW_INSTALL_INIT_STAGE1_STATUS = "In Progress" Then NEW_INSTALL_INIT_STAGE1_STATUS = "Failed"
             If NEW_INSTALL_INIT_STAGE2_STATUS = "In Progress" Then NEW_INSTALL_INIT_STAGE2_STATUS = "Failed"
             If NEW_INSTALL_INIT_STAGE3_STATUS = "In Progress" Then NEW_INSTALL_INIT_STAGE3_STATUS = "Failed"
@@ -304,10 +302,22 @@ Partial Public Class FORM_MAIN
         NEW_INSTALL_STATUS_UPDATE()
     End Sub
 
+    Private Sub NEW_INSTALL_LOG(CATEGORY As String, TEXT As String)
+        If InvokeRequired Then
+            Invoke(New Action(Of String, String)(AddressOf NEW_INSTALL_LOG), CATEGORY, TEXT)
+        Else
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CATEGORY & TEXT)
+        End If
+    End Sub
+
     ''' <summary>
     ''' The same six-line status the branch handlers in FORM_MAIN.59.vb build.
     ''' </summary>
     Private Sub NEW_INSTALL_STATUS_UPDATE()
+        If InvokeRequired Then
+            Invoke(New MethodInvoker(AddressOf NEW_INSTALL_STATUS_UPDATE))
+            Return
+        End If
         ADV_UPD_OPTIONS_MAN_INIT_BRANCH_STATUS.Text = "Updater Path: " & NEW_INSTALL_INIT_UPDATER_STATUS & Environment.NewLine &
                                                         "New Install Path: " & NEW_INSTALL_INIT_NEWPATH_STATUS & Environment.NewLine &
                                                         "New Install Branch: " & NEW_INSTALL_INIT_BRANCH_STATUS & Environment.NewLine &

@@ -39,6 +39,8 @@ Public Class AppsSettingsTests
                              End Sub)
         CallOn(main, "SLOT1_BUILD_SELECT")
         Assert.IsTrue(WaitFor(Function() main.BUILD_SELECTED = "True", 30), "slot 1 not selected")
+        ' The module scan the selection starts writes to the log from its own thread.
+        WaitFor(Function() Not main.T1.IsAlive, 60)
         Return main
     End Function
 
@@ -53,8 +55,9 @@ Public Class AppsSettingsTests
         OnUi(Sub() item.PerformClick())
     End Sub
 
-    Private Shared Sub Click(button As Control)
-        OnUi(Sub() CType(button, Button).PerformClick())
+    ''' <summary>Raises the control's Click as a click does, whether or not its tab is on screen.</summary>
+    Private Shared Sub Click(control As Control)
+        OnUi(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty}))
     End Sub
 
     Private Shared Function Names(lines As String()) As String()
@@ -99,11 +102,11 @@ Public Class AppsSettingsTests
     <Test>
     Public Sub J18_ExternalAppsLaunchInTheSavedOrderAroundTheSim()
         Dim install = NewInstall()
+        Dim teamspeak = AppIn(install, "ts3client_win64.exe")
         Dim first = AppIn(install, "FirstApp.exe")
         Dim last = AppIn(install, "LastApp.exe")
         Dim main = StartWithSlot1(install, Sub()
                                                Settings()("CUS_01_NAME") = "First App"
-                                               Settings()("CUS_01_PATH") = first
                                                Settings()("CUS01_PARAM") = "--first"
                                                Settings()("CUS_01_WORKDIR") = install.SavedGames
                                                Settings()("CUS_02_NAME") = "Last App"
@@ -113,7 +116,12 @@ Public Class AppsSettingsTests
                                                Settings()("APP_SETTING_EXTERNAL_APPS_ORDER_SLOT03") = "CUSTOM02"
                                                Settings()("APP_SETTING_EXTERNAL_APPS_DELAY") = "500"
                                                Settings()("EXT_APP_LAUNCH") = "True"
+                                               Settings()("TEAMSPEAKPATH") = teamspeak
                                            End Sub)
+
+        AnswerFileDialog(first)
+        Click(main.EXTERNAL_APPS_MENU_CUS01_BROWSE)
+        Assert.AreEqual(first, GetValue(main, "EXTERNAL_APPS_CUS_01_FILEPATH"))
 
         Click(main.HOME_LAUNCH)
 
@@ -124,7 +132,17 @@ Public Class AppsSettingsTests
         Assert.AreEqual(install.SavedGames, firstLine(3))
         StringAssert.Contains("Launching App in Slot 3", LogText(main))
         ' The loaded order shows in the launch order menu.
+        Click(main.SETTINGS_MANAGE_EXT_APPS_ORDER_BUTTON)
         StringAssert.EndsWith("First App", OnUi(Function() main.EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT01.Text))
+
+        ' An app found at its configured path gets its home button; the button launches it from its
+        ' folder, and clearing the path takes the button away.
+        Assert.IsTrue(OnUi(Function() main.HOME_TS_LAUNCH.Enabled))
+        Click(main.HOME_TS_LAUNCH)
+        Dim ts = StandInLines(install.Install, "ts3client_win64.exe", 20).First(Function(l) l.Contains("ts3client_win64.exe")).Split(ControlChars.Tab)
+        Assert.AreEqual(Path.GetDirectoryName(teamspeak), ts(3).TrimEnd("\"c, "/"c))
+        Click(main.EXTERNAL_APPS_MENU_TEAMSPEAK_CLEAR)
+        Assert.IsFalse(OnUi(Function() main.HOME_TS_LAUNCH.Enabled))
     End Sub
 
     '==================================================================================== J21
@@ -142,9 +160,9 @@ Public Class AppsSettingsTests
         Dim main = StartWith()
         Dim server = Serve(80, bodies, requested)
         Try
-            OnUi(Sub() main.HOME_SERVERS_DATA.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.HOME_SERVERS_DATA, {EventArgs.Empty}))
-            OnUi(Sub() main.HOME_VERSIONS_DATA.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.HOME_VERSIONS_DATA, {EventArgs.Empty}))
-            OnUi(Sub() main.HOME_TELDEVIK_VERSIONS_DATA.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.HOME_TELDEVIK_VERSIONS_DATA, {EventArgs.Empty}))
+            Click(main.HOME_SERVERS_DATA)
+            Click(main.HOME_VERSIONS_DATA)
+            Click(main.HOME_TELDEVIK_VERSIONS_DATA)
         Finally
             server.Stop()
         End Try
@@ -196,6 +214,12 @@ Public Class AppsSettingsTests
         Assert.AreEqual("User Profile Path: " & custom, OnUi(Function() main.SETTINGS_USER_PROFILE_PATH.Text))
 
         CallOn(main, "FORM_MASTER_SAVE_SETTINGS")
+        Dim exported = Path.Combine(custom, "exported.AppSettings")
+        AnswerFileDialog(exported)
+        Click(main.USER_SETTINGS_MANAGEMENT_EXPORT)
+        Dim lines = File.ReadAllLines(exported)
+        CollectionAssert.Contains(lines, "THEME_MODE,Dark")
+        CollectionAssert.Contains(lines, "APP_SETTING_USER_SCALING,1.25")
         Assert.AreEqual("1.25", Settings()("APP_SETTING_USER_SCALING"))
         Assert.AreEqual(percent / 100, CDbl(Settings()("APP_SETTING_OPACITY")), 0.01)
         Assert.AreEqual("Dark", Settings()("THEME_MODE"))
@@ -272,10 +296,10 @@ Public Class AppsSettingsTests
         Click(main.HOME_MINI_BUTTON)
         Assert.IsTrue(OnUi(Function() Mini().Visible AndAlso Not main.Visible))
 
-        OnUi(Sub() MiniButton("MINI_HOME_LAUNCH_BUTTON").PerformClick())
+        Click(MiniButton("MINI_HOME_LAUNCH_BUTTON"))
         StringAssert.Contains("--launcher", String.Join(vbLf, StandInLines(install.Install, "DCS.exe", 20)))
 
-        OnUi(Sub() MiniButton("MINI_HOME_MINI_BUTTON").PerformClick())
+        Click(MiniButton("MINI_HOME_MINI_BUTTON"))
         Assert.IsTrue(OnUi(Function() main.Visible AndAlso Not Mini().Visible))
     End Sub
 
@@ -287,8 +311,9 @@ Public Class AppsSettingsTests
         Dim opened = ShellOpens(Sub()
                                     Click(main.HELP_MENU_MANUAL)
                                     Click(main.DONATE_LINKS_MENU_YOUTUBE)
+                                    Click(main.TELDEVIK_PRODUCT_LIVERY_EDPACK_SHOP_BUTTON)
                                 End Sub)
-        CollectionAssert.AreEqual({"https://manual.example/user-guide", "https://www.youtube.com/@TellaToSimulations"}, opened)
+        CollectionAssert.AreEqual({"https://manual.example/user-guide", "https://www.youtube.com/@TellaToSimulations", "https://www.digitalcombatsimulator.com/en/files/3302267/"}, opened)
     End Sub
 
     '==================================================================================== faults
@@ -328,6 +353,7 @@ Public Class AppsSettingsTests
 
         main = Start(AddressOf LocalServers)
         Assert.AreEqual("CUSTOM02", GetValue(main, "EXTERNAL_APPS_ORDER_SLOT04"))
+        Click(main.SETTINGS_MANAGE_EXT_APPS_ORDER_BUTTON)
         StringAssert.EndsWith("Order App", OnUi(Function() main.EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT04.Text))
         ' Hovering the slot ticks its app, and only that app, in the items menu.
         CallOn(main, "EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT04_MouseHover", main.EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT04, EventArgs.Empty)
@@ -361,7 +387,8 @@ Public Class AppsSettingsTests
 
     <Test>
     Public Sub AScaleSavedEarlierIsAppliedAtStart()
-        Dim designWidth = OnUi(Function() StartWith().HOME_LAUNCH.Width)
+        Dim unscaled = StartWith()
+        Dim designWidth = OnUi(Function() unscaled.HOME_LAUNCH.Width)
         Dim main = StartWith(Sub() Settings()("APP_SETTING_USER_SCALING") = "1.50")
         Assert.AreEqual(CInt(designWidth * 1.5), OnUi(Function() main.HOME_LAUNCH.Width), 1)
         Assert.AreEqual(15.0, OnUi(Function() main.HOME_LAUNCH.Font.Size), 0.01)
@@ -388,16 +415,38 @@ Public Class AppsSettingsTests
         Return CType(Mini().GetType().GetProperty(name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Mini()), Button)
     End Function
 
-    ''' <summary>Answers the next input box on the UI thread with the given text and OK.</summary>
+    ''' <summary>Answers the next input box (a plain form with a text box under Mono) with the given text and OK.</summary>
     Private Shared Sub AnswerInputBox(text As String)
         OnUi(Sub()
                  Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
                  AddHandler timer.Tick, Sub()
                                             For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                If open.GetType().Name.Contains("InputBox") Then
+                                                If open.GetType() Is GetType(Form) AndAlso open.Controls.OfType(Of TextBox)().Any() Then
                                                     timer.Stop()
                                                     open.Controls.OfType(Of TextBox)().First().Text = text
                                                     open.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                                End If
+                                            Next
+                                        End Sub
+                 timer.Start()
+             End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next file dialog with the given full path. Under Mono a file dialog is shown in a
+    ''' form that keeps its dialog in "owner"; its file name box and Open/Save button are set and pressed.
+    ''' </summary>
+    Private Shared Sub AnswerFileDialog(fullPath As String)
+        OnUi(Sub()
+                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+                 AddHandler timer.Tick, Sub()
+                                            For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                Dim ownerField = open.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                                Dim dialog = If(ownerField Is Nothing, Nothing, TryCast(ownerField.GetValue(open), FileDialog))
+                                                If dialog IsNot Nothing Then
+                                                    timer.Stop()
+                                                    CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), ComboBox).Text = fullPath
+                                                    CType(GetType(FileDialog).GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), Button).PerformClick()
                                                 End If
                                             Next
                                         End Sub
@@ -430,5 +479,23 @@ Public Class AppsSettingsTests
         If Not File.Exists(log) Then Return New String() {}
         Return File.ReadAllLines(log).Select(Function(l) l.Split(ControlChars.Tab)(2)).ToArray()
     End Function
+
+End Class
+
+''' <summary>
+''' The startup routine pings the network panel's servers (NEWNET_DETECT). Before any test starts the
+''' window, the four server settings are pointed at this machine and saved, so no test reaches
+''' outside it; a test that resets the settings points them here again (see LocalServers).
+''' </summary>
+<SetUpFixture>
+Public Class LocalServersSetUp
+
+    <OneTimeSetUp>
+    Public Sub PointServersAtThisMachine()
+        For Each name In {"NETWORK_EXTERNAL_HOST", "NETWORK_EDMASTER_HOST", "NETWORK_CDNMASTER_HOST", "NETWORK_TELDEVIK_HOST"}
+            Settings()(name) = "127.0.0.1"
+        Next
+        Settings().Save()
+    End Sub
 
 End Class

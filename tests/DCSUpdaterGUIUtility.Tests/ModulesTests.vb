@@ -104,6 +104,20 @@ Public Class ModulesTests
     End Sub
 
     <Test>
+    Public Sub ATilesMenuAndInfoPanelShowTheModule()
+        Dim main = StartSelected()
+        CallOn(main, "MODULES_ROTARYWING_UH1H_MODULE_INFO", main.MODULES_ROTARYWING_UH1H_BUTTON_MAIN, Mouse(MouseButtons.Right))
+        StringAssert.Contains("Opening Module Menu for DCS: UH-1H Huey", LogText(main))
+        Assert.IsTrue(OnUi(Function() main.MODULE_MENU_INSTALL.Enabled))
+        OnUi(Sub() main.MODULE_MAIN_MENU.Close())
+        ShowPage(main.MODULES_THEATER_CAUCASUS_BUTTON_MAIN)
+        OnUi(Sub() main.MODULES_THEATER_CAUCASUS_BUTTON_MAIN.Focus())
+        CallOn(main, "MODULES_THEATER_CAUCASUS_MODULE_INFO", main.MODULES_THEATER_CAUCASUS_BUTTON_MAIN, Mouse(MouseButtons.Left))
+        Assert.AreEqual("DCS: Caucasus Theater (2.5 Remaster) | Eagle Dynamics", OnUi(Function() main.MODULE_INFO_TITLE.Text))
+        Assert.AreEqual("INSTALLED", OnUi(Function() main.MODULE_INFO_STATE.Text))
+    End Sub
+
+    <Test>
     Public Sub SeveralCheckedTilesGoToTheUpdaterInOneCall()
         Dim main = StartSelected()
         ' Nothing checked: nothing starts.

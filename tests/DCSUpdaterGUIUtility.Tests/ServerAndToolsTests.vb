@@ -138,13 +138,24 @@ Public Class ServerAndToolsTests
         StringAssert.Contains("Imported Server", OnUi(Function() main.SERVER_SETTINGS_IMPORT_TEXTBOX.Text))
     End Sub
 
+    <Test>
+    Public Sub TheServerEditorReadsTheFileOfTheSelectedProfileEvenIfItCameAfterTheSelection()
+        Dim settingsFile = SgFile("Config", "serverSettings.lua")
+        Dim content = File.ReadAllText(settingsFile)
+        File.Delete(settingsFile)
+        Dim main = StartOnSlot1()
+        File.WriteAllText(settingsFile, content.Replace("Stand-in Server", "Later Server"))
+        SelectMainTab(main, "TAB_CONTROL_MAIN_SERVER_SETTINGS")
+        Assert.AreEqual("Later Server", OnUi(Function() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
+    End Sub
+
     ''' <summary>Answers the program's file dialogs with Cancel until disposed.</summary>
     Private Shared Function CancelFileDialogs(main As FORM_MAIN) As IDisposable
         Dim timer = OnUi(Function()
                              Dim t As New System.Windows.Forms.Timer With {.Interval = 200}
                              AddHandler t.Tick, Sub()
                                                     For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                        If open.GetType().FullName.Contains("FileDialog") Then open.DialogResult = DialogResult.Cancel
+                                                        If open.GetType().FullName.Contains("CommonDialog") Then open.DialogResult = DialogResult.Cancel
                                                     Next
                                                 End Sub
                              t.Start()

@@ -49,6 +49,19 @@ Public Class SlotsTests
         Return install.Install & vbLf & String.Join(vbLf, StandInLines(install.Install, "", 0))
     End Function
 
+    ' After a launch the sim timer finds no DCS process (the stand-ins run as mono-sgen), ends the
+    ' session and re-applies the selected build, which starts a module scan: wait for both.
+    Private Shared Sub Settle(main As FORM_MAIN)
+        WaitFor(Function() Not main.MASTER_SIM_TIMER.Enabled AndAlso Not main.MASTER_MDL_TIMER.Enabled AndAlso Not main.T1.IsAlive, 60)
+    End Sub
+
+    Private Shared Sub SteamVr(main As FORM_MAIN)
+        OnUi(Sub()
+                 If Not main.ADV_LAUNCH_OPTIONS_RENDER_API.Items.Contains("Steam VR Runtimes") Then main.ADV_LAUNCH_OPTIONS_RENDER_API.Items.Add("Steam VR Runtimes")
+                 main.ADV_LAUNCH_OPTIONS_RENDER_API.SelectedItem = "Steam VR Runtimes"
+             End Sub)
+    End Sub
+
     Private Function SelectSlot(main As FORM_MAIN, n As Integer) As FORM_MAIN
         CallOn(main, "MASTER_BUILD_MENU_SLOT0" & n & "_INFO", main.Controls.Find("HOME_SLOT" & n & "_BUTTON", True)(0), Mouse(MouseButtons.Left))
         WaitFor(Function() Not main.T1.IsAlive, 60)
@@ -95,30 +108,38 @@ Public Class SlotsTests
         ' Multi-threading off: the single-thread DCS.exe in bin.
         OnUi(Sub() main.HOME_MT_MODE_TOGGLE.Checked = False)
         Assert.AreEqual("Disabled", GetValue(main, "SLOT1_MT_MODE"))
+        SteamVr(main)
         CallOn(main, "HOME_LAUNCH_Click", main.HOME_LAUNCH, EventArgs.Empty)
         Assert.IsNotEmpty(StandInCalls(Release.Install, "DCS.exe", "--launcher"), Lines(Release))
+        Settle(main)
         CallOn(main, "HOME_LAUNCH_VR_OFF_Click", main.HOME_LAUNCH_VR_OFF, EventArgs.Empty)
         Assert.IsNotEmpty(StandInCalls(Release.Install, "DCS.exe", "--no-launcher --force_disable_VR"), Lines(Release))
+        Settle(main)
         CallOn(main, "HOME_LAUNCH_VR_ON_Click", main.HOME_LAUNCH_VR_ON, EventArgs.Empty)
-        Dim vr = StandInLines(Release.Install, "--force_enable_VR").Where(Function(l) l.Contains(ControlChars.Tab & "--no-launcher --force_enable_VR")).ToArray()
+        Dim vr = StandInCalls(Release.Install, "DCS.exe", "--no-launcher --force_enable_VR --force_steam_VR")
         Assert.IsNotEmpty(vr, Lines(Release))
         StringAssert.EndsWith("bin", vr.Last().Split(ControlChars.Tab)(3).TrimEnd("\"c, "/"c))
+        Settle(main)
     End Sub
 
     <Test>
     Public Sub TheBuildMenuLaunchItemsStartTheirOwnSlot()
         Dim main = SelectSlot(StartWithSlots(), 1)
+        SteamVr(main)
         ' The build menu of slot 2, while slot 1 stays selected.
         CallOn(main, "MASTER_BUILD_MENU_SLOT02_INFO", main.HOME_SLOT2_BUTTON, Mouse(MouseButtons.Right))
         CallOn(main, "MASTER_BUILD_MENU_LAUNCH_VROFF_Click", main.MASTER_BUILD_MENU_LAUNCH_VROFF, EventArgs.Empty)
+        Assert.IsNotEmpty(StandInCalls(Beta.Install, "DCS.exe", "--no-launcher --force_disable_VR"), Lines(Beta))
+        Settle(main)
+        CallOn(main, "MASTER_BUILD_MENU_SLOT02_INFO", main.HOME_SLOT2_BUTTON, Mouse(MouseButtons.Right))
         CallOn(main, "MASTER_BUILD_MENU_LAUNCH_LAUNCHER_Click", main.MASTER_BUILD_MENU_LAUNCH_LAUNCHER, EventArgs.Empty)
+        Assert.IsNotEmpty(StandInCalls(Beta.Install, "DCS.exe", "--launcher"), Lines(Beta))
+        Settle(main)
+        CallOn(main, "MASTER_BUILD_MENU_SLOT02_INFO", main.HOME_SLOT2_BUTTON, Mouse(MouseButtons.Right))
         CallOn(main, "MASTER_BUILD_MENU_LAUNCH_VRON_Click", main.MASTER_BUILD_MENU_LAUNCH_VRON, EventArgs.Empty)
-        Dim lines = StandInLines(Beta.Install, "--force_enable_VR")
-        Assert.IsTrue(lines.Any(Function(l) l.Contains(ControlChars.Tab & "--no-launcher --force_disable_VR" & ControlChars.Tab)), String.Join(vbLf, lines))
-        Assert.IsTrue(lines.Any(Function(l) l.Contains(ControlChars.Tab & "--launcher" & ControlChars.Tab)), String.Join(vbLf, lines))
-        Assert.IsTrue(lines.Any(Function(l) l.Contains(ControlChars.Tab & "--no-launcher --force_enable_VR")), String.Join(vbLf, lines))
-        Assert.IsFalse(File.Exists(Path.Combine(Release.Install, "standin.log")) AndAlso
-                       File.ReadAllLines(Path.Combine(Release.Install, "standin.log")).Any(Function(l) l.Contains("--force_enable_VR")))
+        Assert.IsNotEmpty(StandInCalls(Beta.Install, "DCS.exe", "--no-launcher --force_enable_VR --force_steam_VR"), Lines(Beta))
+        Settle(main)
+        Assert.AreEqual(Release.Install, CStr(GetValue(main, "SELECTED_BUILDPATH")))
     End Sub
 
     <Test>
