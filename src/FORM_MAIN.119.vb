@@ -13,7 +13,7 @@ Partial Public Class FORM_MAIN
         Try
             ' Every read below uses SERVER_OPTIONS_EDITOR_SERVERSCANFILE, set here to the file the
             ' existence check looks at.
-            REM reverted
+            SERVER_OPTIONS_EDITOR_SERVERSCANFILE = SELECTED_SAVEGPATH & "\Config\serverSettings.lua"
             If My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\serverSettings.lua") = True Then
                 'Start Up App Status
                 HOME_APP_STATUS.Text = "APP STATUS: SCANNING SERVER VALUES..."

@@ -68,7 +68,6 @@ Partial Public Class FORM_MAIN
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Localization Not Detected")
         End Try
-        BUILD_NAMES_UPDATE()
         PRESET_NAMES()
         Try
             CHECK_SIM_PRESETS()
@@ -93,6 +92,7 @@ Partial Public Class FORM_MAIN
         CHECK_UPDATER_RUNNING()
         CHECK_SERVER_RUNNING()
         CHECK_APP_THREADS()
+        ' The slot scan ends with BUILD_NAMES_UPDATE, which restores the selected slot.
         FOLDER_SCAN_AND_VERIFY()
         MASTER_CLOCK_TIMER.Start()
     End Sub

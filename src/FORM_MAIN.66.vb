@@ -27,7 +27,7 @@ Partial Public Class FORM_MAIN
         If SERVER_SETTINGS_DEDSERV_VRRENDERING_SWITCH.Switched = False Then
             LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " --force_disable_VR"
         End If
-        If SERVER_SETTINGS_DEDSERV_WEBGUIMODE_SWITCH.Switched = False Then
+        If SERVER_SETTINGS_DEDSERV_WEBGUIMODE_SWITCH.Switched = True Then
             LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " --webgui"
         End If
         If SERVER_SETTINGS_DEDSERV_CUSTWRITE_SWITCH.Switched = True Then
@@ -125,7 +125,7 @@ Partial Public Class FORM_MAIN
         If SERVER_SETTINGS_DEDSERV_VRRENDERING_SWITCH.Switched = False Then
             LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " --force_disable_VR"
         End If
-        If SERVER_SETTINGS_DEDSERV_WEBGUIMODE_SWITCH.Switched = False Then
+        If SERVER_SETTINGS_DEDSERV_WEBGUIMODE_SWITCH.Switched = True Then
             LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " --webgui"
         End If
         If SERVER_SETTINGS_DEDSERV_CUSTWRITE_SWITCH.Switched = True Then
@@ -217,10 +217,10 @@ Partial Public Class FORM_MAIN
                     DCS_Server_Launcher.StartInfo.WorkingDirectory = SELECTED_BUILDPATH_NOW & "\bin-mt\"
                 End If
             ElseIf SELECTED_SIM_LAUNCHER_MT_MODE = "Not Set" Then
-                DCS_Server_Launcher.StartInfo.FileName = SELECTED_SIM_LAUNCHER_ST
+                DCS_Server_Launcher.StartInfo.FileName = SELECTED_BUILDPATH_NOW & SELECTED_SIM_LAUNCHER_ST_NOW
                 DCS_Server_Launcher.StartInfo.WorkingDirectory = SELECTED_BUILDPATH_NOW & "\bin\"
             Else
-                DCS_Server_Launcher.StartInfo.FileName = SELECTED_SIM_LAUNCHER_ST
+                DCS_Server_Launcher.StartInfo.FileName = SELECTED_BUILDPATH_NOW & SELECTED_SIM_LAUNCHER_ST_NOW
                 DCS_Server_Launcher.StartInfo.WorkingDirectory = SELECTED_BUILDPATH_NOW & "\bin\"
             End If
 

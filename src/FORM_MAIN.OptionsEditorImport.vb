@@ -29,8 +29,8 @@ Partial Public Class FORM_MAIN
         End If
 
         ' Only the preset file's existence is checked here. The values applied come from the
-        ' GAME_OPTIONS_EDITOR_..._IMPORT fields, so those must already hold the preset's contents before this
-        ' method runs.
+        ' GAME_OPTIONS_EDITOR_..._IMPORT fields, so PRESET_EDITOR_IMPORT_SCAN must have filled them
+        ' before this method runs.
         If My.Computer.FileSystem.FileExists(
                     GAME_OPTIONS_EDITOR_IMPORT_PRESET_FILE) Then
             'CHECK IF FILE EXIST
@@ -297,8 +297,8 @@ Partial Public Class FORM_MAIN
                 Catch ex As Exception
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Import Upscaling Sharpness")
                 End Try
-                ' The DLSS mode is applied only when SYS_HARDWARE_RTX_ENABLED is set. Otherwise the DLSS list
-                ' keeps its current value even if the preset holds one.
+                ' The DLSS mode is applied only when SYS_HARDWARE_RTX_ENABLED is set. Otherwise the
+                ' DLSS list keeps its current value even if the preset holds one.
                 If SYS_HARDWARE_RTX_ENABLED Then
                     Try
                         ' The DLSS mode is compared as the strings "0" to "4", not as numbers. "0"
@@ -618,8 +618,9 @@ Partial Public Class FORM_MAIN
 
 #Region "Import LUA PRESET"
 
-            ' Birds, VR, cameras and F10 map options are applied only when GAME_OPTIONS_EDITOR_IMPORT_FULL_LUA_PRESET
-            ' is True. When it is False, those controls keep whatever values they already show.
+            ' Birds, VR, cameras, F10 map, audio, difficulty and miscellaneous options are applied
+            ' only when GAME_OPTIONS_EDITOR_IMPORT_FULL_LUA_PRESET is True. When it is False, those
+            ' controls keep whatever values they already show.
             If GAME_OPTIONS_EDITOR_IMPORT_FULL_LUA_PRESET = True Then
                 Try
                     ' The birds density is divided by 10 to get the bar position. For example, 250

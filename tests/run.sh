@@ -8,6 +8,7 @@ dotnet build tests/DCSUpdaterGUIUtility.Tests/DCSUpdaterGUIUtility.Tests.vbproj 
 runner="$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/nunit.consolerunner/3.16.3/tools)/nunit3-console.exe"
 home="$(mktemp -d)"
 status=0
+export TESTS_REPO="$PWD"
 HOME="$home" USERPROFILE="$home" MONO_IOMAP=all timeout 3600 xvfb-run -a -s '-screen 0 1600x1000x24' \
     mono "$runner" "$out/DCSUpdaterGUIUtility.Tests.dll" --inprocess --noheader --work="$out" "$@" || status=$?
 python3 - "$out/TestResult.xml" <<'PY'

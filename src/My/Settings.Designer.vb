@@ -1421,7 +1421,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("www.digitalcombatsimulator.com")>  _
         Public Property NETWORK_CDNMASTER_HOST() As String
             Get
                 Return CType(Me("NETWORK_CDNMASTER_HOST"),String)
@@ -1433,7 +1433,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("updates.digitalcombatsimulator.com")>  _
         Public Property NETWORK_EDMASTER_HOST() As String
             Get
                 Return CType(Me("NETWORK_EDMASTER_HOST"),String)
@@ -1445,7 +1445,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("store.steampowered.com")>  _
         Public Property NETWORK_EXTERNAL_HOST() As String
             Get
                 Return CType(Me("NETWORK_EXTERNAL_HOST"),String)
@@ -1457,7 +1457,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("versions.example")>  _
         Public Property NETWORK_TELDEVIK_HOST() As String
             Get
                 Return CType(Me("NETWORK_TELDEVIK_HOST"),String)

@@ -27,7 +27,7 @@ Public Module Harness
 
     Public ReadOnly Property RepoDir As String
         Get
-            Dim folder = TestDir
+            Dim folder = If(Environment.GetEnvironmentVariable("TESTS_REPO"), TestDir)
             Do Until File.Exists(Path.Combine(folder, "stubs", "make-standin.sh"))
                 folder = Path.GetDirectoryName(folder)
             Loop

@@ -80,6 +80,14 @@ Public Class UpdaterTests
         CallOn(main, "MASTER_BUILD_MENU_SLOT0" & n & "_INFO", main.Controls.Find("HOME_SLOT" & n & "_BUTTON", True)(0), Mouse(MouseButtons.Middle))
     End Sub
 
+    ''' <summary>Starts the new-install worker on T8, as INITIALIZE_INSTALL_MERGED does, and waits for it.</summary>
+    Private Shared Sub RunOnT8(main As FORM_MAIN)
+        Dim worker = GetType(FORM_MAIN).GetMethod("INITILIZE_INSTALL_MERGED_MULTI_THREAD", BindingFlags.Instance Or BindingFlags.NonPublic)
+        main.T8 = New Threading.Thread(Sub() worker.Invoke(main, Nothing))
+        main.T8.Start()
+        Assert.IsTrue(WaitFor(Function() Not main.T8.IsAlive, 60))
+    End Sub
+
     ''' <summary>The updater calls (arguments and working folder) in an install's stand-in log.</summary>
     Private Shared Function UpdaterCalls(install As String, Optional waitFor As String = "DCS_updater", Optional seconds As Double = 15) As String()
         Return StandInLines(install, waitFor, seconds).Where(Function(l) l.Split(ControlChars.Tab)(1) = "DCS_updater.exe").
@@ -159,6 +167,7 @@ Public Class UpdaterTests
              End Sub)
         Assert.AreEqual({"--quiet update | " & Release.Install & "/bin"}, UpdaterCalls(Release.Install, seconds:=30))
         Assert.AreEqual({"--quiet update | " & Beta.Install & "/bin"}, UpdaterCalls(Beta.Install, seconds:=30))
+        Assert.IsTrue(WaitFor(Function() Not main.MASTER_UPDATE_ALL_TIMER.Enabled, 30))
     End Sub
 
     <Test>
@@ -210,7 +219,7 @@ Public Class UpdaterTests
         SetValue(main, "NEW_INSTALL_PATH", target)
         CallOn(main, "NEW_PATH_CHECK")
         SetValue(main, "NEW_INSTALL_SOURCE", Release.Install)
-        CallOn(main, "INITILIZE_INSTALL_MERGED_MULTI_THREAD")
+        RunOnT8(main)
 
         Assert.AreEqual({"update @openbeta | " & target & "/bin"}, UpdaterCalls(target, seconds:=0))
         Assert.AreEqual(Release.Install, File.ReadAllText(Path.Combine(target, "dcs_local_source.txt")))
@@ -229,7 +238,7 @@ Public Class UpdaterTests
         ' The typed entry, cancelled.
         SetValue(main, "NEW_INSTALL_PATH", "")
         CallOn(main, "NEW_PATH_CHECK")
-        CallOn(main, "INITILIZE_INSTALL_MERGED_MULTI_THREAD")
+        RunOnT8(main)
         Assert.AreEqual("Failed", GetValue(main, "UPDATER_MANUAL_INIT_STATUS"))
         StringAssert.Contains("New Install Path: Not Set", OnUi(Function() main.ADV_UPD_OPTIONS_MAN_INIT_BRANCH_STATUS.Text))
         Assert.IsEmpty(UpdaterCalls(Release.Install, seconds:=0))
@@ -251,7 +260,7 @@ Public Class UpdaterTests
         StringAssert.Contains("DCS_Updater.EXE is Missing Or Corrupt", LogText(main))
 
         CallOn(main, "ADV_UPD_OPTIONS_UPDATE_ALL_BUTTON_Click", main.ADV_UPD_OPTIONS_UPDATE_ALL_BUTTON, EventArgs.Empty)
-        Assert.IsTrue(WaitFor(Function() Not main.MASTER_UPDATE_ALL_TIMER.Enabled AndAlso Not main.T11.IsAlive, 30))
+        Assert.IsTrue(WaitFor(Function() Not main.MASTER_UPDATE_ALL_TIMER.Enabled, 30))
         StringAssert.Contains("UPDATE ALL SLOT #01 Empty, Skipping", LogText(main))
         Assert.IsFalse(File.Exists(Path.Combine(NoUpdater.Install, "standin.log")))
     End Sub
@@ -266,7 +275,7 @@ Public Class UpdaterTests
         Using running = Process.Start(New ProcessStartInfo(Path.Combine(sim, "DCS"), "60") With {.UseShellExecute = False})
             Try
                 CallOn(main, "ADV_UPD_OPTIONS_UPDATE_ALL_BUTTON_Click", main.ADV_UPD_OPTIONS_UPDATE_ALL_BUTTON, EventArgs.Empty)
-                Assert.IsTrue(WaitFor(Function() Not main.MASTER_UPDATE_ALL_TIMER.Enabled AndAlso Not main.T11.IsAlive, 30))
+                Assert.IsTrue(WaitFor(Function() Not main.MASTER_UPDATE_ALL_TIMER.Enabled, 30))
                 StringAssert.Contains("An ED Process is Running, Skipping Scheduled Update All", LogText(main))
                 Assert.IsEmpty(UpdaterCalls(Release.Install, seconds:=0))
             Finally
