@@ -134,6 +134,7 @@ Public Class AppsSettingsTests
         ' The loaded order shows in the launch order menu.
         Click(main.SETTINGS_MANAGE_EXT_APPS_ORDER_BUTTON)
         StringAssert.EndsWith("First App", OnUi(Function() main.EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT01.Text))
+        OnUi(Sub() main.EXTERNAL_APPS_LAUNCH_SETTINGS.Close())
 
         ' An app found at its configured path gets its home button; the button launches it from its
         ' folder, and clearing the path takes the button away.
@@ -355,6 +356,7 @@ Public Class AppsSettingsTests
         Assert.AreEqual("CUSTOM02", GetValue(main, "EXTERNAL_APPS_ORDER_SLOT04"))
         Click(main.SETTINGS_MANAGE_EXT_APPS_ORDER_BUTTON)
         StringAssert.EndsWith("Order App", OnUi(Function() main.EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT04.Text))
+        OnUi(Sub() main.EXTERNAL_APPS_LAUNCH_SETTINGS.Close())
         ' Hovering the slot ticks its app, and only that app, in the items menu.
         CallOn(main, "EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT04_MouseHover", main.EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT04, EventArgs.Empty)
         Dim ticked = OnUi(Function() main.EXTERNAL_APPS_LAUNCH_ITEMS.Items.OfType(Of ToolStripMenuItem)().Where(Function(i) i.Checked).Select(Function(i) i.Name).ToArray())

@@ -36,9 +36,13 @@ Public Module Harness
     End Property
 
     Private Sub EnsureUi()
-        If Host IsNot Nothing Then Return
+        If Host IsNot Nothing AndAlso UiThread.IsAlive Then Return
         Dim ready As New ManualResetEvent(False)
         UiThread = New Thread(Sub()
+                                  ' An exception in an event handler is reported, as the program's
+                                  ' unhandled-exception dialog would, and the message loop goes on.
+                                  Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
+                                  AddHandler Application.ThreadException, Sub(sender, e) Console.WriteLine("Exception on the UI thread: " & e.Exception.ToString())
                                   Host = New Control()
                                   Host.CreateControl()
                                   Dim h = Host.Handle
@@ -104,6 +108,7 @@ Public Module Harness
     ''' the default instance (its Load runs the startup routine) and waits for the slot scan to end.
     ''' </summary>
     Public Function Start(Optional configure As Action = Nothing) As FORM_MAIN
+        WaitForStandInsToExit()
         Dim main = OnUi(Function()
                             Dim myForms = Forms()
                             Dim formsType = myForms.GetType()
@@ -132,6 +137,25 @@ Public Module Harness
         Dim settingsType = GetType(FORM_MAIN).Assembly.GetType("DCS_Updater_GUI_Utility.My.MySettings")
         Return CType(settingsType.GetProperty("Default", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Static).GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
     End Function
+
+    ''' <summary>
+    ''' Under Mono a process's name is read when asked for, so the program's process checks throw
+    ''' when a process ends while they walk the list; earlier tests' stand-ins are let end first.
+    ''' </summary>
+    Private Sub WaitForStandInsToExit()
+        Dim until = DateTime.Now.AddSeconds(15)
+        Do While DateTime.Now < until
+            Dim running = Directory.GetDirectories("/proc").Any(Function(d)
+                                                                     Try
+                                                                         Return File.ReadAllText(Path.Combine(d, "cmdline")).Contains("standin-")
+                                                                     Catch ex As Exception
+                                                                         Return False
+                                                                     End Try
+                                                                 End Function)
+            If Not running Then Return
+            Thread.Sleep(200)
+        Loop
+    End Sub
 
     ''' <summary>Calls a member of the form (private ones too) on the UI thread.</summary>
     Public Function CallOn(target As Object, name As String, ParamArray args() As Object) As Object

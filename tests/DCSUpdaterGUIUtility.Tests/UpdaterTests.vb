@@ -129,7 +129,9 @@ Public Class UpdaterTests
                  main.MASTER_BUILD_MENU_UPDATE_CUSTOM_BRANCH.Text = "release"
              End Sub)
         CallOn(main, "MASTER_BUILD_MENU_UPDATE_CUSTOM_Click", main.MASTER_BUILD_MENU_UPDATE_CUSTOM_LAUNCH, EventArgs.Empty)
-        CollectionAssert.AreEqual({"update 2.9.9.2280@release | " & Beta.Install & "/bin"}, UpdaterCalls(Beta.Install))
+        Dim calls = UpdaterCalls(Beta.Install)
+        Dim log = LogText(main)
+        CollectionAssert.AreEqual({"update 2.9.9.2280@release | " & Beta.Install & "/bin"}, calls, log.Substring(Math.Max(0, log.Length - 3000)))
     End Sub
 
     <Test>
