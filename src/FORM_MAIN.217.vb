@@ -26,11 +26,7 @@ Partial Public Class FORM_MAIN
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "[[ Session Start | " & Format(Now, "MM/dd/yyy") & " | " & TIME & " Local Time ]]")
         If THEME = "" Then THEME = "Light"
         THEME_APPLY_FUNCTION()
-        APP_SETTINGS_SCALE = My.Settings.APP_SETTING_USER_SCALING
-        If APP_SETTINGS_SCALE <> "" And APP_SETTINGS_SCALE <> "1.00" Then
-            NEWSCALE = APP_SETTINGS_SCALE
-            APP_SCALE_APPLY()
-        End If
+        If My.Settings.APP_SETTING_USER_SCALING <> "" Then APP_SCALE_SELECT(My.Settings.APP_SETTING_USER_SCALING)
         STARTUP_HARDWARE_SCAN()
         STARTUP_VERSION_CHECK()
         STARTUP_ROUTINE()

@@ -144,7 +144,7 @@ Partial Public Class FORM_MAIN
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Launching SIM in ST Mode")
                     Dim SHELL_ST_CMD As New Process()
                     SHELL_ST_CMD.StartInfo.UseShellExecute = True
-                    SHELL_ST_CMD.StartInfo.Arguments = LAUNCHER_STATUS & SELECTED_VR_MODE_NOW & " " & SELECTED_BUILD_PARAM           ''PARAMS ARE INSIDE SELECTED BUILD PARAM
+                    SHELL_ST_CMD.StartInfo.Arguments = LAUNCHER_STATUS & " " & SELECTED_VR_MODE_NOW & " " & SELECTED_BUILD_PARAM           ''PARAMS ARE INSIDE SELECTED BUILD PARAM
 
                     SHELL_ST_CMD.StartInfo.FileName = SELECTED_BUILDPATH_NOW & SELECTED_SIM_LAUNCHER_ST_NOW
 
@@ -184,7 +184,7 @@ Partial Public Class FORM_MAIN
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Launching SIM in ST Mode")
                     Dim SHELL_ST_CMD As New Process()
                     SHELL_ST_CMD.StartInfo.UseShellExecute = True
-                    SHELL_ST_CMD.StartInfo.Arguments = LAUNCHER_STATUS & SELECTED_VR_MODE_NOW      ''' DID CONVERT TO SHELL, KILLS CPU ???? Dont know why.
+                    SHELL_ST_CMD.StartInfo.Arguments = LAUNCHER_STATUS & " " & SELECTED_VR_MODE_NOW      ''' DID CONVERT TO SHELL, KILLS CPU ???? Dont know why.
 
                     SHELL_ST_CMD.StartInfo.FileName = SELECTED_BUILDPATH_NOW & SELECTED_SIM_LAUNCHER_ST_NOW
                     SHELL_ST_CMD.StartInfo.WorkingDirectory = SELECTED_BUILDPATH_NOW & "\bin\"

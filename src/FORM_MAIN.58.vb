@@ -161,10 +161,9 @@ Partial Public Class FORM_MAIN
     End Sub
     ''' <summary>
     ''' The first checked slot wins. If no slot is checked, nothing changes, but settings are still
-    ''' saved. This handler also runs on edits to MASTER_BUILD_MENU_LAUNCH_PARAMETERS_VALUE, yet it
-    ''' always reads ADV_LAUNCH_OPTIONS_LAUNCH_PARAMS_TEXTBOX.
+    ''' saved. Edits in the build menu's box are kept by the handler below.
     ''' </summary>
-    Private Sub ADV_LAUNCH_OPTIONS_LAUNCH_PARAMS_TEXTBOX_TextChanged(Sennder As System.Object, e As System.EventArgs) Handles ADV_LAUNCH_OPTIONS_LAUNCH_PARAMS_TEXTBOX.TextChanged, MASTER_BUILD_MENU_LAUNCH_PARAMETERS_VALUE.TextChanged
+    Private Sub ADV_LAUNCH_OPTIONS_LAUNCH_PARAMS_TEXTBOX_TextChanged(Sennder As System.Object, e As System.EventArgs) Handles ADV_LAUNCH_OPTIONS_LAUNCH_PARAMS_TEXTBOX.TextChanged
         If BUILDS_MENU_SLOT_01.Checked = True Then
             SLOT01_PARAMS = ADV_LAUNCH_OPTIONS_LAUNCH_PARAMS_TEXTBOX.Text
             SELECTED_LAUNCHER_PARAMS = SLOT01_PARAMS

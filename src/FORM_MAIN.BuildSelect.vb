@@ -170,7 +170,7 @@ Partial Public Class FORM_MAIN
             ' SELECTED_LAUNCHER, SELECTED_UPDATER and SELECTED_MODELVIEWER first get the slot's
             ' relative values; each is replaced by the full path only if its file is found below.
             SELECTED_BUILDPATH = SLOT_BUILDPATH
-            SELECTED_BUILDVERS = SLOT_BUILDVERSION
+            SELECTED_BUILDVERS = Nothing
             SELECTED_SAVEGPATH = SLOT_SGPATH
             SELECTED_LAUNCHER = SLOT_LAUNCHER
             SELECTED_UPDATER = SLOT_UPDATER
@@ -195,6 +195,9 @@ Partial Public Class FORM_MAIN
             If My.Computer.FileSystem.FileExists(SLOT_BUILDPATH & SLOT_LAUNCHER) Then
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "ED Sim Detected: " & SLOT_BUILDVERSION)
                 SELECTED_LAUNCHER = SLOT_BUILDPATH & SLOT_LAUNCHER
+                ' The version is kept only with its launcher: the editors parse it, and Nothing
+                ' reads as 0.0.0.0 there while "Not Detected" throws.
+                SELECTED_BUILDVERS = SLOT_BUILDVERSION
                 ' Only this launcher check marks a build as selected.
                 BUILD_SELECTED = "True"
                 HOME_LAUNCH.Visible = True
@@ -340,8 +343,11 @@ Partial Public Class FORM_MAIN
             SCAN_BUILD_DETAILS_CHART()
             SCAN_USER_DETAILS_CHART()
             SCAN_PRESET_RESOURCE_DETAILS_CHART()
-            MODULE_SCAN_CHECK_VERSIONS()
-            MODULE_SCAN_AND_VERIFY()
+            ' Without a launcher NoBuildSelected below starts the module scan itself.
+            If BUILD_SELECTED = "True" Then
+                MODULE_SCAN_CHECK_VERSIONS()
+                MODULE_SCAN_AND_VERIFY()
+            End If
 
             ' Only the tab on screen is refreshed for the new build.
             If TAB_CONTROL_MAIN.SelectedTab Is TAB_CONTROL_MAIN_ADV_LAUNCH_OPTIONS Then

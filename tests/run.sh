@@ -5,6 +5,8 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 out="${TESTS_OUT:-$PWD/tests/out}"
 dotnet build tests/DCSUpdaterGUIUtility.Tests/DCSUpdaterGUIUtility.Tests.vbproj -o "$out" -nologo -v quiet
+# The build servers would otherwise end at some later moment, while a test walks the process list.
+dotnet build-server shutdown >/dev/null 2>&1 || true
 runner="$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/nunit.consolerunner/3.16.3/tools)/nunit3-console.exe"
 home="$(mktemp -d)"
 status=0

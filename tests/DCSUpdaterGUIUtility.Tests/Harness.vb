@@ -235,9 +235,20 @@ Public Class StandIn
     Public SavedGames As String
 End Class
 
-''' <summary>Ends the UI thread's message loop after the last test, so the runner can exit.</summary>
+''' <summary>
+''' Before the first test, points the servers the program pings at this machine; after the last,
+''' ends the UI thread's message loop so the runner can exit.
+''' </summary>
 <SetUpFixture>
 Public Class HarnessShutdown
+
+    <OneTimeSetUp>
+    Public Sub PointServersAtThisMachine()
+        For Each name In {"NETWORK_EXTERNAL_HOST", "NETWORK_EDMASTER_HOST", "NETWORK_CDNMASTER_HOST", "NETWORK_TELDEVIK_HOST"}
+            Settings()(name) = "127.0.0.1"
+        Next
+        Settings().Save()
+    End Sub
 
     <OneTimeTearDown>
     Public Sub EndUiThread()

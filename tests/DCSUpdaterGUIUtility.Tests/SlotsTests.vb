@@ -161,6 +161,7 @@ Public Class SlotsTests
         Assert.AreEqual(Release.Install, CStr(GetValue(main, "SELECTED_BUILDPATH")))
         ' Picked from the builds menu instead, the slot's missing launcher clears the selection.
         CallOn(main, "BUILDS_MENU_SLOT_03_Click", main.BUILDS_MENU_SLOT_03, EventArgs.Empty)
+        Settle(main)
         StringAssert.Contains("ED Sim Not Detected", LogText(main))
         Assert.AreEqual("False", GetValue(main, "BUILD_SELECTED"))
         Assert.IsFalse(OnUi(Function() main.BUILDS_MENU_SLOT_03.Checked))
