@@ -343,11 +343,6 @@ Partial Public Class FORM_MAIN
             SCAN_BUILD_DETAILS_CHART()
             SCAN_USER_DETAILS_CHART()
             SCAN_PRESET_RESOURCE_DETAILS_CHART()
-            ' Without a launcher NoBuildSelected below starts the module scan itself.
-            If BUILD_SELECTED = "True" Then
-                MODULE_SCAN_CHECK_VERSIONS()
-                MODULE_SCAN_AND_VERIFY()
-            End If
 
             ' Only the tab on screen is refreshed for the new build.
             If TAB_CONTROL_MAIN.SelectedTab Is TAB_CONTROL_MAIN_ADV_LAUNCH_OPTIONS Then
@@ -366,11 +361,15 @@ Partial Public Class FORM_MAIN
             FORM_MINI.MINI_HOME_LAUNCH_BUTTON.Image = My.Resources.DCS_ICON
         End If
 
-        ' Reached with "False" when no slot is checked or the slot's launcher is missing.
+        ' Reached with "False" when no slot is checked or the slot's launcher is missing;
+        ' NoBuildSelected starts the module scan itself. The scan (a worker thread) starts last.
         If BUILD_SELECTED = "False" Then
             NoBuildSelected()
             NoPresetData()
             LOGBOOK_NODATA()
+        Else
+            MODULE_SCAN_CHECK_VERSIONS()
+            MODULE_SCAN_AND_VERIFY()
         End If
     End Sub
 

@@ -1,21 +1,46 @@
 #!/bin/bash
 # Builds the program, its stand-ins and the tests, then runs the tests under Mono and Xvfb with a
-# fresh home folder (the program keeps its settings and log under it).
-set -euo pipefail
+# fresh home folder (the program keeps its settings and log under it). Each fixture runs in its own
+# Mono process: the program's scan threads write to controls, and under Mono that wears down
+# libgdiplus's heap over a long run. A fixture whose process dies without a result is run once more.
+# Extra arguments go to the NUnit console runner (for example --where "class =~ SlotsTests").
+set -uo pipefail
 cd "$(dirname "$0")/.."
 out="${TESTS_OUT:-$PWD/tests/out}"
-dotnet build tests/DCSUpdaterGUIUtility.Tests/DCSUpdaterGUIUtility.Tests.vbproj -o "$out" -nologo -v quiet
+dotnet build tests/DCSUpdaterGUIUtility.Tests/DCSUpdaterGUIUtility.Tests.vbproj -o "$out" -nologo -v quiet || exit 1
 # The build servers would otherwise end at some later moment, while a test walks the process list.
 dotnet build-server shutdown >/dev/null 2>&1 || true
 runner="$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/nunit.consolerunner/3.16.3/tools)/nunit3-console.exe"
-home="$(mktemp -d)"
-status=0
 export TESTS_REPO="$PWD"
-HOME="$home" USERPROFILE="$home" MONO_IOMAP=all timeout 3600 xvfb-run -a -s '-screen 0 1600x1000x24' \
-    mono "$runner" "$out/DCSUpdaterGUIUtility.Tests.dll" --inprocess --noheader --work="$out" "$@" || status=$?
-python3 - "$out/TestResult.xml" <<'PY'
-import sys, xml.etree.ElementTree as ET
-run = ET.parse(sys.argv[1]).getroot()
-print(f"{run.get('passed')} passed, {run.get('failed')} failed, {run.get('skipped')} skipped")
+home="$(mktemp -d)"
+if [ $# -gt 0 ]; then
+    fixtures=(all)
+else
+    fixtures=($(grep -l '<TestFixture>' tests/DCSUpdaterGUIUtility.Tests/*.vb | xargs -n1 basename | sed 's/\.vb$//'))
+fi
+rm -f "$out"/result-*.xml
+for fixture in "${fixtures[@]}"; do
+    if [ "$fixture" = all ]; then filter=("$@"); else filter=(--where "class =~ $fixture"); fi
+    for attempt in 1 2; do
+        HOME="$home" USERPROFILE="$home" MONO_IOMAP=all timeout 1800 xvfb-run -a -s '-screen 0 1600x1000x24' \
+            mono "$runner" "$out/DCSUpdaterGUIUtility.Tests.dll" --inprocess --noheader --work="$out" \
+            --result="result-$fixture.xml" "${filter[@]}"
+        [ -s "$out/result-$fixture.xml" ] && break
+        echo "The test process for $fixture ended without a result."
+    done
+done
+python3 - "$out" "${fixtures[@]}" <<'PY'
+import sys, os, xml.etree.ElementTree as ET
+out, fixtures = sys.argv[1], sys.argv[2:]
+passed = failed = skipped = 0
+for fixture in fixtures:
+    path = os.path.join(out, f"result-{fixture}.xml")
+    if not os.path.exists(path) or os.path.getsize(path) == 0:
+        print(f"{fixture}: no result")
+        failed += 1
+        continue
+    run = ET.parse(path).getroot()
+    passed += int(run.get("passed")); failed += int(run.get("failed")); skipped += int(run.get("skipped"))
+print(f"{passed} passed, {failed} failed, {skipped} skipped")
+sys.exit(1 if failed else 0)
 PY
-exit $status

@@ -181,9 +181,18 @@ Public Class SlotsTests
     Public Sub ParametersTypedInABuildMenuGoToThatSlot()
         Dim main = SelectSlot(StartWithSlots(), 1)
         OnUi(Sub() main.ADV_LAUNCH_OPTIONS_LAUNCH_PARAMS_TEXTBOX.Text = "--from-advanced-tab")
-        CallOn(main, "MASTER_BUILD_MENU_SLOT01_INFO", main.HOME_SLOT1_BUTTON, Mouse(MouseButtons.Right))
+        Assert.AreEqual("--from-advanced-tab", GetValue(main, "SLOT01_PARAMS"))
+        SelectSlot(main, 2)
+        Dim slot2 = GetValue(main, "SLOT02_PARAMS")
+        ' Opening slot 2's build menu fills its box with slot 2's parameters; that must not copy the
+        ' advanced tab's text into slot 2.
+        CallOn(main, "MASTER_BUILD_MENU_SLOT02_INFO", main.HOME_SLOT2_BUTTON, Mouse(MouseButtons.Right))
+        Assert.AreEqual(slot2, GetValue(main, "SLOT02_PARAMS"))
+        ' The box sits in the "Launch Parameters" submenu.
+        OnUi(Sub() main.MASTER_BUILD_MENU_LAUNCH_PARAMETERS.ShowDropDown())
         OnUi(Sub() main.MASTER_BUILD_MENU_LAUNCH_PARAMETERS_VALUE.Text = "--from-build-menu")
-        Assert.AreEqual("--from-build-menu", GetValue(main, "SLOT01_PARAMS"))
+        Assert.AreEqual("--from-build-menu", GetValue(main, "SLOT02_PARAMS"))
+        Assert.AreEqual("--from-advanced-tab", GetValue(main, "SLOT01_PARAMS"))
     End Sub
 
     <Test>

@@ -30,8 +30,26 @@ Public Class UpdaterTests
         Next
     End Sub
 
+    Private Main As FORM_MAIN
+
+    ''' <summary>
+    ''' Waits until the updater timers have seen their run end and the rescans that follow are done: a
+    ''' scan's worker threads write to the log console, so nothing else should run meanwhile.
+    ''' </summary>
+    Private Shared Sub Settle(main As FORM_MAIN)
+        WaitFor(Function() Not (main.MASTER_UPD_TIMER.Enabled Or main.MASTER_RPR_TIMER.Enabled Or main.MASTER_UPDATE_ALL_TIMER.Enabled Or
+                                main.T1.IsAlive Or main.T2.IsAlive), 60)
+        WaitFor(Function() Not (main.T1.IsAlive Or main.T2.IsAlive), 60)
+    End Sub
+
+    <TearDown>
+    Public Sub LetTheRunEnd()
+        If Main IsNot Nothing Then Settle(Main)
+        Main = Nothing
+    End Sub
+
     Private Function StartWithSlots(Optional more As Action(Of Configuration.ApplicationSettingsBase) = Nothing) As FORM_MAIN
-        Return Start(Sub()
+        Main = Start(Sub()
                          Dim s = Settings()
                          s("SLOT1_MN_PATH") = Release.Install
                          s("SLOT1_SG_PATH") = Release.SavedGames
@@ -57,6 +75,8 @@ Public Class UpdaterTests
                          s("ScheduledTask") = "False"
                          If more IsNot Nothing Then more(s)
                      End Sub)
+        Settle(Main)
+        Return Main
     End Function
 
     Private Shared Function Mouse(button As MouseButtons) As MouseEventArgs
@@ -110,7 +130,11 @@ Public Class UpdaterTests
     Public Sub RepairCleanAndSettingsRunTheUpdaterWithTheirVerb()
         Dim main = SelectSlot(StartWithSlots(), 1)
         CallOn(main, "HOME_REPAIR_Click", main.HOME_LAUNCH_REPAIR, EventArgs.Empty)
+        UpdaterCalls(Release.Install, "repair")
+        Settle(main)
         CallOn(main, "HOME_CLEAN_Click", main.HOME_LAUNCH_CLEAN, EventArgs.Empty)
+        UpdaterCalls(Release.Install, "cleanup")
+        Settle(main)
         CallOn(main, "ADV_UPD_OPTIONS_UPDATER_SETTINGS_BUTTON_Click", main.ADV_UPD_OPTIONS_UPDATER_SETTINGS_BUTTON, EventArgs.Empty)
         Dim bin = " | " & Release.Install & "/bin"
         CollectionAssert.AreEquivalent({"repair" & bin, "cleanup" & bin, "settings" & bin}, UpdaterCalls(Release.Install, "settings"))
@@ -121,6 +145,7 @@ Public Class UpdaterTests
         Dim main = SelectSlot(StartWithSlots(), 1)
         CallOn(main, "Button_UPDATE_BETA_Click", main.ADV_UPD_OPTIONS_UPDATE_BETA, EventArgs.Empty)
         CollectionAssert.AreEqual({"update @openbeta | " & Release.Install & "/bin"}, UpdaterCalls(Release.Install, "@openbeta"))
+        Settle(main)
 
         ' From slot 2's build menu, while slot 1 stays selected.
         PointAtSlot(main, 2)
@@ -167,8 +192,12 @@ Public Class UpdaterTests
                  main.ADV_UPD_OPTIONS_SCHEDULED_UPDATE_ALL_TIME_PICKER.Value = Date.Now.AddSeconds(3)
                  main.ADV_UPD_OPTIONS_SCHEDULED_UPDATE_ALL.Switched = True
              End Sub)
-        Assert.AreEqual({"--quiet update | " & Release.Install & "/bin"}, UpdaterCalls(Release.Install, seconds:=30))
-        Assert.AreEqual({"--quiet update | " & Beta.Install & "/bin"}, UpdaterCalls(Beta.Install, seconds:=30))
+        Dim first = UpdaterCalls(Release.Install, seconds:=30)
+        Dim second = UpdaterCalls(Beta.Install, seconds:=30)
+        Dim log = LogText(main)
+        Dim why = GetValue(main, "UserSetTime") & " " & log.Substring(Math.Max(0, log.Length - 2500))
+        Assert.AreEqual({"--quiet update | " & Release.Install & "/bin"}, first, why)
+        Assert.AreEqual({"--quiet update | " & Beta.Install & "/bin"}, second, why)
         Assert.IsTrue(WaitFor(Function() Not main.MASTER_UPDATE_ALL_TIMER.Enabled, 30))
     End Sub
 
@@ -260,6 +289,7 @@ Public Class UpdaterTests
         Dim main = SelectSlot(StartWithSlots(Sub(s) s("APP_SETTING_SLOT1_UPDATE_ALL_SOURCE_BUILD") = "BUILD03"), 3)
         CallOn(main, "HOME_UPDATE_Click", main.HOME_LAUNCH_UPDATE, Mouse(MouseButtons.Left))
         StringAssert.Contains("DCS_Updater.EXE is Missing Or Corrupt", LogText(main))
+        Settle(main)
 
         CallOn(main, "ADV_UPD_OPTIONS_UPDATE_ALL_BUTTON_Click", main.ADV_UPD_OPTIONS_UPDATE_ALL_BUTTON, EventArgs.Empty)
         Assert.IsTrue(WaitFor(Function() Not main.MASTER_UPDATE_ALL_TIMER.Enabled, 30))
