@@ -31,6 +31,9 @@ Public Class OptionsEditorTests
                      End Sub)
         CallOn(Main, "SLOT1_BUILD_SELECT")
         Assert.AreEqual("True", CStr(GetValue(Main, "BUILD_SELECTED")), LogText(Main))
+        ' The selection's module scan writes the log from T1; under Mono the log box must not be
+        ' written from two threads at once.
+        WaitFor(Function() Not Main.T1.IsAlive, 120)
     End Sub
 
     ''' <summary>Shows the editor tab, which scans and loads the selected preset.</summary>
