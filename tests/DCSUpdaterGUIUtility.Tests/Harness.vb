@@ -12,6 +12,7 @@ Public Module Harness
     Private Host As Control
     Private UiThread As Thread
     Private ReadOnly BoxTimerLock As New Object
+    Private LastUiError As Exception
 
     ''' <summary>Texts of the message boxes the program showed, oldest first.</summary>
     Public ReadOnly Messages As New List(Of String)
@@ -42,7 +43,10 @@ Public Module Harness
                                   ' An exception in an event handler is reported, as the program's
                                   ' unhandled-exception dialog would, and the message loop goes on.
                                   Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
-                                  AddHandler Application.ThreadException, Sub(sender, e) Console.WriteLine("Exception on the UI thread: " & e.Exception.ToString())
+                                  AddHandler Application.ThreadException, Sub(sender, e)
+                                                                                 LastUiError = e.Exception
+                                                                                 Console.WriteLine("Exception on the UI thread: " & e.Exception.ToString())
+                                                                             End Sub
                                   Host = New Control()
                                   Host.CreateControl()
                                   Dim h = Host.Handle
@@ -88,7 +92,11 @@ Public Module Harness
         EnsureUi()
         Dim pending = Host.BeginInvoke(code)
         If Not pending.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The UI thread did not answer")
-        Return CType(Host.EndInvoke(pending), T)
+        Try
+            Return CType(Host.EndInvoke(pending), T)
+        Catch ex As TargetInvocationException When ex.InnerException IsNot Nothing
+            Throw ex.InnerException
+        End Try
     End Function
 
     Public Sub OnUi(code As Action)
@@ -108,6 +116,16 @@ Public Module Harness
     ''' the default instance (its Load runs the startup routine) and waits for the slot scan to end.
     ''' </summary>
     Public Function Start(Optional configure As Action = Nothing) As FORM_MAIN
+        Try
+            Return StartOnce(configure)
+        Catch ex As InvalidOperationException When ex.Message.Contains("has exited")
+            ' Under Mono the startup's process checks throw when any process ends while they walk
+            ' the process list; that start is made again.
+            Return StartOnce(configure)
+        End Try
+    End Function
+
+    Private Function StartOnce(configure As Action) As FORM_MAIN
         WaitForStandInsToExit()
         Dim main = OnUi(Function()
                             Dim myForms = Forms()
@@ -125,7 +143,9 @@ Public Module Harness
                             Answer = DialogResult.OK
                             If configure IsNot Nothing Then configure()
                             Dim f = CType(formsType.GetProperty("FORM_MAIN").GetValue(myForms), FORM_MAIN)
+                            LastUiError = Nothing
                             f.Show()
+                            If LastUiError IsNot Nothing AndAlso TypeOf LastUiError Is InvalidOperationException Then Throw LastUiError
                             Return f
                         End Function)
         WaitFor(Function() Not main.T2.IsAlive, 60)
