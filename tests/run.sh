@@ -39,8 +39,11 @@ for fixture in fixtures:
         print(f"{fixture}: no result")
         failed += 1
         continue
-    run = ET.parse(path).getroot()
-    passed += int(run.get("passed")); failed += int(run.get("failed")); skipped += int(run.get("skipped"))
+    cases = [case.get("result") for case in ET.parse(path).getroot().iter("test-case")]
+    if not cases:
+        print(f"{fixture}: no test ran")
+        failed += 1
+    passed += cases.count("Passed"); failed += cases.count("Failed"); skipped += cases.count("Skipped")
 print(f"{passed} passed, {failed} failed, {skipped} skipped")
 sys.exit(1 if failed else 0)
 PY
