@@ -2,7 +2,7 @@
 # Builds the program, its stand-ins and the tests, then runs the tests under Mono and Xvfb with a
 # fresh home folder (the program keeps its settings and log under it). Each fixture runs in its own
 # Mono process: the program's scan threads write to controls, and under Mono that wears down
-# libgdiplus's heap over a long run. A fixture whose process dies without a result is run once more.
+# libgdiplus's heap over a long run. A fixture whose process dies before it finishes is run once more.
 # Extra arguments go to the NUnit console runner (for example --where "class =~ SlotsTests").
 set -uo pipefail
 cd "$(dirname "$0")/.."
@@ -25,7 +25,8 @@ for fixture in "${fixtures[@]}"; do
         HOME="$home" USERPROFILE="$home" MONO_IOMAP=all timeout 1800 xvfb-run -a -s '-screen 0 1600x1000x24' \
             mono "$runner" "$out/DCSUpdaterGUIUtility.Tests.dll" --inprocess --noheader --work="$out" \
             --result="result-$fixture.xml" "${filter[@]}"
-        [ -s "$out/result-$fixture.xml" ] && break
+        # NUnit writes a bare result file at the start; only a finished run gives it totals.
+        grep -qs '<test-run [^>]*total=' "$out/result-$fixture.xml" && break
         echo "The test process for $fixture ended without a result."
     done
 done
@@ -41,7 +42,7 @@ for fixture in fixtures:
         continue
     cases = [case.get("result") for case in ET.parse(path).getroot().iter("test-case")]
     if not cases:
-        print(f"{fixture}: no test ran")
+        print(f"{fixture}: no finished result")
         failed += 1
     passed += cases.count("Passed"); failed += cases.count("Failed"); skipped += cases.count("Skipped")
 print(f"{passed} passed, {failed} failed, {skipped} skipped")

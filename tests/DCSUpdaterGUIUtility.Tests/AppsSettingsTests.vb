@@ -456,31 +456,5 @@ Public Class AppsSettingsTests
              End Sub)
     End Sub
 
-    ''' <summary>
-    ''' Runs the actions with the stand-in's shell wrappers first on PATH and returns what they were
-    ''' asked to open.
-    ''' </summary>
-    Private Shared Function ShellOpens(actions As Action) As String()
-        Dim root = Path.Combine(Path.GetTempPath(), "apps-shell-" & Guid.NewGuid().ToString("N").Substring(0, 8))
-        Dim info As New ProcessStartInfo("bash") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
-        info.Arguments = String.Join(" ", {Path.Combine(RepoDir, "stubs", "make-standin.sh"), Path.Combine(root, "sim"), Path.Combine(root, "sg"), Path.Combine(root, "wrap")}.Select(Function(a) """" & a & """"))
-        info.EnvironmentVariables("STANDIN_EXE") = Path.Combine(TestDir, "Simulator.exe")
-        Using p = Process.Start(info)
-            p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-        End Using
-        Dim oldPath = Environment.GetEnvironmentVariable("PATH")
-        Environment.SetEnvironmentVariable("PATH", Path.Combine(root, "wrap") & ":" & oldPath)
-        Try
-            actions()
-        Finally
-            Environment.SetEnvironmentVariable("PATH", oldPath)
-        End Try
-        Dim log = Path.Combine(root, "wrap", "standin.log")
-        Thread.Sleep(3000)
-        If Not File.Exists(log) Then Return New String() {}
-        Return File.ReadAllLines(log).Select(Function(l) l.Split(ControlChars.Tab)(2)).ToArray()
-    End Function
-
 End Class
 

@@ -59,7 +59,7 @@ Public Module Harness
         UiThread.SetApartmentState(ApartmentState.STA)
         UiThread.IsBackground = True
         UiThread.Start()
-        ready.WaitOne()
+        If Not ready.WaitOne(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The UI thread did not start")
     End Sub
 
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
@@ -246,6 +246,32 @@ Public Module Harness
             Thread.Sleep(200)
         Loop While DateTime.Now < until
         Return If(IO.File.Exists(file), IO.File.ReadAllLines(file), New String() {})
+    End Function
+
+    ''' <summary>
+    ''' Runs the actions with the stand-in's shell wrappers (xdg-open) first on PATH and returns what
+    ''' they were asked to open.
+    ''' </summary>
+    Public Function ShellOpens(actions As Action) As String()
+        Dim root = Path.Combine(Path.GetTempPath(), "shell-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim info As New ProcessStartInfo("bash") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+        info.Arguments = String.Join(" ", {Path.Combine(RepoDir, "stubs", "make-standin.sh"), Path.Combine(root, "sim"), Path.Combine(root, "sg"), Path.Combine(root, "wrap")}.Select(Function(a) """" & a & """"))
+        info.EnvironmentVariables("STANDIN_EXE") = Path.Combine(TestDir, "Simulator.exe")
+        Using p = Process.Start(info)
+            p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+        End Using
+        Dim oldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(root, "wrap") & ":" & oldPath)
+        Try
+            actions()
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+        End Try
+        Dim log = Path.Combine(root, "wrap", "standin.log")
+        Thread.Sleep(3000)
+        If Not IO.File.Exists(log) Then Return New String() {}
+        Return IO.File.ReadAllLines(log).Select(Function(l) l.Split(ControlChars.Tab)(2)).ToArray()
     End Function
 
 End Module

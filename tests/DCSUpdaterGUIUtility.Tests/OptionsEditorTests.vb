@@ -162,6 +162,7 @@ Public Class OptionsEditorTests
         Click("EDITOR_GENERATE_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_GENERATE)
         Dim generated = OnUi(Function() Main.OPTIONS_PRESET_EDITOR_DEFAULT_SIM_OPTIONS.Text)
         Assert.AreEqual(generated & Environment.NewLine, File.ReadAllText(OptionsLua))
+        StringAssert.StartsWith("options = {", generated)
         Assert.AreEqual(2, Directory.GetFiles(Path.Combine(SI.SavedGames, "Config"), "Options_*.lua").Length)
         Assert.IsTrue(Directory.Exists(Path.Combine(SI.SavedGames, "Config", "Presets", "Backup")))
         Assert.IsTrue(Directory.Exists(Path.Combine(SI.SavedGames, "Config", "Presets", "Default")))
