@@ -363,7 +363,7 @@ Partial Public Class FORM_MAIN
                 'Load Immortal Preset
                 OPTIONS_EDITOR_DIFFICULTY_IMMORTAL_SWITCH.Switched = GAME_OPTIONS_EDITOR_DIFFICULTY_IMMORTAL_USER
                 'Load Allow Respawn Preset
-                OPTIONS_EDITOR_DIFFICULTY_RESPAWN_SWITCH.Switched = GAME_OPTIONS_EDITOR_DIFFICULTY_RESPAWNS_IMPORT
+                OPTIONS_EDITOR_DIFFICULTY_RESPAWN_SWITCH.Switched = GAME_OPTIONS_EDITOR_DIFFICULTY_RESPAWNS_USER
                 'Load Game Flight Model Preset
                 OPTIONS_EDITOR_DIFFICULTY_GAMEFM_SWITCH.Switched = GAME_OPTIONS_EDITOR_DIFFICULTY_GAMEFM_USER
                 'Load Auto Trimming Enable Preset

@@ -150,6 +150,20 @@ Public Class OptionsEditorTests
     End Sub
 
     <Test>
+    Public Sub ThePreviousValuesItemGivesBackWhatWasLoaded()
+        StartOnSlot1()
+        OpenEditor()
+        WritePreset("PresetVR", File.ReadAllText(OptionsLua).
+                    Replace("[""visibRange""] = ""High""", "[""visibRange""] = ""Low""").
+                    Replace("[""permitCrash""] = true", "[""permitCrash""] = false"))
+        Click("PRESET_IMPORT_VR_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_IMPORT_VR)
+        Assert.IsFalse(OnUi(Function() Main.OPTIONS_EDITOR_DIFFICULTY_RESPAWN_SWITCH.Switched))
+        Click("PRESET_SZ_USER_BUTTON_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_USERPREV)
+        Assert.AreEqual("HIGH", OnUi(Function() CStr(Main.OPTIONS_EDITOR_TERRAIN_USER_VISRNG_COMBOBOX.SelectedItem)))
+        Assert.IsTrue(OnUi(Function() Main.OPTIONS_EDITOR_DIFFICULTY_RESPAWN_SWITCH.Switched))
+    End Sub
+
+    <Test>
     Public Sub BackupAndGenerateWriteTheirFiles()
         StartOnSlot1()
         Dim before = File.ReadAllText(OptionsLua)
