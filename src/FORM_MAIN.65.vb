@@ -224,7 +224,7 @@ Partial Public Class FORM_MAIN
             sorcename = SLOT6_SGPATH
         End If
 
-        If BUILD_MANAGEMENT_SOURCE_COMBOBOX.SelectedItem = "DCS Updater Utility" Then
+        If BUILD_MANAGEMENT_SOURCE_COMBOBOX.SelectedItem = "ED Updater Utility" Then
             sorcename = USER_PROFILE_APP_PATH & "\Backup\"
         End If
 

@@ -115,6 +115,7 @@ Partial Public Class FORM_MAIN
 
         ' The captions and the selected build are rebuilt on the thread that owns the form.
         Me.Invoke(New UPDATE_BUILDS(AddressOf UPDATE_BUILDS_Enable), True)
+        Me.Invoke(New MethodInvoker(AddressOf SG_SCAN))
         Me.Invoke(New MethodInvoker(AddressOf BUILD_NAMES_UPDATE))
         Me.Invoke(New SCAN_TimerEnable(AddressOf TimerEnable), False)
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Sim Scan Complete")
@@ -223,5 +224,27 @@ Partial Public Class FORM_MAIN
     End Sub
 
 #End Region
+
+    ''' <summary>
+    ''' Fills the build management tab's config source and destination lists: the app folder
+    ''' first, then slots 1 to 6 whose Saved Games folder exists, by build name (the names the
+    ''' copy, backup and delete handlers look up).
+    ''' </summary>
+    Private Sub SG_SCAN()
+        BUILD_MANAGEMENT_SOURCE_COMBOBOX.Items.Clear()
+        BUILD_MANAGEMENT_DESTINATION_COMBOBOX.Items.Clear()
+        If My.Computer.FileSystem.DirectoryExists(USER_PROFILE_APP_PATH) Then
+            BUILD_MANAGEMENT_SOURCE_COMBOBOX.Items.Add("ED Updater Utility")
+            BUILD_MANAGEMENT_DESTINATION_COMBOBOX.Items.Add("ED Updater Utility")
+        End If
+        For Each SLOT In {New String() {SLOT1_SGPATH, SLOT1_BUILDNAME}, New String() {SLOT2_SGPATH, SLOT2_BUILDNAME},
+                          New String() {SLOT3_SGPATH, SLOT3_BUILDNAME}, New String() {SLOT4_SGPATH, SLOT4_BUILDNAME},
+                          New String() {SLOT5_SGPATH, SLOT5_BUILDNAME}, New String() {SLOT6_SGPATH, SLOT6_BUILDNAME}}
+            If My.Computer.FileSystem.DirectoryExists(SLOT(0)) Then
+                BUILD_MANAGEMENT_SOURCE_COMBOBOX.Items.Add(SLOT(1))
+                BUILD_MANAGEMENT_DESTINATION_COMBOBOX.Items.Add(SLOT(1))
+            End If
+        Next
+    End Sub
 
 End Class

@@ -383,6 +383,7 @@ Partial Public Class FORM_MAIN
         MASTER_BUILD_SELECTION_NAME = NEW_NAME
         My.Settings.Save()
         FOLDER_SCAN_AND_VERIFY_UPDATE_BUILDS()
+        SG_SCAN()
         BUILD_NAMES_UPDATE()
     End Sub
 

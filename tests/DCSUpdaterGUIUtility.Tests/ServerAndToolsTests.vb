@@ -231,6 +231,29 @@ Public Class ServerAndToolsTests
         Assert.IsTrue(Directory.Exists(SgFile("Config")))
     End Sub
 
+    <Test>
+    Public Sub TheConfigFolderIsCopiedBetweenSlotsChosenByBuildName()
+        Dim beta = NewInstall("openbeta")
+        Dim main = Start(Sub()
+                             Dim s = Settings()
+                             s("SLOT1_MN_PATH") = Si.Install
+                             s("SLOT1_SG_PATH") = Si.SavedGames
+                             s("SLOT1_NAME") = "Main"
+                             s("SLOT2_MN_PATH") = beta.Install
+                             s("SLOT2_SG_PATH") = beta.SavedGames
+                             s("SLOT2_NAME") = "Beta"
+                         End Sub)
+        CollectionAssert.AreEqual({"ED Updater Utility", "Main", "Beta"}, OnUi(Function() main.BUILD_MANAGEMENT_SOURCE_COMBOBOX.Items.Cast(Of Object).ToArray()))
+        File.WriteAllText(SgFile("Config", "marker.cfg"), "from Main")
+        OnUi(Sub()
+                 main.BUILD_MANAGEMENT_SOURCE_COMBOBOX.SelectedItem = "Main"
+                 main.BUILD_MANAGEMENT_DESTINATION_COMBOBOX.SelectedItem = "Beta"
+             End Sub)
+        Assert.IsTrue(OnUi(Function() main.BUILD_MANAGEMENT_CONFIG_COPY_FOLDER.Enabled))
+        CallOn(main, "BUILD_MANAGEMENT_CONFIG_COPY_FOLDER_Click", main.BUILD_MANAGEMENT_CONFIG_COPY_FOLDER, EventArgs.Empty)
+        Assert.AreEqual("from Main", File.ReadAllText(Path.Combine(beta.SavedGames, "Config", "marker.cfg")))
+    End Sub
+
     ' ------------------------------------------------------------------ J17 advanced launch options
 
     <Test>
