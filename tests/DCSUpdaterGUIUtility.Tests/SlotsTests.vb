@@ -201,6 +201,20 @@ Public Class SlotsTests
     End Sub
 
     <Test>
+    Public Sub ASlotsAutoProfileChoiceIsLoadedAtStart()
+        Try
+            Dim main = Start(Sub()
+                                 Settings()("SLOT2_MN_PATH") = Beta.Install
+                                 Settings()("SLOT2_SG_PATH") = "Not Configured"
+                                 Settings()("SLOT02_AUTO_SG") = "True"
+                             End Sub)
+            Assert.AreEqual(CStr(GetValue(main, "USER_PROFILE_DEF_PATH")) & "\Saved Games\DCS.openbeta", GetValue(main, "SLOT2_SGPATH"))
+        Finally
+            Settings()("SLOT02_AUTO_SG") = "False"
+        End Try
+    End Sub
+
+    <Test>
     Public Sub RenameAndRestoreChangeTheSlotName()
         Dim main = StartWithSlots()
         CallOn(main, "MASTER_BUILD_MENU_SLOT02_INFO", main.HOME_SLOT2_BUTTON, Mouse(MouseButtons.Right))
