@@ -139,4 +139,16 @@ Partial Public Class FORM_MAIN
 
 #End Region
 
+#Region "Tacview 32-bit"
+
+    ''' <summary>
+    ''' The 32-bit Tacview item flips its own tick, as the Oculus streaming item does; the Tacview
+    ''' check and launch read it, and the settings save keeps it.
+    ''' </summary>
+    Private Sub EXTERNAL_APPS_TACVIEW_32BIT_Click(Sender As Object, e As EventArgs) Handles EXTERNAL_APPS_MENU_TACVIEW_32BIT.Click
+        EXTERNAL_APPS_MENU_TACVIEW_32BIT.Checked = Not EXTERNAL_APPS_MENU_TACVIEW_32BIT.Checked
+    End Sub
+
+#End Region
+
 End Class

@@ -146,6 +146,22 @@ Public Class AppsSettingsTests
         Assert.IsFalse(OnUi(Function() main.HOME_TS_LAUNCH.Enabled))
     End Sub
 
+    <Test>
+    Public Sub TheTacview32BitItemChoosesTheExecutableLaunched()
+        Dim install = NewInstall()
+        AppIn(install, "Tacview.exe")
+        AppIn(install, "Tacview64.exe")
+        Try
+            Dim main = StartWithSlot1(install, Sub() Settings()("TACVIEWPATH") = Path.Combine(install.Install, "bin") & "\")
+            Click(main.EXTERNAL_APPS_MENU_TACVIEW_32BIT)
+            Assert.IsTrue(OnUi(Function() main.EXTERNAL_APPS_MENU_TACVIEW_32BIT.Checked))
+            Click(main.HOME_TV_LAUNCH)
+            CollectionAssert.Contains(Names(StandInLines(install.Install, "Tacview", 20)), "Tacview.exe")
+        Finally
+            Settings()("TACVIEWPATH") = ""
+        End Try
+    End Sub
+
     '==================================================================================== J21
 
     <Test>
