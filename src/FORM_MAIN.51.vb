@@ -122,7 +122,7 @@ Partial Public Class FORM_MAIN
                         SHELL_MT_CMD.StartInfo.Arguments = LAUNCHER_STATUS & " " & SELECTED_VR_MODE_NOW & " " & SELECTED_BUILD_PARAM               ''PARAMS ARE INSIDE SELECTED BUILD PARAM
 
                     Else                       '' OLD 2.5.8.12613
-                        SHELL_MT_CMD.StartInfo.Arguments = DCS_MT_MANIFESTS & LAUNCHER_STATUS & " " & SELECTED_VR_MODE_NOW & " " & SELECTED_BUILD_PARAM               ''PARAMS ARE INSIDE SELECTED BUILD PARAM
+                        SHELL_MT_CMD.StartInfo.Arguments = DCS_MT_MANIFESTS & " " & LAUNCHER_STATUS & " " & SELECTED_VR_MODE_NOW & " " & SELECTED_BUILD_PARAM               ''PARAMS ARE INSIDE SELECTED BUILD PARAM
                     End If
 
 
@@ -169,7 +169,7 @@ Partial Public Class FORM_MAIN
                         ' parameters.
                         SHELL_MT_CMD.StartInfo.Arguments = LAUNCHER_STATUS & " " & SELECTED_VR_MODE_NOW
                     Else                            '' OLD 2.5.8.12613
-                        SHELL_MT_CMD.StartInfo.Arguments = DCS_MT_MANIFESTS & LAUNCHER_STATUS & " " & SELECTED_VR_MODE_NOW
+                        SHELL_MT_CMD.StartInfo.Arguments = DCS_MT_MANIFESTS & " " & LAUNCHER_STATUS & " " & SELECTED_VR_MODE_NOW
                     End If
 
                     SHELL_MT_CMD.StartInfo.FileName = SELECTED_BUILDPATH_NOW & SELECTED_SIM_LAUNCHER_MT_NOW

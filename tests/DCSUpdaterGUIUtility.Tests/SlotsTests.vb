@@ -143,6 +143,30 @@ Public Class SlotsTests
     End Sub
 
     <Test>
+    Public Sub AnOldMultiThreadBuildStartsFromBinMtWithItsManifestAheadOfTheArguments()
+        Dim old = NewInstall("release", "2.5.8.12613")
+        File.WriteAllText(Path.Combine(old.Install, "dcs_mt_manifest.bin"), "")
+        Try
+            Dim main = Start(Sub()
+                                 Settings()("SLOT4_MN_PATH") = old.Install
+                                 Settings()("SLOT4_SG_PATH") = old.SavedGames
+                                 Settings()("SLOT4_MT_ON") = "Enabled"
+                             End Sub)
+            CallOn(main, "MASTER_BUILD_MENU_SLOT04_INFO", main.HOME_SLOT4_BUTTON, Mouse(MouseButtons.Right))
+            CallOn(main, "MASTER_BUILD_MENU_LAUNCH_VROFF_Click", main.MASTER_BUILD_MENU_LAUNCH_VROFF, EventArgs.Empty)
+            Dim calls = StandInLines(old.Install, "--manifest-name", 20).Select(Function(l) l.Split(ControlChars.Tab)).Where(Function(f) f(1) = "DCS.exe").ToArray()
+            Assert.IsNotEmpty(calls, Lines(old))
+            StringAssert.StartsWith("--manifest-name dcs_mt_manifest.bin --no-launcher --force_disable_VR", calls(0)(2))
+            StringAssert.Contains("bin-mt", calls(0)(3))
+            Settle(main)
+        Finally
+            Settings()("SLOT4_MN_PATH") = ""
+            Settings()("SLOT4_SG_PATH") = ""
+            Settings()("SLOT4_MT_ON") = "Not Set"
+        End Try
+    End Sub
+
+    <Test>
     Public Sub TheModelViewerStartsModelViewer2()
         Dim main = SelectSlot(StartWithSlots(), 2)
         ' From the build menu of slot 1, then for the selected build (slot 2).
