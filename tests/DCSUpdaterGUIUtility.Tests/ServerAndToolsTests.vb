@@ -139,6 +139,21 @@ Public Class ServerAndToolsTests
     End Sub
 
     <Test>
+    Public Sub LeavingTheServerTabWithAChangeOffersToSaveIt()
+        Dim main = StartOnSlot1()
+        SelectMainTab(main, "TAB_CONTROL_MAIN_SERVER_SETTINGS")
+        OnUi(Sub()
+                 main.SETTINGS_COMPARE_PROMPT_SWITCH.Switched = True
+                 main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text = "Renamed Server"
+             End Sub)
+        Answer = DialogResult.Yes
+        CallOn(main, "TAB_CONTROL_MAIN_SERVER_SETTINGS_Leave", main.TAB_CONTROL_MAIN_SERVER_SETTINGS, EventArgs.Empty)
+        StringAssert.Contains("Server Information / Name", OnUi(Function() main.SERVER_SETTINGS_SERVER_CHANGES_TEXTBOX.Text))
+        StringAssert.Contains("User Prompt to Save Changes", LogText(main))
+        StringAssert.Contains("""Renamed Server""", File.ReadAllText(SgFile("Config", "serverSettings.lua")))
+    End Sub
+
+    <Test>
     Public Sub TheServerEditorReadsTheFileOfTheSelectedProfileEvenIfItCameAfterTheSelection()
         Dim settingsFile = SgFile("Config", "serverSettings.lua")
         Dim content = File.ReadAllText(settingsFile)
