@@ -97,7 +97,7 @@ Partial Public Class FORM_MAIN
         ' the extension, so executables with any other name are skipped here.
         Dim procs() As Process = Process.GetProcesses
         For Each prog As Process In procs
-            If prog.ProcessName = ("DCS") Then
+            If PROC_NAME(prog) = ("DCS") Then
                 Dim path As String
                 Try
                     ' Modules(0) is the main module, so FileName is the full path of the running
@@ -118,7 +118,7 @@ Partial Public Class FORM_MAIN
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " RUNNING")
                     ' The format puts a space between the process name and ", Path: ", e.g.
                     ' "Stable | Process : DCS , Path: D:\Sims\Open\bin\DCS.exe".
-                    Processes_Sim_Slot1.Text = (String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot1.Text = (String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot1.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT1_STATUS = "Running"
@@ -131,7 +131,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT1_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot1.Text = (String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot1.Text = (String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot1.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT1_STATUS = "Running"
@@ -140,7 +140,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT2_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot2.Text = (String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot2.Text = (String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot2.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT2_STATUS = "Running"
@@ -149,7 +149,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT2_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot2.Text = (String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot2.Text = (String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot2.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT2_STATUS = "Running"
@@ -158,7 +158,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT3_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot3.Text = (String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot3.Text = (String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot3.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT3_STATUS = "Running"
@@ -167,7 +167,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT3_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot3.Text = (String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot3.Text = (String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot3.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT3_STATUS = "Running"
@@ -176,7 +176,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT4_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot4.Text = (String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot4.Text = (String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot4.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT4_STATUS = "Running"
@@ -185,7 +185,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT4_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot4.Text = (String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot4.Text = (String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot4.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT4_STATUS = "Running"
@@ -194,7 +194,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT5_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot5.Text = (String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot5.Text = (String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot5.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT5_STATUS = "Running"
@@ -203,7 +203,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT5_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot5.Text = (String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot5.Text = (String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot5.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT5_STATUS = "Running"
@@ -212,7 +212,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT6_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot6.Text = (String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot6.Text = (String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot6.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT6_STATUS = "Running"
@@ -221,7 +221,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT6_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot6.Text = (String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot6.Text = (String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot6.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT6_STATUS = "Running"
@@ -230,7 +230,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT7_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot7.Text = (String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot7.Text = (String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot7.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT7_STATUS = "Running"
@@ -239,7 +239,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT7_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot7.Text = (String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot7.Text = (String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot7.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT7_STATUS = "Running"
@@ -248,7 +248,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT8_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot8.Text = (String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot8.Text = (String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot8.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT8_STATUS = "Running"
@@ -257,7 +257,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT8_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot8.Text = (String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot8.Text = (String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot8.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT8_STATUS = "Running"
@@ -266,7 +266,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT9_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot9.Text = (String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot9.Text = (String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot9.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT9_STATUS = "Running"
@@ -275,7 +275,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT9_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot9.Text = (String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot9.Text = (String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot9.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT9_STATUS = "Running"
@@ -284,7 +284,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT10_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot10.Text = (String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot10.Text = (String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot10.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT10_STATUS = "Running"
@@ -293,7 +293,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT10_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot10.Text = (String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot10.Text = (String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot10.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT10_STATUS = "Running"
@@ -302,7 +302,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT11_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot11.Text = (String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot11.Text = (String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot11.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT11_STATUS = "Running"
@@ -311,7 +311,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT11_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot11.Text = (String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot11.Text = (String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot11.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT11_STATUS = "Running"
@@ -320,7 +320,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT12_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot12.Text = (String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot12.Text = (String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot12.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT12_STATUS = "Running"
@@ -329,7 +329,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT12_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot12.Text = (String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot12.Text = (String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot12.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT12_STATUS = "Running"
@@ -340,7 +340,7 @@ Partial Public Class FORM_MAIN
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "EXTERNAL SOURCE RUNNING")
                     ' This uses the same layout as the slot labels, with "EXTERNAL SOURCE" in
                     ' place of a build name.
-                    Processes_Sim_EXTSRC.Text = (String.Format("EXTERNAL SOURCE | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_EXTSRC.Text = (String.Format("EXTERNAL SOURCE | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_EXTSRC.Visible = True
                     Processes_Sim_None.Visible = False
                     ' Holds the path of the last external DCS seen in this pass, or "n/a" when
@@ -357,7 +357,7 @@ Partial Public Class FORM_MAIN
         Dim PROCESS_MT_PROGS() As Process = Process.GetProcesses
         For Each prog As Process In PROCESS_MT_PROGS
             ' Exact match on "MAC" without the extension; the lookup above used the same name.
-            If prog.ProcessName = ("MAC") Then
+            If PROC_NAME(prog) = ("MAC") Then
                 Dim path As String
                 Try
                     ' Same fallback as in the DCS pass. An "n/a" path matches no slot and, with no
@@ -372,7 +372,7 @@ Partial Public Class FORM_MAIN
                 ' two RUNNING lines for that slot.
                 If path = SLOT1_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot1.Text = (String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot1.Text = (String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot1.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT1_STATUS = "Running"
@@ -383,7 +383,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT1_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot1.Text = (String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot1.Text = (String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot1.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT1_STATUS = "Running"
@@ -392,7 +392,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT2_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot2.Text = (String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot2.Text = (String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot2.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT2_STATUS = "Running"
@@ -401,7 +401,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT2_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot2.Text = (String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot2.Text = (String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot2.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT2_STATUS = "Running"
@@ -410,7 +410,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT3_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot3.Text = (String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot3.Text = (String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot3.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT3_STATUS = "Running"
@@ -419,7 +419,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT3_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot3.Text = (String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot3.Text = (String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot3.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT3_STATUS = "Running"
@@ -428,7 +428,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT4_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot4.Text = (String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot4.Text = (String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot4.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT4_STATUS = "Running"
@@ -437,7 +437,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT4_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot4.Text = (String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot4.Text = (String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot4.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT4_STATUS = "Running"
@@ -446,7 +446,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT5_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot5.Text = (String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot5.Text = (String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot5.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT5_STATUS = "Running"
@@ -455,7 +455,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT5_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot5.Text = (String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot5.Text = (String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot5.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT5_STATUS = "Running"
@@ -464,7 +464,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT6_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot6.Text = (String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot6.Text = (String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot6.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT6_STATUS = "Running"
@@ -473,7 +473,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT6_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot6.Text = (String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot6.Text = (String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot6.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT6_STATUS = "Running"
@@ -482,7 +482,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT7_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot7.Text = (String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot7.Text = (String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot7.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT7_STATUS = "Running"
@@ -491,7 +491,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT7_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot7.Text = (String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot7.Text = (String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot7.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT7_STATUS = "Running"
@@ -500,7 +500,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT8_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot8.Text = (String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot8.Text = (String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot8.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT8_STATUS = "Running"
@@ -509,7 +509,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT8_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot8.Text = (String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot8.Text = (String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot8.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT8_STATUS = "Running"
@@ -518,7 +518,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT9_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot9.Text = (String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot9.Text = (String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot9.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT9_STATUS = "Running"
@@ -527,7 +527,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT9_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot9.Text = (String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot9.Text = (String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot9.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT9_STATUS = "Running"
@@ -536,7 +536,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT10_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot10.Text = (String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot10.Text = (String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot10.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT10_STATUS = "Running"
@@ -545,7 +545,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT10_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot10.Text = (String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot10.Text = (String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot10.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT10_STATUS = "Running"
@@ -554,7 +554,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT11_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot11.Text = (String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot11.Text = (String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot11.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT11_STATUS = "Running"
@@ -563,7 +563,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT11_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot11.Text = (String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot11.Text = (String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot11.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT11_STATUS = "Running"
@@ -572,7 +572,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT12_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot12.Text = (String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot12.Text = (String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot12.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT12_STATUS = "Running"
@@ -581,7 +581,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf path = SLOT12_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " RUNNING")
-                    Processes_Sim_Slot12.Text = (String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", prog.ProcessName, ", Path: " & path))
+                    Processes_Sim_Slot12.Text = (String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", PROC_NAME(prog), ", Path: " & path))
                     Processes_Sim_Slot12.Visible = True
                     Processes_Sim_None.Visible = False
                     SLOT12_STATUS = "Running"

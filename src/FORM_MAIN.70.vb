@@ -30,7 +30,7 @@ Partial Public Class FORM_MAIN
         ' pick the slot, because every build uses the same file name. Only the full path below
         ' decides.
         For Each p1 As Process In Process.GetProcesses()
-            If p1.ProcessName = "DCS" Then
+            If PROC_NAME(p1) = "DCS" Then
                 Dim buildPath As String
                 Try
                     ' Modules(0) is the main module, and its FileName is the full path of the
@@ -57,7 +57,7 @@ Partial Public Class FORM_MAIN
         ' This is a second pass with a fresh process list, using the same rule for MAC.exe. It
         ' writes the same log text as the DCS pass.
         For Each p1 As Process In Process.GetProcesses()
-            If p1.ProcessName = "MAC" Then
+            If PROC_NAME(p1) = "MAC" Then
                 Dim buildPath As String
                 Try
                     buildPath = p1.Modules(0).FileName
@@ -83,7 +83,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub PROCESSES_SIM_SLOT2_Click(sender As Object, e As EventArgs) Handles PROCESSES_SIM_SLOT2.Click
         For Each p1 As Process In Process.GetProcesses()
-            If p1.ProcessName = "DCS" Then
+            If PROC_NAME(p1) = "DCS" Then
                 Dim buildPath As String
                 Try
                     buildPath = p1.Modules(0).FileName
@@ -100,7 +100,7 @@ Partial Public Class FORM_MAIN
             End If
         Next
         For Each p1 As Process In Process.GetProcesses()
-            If p1.ProcessName = "MAC" Then
+            If PROC_NAME(p1) = "MAC" Then
                 Dim buildPath As String
                 Try
                     buildPath = p1.Modules(0).FileName
@@ -124,7 +124,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub PROCESSES_SIM_SLOT3_Click(sender As Object, e As EventArgs) Handles PROCESSES_SIM_SLOT3.Click
         For Each p1 As Process In Process.GetProcesses()
-            If p1.ProcessName = "DCS" Then
+            If PROC_NAME(p1) = "DCS" Then
                 Dim buildPath As String
                 Try
                     buildPath = p1.Modules(0).FileName
@@ -141,7 +141,7 @@ Partial Public Class FORM_MAIN
             End If
         Next
         For Each p1 As Process In Process.GetProcesses()
-            If p1.ProcessName = "MAC" Then
+            If PROC_NAME(p1) = "MAC" Then
                 Dim buildPath As String
                 Try
                     buildPath = p1.Modules(0).FileName
@@ -165,7 +165,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub PROCESSES_SIM_SLOT4_Click(sender As Object, e As EventArgs) Handles PROCESSES_SIM_SLOT4.Click
         For Each p1 As Process In Process.GetProcesses()
-            If p1.ProcessName = "DCS" Then
+            If PROC_NAME(p1) = "DCS" Then
                 Dim buildPath As String
                 Try
                     buildPath = p1.Modules(0).FileName
@@ -182,7 +182,7 @@ Partial Public Class FORM_MAIN
             End If
         Next
         For Each p1 As Process In Process.GetProcesses()
-            If p1.ProcessName = "MAC" Then
+            If PROC_NAME(p1) = "MAC" Then
                 Dim buildPath As String
                 Try
                     buildPath = p1.Modules(0).FileName
@@ -206,7 +206,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub PROCESSES_SIM_SLOT5_Click(sender As Object, e As EventArgs) Handles PROCESSES_SIM_SLOT5.Click
         For Each p1 As Process In Process.GetProcesses()
-            If p1.ProcessName = "DCS" Then
+            If PROC_NAME(p1) = "DCS" Then
                 Dim buildPath As String
                 Try
                     buildPath = p1.Modules(0).FileName
@@ -223,7 +223,7 @@ Partial Public Class FORM_MAIN
             End If
         Next
         For Each p1 As Process In Process.GetProcesses()
-            If p1.ProcessName = "MAC" Then
+            If PROC_NAME(p1) = "MAC" Then
                 Dim buildPath As String
                 Try
                     buildPath = p1.Modules(0).FileName

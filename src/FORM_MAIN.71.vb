@@ -19,7 +19,7 @@ Partial Public Class FORM_MAIN
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
 			' ProcessName carries no ".exe", so this matches DCS processes of every build. The
 			' path test below narrows it to this slot.
-			If simProcess.ProcessName = "DCS" Then
+			If PROC_NAME(simProcess) = "DCS" Then
 				Dim appDir As String
 
 				' Reading the main module throws Win32Exception when the process can't be
@@ -48,7 +48,7 @@ Partial Public Class FORM_MAIN
 		' A fresh process list is taken for the MAC companion processes, using the same path
 		' rules.
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
-			If simProcess.ProcessName = "MAC" Then
+			If PROC_NAME(simProcess) = "MAC" Then
 				Dim appDir As String
 
 				Try : appDir = simProcess.Modules(0).FileName
@@ -76,7 +76,7 @@ Partial Public Class FORM_MAIN
 	''' </summary>
 	Private Sub PROCESSES_SIM_SLOT7_Click(sender As Object, e As EventArgs) Handles PROCESSES_SIM_SLOT7.Click
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
-			If simProcess.ProcessName = "DCS" Then
+			If PROC_NAME(simProcess) = "DCS" Then
 				Dim appDir As String
 
 				Try : appDir = simProcess.Modules(0).FileName
@@ -93,7 +93,7 @@ Partial Public Class FORM_MAIN
 			End If
 		Next
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
-			If simProcess.ProcessName = "MAC" Then
+			If PROC_NAME(simProcess) = "MAC" Then
 				Dim appDir As String
 
 				Try : appDir = simProcess.Modules(0).FileName
@@ -119,7 +119,7 @@ Partial Public Class FORM_MAIN
 	''' </summary>
 	Private Sub PROCESSES_SIM_SLOT8_Click(sender As Object, e As EventArgs) Handles PROCESSES_SIM_SLOT8.Click
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
-			If simProcess.ProcessName = "DCS" Then
+			If PROC_NAME(simProcess) = "DCS" Then
 				Dim appDir As String
 
 				Try : appDir = simProcess.Modules(0).FileName
@@ -136,7 +136,7 @@ Partial Public Class FORM_MAIN
 			End If
 		Next
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
-			If simProcess.ProcessName = "MAC" Then
+			If PROC_NAME(simProcess) = "MAC" Then
 				Dim appDir As String
 
 				Try : appDir = simProcess.Modules(0).FileName
@@ -162,7 +162,7 @@ Partial Public Class FORM_MAIN
 	''' </summary>
 	Private Sub PROCESSES_SIM_SLOT9_Click(sender As Object, e As EventArgs) Handles PROCESSES_SIM_SLOT9.Click
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
-			If simProcess.ProcessName = "DCS" Then
+			If PROC_NAME(simProcess) = "DCS" Then
 				Dim appDir As String
 
 				Try : appDir = simProcess.Modules(0).FileName
@@ -179,7 +179,7 @@ Partial Public Class FORM_MAIN
 			End If
 		Next
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
-			If simProcess.ProcessName = "MAC" Then
+			If PROC_NAME(simProcess) = "MAC" Then
 				Dim appDir As String
 
 				Try : appDir = simProcess.Modules(0).FileName
@@ -205,7 +205,7 @@ Partial Public Class FORM_MAIN
 	''' </summary>
 	Private Sub PROCESSES_SIM_SLOT10_Click(sender As Object, e As EventArgs) Handles PROCESSES_SIM_SLOT10.Click
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
-			If simProcess.ProcessName = "DCS" Then
+			If PROC_NAME(simProcess) = "DCS" Then
 				Dim appDir As String
 
 				Try : appDir = simProcess.Modules(0).FileName
@@ -222,7 +222,7 @@ Partial Public Class FORM_MAIN
 			End If
 		Next
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
-			If simProcess.ProcessName = "MAC" Then
+			If PROC_NAME(simProcess) = "MAC" Then
 				Dim appDir As String
 
 				Try : appDir = simProcess.Modules(0).FileName

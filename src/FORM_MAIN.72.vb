@@ -30,7 +30,7 @@ Partial Public Class FORM_MAIN
         ' ProcessName has no .exe extension, so "DCS" picks out candidates and the path check
         ' below decides which to kill.
         For Each myProcess11 In Process.GetProcesses
-            If myProcess11.ProcessName = "DCS" Then
+            If PROC_NAME(myProcess11) = "DCS" Then
                 Dim fullPath11 As String
                 Try
                     ' Module 0 is the main executable. Reading it can throw Win32Exception when
@@ -54,7 +54,7 @@ Partial Public Class FORM_MAIN
         Dim myProcess111 As Process
         ' The companion MAC processes are matched by the same rule, from a fresh process list.
         For Each myProcess111 In Process.GetProcesses
-            If myProcess111.ProcessName = "MAC" Then
+            If PROC_NAME(myProcess111) = "MAC" Then
                 Dim fullPath111 As String
                 Try
                     fullPath111 = myProcess111.Modules.Item(0).FileName
@@ -88,7 +88,7 @@ Partial Public Class FORM_MAIN
         ' SLOT 1.2
         Dim myProcess12 As Process
         For Each myProcess12 In Process.GetProcesses
-            If myProcess12.ProcessName = "DCS" Then
+            If PROC_NAME(myProcess12) = "DCS" Then
                 Dim fullPath12 As String
                 Try
                     fullPath12 = myProcess12.Modules.Item(0).FileName
@@ -108,7 +108,7 @@ Partial Public Class FORM_MAIN
         ' Slot 1.2
         Dim myProcess121 As Process
         For Each myProcess121 In Process.GetProcesses
-            If myProcess121.ProcessName = "MAC" Then
+            If PROC_NAME(myProcess121) = "MAC" Then
                 Dim fullPath121 As String
                 Try
                     fullPath121 = myProcess121.Modules.Item(0).FileName
@@ -140,7 +140,7 @@ Partial Public Class FORM_MAIN
 
         Dim myProcess2 As Process
         For Each myProcess2 In Process.GetProcesses
-            If myProcess2.ProcessName = "DCS" Then
+            If PROC_NAME(myProcess2) = "DCS" Then
                 Dim fullPath2 As String
                 Try
                     fullPath2 = myProcess2.Modules.Item(0).FileName

@@ -75,7 +75,7 @@ Partial Public Class FORM_MAIN
         Dim processlist1 As Process() = Process.GetProcesses()
         For Each x As Process In processlist1
 
-            If x.ProcessName = "DCS_server" Then
+            If PROC_NAME(x) = "DCS_server" Then
                 Dim filePath As String
                 ' Modules(0) is the main module, so filePath is the full path of the running
                 ' executable. Reading it raises Win32Exception when access is denied, for example
@@ -100,7 +100,7 @@ Partial Public Class FORM_MAIN
                     ' Path: " followed by the full path. The space before the comma comes from the
                     ' format string. Two instances started from the same folder both log a line,
                     ' but the menu text shows only the one enumerated last.
-                    PROCESSES_SERVER_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT1.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     ' This method only ever sets a slot status to "Server Running" and never
@@ -115,7 +115,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT1.Image = b
                 ElseIf filePath = SLOT1_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT1.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT1_STATUS = "Server Running"
@@ -125,7 +125,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT1.Image = b
                 ElseIf filePath = SLOT2_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT2.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT2_STATUS = "Server Running"
@@ -135,7 +135,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT2.Image = b
                 ElseIf filePath = SLOT2_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT2.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT2_STATUS = "Server Running"
@@ -145,7 +145,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT2.Image = b
                 ElseIf filePath = SLOT3_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT3.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT3_STATUS = "Server Running"
@@ -155,7 +155,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT3.Image = b
                 ElseIf filePath = SLOT3_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT3.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT3_STATUS = "Server Running"
@@ -165,7 +165,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT3.Image = b
                 ElseIf filePath = SLOT4_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT4.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT4_STATUS = "Server Running"
@@ -175,7 +175,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT4.Image = b
                 ElseIf filePath = SLOT4_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT4.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT4_STATUS = "Server Running"
@@ -185,7 +185,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT4.Image = b
                 ElseIf filePath = SLOT5_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT5.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT5_STATUS = "Server Running"
@@ -195,7 +195,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT5.Image = b
                 ElseIf filePath = SLOT5_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT5.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT5_STATUS = "Server Running"
@@ -205,7 +205,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT5.Image = b
                 ElseIf filePath = SLOT6_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT6.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT6_STATUS = "Server Running"
@@ -215,7 +215,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT6.Image = b
                 ElseIf filePath = SLOT6_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT6.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT6_STATUS = "Server Running"
@@ -225,7 +225,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT6.Image = b
                 ElseIf filePath = SLOT7_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT7.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT7_STATUS = "Server Running"
@@ -235,7 +235,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT7.Image = b
                 ElseIf filePath = SLOT7_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT7.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT7_STATUS = "Server Running"
@@ -245,7 +245,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT7.Image = b
                 ElseIf filePath = SLOT8_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT8.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT8_STATUS = "Server Running"
@@ -255,7 +255,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT8.Image = b
                 ElseIf filePath = SLOT8_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT8.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT8_STATUS = "Server Running"
@@ -265,7 +265,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT8.Image = b
                 ElseIf filePath = SLOT9_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT9.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT9_STATUS = "Server Running"
@@ -275,7 +275,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT9.Image = b
                 ElseIf filePath = SLOT9_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT9.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT9_STATUS = "Server Running"
@@ -285,7 +285,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT9.Image = b
                 ElseIf filePath = SLOT10_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT10.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT10_STATUS = "Server Running"
@@ -295,7 +295,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT10.Image = b
                 ElseIf filePath = SLOT10_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT10.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT10_STATUS = "Server Running"
@@ -305,7 +305,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT10.Image = b
                 ElseIf filePath = SLOT11_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT11.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT11_STATUS = "Server Running"
@@ -315,7 +315,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT11.Image = b
                 ElseIf filePath = SLOT11_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT11.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT11_STATUS = "Server Running"
@@ -325,7 +325,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT11.Image = b
                 ElseIf filePath = SLOT12_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT12.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT12_STATUS = "Server Running"
@@ -335,7 +335,7 @@ Partial Public Class FORM_MAIN
                     PROCESSES_SERVER_SLOT12.Image = b
                 ElseIf filePath = SLOT12_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " RUNNING")
-                    PROCESSES_SERVER_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_SLOT12.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     SLOT12_STATUS = "Server Running"
@@ -349,7 +349,7 @@ Partial Public Class FORM_MAIN
                     ' There is only one external-source menu item, so with several unmatched
                     ' servers its text shows the one enumerated last. Each of them still writes
                     ' its own "EXTERNAL SOURCE RUNNING" log line.
-                    PROCESSES_SERVER_EXTSRC.Text = String.Format("EXTERNAL SOURCE | Process : {0} {1}", (x.ProcessName), (", Path: " & filePath))
+                    PROCESSES_SERVER_EXTSRC.Text = String.Format("EXTERNAL SOURCE | Process : {0} {1}", (PROC_NAME(x)), (", Path: " & filePath))
                     PROCESSES_SERVER_EXTSRC.Visible = True
                     PROCESSES_SERVER_NONE.Visible = False
                     ' This holds the path of the last unmatched server found, or "n/a" if its path

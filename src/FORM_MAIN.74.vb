@@ -23,7 +23,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
         For Each proc In Process.GetProcesses()
             ' ProcessName carries no ".exe" extension. This filter avoids reading the module paths
             ' of unrelated processes.
-            If proc.ProcessName = "DCS_server" Then
+            If PROC_NAME(proc) = "DCS_server" Then
                 Dim DCSSERVER As String
                 Try
                     ' Modules(0) is the main module, so this is the full path of the running
@@ -64,7 +64,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
     ''' </summary>
     Private Sub PROCESSES_SERVER_SLOT2_Click(sender As Object, e As EventArgs) Handles PROCESSES_SERVER_SLOT2.Click
         For Each proc In Process.GetProcesses()
-            If proc.ProcessName = "DCS_server" Then
+            If PROC_NAME(proc) = "DCS_server" Then
                 Dim DCSSERVER As String
                 Try
                     DCSSERVER = proc.Modules(0).FileName
@@ -89,7 +89,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
     ''' </summary>
     Private Sub PROCESSES_SERVER_SLOT3_Click(sender As Object, e As EventArgs) Handles PROCESSES_SERVER_SLOT3.Click
         For Each proc In Process.GetProcesses()
-            If proc.ProcessName = "DCS_server" Then
+            If PROC_NAME(proc) = "DCS_server" Then
                 Dim DCSSERVER As String
                 Try
                     DCSSERVER = proc.Modules(0).FileName
@@ -114,7 +114,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
     ''' </summary>
     Private Sub PROCESSES_SERVER_SLOT4_Click(sender As Object, e As EventArgs) Handles PROCESSES_SERVER_SLOT4.Click
         For Each proc In Process.GetProcesses()
-            If proc.ProcessName = "DCS_server" Then
+            If PROC_NAME(proc) = "DCS_server" Then
                 Dim DCSSERVER As String
                 Try
                     DCSSERVER = proc.Modules(0).FileName
@@ -139,7 +139,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
     ''' </summary>
     Private Sub PROCESSES_SERVER_SLOT5_Click(sender As Object, e As EventArgs) Handles PROCESSES_SERVER_SLOT5.Click
         For Each proc In Process.GetProcesses()
-            If proc.ProcessName = "DCS_server" Then
+            If PROC_NAME(proc) = "DCS_server" Then
                 Dim DCSSERVER As String
                 Try
                     DCSSERVER = proc.Modules(0).FileName
@@ -164,7 +164,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
     ''' </summary>
     Private Sub PROCESSES_SERVER_SLOT6_Click(sender As Object, e As EventArgs) Handles PROCESSES_SERVER_SLOT6.Click
         For Each proc In Process.GetProcesses()
-            If proc.ProcessName = "DCS_server" Then
+            If PROC_NAME(proc) = "DCS_server" Then
                 Dim DCSSERVER As String
                 Try
                     DCSSERVER = proc.Modules(0).FileName
@@ -189,7 +189,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
     ''' </summary>
     Private Sub PROCESSES_SERVER_SLOT7_Click(sender As Object, e As EventArgs) Handles PROCESSES_SERVER_SLOT7.Click
         For Each proc In Process.GetProcesses()
-            If proc.ProcessName = "DCS_server" Then
+            If PROC_NAME(proc) = "DCS_server" Then
                 Dim DCSSERVER As String
                 Try
                     DCSSERVER = proc.Modules(0).FileName
@@ -214,7 +214,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
     ''' </summary>
     Private Sub PROCESSES_SERVER_SLOT8_Click(sender As Object, e As EventArgs) Handles PROCESSES_SERVER_SLOT8.Click
         For Each proc In Process.GetProcesses()
-            If proc.ProcessName = "DCS_server" Then
+            If PROC_NAME(proc) = "DCS_server" Then
                 Dim DCSSERVER As String
                 Try
                     DCSSERVER = proc.Modules(0).FileName
@@ -239,7 +239,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
     ''' </summary>
     Private Sub PROCESSES_SERVER_SLOT9_Click(sender As Object, e As EventArgs) Handles PROCESSES_SERVER_SLOT9.Click
         For Each proc In Process.GetProcesses()
-            If proc.ProcessName = "DCS_server" Then
+            If PROC_NAME(proc) = "DCS_server" Then
                 Dim DCSSERVER As String
                 Try
                     DCSSERVER = proc.Modules(0).FileName
@@ -264,7 +264,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
     ''' </summary>
     Private Sub PROCESSES_SERVER_SLOT10_Click(sender As Object, e As EventArgs) Handles PROCESSES_SERVER_SLOT10.Click
         For Each proc In Process.GetProcesses()
-            If proc.ProcessName = "DCS_server" Then
+            If PROC_NAME(proc) = "DCS_server" Then
                 Dim DCSSERVER As String
                 Try
                     DCSSERVER = proc.Modules(0).FileName
@@ -289,7 +289,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
     ''' </summary>
     Private Sub PROCESSES_SERVER_SLOT11_Click(sender As Object, e As EventArgs) Handles PROCESSES_SERVER_SLOT11.Click
         For Each proc In Process.GetProcesses()
-            If proc.ProcessName = "DCS_server" Then
+            If PROC_NAME(proc) = "DCS_server" Then
                 Dim DCSSERVER As String
                 Try
                     DCSSERVER = proc.Modules(0).FileName

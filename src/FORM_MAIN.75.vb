@@ -17,7 +17,7 @@ Partial Public Class FORM_MAIN
         Dim clsProcess() As Process = Process.GetProcesses()
         For Each clsProcess2 As Process In clsProcess
             ' find DCS_server on local host
-            If clsProcess2.ProcessName = "DCS_server" Then
+            If PROC_NAME(clsProcess2) = "DCS_server" Then
                 ' If THE 32 Bit is running DCS_server.exe then TERMINATE IT
                 Dim BUILD_MODULE As String
                 Try
@@ -50,7 +50,7 @@ Partial Public Class FORM_MAIN
         Dim clsProcess() As Process = Process.GetProcesses() 'GET RUNNING PROCESSESS
         For Each clsProcess2 As Process In clsProcess 'TERMINATE SELECTED DCS SERVER
             ' find DCS_server on local host
-            If clsProcess2.ProcessName = "DCS_server" Then
+            If PROC_NAME(clsProcess2) = "DCS_server" Then
                 Dim BUILD_MODULE As String
                 Try
                     BUILD_MODULE = clsProcess2.Modules(0).FileName

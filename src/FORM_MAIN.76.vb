@@ -19,7 +19,7 @@ Partial Public Class FORM_MAIN
         Try
             For Each runningProcess In Process.GetProcesses()
                 ' ProcessName carries no ".exe" extension, and this comparison is case-sensitive.
-                If runningProcess.ProcessName = "DCS_updater" Then
+                If PROC_NAME(runningProcess) = "DCS_updater" Then
                     Dim filePathOfProcess As String
                     Try
                         ' Modules(0) is the main executable module, so its FileName is the full
@@ -105,7 +105,7 @@ Partial Public Class FORM_MAIN
             ' Processes are listed again for the second updater name, so this scan sees a new
             ' snapshot. The same path-matching rules as in the DCS_updater scan apply.
             For Each runningProcess In Process.GetProcesses()
-                If runningProcess.ProcessName = "ED_updater" Then
+                If PROC_NAME(runningProcess) = "ED_updater" Then
                     Dim filePathOfProcess As String
                     Try
                         filePathOfProcess = runningProcess.Modules(0).FileName

@@ -100,7 +100,7 @@ Partial Public Class FORM_MAIN
             For Each Process As Process In Process.GetProcesses()
 
                 ' ProcessName carries no ".exe" extension, so it is compared with the bare name.
-                If Process.ProcessName = "DCS_updater" Then
+                If PROC_NAME(Process) = "DCS_updater" Then
 
                     Dim STRPATH As String
                     Try
@@ -133,7 +133,7 @@ Partial Public Class FORM_MAIN
                         ' , Path: D:\Sims\Stable\bin\DCS_updater.exe". The build name is part of
                         ' the format string itself, so any brace in it is read as a format
                         ' placeholder.
-                        PROCESSES_UPD_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT1.Visible = True
 
                         ' Any slot match hides the "none" item.
@@ -155,7 +155,7 @@ Partial Public Class FORM_MAIN
                         ' ED_updater pass below.
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT2.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -169,7 +169,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT3.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -183,7 +183,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT4.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -197,7 +197,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT5.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -211,7 +211,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT6.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -225,7 +225,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT7.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -239,7 +239,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT8.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -253,7 +253,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT9.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -267,7 +267,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT10.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -281,7 +281,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT11.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -295,7 +295,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT12.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -312,7 +312,7 @@ Partial Public Class FORM_MAIN
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "EXTERNAL SOURCE UPDATING")
 
 
-                        PROCESSES_UPD_EXTSRC.Text = String.Format("EXTERNAL SOURCE | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_EXTSRC.Text = String.Format("EXTERNAL SOURCE | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_EXTSRC.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -338,7 +338,7 @@ Partial Public Class FORM_MAIN
         Try
             For Each Process As Process In Process.GetProcesses()
 
-                If Process.ProcessName = "ED_updater" Then
+                If PROC_NAME(Process) = "ED_updater" Then
 
                     Dim STRPATH As String
                     Try
@@ -359,7 +359,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT1.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -375,7 +375,7 @@ Partial Public Class FORM_MAIN
                         ' the expected path and the icon source differ.
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT1.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -392,7 +392,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT2.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -406,7 +406,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT2.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -420,7 +420,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT3.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -434,7 +434,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT3.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -448,7 +448,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT4.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -462,7 +462,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT4.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -476,7 +476,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT5.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -490,7 +490,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT5.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -504,7 +504,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT6.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -518,7 +518,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT6.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -532,7 +532,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT7.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -546,7 +546,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT7.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -560,7 +560,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT8.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -574,7 +574,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT8.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -588,7 +588,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT9.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -603,7 +603,7 @@ Partial Public Class FORM_MAIN
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " UPDATING")
 
 
-                        PROCESSES_UPD_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT9.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -617,7 +617,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT10.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -632,7 +632,7 @@ Partial Public Class FORM_MAIN
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " UPDATING")
 
 
-                        PROCESSES_UPD_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT10.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -646,7 +646,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT11.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -662,7 +662,7 @@ Partial Public Class FORM_MAIN
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " UPDATING")
 
 
-                        PROCESSES_UPD_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT11.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -676,7 +676,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT12.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False
@@ -691,7 +691,7 @@ Partial Public Class FORM_MAIN
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " UPDATING")
 
-                        PROCESSES_UPD_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", Process.ProcessName, ", Path: " & STRPATH)
+                        PROCESSES_UPD_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", PROC_NAME(Process), ", Path: " & STRPATH)
                         PROCESSES_UPD_SLOT12.Visible = True
 
                         PROCESSES_UPD_NONE.Visible = False

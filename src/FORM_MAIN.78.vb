@@ -27,7 +27,7 @@ Partial Public Class FORM_MAIN
         For Each modul As Process In Process.GetProcesses
             ' ProcessName carries no ".exe". Under the default Option Compare Binary, this match
             ' is case-sensitive.
-            If modul.ProcessName = "DCS_updater" Then
+            If PROC_NAME(modul) = "DCS_updater" Then
                 Dim FILENAME1 As String
                 Try
                     ' The first module is the process executable, which gives its full path.
@@ -53,7 +53,7 @@ Partial Public Class FORM_MAIN
         Next
         ' A fresh process list is taken for the second updater name.
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "ED_Updater" Then
+            If PROC_NAME(modul) = "ED_Updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName
@@ -85,7 +85,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub PROCESSES_UPD_SLOT2_Click(sender As Object, e As EventArgs) Handles PROCESSES_UPD_SLOT2.Click
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "DCS_updater" Then
+            If PROC_NAME(modul) = "DCS_updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName
@@ -99,7 +99,7 @@ Partial Public Class FORM_MAIN
             End If
         Next
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "ED_Updater" Then
+            If PROC_NAME(modul) = "ED_Updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName
@@ -127,7 +127,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub PROCESSES_UPD_SLOT3_Click(sender As Object, e As EventArgs) Handles PROCESSES_UPD_SLOT3.Click
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "DCS_updater" Then
+            If PROC_NAME(modul) = "DCS_updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName
@@ -141,7 +141,7 @@ Partial Public Class FORM_MAIN
             End If
         Next
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "ED_Updater" Then
+            If PROC_NAME(modul) = "ED_Updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName
@@ -168,7 +168,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub PROCESSES_UPD_SLOT4_Click(sender As Object, e As EventArgs) Handles PROCESSES_UPD_SLOT4.Click
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "DCS_updater" Then
+            If PROC_NAME(modul) = "DCS_updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName
@@ -183,7 +183,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "ED_Updater" Then
+            If PROC_NAME(modul) = "ED_Updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName
@@ -210,7 +210,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub PROCESSES_UPD_SLOT5_Click(sender As Object, e As EventArgs) Handles PROCESSES_UPD_SLOT5.Click
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "DCS_updater" Then
+            If PROC_NAME(modul) = "DCS_updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName
@@ -224,7 +224,7 @@ Partial Public Class FORM_MAIN
             End If
         Next
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "ED_Updater" Then
+            If PROC_NAME(modul) = "ED_Updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName
@@ -249,7 +249,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub PROCESSES_UPD_SLOT6_Click(sender As Object, e As EventArgs) Handles PROCESSES_UPD_SLOT6.Click
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "DCS_updater" Then
+            If PROC_NAME(modul) = "DCS_updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName
@@ -263,7 +263,7 @@ Partial Public Class FORM_MAIN
             End If
         Next
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "ED_Updater" Then
+            If PROC_NAME(modul) = "ED_Updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName
@@ -290,7 +290,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub PROCESSES_UPD_SLOT7_Click(sender As Object, e As EventArgs) Handles PROCESSES_UPD_SLOT7.Click
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "DCS_updater" Then
+            If PROC_NAME(modul) = "DCS_updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName
@@ -304,7 +304,7 @@ Partial Public Class FORM_MAIN
             End If
         Next
         For Each modul As Process In Process.GetProcesses
-            If modul.ProcessName = "ED_Updater" Then
+            If PROC_NAME(modul) = "ED_Updater" Then
                 Dim FILENAME1 As String
                 Try
                     FILENAME1 = modul.Modules(0).FileName

@@ -17,7 +17,7 @@ Partial Public Class FORM_MAIN
             ' ProcessName has no ".exe" suffix, so the name alone selects candidates. Only a
             ' matching path decides which one belongs to this slot, because several installs run
             ' executables with the same name.
-            If p.ProcessName = "DCS_updater" Then
+            If PROC_NAME(p) = "DCS_updater" Then
                 Dim currentProcessPath As String
 
                 Try
@@ -50,7 +50,7 @@ Partial Public Class FORM_MAIN
         ' A fresh process list is taken here, so processes that exited in the first pass are not
         ' seen again.
         For Each p As Process In Process.GetProcesses()
-            If p.ProcessName = "ED_Updater" Then
+            If PROC_NAME(p) = "ED_Updater" Then
                 Dim currentProcessPath As String
 
                 Try
@@ -86,7 +86,7 @@ Partial Public Class FORM_MAIN
     Private Sub PROCESSES_UPD_SLOT9_Click(sender As Object, e As EventArgs) Handles PROCESSES_UPD_SLOT9.Click
 
         For Each p As Process In Process.GetProcesses()
-            If p.ProcessName = "DCS_updater" Then
+            If PROC_NAME(p) = "DCS_updater" Then
                 Dim currentProcessPath As String
 
                 Try
@@ -106,7 +106,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each p As Process In Process.GetProcesses()
-            If p.ProcessName = "ED_Updater" Then
+            If PROC_NAME(p) = "ED_Updater" Then
                 Dim currentProcessPath As String
 
                 Try
@@ -137,7 +137,7 @@ Partial Public Class FORM_MAIN
     Private Sub PROCESSES_UPD_SLOT10_Click(sender As Object, e As EventArgs) Handles PROCESSES_UPD_SLOT10.Click
 
         For Each p As Process In Process.GetProcesses()
-            If p.ProcessName = "DCS_updater" Then
+            If PROC_NAME(p) = "DCS_updater" Then
                 Dim currentProcessPath As String
 
                 Try
@@ -157,7 +157,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each p As Process In Process.GetProcesses()
-            If p.ProcessName = "ED_Updater" Then
+            If PROC_NAME(p) = "ED_Updater" Then
                 Dim currentProcessPath As String
 
                 Try
@@ -188,7 +188,7 @@ Partial Public Class FORM_MAIN
     Private Sub PROCESSES_UPD_SLOT11_Click(sender As Object, e As EventArgs) Handles PROCESSES_UPD_SLOT11.Click
 
         For Each p As Process In Process.GetProcesses()
-            If p.ProcessName = "DCS_updater" Then
+            If PROC_NAME(p) = "DCS_updater" Then
                 Dim currentProcessPath As String
 
                 Try
@@ -208,7 +208,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each p As Process In Process.GetProcesses()
-            If p.ProcessName = "ED_Updater" Then
+            If PROC_NAME(p) = "ED_Updater" Then
                 Dim currentProcessPath As String
 
                 Try
@@ -240,7 +240,7 @@ Partial Public Class FORM_MAIN
     Private Sub PROCESSES_UPD_SLOT12_Click(sender As Object, e As EventArgs) Handles PROCESSES_UPD_SLOT12.Click
 
         For Each p As Process In Process.GetProcesses()
-            If p.ProcessName = "DCS_updater" Then
+            If PROC_NAME(p) = "DCS_updater" Then
                 Dim currentProcessPath As String
 
                 Try
@@ -260,7 +260,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each p As Process In Process.GetProcesses()
-            If p.ProcessName = "ED_Updater" Then
+            If PROC_NAME(p) = "ED_Updater" Then
                 Dim currentProcessPath As String
 
                 Try
@@ -291,7 +291,7 @@ Partial Public Class FORM_MAIN
     Private Sub PROCESSES_UPD_EXTSRC_Click(sender As Object, e As EventArgs) Handles PROCESSES_UPD_EXTSRC.Click
 
         For Each p As Process In Process.GetProcesses()
-            If p.ProcessName = "DCS_updater" Then
+            If PROC_NAME(p) = "DCS_updater" Then
                 Dim currentProcessPath As String
 
                 Try

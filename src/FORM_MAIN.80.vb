@@ -90,7 +90,7 @@ Partial Public Class FORM_MAIN
         ' by the second pass.
         For Each a In Process.GetProcesses()
 
-            If a.ProcessName = "ModelViewer" Then
+            If PROC_NAME(a) = "ModelViewer" Then
                 Dim FileNameModelViewer As String
                 Try
                     ' Modules(0) is the main module, which gives the full path of the running exe.
@@ -115,7 +115,7 @@ Partial Public Class FORM_MAIN
                     ' holding { or } would make String.Format throw. With build name Sim A and
                     ' build path D:\Sim, the text is: Sim A | Process : ModelViewer , Path:
                     ' D:\Sim\bin\ModelViewer.exe.
-                    PROCESSES_MDL_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     ' Each slot has one menu item. A second running process from the same path
                     ' overwrites this text and icon, so a slot lists at most one process.
                     PROCESSES_MDL_SLOT1.Visible = True
@@ -127,7 +127,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT1_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT1.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH + "\bin-mt\ModelViewer.exe")
@@ -135,7 +135,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT2_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT2.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH + "\bin\ModelViewer.exe")
@@ -143,7 +143,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT2_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT2.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH + "\bin-mt\ModelViewer.exe")
@@ -151,7 +151,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT3_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT3.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH + "\bin\ModelViewer.exe")
@@ -159,7 +159,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT3_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT3.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH + "\bin-mt\ModelViewer.exe")
@@ -167,7 +167,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT4_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT4.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH + "\bin\ModelViewer.exe")
@@ -175,7 +175,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT4_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT4.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH + "\bin-mt\ModelViewer.exe")
@@ -183,7 +183,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT5_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT5.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH + "\bin\ModelViewer.exe")
@@ -191,7 +191,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT5_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT5.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH + "\bin-mt\ModelViewer.exe")
@@ -199,7 +199,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT6_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT6.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH + "\bin\ModelViewer.exe")
@@ -207,7 +207,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT6_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT6.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH + "\bin-mt\ModelViewer.exe")
@@ -215,7 +215,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT7_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT7.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH + "\bin\ModelViewer.exe")
@@ -223,7 +223,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT7_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT7.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH + "\bin-mt\ModelViewer.exe")
@@ -231,7 +231,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT8_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT8.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH + "\bin\ModelViewer.exe")
@@ -239,7 +239,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT8_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT8.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH + "\bin-mt\ModelViewer.exe")
@@ -247,7 +247,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT9_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT9.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH + "\bin\ModelViewer.exe")
@@ -255,7 +255,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT9_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT9.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH + "\bin-mt\ModelViewer.exe")
@@ -263,7 +263,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT10_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT10.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH + "\bin\ModelViewer.exe")
@@ -271,7 +271,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT10_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT10.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH + "\bin-mt\ModelViewer.exe")
@@ -279,7 +279,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT11_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT11.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH + "\bin\ModelViewer.exe")
@@ -287,7 +287,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT11_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT11.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH + "\bin-mt\ModelViewer.exe")
@@ -295,7 +295,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT12_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT12.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH + "\bin\ModelViewer.exe")
@@ -303,7 +303,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT12_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT12.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH + "\bin-mt\ModelViewer.exe")
@@ -321,7 +321,7 @@ Partial Public Class FORM_MAIN
         ' listed as an external source.
         For Each a In Process.GetProcesses()
 
-            If a.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(a) = "ModelViewer2" Then
                 Dim FileNameModelViewer As String
                 Try
                     FileNameModelViewer = a.Modules(0).FileName
@@ -337,7 +337,7 @@ Partial Public Class FORM_MAIN
                 ' process name in the menu text does.
                 If FileNameModelViewer = SLOT1_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT1.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH + "\bin\ModelViewer2.exe")
@@ -345,7 +345,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT1_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT1.Text = String.Format(SLOT1_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT1.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH + "\bin-mt\ModelViewer2.exe")
@@ -353,7 +353,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT2_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT2.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH + "\bin\ModelViewer2.exe")
@@ -361,7 +361,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT2_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT2.Text = String.Format(SLOT2_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT2.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH + "\bin-mt\ModelViewer2.exe")
@@ -369,7 +369,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT3_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT3.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH + "\bin\ModelViewer2.exe")
@@ -377,7 +377,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT3_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT3.Text = String.Format(SLOT3_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT3.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH + "\bin-mt\ModelViewer2.exe")
@@ -385,7 +385,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT4_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT4.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH + "\bin\ModelViewer2.exe")
@@ -393,7 +393,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT4_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT4.Text = String.Format(SLOT4_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT4.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH + "\bin-mt\ModelViewer2.exe")
@@ -401,7 +401,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT5_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT5.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH + "\bin\ModelViewer2.exe")
@@ -409,7 +409,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT5_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT5.Text = String.Format(SLOT5_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT5.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH + "\bin-mt\ModelViewer2.exe")
@@ -417,7 +417,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT6_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT6.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH + "\bin\ModelViewer2.exe")
@@ -425,7 +425,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT6_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT6.Text = String.Format(SLOT6_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT6.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH + "\bin-mt\ModelViewer2.exe")
@@ -433,7 +433,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT7_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT7.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH + "\bin\ModelViewer2.exe")
@@ -441,7 +441,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT7_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT7.Text = String.Format(SLOT7_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT7.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH + "\bin-mt\ModelViewer2.exe")
@@ -449,7 +449,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT8_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT8.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH + "\bin\ModelViewer2.exe")
@@ -457,7 +457,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT8_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT8.Text = String.Format(SLOT8_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT8.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH + "\bin-mt\ModelViewer2.exe")
@@ -465,7 +465,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT9_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT9.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH + "\bin\ModelViewer2.exe")
@@ -473,7 +473,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT9_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT9.Text = String.Format(SLOT9_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT9.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH + "\bin-mt\ModelViewer2.exe")
@@ -481,7 +481,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT10_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT10.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH + "\bin\ModelViewer2.exe")
@@ -489,7 +489,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT10_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT10.Text = String.Format(SLOT10_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT10.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH + "\bin-mt\ModelViewer2.exe")
@@ -497,7 +497,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT11_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT11.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH + "\bin\ModelViewer2.exe")
@@ -505,7 +505,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT11_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT11.Text = String.Format(SLOT11_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT11.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH + "\bin-mt\ModelViewer2.exe")
@@ -513,7 +513,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT12_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT12.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH + "\bin\ModelViewer2.exe")
@@ -521,7 +521,7 @@ Partial Public Class FORM_MAIN
 
                 ElseIf FileNameModelViewer = SLOT12_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " MODEL VIEWER RUNNING")
-                    PROCESSES_MDL_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_SLOT12.Text = String.Format(SLOT12_BUILDNAME & " | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     PROCESSES_MDL_SLOT12.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH + "\bin-mt\ModelViewer2.exe")
@@ -531,7 +531,7 @@ Partial Public Class FORM_MAIN
                     '' Log For GUI
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "EXTERNAL SOURCE MODEL VIEWER RUNNING")
                     '' Set GUI
-                    PROCESSES_MDL_EXTSRC.Text = String.Format("EXTERNAL SOURCE | Process : {0} {1}", a.ProcessName, ", Path: " + FileNameModelViewer)
+                    PROCESSES_MDL_EXTSRC.Text = String.Format("EXTERNAL SOURCE | Process : {0} {1}", PROC_NAME(a), ", Path: " + FileNameModelViewer)
                     ' There is only one external item, so with several external viewers only the
                     ' last one in this pass is shown. Its image is never set here, so it stays
                     ' without an icon after the reset above.

@@ -16,7 +16,7 @@ Partial Public Class FORM_MAIN
         ' ProcessName has no ".exe" suffix. Filtering on it first means modules are read only for
         ' viewer processes. Every matching instance of this build is closed, not just the first.
         For Each proc In Process.GetProcesses
-            If proc.ProcessName = "ModelViewer" Then
+            If PROC_NAME(proc) = "ModelViewer" Then
                 Dim fileName As String
                 Try
                     ' Reading the main module of a process that this tool may not inspect throws
@@ -45,7 +45,7 @@ Partial Public Class FORM_MAIN
         ' ModelViewer2 runs under its own process name, so it needs a separate pass with a fresh
         ' process list. Both passes log the same "TERMINATING MODEL VIEWER" text.
         For Each proc In Process.GetProcesses
-            If proc.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(proc) = "ModelViewer2" Then
                 Dim fileName As String
                 Try
                     fileName = proc.Modules(0).FileName
@@ -72,7 +72,7 @@ Partial Public Class FORM_MAIN
 
     Private Sub PROCESSES_MDL_SLOT2_Click(sender As Object, e As EventArgs) Handles PROCESSES_MDL_SLOT2.Click
         For Each proc In Process.GetProcesses
-            If proc.ProcessName = "ModelViewer" Then
+            If PROC_NAME(proc) = "ModelViewer" Then
                 Dim fileName As String
                 Try
                     fileName = proc.Modules(0).FileName
@@ -91,7 +91,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each proc In Process.GetProcesses
-            If proc.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(proc) = "ModelViewer2" Then
                 Dim fileName As String
                 Try
                     fileName = proc.Modules(0).FileName
@@ -115,7 +115,7 @@ Partial Public Class FORM_MAIN
 
     Private Sub PROCESSES_MDL_SLOT3_Click(sender As Object, e As EventArgs) Handles PROCESSES_MDL_SLOT3.Click
         For Each proc In Process.GetProcesses
-            If proc.ProcessName = "ModelViewer" Then
+            If PROC_NAME(proc) = "ModelViewer" Then
                 Dim fileName As String
                 Try
                     fileName = proc.Modules(0).FileName
@@ -134,7 +134,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each proc In Process.GetProcesses
-            If proc.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(proc) = "ModelViewer2" Then
                 Dim fileName As String
                 Try
                     fileName = proc.Modules(0).FileName
@@ -158,7 +158,7 @@ Partial Public Class FORM_MAIN
 
     Private Sub PROCESSES_MDL_SLOT4_Click(sender As Object, e As EventArgs) Handles PROCESSES_MDL_SLOT4.Click
         For Each proc In Process.GetProcesses
-            If proc.ProcessName = "ModelViewer" Then
+            If PROC_NAME(proc) = "ModelViewer" Then
                 Dim fileName As String
                 Try
                     fileName = proc.Modules(0).FileName
@@ -177,7 +177,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each proc In Process.GetProcesses
-            If proc.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(proc) = "ModelViewer2" Then
                 Dim fileName As String
                 Try
                     fileName = proc.Modules(0).FileName
@@ -201,7 +201,7 @@ Partial Public Class FORM_MAIN
 
     Private Sub PROCESSES_MDL_SLOT5_Click(sender As Object, e As EventArgs) Handles PROCESSES_MDL_SLOT5.Click
         For Each proc In Process.GetProcesses
-            If proc.ProcessName = "ModelViewer" Then
+            If PROC_NAME(proc) = "ModelViewer" Then
                 Dim fileName As String
                 Try
                     fileName = proc.Modules(0).FileName
@@ -220,7 +220,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each proc In Process.GetProcesses
-            If proc.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(proc) = "ModelViewer2" Then
                 Dim fileName As String
                 Try
                     fileName = proc.Modules(0).FileName

@@ -17,7 +17,7 @@ Partial Public Class FORM_MAIN
     Private Sub PROCESSES_MDL_SLOT6_Click(sender As Object, e As EventArgs) Handles PROCESSES_MDL_SLOT6.Click
         'SLOT 6 MODELVIEWER TERMINATION
         For Each _Process As Process In Process.GetProcesses
-            If _Process.ProcessName = "ModelViewer" Then
+            If PROC_NAME(_Process) = "ModelViewer" Then
                 Dim modpath As String
                 Try
                     ' Modules(0) is the main module, so FileName is the full path of the running
@@ -50,7 +50,7 @@ Partial Public Class FORM_MAIN
         For Each _Process As Process In Process.GetProcesses
             ' ProcessName has no ".exe" and is compared whole, so the first pass never matches
             ' ModelViewer2. This second scan handles it and takes a fresh process snapshot.
-            If _Process.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(_Process) = "ModelViewer2" Then
                 Dim modpath As String
                 Try
                     modpath = CType(_Process, Process).Modules(0).FileName
@@ -77,7 +77,7 @@ Partial Public Class FORM_MAIN
     Private Sub PROCESSES_MDL_SLOT7_Click(sender As Object, e As EventArgs) Handles PROCESSES_MDL_SLOT7.Click
         'SLOT 7 MODELVIEWER TERMINATION
         For Each _Process As Process In Process.GetProcesses
-            If _Process.ProcessName = "ModelViewer" Then
+            If PROC_NAME(_Process) = "ModelViewer" Then
                 Dim modpath As String
                 Try
                     modpath = CType(_Process, Process).Modules(0).FileName
@@ -95,7 +95,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each _Process As Process In Process.GetProcesses
-            If _Process.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(_Process) = "ModelViewer2" Then
                 Dim modpath As String
                 Try
                     modpath = CType(_Process, Process).Modules(0).FileName
@@ -120,7 +120,7 @@ Partial Public Class FORM_MAIN
     Private Sub PROCESSES_MDL_SLOT8_Click(sender As Object, e As EventArgs) Handles PROCESSES_MDL_SLOT8.Click
         'SLOT 8 MODELVIEWER TERMINATION
         For Each _Process As Process In Process.GetProcesses
-            If _Process.ProcessName = "ModelViewer" Then
+            If PROC_NAME(_Process) = "ModelViewer" Then
                 Dim modpath As String
                 Try
                     modpath = CType(_Process, Process).Modules(0).FileName
@@ -138,7 +138,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each _Process As Process In Process.GetProcesses
-            If _Process.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(_Process) = "ModelViewer2" Then
                 Dim modpath As String
                 Try
                     modpath = CType(_Process, Process).Modules(0).FileName
@@ -163,7 +163,7 @@ Partial Public Class FORM_MAIN
     Private Sub PROCESSES_MDL_SLOT9_Click(sender As Object, e As EventArgs) Handles PROCESSES_MDL_SLOT9.Click
         'SLOT 9 MODELVIEWER TERMINATION
         For Each _Process As Process In Process.GetProcesses
-            If _Process.ProcessName = "ModelViewer" Then
+            If PROC_NAME(_Process) = "ModelViewer" Then
                 Dim modpath As String
                 Try
                     modpath = CType(_Process, Process).Modules(0).FileName
@@ -181,7 +181,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each _Process As Process In Process.GetProcesses
-            If _Process.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(_Process) = "ModelViewer2" Then
                 Dim modpath As String
                 Try
                     modpath = CType(_Process, Process).Modules(0).FileName
@@ -206,7 +206,7 @@ Partial Public Class FORM_MAIN
     Private Sub PROCESSES_MDL_SLOT10_Click(sender As Object, e As EventArgs) Handles PROCESSES_MDL_SLOT10.Click
         'SLOT 10 MODELVIEWER TERMINATION
         For Each _Process As Process In Process.GetProcesses
-            If _Process.ProcessName = "ModelViewer" Then
+            If PROC_NAME(_Process) = "ModelViewer" Then
                 Dim modpath As String
                 Try
                     modpath = CType(_Process, Process).Modules(0).FileName
@@ -224,7 +224,7 @@ Partial Public Class FORM_MAIN
         Next
 
         For Each _Process As Process In Process.GetProcesses
-            If _Process.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(_Process) = "ModelViewer2" Then
                 Dim modpath As String
                 Try
                     modpath = CType(_Process, Process).Modules(0).FileName

@@ -44,7 +44,7 @@ Partial Public Class FORM_MAIN
 
             ' ProcessName has no ".exe" and no folder, so any ModelViewer.exe passes here. Only
             ' the path check below ties it to this slot.
-            If single_process.ProcessName = "ModelViewer" Then
+            If PROC_NAME(single_process) = "ModelViewer" Then
                 Dim singleProcess_MouduleFileName As String
                 Try
                     ' Reading the main module throws Win32Exception for processes this one may not
@@ -82,7 +82,7 @@ Partial Public Class FORM_MAIN
 
             ' This is a second pass over a fresh process list. The name comparison is exact, so
             ' ModelViewer2 processes were never matched by the first loop.
-            If single_process.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(single_process) = "ModelViewer2" Then
                 Dim singleProcess_MouduleFileName As String
                 Try
                     singleProcess_MouduleFileName = single_process.Modules(0).FileName
@@ -121,7 +121,7 @@ Partial Public Class FORM_MAIN
         ' LOOP RUNNING PROCESSES - SEARCH FOR MODEL VIEWER
         For Each single_process As Process In system_Proccesses
 
-            If single_process.ProcessName = "ModelViewer" Then
+            If PROC_NAME(single_process) = "ModelViewer" Then
                 Dim singleProcess_MouduleFileName As String
                 Try
                     singleProcess_MouduleFileName = single_process.Modules(0).FileName
@@ -152,7 +152,7 @@ Partial Public Class FORM_MAIN
 
             ' A separate pass is needed because ModelViewer2 never matches the exact name
             ' "ModelViewer".
-            If single_process.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(single_process) = "ModelViewer2" Then
                 Dim singleProcess_MouduleFileName As String
                 Try
                     singleProcess_MouduleFileName = single_process.Modules(0).FileName
@@ -185,7 +185,7 @@ Partial Public Class FORM_MAIN
         For Each single_process As Process In system_Proccesses
 
 
-            If single_process.ProcessName = "ModelViewer2" Then
+            If PROC_NAME(single_process) = "ModelViewer2" Then
                 Dim singleProcess_MouduleFileName As String
                 Try
                     singleProcess_MouduleFileName = single_process.Modules(0).FileName
