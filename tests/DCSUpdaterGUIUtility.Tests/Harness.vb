@@ -116,16 +116,6 @@ Public Module Harness
     ''' the default instance (its Load runs the startup routine) and waits for the slot scan to end.
     ''' </summary>
     Public Function Start(Optional configure As Action = Nothing) As FORM_MAIN
-        Try
-            Return StartOnce(configure)
-        Catch ex As InvalidOperationException When ex.Message.Contains("has exited")
-            ' Under Mono the startup's process checks throw when any process ends while they walk
-            ' the process list; that start is made again.
-            Return StartOnce(configure)
-        End Try
-    End Function
-
-    Private Function StartOnce(configure As Action) As FORM_MAIN
         WaitForStandInsToExit()
         Dim main = OnUi(Function()
                             Dim myForms = Forms()
@@ -159,8 +149,7 @@ Public Module Harness
     End Function
 
     ''' <summary>
-    ''' Under Mono a process's name is read when asked for, so the program's process checks throw
-    ''' when a process ends while they walk the list; earlier tests' stand-ins are let end first.
+    ''' Earlier tests' stand-ins are let end first, so they don't show in this start's process checks.
     ''' </summary>
     Private Sub WaitForStandInsToExit()
         Dim until = DateTime.Now.AddSeconds(15)

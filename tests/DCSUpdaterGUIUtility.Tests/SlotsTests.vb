@@ -194,12 +194,7 @@ Public Class SlotsTests
     <Test>
     Public Sub TheProcessMonitorReportsTheSimProcesses()
         Dim main = StartWithSlots()
-        Try
-            CallOn(main, "PROCESSES_SIM_RESCAN_Click", main.PROCESSES_SIM_RESCAN, EventArgs.Empty)
-        Catch ex As InvalidOperationException When ex.Message.Contains("has exited")
-            ' Under Mono a process that ends while the check walks the process list makes it throw.
-            CallOn(main, "PROCESSES_SIM_RESCAN_Click", main.PROCESSES_SIM_RESCAN, EventArgs.Empty)
-        End Try
+        CallOn(main, "PROCESSES_SIM_RESCAN_Click", main.PROCESSES_SIM_RESCAN, EventArgs.Empty)
         ' Under Mono the stand-ins run as mono-sgen, so no DCS process is seen by name.
         StringAssert.Contains("ED Sim Not Running", LogText(main))
         Assert.AreEqual("ED SIM | 0 Processes", OnUi(Function() main.HOME_PROCESS_DCS_BUTTON.Text))

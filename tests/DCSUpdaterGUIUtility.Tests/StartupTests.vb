@@ -28,4 +28,22 @@ Public Class StartupTests
         Assert.AreEqual(Not was, OnUi(Function() main.SETTINGS_NOTIFICATIONS_SWITCH.Switched))
     End Sub
 
+    <Test>
+    Public Sub TheStartAndItsProcessChecksBearProcessesThatEndWhileTheyWalkTheList()
+        ' Short-lived processes start and end all the while, as on a busy machine.
+        Dim churn = Process.Start(New ProcessStartInfo("bash", "-c ""end=$((SECONDS+60)); while [ $SECONDS -lt $end ]; do sleep 0.01; done""") With {.UseShellExecute = False})
+        Try
+            For i = 1 To 2
+                Dim main = Start()
+                For j = 1 To 5
+                    For Each check In {"CHECK_SIM_PROCESSES", "CHECK_SERVER_PROCESSES", "CHECK_SIM_MODELVIEWER_PROCESSES"}
+                        CallOn(main, check)
+                    Next
+                Next
+            Next
+        Finally
+            churn.Kill()
+        End Try
+    End Sub
+
 End Class
