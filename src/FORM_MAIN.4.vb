@@ -319,8 +319,8 @@ Partial Public Class FORM_MAIN
 
     Private Sub HOME_CLOSE_BUTTON_Click(sender As Object, e As EventArgs) Handles HOME_CLOSE_BUTTON.Click
 
-        ' Settings are saved before closing so changes carry over to the next run. CLOSE_FORM does
-        ' the same for callers outside this form.
+        ' Closing runs FORM_MAIN_FormClosing, which copies the window's state into My.Settings and
+        ' saves it. CLOSE_FORM closes the same way for callers outside this form.
         My.Settings.Save()
         Me.Close()
 
@@ -330,6 +330,11 @@ Partial Public Class FORM_MAIN
         My.Settings.Save()
 
         Me.Close()
+    End Sub
+
+    Private Sub FORM_MAIN_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        FORM_MASTER_SAVE_SETTINGS()
+        My.Settings.Save()
     End Sub
 
     Private Sub HOME_CLOSE_BUTTON_MouseHover(sender As Object, e As EventArgs) Handles HOME_CLOSE_BUTTON.MouseHover

@@ -148,6 +148,8 @@ Partial Public Class FORM_MAIN
         ElseIf ADV_LAUNCH_OPTIONS_RENDER_API.SelectedItem = "Primary Stereo Mode" Then
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SET & "VR Rendering Driver Set to Primary Stereo Mode")
             VR_MODE = "--force_enable_VR --primary_stereo"
+        Else
+            VR_MODE = "--force_enable_VR"
         End If
 
 
@@ -155,9 +157,8 @@ Partial Public Class FORM_MAIN
 
         'FIRST RUN SCRIPTS
         If ADV_LAUNCH_OPTIONS_LAUNCH_SCRIPTS_SWITCH.Switched = True Then
-            ' If no render API item matched above, VR_MODE keeps its previous value. The script
-            ' overwrites the .bat file each run (append is False). ASCII encoding turns any
-            ' non-ASCII character into '?'.
+            ' The script overwrites the .bat file each run (append is False). ASCII encoding turns
+            ' any non-ASCII character into '?'.
             Try
                 My.Computer.FileSystem.WriteAllText(SELECTED_SAVEGPATH & "\DCS Updater Custom Scripts.bat", ADV_LAUNCH_OPTIONS_LAUNCH_SCRIPTS_TEXTBOX.Text, False, System.Text.Encoding.ASCII)
                 Dim psi As New System.Diagnostics.Process()

@@ -570,7 +570,6 @@ Partial Class FORM_MAIN
         '
         'BUILDS_MENU_SLOT_07
         '
-        Me.BUILDS_MENU_SLOT_07.Enabled = False
         Me.BUILDS_MENU_SLOT_07.ForeColor = System.Drawing.SystemColors.ControlDarkDark
         Me.BUILDS_MENU_SLOT_07.Name = "BUILDS_MENU_SLOT_07"
         Me.BUILDS_MENU_SLOT_07.Size = New System.Drawing.Size(254, 24)
@@ -578,7 +577,6 @@ Partial Class FORM_MAIN
         '
         'BUILDS_MENU_SLOT_08
         '
-        Me.BUILDS_MENU_SLOT_08.Enabled = False
         Me.BUILDS_MENU_SLOT_08.ForeColor = System.Drawing.SystemColors.ControlDarkDark
         Me.BUILDS_MENU_SLOT_08.Name = "BUILDS_MENU_SLOT_08"
         Me.BUILDS_MENU_SLOT_08.Size = New System.Drawing.Size(254, 24)
@@ -586,7 +584,6 @@ Partial Class FORM_MAIN
         '
         'BUILDS_MENU_SLOT_09
         '
-        Me.BUILDS_MENU_SLOT_09.Enabled = False
         Me.BUILDS_MENU_SLOT_09.ForeColor = System.Drawing.SystemColors.ControlDarkDark
         Me.BUILDS_MENU_SLOT_09.Name = "BUILDS_MENU_SLOT_09"
         Me.BUILDS_MENU_SLOT_09.Size = New System.Drawing.Size(254, 24)
@@ -594,7 +591,6 @@ Partial Class FORM_MAIN
         '
         'BUILDS_MENU_SLOT_10
         '
-        Me.BUILDS_MENU_SLOT_10.Enabled = False
         Me.BUILDS_MENU_SLOT_10.ForeColor = System.Drawing.SystemColors.ControlDarkDark
         Me.BUILDS_MENU_SLOT_10.Name = "BUILDS_MENU_SLOT_10"
         Me.BUILDS_MENU_SLOT_10.Size = New System.Drawing.Size(254, 24)
@@ -602,7 +598,6 @@ Partial Class FORM_MAIN
         '
         'BUILDS_MENU_SLOT_11
         '
-        Me.BUILDS_MENU_SLOT_11.Enabled = False
         Me.BUILDS_MENU_SLOT_11.ForeColor = System.Drawing.SystemColors.ControlDarkDark
         Me.BUILDS_MENU_SLOT_11.Name = "BUILDS_MENU_SLOT_11"
         Me.BUILDS_MENU_SLOT_11.Size = New System.Drawing.Size(254, 24)
@@ -610,7 +605,6 @@ Partial Class FORM_MAIN
         '
         'BUILDS_MENU_SLOT_12
         '
-        Me.BUILDS_MENU_SLOT_12.Enabled = False
         Me.BUILDS_MENU_SLOT_12.ForeColor = System.Drawing.SystemColors.ControlDarkDark
         Me.BUILDS_MENU_SLOT_12.Name = "BUILDS_MENU_SLOT_12"
         Me.BUILDS_MENU_SLOT_12.Size = New System.Drawing.Size(254, 24)

@@ -1613,7 +1613,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Not Configured")>  _
         Public Property SG_BACKUP_FOLDER() As String
             Get
                 Return CType(Me("SG_BACKUP_FOLDER"),String)

@@ -247,6 +247,16 @@ Public Class ServerAndToolsTests
     End Sub
 
     <Test>
+    Public Sub ABackupWithNoBackupFolderSetIsRefusedAlsoAfterAClose()
+        Dim main = Start(Sub() Settings()("SG_BACKUP_FOLDER") = Settings().Properties("SG_BACKUP_FOLDER").DefaultValue)
+        CallOn(main, "HOME_CLOSE_BUTTON_Click", main.HOME_CLOSE_BUTTON, EventArgs.Empty)
+        main = StartOnSlot1()
+        CallOn(main, "SG_CONFIG_BU_Click", main.BUILD_MANAGEMENT_MENU_CONFIG_BACKUP, EventArgs.Empty)
+        Assert.IsTrue(WaitFor(Function() Not main.T5.IsAlive, 30))
+        StringAssert.Contains("UNABLE TO BACKUP FOLDER, DESTINATION FOLDER NOT SET", LogText(main))
+    End Sub
+
+    <Test>
     Public Sub TheConfigFolderIsCopiedBetweenSlotsChosenByBuildName()
         Dim beta = NewInstall("openbeta")
         Dim main = Start(Sub()

@@ -239,6 +239,45 @@ Public Class SlotsTests
     End Sub
 
     <Test>
+    Public Sub ASlotsLaunchParametersAreLoadedAtStart()
+        Try
+            Dim main = Start(Sub() Settings()("APP_SETTING_ADVANCED_LAUNCH_SLOT01_PARAMS") = "--saved-params")
+            Assert.AreEqual("--saved-params", GetValue(main, "SLOT01_PARAMS"))
+        Finally
+            Settings()("APP_SETTING_ADVANCED_LAUNCH_SLOT01_PARAMS") = ""
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub TheBuildMenuItemOfSlot12SelectsSlot12()
+        Try
+            Dim main = Start(Sub()
+                                 Settings()("SLOT12_MN_PATH") = Beta.Install
+                                 Settings()("SLOT12_SG_PATH") = Beta.SavedGames
+                             End Sub)
+            OnUi(Sub() main.BUILDS_MENU_SLOT_12.PerformClick())
+            Settle(main)
+            Assert.IsTrue(OnUi(Function() main.BUILDS_MENU_SLOT_12.Checked))
+            Assert.AreEqual(Beta.Install, CStr(GetValue(main, "SELECTED_BUILDPATH")))
+        Finally
+            Settings()("SLOT12_MN_PATH") = ""
+            Settings()("SLOT12_SG_PATH") = ""
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub VrOnWithNoRenderApiChosenStillForcesVr()
+        Dim main = SelectSlot(StartWithSlots(), 1)
+        OnUi(Sub()
+                 main.HOME_MT_MODE_TOGGLE.Checked = False
+                 main.ADV_LAUNCH_OPTIONS_RENDER_API.SelectedItem = Nothing
+             End Sub)
+        CallOn(main, "HOME_LAUNCH_VR_ON_Click", main.HOME_LAUNCH_VR_ON, EventArgs.Empty)
+        Assert.IsNotEmpty(StandInCalls(Release.Install, "DCS.exe", "--no-launcher --force_enable_VR"), Lines(Release))
+        Settle(main)
+    End Sub
+
+    <Test>
     Public Sub RenameAndRestoreChangeTheSlotName()
         Dim main = StartWithSlots()
         CallOn(main, "MASTER_BUILD_MENU_SLOT02_INFO", main.HOME_SLOT2_BUTTON, Mouse(MouseButtons.Right))

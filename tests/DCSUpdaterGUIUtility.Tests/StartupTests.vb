@@ -21,7 +21,6 @@ Public Class StartupTests
         Dim main = Start()
         Dim was = OnUi(Function() main.SETTINGS_NOTIFICATIONS_SWITCH.Switched)
         OnUi(Sub() main.SETTINGS_NOTIFICATIONS_SWITCH.Switched = Not was)
-        CallOn(main, "FORM_MASTER_SAVE_SETTINGS")
         CallOn(main, "HOME_CLOSE_BUTTON_Click", main.HOME_CLOSE_BUTTON, EventArgs.Empty)
         OnUi(Sub() Settings().Reload())
         main = Start()
