@@ -50,17 +50,19 @@ Partial Public Class FORM_MAIN
     ''' SELECTED_MODULE_* fields and flags, runs the version check (tiles with a checkbox and
     ''' install buttons) and the install check, writes IS_INSTALLED or NOT_INSTALLED into the
     ''' tile panel's Tag for the status filters, and counts installed modules per category for
-    ''' MODULE_SCAN_CHART. Controls are touched directly; the chart and the timer go through
-    ''' Invoke when called from T1.
+    ''' MODULE_SCAN_CHART. Called from T1, the log, the status texts, both checks, the chart and
+    ''' the timer go to the window's thread through Invoke.
     ''' </summary>
     Sub MODULE_SCAN_AND_VERIFY_MULTI_THREAD()
         Try
-            HOME_PROCESS_MODULE_SCANNER_BUTTON.Text = "Module Scan : Active"
-            HOME_APP_STATUS.Text = "APP STATUS: SCANNING MODULES..."
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Module Scan Started")
+            Invoke(New MethodInvoker(Sub()
+                                         HOME_PROCESS_MODULE_SCANNER_BUTTON.Text = "Module Scan : Active"
+                                         HOME_APP_STATUS.Text = "APP STATUS: SCANNING MODULES..."
+                                     End Sub))
+            SCAN_LOG(CAT_SCN, "Module Scan Started")
 
             If Not Directory.Exists(SELECTED_BUILDPATH) Then
-                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "No Build Selected, Module Counters Reset")
+                SCAN_LOG(CAT_SCN, "No Build Selected, Module Counters Reset")
                 If InvokeRequired Then Invoke(New MethodInvoker(AddressOf MODULE_SCAN_ABORTED)) Else MODULE_SCAN_ABORTED()
                 MODULE_SCAN_FINISHED()
                 Exit Sub
@@ -103,11 +105,11 @@ Partial Public Class FORM_MAIN
                 INSTALLED_TAG = "NOT_INSTALLED"
 
                 If ROW.CHECKBOX IsNot Nothing AndAlso ROW.INSTALL_BUTTON IsNot Nothing AndAlso ROW.UNINSTALL_BUTTON IsNot Nothing Then
-                    MODULE_SCAN_AND_VERIFY_VERSIONING_CHECK()
+                    If InvokeRequired Then Invoke(New MethodInvoker(AddressOf MODULE_SCAN_AND_VERIFY_VERSIONING_CHECK)) Else MODULE_SCAN_AND_VERIFY_VERSIONING_CHECK()
                 Else
                     SELECTED_MODULE_ELIGIBLE = True
                 End If
-                INDIVIDUAL_MODULE_SCAN_SUBROUTINE()
+                If InvokeRequired Then Invoke(New MethodInvoker(AddressOf INDIVIDUAL_MODULE_SCAN_SUBROUTINE)) Else INDIVIDUAL_MODULE_SCAN_SUBROUTINE()
 
                 ' The status word replaces the one the last scan appended to the panel Tag.
                 Dim PANEL As Control = ROW.BUTTON.Parent
@@ -135,25 +137,32 @@ Partial Public Class FORM_MAIN
             ULMODS = COUNT("UL").ToString : ULMODS_SIZE = SIZE("UL").ToString
             TOTALMODS = COUNT.Values.Sum().ToString
 
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Modules Installed: " & TOTALMODS)
+            SCAN_LOG(CAT_SCN, "Modules Installed: " & TOTALMODS)
             If InvokeRequired Then Invoke(New MethodInvoker(AddressOf MODULE_SCAN_CHART)) Else MODULE_SCAN_CHART()
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Module Scan Complete")
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Duration " & String.Format("{0} hr : {1} min : {2} sec", hr_scan, min_scan, sec_scan))
+            SCAN_LOG(CAT_SCN, "Module Scan Complete")
+            SCAN_LOG(CAT_NFO, "Duration " & String.Format("{0} hr : {1} min : {2} sec", hr_scan, min_scan, sec_scan))
             MODULE_SCAN_FINISHED()
 
         Catch ex As Threading.ThreadAbortException
             ' Build switching and the scanner button abort T1; the counters are zeroed so the
-            ' chart shows no half-finished scan.
-            MODULE_SCAN_ABORTED()
-            HOME_APP_STATUS.Text = "APP STATUS: IDLE"
-            HOME_PROCESS_MODULE_SCANNER_BUTTON.Text = "Module Scan : Idle"
+            ' chart shows no half-finished scan. BeginInvoke lets T1 end without waiting for the
+            ' window's thread, which may be starting the next scan.
+            BeginInvoke(New MethodInvoker(Sub()
+                                              MODULE_SCAN_ABORTED()
+                                              HOME_APP_STATUS.Text = "APP STATUS: IDLE"
+                                              HOME_PROCESS_MODULE_SCANNER_BUTTON.Text = "Module Scan : Idle"
+                                          End Sub))
         Catch ex As Exception
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Module Scan Failure: " & ex.Message)
+            SCAN_LOG(CAT_ERR, "Module Scan Failure: " & ex.Message)
             MODULE_SCAN_FINISHED()
         End Try
     End Sub
 
     Private Sub MODULE_SCAN_FINISHED()
+        If InvokeRequired Then
+            Invoke(New MethodInvoker(AddressOf MODULE_SCAN_FINISHED))
+            Return
+        End If
         Try
             If InvokeRequired Then Invoke(New SCAN_TimerEnable(AddressOf TimerEnable), False) Else TimerEnable(False)
         Catch ex As Exception
@@ -275,7 +284,8 @@ Partial Public Class FORM_MAIN
         Dim MODULE_IDS As String = ""
         Dim MODULE_COUNT As Integer = 0
         MODULE_CATALOGUE_LOAD()
-        For Each ROW As MODULE_CATALOGUE_ROW In MODULE_CATALOGUE_ROWS
+        ' A module scan may reload the list meanwhile, so the loop reads it as it stands now.
+        For Each ROW As MODULE_CATALOGUE_ROW In MODULE_CATALOGUE_ROWS.ToArray()
             If ROW.CHECKBOX IsNot Nothing AndAlso ROW.CHECKBOX.Checked AndAlso CStr(ROW.CHECKBOX.Tag) <> "Not Eligible" AndAlso ROW.ID <> "" Then
                 MODULE_IDS = MODULE_IDS & ROW.ID
                 MODULE_COUNT += 1

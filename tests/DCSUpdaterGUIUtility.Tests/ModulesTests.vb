@@ -147,6 +147,20 @@ Public Class ModulesTests
     End Sub
 
     <Test>
+    Public Sub CheckedTilesGoToTheUpdaterWhenARescanReloadsTheCatalogueMeanwhile()
+        Dim main = StartSelected()
+        OnUi(Sub()
+                 main.MODULES_JETS_F16C_CHECKBOX.Checked = True
+                 main.MODULES_THEATER_NEVADA_CHECKBOX.Checked = True
+             End Sub)
+        ' The catalogue is reloaded, as a module scan does, once the install loop logs its first tile.
+        Dim reload = GetType(FORM_MAIN).GetMethod("MODULE_CATALOGUE_LOAD", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        OnUi(Sub() AddHandler main.HOME_LOG_TEXTBOX.TextChanged, Sub() If main.HOME_LOG_TEXTBOX.Text.EndsWith("Installing DCS: F-16CM Viper") Then reload.Invoke(main, Nothing))
+        CallOn(main, "MODULES_MANAGER_INSTALL_MODULES_Click", main.MODULES_MANAGER_INSTALL_MODULES, EventArgs.Empty)
+        Assert.IsNotEmpty(UpdaterCalls("install F-16C NEVADA_terrain"), String.Join(vbLf, StandInLines(Release.Install)))
+    End Sub
+
+    <Test>
     Public Sub AMissingManualFolderIsReported()
         Dim main = StartSelected()
         ' The stand-in Caucasus has no Doc folder.

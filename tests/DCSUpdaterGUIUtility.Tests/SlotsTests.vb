@@ -178,6 +178,19 @@ Public Class SlotsTests
     End Sub
 
     <Test>
+    Public Sub SelectingAndRescanningWriteTheLogOnTheWindowsThread()
+        ' Under Mono a log write from a scan worker ends the program at random.
+        Dim main = StartWithSlots()
+        Dim fromWorkers = 0
+        OnUi(Sub() AddHandler main.HOME_LOG_TEXTBOX.TextChanged, Sub() If main.InvokeRequired Then Threading.Interlocked.Increment(fromWorkers))
+        SelectSlot(main, 1)
+        CallOn(main, "BUILDS_MENU_RESCAN_Click", main.HOME_BUILDS_RESCAN, EventArgs.Empty)
+        WaitFor(Function() Not main.T2.IsAlive AndAlso Not main.T1.IsAlive, 60)
+        StringAssert.Contains("Sim Scan Complete", LogText(main))
+        Assert.AreEqual(0, fromWorkers)
+    End Sub
+
+    <Test>
     Public Sub ASlotWithNoPathIsRefused()
         Dim main = SelectSlot(StartWithSlots(), 1)
         CallOn(main, "MASTER_BUILD_MENU_SLOT03_INFO", main.HOME_SLOT3_BUTTON, Mouse(MouseButtons.Left))
