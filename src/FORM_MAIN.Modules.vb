@@ -59,10 +59,10 @@ Partial Public Class FORM_MAIN
                                          HOME_PROCESS_MODULE_SCANNER_BUTTON.Text = "Module Scan : Active"
                                          HOME_APP_STATUS.Text = "APP STATUS: SCANNING MODULES..."
                                      End Sub))
-            SCAN_LOG(CAT_SCN, "Module Scan Started")
+            WORKER_LOG(CAT_SCN, "Module Scan Started")
 
             If Not Directory.Exists(SELECTED_BUILDPATH) Then
-                SCAN_LOG(CAT_SCN, "No Build Selected, Module Counters Reset")
+                WORKER_LOG(CAT_SCN, "No Build Selected, Module Counters Reset")
                 If InvokeRequired Then Invoke(New MethodInvoker(AddressOf MODULE_SCAN_ABORTED)) Else MODULE_SCAN_ABORTED()
                 MODULE_SCAN_FINISHED()
                 Exit Sub
@@ -137,10 +137,10 @@ Partial Public Class FORM_MAIN
             ULMODS = COUNT("UL").ToString : ULMODS_SIZE = SIZE("UL").ToString
             TOTALMODS = COUNT.Values.Sum().ToString
 
-            SCAN_LOG(CAT_SCN, "Modules Installed: " & TOTALMODS)
+            WORKER_LOG(CAT_SCN, "Modules Installed: " & TOTALMODS)
             If InvokeRequired Then Invoke(New MethodInvoker(AddressOf MODULE_SCAN_CHART)) Else MODULE_SCAN_CHART()
-            SCAN_LOG(CAT_SCN, "Module Scan Complete")
-            SCAN_LOG(CAT_NFO, "Duration " & String.Format("{0} hr : {1} min : {2} sec", hr_scan, min_scan, sec_scan))
+            WORKER_LOG(CAT_SCN, "Module Scan Complete")
+            WORKER_LOG(CAT_NFO, "Duration " & String.Format("{0} hr : {1} min : {2} sec", hr_scan, min_scan, sec_scan))
             MODULE_SCAN_FINISHED()
 
         Catch ex As Threading.ThreadAbortException
@@ -153,7 +153,7 @@ Partial Public Class FORM_MAIN
                                               HOME_PROCESS_MODULE_SCANNER_BUTTON.Text = "Module Scan : Idle"
                                           End Sub))
         Catch ex As Exception
-            SCAN_LOG(CAT_ERR, "Module Scan Failure: " & ex.Message)
+            WORKER_LOG(CAT_ERR, "Module Scan Failure: " & ex.Message)
             MODULE_SCAN_FINISHED()
         End Try
     End Sub

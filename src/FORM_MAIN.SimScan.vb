@@ -118,7 +118,7 @@ Partial Public Class FORM_MAIN
         Me.Invoke(New MethodInvoker(AddressOf SG_SCAN))
         Me.Invoke(New MethodInvoker(AddressOf BUILD_NAMES_UPDATE))
         Me.Invoke(New SCAN_TimerEnable(AddressOf TimerEnable), False)
-        SCAN_LOG(CAT_SCN, "Sim Scan Complete")
+        WORKER_LOG(CAT_SCN, "Sim Scan Complete")
         Me.Invoke(New MethodInvoker(Sub() HOME_APP_STATUS.Text = "APP STATUS: IDLE"))
     End Sub
 
@@ -133,10 +133,10 @@ Partial Public Class FORM_MAIN
         MODELVIEWER = "Not Detected" : MODELVIEWERVERSION = "Not Detected" : PLATFORM = "Not Detected" : BRANCH = "Not Detected"
 
         If Not My.Computer.FileSystem.DirectoryExists(BUILDPATH) Then
-            SCAN_LOG(CAT_SKP, SLOT_NAME & " Build Path Not Configured, Skipping")
+            WORKER_LOG(CAT_SKP, SLOT_NAME & " Build Path Not Configured, Skipping")
             Exit Sub
         End If
-        SCAN_LOG(CAT_SCN, "Scanning " & SLOT_NAME)
+        WORKER_LOG(CAT_SCN, "Scanning " & SLOT_NAME)
 
         ' Same probe order as the launch code: DCS.exe, MAC.exe, DCS_server.exe.
         If My.Computer.FileSystem.FileExists(BUILDPATH & "\bin\DCS.exe") Then
@@ -148,17 +148,17 @@ Partial Public Class FORM_MAIN
         End If
         If LAUNCHER <> "Not Detected" Then
             BUILDVERSION = GetUpdaterVersionInfo(BUILDPATH & LAUNCHER)
-            SCAN_LOG(CAT_NFO, "ED Sim Detected: " & BUILDVERSION)
+            WORKER_LOG(CAT_NFO, "ED Sim Detected: " & BUILDVERSION)
         Else
-            SCAN_LOG(CAT_ERR, "ED Sim Not Detected")
+            WORKER_LOG(CAT_ERR, "ED Sim Not Detected")
         End If
 
         If My.Computer.FileSystem.FileExists(BUILDPATH & "\bin\DCS_updater.exe") Then
             UPDATER = "\bin\DCS_updater.exe"
             UPDATERVERSION = GetUpdaterVersionInfo(BUILDPATH & UPDATER)
-            SCAN_LOG(CAT_NFO, "ED Updater Detected: " & UPDATERVERSION)
+            WORKER_LOG(CAT_NFO, "ED Updater Detected: " & UPDATERVERSION)
         Else
-            SCAN_LOG(CAT_ERR, "ED Updater Not Detected")
+            WORKER_LOG(CAT_ERR, "ED Updater Not Detected")
         End If
 
         If My.Computer.FileSystem.FileExists(BUILDPATH & "\bin\ModelViewer2.exe") Then
@@ -168,7 +168,7 @@ Partial Public Class FORM_MAIN
         End If
         If MODELVIEWER <> "Not Detected" Then
             MODELVIEWERVERSION = GetUpdaterVersionInfo(BUILDPATH & MODELVIEWER)
-            SCAN_LOG(CAT_NFO, "ED ModelViewer Detected: " & MODELVIEWERVERSION)
+            WORKER_LOG(CAT_NFO, "ED ModelViewer Detected: " & MODELVIEWERVERSION)
         End If
 
         ' The updater keeps the install's branch in autoupdate.cfg ("branch": "openbeta",
@@ -184,9 +184,9 @@ Partial Public Class FORM_MAIN
                     Case "dcs_server.openbeta" : BRANCH = "Open Beta Branch Dedicated Server"
                     Case Else : If CFG_BRANCH <> "" Then BRANCH = CFG_BRANCH
                 End Select
-                SCAN_LOG(CAT_NFO, "Branch Detected: " & BRANCH)
+                WORKER_LOG(CAT_NFO, "Branch Detected: " & BRANCH)
             Catch ex As Exception
-                SCAN_LOG(CAT_ERR, "Unable to Read Branch")
+                WORKER_LOG(CAT_ERR, "Unable to Read Branch")
             End Try
         End If
     End Sub
@@ -221,17 +221,6 @@ Partial Public Class FORM_MAIN
         HOME_SLOT11_BUTTON.Text = "   " & SLOT11_BUILDNAME & Environment.NewLine & "      Sim Status: " & SLOT11_STATUS & ", Updater Status: " & SLOT11_UPDATER_STATUS & Environment.NewLine & "      Platform: " & SLOT11_PLATFORM & ", Branch: " & SLOT11_BRANCH & Environment.NewLine & "      Sim Version : " & SLOT11_BUILDVERSION & ", Updater Version : " & SLOT11_UPDATERVERSION & Environment.NewLine & "      Sim Path: " & SLOT11_BUILDPATH & Environment.NewLine & "      SG Path: " & SLOT11_SGPATH
         HOME_SLOT12_BUTTON.Text = "   " & SLOT12_BUILDNAME & Environment.NewLine & "      Sim Status: " & SLOT12_STATUS & ", Updater Status: " & SLOT12_UPDATER_STATUS & Environment.NewLine & "      Platform: " & SLOT12_PLATFORM & ", Branch: " & SLOT12_BRANCH & Environment.NewLine & "      Sim Version : " & SLOT12_BUILDVERSION & ", Updater Version : " & SLOT12_UPDATERVERSION & Environment.NewLine & "      Sim Path: " & SLOT12_BUILDPATH & Environment.NewLine & "      SG Path: " & SLOT12_SGPATH
         SET_THEME_MINI()
-    End Sub
-
-    ''' <summary>
-    ''' A log line from the scan workers, written on the window's thread as NEW_INSTALL_LOG does.
-    ''' </summary>
-    Private Sub SCAN_LOG(CATEGORY As String, TEXT As String)
-        If InvokeRequired Then
-            Invoke(New Action(Of String, String)(AddressOf SCAN_LOG), CATEGORY, TEXT)
-        Else
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CATEGORY & TEXT)
-        End If
     End Sub
 
 #End Region

@@ -206,14 +206,14 @@ Partial Public Class FORM_MAIN
     ''' MASTER_CUST_INSTALL_TIMER. The log and the status label are written on the window's thread.
     ''' </summary>
     Private Sub INITILIZE_INSTALL_MERGED_MULTI_THREAD()
-        NEW_INSTALL_LOG(CAT_APP, "Initializing New DCS Install")
+        WORKER_LOG(CAT_APP, "Initializing New DCS Install")
         NEW_INSTALL_INIT_STAGE1_STATUS = "Pending"
         NEW_INSTALL_INIT_STAGE2_STATUS = "Pending"
         NEW_INSTALL_INIT_STAGE3_STATUS = "Pending"
         NEW_INSTALL_STATUS_UPDATE()
 
         If NEW_INSTALL_INIT_UPDATER_STATUS = "Not Set" Or NEW_INSTALL_INIT_NEWPATH_STATUS = "Not Set" Or NEW_INSTALL_INIT_BRANCH_STATUS = "Not Set" Then
-            NEW_INSTALL_LOG(CAT_ERR, "Updater Path, New Install Path or Branch Not Set, Initialization Cancelled")
+            WORKER_LOG(CAT_ERR, "Updater Path, New Install Path or Branch Not Set, Initialization Cancelled")
             UPDATER_MANUAL_INIT_STATUS = "Failed"
             Exit Sub
         End If
@@ -233,25 +233,25 @@ Partial Public Class FORM_MAIN
 
         Dim NEW_INSTALL_UPDATER As String = NEW_INSTALL_PATH & "\bin\" & Path.GetFileName(CStr(UPDATER_PATH))
         Try
-            NEW_INSTALL_LOG(CAT_APP, "Initialization Stage 1: Copying Updater to " & NEW_INSTALL_PATH & "\bin")
+            WORKER_LOG(CAT_APP, "Initialization Stage 1: Copying Updater to " & NEW_INSTALL_PATH & "\bin")
             NEW_INSTALL_INIT_STAGE1_STATUS = "In Progress"
             NEW_INSTALL_STATUS_UPDATE()
             My.Computer.FileSystem.CreateDirectory(NEW_INSTALL_PATH & "\bin")
             My.Computer.FileSystem.CopyFile(CStr(UPDATER_PATH), NEW_INSTALL_UPDATER, True)
             NEW_INSTALL_INIT_STAGE1_STATUS = "Complete"
 
-            NEW_INSTALL_LOG(CAT_APP, "Initialization Stage 2: Local Source")
+            WORKER_LOG(CAT_APP, "Initialization Stage 2: Local Source")
             NEW_INSTALL_INIT_STAGE2_STATUS = "In Progress"
             NEW_INSTALL_STATUS_UPDATE()
             If NEW_INSTALL_SOURCE <> "Not Configured" Then
                 My.Computer.FileSystem.WriteAllText(NEW_INSTALL_PATH & "\dcs_local_source.txt", CStr(NEW_INSTALL_SOURCE), False)
-                NEW_INSTALL_LOG(CAT_NFO, "Local Source TXT Generated")
+                WORKER_LOG(CAT_NFO, "Local Source TXT Generated")
             Else
-                NEW_INSTALL_LOG(CAT_NFO, "No Local Source Selected")
+                WORKER_LOG(CAT_NFO, "No Local Source Selected")
             End If
             NEW_INSTALL_INIT_STAGE2_STATUS = "Complete"
 
-            NEW_INSTALL_LOG(CAT_APP, "Initialization Stage 3: Running Updater, Target Branch: " & NEW_INSTALL_BRANCH)
+            WORKER_LOG(CAT_APP, "Initialization Stage 3: Running Updater, Target Branch: " & NEW_INSTALL_BRANCH)
             NEW_INSTALL_INIT_STAGE3_STATUS = "In Progress"
             NEW_INSTALL_STATUS_UPDATE()
             Dim p As New Process
@@ -263,11 +263,11 @@ Partial Public Class FORM_MAIN
             p.WaitForExit()
             NEW_INSTALL_INIT_STAGE3_STATUS = "Complete"
 
-            NEW_INSTALL_LOG(CAT_APP, "New DCS Install Initialized: " & NEW_INSTALL_PATH)
+            WORKER_LOG(CAT_APP, "New DCS Install Initialized: " & NEW_INSTALL_PATH)
             UPDATER_MANUAL_INIT_STATUS = "Complete"
         Catch ex As Exception
-            NEW_INSTALL_LOG(CAT_ERR, "#### EXCEPTION ####")
-            NEW_INSTALL_LOG(CAT_ERR, "New DCS Install Initialization Failed")
+            WORKER_LOG(CAT_ERR, "#### EXCEPTION ####")
+            WORKER_LOG(CAT_ERR, "New DCS Install Initialization Failed")
             If NEW_INSTALL_INIT_STAGE1_STATUS = "In Progress" Then NEW_INSTALL_INIT_STAGE1_STATUS = "Failed"
             If NEW_INSTALL_INIT_STAGE2_STATUS = "In Progress" Then NEW_INSTALL_INIT_STAGE2_STATUS = "Failed"
             If NEW_INSTALL_INIT_STAGE3_STATUS = "In Progress" Then NEW_INSTALL_INIT_STAGE3_STATUS = "Failed"
@@ -302,9 +302,12 @@ Partial Public Class FORM_MAIN
         NEW_INSTALL_STATUS_UPDATE()
     End Sub
 
-    Private Sub NEW_INSTALL_LOG(CATEGORY As String, TEXT As String)
+    ''' <summary>
+    ''' A log line from a worker thread (new install, sim and module scans), written on the window's thread.
+    ''' </summary>
+    Private Sub WORKER_LOG(CATEGORY As String, TEXT As String)
         If InvokeRequired Then
-            Invoke(New Action(Of String, String)(AddressOf NEW_INSTALL_LOG), CATEGORY, TEXT)
+            Invoke(New Action(Of String, String)(AddressOf WORKER_LOG), CATEGORY, TEXT)
         Else
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CATEGORY & TEXT)
         End If
