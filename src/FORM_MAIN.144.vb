@@ -69,7 +69,7 @@ Partial Public Class FORM_MAIN
     ''' fields are filled first because the actions read them: MODULE_STEAM_STORE, for example,
     ''' reads ModuleSTEAM_PAGE, ModuleNAME and ModuleDEV.
     ''' </summary>
-    Private Sub MODULES_JETS_FLAMINGCLIFFS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_FLAMINGCLIFFS_BUTTON_STEAM.Click, MODULES_JETS_FLAMINGCLIFFS_BUTTON_SHOP.Click, MODULES_JETS_FLAMINGCLIFFS_BUTTON_MANUALS.Click, MODULES_JETS_FLAMINGCLIFFS_BUTTON_INSTALL.Click, MODULES_JETS_FLAMINGCLIFFS_BUTTON_UNINSTALL.Click, MODULES_JETS_FLAMINGCLIFFS_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_FLAMINGCLIFFS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_FLAMINGCLIFFS_BUTTON_STEAM.Click, MODULES_JETS_FLAMINGCLIFFS_BUTTON_SHOP.Click, MODULES_JETS_FLAMINGCLIFFS_BUTTON_MANUALS.Click, MODULES_JETS_FLAMINGCLIFFS_BUTTON_INSTALL.Click, MODULES_JETS_FLAMINGCLIFFS_BUTTON_UNINSTALL.Click, MODULES_JETS_FLAMINGCLIFFS_BUTTON_MAIN.MouseDown
 
         'GENERATES VERSION BOX (INSTALLED OR NOT INSTALLED)
         Dim BUILD_V As New Version(BUILD)
@@ -143,7 +143,7 @@ Partial Public Class FORM_MAIN
 
 
         'RIGHT CLICK AND SHOW MENU
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
 
             'MODULE MENU STRIP
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
@@ -172,7 +172,7 @@ Partial Public Class FORM_MAIN
 
         ' The info panel opens only on a left press over a focused main button. A right press
         ' shows the context menu instead.
-        If (MODULES_JETS_FLAMINGCLIFFS_BUTTON_MAIN.Focused = True) AndAlso (e.Button = Windows.Forms.MouseButtons.Left) Then
+        If (MODULES_JETS_FLAMINGCLIFFS_BUTTON_MAIN.Focused = True) AndAlso (MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left) Then
             MODULE_INFO_PANEL_OPEN()
         End If
         ' The button that has focus picks the action, since every click arrives here. A button
@@ -213,7 +213,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub MODULES_JETS_FLAMINGCLIFFS2024_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_STEAM.Click, MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_ESHOP.Click, MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_MANUALS.Click, MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_INSTALL.Click, MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_UNINSTALL.Click, MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_FLAMINGCLIFFS2024_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_STEAM.Click, MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_ESHOP.Click, MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_MANUALS.Click, MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_INSTALL.Click, MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_UNINSTALL.Click, MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_MAIN.MouseDown
 
         'GENERATES VERSION BOX (INSTALLED OR NOT INSTALLED)
         Dim BUILD_V As New Version(BUILD)
@@ -256,7 +256,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'RIGHT CLICK AND SHOW MENU
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
 
             'MODULE MENU STRIP
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
@@ -273,7 +273,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If (MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_MAIN.Focused = True) AndAlso (e.Button = Windows.Forms.MouseButtons.Left) Then
+        If (MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_MAIN.Focused = True) AndAlso (MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left) Then
             MODULE_INFO_PANEL_OPEN()
         End If
         If (MODULES_JETS_FLAMINGCLIFFS2024_BUTTON_INSTALL.Focused = True) Then

@@ -43,7 +43,7 @@ Partial Public Class FORM_MAIN
     ''' reads sender; the Focused checks below decide what runs. Every call overwrites the
     ''' form-level Module* fields, so they always describe the aircraft clicked last.
     ''' </summary>
-    Private Sub MODULES_JETS_AV8B_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_AV8B_BUTTON_MAIN.MouseDown, MODULES_JETS_AV8B_BUTTON_SHOP.Click, MODULES_JETS_AV8B_BUTTON_STEAM.Click, MODULES_JETS_AV8B_BUTTON_MANUALS.Click, MODULES_JETS_AV8B_BUTTON_INSTALL.Click, MODULES_JETS_AV8B_BUTTON_UNINSTALL.Click
+    Private Sub MODULES_JETS_AV8B_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_AV8B_BUTTON_MAIN.MouseDown, MODULES_JETS_AV8B_BUTTON_SHOP.Click, MODULES_JETS_AV8B_BUTTON_STEAM.Click, MODULES_JETS_AV8B_BUTTON_MANUALS.Click, MODULES_JETS_AV8B_BUTTON_INSTALL.Click, MODULES_JETS_AV8B_BUTTON_UNINSTALL.Click
 
         'GET DOWNLOADED VERSION
         Dim v1 As Version = New Version(BUILD)
@@ -108,7 +108,7 @@ Partial Public Class FORM_MAIN
         ' Install and uninstall are disabled in the menu whenever the build is below the required
         ' version. The trailer item is renamed for this aircraft each time the menu opens, because
         ' the one menu is shared by every aircraft.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If v2.CompareTo(v1) <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -128,7 +128,7 @@ Partial Public Class FORM_MAIN
         ' Only a left press on the main button opens the info panel. A right press has already
         ' shown the menu above.
         If MODULES_JETS_AV8B_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -164,7 +164,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the AV-8B handler, with a single version chart and no edge-build switch.
     ''' </summary>
-    Private Sub MODULES_JETS_C101_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_C101_BUTTON_MAIN.MouseDown, MODULES_JETS_C101_BUTTON_SHOP.Click, MODULES_JETS_C101_BUTTON_STEAM.Click, MODULES_JETS_C101_BUTTON_MANUALS.Click, MODULES_JETS_C101_BUTTON_INSTALL.Click, MODULES_JETS_C101_BUTTON_UNINSTALL.Click
+    Private Sub MODULES_JETS_C101_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_C101_BUTTON_MAIN.MouseDown, MODULES_JETS_C101_BUTTON_SHOP.Click, MODULES_JETS_C101_BUTTON_STEAM.Click, MODULES_JETS_C101_BUTTON_MANUALS.Click, MODULES_JETS_C101_BUTTON_INSTALL.Click, MODULES_JETS_C101_BUTTON_UNINSTALL.Click
 
         'GET DOWNLOADED VERSION
         Dim v1 As Version = New Version(BUILD)
@@ -216,7 +216,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             'DISPLAY SHORTCUT MENUS
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If v2.CompareTo(v1) <= 0 Then
@@ -231,7 +231,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_JETS_C101_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -264,7 +264,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the AV-8B handler, checked against the F-14B chart only.
     ''' </summary>
-    Private Sub MODULES_JETS_F14_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_F14_BUTTON_MAIN.MouseDown, MODULES_JETS_F14_BUTTON_SHOP.Click, MODULES_JETS_F14_BUTTON_STEAM.Click, MODULES_JETS_F14_BUTTON_MANUALS.Click, MODULES_JETS_F14_BUTTON_INSTALL.Click, MODULES_JETS_F14_BUTTON_UNINSTALL.Click
+    Private Sub MODULES_JETS_F14_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_F14_BUTTON_MAIN.MouseDown, MODULES_JETS_F14_BUTTON_SHOP.Click, MODULES_JETS_F14_BUTTON_STEAM.Click, MODULES_JETS_F14_BUTTON_MANUALS.Click, MODULES_JETS_F14_BUTTON_INSTALL.Click, MODULES_JETS_F14_BUTTON_UNINSTALL.Click
 
         'GET DOWNLOADED VERSION
         Dim v1 As Version = New Version(BUILD)
@@ -314,7 +314,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             'DISPLAY SHORTCUT MENUS
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If v2.CompareTo(v1) <= 0 Then
@@ -329,7 +329,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_JETS_F14_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

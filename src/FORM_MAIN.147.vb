@@ -14,7 +14,7 @@ Partial Public Class FORM_MAIN
     '' -----------------------------------------------
     '' F-15C MODULE
     '' -----------------------------------------------
-    Private Sub MODULES_JETS_F15C_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_F15C_BUTTON_SHOP.Click, MODULES_JETS_F15C_BUTTON_MANUALS.Click, MODULES_JETS_F15C_BUTTON_UNINSTALL.Click, MODULES_JETS_F15C_BUTTON_INSTALL.Click, MODULES_JETS_F15C_BUTTON_STEAM.Click, MODULES_JETS_F15C_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_F15C_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_F15C_BUTTON_SHOP.Click, MODULES_JETS_F15C_BUTTON_MANUALS.Click, MODULES_JETS_F15C_BUTTON_UNINSTALL.Click, MODULES_JETS_F15C_BUTTON_INSTALL.Click, MODULES_JETS_F15C_BUTTON_STEAM.Click, MODULES_JETS_F15C_BUTTON_MAIN.MouseDown
         '' SET BUILD NUMERICALS FOR AVAILABILITY COMPARISON
         Dim VER As Version = New Version(BUILD)
         ' NEW VERSION THROWS ON AN EMPTY OR MALFORMED STRING, AND NO TRY COVERS THESE LINES. A BAD
@@ -108,7 +108,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '' SELECT OPTION FROM RIGHT CLICK
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             ' ONE CONTEXT MENU SERVES EVERY AIRCRAFT, SO ITS TEXT IS REBUILT ON EACH RIGHT
             ' MOUSEDOWN ON THE MAIN BUTTON.
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
@@ -138,7 +138,7 @@ Partial Public Class FORM_MAIN
         If MODULES_JETS_F15C_BUTTON_MAIN.Focused Then
             ' A LEFT MOUSEDOWN OPENS THE PANEL ONLY IF THE MAIN BUTTON ALREADY HAS FOCUS AT THAT
             ' MOMENT. RIGHT CLICKS ONLY REACH THE MENU ABOVE.
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 '' CLICKED LEFT
                 MODULE_INFO_PANEL_OPEN()
             Else : End If
@@ -177,7 +177,7 @@ Partial Public Class FORM_MAIN
     ''' THIS FOLLOWS THE SAME FLOW AS THE F-15C HANDLER: VERSION CHECK, SHARED FIELDS, ICON, STATUS,
     ''' MENU, THEN FOCUS DISPATCH.
     ''' </summary>
-    Private Sub MODULES_JETS_F15E_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_F15E_BUTTON_SHOP.Click, MODULES_JETS_F15E_BUTTON_MANUALS.Click, MODULES_JETS_F15E_BUTTON_UNINSTALL.Click, MODULES_JETS_F15E_BUTTON_INSTALL.Click, MODULES_JETS_F15E_BUTTON_STEAM.Click, MODULES_JETS_F15E_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_F15E_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_F15E_BUTTON_SHOP.Click, MODULES_JETS_F15E_BUTTON_MANUALS.Click, MODULES_JETS_F15E_BUTTON_UNINSTALL.Click, MODULES_JETS_F15E_BUTTON_INSTALL.Click, MODULES_JETS_F15E_BUTTON_STEAM.Click, MODULES_JETS_F15E_BUTTON_MAIN.MouseDown
         '' SET BUILD NUMERICALS FOR AVAILABILITY COMPARISON
         Dim VER As Version = New Version(BUILD)
         Dim CURRENTMOD_VER As Version = New Version(VERSIONS_CHART_JETS_DCS_F15E_VERS)
@@ -248,7 +248,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '' SELECT OPTION FROM RIGHT CLICK
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             '' CHECK IF AVAILABLE WITH VERCOMP AND ENABLE / DISABLE AVAILABLE OPTIONS
@@ -272,7 +272,7 @@ Partial Public Class FORM_MAIN
 
         '' SELECT OPTION FROM INFO PANEL
         If MODULES_JETS_F15E_BUTTON_MAIN.Focused Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 '' CLICKED LEFT
                 MODULE_INFO_PANEL_OPEN()
             Else : End If
@@ -308,7 +308,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' THIS FOLLOWS THE SAME FLOW AS THE F-15C HANDLER, WITHOUT THE FC3 STATUS MARKERS.
     ''' </summary>
-    Private Sub MODULES_JETS_F16C_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_F16C_BUTTON_SHOP.Click, MODULES_JETS_F16C_BUTTON_MANUALS.Click, MODULES_JETS_F16C_BUTTON_UNINSTALL.Click, MODULES_JETS_F16C_BUTTON_INSTALL.Click, MODULES_JETS_F16C_BUTTON_STEAM.Click, MODULES_JETS_F16C_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_F16C_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_F16C_BUTTON_SHOP.Click, MODULES_JETS_F16C_BUTTON_MANUALS.Click, MODULES_JETS_F16C_BUTTON_UNINSTALL.Click, MODULES_JETS_F16C_BUTTON_INSTALL.Click, MODULES_JETS_F16C_BUTTON_STEAM.Click, MODULES_JETS_F16C_BUTTON_MAIN.MouseDown
         '' SET BUILD NUMERICALS FOR AVAILABILITY COMPARISON
         Dim VER As Version = New Version(BUILD)
         Dim CURRENTMOD_VER As Version = New Version(VERSIONS_CHART_JETS_DCS_F16CM_VERS)
@@ -375,7 +375,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '' SELECT OPTION FROM RIGHT CLICK
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             '' CHECK IF AVAILABLE WITH VERCOMP AND ENABLE / DISABLE AVAILABLE OPTIONS
@@ -398,7 +398,7 @@ Partial Public Class FORM_MAIN
 
         '' SELECT OPTION FROM INFO PANEL
         If MODULES_JETS_F16C_BUTTON_MAIN.Focused Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 '' CLICKED LEFT
                 MODULE_INFO_PANEL_OPEN()
             Else : End If
@@ -432,7 +432,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' THIS FOLLOWS THE SAME FLOW AS THE F-15C HANDLER, WITHOUT THE FC3 STATUS MARKERS.
     ''' </summary>
-    Private Sub MODULES_JETS_F18C_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_F18C_BUTTON_SHOP.Click, MODULES_JETS_F18C_BUTTON_MANUALS.Click, MODULES_JETS_F18C_BUTTON_UNINSTALL.Click, MODULES_JETS_F18C_BUTTON_INSTALL.Click, MODULES_JETS_F18C_BUTTON_STEAM.Click, MODULES_JETS_F18C_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_F18C_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_F18C_BUTTON_SHOP.Click, MODULES_JETS_F18C_BUTTON_MANUALS.Click, MODULES_JETS_F18C_BUTTON_UNINSTALL.Click, MODULES_JETS_F18C_BUTTON_INSTALL.Click, MODULES_JETS_F18C_BUTTON_STEAM.Click, MODULES_JETS_F18C_BUTTON_MAIN.MouseDown
         '' SET BUILD NUMERICALS FOR AVAILABILITY COMPARISON
         Dim VER As Version = New Version(BUILD)
         Dim CURRENTMOD_VER As Version = New Version(VERSIONS_CHART_JETS_DCS_FA18C_VERS)
@@ -504,7 +504,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '' SELECT OPTION FROM RIGHT CLICK
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             '' CHECK IF AVAILABLE WITH VERCOMP AND ENABLE / DISABLE AVAILABLE OPTIONS
@@ -528,7 +528,7 @@ Partial Public Class FORM_MAIN
 
         '' SELECT OPTION FROM INFO PANEL
         If MODULES_JETS_F18C_BUTTON_MAIN.Focused Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 '' CLICKED LEFT
                 MODULE_INFO_PANEL_OPEN()
             Else : End If

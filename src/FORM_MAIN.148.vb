@@ -24,7 +24,7 @@ Partial Public Class FORM_MAIN
     ''' holds focus. BUILD and the chart version must parse as System.Version. A null, empty or
     ''' malformed string throws before any field is set, and nothing in this handler catches it.
     ''' </summary>
-    Private Sub MODULES_JETS_F4E_MODULE_INFO(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MODULES_JETS_F4E_LABEL_TITLE.MouseDown, MODULES_JETS_F4E_BUTTON_INSTALL.Click, MODULES_JETS_F4E_BUTTON_UNINSTALL.Click, MODULES_JETS_F4E_BUTTON_MANUALS.Click, MODULES_JETS_F4E_BUTTON_SHOP.Click, MODULES_JETS_F4E_BUTTON_STEAM.Click, MODULES_JETS_F4E_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_F4E_MODULE_INFO(ByVal sender As System.Object, ByVal e As EventArgs) Handles MODULES_JETS_F4E_LABEL_TITLE.MouseDown, MODULES_JETS_F4E_BUTTON_INSTALL.Click, MODULES_JETS_F4E_BUTTON_UNINSTALL.Click, MODULES_JETS_F4E_BUTTON_MANUALS.Click, MODULES_JETS_F4E_BUTTON_SHOP.Click, MODULES_JETS_F4E_BUTTON_STEAM.Click, MODULES_JETS_F4E_BUTTON_MAIN.MouseDown
 
         '// DETERMINE WHAT VERSION OF DCS WORLD BUILD IS CURRENTLY INSTALLED ON THE SYSTEM
 
@@ -98,7 +98,7 @@ Partial Public Class FORM_MAIN
 
         '// IF EXECUTED WITH MOUSE RIGHT CLICK
 
-        If e.Button = System.Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Right Then
 
             '// SETS YOUTUBE VIDEO MENU ITEMS
 
@@ -131,7 +131,7 @@ Partial Public Class FORM_MAIN
         If MODULES_JETS_F4E_BUTTON_MAIN.Focused Then
             ' A left press on the main button opens the info panel. A right press was already
             ' handled by the menu branch above.
-            If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -183,7 +183,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the F-4E handler, but the release version depends on DCS_WORLD_EDGE4_VERSION,
     ''' and the title label does not raise it.
     ''' </summary>
-    Private Sub MODULES_JETS_F5E_MODULE_INFO(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MODULES_JETS_F5E_BUTTON_SHOP.Click, MODULES_JETS_F5E_BUTTON_MANUALS.Click, MODULES_JETS_F5E_BUTTON_UNINSTALL.Click, MODULES_JETS_F5E_BUTTON_INSTALL.Click, MODULES_JETS_F5E_BUTTON_STEAM.Click, MODULES_JETS_F5E_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_F5E_MODULE_INFO(ByVal sender As System.Object, ByVal e As EventArgs) Handles MODULES_JETS_F5E_BUTTON_SHOP.Click, MODULES_JETS_F5E_BUTTON_MANUALS.Click, MODULES_JETS_F5E_BUTTON_UNINSTALL.Click, MODULES_JETS_F5E_BUTTON_INSTALL.Click, MODULES_JETS_F5E_BUTTON_STEAM.Click, MODULES_JETS_F5E_BUTTON_MAIN.MouseDown
 
         '// DETERMINE WHAT VERSION OF DCS WORLD BUILD IS CURRENTLY INSTALLED ON THE SYSTEM
 
@@ -256,7 +256,7 @@ Partial Public Class FORM_MAIN
 
         '// IF EXECUTED WITH MOUSE RIGHT CLICK
 
-        If e.Button = System.Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Right Then
 
             '// SETS YOUTUBE VIDEO MENU ITEMS
 
@@ -285,7 +285,7 @@ Partial Public Class FORM_MAIN
         '// UPON Left CLICKING THE LETTERING GRID AREA OF THE BUTTON CONTROL, OPEN THE INFO MENU
 
         If MODULES_JETS_F5E_BUTTON_MAIN.Focused Then
-            If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -328,7 +328,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the F-5E handler, with its own release version and a second icon location to
     ''' fall back on.
     ''' </summary>
-    Private Sub MODULES_JETS_F5ERM_MODULE_INFO(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MODULES_JETS_F5ERM_BUTTON_INSTALL.Click, MODULES_JETS_F5ERM_BUTTON_UNINSTALL.Click, MODULES_JETS_F5ERM_BUTTON_MANUALS.Click, MODULES_JETS_F5ERM_BUTTON_SHOP.Click, MODULES_JETS_F5ERM_BUTTON_STEAM.Click, MODULES_JETS_F5ERM_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_F5ERM_MODULE_INFO(ByVal sender As System.Object, ByVal e As EventArgs) Handles MODULES_JETS_F5ERM_BUTTON_INSTALL.Click, MODULES_JETS_F5ERM_BUTTON_UNINSTALL.Click, MODULES_JETS_F5ERM_BUTTON_MANUALS.Click, MODULES_JETS_F5ERM_BUTTON_SHOP.Click, MODULES_JETS_F5ERM_BUTTON_STEAM.Click, MODULES_JETS_F5ERM_BUTTON_MAIN.MouseDown
 
         '// DETERMINE WHAT VERSION OF DCS WORLD BUILD IS CURRENTLY INSTALLED ON THE SYSTEM
 
@@ -398,7 +398,7 @@ Partial Public Class FORM_MAIN
 
         '// IF EXECUTED WITH MOUSE RIGHT CLICK
 
-        If e.Button = System.Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Right Then
 
             '// SETS YOUTUBE VIDEO MENU ITEMS
 
@@ -427,7 +427,7 @@ Partial Public Class FORM_MAIN
         '// UPON Left CLICKING THE LETTERING GRID AREA OF THE BUTTON CONTROL, OPEN THE INFO MENU
 
         If MODULES_JETS_F5ERM_BUTTON_MAIN.Focused Then
-            If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

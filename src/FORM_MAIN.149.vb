@@ -11,7 +11,7 @@ Partial Public Class FORM_MAIN
     ''' fields are filled in before any action at the end runs, so the routines called there see
     ''' this module's data.
     ''' </summary>
-    Private Sub MODULES_JETS_FCS_F5E_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles _
+    Private Sub MODULES_JETS_FCS_F5E_MODULE_INFO(sender As Object, e As EventArgs) Handles _
             MODULES_JETS_FCS_F5E_BUTTON_MAIN.MouseDown, MODULES_JETS_FCS_F5E_BUTTON_STEAM.Click,
             MODULES_JETS_FCS_F5E_BUTTON_SHOP.Click, MODULES_JETS_FCS_F5E_BUTTON_MANUALS.Click,
             MODULES_JETS_FCS_F5E_BUTTON_UNINSTALL.Click, MODULES_JETS_FCS_F5E_BUTTON_INSTALL.Click
@@ -77,7 +77,7 @@ Partial Public Class FORM_MAIN
         End If
         ' Install and uninstall in the menu are enabled only when the module fits the current
         ' build. The same VERSIONRESULT rule decides the status text and the icon.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If VERSIONRESULT <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -93,7 +93,7 @@ Partial Public Class FORM_MAIN
         End If
         ' The info panel opens only on a left press while the main button holds focus.
         If MODULES_JETS_FCS_F5E_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -126,7 +126,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the F-5E handler, with F-86F data and chart values.
     ''' </summary>
-    Private Sub MODULES_JETS_F86F_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles _
+    Private Sub MODULES_JETS_F86F_MODULE_INFO(sender As Object, e As EventArgs) Handles _
             MODULES_JETS_F86F_BUTTON_MAIN.MouseDown, MODULES_JETS_F86F_BUTTON_STEAM.Click,
             MODULES_JETS_F86F_BUTTON_SHOP.Click, MODULES_JETS_F86F_BUTTON_MANUALS.Click,
             MODULES_JETS_F86F_BUTTON_UNINSTALL.Click, MODULES_JETS_F86F_BUTTON_INSTALL.Click
@@ -181,7 +181,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Menu install and uninstall follow the same version rule as the status text.
             If VERSIONRESULT <= 0 Then
@@ -195,7 +195,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_JETS_F86F_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_JETS_F86F_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -225,7 +225,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the F-5E handler, with data for the FCS F-86F.
     ''' </summary>
-    Private Sub MODULES_JETS_FCS_F86F_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles _
+    Private Sub MODULES_JETS_FCS_F86F_MODULE_INFO(sender As Object, e As EventArgs) Handles _
             MODULES_JETS_FCS_F86F_BUTTON_MAIN.MouseDown,
             MODULES_JETS_FCS_F86F_BUTTON_STEAM.Click, MODULES_JETS_FCS_F86F_BUTTON_SHOP.Click,
             MODULES_JETS_FCS_F86F_BUTTON_MANUALS.Click, MODULES_JETS_FCS_F86F_BUTTON_UNINSTALL.Click,
@@ -277,7 +277,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ModuleNAME & " | Launch Trailer"
             ' Menu install and uninstall follow the same version rule as the status text.
             If VERSIONRESULT <= 0 Then
@@ -291,7 +291,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_JETS_FCS_F86F_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_JETS_FCS_F86F_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -321,7 +321,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the F-5E handler, with JF-17 data and chart values.
     ''' </summary>
-    Private Sub MODULES_JETS_JF17_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles _
+    Private Sub MODULES_JETS_JF17_MODULE_INFO(sender As Object, e As EventArgs) Handles _
             MODULES_JETS_JF17_BUTTON_MAIN.MouseDown, MODULES_JETS_JF17_BUTTON_STEAM.Click,
             MODULES_JETS_JF17_BUTTON_SHOP.Click, MODULES_JETS_JF17_BUTTON_MANUALS.Click,
             MODULES_JETS_JF17_BUTTON_UNINSTALL.Click, MODULES_JETS_JF17_BUTTON_INSTALL.Click
@@ -372,7 +372,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Menu install and uninstall follow the same version rule as the status text.
             If VERSIONRESULT <= 0 Then
@@ -386,7 +386,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_JETS_JF17_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_JETS_JF17_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

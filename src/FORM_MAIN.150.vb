@@ -24,7 +24,7 @@ Partial Public Class FORM_MAIN
     Inherits MetroSetForm
 
     '~~[ UI MODULE FUNCTION: MODULES_JETS_L39_MODULE_INFO ]
-    Private Sub MODULES_JETS_L39_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_L39_BUTTON_STEAM.Click, MODULES_JETS_L39_BUTTON_SHOP.Click, MODULES_JETS_L39_BUTTON_MANUALS.Click, MODULES_JETS_L39_BUTTON_MAIN.MouseDown, MODULES_JETS_L39_BUTTON_INSTALL.Click, MODULES_JETS_L39_BUTTON_UNINSTALL.Click
+    Private Sub MODULES_JETS_L39_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_L39_BUTTON_STEAM.Click, MODULES_JETS_L39_BUTTON_SHOP.Click, MODULES_JETS_L39_BUTTON_MANUALS.Click, MODULES_JETS_L39_BUTTON_MAIN.MouseDown, MODULES_JETS_L39_BUTTON_INSTALL.Click, MODULES_JETS_L39_BUTTON_UNINSTALL.Click
 
         '+~~#[ DCS WORLD MODULE VERSION ]+~~#
         Dim SELECTED_MODULE_VERSION As Version = New Version(BUILD)
@@ -144,7 +144,7 @@ Partial Public Class FORM_MAIN
 
         '+~~#[ DISPLAY MODULE INFO PANEL ]+~~#
         'VIEW MODULE'S INFO AND OPTIONS IF MOUSE BUTTON IS RIGHT CLICK
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
 
             ' Built from ModuleNAME, so it must stay after the assignment above.
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
@@ -180,7 +180,7 @@ Partial Public Class FORM_MAIN
             ' wired controls raised the event. Only the main button is wired through MouseDown;
             ' the other five come in through Click. This works only while the clicked control
             ' holds focus.
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
 
                 ' MODULE_INFO_PANEL_OPEN and the calls below take no arguments. The Module* fields
                 ' set above are what tie them to this aircraft, so keep those assignments ahead of
@@ -252,7 +252,7 @@ Partial Public Class FORM_MAIN
 
 
     '~~[ UI MODULE FUNCTION: MODULES_JETS_MB339_MODULE_INFO ]
-    Private Sub MODULES_JETS_MB339_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_MB339_BUTTON_STEAM.Click, MODULES_JETS_MB339_BUTTON_SHOP.Click, MODULES_JETS_MB339_BUTTON_MANUALS.Click, MODULES_JETS_MB339_BUTTON_MAIN.MouseDown, MODULES_JETS_MB339_BUTTON_INSTALL.Click, MODULES_JETS_MB339_BUTTON_UNINSTALL.Click
+    Private Sub MODULES_JETS_MB339_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_MB339_BUTTON_STEAM.Click, MODULES_JETS_MB339_BUTTON_SHOP.Click, MODULES_JETS_MB339_BUTTON_MANUALS.Click, MODULES_JETS_MB339_BUTTON_MAIN.MouseDown, MODULES_JETS_MB339_BUTTON_INSTALL.Click, MODULES_JETS_MB339_BUTTON_UNINSTALL.Click
 
         '+~~#[ DCS WORLD MODULE VERSION ]+~~#
         Dim SELECTED_MODULE_VERSION As Version = New Version(BUILD)
@@ -346,7 +346,7 @@ Partial Public Class FORM_MAIN
 
         '+~~#[ DISPLAY MODULE INFO PANEL ]+~~#
         'VIEW MODULE'S INFO AND OPTIONS IF MOUSE BUTTON IS RIGHT CLICK
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -373,7 +373,7 @@ Partial Public Class FORM_MAIN
         'VIEW MODULE'S INFO AND OPTIONS IF MOUSE BUTTON IS LEFT CLICK
         If MODULES_JETS_MB339_BUTTON_MAIN.Focused = True Then
 
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
 
                 ' Opens on a left press of the main button only; the other buttons never reach
                 ' this call.
@@ -439,7 +439,7 @@ Partial Public Class FORM_MAIN
 
 
     '~~[ UI MODULE FUNCTION: MODULES_JETS_MIRAGEF1_MODULE_INFO ]
-    Private Sub MODULES_JETS_MIRAGEF1_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_MIRAGEF1_BUTTON_STEAM.Click, MODULES_JETS_MIRAGEF1_BUTTON_SHOP.Click, MODULES_JETS_MIRAGEF1_BUTTON_MANUALS.Click, MODULES_JETS_MIRAGEF1_BUTTON_MAIN.MouseDown, MODULES_JETS_MIRAGEF1_BUTTON_INSTALL.Click, MODULES_JETS_MIRAGEF1_BUTTON_UNINSTALL.Click
+    Private Sub MODULES_JETS_MIRAGEF1_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_MIRAGEF1_BUTTON_STEAM.Click, MODULES_JETS_MIRAGEF1_BUTTON_SHOP.Click, MODULES_JETS_MIRAGEF1_BUTTON_MANUALS.Click, MODULES_JETS_MIRAGEF1_BUTTON_MAIN.MouseDown, MODULES_JETS_MIRAGEF1_BUTTON_INSTALL.Click, MODULES_JETS_MIRAGEF1_BUTTON_UNINSTALL.Click
 
         '+~~#[ DCS WORLD MODULE VERSION ]+~~#
         Dim SELECTED_MODULE_VERSION As Version = New Version(BUILD)
@@ -532,7 +532,7 @@ Partial Public Class FORM_MAIN
 
         '+~~#[ DISPLAY MODULE INFO PANEL ]+~~#
         'VIEW MODULE'S INFO AND OPTIONS IF MOUSE BUTTON IS RIGHT CLICK
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -558,7 +558,7 @@ Partial Public Class FORM_MAIN
         'VIEW MODULE'S INFO AND OPTIONS IF MOUSE BUTTON IS LEFT CLICK
         If MODULES_JETS_MIRAGEF1_BUTTON_MAIN.Focused = True Then
 
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
 
                 ' Runs after the fields above, so the panel shows the Mirage F.1 data.
                 MODULE_INFO_PANEL_OPEN()
@@ -622,7 +622,7 @@ Partial Public Class FORM_MAIN
 
 
     '~~[ UI MODULE FUNCTION: MODULES_JETS_MIRAGE2000_MODULE_INFO ]
-    Private Sub MODULES_JETS_MIRAGE2000_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_MIRAGE2000_BUTTON_STEAM.Click, MODULES_JETS_MIRAGE2000_BUTTON_SHOP.Click, MODULES_JETS_MIRAGE2000_BUTTON_MANUALS.Click, MODULES_JETS_MIRAGE2000_BUTTON_MAIN.MouseDown, MODULES_JETS_MIRAGE2000_BUTTON_INSTALL.Click, MODULES_JETS_MIRAGE2000_BUTTON_UNINSTALL.Click
+    Private Sub MODULES_JETS_MIRAGE2000_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_MIRAGE2000_BUTTON_STEAM.Click, MODULES_JETS_MIRAGE2000_BUTTON_SHOP.Click, MODULES_JETS_MIRAGE2000_BUTTON_MANUALS.Click, MODULES_JETS_MIRAGE2000_BUTTON_MAIN.MouseDown, MODULES_JETS_MIRAGE2000_BUTTON_INSTALL.Click, MODULES_JETS_MIRAGE2000_BUTTON_UNINSTALL.Click
 
         '+~~#[ DCS WORLD MODULE VERSION ]+~~#
         Dim SELECTED_MODULE_VERSION As Version = New Version(BUILD)
@@ -719,7 +719,7 @@ Partial Public Class FORM_MAIN
 
         '+~~#[ DISPLAY MODULE INFO PANEL ]+~~#
         'VIEW MODULE'S INFO AND OPTIONS IF MOUSE BUTTON IS RIGHT CLICK
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -748,7 +748,7 @@ Partial Public Class FORM_MAIN
         'VIEW MODULE'S INFO AND OPTIONS IF MOUSE BUTTON IS LEFT CLICK
         If MODULES_JETS_MIRAGE2000_BUTTON_MAIN.Focused = True Then
 
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
 
                 ' Needs both a left press and focus on the main button. A right press only shows
                 ' the context menu above.

@@ -26,7 +26,7 @@ Partial Public Class FORM_MAIN
     ''' first loads this module's data into the shared Module fields and only then runs an action,
     ''' so every routine it calls sees this module's values.
     ''' </summary>
-    Private Sub MODULES_JETS_MIG15_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_MIG15_BUTTON_MAIN.MouseDown, MODULES_JETS_MIG15_BUTTON_INSTALL.Click, MODULES_JETS_MIG15_BUTTON_UNINSTALL.Click, MODULES_JETS_MIG15_BUTTON_MANUALS.Click, MODULES_JETS_MIG15_BUTTON_SHOP.Click, MODULES_JETS_MIG15_BUTTON_STEAM.Click
+    Private Sub MODULES_JETS_MIG15_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_MIG15_BUTTON_MAIN.MouseDown, MODULES_JETS_MIG15_BUTTON_INSTALL.Click, MODULES_JETS_MIG15_BUTTON_UNINSTALL.Click, MODULES_JETS_MIG15_BUTTON_MANUALS.Click, MODULES_JETS_MIG15_BUTTON_SHOP.Click, MODULES_JETS_MIG15_BUTTON_STEAM.Click
         ' New Version throws when BUILD or the chart version is not a parseable dotted number.
         ' These three lines sit outside the Try below, so such an exception leaves the handler
         ' before any Module field is set.
@@ -98,7 +98,7 @@ Partial Public Class FORM_MAIN
         ' Right-click opens the context menu. Install and uninstall follow the same version rule
         ' as the icon and status text, so a module newer than the build cannot be acted on from
         ' the menu.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             ' The menu item text is rebuilt on every right-click because one menu is shared by all
             ' modules.
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
@@ -117,7 +117,7 @@ Partial Public Class FORM_MAIN
         End If
         ' The panel opens only while the main button holds focus, so a left-click landing on an
         ' action button does not also open it.
-        If MODULES_JETS_MIG15_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_JETS_MIG15_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         ' The action is chosen by which button holds focus, not by sender, and the ElseIf chain
@@ -155,7 +155,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the MiG-15 handler above. Only the module data, paths and controls differ, and
     ''' the same version rule applies.
     ''' </summary>
-    Private Sub MODULES_JETS_FCS_MIG15_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_FCS_MIG15_BUTTON_MAIN.MouseDown, MODULES_JETS_FCS_MIG15_BUTTON_SHOP.Click, MODULES_JETS_FCS_MIG15_BUTTON_MANUALS.Click, MODULES_JETS_FCS_MIG15_BUTTON_UNINSTALL.Click, MODULES_JETS_FCS_MIG15_BUTTON_INSTALL.Click, MODULES_JETS_FCS_MIG15_BUTTON_STEAM.Click
+    Private Sub MODULES_JETS_FCS_MIG15_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_FCS_MIG15_BUTTON_MAIN.MouseDown, MODULES_JETS_FCS_MIG15_BUTTON_SHOP.Click, MODULES_JETS_FCS_MIG15_BUTTON_MANUALS.Click, MODULES_JETS_FCS_MIG15_BUTTON_UNINSTALL.Click, MODULES_JETS_FCS_MIG15_BUTTON_INSTALL.Click, MODULES_JETS_FCS_MIG15_BUTTON_STEAM.Click
         Dim CURRENT_BUILD As New Version(BUILD)
         Dim SELECTED_MODULE_VERSION As New Version(VERSIONS_CHART_JETS_FCS_MIG15_VERS)
         ' Zero or less means this module is not newer than the installed build. See the worked
@@ -210,7 +210,7 @@ Partial Public Class FORM_MAIN
             End Select
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             Select Case VERSION_COMPARE
                 Case Is <= 0 ' SELECTED VERSION IS LOWER OR SAME AS CURRENT INSTALLED VERSION (AVAILABLE FOR DOWNLOAD)
@@ -223,7 +223,7 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Module Menu for " & ModuleNAME)
             MODULE_MAIN_MENU.Show(MODULES_JETS_FCS_MIG15_BUTTON_MAIN, New System.Drawing.Point(10, 20))
         End If
-        If MODULES_JETS_FCS_MIG15_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_JETS_FCS_MIG15_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         ' Focus decides the action, and at most one routine runs.
@@ -261,7 +261,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the MiG-15 handler, loading the MiG-19P data into the shared Module fields
     ''' before any action runs.
     ''' </summary>
-    Private Sub MODULES_JETS_MIG19_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_MIG19_BUTTON_MAIN.MouseDown, MODULES_JETS_MIG19_BUTTON_SHOP.Click, MODULES_JETS_MIG19_BUTTON_MANUALS.Click, MODULES_JETS_MIG19_BUTTON_UNINSTALL.Click, MODULES_JETS_MIG19_BUTTON_INSTALL.Click, MODULES_JETS_MIG19_BUTTON_STEAM.Click
+    Private Sub MODULES_JETS_MIG19_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_MIG19_BUTTON_MAIN.MouseDown, MODULES_JETS_MIG19_BUTTON_SHOP.Click, MODULES_JETS_MIG19_BUTTON_MANUALS.Click, MODULES_JETS_MIG19_BUTTON_UNINSTALL.Click, MODULES_JETS_MIG19_BUTTON_INSTALL.Click, MODULES_JETS_MIG19_BUTTON_STEAM.Click
         Dim CURRENT_BUILD As New Version(BUILD)
         Dim SELECTED_MODULE_VERSION As New Version(VERSIONS_CHART_JETS_DCS_MIG19_VERS)
         ' Zero or less means the module is available on the installed build.
@@ -315,7 +315,7 @@ Partial Public Class FORM_MAIN
             End Select
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             Select Case VERSION_COMPARE
                 Case Is <= 0 ' SELECTED VERSION IS LOWER OR SAME AS CURRENT INSTALLED VERSION (AVAILABLE FOR DOWNLOAD)
@@ -328,7 +328,7 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Module Menu for " & ModuleNAME)
             MODULE_MAIN_MENU.Show(MODULES_JETS_MIG19_BUTTON_MAIN, New System.Drawing.Point(10, 20))
         End If
-        If MODULES_JETS_MIG19_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_JETS_MIG19_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         ' Focus decides the action, and at most one routine runs.
@@ -365,7 +365,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the MiG-15 handler, loading the MiG-21bis data into the shared Module fields
     ''' before any action runs.
     ''' </summary>
-    Private Sub MODULES_JETS_MIG21_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_MIG21_BUTTON_MAIN.MouseDown, MODULES_JETS_MIG21_BUTTON_SHOP.Click, MODULES_JETS_MIG21_BUTTON_MANUALS.Click, MODULES_JETS_MIG21_BUTTON_UNINSTALL.Click, MODULES_JETS_MIG21_BUTTON_INSTALL.Click, MODULES_JETS_MIG21_BUTTON_STEAM.Click
+    Private Sub MODULES_JETS_MIG21_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_MIG21_BUTTON_MAIN.MouseDown, MODULES_JETS_MIG21_BUTTON_SHOP.Click, MODULES_JETS_MIG21_BUTTON_MANUALS.Click, MODULES_JETS_MIG21_BUTTON_UNINSTALL.Click, MODULES_JETS_MIG21_BUTTON_INSTALL.Click, MODULES_JETS_MIG21_BUTTON_STEAM.Click
         Dim CURRENT_BUILD As New Version(BUILD)
         Dim SELECTED_MODULE_VERSION As New Version(VERSIONS_CHART_JETS_DCS_MIG21_VERS)
         ' Zero or less means the module is available on the installed build.
@@ -419,7 +419,7 @@ Partial Public Class FORM_MAIN
             End Select
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             Select Case VERSION_COMPARE
                 Case Is <= 0 ' SELECTED VERSION IS LOWER OR SAME AS CURRENT INSTALLED VERSION (AVAILABLE FOR DOWNLOAD)
@@ -432,7 +432,7 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Module Menu for " & ModuleNAME)
             MODULE_MAIN_MENU.Show(MODULES_JETS_MIG21_BUTTON_MAIN, New System.Drawing.Point(10, 20))
         End If
-        If MODULES_JETS_MIG21_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_JETS_MIG21_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         ' Focus decides the action, and at most one routine runs.

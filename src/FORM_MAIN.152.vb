@@ -14,7 +14,7 @@ Partial Public Class FORM_MAIN
     ''' first loads every Module field for the MiG-29, so the shared routines called at the end see
     ''' this module's data.
     ''' </summary>
-    Private Sub MODULES_JETS_MIG29_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_MIG29_BUTTON_STEAM.Click, MODULES_JETS_MIG29_BUTTON_SHOP.Click, MODULES_JETS_MIG29_BUTTON_MANUALS.Click, MODULES_JETS_MIG29_BUTTON_UNINSTALL.Click, MODULES_JETS_MIG29_BUTTON_INSTALL.Click, MODULES_JETS_MIG29_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_MIG29_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_MIG29_BUTTON_STEAM.Click, MODULES_JETS_MIG29_BUTTON_SHOP.Click, MODULES_JETS_MIG29_BUTTON_MANUALS.Click, MODULES_JETS_MIG29_BUTTON_UNINSTALL.Click, MODULES_JETS_MIG29_BUTTON_INSTALL.Click, MODULES_JETS_MIG29_BUTTON_MAIN.MouseDown
         ' BUILD and the chart version must parse as two to four dot-separated non-negative
         ' integers. A malformed value throws here, outside the Try below, and ends the handler
         ' before any Module field is set.
@@ -81,7 +81,7 @@ Partial Public Class FORM_MAIN
         End If
         ' Right-click also opens the context menu. Install and uninstall entries are enabled only
         ' when INST_COMPARE <= 0, that is, when the module fits the running build.
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If INST_COMPARE <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -98,7 +98,7 @@ Partial Public Class FORM_MAIN
         ' A left press on the main button opens the info panel. The button takes focus when
         ' pressed, so Focused is true for a press on it.
         If MODULES_JETS_MIG29_BUTTON_MAIN.Focused = True Then
-            If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -132,7 +132,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the MiG-29 handler, loaded with Su-25A data.
     ''' </summary>
-    Private Sub MODULES_JETS_SU25A_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_SU25A_BUTTON_UNINSTALL.Click, MODULES_JETS_SU25A_BUTTON_INSTALL.Click, MODULES_JETS_SU25A_BUTTON_MAIN.MouseDown, MODULES_JETS_SU25A_BUTTON_STEAM.Click, MODULES_JETS_SU25A_BUTTON_SHOP.Click, MODULES_JETS_SU25A_BUTTON_MANUALS.Click
+    Private Sub MODULES_JETS_SU25A_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_SU25A_BUTTON_UNINSTALL.Click, MODULES_JETS_SU25A_BUTTON_INSTALL.Click, MODULES_JETS_SU25A_BUTTON_MAIN.MouseDown, MODULES_JETS_SU25A_BUTTON_STEAM.Click, MODULES_JETS_SU25A_BUTTON_SHOP.Click, MODULES_JETS_SU25A_BUTTON_MANUALS.Click
         Dim CURR_VERSION As New Version(BUILD)
         Dim INST_VERSION As New Version(VERSIONS_CHART_JETS_FCS_SU25A_VERS)
         Dim INST_COMPARE As Integer = INST_VERSION.CompareTo(CURR_VERSION)
@@ -177,7 +177,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " X-Stounds Trailer"
             If INST_COMPARE <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -190,7 +190,7 @@ Partial Public Class FORM_MAIN
             Me.MODULE_MAIN_MENU.Show(MODULES_JETS_SU25A_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_JETS_SU25A_BUTTON_MAIN.Focused = True Then
-            If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -219,7 +219,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the MiG-29 handler, except for the icon location and the install-state rule
     ''' below.
     ''' </summary>
-    Private Sub MODULES_JETS_SU25T_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_SU25T_BUTTON_UNINSTALL.Click, MODULES_JETS_SU25T_BUTTON_INSTALL.Click, MODULES_JETS_SU25T_BUTTON_MAIN.MouseDown, MODULES_JETS_SU25T_BUTTON_STEAM.Click, MODULES_JETS_SU25T_BUTTON_SHOP.Click, MODULES_JETS_SU25T_BUTTON_MANUALS.Click
+    Private Sub MODULES_JETS_SU25T_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_SU25T_BUTTON_UNINSTALL.Click, MODULES_JETS_SU25T_BUTTON_INSTALL.Click, MODULES_JETS_SU25T_BUTTON_MAIN.MouseDown, MODULES_JETS_SU25T_BUTTON_STEAM.Click, MODULES_JETS_SU25T_BUTTON_SHOP.Click, MODULES_JETS_SU25T_BUTTON_MANUALS.Click
         Dim CURR_VERSION As New Version(BUILD)
         Dim INST_VERSION As New Version(VERSIONS_CHART_JETS_FCS_SU25T_VERS)
         Dim INST_COMPARE As Integer = INST_VERSION.CompareTo(CURR_VERSION)
@@ -261,7 +261,7 @@ Partial Public Class FORM_MAIN
         Else
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " X-Stounds Trailer"
             If INST_COMPARE <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -274,7 +274,7 @@ Partial Public Class FORM_MAIN
             Me.MODULE_MAIN_MENU.Show(MODULES_JETS_SU25T_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_JETS_SU25T_BUTTON_MAIN.Focused = True Then
-            If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -303,7 +303,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the MiG-29 handler, plus a second version comparison that sets the credited
     ''' developer.
     ''' </summary>
-    Private Sub MODULES_JETS_SU27_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_SU27_BUTTON_STEAM.Click, MODULES_JETS_SU27_BUTTON_SHOP.Click, MODULES_JETS_SU27_BUTTON_MAIN.MouseDown, MODULES_JETS_SU27_BUTTON_UNINSTALL.Click, MODULES_JETS_SU27_BUTTON_INSTALL.Click, MODULES_JETS_SU27_BUTTON_MANUALS.Click
+    Private Sub MODULES_JETS_SU27_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_SU27_BUTTON_STEAM.Click, MODULES_JETS_SU27_BUTTON_SHOP.Click, MODULES_JETS_SU27_BUTTON_MAIN.MouseDown, MODULES_JETS_SU27_BUTTON_UNINSTALL.Click, MODULES_JETS_SU27_BUTTON_INSTALL.Click, MODULES_JETS_SU27_BUTTON_MANUALS.Click
         Dim CURR_VERSION As New Version(BUILD)
         Dim INST_VERSION As New Version()
         Dim INST_COMPARE As Integer = INST_VERSION.CompareTo(CURR_VERSION)
@@ -356,7 +356,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If INST_COMPARE <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -369,7 +369,7 @@ Partial Public Class FORM_MAIN
             Me.MODULE_MAIN_MENU.Show(MODULES_JETS_SU27_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_JETS_SU27_BUTTON_MAIN.Focused = True Then
-            If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

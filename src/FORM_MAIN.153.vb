@@ -31,7 +31,7 @@ Partial Public Class FORM_MAIN
     ''' One handler serves all six FW-190D9 buttons. Every call first loads this module's details
     ''' into the shared Module* fields, then picks an action by which button has focus.
     ''' </summary>
-    Private Sub MODULES_PROPELLER_FW190D9_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_PROPELLER_FW190D9_BUTTON_INSTALL.Click, MODULES_PROPELLER_FW190D9_BUTTON_UNINSTALL.Click,
+    Private Sub MODULES_PROPELLER_FW190D9_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_PROPELLER_FW190D9_BUTTON_INSTALL.Click, MODULES_PROPELLER_FW190D9_BUTTON_UNINSTALL.Click,
                                                                                             MODULES_PROPELLER_FW190D9_BUTTON_MANUALS.Click, MODULES_PROPELLER_FW190D9_BUTTON_SHOP.Click, MODULES_PROPELLER_FW190D9_BUTTON_STEAM.Click, MODULES_PROPELLER_FW190D9_BUTTON_MAIN.MouseDown
         '' MODULE INFO HANDLER ''
         Dim BUILD_VER As Version = New Version(BUILD)
@@ -87,7 +87,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
         ' Module Menu
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If VERSION_COMPARE = 0 OrElse VERSION_COMPARE < 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -103,7 +103,7 @@ Partial Public Class FORM_MAIN
         End If
         ' The info panel opens only for a left press while the main button has focus.
         If MODULES_PROPELLER_FW190D9_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 Call MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -135,7 +135,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' I-16 handler; same flow and ordering rules as the FW-190D9 handler.
     ''' </summary>
-    Private Sub MODULES_PROPELLER_I16_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_PROPELLER_I16_BUTTON_INSTALL.Click, MODULES_PROPELLER_I16_BUTTON_UNINSTALL.Click,
+    Private Sub MODULES_PROPELLER_I16_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_PROPELLER_I16_BUTTON_INSTALL.Click, MODULES_PROPELLER_I16_BUTTON_UNINSTALL.Click,
                                                                                             MODULES_PROPELLER_I16_BUTTON_MANUALS.Click, MODULES_PROPELLER_I16_BUTTON_SHOP.Click, MODULES_PROPELLER_I16_BUTTON_STEAM.Click, MODULES_PROPELLER_I16_BUTTON_MAIN.MouseDown
         '' MODULE INFO HANDLER ''
         Dim BUILD_VER As Version = New Version(BUILD)
@@ -183,7 +183,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
         ' Module Menu
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If VERSION_COMPARE = 0 OrElse VERSION_COMPARE < 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -196,7 +196,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_PROPELLER_I16_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_PROPELLER_I16_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 Call MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -227,7 +227,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Mosquito handler; same flow and ordering rules as the FW-190D9 handler.
     ''' </summary>
-    Private Sub MODULES_PROPELLER_MOSQUITO_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_PROPELLER_MOSQUITO_BUTTON_INSTALL.Click, MODULES_PROPELLER_MOSQUITO_BUTTON_UNINSTALL.Click,
+    Private Sub MODULES_PROPELLER_MOSQUITO_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_PROPELLER_MOSQUITO_BUTTON_INSTALL.Click, MODULES_PROPELLER_MOSQUITO_BUTTON_UNINSTALL.Click,
                                                                                             MODULES_PROPELLER_MOSQUITO_BUTTON_MANUALS.Click, MODULES_PROPELLER_MOSQUITO_BUTTON_SHOP.Click, MODULES_PROPELLER_MOSQUITO_BUTTON_STEAM.Click, MODULES_PROPELLER_MOSQUITO_BUTTON_MAIN.MouseDown
         '' MODULE INFO HANDLER ''
         Dim BUILD_VER As Version = New Version(BUILD)
@@ -275,7 +275,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
         ' Module Menu
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If VERSION_COMPARE = 0 OrElse VERSION_COMPARE < 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -288,7 +288,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_PROPELLER_MOSQUITO_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_PROPELLER_MOSQUITO_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 Call MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -319,7 +319,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' P-47D handler; same flow and ordering rules as the FW-190D9 handler.
     ''' </summary>
-    Private Sub MODULES_PROPELLER_P47D_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_PROPELLER_P47D_BUTTON_INSTALL.Click, MODULES_PROPELLER_P47D_BUTTON_UNINSTALL.Click,
+    Private Sub MODULES_PROPELLER_P47D_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_PROPELLER_P47D_BUTTON_INSTALL.Click, MODULES_PROPELLER_P47D_BUTTON_UNINSTALL.Click,
                                                                                             MODULES_PROPELLER_P47D_BUTTON_MANUALS.Click, MODULES_PROPELLER_P47D_BUTTON_SHOP.Click, MODULES_PROPELLER_P47D_BUTTON_STEAM.Click, MODULES_PROPELLER_P47D_BUTTON_MAIN.MouseDown
         '' MODULE INFO HANDLER ''
         Dim BUILD_VER As Version = New Version(BUILD)
@@ -367,7 +367,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
         ' Module Menu
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If VERSION_COMPARE = 0 OrElse VERSION_COMPARE < 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -380,7 +380,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_PROPELLER_P47D_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_PROPELLER_P47D_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 Call MODULE_INFO_PANEL_OPEN()
             End If
         End If

@@ -14,7 +14,7 @@ Partial Public Class FORM_MAIN
     ''' Shared handler for the P-51D tile and its action buttons. The button that fired is found by
     ''' keyboard focus, not by sender, so each action button must hold focus when its Click arrives.
     ''' </summary>
-    Private Sub MODULES_PROPELLER_P51D_MODULE_INFO(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MODULES_PROPELLER_P51D_BUTTON_SHOP.Click, MODULES_PROPELLER_P51D_BUTTON_MANUALS.Click, MODULES_PROPELLER_P51D_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_P51D_BUTTON_INSTALL.Click, MODULES_PROPELLER_P51D_BUTTON_STEAM.Click, MODULES_PROPELLER_P51D_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_PROPELLER_P51D_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_PROPELLER_P51D_BUTTON_SHOP.Click, MODULES_PROPELLER_P51D_BUTTON_MANUALS.Click, MODULES_PROPELLER_P51D_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_P51D_BUTTON_INSTALL.Click, MODULES_PROPELLER_P51D_BUTTON_STEAM.Click, MODULES_PROPELLER_P51D_BUTTON_MAIN.MouseDown
         Dim A_CURRENT_VER = BUILD
         Dim A_DEV_VER = VERSIONS_CHART_PROPELLER_DCS_P51D30_VERS
         ' Version needs two to four numeric parts. A BUILD or chart string in any other form
@@ -73,7 +73,7 @@ Partial Public Class FORM_MAIN
         End If
         ' Right press on the main tile opens the shared context menu. Clicks on the action buttons
         ' normally carry the left button and skip this.
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Install and uninstall are only offered when the module's listed version fits the
             ' installed build.
@@ -90,7 +90,7 @@ Partial Public Class FORM_MAIN
         End If
         ' A left press opens the details panel only when the main tile itself has focus.
         If MODULES_PROPELLER_P51D_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -122,7 +122,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the P-51D tile. The Spitfire has separate 1.5 and 2.0+ versions, and the build
     ''' type decides which one is compared.
     ''' </summary>
-    Private Sub MODULES_PROPELLER_SPITFIRE_MODULE_INFO(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MODULES_PROPELLER_SPITFIRE_BUTTON_SHOP.Click, MODULES_PROPELLER_SPITFIRE_BUTTON_MANUALS.Click, MODULES_PROPELLER_SPITFIRE_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_SPITFIRE_BUTTON_INSTALL.Click, MODULES_PROPELLER_SPITFIRE_BUTTON_STEAM.Click, MODULES_PROPELLER_SPITFIRE_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_PROPELLER_SPITFIRE_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_PROPELLER_SPITFIRE_BUTTON_SHOP.Click, MODULES_PROPELLER_SPITFIRE_BUTTON_MANUALS.Click, MODULES_PROPELLER_SPITFIRE_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_SPITFIRE_BUTTON_INSTALL.Click, MODULES_PROPELLER_SPITFIRE_BUTTON_STEAM.Click, MODULES_PROPELLER_SPITFIRE_BUTTON_MAIN.MouseDown
         Dim A_CURRENT_VER = BUILD
         Dim A_DEV_VER = VERSIONS_CHART_PROPELLER_DCS_SPIT_20_VERS
         Dim CV As Version = New Version(A_CURRENT_VER)
@@ -173,7 +173,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If (int <= 0) Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -186,7 +186,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_PROPELLER_SPITFIRE_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_PROPELLER_SPITFIRE_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -216,7 +216,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the P-51D tile, with the TF-51D's own chart version and base-game data.
     ''' </summary>
-    Private Sub MODULES_PROPELLER_TF51D_MODULE_INFO(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MODULES_PROPELLER_TF51D_BUTTON_SHOP.Click, MODULES_PROPELLER_TF51D_BUTTON_MANUALS.Click, MODULES_PROPELLER_TF51D_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_TF51D_BUTTON_INSTALL.Click, MODULES_PROPELLER_TF51D_BUTTON_STEAM.Click, MODULES_PROPELLER_TF51D_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_PROPELLER_TF51D_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_PROPELLER_TF51D_BUTTON_SHOP.Click, MODULES_PROPELLER_TF51D_BUTTON_MANUALS.Click, MODULES_PROPELLER_TF51D_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_TF51D_BUTTON_INSTALL.Click, MODULES_PROPELLER_TF51D_BUTTON_STEAM.Click, MODULES_PROPELLER_TF51D_BUTTON_MAIN.MouseDown
         Dim A_CURRENT_VER = BUILD
         Dim A_DEV_VER = VERSIONS_CHART_PROPELLER_DCS_TF51D_VERS
         Dim CV As Version = New Version(A_CURRENT_VER)
@@ -265,7 +265,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             ' The trailer menu text is still set, even though ModuleVID is empty for this
             ' aircraft.
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
@@ -280,7 +280,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_PROPELLER_TF51D_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_PROPELLER_TF51D_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -310,7 +310,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the P-51D tile, using the Yak-52 chart version and date.
     ''' </summary>
-    Private Sub MODULES_PROPELLER_YAK52_MODULE_INFO(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MODULES_PROPELLER_YAK52_BUTTON_SHOP.Click, MODULES_PROPELLER_YAK52_BUTTON_MANUALS.Click, MODULES_PROPELLER_YAK52_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_YAK52_BUTTON_INSTALL.Click, MODULES_PROPELLER_YAK52_BUTTON_STEAM.Click, MODULES_PROPELLER_YAK52_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_PROPELLER_YAK52_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_PROPELLER_YAK52_BUTTON_SHOP.Click, MODULES_PROPELLER_YAK52_BUTTON_MANUALS.Click, MODULES_PROPELLER_YAK52_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_YAK52_BUTTON_INSTALL.Click, MODULES_PROPELLER_YAK52_BUTTON_STEAM.Click, MODULES_PROPELLER_YAK52_BUTTON_MAIN.MouseDown
         Dim A_CURRENT_VER = BUILD
         Dim A_DEV_VER = VERSIONS_CHART_PROPELLER_DCS_YAK52_VERS
         Dim CV As Version = New Version(A_CURRENT_VER)
@@ -356,7 +356,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Menu actions are disabled when the module needs a newer build.
             If (int <= 0) Then
@@ -370,7 +370,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_PROPELLER_YAK52_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_PROPELLER_YAK52_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

@@ -9,7 +9,7 @@ Partial Public Class FORM_MAIN
     ''' this aircraft's data. Then it opens the context menu on a right-click, the info panel on a
     ''' left-click, or the action of whichever card button has focus.
     ''' </summary>
-    Private Sub MODULES_ROTARYWING_AH64D_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_ROTARYWING_AH64D_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_AH64D_BUTTON_INSTALL.Click, MODULES_ROTARYWING_AH64D_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_AH64D_BUTTON_MANUALS.Click, MODULES_ROTARYWING_AH64D_BUTTON_SHOP.Click, MODULES_ROTARYWING_AH64D_BUTTON_STEAM.Click
+    Private Sub MODULES_ROTARYWING_AH64D_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_ROTARYWING_AH64D_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_AH64D_BUTTON_INSTALL.Click, MODULES_ROTARYWING_AH64D_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_AH64D_BUTTON_MANUALS.Click, MODULES_ROTARYWING_AH64D_BUTTON_SHOP.Click, MODULES_ROTARYWING_AH64D_BUTTON_STEAM.Click
         ' Both Version constructors run outside the Try below. A null, single-part or non-numeric
         ' version string throws out of the handler before any Module field is set. Missing parts
         ' rank below present ones, so "2.9" compares lower than "2.9.0".
@@ -71,7 +71,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             'Right Click Method
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Install and uninstall follow the same version test, so both stay disabled for a
@@ -92,7 +92,7 @@ Partial Public Class FORM_MAIN
 
         ' The panel opens only while the main button holds focus. A right-click never passes the
         ' Left test, so one press never opens both the menu and the panel.
-        If MODULES_ROTARYWING_AH64D_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_ROTARYWING_AH64D_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             'Left-Click method
             MODULE_INFO_PANEL_OPEN()
         End If
@@ -127,7 +127,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the AH-64D handler, with CH-47F data, paths and checkbox.
     ''' </summary>
-    Private Sub MODULES_ROTARYWING_CH47F_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_ROTARYWING_CH47F_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_CH47F_BUTTON_INSTALL.Click, MODULES_ROTARYWING_CH47F_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_CH47F_BUTTON_MANUALS.Click, MODULES_ROTARYWING_CH47F_BUTTON_SHOP.Click, MODULES_ROTARYWING_CH47F_BUTTON_STEAM.Click
+    Private Sub MODULES_ROTARYWING_CH47F_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_ROTARYWING_CH47F_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_CH47F_BUTTON_INSTALL.Click, MODULES_ROTARYWING_CH47F_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_CH47F_BUTTON_MANUALS.Click, MODULES_ROTARYWING_CH47F_BUTTON_SHOP.Click, MODULES_ROTARYWING_CH47F_BUTTON_STEAM.Click
         Dim NEW_VER As New Version(BUILD)
         Dim OLD_VER As New Version(VERSIONS_CHART_ROTARYWING_DCS_CH47F_VERS)
         Dim VER_RES_RAW = OLD_VER.CompareTo(NEW_VER)
@@ -173,7 +173,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             'Right Click Method
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Pre-Order Trailer"
             If VER_RES_RAW <= 0 Then
@@ -189,7 +189,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_ROTARYWING_CH47F_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_ROTARYWING_CH47F_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_ROTARYWING_CH47F_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             'Left-Click method
             MODULE_INFO_PANEL_OPEN()
         End If
@@ -221,7 +221,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the AH-64D handler, with Ka-50 v2 data, paths and checkbox.
     ''' </summary>
-    Private Sub MODULES_ROTARYWING_KA50V2_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_ROTARYWING_KA50V2_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_KA50V2_BUTTON_INSTALL.Click, MODULES_ROTARYWING_KA50V2_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_KA50V2_BUTTON_MANUALS.Click, MODULES_ROTARYWING_KA50V2_BUTTON_SHOP.Click, MODULES_ROTARYWING_KA50V2_BUTTON_STEAM.Click
+    Private Sub MODULES_ROTARYWING_KA50V2_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_ROTARYWING_KA50V2_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_KA50V2_BUTTON_INSTALL.Click, MODULES_ROTARYWING_KA50V2_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_KA50V2_BUTTON_MANUALS.Click, MODULES_ROTARYWING_KA50V2_BUTTON_SHOP.Click, MODULES_ROTARYWING_KA50V2_BUTTON_STEAM.Click
         Dim NEW_VER As New Version(BUILD)
         Dim OLD_VER As New Version(VERSIONS_CHART_ROTARYWING_DCS_KA50V2_VERS)
         Dim VER_RES_RAW = OLD_VER.CompareTo(NEW_VER)
@@ -265,7 +265,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             'Right Click Method
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If VER_RES_RAW <= 0 Then
@@ -279,7 +279,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_ROTARYWING_KA50V2_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_ROTARYWING_KA50V2_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_ROTARYWING_KA50V2_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             'Left-Click method
             MODULE_INFO_PANEL_OPEN()
         End If
@@ -312,7 +312,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the AH-64D handler, with Ka-50 v3 data, paths and checkbox. Its paths use the
     ''' Ka-50_3 folder, kept apart from the v2 module.
     ''' </summary>
-    Private Sub MODULES_ROTARYWING_KA50V3_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_ROTARYWING_KA50V3_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_KA50V3_BUTTON_INSTALL.Click, MODULES_ROTARYWING_KA50V3_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_KA50V3_BUTTON_MANUALS.Click, MODULES_ROTARYWING_KA50V3_BUTTON_SHOP.Click, MODULES_ROTARYWING_KA50V3_BUTTON_STEAM.Click
+    Private Sub MODULES_ROTARYWING_KA50V3_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_ROTARYWING_KA50V3_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_KA50V3_BUTTON_INSTALL.Click, MODULES_ROTARYWING_KA50V3_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_KA50V3_BUTTON_MANUALS.Click, MODULES_ROTARYWING_KA50V3_BUTTON_SHOP.Click, MODULES_ROTARYWING_KA50V3_BUTTON_STEAM.Click
         Dim NEW_VER As New Version(BUILD)
         Dim OLD_VER As New Version(VERSIONS_CHART_ROTARYWING_DCS_KA50V3_VERS)
         Dim VER_RES_RAW = OLD_VER.CompareTo(NEW_VER)
@@ -355,7 +355,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             'Right Click Method
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If VER_RES_RAW <= 0 Then
@@ -369,7 +369,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_ROTARYWING_KA50V3_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_ROTARYWING_KA50V3_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_ROTARYWING_KA50V3_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             'Left-Click method
             MODULE_INFO_PANEL_OPEN()
         End If

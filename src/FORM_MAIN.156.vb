@@ -19,7 +19,7 @@ Partial Public Class FORM_MAIN
     ''' action is chosen by which button has focus, not by sender, so the module fields are always
     ''' filled before any action runs.
     ''' </summary>
-    Private Sub MODULES_ROTARYWING_MI24P_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_ROTARYWING_MI24P_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_MI24P_BUTTON_INSTALL.Click, MODULES_ROTARYWING_MI24P_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_MI24P_BUTTON_MANUALS.Click, MODULES_ROTARYWING_MI24P_BUTTON_SHOP.Click, MODULES_ROTARYWING_MI24P_BUTTON_STEAM.Click
+    Private Sub MODULES_ROTARYWING_MI24P_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_ROTARYWING_MI24P_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_MI24P_BUTTON_INSTALL.Click, MODULES_ROTARYWING_MI24P_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_MI24P_BUTTON_MANUALS.Click, MODULES_ROTARYWING_MI24P_BUTTON_SHOP.Click, MODULES_ROTARYWING_MI24P_BUTTON_STEAM.Click
         ' New Version throws on a string that isn't two to four numeric parts. This runs before
         ' the Try below, so a malformed BUILD or chart value ends the handler before any module
         ' field is set.
@@ -80,7 +80,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -103,7 +103,7 @@ Partial Public Class FORM_MAIN
 
         ' Only a left press opens the info panel. A right press takes the menu branch above
         ' instead.
-        If MODULES_ROTARYWING_MI24P_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_ROTARYWING_MI24P_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -137,7 +137,7 @@ Partial Public Class FORM_MAIN
             MODULES_ROTARYWING_MI8MTV2_BUTTON_MAIN.FlatAppearance.BorderColor = THEME_BUTTON_TEXT_COLOR
         End If
     End Sub
-    Private Sub MODULES_ROTARYWING_MI8MTV2_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_ROTARYWING_MI8MTV2_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_MI8MTV2_BUTTON_INSTALL.Click, MODULES_ROTARYWING_MI8MTV2_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_MI8MTV2_BUTTON_MANUALS.Click, MODULES_ROTARYWING_MI8MTV2_BUTTON_SHOP.Click, MODULES_ROTARYWING_MI8MTV2_BUTTON_STEAM.Click
+    Private Sub MODULES_ROTARYWING_MI8MTV2_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_ROTARYWING_MI8MTV2_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_MI8MTV2_BUTTON_INSTALL.Click, MODULES_ROTARYWING_MI8MTV2_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_MI8MTV2_BUTTON_MANUALS.Click, MODULES_ROTARYWING_MI8MTV2_BUTTON_SHOP.Click, MODULES_ROTARYWING_MI8MTV2_BUTTON_STEAM.Click
         Dim BuildVersionComparison1 As New Version(BUILD)
         Dim InstalledVersionComparison1 As New Version(VERSIONS_CHART_ROTARYWING_DCS_MI8MTV2_VERS)
         Dim VersionComparison1 As Integer
@@ -187,7 +187,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Preview Trailer"
 
@@ -205,7 +205,7 @@ Partial Public Class FORM_MAIN
         End If
 
         ' A left press opens the panel. A right press is handled by the menu branch above.
-        If MODULES_ROTARYWING_MI8MTV2_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_ROTARYWING_MI8MTV2_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -234,7 +234,7 @@ Partial Public Class FORM_MAIN
             MODULES_ROTARYWING_OH58D_BUTTON_MAIN.FlatAppearance.BorderColor = THEME_BUTTON_TEXT_COLOR
         End If
     End Sub
-    Private Sub MODULES_ROTARYWING_OH58D_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_ROTARYWING_OH58D_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_OH58D_BUTTON_INSTALL.Click, MODULES_ROTARYWING_OH58D_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_OH58D_BUTTON_MANUALS.Click, MODULES_ROTARYWING_OH58D_BUTTON_SHOP.Click, MODULES_ROTARYWING_OH58D_BUTTON_STEAM.Click
+    Private Sub MODULES_ROTARYWING_OH58D_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_ROTARYWING_OH58D_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_OH58D_BUTTON_INSTALL.Click, MODULES_ROTARYWING_OH58D_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_OH58D_BUTTON_MANUALS.Click, MODULES_ROTARYWING_OH58D_BUTTON_SHOP.Click, MODULES_ROTARYWING_OH58D_BUTTON_STEAM.Click
         Dim BuildVersionComparison1 As New Version(BUILD)
         Dim InstalledVersionComparison1 As New Version(VERSIONS_CHART_ROTARYWING_DCS_OH58D_VERS)
         Dim VersionComparison1 As Integer
@@ -290,7 +290,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -308,7 +308,7 @@ Partial Public Class FORM_MAIN
 
         End If
 
-        If MODULES_ROTARYWING_OH58D_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_ROTARYWING_OH58D_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -337,7 +337,7 @@ Partial Public Class FORM_MAIN
             MODULES_ROTARYWING_SA342_BUTTON_MAIN.FlatAppearance.BorderColor = THEME_BUTTON_TEXT_COLOR
         End If
     End Sub
-    Private Sub MODULES_ROTARYWING_SA342_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_ROTARYWING_SA342_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_SA342_BUTTON_INSTALL.Click, MODULES_ROTARYWING_SA342_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_SA342_BUTTON_MANUALS.Click, MODULES_ROTARYWING_SA342_BUTTON_SHOP.Click, MODULES_ROTARYWING_SA342_BUTTON_STEAM.Click
+    Private Sub MODULES_ROTARYWING_SA342_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_ROTARYWING_SA342_BUTTON_MAIN.MouseDown, MODULES_ROTARYWING_SA342_BUTTON_INSTALL.Click, MODULES_ROTARYWING_SA342_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_SA342_BUTTON_MANUALS.Click, MODULES_ROTARYWING_SA342_BUTTON_SHOP.Click, MODULES_ROTARYWING_SA342_BUTTON_STEAM.Click
         Dim BuildVersionComparison1 As New Version(BUILD)
         Dim InstalledVersionComparison1 As New Version(VERSIONS_CHART_ROTARYWING_DCS_SA342_20_VERS)
         ' The Gazelle has separate version entries for the 1.5 and 2.0 branches. The 2.0 entry is
@@ -393,7 +393,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Preview Trailer"
 
@@ -410,7 +410,7 @@ Partial Public Class FORM_MAIN
 
         End If
 
-        If MODULES_ROTARYWING_SA342_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_ROTARYWING_SA342_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 

@@ -20,7 +20,7 @@ Partial Public Class FORM_MAIN
     ''' refreshes every Module* field for this theater first, then works out from focus and mouse
     ''' button which action to run.
     ''' </summary>
-    Private Sub MODULES_THEATER_NORMANDY_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_THEATER_NORMANDY_BUTTON_STEAM.Click,
+    Private Sub MODULES_THEATER_NORMANDY_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_THEATER_NORMANDY_BUTTON_STEAM.Click,
         MODULES_THEATER_NORMANDY_BUTTON_SHOP.Click, MODULES_THEATER_NORMANDY_BUTTON_MANUALS.Click, MODULES_THEATER_NORMANDY_BUTTON_MAIN.MouseDown,
         MODULES_THEATER_NORMANDY_BUTTON_UNINSTALL.Click, MODULES_THEATER_NORMANDY_BUTTON_INSTALL.Click
         '------------------------'------------------------'------------------------ZERO INDEX VARIABLEs
@@ -94,7 +94,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '------------------------'------------------------'------------------------VIDEO LINK MENU PROMPT AREA
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             ' Right-click is only possible through MouseDown on the main button, because the
             ' action buttons raise Click for the left button only.
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME & " Launch Trailer")
@@ -117,7 +117,7 @@ Partial Public Class FORM_MAIN
         ' Focus tells which button raised the event. A left press on the main button opens the
         ' info panel with the fields set above.
         If MODULES_THEATER_NORMANDY_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 Call MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -155,7 +155,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as Normandy, with a single version of the theater. The fields must all be assigned
     ''' before the dispatch at the end so they hold this theater's values.
     ''' </summary>
-    Private Sub MODULES_THEATER_PERSIAN_GULF_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_THEATER_PERSIAN_GULF_BUTTON_STEAM.Click,
+    Private Sub MODULES_THEATER_PERSIAN_GULF_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_THEATER_PERSIAN_GULF_BUTTON_STEAM.Click,
         MODULES_THEATER_PERSIAN_GULF_BUTTON_SHOP.Click, MODULES_THEATER_PERSIAN_GULF_BUTTON_MANUALS.Click, MODULES_THEATER_PERSIAN_GULF_BUTTON_MAIN.MouseDown,
         MODULES_THEATER_PERSIAN_GULF_BUTTON_UNINSTALL.Click, MODULES_THEATER_PERSIAN_GULF_BUTTON_INSTALL.Click
         '------------------------'------------------------'------------------------MODULE INFO SETUP
@@ -205,7 +205,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
         '------------------------'------------------------'------------------------VIDEO LINK MENU PROMPT AREA
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME & " Launch Trailer")
             ' Menu install and uninstall depend on the version test only.
             If TEST1 <= 0 Then
@@ -222,7 +222,7 @@ Partial Public Class FORM_MAIN
 
         ' The info panel opens only on a left press while the main button has focus.
         If MODULES_THEATER_PERSIAN_GULF_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 Call MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -258,7 +258,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as Persian Gulf: it fills the shared Module* fields, works out the install status,
     ''' shows the context menu on right-click, then dispatches by focused button.
     ''' </summary>
-    Private Sub MODULES_THEATER_THE_CHANNEL_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_THEATER_THE_CHANNEL_BUTTON_STEAM.Click,
+    Private Sub MODULES_THEATER_THE_CHANNEL_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_THEATER_THE_CHANNEL_BUTTON_STEAM.Click,
         MODULES_THEATER_THE_CHANNEL_BUTTON_SHOP.Click, MODULES_THEATER_THE_CHANNEL_BUTTON_MANUALS.Click, MODULES_THEATER_THE_CHANNEL_BUTTON_MAIN.MouseDown,
         MODULES_THEATER_THE_CHANNEL_BUTTON_UNINSTALL.Click, MODULES_THEATER_THE_CHANNEL_BUTTON_INSTALL.Click
         '------------------------'------------------------'------------------------MODULE INFO SETUP
@@ -306,7 +306,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
         '------------------------'------------------------'------------------------VIDEO LINK MENU PROMPT AREA
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME & " Launch Trailer")
             If TEST1 <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -321,7 +321,7 @@ Partial Public Class FORM_MAIN
 
 
         If MODULES_THEATER_THE_CHANNEL_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 Call MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -357,7 +357,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the other theaters. Every field is overwritten on each press, so nothing
     ''' carries over from the previous theater except what is not assigned here.
     ''' </summary>
-    Private Sub MODULES_THEATER_SYRIA_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_THEATER_SYRIA_BUTTON_STEAM.Click,
+    Private Sub MODULES_THEATER_SYRIA_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_THEATER_SYRIA_BUTTON_STEAM.Click,
         MODULES_THEATER_SYRIA_BUTTON_SHOP.Click, MODULES_THEATER_SYRIA_BUTTON_MANUALS.Click, MODULES_THEATER_SYRIA_BUTTON_MAIN.MouseDown,
         MODULES_THEATER_SYRIA_BUTTON_UNINSTALL.Click, MODULES_THEATER_SYRIA_BUTTON_INSTALL.Click
         '------------------------'------------------------'------------------------MODULE INFO SETUP
@@ -404,7 +404,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
         '------------------------'------------------------'------------------------VIDEO LINK MENU PROMPT AREA
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME & " Launch Trailer")
             If TEST1 <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -419,7 +419,7 @@ Partial Public Class FORM_MAIN
 
 
         If MODULES_THEATER_SYRIA_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 Call MODULE_INFO_PANEL_OPEN()
             End If
         End If

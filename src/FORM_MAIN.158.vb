@@ -12,7 +12,7 @@ Partial Public Class FORM_MAIN
     ''' the Module* fields, then opens the menu on right-click, opens the info panel on a
     ''' left-click of the main button, or runs the action of whichever button has focus.
     ''' </summary>
-    Private Sub MODULES_THEATER_MARIANAS_MODERN_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_THEATER_MARIANAS_MODERN_BUTTON_SHOP.Click, MODULES_THEATER_MARIANAS_MODERN_BUTTON_UNINSTALL.Click, MODULES_THEATER_MARIANAS_MODERN_BUTTON_STEAM.Click, MODULES_THEATER_MARIANAS_MODERN_BUTTON_MANUALS.Click, MODULES_THEATER_MARIANAS_MODERN_BUTTON_MAIN.MouseDown, MODULES_THEATER_MARIANAS_MODERN_BUTTON_INSTALL.Click
+    Private Sub MODULES_THEATER_MARIANAS_MODERN_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_THEATER_MARIANAS_MODERN_BUTTON_SHOP.Click, MODULES_THEATER_MARIANAS_MODERN_BUTTON_UNINSTALL.Click, MODULES_THEATER_MARIANAS_MODERN_BUTTON_STEAM.Click, MODULES_THEATER_MARIANAS_MODERN_BUTTON_MANUALS.Click, MODULES_THEATER_MARIANAS_MODERN_BUTTON_MAIN.MouseDown, MODULES_THEATER_MARIANAS_MODERN_BUTTON_INSTALL.Click
         ' New Version throws if BUILD is Nothing, has fewer than two or more than four
         ' dot-separated parts, or holds a part that is not a non-negative number. Nothing here
         ' catches that, so a bad BUILD string stops the whole handler before any Module* field
@@ -83,7 +83,7 @@ Partial Public Class FORM_MAIN
         ' The Module* values live outside this handler, so all of them are assigned before the
         ' menu and the dispatch below. Anything run there before these assignments would still
         ' see the previous theater's values.
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' These two entries follow version availability only, not installed state. Both
             ' are disabled whenever the map needs a newer build, even if it is installed.
@@ -103,7 +103,7 @@ Partial Public Class FORM_MAIN
 
         ' An info panel opens only for a left press on the main button while it holds focus.
         If MODULES_THEATER_MARIANAS_MODERN_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -135,7 +135,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the Marianas handler; only the theater data, folder names and links differ.
     ''' </summary>
-    Private Sub MODULES_THEATER_FALKLANDS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_THEATER_FALKLANDS_BUTTON_SHOP.Click, MODULES_THEATER_FALKLANDS_BUTTON_UNINSTALL.Click, MODULES_THEATER_FALKLANDS_BUTTON_STEAM.Click, MODULES_THEATER_FALKLANDS_BUTTON_MANUALS.Click, MODULES_THEATER_FALKLANDS_BUTTON_MAIN.MouseDown, MODULES_THEATER_FALKLANDS_BUTTON_INSTALL.Click
+    Private Sub MODULES_THEATER_FALKLANDS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_THEATER_FALKLANDS_BUTTON_SHOP.Click, MODULES_THEATER_FALKLANDS_BUTTON_UNINSTALL.Click, MODULES_THEATER_FALKLANDS_BUTTON_STEAM.Click, MODULES_THEATER_FALKLANDS_BUTTON_MANUALS.Click, MODULES_THEATER_FALKLANDS_BUTTON_MAIN.MouseDown, MODULES_THEATER_FALKLANDS_BUTTON_INSTALL.Click
         Dim CUR_DCS_VERSION As New Version(BUILD)
         Dim AV_DCS_VERSION As New Version(VERSIONS_CHART_TERRAIN_FALKLANDS_VERS)
         Dim VersionCompare As Integer = AV_DCS_VERSION.CompareTo(CUR_DCS_VERSION)
@@ -181,7 +181,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If VersionCompare <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -195,7 +195,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_THEATER_FALKLANDS_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -225,7 +225,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the Marianas handler with Sinai data.
     ''' </summary>
-    Private Sub MODULES_THEATER_SINAI_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_THEATER_SINAI_BUTTON_UNINSTALL.Click, MODULES_THEATER_SINAI_BUTTON_STEAM.Click, MODULES_THEATER_SINAI_BUTTON_SHOP.Click, MODULES_THEATER_SINAI_BUTTON_MANUALS.Click, MODULES_THEATER_SINAI_BUTTON_MAIN.MouseDown, MODULES_THEATER_SINAI_BUTTON_INSTALL.Click
+    Private Sub MODULES_THEATER_SINAI_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_THEATER_SINAI_BUTTON_UNINSTALL.Click, MODULES_THEATER_SINAI_BUTTON_STEAM.Click, MODULES_THEATER_SINAI_BUTTON_SHOP.Click, MODULES_THEATER_SINAI_BUTTON_MANUALS.Click, MODULES_THEATER_SINAI_BUTTON_MAIN.MouseDown, MODULES_THEATER_SINAI_BUTTON_INSTALL.Click
         Dim CUR_DCS_VERSION As New Version(BUILD)
         Dim AV_DCS_VERSION As New Version(VERSIONS_CHART_TERRAIN_SINAI_VERS)
         Dim VersionCompare As Integer = AV_DCS_VERSION.CompareTo(CUR_DCS_VERSION)
@@ -270,7 +270,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If VersionCompare <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -284,7 +284,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_THEATER_SINAI_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -314,7 +314,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the Marianas handler with Kola data.
     ''' </summary>
-    Private Sub MODULES_THEATER_KOLA_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_THEATER_KOLA_BUTTON_UNINSTALL.Click, MODULES_THEATER_KOLA_BUTTON_STEAM.Click, MODULES_THEATER_KOLA_BUTTON_SHOP.Click, MODULES_THEATER_KOLA_BUTTON_MANUALS.Click, MODULES_THEATER_KOLA_BUTTON_MAIN.MouseDown, MODULES_THEATER_KOLA_BUTTON_INSTALL.Click
+    Private Sub MODULES_THEATER_KOLA_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_THEATER_KOLA_BUTTON_UNINSTALL.Click, MODULES_THEATER_KOLA_BUTTON_STEAM.Click, MODULES_THEATER_KOLA_BUTTON_SHOP.Click, MODULES_THEATER_KOLA_BUTTON_MANUALS.Click, MODULES_THEATER_KOLA_BUTTON_MAIN.MouseDown, MODULES_THEATER_KOLA_BUTTON_INSTALL.Click
         Dim CUR_DCS_VERSION As New Version(BUILD)
         Dim AV_DCS_VERSION As New Version(VERSIONS_CHART_TERRAIN_KOLA_VERS)
         Dim VersionCompare As Integer = AV_DCS_VERSION.CompareTo(CUR_DCS_VERSION)
@@ -358,7 +358,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             ' Only the label wording differs here: "Early Access" instead of "Launch".
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Early Access Trailer"
             If VersionCompare <= 0 Then
@@ -373,7 +373,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_THEATER_KOLA_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

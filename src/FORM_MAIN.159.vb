@@ -28,7 +28,7 @@ Partial Public Class FORM_MAIN
     ''' Fills the shared module fields for the Afghanistan theater, then shows the menu, the info
     ''' panel or an action, depending on which button and mouse button fired.
     ''' </summary>
-    Private Sub MODULES_THEATER_AFGHANISTAN_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_THEATER_AFGHANISTAN_BUTTON_MAIN.MouseDown, MODULES_THEATER_AFGHANISTAN_BUTTON_STEAM.Click, MODULES_THEATER_AFGHANISTAN_BUTTON_SHOP.Click, MODULES_THEATER_AFGHANISTAN_BUTTON_MANUALS.Click, MODULES_THEATER_AFGHANISTAN_BUTTON_UNINSTALL.Click, MODULES_THEATER_AFGHANISTAN_BUTTON_INSTALL.Click
+    Private Sub MODULES_THEATER_AFGHANISTAN_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_THEATER_AFGHANISTAN_BUTTON_MAIN.MouseDown, MODULES_THEATER_AFGHANISTAN_BUTTON_STEAM.Click, MODULES_THEATER_AFGHANISTAN_BUTTON_SHOP.Click, MODULES_THEATER_AFGHANISTAN_BUTTON_MANUALS.Click, MODULES_THEATER_AFGHANISTAN_BUTTON_UNINSTALL.Click, MODULES_THEATER_AFGHANISTAN_BUTTON_INSTALL.Click
 
         'set versions and then compare them using versions class
         Dim DCS_VERSION = New Version(BUILD)
@@ -87,7 +87,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             ' Theater rows label the trailer as a pre-order trailer; asset-pack rows label it as a
             ' launch trailer.
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Pre-Order Trailer"
@@ -110,10 +110,10 @@ Partial Public Class FORM_MAIN
 
         ' One handler serves six buttons, so the pressed control is found by focus rather than by
         ' sender. The info panel opens only for a left press on the main button.
-        If MODULES_THEATER_AFGHANISTAN_BUTTON_MAIN.Focused AndAlso e.Button = Windows.Forms.MouseButtons.Left Then
+        If MODULES_THEATER_AFGHANISTAN_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
-        ' These actions do not check e.Button. They run for whichever of this row's buttons has
+        ' These actions do not check the mouse button. They run for whichever of this row's buttons has
         ' focus when the event fires.
         If MODULES_THEATER_AFGHANISTAN_BUTTON_INSTALL.Focused Then
             MODULE_INSTALL()
@@ -145,7 +145,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the Afghanistan handler, for the Iraq theater. Keep the two in step so both
     ''' rows behave alike.
     ''' </summary>
-    Private Sub MODULES_THEATER_IRAQ_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_THEATER_IRAQ_BUTTON_MAIN.MouseDown, MODULES_THEATER_IRAQ_BUTTON_STEAM.Click, MODULES_THEATER_IRAQ_BUTTON_SHOP.Click, MODULES_THEATER_IRAQ_BUTTON_MANUALS.Click, MODULES_THEATER_IRAQ_BUTTON_UNINSTALL.Click, MODULES_THEATER_IRAQ_BUTTON_INSTALL.Click
+    Private Sub MODULES_THEATER_IRAQ_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_THEATER_IRAQ_BUTTON_MAIN.MouseDown, MODULES_THEATER_IRAQ_BUTTON_STEAM.Click, MODULES_THEATER_IRAQ_BUTTON_SHOP.Click, MODULES_THEATER_IRAQ_BUTTON_MANUALS.Click, MODULES_THEATER_IRAQ_BUTTON_UNINSTALL.Click, MODULES_THEATER_IRAQ_BUTTON_INSTALL.Click
 
         'set versions and then compare them using versions class
         Dim DCS_VERSION = New Version(BUILD)
@@ -191,7 +191,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Pre-Order Trailer"
 
             If y <= 0 Then
@@ -206,7 +206,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_THEATER_IRAQ_BUTTON_MAIN, New System.Drawing.Point(10, 20))
         End If
 
-        If MODULES_THEATER_IRAQ_BUTTON_MAIN.Focused AndAlso e.Button = Windows.Forms.MouseButtons.Left Then
+        If MODULES_THEATER_IRAQ_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_THEATER_IRAQ_BUTTON_INSTALL.Focused Then
@@ -236,7 +236,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Asset-pack variant. The icon depends on the version check rather than the installed marker.
     ''' </summary>
-    Private Sub MODULES_ASSETPACK_COMBINED_ARMS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_MAIN.MouseDown, MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_STEAM.Click, MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_SHOP.Click, MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_MANUALS.Click, MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_UNINSTALL.Click, MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_INSTALL.Click
+    Private Sub MODULES_ASSETPACK_COMBINED_ARMS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_MAIN.MouseDown, MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_STEAM.Click, MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_SHOP.Click, MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_MANUALS.Click, MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_UNINSTALL.Click, MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_INSTALL.Click
 
         'set versions and then compare them using versions class
         Dim DCS_VERSION = New Version(BUILD)
@@ -281,7 +281,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             If y <= 0 Then
@@ -296,7 +296,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_MAIN, New System.Drawing.Point(10, 20))
         End If
 
-        If MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_MAIN.Focused AndAlso e.Button = Windows.Forms.MouseButtons.Left Then
+        If MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_ASSETPACK_COMBINED_ARMS_BUTTON_INSTALL.Focused Then
@@ -323,7 +323,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Asset-pack variant whose compared version depends on which build line is running.
     ''' </summary>
-    Private Sub MODULES_ASSETPACK_WWII_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_ASSETPACK_WWII_BUTTON_MAIN.MouseDown, MODULES_ASSETPACK_WWII_BUTTON_STEAM.Click, MODULES_ASSETPACK_WWII_BUTTON_SHOP.Click, MODULES_ASSETPACK_WWII_BUTTON_MANUALS.Click, MODULES_ASSETPACK_WWII_BUTTON_UNINSTALL.Click, MODULES_ASSETPACK_WWII_BUTTON_INSTALL.Click
+    Private Sub MODULES_ASSETPACK_WWII_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_ASSETPACK_WWII_BUTTON_MAIN.MouseDown, MODULES_ASSETPACK_WWII_BUTTON_STEAM.Click, MODULES_ASSETPACK_WWII_BUTTON_SHOP.Click, MODULES_ASSETPACK_WWII_BUTTON_MANUALS.Click, MODULES_ASSETPACK_WWII_BUTTON_UNINSTALL.Click, MODULES_ASSETPACK_WWII_BUTTON_INSTALL.Click
 
         'set versions and then compare them using versions class
         Dim DCS_VERSION = New Version(BUILD)
@@ -373,7 +373,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             If y <= 0 Then
@@ -388,7 +388,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_ASSETPACK_WWII_BUTTON_MAIN, New System.Drawing.Point(10, 20))
         End If
 
-        If MODULES_ASSETPACK_WWII_BUTTON_MAIN.Focused AndAlso e.Button = Windows.Forms.MouseButtons.Left Then
+        If MODULES_ASSETPACK_WWII_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_ASSETPACK_WWII_BUTTON_INSTALL.Focused Then

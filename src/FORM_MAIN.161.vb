@@ -17,7 +17,7 @@ Imports MetroSet_UI.Forms
 
 Partial Public Class FORM_MAIN
     Inherits MetroSetForm
-    Private Sub MODULES_TECHNOLOGY_NS430_L39_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_TECHNOLOGY_NS430_L39_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_L39_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_L39_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_L39_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_L39_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_L39_BUTTON_STEAM.Click
+    Private Sub MODULES_TECHNOLOGY_NS430_L39_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_TECHNOLOGY_NS430_L39_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_L39_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_L39_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_L39_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_L39_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_L39_BUTTON_STEAM.Click
         '************************************************************************************
         '** L-39 NS430
         '************************************************************************************
@@ -97,7 +97,7 @@ Partial Public Class FORM_MAIN
             End Select
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Install and uninstall are enabled or disabled together, on the same test as the
             ' status text. The menu therefore never offers an action the status calls unavailable.
@@ -118,7 +118,7 @@ Partial Public Class FORM_MAIN
         ' One handler serves the main button's MouseDown and the five action buttons' Click, so
         ' the focused control, not sender, tells which one fired. The info panel opens only for a
         ' left press on the main button.
-        If MODULES_TECHNOLOGY_NS430_L39_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_TECHNOLOGY_NS430_L39_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
 
         ' At most one action runs, because each match returns at once. These checks rely on a
         ' button taking focus when it is clicked.
@@ -147,7 +147,7 @@ Partial Public Class FORM_MAIN
     ''' This has the same layout as the L-39C handler, but the base aircraft version has a single
     ''' chart entry and no DCS_WORLD_EDGE4_VERSION switch.
     ''' </summary>
-    Private Sub MODULES_TECHNOLOGY_NS430_MI8MTV2_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_STEAM.Click
+    Private Sub MODULES_TECHNOLOGY_NS430_MI8MTV2_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_STEAM.Click
         '************************************************************************************
         '** MI-8MTV2 NS430
         '************************************************************************************
@@ -200,7 +200,7 @@ Partial Public Class FORM_MAIN
             End Select
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             Select Case NS430_MI8_RELEASE <= 0
                 Case True
@@ -214,7 +214,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
 
         If MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_INSTALL.Focused = True Then MODULE_INSTALL() : Return
         If MODULES_TECHNOLOGY_NS430_MI8MTV2_BUTTON_UNINSTALL.Focused = True Then MODULE_UNINSTALL() : Return
@@ -240,7 +240,7 @@ Partial Public Class FORM_MAIN
     ''' This shares every chart entry and the icon path with the C-101EB handler; only the names,
     ''' links, box art and checkbox differ.
     ''' </summary>
-    Private Sub MODULES_TECHNOLOGY_NS430_C101CC_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_STEAM.Click
+    Private Sub MODULES_TECHNOLOGY_NS430_C101CC_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_STEAM.Click
         '************************************************************************************
         '** C-101CC NS430
         '************************************************************************************
@@ -293,7 +293,7 @@ Partial Public Class FORM_MAIN
             End Select
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             Select Case NS430_C101_RELEASE <= 0
                 Case True
@@ -307,7 +307,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
 
         If MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_INSTALL.Focused = True Then MODULE_INSTALL() : Return
         If MODULES_TECHNOLOGY_NS430_C101CC_BUTTON_UNINSTALL.Focused = True Then MODULE_UNINSTALL() : Return
@@ -333,7 +333,7 @@ Partial Public Class FORM_MAIN
     ''' This uses the same NS430_C101 and C101 chart entries as the C-101CC handler. Both entries
     ''' always show the same release date, availability and icon.
     ''' </summary>
-    Private Sub MODULES_TECHNOLOGY_NS430_C101EB_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_STEAM.Click
+    Private Sub MODULES_TECHNOLOGY_NS430_C101EB_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_STEAM.Click
         '************************************************************************************
         '** C-101EB NS430
         '************************************************************************************
@@ -386,7 +386,7 @@ Partial Public Class FORM_MAIN
             End Select
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             Select Case NS430_C101_RELEASE <= 0
                 Case True
@@ -400,7 +400,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
 
         If MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_INSTALL.Focused = True Then MODULE_INSTALL() : Return
         If MODULES_TECHNOLOGY_NS430_C101EB_BUTTON_UNINSTALL.Focused = True Then MODULE_UNINSTALL() : Return

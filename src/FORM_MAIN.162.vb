@@ -28,7 +28,7 @@ Partial Public Class FORM_MAIN
             If MODULES_TECHNOLOGY_NS430_SA342_CHECKBOX.Checked = False Then MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.FlatAppearance.BorderColor = THEME_BUTTON_TEXT_COLOR
         End Sub
 
-        Private Sub MODULES_TECHNOLOGY_NS430_SA342_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.Click
+        Private Sub MODULES_TECHNOLOGY_NS430_SA342_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_SA342_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_SA342_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_SA342_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_SA342_BUTTON_STEAM.Click
             ' BUILD must parse as a Version string with at least major and minor parts, such as
             ' "2.8.1". A Nothing or malformed value throws here, before any field is set, so the
             ' whole click does nothing.
@@ -87,7 +87,7 @@ Partial Public Class FORM_MAIN
             ' The installed state is read back from the button caption. The "• INSTALLED" marker
             ' text must stay exactly as it is, or every entry will report as not installed.
             If MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.Text.Contains("• INSTALLED") = True Then ModuleINT = "INSTALLED" Else If VER_RESULT <= 0 Then ModuleINT = "NOT INSTALLED | AVAILABLE FOR DOWNLOAD" Else ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
-            If e.Button = MouseButtons.Right Then
+            If MOUSE_BUTTON(e) = MouseButtons.Right Then
                 ' The caption is rebuilt on every right-click, so the shared menu always names the
                 ' current entry.
                 MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
@@ -109,7 +109,7 @@ Partial Public Class FORM_MAIN
             End If
             ' One handler serves MouseDown and every Click. The action taken is chosen by which
             ' control has focus, not by sender, so only one branch below runs per event.
-            If MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.Focused Then If e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+            If MODULES_TECHNOLOGY_NS430_SA342_BUTTON_MAIN.Focused Then If MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
             ' The Module fields above are class-level and overwritten on every call. They always
             ' describe the entry touched last, so they must be assigned before any of these
             ' routines run.
@@ -138,7 +138,7 @@ Partial Public Class FORM_MAIN
         ''' The title label's MouseDown is routed here too. Only focus on the main button opens the
         ''' info panel, though.
         ''' </summary>
-        Private Sub MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_STEAM.Click, MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_LABEL_TITLE.MouseDown
+        Private Sub MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_STEAM.Click, MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_LABEL_TITLE.MouseDown
             Dim BUILD_CHECK = New Version(BUILD)
             Dim ModuleIDVersion = New Version(VERSIONS_CHART_TECH_NS430_CE2_VERS)
             Dim VER_RESULT = ModuleIDVersion.CompareTo(BUILD_CHECK)
@@ -179,7 +179,7 @@ Partial Public Class FORM_MAIN
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End Try
             If MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_MAIN.Text.Contains("• INSTALLED") = True Then ModuleINT = "INSTALLED" Else If VER_RESULT <= 0 Then ModuleINT = "NOT INSTALLED | AVAILABLE FOR DOWNLOAD" Else ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
-            If e.Button = MouseButtons.Right Then
+            If MOUSE_BUTTON(e) = MouseButtons.Right Then
                 MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
                 If VER_RESULT <= 0 Then
                     MODULE_MENU_INSTALL.Enabled = True
@@ -191,7 +191,7 @@ Partial Public Class FORM_MAIN
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Module Menu for " & ModuleNAME)
                 MODULE_MAIN_MENU.Show(MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_MAIN, New Point(10, 20))
             End If
-            If MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_MAIN.Focused Then If e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+            If MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_MAIN.Focused Then If MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
             If MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_INSTALL.Focused Then
                 MODULE_INSTALL()
             ElseIf MODULES_TECHNOLOGY_NS430_CHRISTENEAGLEII_BUTTON_UNINSTALL.Focused Then
@@ -216,7 +216,7 @@ Partial Public Class FORM_MAIN
         ''' This entry uses its own CPN chart version for availability and the Su-27 aircraft
         ''' version for the icon.
         ''' </summary>
-        Private Sub CPN_SU27_UAC_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.MouseDown
+        Private Sub CPN_SU27_UAC_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_SU27_TUA_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_SU27_TUA_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.MouseDown
             Dim BUILD_CHECK = New Version(BUILD)
             Dim ModuleIDVersion = New Version(VERSIONS_CHART_CPN_SU27_UAC_VERS)
             Dim VER_RESULT = ModuleIDVersion.CompareTo(BUILD_CHECK)
@@ -255,7 +255,7 @@ Partial Public Class FORM_MAIN
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End Try
             If MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.Text.Contains("• INSTALLED") = True Then ModuleINT = "INSTALLED" Else If VER_RESULT <= 0 Then ModuleINT = "NOT INSTALLED | AVAILABLE FOR DOWNLOAD" Else ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
-            If e.Button = MouseButtons.Right Then
+            If MOUSE_BUTTON(e) = MouseButtons.Right Then
                 MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
                 If VER_RESULT <= 0 Then
                     MODULE_MENU_INSTALL.Enabled = True
@@ -268,7 +268,7 @@ Partial Public Class FORM_MAIN
                 MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN, New Point(10, 20))
             End If
             ' Unlike the other entries, a left press on the title label also opens the info panel.
-            If MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.Focused Or MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.Focused Then If e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+            If MODULES_CAMPAIGNS_SU27_TUA_BUTTON_MAIN.Focused Or MODULES_CAMPAIGNS_SU27_TUA_LABEL_TITLE.Focused Then If MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
             If MODULES_CAMPAIGNS_SU27_TUA_BUTTON_INSTALL.Focused Then
                 MODULE_INSTALL()
             ElseIf MODULES_CAMPAIGNS_SU27_TUA_BUTTON_UNINSTALL.Focused Then

@@ -10,7 +10,7 @@ Partial Public Class FORM_MAIN
     'THIS SECTION IS ON MAIN MODULES CONTROL FUNCTIONS
     'MODULE CONTROL BUTTON FUNCTIONS ALL ARE LISTED UNDER BELOW IN ABC ORDER
     'KA-50 THE REPUBLIC CAMPAIGN "BS2.X - KA50 - TR"
-    Private Sub CPN_KA50_TR_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE.MouseDown, MODULES_CAMPAIGNS_KA50_TR_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_KA50_TR_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_KA50_TR_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_KA50_TR_BUTTON_STEAM.Click
+    Private Sub CPN_KA50_TR_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE.MouseDown, MODULES_CAMPAIGNS_KA50_TR_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_KA50_TR_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_KA50_TR_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_KA50_TR_BUTTON_STEAM.Click
         ' New Version needs two to four dot-separated numbers, for example "2.5.6" or
         ' "2.5.6.52437". An empty, missing or malformed BUILD or chart value throws here. These
         ' parses sit outside the Try below, so the handler stops before any field is set.
@@ -69,7 +69,7 @@ Partial Public Class FORM_MAIN
         '####################################################
         'Module front end details panel info setup settings.
         '####################################################
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Install and uninstall are offered only when the campaign fits the installed build.
             ' This does not depend on whether it is already installed.
@@ -89,7 +89,7 @@ Partial Public Class FORM_MAIN
         End If
         ' A left press opens the details panel only when the main button has focus. The same press
         ' on the title label does not open it.
-        If MODULES_CAMPAIGNS_KA50_TR_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_KA50_TR_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         ' The action is chosen by which button holds focus, not by sender. A button takes focus
@@ -120,7 +120,7 @@ Partial Public Class FORM_MAIN
             MODULES_CAMPAIGNS_A10C_TEW_BUTTON_MAIN.FlatAppearance.BorderColor = THEME_BUTTON_TEXT_COLOR
         End If
     End Sub
-    Private Sub CPN_A10C_TEW_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_A10C_TEW_LABEL_TITLE.MouseDown, MODULES_CAMPAIGNS_A10C_TEW_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_TEW_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_TEW_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_TEW_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_TEW_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_TEW_BUTTON_STEAM.Click
+    Private Sub CPN_A10C_TEW_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_A10C_TEW_LABEL_TITLE.MouseDown, MODULES_CAMPAIGNS_A10C_TEW_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_TEW_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_TEW_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_TEW_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_TEW_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_TEW_BUTTON_STEAM.Click
         Dim LOCAL_SEMVER As New Version(BUILD)
         Dim SELF_SEMVER As New Version(VERSIONS_CHART_CPN_A10C_TEW_VERS)
         Dim SELF_COMPARE As Integer = SELF_SEMVER.CompareTo(LOCAL_SEMVER)
@@ -180,7 +180,7 @@ Partial Public Class FORM_MAIN
         '####################################################
         'Module front end details panel info setup settings.
         '####################################################
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' The menu follows the same precedence as the status text. Once v3.0 fits the build,
             ' install and uninstall are both disabled, and the SELF_COMPARE check below is not
@@ -209,7 +209,7 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Module Menu for " & ModuleNAME)
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_A10C_TEW_BUTTON_MAIN, New Point(10, 20))
         End If
-        If MODULES_CAMPAIGNS_A10C_TEW_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_A10C_TEW_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_CAMPAIGNS_A10C_TEW_BUTTON_INSTALL.Focused = True Then
@@ -233,7 +233,7 @@ Partial Public Class FORM_MAIN
             MODULES_CAMPAIGNS_F15C_RF162_BUTTON_MAIN.FlatAppearance.BorderColor = THEME_BUTTON_TEXT_COLOR
         End If
     End Sub
-    Private Sub CPN_F15C_RF162_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F15C_RF162_LABEL_TITLE.MouseDown, MODULES_CAMPAIGNS_F15C_RF162_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F15C_RF162_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F15C_RF162_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F15C_RF162_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F15C_RF162_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F15C_RF162_BUTTON_STEAM.Click
+    Private Sub CPN_F15C_RF162_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F15C_RF162_LABEL_TITLE.MouseDown, MODULES_CAMPAIGNS_F15C_RF162_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F15C_RF162_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F15C_RF162_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F15C_RF162_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F15C_RF162_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F15C_RF162_BUTTON_STEAM.Click
         Dim LOCAL_SEMVER As New Version(BUILD)
         Dim SELF_SEMVER As New Version(VERSIONS_CHART_CPN_F15C_RF162_VERS)
         ' Same rule as the other campaigns: 0 or less means the required version fits the
@@ -285,7 +285,7 @@ Partial Public Class FORM_MAIN
         '####################################################
         'Module front end details panel info setup settings.
         '####################################################
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If SELF_COMPARE <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -297,7 +297,7 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Module Menu for " & ModuleNAME)
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_F15C_RF162_BUTTON_MAIN, New Point(10, 20))
         End If
-        If MODULES_CAMPAIGNS_F15C_RF162_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F15C_RF162_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 

@@ -18,7 +18,7 @@ Partial Public Class FORM_MAIN
 #Region "***CPN - A-10C RF 16-2 Red Flag - Movement and Data***"
 
     '***IF THE MODULE HAS NOT BEEN INSTALLED THEN ASSIGN PATH ACCORDINGLY 
-    Private Sub CPN_A10C_RF162_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_A10C_RF162_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_RF162_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_RF162_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_RF162_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_RF162_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_RF162_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_RF162_LABEL_TITLE.MouseDown
+    Private Sub CPN_A10C_RF162_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_A10C_RF162_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_RF162_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_RF162_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_RF162_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_RF162_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_RF162_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_RF162_LABEL_TITLE.MouseDown
 
         '**If the build version is less than the required for this module (i.e. Module is not available) then disable installation
         Dim CurrentVersion As New Version(BUILD)
@@ -96,8 +96,8 @@ Partial Public Class FORM_MAIN
         End If
 
         'On Mouse Click options
-        If e.Button = MouseButtons.Right = True Then
-            ' The test above parses as (e.Button = MouseButtons.Right) = True, so it is the plain
+        If MOUSE_BUTTON(e) = MouseButtons.Right = True Then
+            ' The test above parses as (MOUSE_BUTTON(e) = MouseButtons.Right) = True, so it is the plain
             ' right-button check. The menu is shared by all entries, so its trailer caption is
             ' rewritten for each one.
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
@@ -122,7 +122,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'Call the Functions when the Main Buttons are clicked
-        If MODULES_CAMPAIGNS_A10C_RF162_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_A10C_RF162_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             ' This handler also receives title-label MouseDown and the button Clicks. The info
             ' panel opens only for a left press while the main button holds focus, so a right
             ' press shows the menu without the panel.
@@ -160,7 +160,7 @@ Partial Public Class FORM_MAIN
     End Sub
 
     '***IF THE MODULE HAS NOT BEEN INSTALLED THEN ASSIGN PATH ACCORDINGLY 
-    Private Sub CPN_A10C_BFT_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_A10C_BFT_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_BFT_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_BFT_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_BFT_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_BFT_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_BFT_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_BFT_LABEL_TITLE.MouseDown
+    Private Sub CPN_A10C_BFT_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_A10C_BFT_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_BFT_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_BFT_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_BFT_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_BFT_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_BFT_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_BFT_LABEL_TITLE.MouseDown
 
         '**If the build version is less than the required for this module (i.e. Module is not available) then disable installation
         Dim CurrentVersion As New Version(BUILD)
@@ -220,7 +220,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'On Mouse Click options
-        If e.Button = MouseButtons.Right = True Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right = True Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             If RequirementCheck <= 0 Then
@@ -237,7 +237,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'Call the Functions when the Main Buttons are clicked
-        If MODULES_CAMPAIGNS_A10C_BFT_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_A10C_BFT_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -268,7 +268,7 @@ Partial Public Class FORM_MAIN
     End Sub
 
     '***IF THE MODULE HAS NOT BEEN INSTALLED THEN ASSIGN PATH ACCORDINGLY 
-    Private Sub CPN_P51D_HS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_P51D_HS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_P51D_HS_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_P51D_HS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_P51D_HS_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_P51D_HS_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_P51D_HS_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_P51D_HS_LABEL_TITLE.MouseDown
+    Private Sub CPN_P51D_HS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_P51D_HS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_P51D_HS_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_P51D_HS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_P51D_HS_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_P51D_HS_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_P51D_HS_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_P51D_HS_LABEL_TITLE.MouseDown
 
         '**If the build version is less than the required for this module (i.e. Module is not available) then disable installation
         Dim CurrentVersion As New Version(BUILD)
@@ -325,7 +325,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'On Mouse Click options
-        If e.Button = MouseButtons.Right = True Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right = True Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             If RequirementCheck <= 0 Then
@@ -342,7 +342,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'Call the Functions when the Main Buttons are clicked
-        If MODULES_CAMPAIGNS_P51D_HS_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_P51D_HS_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -373,7 +373,7 @@ Partial Public Class FORM_MAIN
     End Sub
 
     '***IF THE MODULE HAS NOT BEEN INSTALLED THEN ASSIGN PATH ACCORDINGLY 
-    Private Sub CPN_DUAL_TMR_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_MAIN.MouseDown
+    Private Sub CPN_DUAL_TMR_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_MAIN.MouseDown
 
         '**If the build version is less than the required for this module (i.e. Module is not available) then disable installation
         Dim CurrentVersion As New Version(BUILD)
@@ -415,7 +415,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'On Mouse Click options
-        If e.Button = MouseButtons.Right = True Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right = True Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             If RequirementCheck <= 0 Then
@@ -432,7 +432,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'Call the Functions when the Main Buttons are clicked
-        If MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_DUAL_TMR_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 

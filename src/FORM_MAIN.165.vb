@@ -16,7 +16,7 @@ Partial Public Class FORM_MAIN
     Friend WithEvents MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_UNINSTALL As Button
     Friend WithEvents MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_INSTALL As Button
 
-    Private Sub CPN_A10C_OPFURY_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_DOWNLOAD.Click, MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_MAIN.MouseDown
+    Private Sub CPN_A10C_OPFURY_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_DOWNLOAD.Click, MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_MAIN.MouseDown
         ' One handler serves several buttons, so the Focused checks below stand in for the sender.
         ' The first focused button in that list wins and exits. A button that is not focused when
         ' its event arrives therefore runs only the shared setup.
@@ -76,7 +76,7 @@ Partial Public Class FORM_MAIN
         End If
         ' Only the main button is wired to MouseDown, so a right button press reaches this branch
         ' only through that button.
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Install and uninstall are enabled or disabled together. Both follow the campaign
             ' version check, so neither is offered when the build is too old.
@@ -96,7 +96,7 @@ Partial Public Class FORM_MAIN
         End If
         ' A left press opens the info panel only while the main button holds focus. The Module*
         ' fields are already set at this point.
-        If MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_MAIN.Focused = True AndAlso e.Button = Windows.Forms.MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
         If MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_INSTALL.Focused = True Then MODULE_INSTALL() : Exit Sub
         If MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_UNINSTALL.Focused = True Then MODULE_UNINSTALL() : Exit Sub
         If MODULES_CAMPAIGNS_A10C_OPFURY_BUTTON_MANUALS.Focused = True Then MODULE_MANUAL() : Exit Sub
@@ -135,7 +135,7 @@ Partial Public Class FORM_MAIN
     ''' keep the same step order: parse versions, set fields, pick the icon, work out status, then
     ''' dispatch by focus.
     ''' </summary>
-    Private Sub CPN_A10C_AFT_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_A10C_AFT_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_AFT_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_AFT_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_AFT_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_AFT_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_AFT_BUTTON_SHOP.Click
+    Private Sub CPN_A10C_AFT_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_A10C_AFT_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_AFT_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_AFT_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_AFT_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_AFT_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_AFT_BUTTON_SHOP.Click
         Dim BUILD_TEMP As Version = New Version(BUILD)
         Dim VERSIONS_CHART_CPN_A10C_AAT_VERS_TEMP As Version = New Version(VERSIONS_CHART_CPN_A10C_AAT_VERS)
         Dim A10C_AAT_VER_CONFIRM_TEMP As Integer = VERSIONS_CHART_CPN_A10C_AAT_VERS_TEMP.CompareTo(BUILD_TEMP)
@@ -179,7 +179,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If A10C_AAT_VER_CONFIRM_TEMP <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -191,7 +191,7 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Module Menu for " & ModuleNAME)
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_A10C_AFT_BUTTON_MAIN, New Point(10, 20))
         End If
-        If MODULES_CAMPAIGNS_A10C_AFT_BUTTON_MAIN.Focused = True AndAlso e.Button = Windows.Forms.MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_CAMPAIGNS_A10C_AFT_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
         If MODULES_CAMPAIGNS_A10C_AFT_BUTTON_INSTALL.Focused = True Then MODULE_INSTALL() : Exit Sub
         If MODULES_CAMPAIGNS_A10C_AFT_BUTTON_UNINSTALL.Focused = True Then MODULE_UNINSTALL() : Exit Sub
         If MODULES_CAMPAIGNS_A10C_AFT_BUTTON_MANUALS.Focused = True Then MODULE_MANUAL() : Exit Sub
@@ -210,7 +210,7 @@ Partial Public Class FORM_MAIN
     ''' This handler follows the same pattern, except that the required aircraft version depends on
     ''' the build edition flag.
     ''' </summary>
-    Private Sub CPN_F5E_ABFT_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_SHOP.Click
+    Private Sub CPN_F5E_ABFT_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_SHOP.Click
         Dim BUILD_TEMP As Version = New Version(BUILD)
         Dim VERSIONS_CHART_CPN_F5E_ABM_VERS_TEMP As Version = New Version(VERSIONS_CHART_CPN_F5E_ABM_VERS)
         Dim F5E_ABF_VER_CONFIRM_TEMP As Integer = VERSIONS_CHART_CPN_F5E_ABM_VERS_TEMP.CompareTo(BUILD_TEMP)
@@ -261,7 +261,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             ' The trailer caption differs from the other campaigns; only its text changes here.
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " X-Stounds Trailer"
             If F5E_ABF_VER_CONFIRM_TEMP <= 0 Then
@@ -274,7 +274,7 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Module Menu for " & ModuleNAME)
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_MAIN, New Point(10, 20))
         End If
-        If MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_MAIN.Focused = True AndAlso e.Button = Windows.Forms.MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
         If MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_INSTALL.Focused = True Then MODULE_INSTALL() : Exit Sub
         If MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_UNINSTALL.Focused = True Then MODULE_UNINSTALL() : Exit Sub
         If MODULES_CAMPAIGNS_F5E_ABFT_BUTTON_MANUALS.Focused = True Then MODULE_MANUAL() : Exit Sub

@@ -13,7 +13,7 @@ Partial Public Class FORM_MAIN
     ''' and on clicks of its five panel buttons. Every event rewrites the form-level Module* fields,
     ''' so those fields always describe the campaign handled most recently.
     ''' </summary>
-    Private Sub CPN_MI8_TB_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_MI8_TB_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_MI8_TB_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MI8_TB_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MI8_TB_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MI8_TB_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MI8_TB_BUTTON_STEAM.Click
+    Private Sub CPN_MI8_TB_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_MI8_TB_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_MI8_TB_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MI8_TB_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MI8_TB_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MI8_TB_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MI8_TB_BUTTON_STEAM.Click
 
         ' Version parsing sits outside the Try block. If BUILD or a chart value is not in
         ' "major.minor[.build[.revision]]" form, the handler throws before any field is set.
@@ -79,7 +79,7 @@ Partial Public Class FORM_MAIN
 #Region "MODULE MENU SELECTION"
         ' A right-click prepares the shared context menu for this campaign. Install and Uninstall
         ' are enabled or disabled together, using the same version test as the status text.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If mi8biscmp <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -100,7 +100,7 @@ Partial Public Class FORM_MAIN
 
         ' A left-click on the tile opens the panel only while the tile holds focus.
         If MODULES_CAMPAIGNS_MI8_TB_BUTTON_MAIN.Focused Then
-            If (e.Button = MouseButtons.Left) Then
+            If (MOUSE_BUTTON(e) = MouseButtons.Left) Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -152,7 +152,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the Mi-8 handler, for the A-10C Stone Shield campaign.
     ''' </summary>
-    Private Sub CPN_A10C_SS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_A10C_SS_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_SS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_SS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_SS_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_SS_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_SS_BUTTON_STEAM.Click
+    Private Sub CPN_A10C_SS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_A10C_SS_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_SS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_SS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_SS_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_SS_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_SS_BUTTON_STEAM.Click
 
         Dim bver As New Version(CStr(BUILD))
         Dim bcpnA10CSS As New Version(CStr(VERSIONS_CHART_CPN_A10C_SS_VERS))
@@ -206,7 +206,7 @@ Partial Public Class FORM_MAIN
 #End Region
 
 #Region "MODULE MENU SELECTION"
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Both menu items follow the campaign version, not the aircraft version.
             If a10cis <= 0 Then
@@ -222,7 +222,7 @@ Partial Public Class FORM_MAIN
 #End Region
 
         If MODULES_CAMPAIGNS_A10C_SS_BUTTON_MAIN.Focused Then
-            If (e.Button = MouseButtons.Left) Then
+            If (MOUSE_BUTTON(e) = MouseButtons.Left) Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -271,7 +271,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow for the F-5E Aggressors ACM campaign. The difference is that the aircraft version
     ''' comes from one of two chart entries.
     ''' </summary>
-    Private Sub CPN_F5E_AACM_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F5E_AACM_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_UNINSTALL.Click
+    Private Sub CPN_F5E_AACM_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F5E_AACM_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_UNINSTALL.Click
 
         Dim bver As New Version(CStr(BUILD))
         Dim bcpnaa As New Version(CStr(VERSIONS_CHART_CPN_F5E_AAM_VERS))
@@ -331,7 +331,7 @@ Partial Public Class FORM_MAIN
 
 #Region "MODULE MENU SELECTION"
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " X-Stounds Trailer"
             ' Both menu items follow the campaign version, not the aircraft version.
             If aaIS <= 0 Then
@@ -348,7 +348,7 @@ Partial Public Class FORM_MAIN
 #End Region
 
         If MODULES_CAMPAIGNS_F5E_AACM_BUTTON_MAIN.Focused Then
-            If (e.Button = MouseButtons.Left) Then
+            If (MOUSE_BUTTON(e) = MouseButtons.Left) Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

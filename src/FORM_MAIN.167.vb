@@ -17,7 +17,7 @@ Imports MetroSet_UI.Native
 Partial Public Class FORM_MAIN
     Inherits MetroSet_UI.Forms.MetroSetForm
 
-    Private Sub CPN_UH1H_ARGO_MODULE_INFO(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_MAIN.MouseDown
+    Private Sub CPN_UH1H_ARGO_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_MAIN.MouseDown
         ' Each Version.CompareTo result is negative or zero when the required version is no newer
         ' than BUILD, so "<= 0" means this build supports it. For example, chart "2.5.6" against
         ' build "2.7.0" gives -1. A shorter string ranks lower, so "2.7" against "2.7.0" is also
@@ -71,7 +71,7 @@ Partial Public Class FORM_MAIN
         End If
         ' Right-click only labels, enables and shows the context menu. Install and Uninstall are
         ' enabled or disabled together, based only on the campaign's version check.
-        If e.Button = MouseButtons.Right Then 'RMB INTERACTION
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then 'RMB INTERACTION
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If CPN_UH1H_ARGO_RESULT <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -88,7 +88,7 @@ Partial Public Class FORM_MAIN
         ' This one handler serves the main tile and five buttons and never reads sender, so focus
         ' decides which control raised the event. A left mouse-down on the focused tile opens the
         ' info panel.
-        If MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_UH1H_ARGO_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         ' Only one control holds focus at a time, so at most one of these actions runs per event.
@@ -105,7 +105,7 @@ Partial Public Class FORM_MAIN
             MODULE_STEAM_STORE()
         End If
     End Sub     'MODULE INFORMATION TEXTBOX UH1H ARGO
-    Private Sub CPN_MI8_TOF_MODULE_INFO(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles MODULES_CAMPAIGNS_MI8_TOF_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MI8_TOF_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MI8_TOF_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MI8_TOF_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MI8_TOF_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_MI8_TOF_BUTTON_MAIN.MouseDown
+    Private Sub CPN_MI8_TOF_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_MI8_TOF_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MI8_TOF_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MI8_TOF_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MI8_TOF_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MI8_TOF_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_MI8_TOF_BUTTON_MAIN.MouseDown
         ' This handler follows the same steps as the Argo handler, but checks the Mi-8MTV2 version
         ' for the icon.
         Dim BUILDINT = New Version(BUILD), CPN_MI8_TOF_VERS_INT = New Version(VERSIONS_CHART_CPN_MI8_OILFIELD_VERS), CPN_MI8_TOF_RESULT As Integer = CPN_MI8_TOF_VERS_INT.CompareTo(BUILDINT), MI8MTV2_VERS_INT = New Version(VERSIONS_CHART_ROTARYWING_DCS_MI8MTV2_VERS), MI8MTV2_RESULT As Integer = MI8MTV2_VERS_INT.CompareTo(BUILDINT)
@@ -146,7 +146,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = MouseButtons.Right Then 'RMB INTERACTION
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then 'RMB INTERACTION
             ' The label says Vimeo because ModuleVID for this campaign is a Vimeo link.
             MODULE_MENU_TRAILER01.Text = "Vimeo Video: " & ModuleNAME & " Launch Trailer"
             If CPN_MI8_TOF_RESULT <= 0 Then
@@ -160,7 +160,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_MI8_TOF_BUTTON_MAIN, New System.Drawing.Point(10, 20))
         End If
         ' The info panel opens only when the tile has focus and the left button was used.
-        If MODULES_CAMPAIGNS_MI8_TOF_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then 'LMB INTERACTION
+        If MODULES_CAMPAIGNS_MI8_TOF_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then 'LMB INTERACTION
             MODULE_INFO_PANEL_OPEN()
         End If
         ' At most one of these actions runs, chosen by whichever button holds focus.
@@ -187,7 +187,7 @@ Partial Public Class FORM_MAIN
             MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_MAIN.FlatAppearance.BorderColor = THEME_BUTTON_TEXT_COLOR
         End If
     End Sub
-    Private Sub CPN_A10C_TTQ_MODULE_INFO(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_MAIN.MouseDown
+    Private Sub CPN_A10C_TTQ_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_MAIN.MouseDown
         ' This handler follows the same steps as the Argo handler, but checks the A-10C version
         ' for the icon.
         Dim BUILDINT = New Version(BUILD), CPN_A10C_TTQ_VERS_INT = New Version(VERSIONS_CHART_CPN_A10C_TTQ_VERS), CPN_A10C_TTQ_RESULT As Integer = CPN_A10C_TTQ_VERS_INT.CompareTo(BUILDINT), A10C_VERS_INT = New Version(VERSIONS_CHART_JETS_DCS_A10C_VERS), A10C_RESULT As Integer = A10C_VERS_INT.CompareTo(BUILDINT)
@@ -229,7 +229,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = MouseButtons.Right Then 'RMB INTERACTION
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then 'RMB INTERACTION
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " X-Stounds Trailer"
             If CPN_A10C_TTQ_RESULT <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -242,7 +242,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_MAIN, New System.Drawing.Point(10, 20))
         End If
         ' The info panel opens only when the tile has focus and the left button was used.
-        If MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then 'LMB INTERACTION
+        If MODULES_CAMPAIGNS_A10C_TTQ_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then 'LMB INTERACTION
             MODULE_INFO_PANEL_OPEN()
         End If
         ' At most one of these actions runs, chosen by whichever button holds focus.
@@ -268,7 +268,7 @@ Partial Public Class FORM_MAIN
             MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_MAIN.FlatAppearance.BorderColor = THEME_BUTTON_TEXT_COLOR
         End If
     End Sub
-    Private Sub CPN_SPIT_OEP_MODULE_INFO(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_MAIN.MouseDown
+    Private Sub CPN_SPIT_OEP_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_MAIN.MouseDown
         ' SPIT20_VERS_INT starts from the Spitfire 2.0 chart entry. It is replaced below when
         ' DCS_WORLD_EDGE4_VERSION is False.
         Dim BUILDINT = New Version(BUILD), CPN_SPIT_OEP_VERS_INT = New Version(VERSIONS_CHART_CPN_SPIT_EPSOM_VERS), CPN_SPIT_OEP_RESULT As Integer = CPN_SPIT_OEP_VERS_INT.CompareTo(BUILDINT), SPIT20_VERS_INT = New Version(VERSIONS_CHART_PROPELLER_DCS_SPIT_20_VERS)
@@ -320,7 +320,7 @@ Partial Public Class FORM_MAIN
                 ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
             End If
         End If
-        If e.Button = MouseButtons.Right Then 'RMB INTERACTION
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then 'RMB INTERACTION
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " X-Stounds Trailer"
             If CPN_SPIT_OEP_RESULT <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -333,7 +333,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_MAIN, New System.Drawing.Point(10, 20))
         End If
         ' The info panel opens only when the tile has focus and the left button was used.
-        If MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then 'LMB INTERACTION
+        If MODULES_CAMPAIGNS_SPIT_OEP_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then 'LMB INTERACTION
             MODULE_INFO_PANEL_OPEN()
         End If
         ' At most one of these actions runs, chosen by whichever button holds focus.

@@ -26,7 +26,7 @@ Partial Public Class FORM_MAIN
     ''' Every Module field is filled with this campaign's data first, because the routines called at
     ''' the end take no arguments. The action is chosen by which button has focus, not by sender.
     ''' </summary>
-    Private Sub CPN_F15C_TGW_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F15C_TGW_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F15C_TGW_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F15C_TGW_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F15C_TGW_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F15C_TGW_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F15C_TGW_BUTTON_STEAM.Click
+    Private Sub CPN_F15C_TGW_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F15C_TGW_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F15C_TGW_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F15C_TGW_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F15C_TGW_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F15C_TGW_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F15C_TGW_BUTTON_STEAM.Click
 
         ' Compare the versions.
         Dim BUILD_VERS As New Version(BUILD)
@@ -92,7 +92,7 @@ Partial Public Class FORM_MAIN
         End If
 
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Install and Uninstall are enabled or disabled together from the version result
@@ -116,7 +116,7 @@ Partial Public Class FORM_MAIN
 
         ' A left press opens the info panel and a right press only shows the menu above, so one
         ' press never does both.
-        If MODULES_CAMPAIGNS_F15C_TGW_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F15C_TGW_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -167,7 +167,7 @@ Partial Public Class FORM_MAIN
     ''' This handler follows the same pattern as the F-15C handler. The icon threshold is the P-51D
     ''' propeller chart entry.
     ''' </summary>
-    Private Sub CPN_P51D_CHRN_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_MANUALS.Click
+    Private Sub CPN_P51D_CHRN_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_MANUALS.Click
         ' Compare the versions.
         Dim BUILD_VERS As New Version(BUILD)
         Dim CPN_BUILD_VERS As New Version(VERSIONS_CHART_CPN_P51D_CHARN_VERS)
@@ -217,7 +217,7 @@ Partial Public Class FORM_MAIN
         End If
 
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If CPN_BUILD_VERS_RESULT <= 0 Then
@@ -233,7 +233,7 @@ Partial Public Class FORM_MAIN
 
         End If
 
-        If MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_P51D_CHRN_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -266,7 +266,7 @@ Partial Public Class FORM_MAIN
     ''' This handler follows the same pattern, with two extra version checks: a fixed build for the
     ''' installed label and a chart entry for the icon.
     ''' </summary>
-    Private Sub CPN_AJS37_RF162_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_UNINSTALL.Click
+    Private Sub CPN_AJS37_RF162_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_UNINSTALL.Click
         ' Compare the versions.
         Dim BUILD_VERS As New Version(BUILD)
         Dim CPN_BUILD_VERS As New Version(VERSIONS_CHART_CPN_AJS37_RF162_VERS)
@@ -333,7 +333,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If CPN_BUILD_VERS_RESULT <= 0 Then
@@ -350,7 +350,7 @@ Partial Public Class FORM_MAIN
         End If
 
 
-        If MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_AJS37_RF162_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 

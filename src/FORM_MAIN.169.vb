@@ -41,7 +41,7 @@ Partial Public Class FORM_MAIN
     ''' Module fields for this campaign. It then opens the menu or the info panel, or runs the one
     ''' action whose button holds focus.
     ''' </summary>
-    Private Sub CPN_F15C_ABFM_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_SHOP.Click
+    Private Sub CPN_F15C_ABFM_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_SHOP.Click
         '-------------------------------------------------------------- UPDATER VERSIONS
         Dim BUILD_LOC As System.Version = New System.Version(BUILD)                                                                                                           ' GETS LOCAL UPDATER BUILD NUMBER
         ' New System.Version throws if the chart string is null or not a valid version. This runs
@@ -112,7 +112,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '------------------------------------------------------ PERFORMS RIGHT MOUSE CLICK ACTIONS
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"       ' Sets the module name in the module menu
             ' Both install and uninstall follow only the version result, not the install state.
             ' They are always enabled or disabled together.
@@ -133,7 +133,7 @@ Partial Public Class FORM_MAIN
         ' The right-click branch above needs no focus, but the info panel opens only on a left
         ' press while the main button has focus.
         If MODULES_CAMPAIGNS_F15C_ABFM_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()                     ' OPEN MODULE INFORMATION DETAIL PANEL, USING MODULE PARAMETERS
             End If
         End If
@@ -172,7 +172,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the F-15C handler, except the aircraft version to compare depends on
     ''' DCS_WORLD_EDGE4_VERSION.
     ''' </summary>
-    Private Sub CPN_L39_KUR_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_L39_KUR_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_L39_KUR_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_L39_KUR_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_L39_KUR_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_L39_KUR_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_L39_KUR_BUTTON_SHOP.Click
+    Private Sub CPN_L39_KUR_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_L39_KUR_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_L39_KUR_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_L39_KUR_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_L39_KUR_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_L39_KUR_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_L39_KUR_BUTTON_SHOP.Click
         '-------------------------------------------------------------- UPDATER VERSIONS
         Dim BUILD_LOC As System.Version = New System.Version(BUILD)                                                                                                           ' GETS LOCAL UPDATER BUILD NUMBER
         Dim FILE_MODULE_VERSION As System.Version = New System.Version(VERSIONS_CHART_CPN_L39C_KUR_VERS)
@@ -234,7 +234,7 @@ Environment.NewLine & "Low altitude navigation training, Learning aerial reconna
         End If
 
         '------------------------------------------------------ PERFORMS RIGHT MOUSE CLICK ACTIONS
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"       ' Sets the module name in the module menu
             ' Install and uninstall are enabled together, by version alone.
             If COMPARE_L39_KUR_VER <= 0 Then                                    ' MODULE AVAILABLE
@@ -250,7 +250,7 @@ Environment.NewLine & "Low altitude navigation training, Learning aerial reconna
 
         ' The info panel opens only on a left press while the main button has focus.
         If MODULES_CAMPAIGNS_L39_KUR_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()                     ' OPEN MODULE INFORMATION DETAIL PANEL, USING MODULE PARAMETERS
             End If
         End If
@@ -285,7 +285,7 @@ Environment.NewLine & "Low altitude navigation training, Learning aerial reconna
     ''' <summary>
     ''' Same flow as the L-39 handler, using the Mirage chart entries.
     ''' </summary>
-    Private Sub CPN_MIRAGE2000_RF162_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_SHOP.Click
+    Private Sub CPN_MIRAGE2000_RF162_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_SHOP.Click
         '-------------------------------------------------------------- UPDATER VERSIONS
         Dim BUILD_LOC As System.Version = New System.Version(BUILD)                                                                                                           ' GETS LOCAL UPDATER BUILD NUMBER
         Dim FILE_MODULE_VERSION As System.Version = New System.Version(VERSIONS_CHART_CPN_M2KC_RFC_VERS)
@@ -343,7 +343,7 @@ Environment.NewLine & "Low altitude navigation training, Learning aerial reconna
         End If
 
         '------------------------------------------------------ PERFORMS RIGHT MOUSE CLICK ACTIONS
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"       ' Sets the module name in the module menu
             ' The version result alone enables or disables both menu items.
             If COMPARE_M2KC_RFC_VER <= 0 Then                                    ' MODULE AVAILABLE
@@ -359,7 +359,7 @@ Environment.NewLine & "Low altitude navigation training, Learning aerial reconna
 
         ' A left press opens the panel only while the main button has focus.
         If MODULES_CAMPAIGNS_MIRAGE2000_RF162_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()                     ' OPEN MODULE INFORMATION DETAIL PANEL, USING MODULE PARAMETERS
             End If
         End If
@@ -394,7 +394,7 @@ Environment.NewLine & "Low altitude navigation training, Learning aerial reconna
     ''' Unlike the other handlers, this one reads no aircraft version. The icon is always the
     ''' default, and nothing is read from the build path.
     ''' </summary>
-    Private Sub CPN_DUAL_MOH_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_SHOP.Click
+    Private Sub CPN_DUAL_MOH_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_SHOP.Click
         '-------------------------------------------------------------- UPDATER VERSIONS
         Dim BUILD_LOC As System.Version = New System.Version(BUILD)                                                                                                           ' GETS LOCAL UPDATER BUILD NUMBER
         ' Throws outside any Try if the chart string is null or malformed, before any Module field
@@ -439,7 +439,7 @@ Environment.NewLine & "Low altitude navigation training, Learning aerial reconna
         End If
 
         '------------------------------------------------------ PERFORMS RIGHT MOUSE CLICK ACTIONS
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"       ' Sets the module name in the module menu
             ' Both menu items follow the version result only.
             If COMPARE_DUAL_HERO_VER <= 0 Then                                    ' MODULE AVAILABLE
@@ -455,7 +455,7 @@ Environment.NewLine & "Low altitude navigation training, Learning aerial reconna
 
         ' The panel needs both main-button focus and a left press.
         If MODULES_CAMPAIGNS_DUAL_MOH_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()                     ' OPEN MODULE INFORMATION DETAIL PANEL, USING MODULE PARAMETERS
             End If
         End If

@@ -49,7 +49,7 @@ Partial Public Class FORM_MAIN
 
     End Sub
 
-    Private Sub CPN_SPIT_TBS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_UNINSTALL.Click
+    Private Sub CPN_SPIT_TBS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_UNINSTALL.Click
 
         ' BUILD must parse as a version of two to four numeric parts (for example "2.7.0.1234").
         ' The constructor throws otherwise, and nothing in this handler catches it, so no status,
@@ -129,7 +129,7 @@ Partial Public Class FORM_MAIN
 
         ' Only the main button's MouseDown can report a right button here. The Click events of the
         ' other buttons come from left clicks.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -152,7 +152,7 @@ Partial Public Class FORM_MAIN
 
         ' sender is never examined. Focus is what tells which of the handled controls raised the
         ' event.
-        If MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then 'checks Button Focus
+        If MODULES_CAMPAIGNS_SPIT_TBS_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then 'checks Button Focus
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -188,7 +188,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the Spitfire handler. The only difference is the icon rule below.
     ''' </summary>
-    Private Sub CPN_COMBINEDARMS_FLG_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_UNINSTALL.Click
+    Private Sub CPN_COMBINEDARMS_FLG_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_UNINSTALL.Click
 
         Dim VERSION As New Version(BUILD)
         Dim CAMPAIGN_VERSION As New Version(VERSIONS_CHART_CPN_CARM_FRONTLINES_VERS)
@@ -239,7 +239,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Echo19 Trailer"
 
@@ -258,7 +258,7 @@ Partial Public Class FORM_MAIN
 
         End If
 
-        If MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then 'checks Button Focus
+        If MODULES_CAMPAIGNS_COMBINEDARMS_FLG_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then 'checks Button Focus
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -294,7 +294,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the Spitfire handler. The order of the Handles list has no effect on which
     ''' action runs.
     ''' </summary>
-    Private Sub CPN_P51D_BNB_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_P51D_BNB_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_P51D_BNB_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_P51D_BNB_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_P51D_BNB_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_P51D_BNB_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_P51D_BNB_BUTTON_UNINSTALL.Click
+    Private Sub CPN_P51D_BNB_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_P51D_BNB_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_P51D_BNB_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_P51D_BNB_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_P51D_BNB_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_P51D_BNB_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_P51D_BNB_BUTTON_UNINSTALL.Click
 
         Dim VERSION As New Version(BUILD)
         Dim CAMPAIGN_VERSION As New Version(VERSIONS_CHART_CPN_P51D_BLUENOSED_VERS)
@@ -346,7 +346,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -363,7 +363,7 @@ Partial Public Class FORM_MAIN
 
         End If
 
-        If MODULES_CAMPAIGNS_P51D_BNB_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then 'checks Button Focus
+        If MODULES_CAMPAIGNS_P51D_BNB_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then 'checks Button Focus
             MODULE_INFO_PANEL_OPEN()
         End If
 

@@ -17,7 +17,7 @@ Partial Public Class FORM_MAIN
     ''' The branch is chosen by which button has focus, not by sender, so the pressed button must
     ''' hold focus when this runs.
     ''' </summary>
-    Private Sub CPN_A10C_TEWV3_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_A10C_TEWV3_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_TEWV3_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_TEWV3_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_TEWV3_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_TEWV3_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_TEWV3_BUTTON_SHOP.Click
+    Private Sub CPN_A10C_TEWV3_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_A10C_TEWV3_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_TEWV3_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_TEWV3_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_TEWV3_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_TEWV3_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_TEWV3_BUTTON_SHOP.Click
 
 
         ' BUILD is Object, so the Version overload is picked at run time. A Nothing, empty or
@@ -119,7 +119,7 @@ Partial Public Class FORM_MAIN
         '##################################################
 
         ' ON RIGHT CLICK 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
 
             ' The menu is shared by all entries, so its trailer caption is rewritten on each right
             ' click.
@@ -150,7 +150,7 @@ Partial Public Class FORM_MAIN
 
             ' The info panel opens only for a left press on a focused main button. A right press
             ' shows the menu above and does not open the panel.
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
 
                 ' OPEN MODULE INFO TAB WITH DATA
                 MODULE_INFO_PANEL_OPEN()
@@ -216,7 +216,7 @@ Partial Public Class FORM_MAIN
     ''' This has the same flow as the A-10C handler, but uses the F/A-18C aircraft version for the
     ''' icon and the campaign version for availability.
     ''' </summary>
-    Private Sub CPN_F18C_ABFM_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_SHOP.Click
+    Private Sub CPN_F18C_ABFM_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_SHOP.Click
 
 
         ' This throws on a Nothing or malformed BUILD before any state changes.
@@ -306,7 +306,7 @@ Partial Public Class FORM_MAIN
         '##################################################
 
         ' ON RIGHT CLICK 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -330,7 +330,7 @@ Partial Public Class FORM_MAIN
         ' ON B1 LEFT- MAIN BUTTON
         If MODULES_CAMPAIGNS_F18C_ABFM_BUTTON_MAIN.Focused Then
 
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
 
                 ' OPEN MODULE INFO TAB WITH DATA
                 MODULE_INFO_PANEL_OPEN()
@@ -393,7 +393,7 @@ Partial Public Class FORM_MAIN
     ''' This has the same flow as the other campaign handlers, using the Bf 109 aircraft version for
     ''' the icon and the campaign version for availability.
     ''' </summary>
-    Private Sub CPN_BF109_JAG_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_BF109_JAG_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_BF109_JAG_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_BF109_JAG_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_BF109_JAG_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_BF109_JAG_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_BF109_JAG_BUTTON_SHOP.Click
+    Private Sub CPN_BF109_JAG_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_BF109_JAG_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_BF109_JAG_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_BF109_JAG_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_BF109_JAG_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_BF109_JAG_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_BF109_JAG_BUTTON_SHOP.Click
 
         ' This throws on a Nothing or malformed BUILD before any state changes.
         Dim BF109_JAG_BUILD As New Version(BUILD)
@@ -482,7 +482,7 @@ Partial Public Class FORM_MAIN
         '##################################################
 
         ' ON RIGHT CLICK 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -505,7 +505,7 @@ Partial Public Class FORM_MAIN
         ' ON B1 LEFT- MAIN BUTTON
         If MODULES_CAMPAIGNS_BF109_JAG_BUTTON_MAIN.Focused Then
 
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
 
                 ' OPEN MODULE INFO TAB WITH DATA
                 MODULE_INFO_PANEL_OPEN()

@@ -7,7 +7,7 @@ Partial Public Class FORM_MAIN
     ''' the info panel. Otherwise the action that runs belongs to whichever action button holds
     ''' focus. Each action ends the sub, so only one runs per event.
     ''' </summary>
-    Private Sub CPN_UH1H_WAP_MODULE_INFO(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_INSTALL.Click
+    Private Sub CPN_UH1H_WAP_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_INSTALL.Click
 
         '/ SET DCS VERSION TO COMPARE FROM
         Dim DCS_VER_INSTALLED As New Version(BUILD)
@@ -85,7 +85,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '/ CHECK MODULE MENU TOGGLE -- ONLY ENABLE IF MODULE IS IN SUPPORTED BUILD NUMBER ASSOCIATED INSIDE SUB!
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME & " Launch Trailer")
             ' Install and Uninstall follow the same version rule as the status text. On a build
             ' that is too old, both stay disabled even when the caption says installed.
@@ -103,7 +103,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '/ OPEN MODULE INFO PANEL LAUNCH CONDITION
-        If MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
 
         '/ MODULE INSTALL BUTTON
         If MODULES_CAMPAIGNS_UH1H_WAP_BUTTON_INSTALL.Focused = True Then MODULE_INSTALL() : Exit Sub
@@ -138,7 +138,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the Worlds Apart handler above. The campaign check uses the HOY chart entry and
     ''' the icon check uses the F-86F base entry.
     ''' </summary>
-    Private Sub CPN_F86F_HOY_MODULE_INFO(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F86F_HOY_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F86F_HOY_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F86F_HOY_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F86F_HOY_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F86F_HOY_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F86F_HOY_BUTTON_INSTALL.Click
+    Private Sub CPN_F86F_HOY_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_CAMPAIGNS_F86F_HOY_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F86F_HOY_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F86F_HOY_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F86F_HOY_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F86F_HOY_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F86F_HOY_BUTTON_INSTALL.Click
 
         '/ SET DCS VERSION TO COMPARE FROM
         Dim DCS_VER_INSTALLED As New Version(BUILD)
@@ -194,7 +194,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '/ CHECK MODULE MENU TOGGLE -- ONLY ENABLE IF MODULE IS IN SUPPORTED BUILD NUMBER ASSOCIATED INSIDE SUB!
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME & " Launch Trailer")
             ' Install and Uninstall are gated by the campaign version, not the F-86F base version.
             If MODULE_Campaign_HoY <= 0 Then
@@ -209,7 +209,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '/ OPEN MODULE INFO PANEL LAUNCH CONDITION
-        If MODULES_CAMPAIGNS_F86F_HOY_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_CAMPAIGNS_F86F_HOY_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
 
         '/ MODULE INSTALL BUTTON
         If MODULES_CAMPAIGNS_F86F_HOY_BUTTON_INSTALL.Focused = True Then MODULE_INSTALL() : Exit Sub
@@ -244,7 +244,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the handlers above. The icon check uses the FA-18C base entry, which Raven One
     ''' also uses, so both share the same icon file.
     ''' </summary>
-    Private Sub CPN_F18C_SHII_MODULE_INFO(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_SHII_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_SHII_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_SHII_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_SHII_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_SHII_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_SHII_BUTTON_INSTALL.Click
+    Private Sub CPN_F18C_SHII_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_SHII_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_SHII_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_SHII_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_SHII_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_SHII_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_SHII_BUTTON_INSTALL.Click
 
         '/ SET DCS VERSION TO COMPARE FROM
         Dim DCS_VER_INSTALLED As New Version(BUILD)
@@ -301,7 +301,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '/ CHECK MODULE MENU TOGGLE -- ONLY ENABLE IF MODULE IS IN SUPPORTED BUILD NUMBER ASSOCIATED INSIDE SUB!
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME & " Launch Trailer")
             ' The menu's Install and Uninstall enablement mirrors the status rule above.
             If MODULE_Campaign_F18C_SHII <= 0 Then
@@ -316,7 +316,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '/ OPEN MODULE INFO PANEL LAUNCH CONDITION
-        If MODULES_CAMPAIGNS_F18C_SHII_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_CAMPAIGNS_F18C_SHII_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
 
         '/ MODULE INSTALL BUTTON
         If MODULES_CAMPAIGNS_F18C_SHII_BUTTON_INSTALL.Focused = True Then MODULE_INSTALL() : Exit Sub
@@ -350,7 +350,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the handlers above. The version and date come from the chart entries named ROC,
     ''' not RVO.
     ''' </summary>
-    Private Sub CPN_F18C_RVO_MODULE_INFO(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_RVO_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_RVO_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_RVO_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_RVO_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_RVO_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_RVO_BUTTON_INSTALL.Click
+    Private Sub CPN_F18C_RVO_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_RVO_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_RVO_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_RVO_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_RVO_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_RVO_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_RVO_BUTTON_INSTALL.Click
 
         '/ SET DCS VERSION TO COMPARE FROM
         Dim DCS_VER_INSTALLED As New Version(BUILD)
@@ -409,7 +409,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '/ CHECK MODULE MENU TOGGLE -- ONLY ENABLE IF MODULE IS IN SUPPORTED BUILD NUMBER ASSOCIATED INSIDE SUB!
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME & " Launch Trailer")
             ' Install and Uninstall are gated by the ROC campaign version, not the FA-18C base
             ' version.
@@ -425,7 +425,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '/ OPEN MODULE INFO PANEL LAUNCH CONDITION
-        If MODULES_CAMPAIGNS_F18C_RVO_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_CAMPAIGNS_F18C_RVO_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
 
         '/ MODULE INSTALL BUTTON
         If MODULES_CAMPAIGNS_F18C_RVO_BUTTON_INSTALL.Focused = True Then MODULE_INSTALL() : Exit Sub

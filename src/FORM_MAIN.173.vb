@@ -22,7 +22,7 @@ Partial Public Class FORM_MAIN
     ''' One handler serves the main tile's MouseDown and the Click of all five action buttons. The
     ''' pressed button is found by which control has focus, not by sender.
     ''' </summary>
-    Private Sub CPN_MI8_TC1_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_MI8_TC1_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MI8_TC1_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MI8_TC1_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MI8_TC1_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_MI8_TC1_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MI8_TC1_BUTTON_STEAM.Click
+    Private Sub CPN_MI8_TC1_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_MI8_TC1_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MI8_TC1_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MI8_TC1_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MI8_TC1_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_MI8_TC1_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MI8_TC1_BUTTON_STEAM.Click
 
         Dim BUILD_VERSION As New System.Version(BUILD)
         Dim MODULE_VERSION_01 As New System.Version(VERSIONS_CHART_CPN_MI8_TCI_VERS)
@@ -99,7 +99,7 @@ Partial Public Class FORM_MAIN
         End If
 
         ' All Module fields are set before this point, so the menu items act on this campaign.
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME) & " Launch Trailer"
 
             ' Install and Uninstall are enabled together and depend only on the version check.
@@ -124,7 +124,7 @@ Partial Public Class FORM_MAIN
         ' The right-click branch does not return. This check stops a right-click from also opening
         ' the panel, and it runs only if the main tile holds focus.
         If MODULES_CAMPAIGNS_MI8_TC1_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -164,7 +164,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the Mi-8 handler. The icon check uses the Fw 190 A-8 version, and the panel,
     ''' menu and actions act on the Horrido tile.
     ''' </summary>
-    Private Sub CPN_FW190A8_HOR_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_STEAM.Click
+    Private Sub CPN_FW190A8_HOR_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_STEAM.Click
         Dim BUILD_VERSION As New System.Version(BUILD)
         Dim MODULE_VERSION_01 As New System.Version(VERSIONS_CHART_CPN_FW190_HOR_VERS)
         Dim VERSION_AVAILABLE01 As Integer = MODULE_VERSION_01.CompareTo(BUILD_VERSION)
@@ -232,7 +232,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME) & " Launch Trailer"
 
             If VERSION_AVAILABLE01 <= 0 Then
@@ -249,7 +249,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_CAMPAIGNS_FW190A8_HOR_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -289,7 +289,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow again. The icon check uses the F/A-18C version, and status comes from the
     ''' Operation Pontus chart version.
     ''' </summary>
-    Private Sub CPN_F18C_OPN_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_OPN_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_OPN_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_OPN_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_OPN_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_OPN_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_OPN_BUTTON_STEAM.Click
+    Private Sub CPN_F18C_OPN_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_OPN_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_OPN_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_OPN_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_OPN_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_OPN_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_OPN_BUTTON_STEAM.Click
         Dim BUILD_VERSION As New System.Version(BUILD)
         Dim MODULE_VERSION_01 As New System.Version(VERSIONS_CHART_CPN_F18C_OPC_VERS)
         Dim VERSION_AVAILABLE01 As Integer = MODULE_VERSION_01.CompareTo(BUILD_VERSION)
@@ -356,7 +356,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME) & " Launch Trailer"
 
             If VERSION_AVAILABLE01 <= 0 Then
@@ -373,7 +373,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_CAMPAIGNS_F18C_OPN_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

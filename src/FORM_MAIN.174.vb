@@ -10,7 +10,7 @@ Partial Public Class FORM_MAIN
     ''' picks the action by which control has focus, not by sender. Every Module field is assigned
     ''' before any action runs, so the shared fields describe this campaign when the actions run.
     ''' </summary>
-    Private Sub CPN_F5E_BSR_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F5E_BSR_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F5E_BSR_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F5E_BSR_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F5E_BSR_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F5E_BSR_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F5E_BSR_BUTTON_MAIN.MouseDown
+    Private Sub CPN_F5E_BSR_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F5E_BSR_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F5E_BSR_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F5E_BSR_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F5E_BSR_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F5E_BSR_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F5E_BSR_BUTTON_MAIN.MouseDown
 
         'Set Module Variables
         Dim LOCAL_VER As New Version(BUILD)
@@ -88,7 +88,7 @@ Partial Public Class FORM_MAIN
 
         'Module Functions
         'Check If Right Click| If So Show Module Main Menu
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             ' The trailer label names the video host. Keep it matching the host in ModuleVID.
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -110,7 +110,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'Check If Left Mouse Button Is Pressed, Then Open Info Screen
-        If MODULES_CAMPAIGNS_F5E_BSR_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F5E_BSR_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             ' The info panel opens only when the main button has focus on a left press. A right
             ' press shows only the menu.
             MODULE_INFO_PANEL_OPEN()
@@ -162,7 +162,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the F-5E handler. The icon check uses the F-16C dependency version and the
     ''' trailer label says Vimeo.
     ''' </summary>
-    Private Sub CPN_F16C_RF211_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F16C_RF211_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F16C_RF211_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F16C_RF211_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F16C_RF211_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F16C_RF211_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F16C_RF211_BUTTON_MANUALS.Click
+    Private Sub CPN_F16C_RF211_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F16C_RF211_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F16C_RF211_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F16C_RF211_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F16C_RF211_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F16C_RF211_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F16C_RF211_BUTTON_MANUALS.Click
 
         'Set Module Variables
         Dim LOCAL_VER As New Version(BUILD)
@@ -218,7 +218,7 @@ Partial Public Class FORM_MAIN
 
         'Module Functions
         'Check If Right Click| If So Show Module Main Menu
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             ' This campaign's trailer is on Vimeo, so the label differs from the YouTube ones.
             MODULE_MENU_TRAILER01.Text = "Vimeo Video: " & ModuleNAME & " Launch Trailer"
 
@@ -236,7 +236,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'Check If Left Mouse Button Is Pressed, Then Open Info Screen
-        If MODULES_CAMPAIGNS_F16C_RF211_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F16C_RF211_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -282,7 +282,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the F-5E handler. The dependency is the F-14B version and the icon path has no
     ''' numbered subfolder.
     ''' </summary>
-    Private Sub CPN_F14_ZN5_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F14_ZN5_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F14_ZN5_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F14_ZN5_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F14_ZN5_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F14_ZN5_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F14_ZN5_BUTTON_MANUALS.Click
+    Private Sub CPN_F14_ZN5_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F14_ZN5_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F14_ZN5_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F14_ZN5_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F14_ZN5_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F14_ZN5_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F14_ZN5_BUTTON_MANUALS.Click
 
         'Set Module Variables
         Dim LOCAL_VER As New Version(BUILD)
@@ -337,7 +337,7 @@ Partial Public Class FORM_MAIN
 
         'Module Functions
         'Check If Right Click| If So Show Module Main Menu
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             If availability <= 0 Then
@@ -353,7 +353,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'Check If Left Mouse Button Is Pressed, Then Open Info Screen
-        If MODULES_CAMPAIGNS_F14_ZN5_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F14_ZN5_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -398,7 +398,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the F-5E handler. The dependency is the F/A-18C version.
     ''' </summary>
-    Private Sub CPN_F18C_RS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_MANUALS.Click
+    Private Sub CPN_F18C_RS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_MANUALS.Click
 
         'Set Module Variables
         Dim LOCAL_VER As New Version(BUILD)
@@ -455,7 +455,7 @@ Partial Public Class FORM_MAIN
 
         'Module Functions
         'Check If Right Click| If So Show Module Main Menu
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             If availability <= 0 Then
@@ -471,7 +471,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'Check If Left Mouse Button Is Pressed, Then Open Info Screen
-        If MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F18C_RSQ_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 

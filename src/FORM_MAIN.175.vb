@@ -29,7 +29,7 @@ Partial Public Class FORM_MAIN
     ''' of its buttons raised the event. Right-click on the main button opens the context menu,
     ''' left-click opens the info panel, and the side buttons start one action each.
     ''' </summary>
-    Private Sub CPN_AV8B_SW_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_AV8B_SW_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AV8B_SW_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_AV8B_SW_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_AV8B_SW_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_AV8B_SW_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AV8B_SW_BUTTON_MAIN.MouseDown
+    Private Sub CPN_AV8B_SW_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_AV8B_SW_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AV8B_SW_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_AV8B_SW_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_AV8B_SW_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_AV8B_SW_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AV8B_SW_BUTTON_MAIN.MouseDown
         ' BUILD and every chart string must parse as System.Version. These lines run outside the
         ' Try below, so a malformed string stops the handler before any field is set.
         Dim BUILD_VERSION As New System.Version(BUILD)
@@ -99,7 +99,7 @@ Partial Public Class FORM_MAIN
 
         ' The context menu is shared by all modules, so its trailer caption and item states are
         ' reset here on every right-click.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Vimeo Video: " & ModuleNAME & " Launch Trailer"
             ' Install and uninstall are enabled or disabled together by the same campaign version
@@ -118,7 +118,7 @@ Partial Public Class FORM_MAIN
         End If
 
         ' The info panel opens only for a left press while the main button itself has focus.
-        If MODULES_CAMPAIGNS_AV8B_SW_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_AV8B_SW_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -152,7 +152,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the Sky Warrior handler, for Operation Persian Freedom. This one uses a single
     ''' chart entry for the aircraft with no edge-build switch.
     ''' </summary>
-    Private Sub CPN_A10C_OPFREEDOM_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_MAIN.MouseDown
+    Private Sub CPN_A10C_OPFREEDOM_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_MAIN.MouseDown
         Dim BUILD_VERSION As New System.Version(BUILD)
         Dim CPN_A10C_OPFR_VERSION As New System.Version(VERSIONS_CHART_CPN_A10C_OPFR_VERS)
         Dim CPN_A10C_OPFR_VERSION_CHECK As Integer = CPN_A10C_OPFR_VERSION.CompareTo(BUILD_VERSION)
@@ -201,7 +201,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If (CPN_A10C_OPFR_VERSION_CHECK <= 0) Then
@@ -216,7 +216,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_A10C_OPFREEDOM_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -237,7 +237,7 @@ Partial Public Class FORM_MAIN
 
 
     ' CAMPAIGNS > Ka-50 The Pandemic
-    Private Sub CPN_KA50_TP_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_KA50_TP_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_KA50_TP_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_KA50_TP_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_KA50_TP_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_KA50_TP_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_KA50_TP_BUTTON_MAIN.MouseDown
+    Private Sub CPN_KA50_TP_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_KA50_TP_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_KA50_TP_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_KA50_TP_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_KA50_TP_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_KA50_TP_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_KA50_TP_BUTTON_MAIN.MouseDown
         Dim BUILD_VERSION As New System.Version(BUILD)
         Dim CPN_KA50_PAN_VERSION As New System.Version(VERSIONS_CHART_CPN_KA50_PAN_VERS)
         Dim CPN_KA50_PAN_VERSION_CHECK As Integer = CPN_KA50_PAN_VERSION.CompareTo(BUILD_VERSION)
@@ -285,7 +285,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Vimeo Video: " & ModuleNAME & " Launch Trailer"
             If (CPN_KA50_PAN_VERSION_CHECK <= 0) Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -299,7 +299,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_KA50_TP_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_CAMPAIGNS_KA50_TP_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_KA50_TP_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -332,7 +332,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow for The Wolfpack. The icon is gated by the P-47D chart version and the menu by the
     ''' campaign chart version.
     ''' </summary>
-    Private Sub CPN_P47D_TWP_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_P47D_TWP_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_P47D_TWP_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_P47D_TWP_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_P47D_TWP_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_P47D_TWP_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_P47D_TWP_BUTTON_MAIN.MouseDown
+    Private Sub CPN_P47D_TWP_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_P47D_TWP_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_P47D_TWP_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_P47D_TWP_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_P47D_TWP_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_P47D_TWP_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_P47D_TWP_BUTTON_MAIN.MouseDown
         Dim BUILD_VERSION As New System.Version(BUILD)
         Dim CPN_P47D_TWP_VERSION As New System.Version(VERSIONS_CHART_CPN_P47D_TWP_VERS)
         Dim CPN_P47D_TWP_VERSION_CHECK As Integer = CPN_P47D_TWP_VERSION.CompareTo(BUILD_VERSION)
@@ -380,7 +380,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If (CPN_P47D_TWP_VERSION_CHECK <= 0) Then
@@ -395,7 +395,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_P47D_TWP_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_CAMPAIGNS_P47D_TWP_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_P47D_TWP_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 

@@ -11,7 +11,7 @@ Partial Public Class FORM_MAIN ' MAIN APPLICATION FORM (MODULES, PATCHES AND MAN
     Friend WithEvents MODULES_CAMPAIGNS_F14_FTB_BUTTON_STEAM As Button
 
     ' COMPANION TAB MODULES FORM PANEL DISPLAY CONTROLER
-    Private Sub CPN_F14_FTB_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F14_FTB_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F14_FTB_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F14_FTB_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F14_FTB_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F14_FTB_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F14_FTB_BUTTON_MAIN.MouseDown
+    Private Sub CPN_F14_FTB_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F14_FTB_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F14_FTB_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F14_FTB_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F14_FTB_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F14_FTB_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F14_FTB_BUTTON_MAIN.MouseDown
         ' BUILD and every VERSIONS_CHART value must hold text that Version accepts: two to four
         ' dot-separated non-negative numbers, such as "2.7.10". Nothing or any other text throws
         ' here, outside the Try below, and the handler then stops before any panel field is set.
@@ -77,7 +77,7 @@ Partial Public Class FORM_MAIN ' MAIN APPLICATION FORM (MODULES, PATCHES AND MAN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' COMPARED RESULTS TO LATEST GIVES PERMISSION TO INSTALL OR UNINSTALL
             If RELEASE_F14_FTB_COMPARED_RESULTS <= 0 Then
@@ -97,7 +97,7 @@ Partial Public Class FORM_MAIN ' MAIN APPLICATION FORM (MODULES, PATCHES AND MAN
 
         ' The panel opens only on a left press while the main button holds focus; a right press
         ' only shows the menu above.
-        If MODULES_CAMPAIGNS_F14_FTB_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F14_FTB_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -137,7 +137,7 @@ Partial Public Class FORM_MAIN ' MAIN APPLICATION FORM (MODULES, PATCHES AND MAN
     ''' This follows the same steps as the Fear The Bones handler above, but the Hornet module
     ''' version chooses the icon and the trailer is labelled as a Vimeo video.
     ''' </summary>
-    Private Sub CPN_F18C_ROTPL1_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_MAIN.MouseDown
+    Private Sub CPN_F18C_ROTPL1_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_MAIN.MouseDown
         Dim BUILD_CHECK = New Version(BUILD)
         Dim RELEASE_F18C_ROTPL1 = New Version(VERSIONS_CHART_CPN_F18C_ROTPL_VERS) ' DCS:FA-18C RISE OF THE PERSIAN LION CAMPAIGN
         Dim RELEASE_F18C_ROTPL1_COMPARED_RESULTS As Integer = RELEASE_F18C_ROTPL1.CompareTo(BUILD_CHECK)
@@ -187,7 +187,7 @@ Partial Public Class FORM_MAIN ' MAIN APPLICATION FORM (MODULES, PATCHES AND MAN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Vimeo Video: " & ModuleNAME & " Launch Trailer"
             ' COMPARED RESULTS TO LATEST GIVES PERMISSION TO INSTALL OR UNINSTALL
             If RELEASE_F18C_ROTPL1_COMPARED_RESULTS <= 0 Then
@@ -201,7 +201,7 @@ Partial Public Class FORM_MAIN ' MAIN APPLICATION FORM (MODULES, PATCHES AND MAN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F18C_ROTPL1_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -239,7 +239,7 @@ Partial Public Class FORM_MAIN ' MAIN APPLICATION FORM (MODULES, PATCHES AND MAN
     ''' This follows the same steps as the Fear The Bones handler, but the MiG-21bis module version
     ''' chooses the icon and the trailer is labelled as a Vimeo video.
     ''' </summary>
-    Private Sub CPN_MIG21_CP_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_MIG21_CP_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MIG21_CP_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MIG21_CP_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MIG21_CP_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MIG21_CP_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_MIG21_CP_BUTTON_MAIN.MouseDown
+    Private Sub CPN_MIG21_CP_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_MIG21_CP_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MIG21_CP_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MIG21_CP_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MIG21_CP_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MIG21_CP_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_MIG21_CP_BUTTON_MAIN.MouseDown
         Dim BUILD_CHECK = New Version(BUILD)
         Dim RELEASE_MIG21_CP = New Version(VERSIONS_CHART_CPN_MIG21_CPC_VERS) ' DCS:MIG-21 CONSTANT PEG CAMPAIGN
         Dim RELEASE_MIG21_CP_COMPARED_RESULTS As Integer = RELEASE_MIG21_CP.CompareTo(BUILD_CHECK)
@@ -289,7 +289,7 @@ Partial Public Class FORM_MAIN ' MAIN APPLICATION FORM (MODULES, PATCHES AND MAN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Vimeo Video: " & ModuleNAME & " Launch Trailer"
             ' COMPARED RESULTS TO LATEST GIVES PERMISSION TO INSTALL OR UNINSTALL
             If RELEASE_MIG21_CP_COMPARED_RESULTS <= 0 Then
@@ -303,7 +303,7 @@ Partial Public Class FORM_MAIN ' MAIN APPLICATION FORM (MODULES, PATCHES AND MAN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_MIG21_CP_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_CAMPAIGNS_MIG21_CP_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_MIG21_CP_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 

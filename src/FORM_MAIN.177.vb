@@ -20,7 +20,7 @@ Partial Public Class FORM_MAIN
     ''' then shows the menu, opens the info panel or runs one action, depending on the mouse button
     ''' and which control has focus.
     ''' </summary>
-    Private Sub CPN_MIG21_BOK_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_MAIN.MouseDown
+    Private Sub CPN_MIG21_BOK_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_MAIN.MouseDown
 
         'Module Lookup Catalog
         Dim CHK1 As New Version(BUILD)
@@ -99,7 +99,7 @@ Partial Public Class FORM_MAIN
         ' The menu opens only for a right press on the main button. It appears 10 px right of and
         ' 20 px below the button's top-left corner. A left press skips this block and reaches the
         ' info panel check below.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             ' The label names the host of ModuleVID, so it has to change together with the link.
             MODULE_MENU_TRAILER01.Text = "Vimeo Video: " & ModuleNAME & " Launch Trailer"
@@ -125,7 +125,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'If Module Button is Clicked Execute Info Function
-        If MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
 
         'If Install Button is Clicked Execute Install Function
         If MODULES_CAMPAIGNS_MIG21_BOK_BUTTON_INSTALL.Focused = True Then
@@ -177,7 +177,7 @@ Partial Public Class FORM_MAIN
     ''' Follows the Battle of Krasnodar handler step for step. The version rules, the shared-field
     ''' overwrite and the focus-based dispatch described there apply here unchanged.
     ''' </summary>
-    Private Sub CPN_A10C_IF1_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_A10C_IF1_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_IF1_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_IF1_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_IF1_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_IF1_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_IF1_BUTTON_MAIN.MouseDown
+    Private Sub CPN_A10C_IF1_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_A10C_IF1_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_IF1_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_IF1_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_IF1_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_IF1_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_IF1_BUTTON_MAIN.MouseDown
 
         'Module Lookup Catalog
         Dim CHK1 As New Version(BUILD)
@@ -234,7 +234,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             ' The label says YouTube because ModuleVID points there; keep the two in step.
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
@@ -257,7 +257,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'If Module Button is Clicked Execute Info Function
-        If MODULES_CAMPAIGNS_A10C_IF1_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_CAMPAIGNS_A10C_IF1_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
 
         'If Install Button is Clicked Execute Install Function
         If MODULES_CAMPAIGNS_A10C_IF1_BUTTON_INSTALL.Focused = True Then
@@ -306,7 +306,7 @@ Partial Public Class FORM_MAIN
     ''' Follows the Battle of Krasnodar handler step for step, for the UH-1H campaign. The icon
     ''' check uses the rotary-wing UH-1H chart entry.
     ''' </summary>
-    Private Sub CPN_UH1H_PL_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_UH1H_PL_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_UH1H_PL_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_UH1H_PL_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_UH1H_PL_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_UH1H_PL_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_UH1H_PL_BUTTON_MAIN.MouseDown
+    Private Sub CPN_UH1H_PL_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_UH1H_PL_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_UH1H_PL_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_UH1H_PL_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_UH1H_PL_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_UH1H_PL_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_UH1H_PL_BUTTON_MAIN.MouseDown
 
         'Module Lookup Catalog
         Dim CHK1 As New Version(BUILD)
@@ -362,7 +362,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -384,7 +384,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'If Module Button is Clicked Execute Info Function
-        If MODULES_CAMPAIGNS_UH1H_PL_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_CAMPAIGNS_UH1H_PL_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
 
         'If Install Button is Clicked Execute Install Function
         If MODULES_CAMPAIGNS_UH1H_PL_BUTTON_INSTALL.Focused = True Then
@@ -433,7 +433,7 @@ Partial Public Class FORM_MAIN
     ''' Follows the Battle of Krasnodar handler step for step, for the F/A-18C campaign. The icon
     ''' check uses the FA18C jet chart entry.
     ''' </summary>
-    Private Sub CPN_F18C_OCN_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_OCN_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_OCN_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_OCN_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_OCN_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_OCN_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_OCN_BUTTON_MAIN.MouseDown
+    Private Sub CPN_F18C_OCN_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_OCN_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_OCN_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_OCN_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_OCN_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_OCN_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_OCN_BUTTON_MAIN.MouseDown
 
         'Module Lookup Catalog
         Dim CHK1 As New Version(BUILD)
@@ -487,7 +487,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -509,7 +509,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'If Module Button is Clicked Execute Info Function
-        If MODULES_CAMPAIGNS_F18C_OCN_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_CAMPAIGNS_F18C_OCN_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
 
         'If Install Button is Clicked Execute Install Function
         If MODULES_CAMPAIGNS_F18C_OCN_BUTTON_INSTALL.Focused = True Then

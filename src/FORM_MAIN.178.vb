@@ -58,7 +58,7 @@ Partial Public Class FORM_MAIN
     ''' campaign's data, so whichever entry was clicked last is what the info panel, menu and
     ''' actions see.
     ''' </summary>
-    Private Sub CPN_DUAL_MAD_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_MAIN.MouseDown
+    Private Sub CPN_DUAL_MAD_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_MAIN.MouseDown
 
         ' BUILD must hold a numeric version string of two to four parts, such as "2.8.0.32066". A
         ' null or malformed value makes the Version constructor throw before anything below runs.
@@ -120,7 +120,7 @@ Partial Public Class FORM_MAIN
 
         ' A right-click on the main tile opens the context menu instead of the info panel. The
         ' trailer label is rewritten on each open because the one menu is shared by all entries.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Vimeo Video: " & ModuleNAME & " Launch Trailer"
 
@@ -149,7 +149,7 @@ Partial Public Class FORM_MAIN
 
         ' The panel needs both a left button and focus on the main tile. A left MouseDown on a
         ' tile that has not yet taken focus does nothing here.
-        If MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_DUAL_MAD_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
 
             MODULE_INFO_PANEL_OPEN()
 
@@ -208,7 +208,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the MAD handler. Here the entry icon also depends on whether the build supports
     ''' the AV-8B aircraft.
     ''' </summary>
-    Private Sub CPN_AV8B_OHF_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_MAIN.MouseDown
+    Private Sub CPN_AV8B_OHF_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_MAIN.MouseDown
 
         Dim BUILD_VERSION As New Version(BUILD)
 
@@ -290,7 +290,7 @@ Partial Public Class FORM_MAIN
 
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -311,7 +311,7 @@ Partial Public Class FORM_MAIN
 
         End If
 
-        If MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_AV8B_OHF_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
 
             MODULE_INFO_PANEL_OPEN()
 
@@ -366,7 +366,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the AV-8B handler, except the aircraft requirement comes from a single chart
     ''' entry with no edge branch.
     ''' </summary>
-    Private Sub CPN_A10C_OAS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_A10C_OAS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_OAS_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_OAS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_OAS_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_OAS_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_OAS_BUTTON_MAIN.MouseDown
+    Private Sub CPN_A10C_OAS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_A10C_OAS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_OAS_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_OAS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_OAS_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_OAS_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_A10C_OAS_BUTTON_MAIN.MouseDown
 
         Dim BUILD_VERSION As New Version(BUILD)
 
@@ -436,7 +436,7 @@ Partial Public Class FORM_MAIN
 
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -457,7 +457,7 @@ Partial Public Class FORM_MAIN
 
         End If
 
-        If MODULES_CAMPAIGNS_A10C_OAS_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_A10C_OAS_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
 
             MODULE_INFO_PANEL_OPEN()
 

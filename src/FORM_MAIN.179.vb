@@ -10,7 +10,7 @@ Partial Public Class FORM_MAIN
 
     '' // COMPARE VERSION VARIABLES
 
-    Private Sub CPN_F14B_OSW_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F14_OSW_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F14_OSW_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F14_OSW_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F14_OSW_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F14_OSW_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F14_OSW_BUTTON_STEAM.Click
+    Private Sub CPN_F14B_OSW_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F14_OSW_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F14_OSW_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F14_OSW_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F14_OSW_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F14_OSW_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F14_OSW_BUTTON_STEAM.Click
 
         ' BUILD and the chart version are parsed on every click, so each must hold a version
         ' string with at least a major and a minor part. A missing or malformed value throws here,
@@ -77,7 +77,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '' // MODULE RIGHT CLICK OPTION MENU
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Install and uninstall are both gated on the build check alone, regardless of the
             ' installed state.
@@ -98,7 +98,7 @@ Partial Public Class FORM_MAIN
 
         '' // MODULE MAIN INFO BUTTON DISLAY MODULE INFO
         If MODULES_CAMPAIGNS_F14_OSW_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -130,7 +130,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub CPN_SPIT_BWBW_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_STEAM.Click
+    Private Sub CPN_SPIT_BWBW_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_STEAM.Click
 
         Dim VERSIONScompare = New Version(BUILD)
         Dim VERSIONScompare2 = New Version(VERSIONS_CHART_CPN_SPIT_BWBW_VERS)
@@ -188,7 +188,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '' // MODULE RIGHT CLICK OPTION MENU
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If VERSIONSresult <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -203,7 +203,7 @@ Partial Public Class FORM_MAIN
 
         '' // MODULE MAIN INFO BUTTON DISLAY MODULE INFO
         If MODULES_CAMPAIGNS_SPIT_BWBW_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -231,7 +231,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub CPN_JF17_MAD_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_JF17_MAD_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_JF17_MAD_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_JF17_MAD_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_JF17_MAD_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_JF17_MAD_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_JF17_MAD_BUTTON_STEAM.Click
+    Private Sub CPN_JF17_MAD_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_JF17_MAD_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_JF17_MAD_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_JF17_MAD_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_JF17_MAD_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_JF17_MAD_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_JF17_MAD_BUTTON_STEAM.Click
 
         Dim VERSIONScompare = New Version(BUILD)
         Dim VERSIONScompare2 = New Version(VERSIONS_CHART_CPN_JF17_MAD_VERS)
@@ -287,7 +287,7 @@ Partial Public Class FORM_MAIN
         End If
 
         '' // MODULE RIGHT CLICK OPTION MENU
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             ' This campaign's trailer link is on Vimeo, so the menu label differs from the other
             ' campaigns.
             MODULE_MENU_TRAILER01.Text = "Vimeo Video: " & ModuleNAME & " Launch Trailer"
@@ -304,7 +304,7 @@ Partial Public Class FORM_MAIN
 
         '' // MODULE MAIN INFO BUTTON DISLAY MODULE INFO
         If MODULES_CAMPAIGNS_JF17_MAD_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

@@ -13,7 +13,7 @@ Partial Public Class FORM_MAIN
     ''' Serves the main card and its five buttons for this campaign. It fills the shared Module*
     ''' fields, then runs the one action that matches the pressed control.
     ''' </summary>
-    Private Sub CPN_F18C_RDF_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_RODF_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_RODF_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_RODF_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_RODF_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_RODF_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_RODF_BUTTON_SHOP.Click
+    Private Sub CPN_F18C_RDF_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_RODF_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_RODF_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_RODF_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_RODF_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_RODF_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_RODF_BUTTON_SHOP.Click
 
         'VERSIONS
         Dim CUR_VER As New Version(BUILD)
@@ -90,7 +90,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'RIGHT CLICK MENU
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             ' One context menu is shared by all campaigns, so both items are set on every open.
             ' Otherwise the enabled state from the last campaign would carry over.
             If MOD_VerResult <= 0 Then
@@ -112,7 +112,7 @@ Partial Public Class FORM_MAIN
         'INFO
         If MODULES_CAMPAIGNS_F18C_RODF_BUTTON_MAIN.Focused = True Then
             ' Only a left press opens the info panel. A right press is handled by the menu above.
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -166,7 +166,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the Dominant Fury handler: versions, shared fields, icon, install state, menu,
     ''' then one action picked by focus.
     ''' </summary>
-    Private Sub CPN_F18C_RPL2_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_SHOP.Click
+    Private Sub CPN_F18C_RPL2_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_SHOP.Click
 
         'VERSIONS
         Dim CUR_VER As New Version(BUILD)
@@ -224,7 +224,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'RIGHT CLICK MENU
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             ' The trailer item is shared, so its label is rewritten for this campaign before the
             ' menu opens.
             MODULE_MENU_TRAILER01.Text = "Vimeo Video: " & ModuleNAME & " Launch Trailer"
@@ -241,7 +241,7 @@ Partial Public Class FORM_MAIN
 
         'INFO
         If MODULES_CAMPAIGNS_F18C_ROTPL2_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -289,7 +289,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the Hornet handlers. The icon is gated by the rotary-wing AH-64D chart instead.
     ''' </summary>
-    Private Sub CPN_AH64D_MAD_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_INSTALL.Click
+    Private Sub CPN_AH64D_MAD_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_INSTALL.Click
         'VERSIONS
         Dim CUR_VER As New Version(BUILD)
         Dim MOD_VER As New Version(VERSIONS_CHART_CPN_AH64D_MAD_VERS)
@@ -347,7 +347,7 @@ Partial Public Class FORM_MAIN
         End If
 
         'RIGHT CLICK MENU
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             ' The label is set on every right press because the menu item is shared across
             ' campaigns.
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
@@ -364,7 +364,7 @@ Partial Public Class FORM_MAIN
 
         'INFO
         If MODULES_CAMPAIGNS_AH64D_MAD_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

@@ -22,7 +22,7 @@ Partial Public Class FORM_MAIN
     ''' panel or runs an action. It handles MouseDown on the main button and Click on the five
     ''' action buttons.
     ''' </summary>
-    Private Sub CPN_F14A_SAA_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F14_SAA_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F14_SAA_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F14_SAA_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F14_SAA_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F14_SAA_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F14_SAA_BUTTON_STEAM.Click
+    Private Sub CPN_F14A_SAA_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F14_SAA_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F14_SAA_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F14_SAA_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F14_SAA_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F14_SAA_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F14_SAA_BUTTON_STEAM.Click
 
 
         ' Version parsing runs first and throws on an empty, null or malformed string. Every
@@ -102,7 +102,7 @@ Partial Public Class FORM_MAIN
         End If
 
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
 
             ' One menu is shared by all campaigns, so its trailer caption is rewritten on every
@@ -132,7 +132,7 @@ Partial Public Class FORM_MAIN
 
         ' The info panel opens only on a left press while the main button holds focus. A right
         ' press only opens the menu.
-        If MODULES_CAMPAIGNS_F14_SAA_BUTTON_MAIN.Focused And e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F14_SAA_BUTTON_MAIN.Focused And MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -167,7 +167,7 @@ Partial Public Class FORM_MAIN
     ''' Same steps as the F-14 handler, using the Mosquito campaign, the Mosquito aircraft version
     ''' and its own buttons.
     ''' </summary>
-    Private Sub CPN_MOS_VFV_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_STEAM.Click
+    Private Sub CPN_MOS_VFV_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_STEAM.Click
 
 
         Dim V1 As Version = New Version(BUILD)
@@ -231,7 +231,7 @@ Partial Public Class FORM_MAIN
         End If
 
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
@@ -250,7 +250,7 @@ Partial Public Class FORM_MAIN
 
         End If
 
-        If MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_MAIN.Focused And e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_MOSQUITO_VFV_BUTTON_MAIN.Focused And MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 
@@ -283,7 +283,7 @@ Partial Public Class FORM_MAIN
     ''' Same steps as the F-14 handler. The aircraft version also depends on which build line the
     ''' edge flag selects.
     ''' </summary>
-    Private Sub CPN_AV8B_TKC_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_AV8B_TK_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_AV8B_TK_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_AV8B_TK_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_AV8B_TK_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AV8B_TK_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AV8B_TK_BUTTON_STEAM.Click
+    Private Sub CPN_AV8B_TKC_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_AV8B_TK_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_AV8B_TK_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_AV8B_TK_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_AV8B_TK_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AV8B_TK_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AV8B_TK_BUTTON_STEAM.Click
 
 
         Dim V1 As Version = New Version(BUILD)
@@ -353,7 +353,7 @@ Partial Public Class FORM_MAIN
         End If
 
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
@@ -371,7 +371,7 @@ Partial Public Class FORM_MAIN
 
         End If
 
-        If MODULES_CAMPAIGNS_AV8B_TK_BUTTON_MAIN.Focused And e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_AV8B_TK_BUTTON_MAIN.Focused And MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
 

@@ -12,7 +12,7 @@ Partial Public Class FORM_MAIN
     ''' sender is not used; the Focused checks further down pick the action. The Module* values are
     ''' form-level and shared, so each click overwrites whatever the previous campaign left there.
     ''' </summary>
-    Private Sub CPN_F18C_IRC_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_IR_BUTTON_INSTALL.Click, _
+    Private Sub CPN_F18C_IRC_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_IR_BUTTON_INSTALL.Click, _
             MODULES_CAMPAIGNS_F18C_IR_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_IR_BUTTON_UNINSTALL.Click, _
             MODULES_CAMPAIGNS_F18C_IR_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_IR_BUTTON_SHOP.Click, _
             MODULES_CAMPAIGNS_F18C_IR_BUTTON_MAIN.MouseDown
@@ -74,7 +74,7 @@ Partial Public Class FORM_MAIN
         End If
         ' A right-click opens the shared context menu. It is reconfigured each time because the
         ' same menu serves every campaign.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = CStr("Youtube Video: " & ModuleNAME & " Launch Trailer")
             ' Install and uninstall are enabled or disabled together from the campaign check
             ' alone; the installed caption does not affect them.
@@ -93,7 +93,7 @@ Partial Public Class FORM_MAIN
         End If
         ' A left MouseDown opens the info panel only if the main button already holds focus, so it
         ' does not open when focus is still elsewhere.
-        If MODULES_CAMPAIGNS_F18C_IR_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F18C_IR_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         ' At most one action runs: the first focused button in this order.
@@ -126,7 +126,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the Inherent Resolve handler, using the Flaming Sunrise chart fields. The icon
     ''' gate reuses the F/A-18C aircraft version.
     ''' </summary>
-    Private Sub CPN_F18C_FS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_FS_BUTTON_INSTALL.Click, _
+    Private Sub CPN_F18C_FS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_FS_BUTTON_INSTALL.Click, _
             MODULES_CAMPAIGNS_F18C_FS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_FS_BUTTON_MANUALS.Click, _
             MODULES_CAMPAIGNS_F18C_FS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_FS_BUTTON_STEAM.Click, _
             MODULES_CAMPAIGNS_F18C_FS_BUTTON_MAIN.MouseDown
@@ -169,7 +169,7 @@ Partial Public Class FORM_MAIN
         Else
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = CStr("Youtube Video: " & ModuleNAME & " Launch Trailer")
             If CAMPAIGN_RESULT <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -181,7 +181,7 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(CStr(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Module Menu for " & ModuleNAME))
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_F18C_FS_BUTTON_MAIN, New Point(10, 20))
         End If
-        If MODULES_CAMPAIGNS_F18C_FS_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F18C_FS_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_CAMPAIGNS_F18C_FS_BUTTON_INSTALL.Focused Then
@@ -209,7 +209,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the Inherent Resolve handler, but keyed to the UH-1H chart fields. The icon is
     ''' read from the Uh-1H skin folder.
     ''' </summary>
-    Private Sub CPN_UH1H_TLS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_INSTALL.Click, _
+    Private Sub CPN_UH1H_TLS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_INSTALL.Click, _
             MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_MANUALS.Click, _
             MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_STEAM.Click, _
             MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_MAIN.MouseDown
@@ -254,7 +254,7 @@ Partial Public Class FORM_MAIN
         Else
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = CStr("Youtube Video: " & ModuleNAME & " Launch Trailer")
             If CAMPAIGN_RESULT <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -266,7 +266,7 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(CStr(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Module Menu for " & ModuleNAME))
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_MAIN, New Point(10, 20))
         End If
-        If MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_INSTALL.Focused Then

@@ -14,7 +14,7 @@ Partial Public Class FORM_MAIN
     ' GLOBAL MODULE VARIABLES
 
 #Region "CAMPAIGNS"
-    Private Sub CPN_MI24P_TBC_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_MI24P_TBP_BUTTON_INSTALL.Click,
+    Private Sub CPN_MI24P_TBC_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_MI24P_TBP_BUTTON_INSTALL.Click,
         MODULES_CAMPAIGNS_MI24P_TBP_BUTTON_UNINSTALL.Click,
         MODULES_CAMPAIGNS_MI24P_TBP_BUTTON_MANUALS.Click,
         MODULES_CAMPAIGNS_MI24P_TBP_BUTTON_SHOP.Click,
@@ -94,7 +94,7 @@ Partial Public Class FORM_MAIN
         ' The shared menu is shown only after the fields above are set, so its items act on this
         ' campaign. Install and uninstall are enabled only when the campaign's version is not
         ' newer than the build.
-        If e.Button = System.Windows.Forms.MouseButtons.Right Then       'SHOW MODULE MENU
+        If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Right Then       'SHOW MODULE MENU
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If CHECK_01 <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -115,7 +115,7 @@ Partial Public Class FORM_MAIN
         ' The info panel opens only on a left press while the main button has focus. A right press
         ' on it only shows the menu.
         If MODULES_CAMPAIGNS_MI24P_TBP_BUTTON_MAIN.Focused = True Then
-            If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -153,7 +153,7 @@ Partial Public Class FORM_MAIN
         End If
 
     End Sub
-    Private Sub CPN_KA50_MAD_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_KA50_MAD_BUTTON_INSTALL.Click,
+    Private Sub CPN_KA50_MAD_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_KA50_MAD_BUTTON_INSTALL.Click,
         MODULES_CAMPAIGNS_KA50_MAD_BUTTON_UNINSTALL.Click,
         MODULES_CAMPAIGNS_KA50_MAD_BUTTON_MANUALS.Click,
         MODULES_CAMPAIGNS_KA50_MAD_BUTTON_SHOP.Click,
@@ -218,7 +218,7 @@ Partial Public Class FORM_MAIN
 
         ' The menu is shown after this campaign's fields are set. Install and uninstall stay
         ' disabled while the campaign's version is newer than the build.
-        If e.Button = System.Windows.Forms.MouseButtons.Right Then       'SHOW MODULE MENU
+        If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Right Then       'SHOW MODULE MENU
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If CHECK_01 <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -233,7 +233,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_CAMPAIGNS_KA50_MAD_BUTTON_MAIN.Focused = True Then
-            If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -268,7 +268,7 @@ Partial Public Class FORM_MAIN
         End If
 
     End Sub
-    Private Sub CPN_F16_FIRST_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F16C_FIWOS_BUTTON_INSTALL.Click,
+    Private Sub CPN_F16_FIRST_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F16C_FIWOS_BUTTON_INSTALL.Click,
         MODULES_CAMPAIGNS_F16C_FIWOS_BUTTON_UNINSTALL.Click,
         MODULES_CAMPAIGNS_F16C_FIWOS_BUTTON_MANUALS.Click,
         MODULES_CAMPAIGNS_F16C_FIWOS_BUTTON_SHOP.Click,
@@ -332,7 +332,7 @@ Partial Public Class FORM_MAIN
 
         ' The menu is shown after this campaign's fields are set. Install and uninstall stay
         ' disabled while the campaign's version is newer than the build.
-        If e.Button = System.Windows.Forms.MouseButtons.Right Then       'SHOW MODULE MENU
+        If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Right Then       'SHOW MODULE MENU
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If CHECK_01 <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -347,7 +347,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_CAMPAIGNS_F16C_FIWOS_BUTTON_MAIN.Focused = True Then
-            If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = System.Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

@@ -20,7 +20,7 @@ Partial Public Class FORM_MAIN
     ''' before any action runs, so whatever reads them during these calls sees this campaign, not
     ''' the one clicked before.
     ''' </summary>
-    Private Sub CPN_P51D_DEB_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_P51D_DE_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_P51D_DE_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_P51D_DE_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_P51D_DE_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_P51D_DE_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_P51D_DE_BUTTON_SHOP.Click
+    Private Sub CPN_P51D_DEB_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_P51D_DE_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_P51D_DE_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_P51D_DE_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_P51D_DE_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_P51D_DE_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_P51D_DE_BUTTON_SHOP.Click
 
         'PASS KEY VARIABLES
         Dim Operating_System_Version_String_Current = BUILD
@@ -87,7 +87,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Install and uninstall are enabled or disabled together, driven only by the campaign
             ' version check, not by the installed marker.
@@ -112,7 +112,7 @@ Partial Public Class FORM_MAIN
         ' One handler serves the main button's MouseDown and the side buttons' Click, so focus
         ' decides which action runs. Only a left press on a focused main button opens the info
         ' panel, and only one side action can run per event.
-        If MODULES_CAMPAIGNS_P51D_DE_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_P51D_DE_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             Call MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_CAMPAIGNS_P51D_DE_BUTTON_INSTALL.Focused Then
@@ -144,7 +144,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the Debden Eagles handler, for the F-15C campaign. The icon follows the F-15C
     ''' aircraft version, and status and menu follow the campaign version.
     ''' </summary>
-    Private Sub CPN_F15C_ACM_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F15C_AACM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_SHOP.Click
+    Private Sub CPN_F15C_ACM_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F15C_AACM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_SHOP.Click
 
         'PASS BUILD VERSION VARIABLE AND MODULE VERSION VARIABLES TO CHECK IF NEED TO DOWNLOAD OR UPDATE
         Dim Operating_System_Version_String_Current = BUILD
@@ -203,7 +203,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If CpnF15CInstust1 <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -220,7 +220,7 @@ Partial Public Class FORM_MAIN
         End If
 
         ' Focus picks the action, because this handler is wired to every button of the campaign.
-        If MODULES_CAMPAIGNS_F15C_AACM_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F15C_AACM_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             Call MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_CAMPAIGNS_F15C_AACM_BUTTON_INSTALL.Focused Then
@@ -252,7 +252,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the other campaign handlers. The icon follows the F/A-18C aircraft version, and
     ''' status and menu follow the Operation Green Line version.
     ''' </summary>
-    Private Sub CPN_F18C_OGL_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_OGL_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_STEAM.Click
+    Private Sub CPN_F18C_OGL_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_OGL_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_STEAM.Click
 
         'PASS BUILD VERSION VARIABLE AND MODULE VERSION VARIABLES TO CHECK IF NEED TO DOWNLOAD OR UPDATE
         Dim Operating_System_Version_String_Current = BUILD
@@ -309,7 +309,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Both menu entries follow the campaign comparison only.
             If CpnF18COGLInstust1 <= 0 Then
@@ -327,7 +327,7 @@ Partial Public Class FORM_MAIN
         End If
 
         ' Focus picks the action, because this handler is wired to every button of the campaign.
-        If MODULES_CAMPAIGNS_F18C_OGL_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F18C_OGL_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             Call MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_CAMPAIGNS_F18C_OGL_BUTTON_INSTALL.Focused Then

@@ -24,7 +24,7 @@ Partial Public Class FORM_MAIN
     ''' the shared Module fields for this campaign, then shows the context menu, opens the info
     ''' panel or runs one action.
     ''' </summary>
-    Private Sub CPN_F18C_OMB_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_OMB_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_OMB_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_OMB_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_OMB_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_OMB_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_OMB_BUTTON_MAIN.MouseDown
+    Private Sub CPN_F18C_OMB_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_OMB_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_OMB_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_OMB_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_OMB_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_OMB_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_OMB_BUTTON_MAIN.MouseDown
         ' BUILD and every version chart field must hold a dotted version string that
         ' System.Version can parse. These parses sit outside the Try below, so a null or malformed
         ' value throws out of the handler.
@@ -91,7 +91,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Install and uninstall are offered only when the campaign version is at most the
             ' build, which matches the AVAILABLE state above.
@@ -112,7 +112,7 @@ Partial Public Class FORM_MAIN
 
         ' Several buttons share this handler, so the action is chosen by which button holds focus
         ' rather than by sender. A left MouseDown on the main button opens the info panel.
-        If MODULES_CAMPAIGNS_F18C_OMB_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F18C_OMB_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_CAMPAIGNS_F18C_OMB_BUTTON_INSTALL.Focused Then
@@ -142,7 +142,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the Mountain Breeze handler, with the F-16C aircraft version deciding the icon
     ''' source.
     ''' </summary>
-    Private Sub CPN_F16C_GAM_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F16C_GAM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F16C_GAM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F16C_GAM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F16C_GAM_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F16C_GAM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F16C_GAM_BUTTON_MAIN.MouseDown
+    Private Sub CPN_F16C_GAM_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F16C_GAM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F16C_GAM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F16C_GAM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F16C_GAM_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F16C_GAM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F16C_GAM_BUTTON_MAIN.MouseDown
         Dim BuildVersions As New Version(BUILD)
         Dim MODULE_VERS As New Version(VERSIONS_CHART_CPN_F16C_GAM_VERS)
         Dim MODULE_VERS_COMPARE As Integer = MODULE_VERS.CompareTo(BuildVersions)
@@ -186,7 +186,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If MODULE_VERS_COMPARE <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -199,7 +199,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_F16C_GAM_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_CAMPAIGNS_F16C_GAM_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F16C_GAM_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_CAMPAIGNS_F16C_GAM_BUTTON_INSTALL.Focused Then
@@ -228,7 +228,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the Mountain Breeze handler, with the AH-64D aircraft version deciding the icon
     ''' source.
     ''' </summary>
-    Private Sub CPN_AH64D_TFH_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_MAIN.MouseDown
+    Private Sub CPN_AH64D_TFH_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_MAIN.MouseDown
         Dim BuildVersions As New Version(BUILD)
         Dim MODULE_VERS As New Version(VERSIONS_CHART_CPN_AH64D_TFH_VERS)
         Dim MODULE_VERS_COMPARE As Integer = MODULE_VERS.CompareTo(BuildVersions)
@@ -272,7 +272,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If MODULE_VERS_COMPARE <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -285,7 +285,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_MAIN, New Point(10, 20))
         End If
 
-        If MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_CAMPAIGNS_AH64D_TFH_BUTTON_INSTALL.Focused Then

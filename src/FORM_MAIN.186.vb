@@ -4,7 +4,7 @@ Partial Public Class FORM_MAIN
 
 #Region "DCS: Rotary Wing Aircraft : Helicopters"
 
-    Private Sub CPN_UH1H_WASF_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles _
+    Private Sub CPN_UH1H_WASF_MODULE_INFO(sender As Object, e As EventArgs) Handles _
         MODULES_CAMPAIGNS_UH1H_WASF_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_UH1H_WASF_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_UH1H_WASF_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_UH1H_WASF_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_UH1H_WASF_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_UH1H_WASF_BUTTON_MAIN.MouseDown
         ' New Version parses BUILD outside any Try. A Nothing or unparseable value such as "2.9
         ' beta" throws here, so the click does nothing: no panel, no menu and no action.
@@ -67,7 +67,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
         '==============================================================================================================>
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' MODULE_MAIN_MENU and its items are shared by every entry. Their Enabled state and
             ' the trailer caption are reset on each right-click so the previous entry's values
@@ -86,7 +86,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_UH1H_WASF_BUTTON_MAIN, New System.Drawing.Point(10, 20))
         End If
         '==============================================================================================================>
-        If MODULES_CAMPAIGNS_UH1H_WASF_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_UH1H_WASF_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         ' The action comes from the focused button, not from sender. At most one branch runs, and
@@ -115,7 +115,7 @@ Partial Public Class FORM_MAIN
             MODULES_CAMPAIGNS_UH1H_PKL_BUTTON_MAIN.FlatAppearance.BorderColor = THEME_BUTTON_TEXT_COLOR
         End If
     End Sub
-    Private Sub CPN_UH1H_PKL_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles _
+    Private Sub CPN_UH1H_PKL_MODULE_INFO(sender As Object, e As EventArgs) Handles _
         MODULES_CAMPAIGNS_UH1H_PKL_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_UH1H_PKL_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_UH1H_PKL_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_UH1H_PKL_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_UH1H_PKL_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_UH1H_PKL_BUTTON_MAIN.MouseDown
         ' Same rule as the Storm Front handler: an unparseable build or chart version throws
         ' before anything else runs.
@@ -169,7 +169,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
         '==============================================================================================================>
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Resets the shared menu for this entry so the previous entry's state does not remain.
             If VERSIONS_CHART_CPN_UH1H_PKL_CHECK <= 0 Then
@@ -183,7 +183,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_UH1H_PKL_BUTTON_MAIN, New System.Drawing.Point(10, 20))
         End If
         '==============================================================================================================>
-        If MODULES_CAMPAIGNS_UH1H_PKL_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_UH1H_PKL_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         ' The focused button picks the action; at most one runs.
@@ -214,7 +214,7 @@ Partial Public Class FORM_MAIN
             MODULES_CAMPAIGNS_F4E_TMK_BUTTON_MAIN.FlatAppearance.BorderColor = THEME_BUTTON_TEXT_COLOR
         End If
     End Sub
-    Private Sub CPN_F4E_TMK_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles _
+    Private Sub CPN_F4E_TMK_MODULE_INFO(sender As Object, e As EventArgs) Handles _
         MODULES_CAMPAIGNS_F4E_TMK_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F4E_TMK_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F4E_TMK_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F4E_TMK_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F4E_TMK_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F4E_TMK_BUTTON_MAIN.MouseDown
         ' An unparseable build or chart version throws here, before any panel, menu or action.
         Dim BUILD_COMPARE As New Version(BUILD)
@@ -267,7 +267,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
         '==============================================================================================================>
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Shared menu state is reset for this entry on every right-click.
             If VERSIONS_CHART_CPN_F4E_TMK_CHECK <= 0 Then
@@ -281,7 +281,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_F4E_TMK_BUTTON_MAIN, New System.Drawing.Point(10, 20))
         End If
         '==============================================================================================================>
-        If MODULES_CAMPAIGNS_F4E_TMK_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F4E_TMK_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             MODULE_INFO_PANEL_OPEN()
         End If
         ' The action depends on which button has focus, not on sender.

@@ -8,7 +8,7 @@ Partial Public Class FORM_MAIN
     ''' button all land here. The Module* fields below are rewritten on every call, so they always
     ''' describe the entry touched last.
     ''' </summary>
-    Private Sub CPN_F16C_TDF_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F16C_TDF_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F16C_TDF_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F16C_TDF_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F16C_TDF_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F16C_TDF_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F16C_TDF_BUTTON_MAIN.MouseDown
+    Private Sub CPN_F16C_TDF_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F16C_TDF_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F16C_TDF_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F16C_TDF_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F16C_TDF_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F16C_TDF_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F16C_TDF_BUTTON_MAIN.MouseDown
         ' System.Version throws on a null or malformed string. BUILD and both chart values must
         ' hold dotted numbers such as "2.9.11" before any entry is used, or the handler stops here
         ' and nothing below runs.
@@ -70,7 +70,7 @@ Partial Public Class FORM_MAIN
 
         ' Right-click only arrives through the main button's MouseDown, because the Click handlers
         ' on the other buttons fire for the left button.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Install and uninstall in the shared menu follow the campaign/build comparison, not
             ' the installed state. Both are re-enabled or disabled on every right-click, so the
@@ -89,7 +89,7 @@ Partial Public Class FORM_MAIN
         End If
         ' The focus check keeps a left click on one of the action buttons from also opening the
         ' info panel.
-        If MODULES_CAMPAIGNS_F16C_TDF_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F16C_TDF_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             Call MODULE_INFO_PANEL_OPEN()
         End If
         ' The action is chosen by which button has focus, not by sender. Clicking a button focuses
@@ -122,7 +122,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow and rules as the Dragon's Fury handler, using the AH-64D chart values and this
     ''' entry's controls.
     ''' </summary>
-    Private Sub CPN_AH64D_OPC_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_MAIN.MouseDown
+    Private Sub CPN_AH64D_OPC_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_MAIN.MouseDown
         Dim BUILD_VERS As New System.Version(BUILD)
         Dim CAMPAIGN_VERS As New System.Version(VERSIONS_CHART_CPN_AH64D_OPC_VERS)
         Dim CAMPAIGN_CVAL = CAMPAIGN_VERS.CompareTo(BUILD_VERS)
@@ -169,7 +169,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If CAMPAIGN_CVAL <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -183,7 +183,7 @@ Partial Public Class FORM_MAIN
         End If
         ' Right-click opens the menu above; only a left press with this button focused opens the
         ' panel.
-        If MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             Call MODULE_INFO_PANEL_OPEN()
         End If
         If MODULES_CAMPAIGNS_AH64D_OPC_BUTTON_INSTALL.Focused Then
@@ -212,7 +212,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow and rules as the Dragon's Fury handler, using the LOWOS chart values and this
     ''' entry's controls.
     ''' </summary>
-    Private Sub CPN_F16C_LOWOS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_MAIN.MouseDown
+    Private Sub CPN_F16C_LOWOS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_MAIN.MouseDown
         Dim BUILD_VERS As New System.Version(BUILD)
         Dim CAMPAIGN_VERS As New System.Version(VERSIONS_CHART_CPN_F16C_LOWOS_VERS)
         Dim CAMPAIGN_CVAL = CAMPAIGN_VERS.CompareTo(BUILD_VERS)
@@ -257,7 +257,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If CAMPAIGN_CVAL <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -269,7 +269,7 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Module Menu for " & ModuleNAME)
             MODULE_MAIN_MENU.Show(MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_MAIN, New Point(10, 20))
         End If
-        If MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_MAIN.Focused AndAlso e.Button = MouseButtons.Left Then
+        If MODULES_CAMPAIGNS_F16C_LOWOS_BUTTON_MAIN.Focused AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then
             Call MODULE_INFO_PANEL_OPEN()
         End If
         ' Focus decides the action here too; sender is not consulted.

@@ -9,10 +9,10 @@ Partial Public Class FORM_MAIN
     Friend WithEvents MODULES_CAMPAIGNS_F18C_RAM_BUTTON_MAIN As Button
 
     ''' <summary>
-    ''' Shared by the five action buttons' Click and the main button's MouseDown. e.Button is read
-    ''' on every path, so e must be a MouseEventArgs whichever control raised it.
+    ''' Shared by the five action buttons' Click and the main button's MouseDown. Only the MouseDown
+    ''' tells a mouse button; a Click reads as MouseButtons.None.
     ''' </summary>
-    Private Sub CPN_F18C_ATC_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_ATC_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_ATC_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_ATC_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_ATC_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_ATC_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_ATC_BUTTON_MAIN.MouseDown
+    Private Sub CPN_F18C_ATC_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_ATC_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_ATC_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_ATC_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_ATC_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_ATC_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_ATC_BUTTON_MAIN.MouseDown
         ' New Version throws if BUILD or the chart string is Nothing, empty, non-numeric or has
         ' fewer than two parts. Nothing here catches it, so the chart values must be loaded before
         ' any campaign entry is used.
@@ -81,7 +81,7 @@ Partial Public Class FORM_MAIN
 
         ' A right press only prepares and shows the menu. The info panel opens only on a left
         ' press below.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             ' Install and uninstall are enabled or disabled together, using the campaign-to-build
@@ -106,7 +106,7 @@ Partial Public Class FORM_MAIN
         ' This handler serves several controls, so the action is chosen by which one holds focus
         ' rather than by sender.
         If MODULES_CAMPAIGNS_F18C_ATC_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -139,10 +139,9 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
     ''' <summary>
-    ''' Same flow as the F/A-18C handler. It uses the F-16C chart entries, icon path and controls,
-    ''' and the same MouseEventArgs requirement applies.
+    ''' Same flow as the F/A-18C handler. It uses the F-16C chart entries, icon path and controls.
     ''' </summary>
-    Private Sub CPN_F16C_ATC_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F16C_ATC_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F16C_ATC_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F16C_ATC_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F16C_ATC_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F16C_ATC_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F16C_ATC_BUTTON_MAIN.MouseDown
+    Private Sub CPN_F16C_ATC_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F16C_ATC_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F16C_ATC_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F16C_ATC_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F16C_ATC_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F16C_ATC_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F16C_ATC_BUTTON_MAIN.MouseDown
         Dim V_B = New Version(BUILD)
         ' Any of these Version constructions throws on a missing or malformed chart string, and no
         ' handler here catches it.
@@ -197,7 +196,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             If V_C_BU <= 0 Then
@@ -214,7 +213,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_CAMPAIGNS_F16C_ATC_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -245,10 +244,9 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
     ''' <summary>
-    ''' Same flow as the other campaign handlers. It uses the Mosquito chart entries and controls,
-    ''' and e must be a MouseEventArgs for every source.
+    ''' Same flow as the other campaign handlers. It uses the Mosquito chart entries and controls.
     ''' </summary>
-    Private Sub CPN_MOS_FFC_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_MOS_FFC_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MOS_FFC_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_MOS_FFC_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MOS_FFC_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MOS_FFC_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MOS_FFC_BUTTON_MAIN.MouseDown
+    Private Sub CPN_MOS_FFC_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_MOS_FFC_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_MOS_FFC_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_MOS_FFC_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_MOS_FFC_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_MOS_FFC_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_MOS_FFC_BUTTON_MAIN.MouseDown
         Dim V_B = New Version(BUILD)
         Dim V_U = New Version(VERSIONS_CHART_CPN_MOS_FFC_VERS)
         Dim V_C_BU = V_U.CompareTo(V_B)
@@ -300,7 +298,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Introduction Trailer"
 
             If V_C_BU <= 0 Then
@@ -317,7 +315,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_CAMPAIGNS_MOS_FFC_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

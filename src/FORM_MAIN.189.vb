@@ -44,7 +44,7 @@ Partial Public Class FORM_MAIN
     ''' always refreshes the module fields first, then picks the action from which button has focus,
     ''' not from sender.
     ''' </summary>
-    Private Sub CPN_F18C_RAM_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_CAMPAIGNS_F18C_RAM_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_RAM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_RAM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_RAM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_RAM_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_RAM_BUTTON_STEAM.Click
+    Private Sub CPN_F18C_RAM_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_RAM_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_RAM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_RAM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_RAM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_RAM_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_RAM_BUTTON_STEAM.Click
 
         ' BUILD and both chart versions must hold dotted strings of two to four numeric parts. New
         ' Version throws on an empty, single-part or non-numeric string, and these lines sit
@@ -116,7 +116,7 @@ Partial Public Class FORM_MAIN
 
         ' Right-click only prepares and shows the menu. A left click is handled by the focus check
         ' below.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             ' Install and uninstall are offered only when the build meets the campaign version.
@@ -140,7 +140,7 @@ Partial Public Class FORM_MAIN
         ' The info panel opens only for a left press while the main button has focus. A right
         ' press on the same button shows just the menu.
         If MODULES_CAMPAIGNS_F18C_RAM_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -164,7 +164,7 @@ Partial Public Class FORM_MAIN
     ''' Utilities have no version gate, so no Version objects are built here and the icon is tried
     ''' unconditionally.
     ''' </summary>
-    Private Sub MODULES_UTILITIES_TACVIEW_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_UTILITIES_TACVIEW_BUTTON_MAIN.MouseDown, MODULES_UTILITIES_TACVIEW_BUTTON_SHOP.Click, MODULES_UTILITIES_TACVIEW_BUTTON_STEAM.Click
+    Private Sub MODULES_UTILITIES_TACVIEW_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_UTILITIES_TACVIEW_BUTTON_MAIN.MouseDown, MODULES_UTILITIES_TACVIEW_BUTTON_SHOP.Click, MODULES_UTILITIES_TACVIEW_BUTTON_STEAM.Click
 
         ModuleNAME = "Tacview for DCS"
         ModuleDEV = "© Raia Software Inc."
@@ -208,7 +208,7 @@ Partial Public Class FORM_MAIN
         ' when the panel opens.
         MODULE_INFO_SHOP.Text = "PURCHASE UTILITY" & Environment.NewLine & "THROUGH RAIA SOFTWARE"
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_NAME.Text = ModuleNAME & " By " & ModuleDEV
             MODULE_MENU_NAME.Image = ModuleICN
             MODULE_MENU_INSTALL.Text = "Install " & ModuleNAME
@@ -237,7 +237,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_UTILITIES_TACVIEW_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -251,7 +251,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub MODULES_UTILITIES_SRS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_UTILITIES_SRS_BUTTON_MAIN.MouseDown, MODULES_UTILITIES_SRS_BUTTON_SHOP.Click
+    Private Sub MODULES_UTILITIES_SRS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_UTILITIES_SRS_BUTTON_MAIN.MouseDown, MODULES_UTILITIES_SRS_BUTTON_SHOP.Click
 
         ModuleNAME = "SRS for DCS"
         ModuleDEV = "RadioSmith"
@@ -292,7 +292,7 @@ Partial Public Class FORM_MAIN
         MODULE_INFO_SHOP.Text = "DOWNLOAD UTILITY" & Environment.NewLine & "THROUGH RADIOSMITH GITHUB"
         MODULE_INFO_STEAM.Text = "DOWNLOAD UTILITY" & Environment.NewLine & "THROUGH RADIOSMITH GITHUB"
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_NAME.Text = ModuleNAME & " By " & ModuleDEV
             MODULE_MENU_NAME.Image = ModuleICN
             MODULE_MENU_INSTALL.Text = "Install " & ModuleNAME
@@ -316,7 +316,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_UTILITIES_SRS_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -328,7 +328,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub MODULES_UTILITIES_OLYMPUS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_UTILITIES_OLYMPUS_BUTTON_MAIN.MouseDown, MODULES_UTILITIES_OLYMPUS_BUTTON_SHOP.Click
+    Private Sub MODULES_UTILITIES_OLYMPUS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_UTILITIES_OLYMPUS_BUTTON_MAIN.MouseDown, MODULES_UTILITIES_OLYMPUS_BUTTON_SHOP.Click
 
         ModuleNAME = "Olympus for DCS"
         ModuleDEV = "Mapwright & DCS Community"
@@ -368,7 +368,7 @@ Partial Public Class FORM_MAIN
         ' store.
         MODULE_INFO_STEAM.Text = "DOWNLOAD UTILITY" & Environment.NewLine & "THROUGH MAPWRIGHT GITHUB"
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_NAME.Text = ModuleNAME & " By " & ModuleDEV
             MODULE_MENU_NAME.Image = ModuleICN
             MODULE_MENU_INSTALL.Text = "Install " & ModuleNAME
@@ -392,7 +392,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_UTILITIES_OLYMPUS_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

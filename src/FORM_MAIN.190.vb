@@ -13,7 +13,7 @@ Partial Public Class FORM_MAIN
     ''' Fills the shared fields for the A-4E-C and then acts on the click. The sender is never read,
     ''' so the action is chosen by which of this add-on's buttons has focus.
     ''' </summary>
-    Private Sub A4E_UNLICENSED_MODULE_INFO(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MODULES_UNLICENSED_A4EC_BUTTON_SHOP.Click, MODULES_UNLICENSED_A4EC_BUTTON_MAIN.MouseDown
+    Private Sub A4E_UNLICENSED_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_UNLICENSED_A4EC_BUTTON_SHOP.Click, MODULES_UNLICENSED_A4EC_BUTTON_MAIN.MouseDown
         ModuleNAME = "A-4E-C for DCS"
         ModuleDEV = "DCS Community Members"
         ModuleID = " A-4E-C"
@@ -55,7 +55,7 @@ Partial Public Class FORM_MAIN
         MODULE_INFO_STEAM.Text = "DOWNLOAD MODULE" + System.Environment.NewLine + "THROUGH ED FORUMS"
         ' The menu is built only on a right button press. Its texts are filled from the fields set
         ' above, so those assignments must come first.
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_NAME.Text = ModuleNAME & " By " & ModuleDEV
             MODULE_MENU_NAME.Image = ModuleICN
             MODULE_MENU_INSTALL.Text = "Install " & ModuleNAME
@@ -81,7 +81,7 @@ Partial Public Class FORM_MAIN
         End If
         ' The info panel opens only for a left press while the main button has focus.
         If MODULES_UNLICENSED_A4EC_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -95,7 +95,7 @@ Partial Public Class FORM_MAIN
     ''' Same flow as the A-4E-C handler, with an extra manuals button that opens the add-on's docs
     ''' folder.
     ''' </summary>
-    Private Sub MB339FREE_UNLICENSED_MODULE_INFO(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MODULES_UNLICENSED_MB339A_BUTTON_SHOP.Click, MODULES_UNLICENSED_MB339A_BUTTON_MANUALS.Click, MODULES_UNLICENSED_MB339A_BUTTON_MAIN.MouseDown
+    Private Sub MB339FREE_UNLICENSED_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_UNLICENSED_MB339A_BUTTON_SHOP.Click, MODULES_UNLICENSED_MB339A_BUTTON_MANUALS.Click, MODULES_UNLICENSED_MB339A_BUTTON_MAIN.MouseDown
         ModuleNAME = "MB-339A/PAN for DCS"
         ModuleDEV = "IndiaFoxtEcho"
         ModuleID = " MB339_FREE"
@@ -129,7 +129,7 @@ Partial Public Class FORM_MAIN
 
         MODULE_INFO_SHOP.Text = "DOWNLOAD MODULE" + System.Environment.NewLine + "THROUGH ED FORUMS"
         MODULE_INFO_STEAM.Text = "DOWNLOAD MODULE" + System.Environment.NewLine + "THROUGH ED FORUMS"
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_NAME.Text = ModuleNAME & " By " & ModuleDEV
             MODULE_MENU_NAME.Image = ModuleICN
             MODULE_MENU_INSTALL.Text = "Install " & ModuleNAME
@@ -153,7 +153,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_UNLICENSED_MB339A_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_UNLICENSED_MB339A_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -177,7 +177,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Same flow as the MB-339 handler, for the T-45C.
     ''' </summary>
-    Private Sub T45C_UNLICENSED_MODULE_INFO(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MODULES_UNLICENSED_T45C_BUTTON_SHOP.Click, MODULES_UNLICENSED_T45C_BUTTON_MANUALS.Click, MODULES_UNLICENSED_T45C_BUTTON_MAIN.MouseDown
+    Private Sub T45C_UNLICENSED_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_UNLICENSED_T45C_BUTTON_SHOP.Click, MODULES_UNLICENSED_T45C_BUTTON_MANUALS.Click, MODULES_UNLICENSED_T45C_BUTTON_MAIN.MouseDown
         ModuleNAME = "T-45C GOSHawk for DCS"
         ModuleDEV = "VNAO Simulations"
         ModuleID = " T45C_FREE"
@@ -212,7 +212,7 @@ Partial Public Class FORM_MAIN
 
         MODULE_INFO_SHOP.Text = "DOWNLOAD MODULE" + System.Environment.NewLine + "THROUGH ED FORUMS"
         MODULE_INFO_STEAM.Text = "DOWNLOAD MODULE" + System.Environment.NewLine + "THROUGH ED FORUMS"
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_NAME.Text = ModuleNAME & " By " & ModuleDEV
             MODULE_MENU_NAME.Image = ModuleICN
             MODULE_MENU_INSTALL.Text = "Install " & ModuleNAME
@@ -235,7 +235,7 @@ Partial Public Class FORM_MAIN
             MODULE_MAIN_MENU.Show(MODULES_UNLICENSED_T45C_BUTTON_MAIN, New Point(10, 20))
         End If
         If MODULES_UNLICENSED_T45C_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If

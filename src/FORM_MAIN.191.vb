@@ -17,7 +17,7 @@ Partial Public Class FORM_MAIN
     ''' One handler serves three events: MouseDown on the main button, and Click on the manuals and
     ''' shop buttons. The focus checks further down tell them apart.
     ''' </summary>
-    Private Sub UH60L_UNLICENSED_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_UNLICENSED_UH60L_BUTTON_MAIN.MouseDown, MODULES_UNLICENSED_UH60L_BUTTON_MANUALS.Click, MODULES_UNLICENSED_UH60L_BUTTON_SHOP.Click
+    Private Sub UH60L_UNLICENSED_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_UNLICENSED_UH60L_BUTTON_MAIN.MouseDown, MODULES_UNLICENSED_UH60L_BUTTON_MANUALS.Click, MODULES_UNLICENSED_UH60L_BUTTON_SHOP.Click
         ModuleNAME = "UH-60L Blackhawk for DCS"
         ModuleDEV = "DCS Community Members"
         ModuleID = " UH60L_FREE"
@@ -75,7 +75,7 @@ Partial Public Class FORM_MAIN
 
         ' A right click shows the shared context menu instead of the panel. Its captions are
         ' rebuilt each time because every module reuses the same menu.
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_NAME.Text = ModuleNAME & " By " & ModuleDEV
             MODULE_MENU_NAME.Image = ModuleICN
 
@@ -102,7 +102,7 @@ Partial Public Class FORM_MAIN
         End If
 
         ' The panel reads the fields set above, so it has to open after them.
-        If MODULES_UNLICENSED_UH60L_BUTTON_MAIN.Focused = True AndAlso e.Button = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
+        If MODULES_UNLICENSED_UH60L_BUTTON_MAIN.Focused = True AndAlso MOUSE_BUTTON(e) = MouseButtons.Left Then MODULE_INFO_PANEL_OPEN()
         If MODULES_UNLICENSED_UH60L_BUTTON_SHOP.Focused = True Then
             MODULE_ED_STORE()
 

@@ -14,7 +14,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub MODULES_ROTARYWING_UH1H_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_ROTARYWING_UH1H_BUTTON_STEAM.Click,
+    Private Sub MODULES_ROTARYWING_UH1H_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_ROTARYWING_UH1H_BUTTON_STEAM.Click,
         MODULES_ROTARYWING_UH1H_BUTTON_SHOP.Click, MODULES_ROTARYWING_UH1H_BUTTON_MANUALS.Click, MODULES_ROTARYWING_UH1H_BUTTON_MAIN.MouseDown,
         MODULES_ROTARYWING_UH1H_BUTTON_UNINSTALL.Click, MODULES_ROTARYWING_UH1H_BUTTON_INSTALL.Click
         Dim CUR_BUILD = New Version(BUILD)
@@ -55,7 +55,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME & " Launch Trailer")
             If TEST1 <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -69,7 +69,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_ROTARYWING_UH1H_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 Call MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -98,7 +98,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub MODULES_THEATER_CAUCASUS_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_THEATER_CAUCASUS_BUTTON_STEAM.Click,
+    Private Sub MODULES_THEATER_CAUCASUS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_THEATER_CAUCASUS_BUTTON_STEAM.Click,
         MODULES_THEATER_CAUCASUS_BUTTON_SHOP.Click, MODULES_THEATER_CAUCASUS_BUTTON_MANUALS.Click, MODULES_THEATER_CAUCASUS_BUTTON_MAIN.MouseDown,
         MODULES_THEATER_CAUCASUS_BUTTON_UNINSTALL.Click, MODULES_THEATER_CAUCASUS_BUTTON_INSTALL.Click
         Dim CUR_BUILD = New Version(BUILD)
@@ -147,7 +147,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME & " Launch Trailer")
             If TEST1 <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -161,7 +161,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_THEATER_CAUCASUS_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 Call MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -190,7 +190,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub MODULES_THEATER_NEVADA_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_THEATER_NEVADA_BUTTON_STEAM.Click,
+    Private Sub MODULES_THEATER_NEVADA_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_THEATER_NEVADA_BUTTON_STEAM.Click,
         MODULES_THEATER_NEVADA_BUTTON_SHOP.Click, MODULES_THEATER_NEVADA_BUTTON_MANUALS.Click, MODULES_THEATER_NEVADA_BUTTON_MAIN.MouseDown,
         MODULES_THEATER_NEVADA_BUTTON_UNINSTALL.Click, MODULES_THEATER_NEVADA_BUTTON_INSTALL.Click
         Dim CUR_BUILD = New Version(BUILD)
@@ -231,7 +231,7 @@ Partial Public Class FORM_MAIN
             ModuleINT = "NOT INSTALLED | UN-AVAILABLE, UPDATE REQUIRED"
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = ("Youtube Video: " & ModuleNAME & " Launch Trailer")
             If TEST1 <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -245,7 +245,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_THEATER_NEVADA_BUTTON_MAIN.Focused Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 Call MODULE_INFO_PANEL_OPEN()
             End If
         End If

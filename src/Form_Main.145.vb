@@ -8,7 +8,7 @@ Partial Public Class FORM_MAIN
     ''' All Module* values are assigned before any menu, panel or action call below, so those calls
     ''' run with this module's values.
     ''' </summary>
-    Private Sub MODULES_JETS_A10A_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_A10A_BUTTON_SHOP.Click, MODULES_JETS_A10A_BUTTON_MANUALS.Click, MODULES_JETS_A10A_BUTTON_UNINSTALL.Click, MODULES_JETS_A10A_BUTTON_INSTALL.Click, MODULES_JETS_A10A_BUTTON_STEAM.Click, MODULES_JETS_A10A_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_A10A_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_A10A_BUTTON_SHOP.Click, MODULES_JETS_A10A_BUTTON_MANUALS.Click, MODULES_JETS_A10A_BUTTON_UNINSTALL.Click, MODULES_JETS_A10A_BUTTON_INSTALL.Click, MODULES_JETS_A10A_BUTTON_STEAM.Click, MODULES_JETS_A10A_BUTTON_MAIN.MouseDown
 
         ' New Version throws ArgumentException or FormatException for an empty, one-part or
         ' non-numeric string. Nothing in this handler catches it, so BUILD and the chart version
@@ -84,7 +84,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -109,7 +109,7 @@ Partial Public Class FORM_MAIN
         ' shows the menu above whatever the focus is.
         If MODULES_JETS_A10A_BUTTON_MAIN.Focused = True Then
 
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
 
                 MODULE_INFO_PANEL_OPEN()
 
@@ -163,7 +163,7 @@ Partial Public Class FORM_MAIN
 
     End Sub
 
-    Private Sub MODULES_JETS_A10CV1_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_A10CV1_BUTTON_SHOP.Click, MODULES_JETS_A10CV1_BUTTON_MANUALS.Click, MODULES_JETS_A10CV1_BUTTON_UNINSTALL.Click, MODULES_JETS_A10CV1_BUTTON_INSTALL.Click, MODULES_JETS_A10CV1_BUTTON_STEAM.Click, MODULES_JETS_A10CV1_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_A10CV1_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_A10CV1_BUTTON_SHOP.Click, MODULES_JETS_A10CV1_BUTTON_MANUALS.Click, MODULES_JETS_A10CV1_BUTTON_UNINSTALL.Click, MODULES_JETS_A10CV1_BUTTON_INSTALL.Click, MODULES_JETS_A10CV1_BUTTON_STEAM.Click, MODULES_JETS_A10CV1_BUTTON_MAIN.MouseDown
 
         Dim BUILDRESULT As New Version(BUILD)
         Dim LIVERESULT As New Version(VERSIONS_CHART_JETS_DCS_A10C_VERS)
@@ -234,7 +234,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " 2018 Remastered Trailer"
 
@@ -255,7 +255,7 @@ Partial Public Class FORM_MAIN
 
         If MODULES_JETS_A10CV1_BUTTON_MAIN.Focused = True Then
 
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
 
                 MODULE_INFO_PANEL_OPEN()
 
@@ -303,7 +303,7 @@ Partial Public Class FORM_MAIN
 
     End Sub
 
-    Private Sub MODULES_JETS_A10CV2_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_A10CV2_BUTTON_SHOP.Click, MODULES_JETS_A10CV2_BUTTON_MANUALS.Click, MODULES_JETS_A10CV2_BUTTON_UNINSTALL.Click, MODULES_JETS_A10CV2_BUTTON_INSTALL.Click, MODULES_JETS_A10CV2_BUTTON_STEAM.Click, MODULES_JETS_A10CV2_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_A10CV2_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_A10CV2_BUTTON_SHOP.Click, MODULES_JETS_A10CV2_BUTTON_MANUALS.Click, MODULES_JETS_A10CV2_BUTTON_UNINSTALL.Click, MODULES_JETS_A10CV2_BUTTON_INSTALL.Click, MODULES_JETS_A10CV2_BUTTON_STEAM.Click, MODULES_JETS_A10CV2_BUTTON_MAIN.MouseDown
 
         Dim BUILDRESULT As New Version(BUILD)
         Dim LIVERESULT As New Version(VERSIONS_CHART_JETS_DCS_A10C2_VERS)
@@ -360,7 +360,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -379,7 +379,7 @@ Partial Public Class FORM_MAIN
 
         If MODULES_JETS_A10CV2_BUTTON_MAIN.Focused = True Then
 
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
 
                 MODULE_INFO_PANEL_OPEN()
 
@@ -427,7 +427,7 @@ Partial Public Class FORM_MAIN
 
     End Sub
 
-    Private Sub MODULES_JETS_AJS37_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_JETS_AJS37_BUTTON_SHOP.Click, MODULES_JETS_AJS37_BUTTON_MANUALS.Click, MODULES_JETS_AJS37_BUTTON_UNINSTALL.Click, MODULES_JETS_AJS37_BUTTON_INSTALL.Click, MODULES_JETS_AJS37_BUTTON_STEAM.Click, MODULES_JETS_AJS37_BUTTON_MAIN.MouseDown
+    Private Sub MODULES_JETS_AJS37_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_AJS37_BUTTON_SHOP.Click, MODULES_JETS_AJS37_BUTTON_MANUALS.Click, MODULES_JETS_AJS37_BUTTON_UNINSTALL.Click, MODULES_JETS_AJS37_BUTTON_INSTALL.Click, MODULES_JETS_AJS37_BUTTON_STEAM.Click, MODULES_JETS_AJS37_BUTTON_MAIN.MouseDown
 
         Dim BUILDRESULT As New Version(BUILD)
 
@@ -495,7 +495,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
@@ -514,7 +514,7 @@ Partial Public Class FORM_MAIN
 
         If MODULES_JETS_AJS37_BUTTON_MAIN.Focused = True Then
 
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
 
                 MODULE_INFO_PANEL_OPEN()
 

@@ -84,7 +84,7 @@ Partial Public Class FORM_MAIN
     ''' is picked by which button has focus, not by sender. Every field is set first, so the
     ''' argument-less calls at the end run after this module's values are in place.
     ''' </summary>
-    Private Sub MODULES_ASSETPACK_CVN_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_ASSETPACK_CVN_BUTTON_MAIN.MouseDown, MODULES_ASSETPACK_CVN_BUTTON_INSTALL.Click, MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.Click, MODULES_ASSETPACK_CVN_BUTTON_MANUALS.Click, MODULES_ASSETPACK_CVN_BUTTON_SHOP.Click, MODULES_ASSETPACK_CVN_BUTTON_STEAM.Click
+    Private Sub MODULES_ASSETPACK_CVN_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_ASSETPACK_CVN_BUTTON_MAIN.MouseDown, MODULES_ASSETPACK_CVN_BUTTON_INSTALL.Click, MODULES_ASSETPACK_CVN_BUTTON_UNINSTALL.Click, MODULES_ASSETPACK_CVN_BUTTON_MANUALS.Click, MODULES_ASSETPACK_CVN_BUTTON_SHOP.Click, MODULES_ASSETPACK_CVN_BUTTON_STEAM.Click
         Dim ldbInstallBuild As New Version(BUILD)
         Dim ldbVersionChk As New Version(VERSIONS_CHART_TECH_CARRIER_VERS)
         Dim ldbCompare As Integer = ldbVersionChk.CompareTo(ldbInstallBuild)
@@ -132,7 +132,7 @@ Partial Public Class FORM_MAIN
         End If
 
         ' A right-click opens the context menu for this module instead of the info panel.
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
 
             ' Install and uninstall are enabled only when the installed build meets the required
@@ -153,7 +153,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_ASSETPACK_CVN_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
         End If
@@ -339,7 +339,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub MODULES_TECHNOLOGY_NS430_CORE_MODULE_INFO(sender As Object, e As MouseEventArgs) Handles MODULES_TECHNOLOGY_NS430_CORE_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_CORE_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_CORE_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_CORE_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_CORE_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_CORE_BUTTON_STEAM.Click
+    Private Sub MODULES_TECHNOLOGY_NS430_CORE_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_TECHNOLOGY_NS430_CORE_BUTTON_MAIN.MouseDown, MODULES_TECHNOLOGY_NS430_CORE_BUTTON_INSTALL.Click, MODULES_TECHNOLOGY_NS430_CORE_BUTTON_UNINSTALL.Click, MODULES_TECHNOLOGY_NS430_CORE_BUTTON_MANUALS.Click, MODULES_TECHNOLOGY_NS430_CORE_BUTTON_SHOP.Click, MODULES_TECHNOLOGY_NS430_CORE_BUTTON_STEAM.Click
         Dim ldbInstallBuild As New Version(BUILD)
         ' The 2.0 required version is the default. It is replaced by the 1.5 entry only when
         ' DCS_WORLD_EDGE4_VERSION is False, and every later check uses whichever was chosen.
@@ -394,7 +394,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Right Then
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If ldbCompare <= 0 Then
                 MODULE_MENU_INSTALL.Enabled = True
@@ -408,7 +408,7 @@ Partial Public Class FORM_MAIN
         End If
 
         If MODULES_TECHNOLOGY_NS430_CORE_BUTTON_MAIN.Focused = True Then
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = Windows.Forms.MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
 

@@ -19,7 +19,7 @@ Partial Public Class FORM_MAIN
     '[DECL]: SUBS & FUNCTIONS FOR CORE USER-INTERFACE AND ITS OBJECTS
     '###############################################################
 
-    Private Sub MODULES_JETS_SU33_MODULE_INFO(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MODULES_JETS_SU33_BUTTON_STEAM.Click, MODULES_JETS_SU33_BUTTON_SHOP.Click, MODULES_JETS_SU33_BUTTON_MAIN.MouseDown, MODULES_JETS_SU33_BUTTON_UNINSTALL.Click, MODULES_JETS_SU33_BUTTON_MANUALS.Click, MODULES_JETS_SU33_BUTTON_INSTALL.Click
+    Private Sub MODULES_JETS_SU33_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_JETS_SU33_BUTTON_STEAM.Click, MODULES_JETS_SU33_BUTTON_SHOP.Click, MODULES_JETS_SU33_BUTTON_MAIN.MouseDown, MODULES_JETS_SU33_BUTTON_UNINSTALL.Click, MODULES_JETS_SU33_BUTTON_MANUALS.Click, MODULES_JETS_SU33_BUTTON_INSTALL.Click
         ' Shared handler for the SU-33 tile. The main button's MouseDown and the Click of the five
         ' action buttons all land here. It fills the shared Module* fields for this aircraft,
         ' works out the install status, then opens the menu, opens the info panel or runs one
@@ -99,7 +99,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' Install and uninstall in the menu are only enabled when the build carries the
@@ -119,7 +119,7 @@ Partial Public Class FORM_MAIN
         ' The info panel needs both a left button and focus on the main button, so the right click
         ' handled above never opens it.
         If MODULES_JETS_SU33_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
 
@@ -152,7 +152,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub MODULES_PROPELLER_BF109K4_MODULE_INFO(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MODULES_PROPELLER_BF109K4_BUTTON_STEAM.Click, MODULES_PROPELLER_BF109K4_BUTTON_SHOP.Click, MODULES_PROPELLER_BF109K4_BUTTON_MAIN.MouseDown, MODULES_PROPELLER_BF109K4_BUTTON_INSTALL.Click, MODULES_PROPELLER_BF109K4_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_BF109K4_BUTTON_MANUALS.Click
+    Private Sub MODULES_PROPELLER_BF109K4_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_PROPELLER_BF109K4_BUTTON_STEAM.Click, MODULES_PROPELLER_BF109K4_BUTTON_SHOP.Click, MODULES_PROPELLER_BF109K4_BUTTON_MAIN.MouseDown, MODULES_PROPELLER_BF109K4_BUTTON_INSTALL.Click, MODULES_PROPELLER_BF109K4_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_BF109K4_BUTTON_MANUALS.Click
         ' Same flow as the SU-33 handler for the Bf 109 K-4, with a single chart version and only
         ' the plain installed and not-installed markers.
         Dim LOCAL_VERSION As New Version(BUILD)
@@ -204,7 +204,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If COMPARE_VERS <= 0 Then
@@ -219,7 +219,7 @@ Partial Public Class FORM_MAIN
 
         End If
         If MODULES_PROPELLER_BF109K4_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
 
@@ -248,7 +248,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub MODULES_PROPELLER_CHRISTENEAGLEII_MODULE_INFO(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_STEAM.Click, MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_SHOP.Click, MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_MAIN.MouseDown, MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_INSTALL.Click, MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_MANUALS.Click
+    Private Sub MODULES_PROPELLER_CHRISTENEAGLEII_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_STEAM.Click, MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_SHOP.Click, MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_MAIN.MouseDown, MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_INSTALL.Click, MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_MANUALS.Click
         ' Same flow for the Christen Eagle II, with one chart version and two status markers.
         Dim LOCAL_VERSION As New Version(BUILD)
         Dim UPDATE_VERSION As New Version(VERSIONS_CHART_PROPELLER_DCS_CEII_VERS)
@@ -301,7 +301,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If COMPARE_VERS <= 0 Then
@@ -316,7 +316,7 @@ Partial Public Class FORM_MAIN
 
         End If
         If MODULES_PROPELLER_CHRISTENEAGLEII_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
 
@@ -345,7 +345,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub MODULES_PROPELLER_FW190A8_MODULE_INFO(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MODULES_PROPELLER_FW190A8_BUTTON_STEAM.Click, MODULES_PROPELLER_FW190A8_BUTTON_SHOP.Click, MODULES_PROPELLER_FW190A8_BUTTON_MAIN.MouseDown, MODULES_PROPELLER_FW190A8_BUTTON_INSTALL.Click, MODULES_PROPELLER_FW190A8_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_FW190A8_BUTTON_MANUALS.Click
+    Private Sub MODULES_PROPELLER_FW190A8_MODULE_INFO(ByVal sender As Object, ByVal e As EventArgs) Handles MODULES_PROPELLER_FW190A8_BUTTON_STEAM.Click, MODULES_PROPELLER_FW190A8_BUTTON_SHOP.Click, MODULES_PROPELLER_FW190A8_BUTTON_MAIN.MouseDown, MODULES_PROPELLER_FW190A8_BUTTON_INSTALL.Click, MODULES_PROPELLER_FW190A8_BUTTON_UNINSTALL.Click, MODULES_PROPELLER_FW190A8_BUTTON_MANUALS.Click
         ' Same flow for the Fw 190 A-8, with one chart version and two status markers.
         Dim LOCAL_VERSION As New Version(BUILD)
         Dim UPDATE_VERSION As New Version(VERSIONS_CHART_PROPELLER_DCS_FW190A8_VERS)
@@ -394,7 +394,7 @@ Partial Public Class FORM_MAIN
             End If
         End If
 
-        If e.Button = MouseButtons.Right Then
+        If MOUSE_BUTTON(e) = MouseButtons.Right Then
 
             MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             If COMPARE_VERS <= 0 Then
@@ -409,7 +409,7 @@ Partial Public Class FORM_MAIN
 
         End If
         If MODULES_PROPELLER_FW190A8_BUTTON_MAIN.Focused = True Then
-            If e.Button = MouseButtons.Left Then
+            If MOUSE_BUTTON(e) = MouseButtons.Left Then
                 MODULE_INFO_PANEL_OPEN()
             End If
 

@@ -104,6 +104,19 @@ Public Class ModulesTests
     End Sub
 
     <Test>
+    Public Sub ATilesInstallButtonRunsOnAClickWithPlainEventArgs()
+        Dim main = StartSelected()
+        ' The earlier tests' calls go; Mono raises a clicked button's Click with plain EventArgs, as PerformClick does.
+        IO.File.Delete(Path.Combine(Release.Install, "standin.log"))
+        ShowPage(main.MODULES_ROTARYWING_UH1H_BUTTON_INSTALL)
+        OnUi(Sub()
+                 main.MODULES_ROTARYWING_UH1H_BUTTON_INSTALL.Focus()
+                 main.MODULES_ROTARYWING_UH1H_BUTTON_INSTALL.PerformClick()
+             End Sub)
+        Assert.IsNotEmpty(UpdaterCalls("install UH-1H"))
+    End Sub
+
+    <Test>
     Public Sub ATilesMenuAndInfoPanelShowTheModule()
         Dim main = StartSelected()
         CallOn(main, "MODULES_ROTARYWING_UH1H_MODULE_INFO", main.MODULES_ROTARYWING_UH1H_BUTTON_MAIN, Mouse(MouseButtons.Right))
