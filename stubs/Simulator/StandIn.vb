@@ -11,6 +11,12 @@
 ' folder (<install> is that folder's parent); otherwise the file named by STANDIN_LOG; otherwise
 ' standin.log next to this program.
 ' STANDIN_SECONDS sets how long it stays alive (default 3). The exit code is 0.
+' Under Mono a process is listed by the name of its program file, and this program's is mono-sgen.
+' So that the host program's process checks see it by name, it stays alive by running a copy of
+' the system's sleep named <name> without its extension (DCS, DCS_server, DCS_updater,
+' ModelViewer2, MAC, ...), kept in <temp>/standin-copies/, for STANDIN_SECONDS, and waits for it:
+' killing the copy (a force close by name) ends this program too. Where there is no sleep on PATH
+' or the copy can't start, it sleeps itself.
 ' Under the name dxdiag it writes a short plain-text report into the file after /t (all the
 ' arguments after /t form the path; backslashes that Mono dropped on the way are restored from
 ' the existing folders).
@@ -40,8 +46,39 @@ Public Module StandIn
         If Not String.IsNullOrEmpty(setting) Then
             Double.TryParse(setting, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, seconds)
         End If
-        If seconds > 0 Then Thread.Sleep(CInt(seconds * 1000))
+        If seconds > 0 AndAlso Not RunCopy(Path.GetFileNameWithoutExtension(name), seconds) Then Thread.Sleep(CInt(seconds * 1000))
         Return 0
+    End Function
+
+    ' Runs <temp>/standin-copies/<name>, a copy of the system's sleep, for the given seconds and
+    ' waits for it. Stand-ins starting at once each copy to a name of their own and rename it, so
+    ' the copy is made once per name. False when there is no sleep or the copy can't be run.
+    Private Function RunCopy(name As String, seconds As Double) As Boolean
+        Try
+            Dim sleep As String = Nothing
+            For Each folder As String In (Environment.GetEnvironmentVariable("PATH") & "").Split(Path.PathSeparator)
+                If folder <> "" AndAlso IO.File.Exists(Path.Combine(folder, "sleep")) Then sleep = Path.Combine(folder, "sleep") : Exit For
+            Next
+            If sleep Is Nothing Then Return False
+            Dim copy As String = Path.Combine(Path.GetTempPath(), "standin-copies", name)
+            If Not IO.File.Exists(copy) Then
+                Directory.CreateDirectory(Path.GetDirectoryName(copy))
+                Dim tempCopy As String = copy & "." & Guid.NewGuid().ToString("N")
+                IO.File.Copy(sleep, tempCopy)
+                Try
+                    IO.File.Move(tempCopy, copy)
+                Catch ex As IOException
+                    IO.File.Delete(tempCopy)
+                End Try
+            End If
+            Dim info As New ProcessStartInfo(copy, seconds.ToString(Globalization.CultureInfo.InvariantCulture)) With {.UseShellExecute = False}
+            Using sleeper As Process = Process.Start(info)
+                sleeper.WaitForExit()
+            End Using
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
     End Function
 
     ' <install>\standin.log for a program in <install>\bin or <install>\bin-mt, else STANDIN_LOG,
