@@ -49,11 +49,22 @@ Public Class SlotsTests
         Return install.Install & vbLf & String.Join(vbLf, StandInLines(install.Install, "", 0))
     End Function
 
-    ' After a launch the sim timer finds no DCS process (the stand-ins run as mono-sgen), ends the
-    ' session and re-applies the selected build, which starts a module scan: wait for both.
+    ' After a launch the sim timer watches the stand-in (seen by name, as DCS) until it ends, then
+    ' ends the session and re-applies the selected build, which starts a module scan: wait for both.
     Private Shared Sub Settle(main As FORM_MAIN)
         WaitFor(Function() Not main.MASTER_SIM_TIMER.Enabled AndAlso Not main.MASTER_MDL_TIMER.Enabled AndAlso Not main.T1.IsAlive, 60)
     End Sub
+
+    ' Whether a process runs whose command line names the install (its stand-ins).
+    Private Shared Function Running(install As String) As Boolean
+        Return Directory.GetDirectories("/proc").Any(Function(d)
+                                                         Try
+                                                             Return File.ReadAllText(d & "/cmdline").Contains(install)
+                                                         Catch ex As Exception
+                                                             Return False
+                                                         End Try
+                                                     End Function)
+    End Function
 
     Private Shared Sub SteamVr(main As FORM_MAIN)
         OnUi(Sub()
@@ -200,10 +211,33 @@ Public Class SlotsTests
             ' Under Mono a process that ends while the check walks the process list makes it throw.
             CallOn(main, "PROCESSES_SIM_RESCAN_Click", main.PROCESSES_SIM_RESCAN, EventArgs.Empty)
         End Try
-        ' Under Mono the stand-ins run as mono-sgen, so no DCS process is seen by name.
+        ' Start lets earlier tests' stand-ins end first, so no DCS process runs.
         StringAssert.Contains("ED Sim Not Running", LogText(main))
         Assert.AreEqual("ED SIM | 0 Processes", OnUi(Function() main.HOME_PROCESS_DCS_BUTTON.Text))
         Assert.AreEqual("APP STATUS: IDLE", OnUi(Function() main.HOME_APP_STATUS.Text))
+    End Sub
+
+    <Test>
+    Public Sub TheProcessPanelSeesTheLaunchedSimAndForceCloseEndsIt()
+        Dim main = SelectSlot(StartWithSlots(), 1)
+        Environment.SetEnvironmentVariable("STANDIN_SECONDS", "20")
+        Try
+            CallOn(main, "HOME_LAUNCH_VR_OFF_Click", main.HOME_LAUNCH_VR_OFF, EventArgs.Empty)
+        Finally
+            Environment.SetEnvironmentVariable("STANDIN_SECONDS", Nothing)
+        End Try
+        Assert.IsTrue(WaitFor(Function() main.HOME_PROCESS_DCS_BUTTON.Text = "D.C.S. | 1 Process", 10), OnUi(Function() main.HOME_PROCESS_DCS_BUTTON.Text))
+        Try
+            CallOn(main, "HOME_PROCESS_DCS_BUTTON_Click", main.HOME_PROCESS_DCS_BUTTON, Mouse(MouseButtons.Left))
+        Catch ex As InvalidOperationException When ex.Message.Contains("has exited")
+            ' Under Mono the rescan after the kill throws when the killed process leaves the list as it walks it.
+        End Try
+        StringAssert.Contains("Terminating DCS World Process", LogText(main))
+        Assert.IsNotEmpty(StandInCalls(Release.Install, "DCS.exe", "--no-launcher --force_disable_VR"), Lines(Release))
+        ' The stand-in ends with its sim process, long before its 20 seconds.
+        Assert.IsTrue(WaitFor(Function() Process.GetProcessesByName("DCS").Length = 0 AndAlso Not Running(Release.Install), 5))
+        Settle(main)
+        StringAssert.Contains("ED Sim Closed", LogText(main))
     End Sub
 
     <Test>
