@@ -210,8 +210,8 @@ Public Class OptionsEditorTests
         Assert.AreEqual(preset1, File.ReadAllText(OptionsLua))
         Assert.AreEqual(original, File.ReadAllText(Path.Combine(SI.SavedGames, "Config", "Presets", "Default", "Options.lua")))
         StandInLines(SI.Install, "DCS.exe")
-        ' The sim timer swaps back once it finds no DCS process. Under Mono the stand-in runs as
-        ' mono-sgen, so that is already its first tick rather than the stand-in's exit.
+        ' The sim timer swaps back once it finds no DCS process, when the stand-in's copy of sleep
+        ' named DCS has ended (a few seconds).
         Assert.IsTrue(WaitFor(Function() Not Main.MASTER_SIM_TIMER.Enabled, 30), LogText(Main))
         Assert.AreEqual(original, File.ReadAllText(OptionsLua))
         Assert.AreEqual(preset1, File.ReadAllText(Path.Combine(SI.SavedGames, "Config", "Presets", "Preset01", "Options.lua")))
