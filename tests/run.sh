@@ -2,7 +2,8 @@
 # Builds the program, its stand-ins and the tests, then runs the tests under Mono and Xvfb with a
 # fresh home folder (the program keeps its settings and log under it). Each fixture runs in its own
 # Mono process: the program's scan threads write to controls, and under Mono that wears down
-# libgdiplus's heap over a long run. A fixture whose process dies before it finishes is run once more.
+# libgdiplus's heap over a long run. A fixture whose process dies before it finishes, or whose UI thread
+# does not start, is run once more.
 # Extra arguments go to the NUnit console runner (for example --where "class =~ SlotsTests").
 set -uo pipefail
 cd "$(dirname "$0")/.."
@@ -25,9 +26,12 @@ for fixture in "${fixtures[@]}"; do
         HOME="$home" USERPROFILE="$home" MONO_IOMAP=all timeout 1800 xvfb-run -a -s '-screen 0 1600x1000x24' \
             mono "$runner" "$out/DCSUpdaterGUIUtility.Tests.dll" --inprocess --noheader --work="$out" \
             --result="result-$fixture.xml" "${filter[@]}"
-        # NUnit writes a bare result file at the start; only a finished run gives it totals.
-        grep -qs '<test-run [^>]*total=' "$out/result-$fixture.xml" && break
-        echo "The test process for $fixture ended without a result."
+        # NUnit writes a bare result file at the start; only a finished run gives it totals. Now and
+        # then the harness's UI thread hangs while it creates its first control, before any of the program
+        # runs; that fixture is run once more too.
+        grep -qs '<test-run [^>]*total=' "$out/result-$fixture.xml" &&
+            ! grep -qs 'The UI thread did not start' "$out/result-$fixture.xml" && break
+        echo "The test process for $fixture ended without a result, or its UI thread did not start."
     done
 done
 python3 - "$out" "${fixtures[@]}" <<'PY'
