@@ -164,7 +164,7 @@ Partial Public Class FORM_MAIN
             Return
         End If
         Try
-            If InvokeRequired Then Invoke(New SCAN_TimerEnable(AddressOf TimerEnable), False) Else TimerEnable(False)
+            TimerEnable(False)
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Reset Timer")
         End Try
