@@ -152,6 +152,8 @@ Partial Public Class FORM_MAIN
                                               HOME_APP_STATUS.Text = "APP STATUS: IDLE"
                                               HOME_PROCESS_MODULE_SCANNER_BUTTON.Text = "Module Scan : Idle"
                                           End Sub))
+        Catch ex As Exception When IsDisposed OrElse Not IsHandleCreated
+            ' The window has closed, so the last Invoke found no handle: T1 ends with no more writes.
         Catch ex As Exception
             WORKER_LOG(CAT_ERR, "Module Scan Failure: " & ex.Message)
             MODULE_SCAN_FINISHED()

@@ -265,6 +265,9 @@ Partial Public Class FORM_MAIN
 
             WORKER_LOG(CAT_APP, "New DCS Install Initialized: " & NEW_INSTALL_PATH)
             UPDATER_MANUAL_INIT_STATUS = "Complete"
+        Catch ex As Exception When IsDisposed OrElse Not IsHandleCreated
+            ' The window has closed while the updater ran: T8 ends with no more writes.
+            Exit Sub
         Catch ex As Exception
             WORKER_LOG(CAT_ERR, "#### EXCEPTION ####")
             WORKER_LOG(CAT_ERR, "New DCS Install Initialization Failed")

@@ -174,6 +174,28 @@ Public Class ModulesTests
     End Sub
 
     <Test>
+    Public Sub ClosingTheWindowWhileAModuleScanRunsEndsTheScanQuietly()
+        Dim main = StartSelected()
+        ' T1's body on a thread of the test's own, so what it lets out fails this test rather than
+        ' ending the test process as an unhandled exception.
+        Dim escaped As Exception = Nothing
+        Dim scan As New Threading.Thread(Sub()
+                                             Try
+                                                 main.MODULE_SCAN_AND_VERIFY_MULTI_THREAD()
+                                             Catch ex As Exception
+                                                 escaped = ex
+                                             End Try
+                                         End Sub)
+        scan.Start()
+        Assert.IsTrue(WaitFor(Function() main.HOME_PROCESS_MODULE_SCANNER_BUTTON.Text = "Module Scan : Active", 10))
+        Threading.Thread.Sleep(500)
+        Assert.IsTrue(scan.IsAlive)
+        CallOn(main, "HOME_CLOSE_BUTTON_Click", main.HOME_CLOSE_BUTTON, EventArgs.Empty)
+        Assert.IsTrue(scan.Join(TimeSpan.FromSeconds(30)))
+        Assert.IsNull(escaped, If(escaped Is Nothing, "", escaped.ToString()))
+    End Sub
+
+    <Test>
     Public Sub AMissingManualFolderIsReported()
         Dim main = StartSelected()
         ' The stand-in Caucasus has no Doc folder.
