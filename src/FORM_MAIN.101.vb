@@ -50,7 +50,7 @@ Partial Public Class FORM_MAIN
         SELECTED_BUILDVERSION_NOW_PARAMS = SLOT09_PARAMS
 
         ' "Not Detected" cannot be parsed as a version, so the launcher check is skipped. The
-        ' launcher item then keeps whatever visibility it already had.
+        ' launcher item is then hidden.
         If Not (SELECTED_BUILDVERSION_NOW = "Not Detected") Then
 
             '---------- ADD RELEASE LAUNCHER OPTION FUNCTION
@@ -89,6 +89,8 @@ Partial Public Class FORM_MAIN
                 MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
             End If
 
+        Else
+            MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
         End If
 
         ' This runs before the button test, so the local source check happens on every mouse
@@ -165,7 +167,7 @@ Partial Public Class FORM_MAIN
                         MASTER_BUILD_MENU_BUILD_SELECT()
 
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message)
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
@@ -216,7 +218,7 @@ Partial Public Class FORM_MAIN
 
                     Catch ex As Exception
 
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
