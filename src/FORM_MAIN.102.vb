@@ -89,6 +89,8 @@ Partial Public Class FORM_MAIN
             Else
                 MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
             End If
+        Else
+            MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
         End If
         ' Runs for both buttons, before the menu is shown or a build is selected.
         MASTER_BUILD_MENU_LOCAL_SOURCE_CHECK()
@@ -136,17 +138,17 @@ Partial Public Class FORM_MAIN
             ' Cursor.Position is in screen coordinates, which is what Show expects here.
             MASTER_BUILD_MENU.Show(Cursor.Position)
         ElseIf e.Button = MouseButtons.Left Then
-            ' All six threads must already exist, because Or evaluates every IsAlive call. The
-            ' build is selected directly when T1 is not running or any of T2 to T6 is running. The
-            ' abort branch is reached only when T1 is running and T2 to T6 are all stopped.
-            If T1.IsAlive = False Or T2.IsAlive = True Or T3.IsAlive = True Or T4.IsAlive = True Or T5.IsAlive = True Or T6.IsAlive = True Then
+            ' All six threads must already exist, because And evaluates every IsAlive call. The
+            ' build is selected directly when none of T1 to T6 is running. The abort branch is
+            ' reached when any of T1 to T6 is running.
+            If T1.IsAlive = False And T2.IsAlive = False And T3.IsAlive = False And T4.IsAlive = False And T5.IsAlive = False And T6.IsAlive = False Then
                 ' DirectoryExists returns False for an empty or unset path, so an unconfigured
                 ' slot is logged and skipped rather than selected.
                 If My.Computer.FileSystem.DirectoryExists(MASTER_BUILD_SELECTION_SIM_PATH) Then
                     Try
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message)
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
@@ -183,7 +185,7 @@ Partial Public Class FORM_MAIN
                     Catch ex As Exception
                         ' The "- SWITCH" suffix tells this failure apart from the one in the
                         ' branch with no active scan.
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
