@@ -43,7 +43,7 @@ Partial Public Class FORM_MAIN
         SELECTED_MODELVIEWER_NOW = SLOT11_MODELVIEWER
         SELECTED_BUILDVERSION_NOW_PARAMS = SLOT11_PARAMS
         ' The check is skipped only for the exact text "Not Detected". In that case the embedded
-        ' launcher item keeps whatever visibility the last slot checked left it with.
+        ' launcher item is hidden.
         If Not SELECTED_BUILDVERSION_NOW = "Not Detected" Then
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & CURRENT_SLOT_NAME & " Start Current Version Revision Check Test:")
             Dim versionText As Object = SELECTED_BUILDVERSION_NOW
@@ -70,6 +70,8 @@ Partial Public Class FORM_MAIN
             Else
                 MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
             End If
+        Else
+            MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
         End If
         ' Runs before the button test, so it applies to both right and left clicks.
         MASTER_BUILD_MENU_LOCAL_SOURCE_CHECK()
@@ -130,9 +132,9 @@ Partial Public Class FORM_MAIN
                     Try
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        ' Every failure inside the build select is logged as an unconfigured path,
-                        ' whatever the real cause.
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
+                        ' A failure inside the build select is logged with its own message, so the
+                        ' real cause is shown.
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message)
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
@@ -167,7 +169,7 @@ Partial Public Class FORM_MAIN
                     Try
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
