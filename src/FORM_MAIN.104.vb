@@ -37,8 +37,8 @@ Partial Public Class FORM_MAIN
         SELECTED_BUILDVERSION_NOW = SLOT12_BUILDVERSION
         SELECTED_MODELVIEWER_NOW = SLOT12_MODELVIEWER
         SELECTED_BUILDVERSION_NOW_PARAMS = SLOT12_PARAMS
-        ' The embedded launcher check is skipped when no version was detected, so the launcher
-        ' item keeps whatever visibility it already had.
+        ' The embedded launcher check is skipped when no version was detected, and the launcher
+        ' item is hidden.
         If Not SELECTED_BUILDVERSION_NOW = "Not Detected" Then
             'CHECK SIM LAUNCHER AVAILABLE
             HOME_LOG_TEXTBOX.AppendText((Environment.NewLine & CUR_DATE) & TIME & CAT_SCN & CURRENT_SLOT_NAME & " Start Current Version Revision Check Test:")
@@ -77,6 +77,8 @@ Partial Public Class FORM_MAIN
                     MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
             End Select
 
+        Else
+            MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
         End If
 
         ' Runs for both mouse buttons, after the selection globals are set.
@@ -129,19 +131,19 @@ Partial Public Class FORM_MAIN
             ' the slot flag back while the menu is visible.
             MASTER_BUILD_MENU.Show(Cursor.Position)
         ElseIf e.Button = MouseButtons.Left Then
-            ' Or does not short-circuit, so all six IsAlive calls are made. The else branch runs
-            ' only when T1 is alive and T2 to T6 are all not alive.
-            If T1.IsAlive = False Or T2.IsAlive = True Or T3.IsAlive = True Or T4.IsAlive = True Or T5.IsAlive = True Or T6.IsAlive = True Then
+            ' And does not short-circuit, so all six IsAlive calls are made. The else branch runs
+            ' when any of T1 to T6 is alive.
+            If T1.IsAlive = False And T2.IsAlive = False And T3.IsAlive = False And T4.IsAlive = False And T5.IsAlive = False And T6.IsAlive = False Then
                 ' DirectoryExists returns False for an empty or missing path, so an unset slot
                 ' only logs a warning.
                 If My.Computer.FileSystem.DirectoryExists(MASTER_BUILD_SELECTION_SIM_PATH) Then
 
                     Try
-                        ' Any exception from the selection is logged as the same "not configured"
-                        ' warning.
+                        ' Any exception from the selection is logged as a warning with its
+                        ' message.
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText((Environment.NewLine & CUR_DATE) & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
+                        HOME_LOG_TEXTBOX.AppendText((Environment.NewLine & CUR_DATE) & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message)
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText((Environment.NewLine & CUR_DATE) & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
@@ -167,7 +169,7 @@ Partial Public Class FORM_MAIN
                     Catch ex As Exception
                         ' The "- SWITCH" suffix tells this path, taken after aborting scans, apart
                         ' from the direct one.
-                        HOME_LOG_TEXTBOX.AppendText((Environment.NewLine & CUR_DATE) & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        HOME_LOG_TEXTBOX.AppendText((Environment.NewLine & CUR_DATE) & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText((Environment.NewLine & CUR_DATE) & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
