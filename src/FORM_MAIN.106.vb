@@ -7,8 +7,8 @@ Partial Public Class FORM_MAIN
     Inherits MetroSet_UI.Forms.MetroSetForm
 
     ''' <summary>
-    ''' Prompts for the selected slot's Saved Games path, turns an empty answer into the unset
-    ''' marker, then stores, saves and rescans. The twelve branches differ only in slot number and
+    ''' Prompts for the selected slot's Saved Games path, keeps the current value on an empty answer
+    ''' (the unset marker when unset), then stores, saves and rescans. The twelve branches differ only in slot number and
     ''' must be kept in step.
     ''' </summary>
     Private Sub MASTER_BUILD_MENU_PROFILE_PATH_MANUAL_Click(sender As Object, e As EventArgs) Handles MASTER_BUILD_MENU_PROFILE_PATH_MANUAL.Click
@@ -20,11 +20,11 @@ Partial Public Class FORM_MAIN
             If SLOT1_SGPATH = "Not Configured" Then
                 SLOT1_SGPATH = InputBox("Enter a Saved Games Path For Slot #1", "Slot #1 Saved Games Path Alternate Entry", "Not Configured") ' Gathers Path For User's Profile Items
             Else
-                SLOT1_SGPATH = InputBox("Enter a Saved Games Path For Slot #1", "Slot #1 Saved Games Path Altername Entry", SLOT1_SGPATH) ' Gathers Path For User's Profile Items
+                SLOT1_SGPATH = PATH_OR_CURRENT(InputBox("Enter a Saved Games Path For Slot #1", "Slot #1 Saved Games Path Altername Entry", SLOT1_SGPATH), SLOT1_SGPATH) ' Gathers Path For User's Profile Items
             End If
 
             ' InputBox returns "" both when the box is emptied and when Cancel is pressed. Either
-            ' action therefore resets the slot to unset rather than keeping the old path.
+            ' action therefore keeps a configured path, and leaves an unset slot unset.
             If SLOT1_SGPATH = "" Then
                 SLOT1_SGPATH = "Not Configured"
             End If
@@ -36,7 +36,7 @@ Partial Public Class FORM_MAIN
             If SLOT2_SGPATH = "Not Configured" Then
                 SLOT2_SGPATH = InputBox("Enter a Saved Games Path For Slot #2", "Slot #2 Saved Games Path Alternate Entry", "Not Configured") ' Gathers Path For User's Profile Items
             Else
-                SLOT2_SGPATH = InputBox("Enter a Saved Games Path For Slot #2", "Slot #2 Saved Games Path Altername Entry", SLOT2_SGPATH) ' Gathers Path For User's Profile Items
+                SLOT2_SGPATH = PATH_OR_CURRENT(InputBox("Enter a Saved Games Path For Slot #2", "Slot #2 Saved Games Path Altername Entry", SLOT2_SGPATH), SLOT2_SGPATH) ' Gathers Path For User's Profile Items
             End If
 
             If SLOT2_SGPATH = "" Then
@@ -49,7 +49,7 @@ Partial Public Class FORM_MAIN
             If SLOT3_SGPATH = "Not Configured" Then
                 SLOT3_SGPATH = InputBox("Enter a Saved Games Path For Slot #3", "Slot #3 Saved Games Path Alternate Entry", "Not Configured") ' Gathers Path For User's Profile Items
             Else
-                SLOT3_SGPATH = InputBox("Enter a Saved Games Path For Slot #3", "Slot #3 Saved Games Path Altername Entry", SLOT3_SGPATH) ' Gathers Path For User's Profile Items
+                SLOT3_SGPATH = PATH_OR_CURRENT(InputBox("Enter a Saved Games Path For Slot #3", "Slot #3 Saved Games Path Altername Entry", SLOT3_SGPATH), SLOT3_SGPATH) ' Gathers Path For User's Profile Items
             End If
 
             If SLOT3_SGPATH = "" Then
@@ -62,7 +62,7 @@ Partial Public Class FORM_MAIN
             If SLOT4_SGPATH = "Not Configured" Then
                 SLOT4_SGPATH = InputBox("Enter a Saved Games Path For Slot #4", "Slot #4 Saved Games Path Alternate Entry", "Not Configured") ' Gathers Path For User's Profile Items
             Else
-                SLOT4_SGPATH = InputBox("Enter a Saved Games Path For Slot #4", "Slot #4 Saved Games Path Altername Entry", SLOT4_SGPATH) ' Gathers Path For User's Profile Items
+                SLOT4_SGPATH = PATH_OR_CURRENT(InputBox("Enter a Saved Games Path For Slot #4", "Slot #4 Saved Games Path Altername Entry", SLOT4_SGPATH), SLOT4_SGPATH) ' Gathers Path For User's Profile Items
             End If
 
             If SLOT4_SGPATH = "" Then
@@ -75,7 +75,7 @@ Partial Public Class FORM_MAIN
             If SLOT5_SGPATH = "Not Configured" Then
                 SLOT5_SGPATH = InputBox("Enter a Saved Games Path For Slot #5", "Slot #5 Saved Games Path Alternate Entry", "Not Configured") ' Gathers Path For User's Profile Items
             Else
-                SLOT5_SGPATH = InputBox("Enter a Saved Games Path For Slot #5", "Slot #5 Saved Games Path Altername Entry", SLOT5_SGPATH) ' Gathers Path For User's Profile Items
+                SLOT5_SGPATH = PATH_OR_CURRENT(InputBox("Enter a Saved Games Path For Slot #5", "Slot #5 Saved Games Path Altername Entry", SLOT5_SGPATH), SLOT5_SGPATH) ' Gathers Path For User's Profile Items
             End If
 
             If SLOT5_SGPATH = "" Then
@@ -88,7 +88,7 @@ Partial Public Class FORM_MAIN
             If SLOT6_SGPATH = "Not Configured" Then
                 SLOT6_SGPATH = InputBox("Enter a Saved Games Path For Slot #6", "Slot #6 Saved Games Path Alternate Entry", "Not Configured") ' Gathers Path For User's Profile Items
             Else
-                SLOT6_SGPATH = InputBox("Enter a Saved Games Path For Slot #6", "Slot #6 Saved Games Path Altername Entry", SLOT6_SGPATH) ' Gathers Path For User's Profile Items
+                SLOT6_SGPATH = PATH_OR_CURRENT(InputBox("Enter a Saved Games Path For Slot #6", "Slot #6 Saved Games Path Altername Entry", SLOT6_SGPATH), SLOT6_SGPATH) ' Gathers Path For User's Profile Items
             End If
 
             If SLOT6_SGPATH = "" Then
@@ -101,7 +101,7 @@ Partial Public Class FORM_MAIN
             If SLOT7_SGPATH = "Not Configured" Then
                 SLOT7_SGPATH = InputBox("Enter a Saved Games Path For Slot #7", "Slot #7 Saved Games Path Alternate Entry", "Not Configured") ' Gathers Path For User's Profile Items
             Else
-                SLOT7_SGPATH = InputBox("Enter a Saved Games Path For Slot #7", "Slot #7 Saved Games Path Altername Entry", SLOT7_SGPATH) ' Gathers Path For User's Profile Items
+                SLOT7_SGPATH = PATH_OR_CURRENT(InputBox("Enter a Saved Games Path For Slot #7", "Slot #7 Saved Games Path Altername Entry", SLOT7_SGPATH), SLOT7_SGPATH) ' Gathers Path For User's Profile Items
             End If
 
             If SLOT7_SGPATH = "" Then
@@ -114,7 +114,7 @@ Partial Public Class FORM_MAIN
             If SLOT8_SGPATH = "Not Configured" Then
                 SLOT8_SGPATH = InputBox("Enter a Saved Games Path For Slot #8", "Slot #8 Saved Games Path Alternate Entry", "Not Configured") ' Gathers Path For User's Profile Items
             Else
-                SLOT8_SGPATH = InputBox("Enter a Saved Games Path For Slot #8", "Slot #8 Saved Games Path Altername Entry", SLOT8_SGPATH) ' Gathers Path For User's Profile Items
+                SLOT8_SGPATH = PATH_OR_CURRENT(InputBox("Enter a Saved Games Path For Slot #8", "Slot #8 Saved Games Path Altername Entry", SLOT8_SGPATH), SLOT8_SGPATH) ' Gathers Path For User's Profile Items
             End If
 
             If SLOT8_SGPATH = "" Then
@@ -127,7 +127,7 @@ Partial Public Class FORM_MAIN
             If SLOT9_SGPATH = "Not Configured" Then
                 SLOT9_SGPATH = InputBox("Enter a Saved Games Path For Slot #9", "Slot #9 Saved Games Path Alternate Entry", "Not Configured") ' Gathers Path For User's Profile Items
             Else
-                SLOT9_SGPATH = InputBox("Enter a Saved Games Path For Slot #9", "Slot #9 Saved Games Path Altername Entry", SLOT9_SGPATH) ' Gathers Path For User's Profile Items
+                SLOT9_SGPATH = PATH_OR_CURRENT(InputBox("Enter a Saved Games Path For Slot #9", "Slot #9 Saved Games Path Altername Entry", SLOT9_SGPATH), SLOT9_SGPATH) ' Gathers Path For User's Profile Items
             End If
 
             If SLOT9_SGPATH = "" Then
@@ -140,7 +140,7 @@ Partial Public Class FORM_MAIN
             If SLOT10_SGPATH = "Not Configured" Then
                 SLOT10_SGPATH = InputBox("Enter a Saved Games Path For Slot #10", "Slot #10 Saved Games Path Alternate Entry", "Not Configured") ' Gathers Path For User's Profile Items
             Else
-                SLOT10_SGPATH = InputBox("Enter a Saved Games Path For Slot #10", "Slot #10 Saved Games Path Altername Entry", SLOT10_SGPATH) ' Gathers Path For User's Profile Items
+                SLOT10_SGPATH = PATH_OR_CURRENT(InputBox("Enter a Saved Games Path For Slot #10", "Slot #10 Saved Games Path Altername Entry", SLOT10_SGPATH), SLOT10_SGPATH) ' Gathers Path For User's Profile Items
             End If
 
             If SLOT10_SGPATH = "" Then
@@ -153,7 +153,7 @@ Partial Public Class FORM_MAIN
             If SLOT11_SGPATH = "Not Configured" Then
                 SLOT11_SGPATH = InputBox("Enter a Saved Games Path For Slot #11", "Slot #11 Saved Games Path Alternate Entry", "Not Configured") ' Gathers Path For User's Profile Items
             Else
-                SLOT11_SGPATH = InputBox("Enter a Saved Games Path For Slot #11", "Slot #11 Saved Games Path Altername Entry", SLOT11_SGPATH) ' Gathers Path For User's Profile Items
+                SLOT11_SGPATH = PATH_OR_CURRENT(InputBox("Enter a Saved Games Path For Slot #11", "Slot #11 Saved Games Path Altername Entry", SLOT11_SGPATH), SLOT11_SGPATH) ' Gathers Path For User's Profile Items
             End If
 
             If SLOT11_SGPATH = "" Then
@@ -166,7 +166,7 @@ Partial Public Class FORM_MAIN
             If SLOT12_SGPATH = "Not Configured" Then
                 SLOT12_SGPATH = InputBox("Enter a Saved Games Path For Slot #12", "Slot #12 Saved Games Path Alternate Entry", "Not Configured") ' Gathers Path For User's Profile Items
             Else
-                SLOT12_SGPATH = InputBox("Enter a Saved Games Path For Slot #12", "Slot #12 Saved Games Path Altername Entry", SLOT12_SGPATH) ' Gathers Path For User's Profile Items
+                SLOT12_SGPATH = PATH_OR_CURRENT(InputBox("Enter a Saved Games Path For Slot #12", "Slot #12 Saved Games Path Altername Entry", SLOT12_SGPATH), SLOT12_SGPATH) ' Gathers Path For User's Profile Items
             End If
 
             If SLOT12_SGPATH = "" Then
@@ -301,6 +301,16 @@ Partial Public Class FORM_MAIN
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Returns the prompt's answer, or the current value when the answer is empty.
+    ''' </summary>
+    Private Function PATH_OR_CURRENT(ANSWER As String, CURRENT As String) As String
+        If ANSWER = "" Then
+            Return CURRENT
+        End If
+        Return ANSWER
+    End Function
 
 
 End Class
