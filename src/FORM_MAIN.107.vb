@@ -135,7 +135,7 @@ Partial Public Class FORM_MAIN
         End If
         ' While the branch field still shows its placeholder, no update starts and only a warning
         ' is logged.
-        If MASTER_BUILD_MENU_UPDATE_CUSTOM_BRANCH.Text <> "<Enter A Branch Name>" Then
+        If MASTER_BUILD_MENU_UPDATE_CUSTOM_BRANCH.Text <> "<Enter A Branch Name>" AndAlso MASTER_BUILD_MENU_UPDATE_CUSTOM_BRANCH.TextLength <> 0 Then
             If MASTER_BUILD_MENU_UPDATE_CUSTOM_VERSION.Text <> "<Enter A Version #>" Then
                 If ADV_UPD_OPTIONS_UPDATER_SILENT.Switched Then
                     ' The argument takes the form "<version>@<branch>". For example, version
