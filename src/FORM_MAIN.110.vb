@@ -124,6 +124,8 @@ Partial Public Class FORM_MAIN
             MASTER_PRESET_MENU_NAME = MASTER_PRESET_MENU_DEFAULT_NAME
         End If
 
+        Dim MASTER_PRESET_MENU_PREVIOUS_NAME As String = MASTER_PRESET_MENU_NAME
+
         ' An untouched name is offered the default as its prefill. A custom name is offered
         ' itself, so editing starts from what the user already has.
         If MASTER_PRESET_MENU_NAME = MASTER_PRESET_MENU_DEFAULT_NAME Then
@@ -148,10 +150,10 @@ Partial Public Class FORM_MAIN
 
         End If
 
-        ' InputBox returns "" on Cancel or on empty input. This check turns both into the default
-        ' name, so cancelling the prompt resets a custom name.
+        ' InputBox returns "" on Cancel or on empty input. This check turns both back into the
+        ' name held before the prompt, so cancelling the prompt keeps a custom name.
         If MASTER_PRESET_MENU_NAME = "" Then
-            MASTER_PRESET_MENU_NAME = MASTER_PRESET_MENU_DEFAULT_NAME
+            MASTER_PRESET_MENU_NAME = MASTER_PRESET_MENU_PREVIOUS_NAME
         End If
 
 
