@@ -59,9 +59,15 @@ Partial Public Class FORM_MAIN
                     Thread.Sleep(1000)
                     My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Preset01\Options.lua", SELECTED_SAVEGPATH & "\Config\" & "Options.lua")
                 Catch ex As Exception
-                    ' This catch only logs. If the first move succeeded and the second failed, the
-                    ' live file stays in Presets\Default and Config holds no Options.lua, because
-                    ' nothing is moved back.
+                    ' If the first move succeeded and the second failed, Config holds no
+                    ' Options.lua, so the live file parked in Presets\Default is moved back.
+                    If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
+                        Try
+                            My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
+                        Catch ex2 As Exception
+                            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
+                        End Try
+                    End If
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Preset #1 File")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Using Default Preset")
                 End Try
@@ -95,6 +101,13 @@ Partial Public Class FORM_MAIN
                     Thread.Sleep(1000)
                     My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Preset02\Options.lua", SELECTED_SAVEGPATH & "\Config\" & "Options.lua")
                 Catch ex As Exception
+                    If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
+                        Try
+                            My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
+                        Catch ex2 As Exception
+                            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
+                        End Try
+                    End If
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Preset #2 File")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Using Default Preset")
                 End Try
@@ -126,6 +139,13 @@ Partial Public Class FORM_MAIN
                     Thread.Sleep(1000)
                     My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Preset03\Options.lua", SELECTED_SAVEGPATH & "\Config\" & "Options.lua")
                 Catch ex As Exception
+                    If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
+                        Try
+                            My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
+                        Catch ex2 As Exception
+                            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
+                        End Try
+                    End If
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Preset #3 File")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Using Default Preset")
                 End Try
@@ -157,6 +177,13 @@ Partial Public Class FORM_MAIN
                     Thread.Sleep(1000)
                     My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Preset04\Options.lua", SELECTED_SAVEGPATH & "\Config\" & "Options.lua")
                 Catch ex As Exception
+                    If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
+                        Try
+                            My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
+                        Catch ex2 As Exception
+                            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
+                        End Try
+                    End If
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Preset #4 File")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Using Default Preset")
                 End Try
@@ -188,6 +215,13 @@ Partial Public Class FORM_MAIN
                     Thread.Sleep(1000)
                     My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Preset05\Options.lua", SELECTED_SAVEGPATH & "\Config\" & "Options.lua")
                 Catch ex As Exception
+                    If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
+                        Try
+                            My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
+                        Catch ex2 As Exception
+                            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
+                        End Try
+                    End If
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Preset #5 File")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Using Default Preset")
                 End Try
@@ -221,6 +255,13 @@ Partial Public Class FORM_MAIN
                     Thread.Sleep(1000)
                     My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\PresetVR\Options.lua", SELECTED_SAVEGPATH & "\Config\" & "Options.lua")
                 Catch ex As Exception
+                    If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
+                        Try
+                            My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
+                        Catch ex2 As Exception
+                            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
+                        End Try
+                    End If
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Preset VR File")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Using Default Preset")
                 End Try
