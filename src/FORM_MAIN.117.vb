@@ -97,7 +97,7 @@ Partial Public Class FORM_MAIN
 
 
             ' Failures in the clean-up, the temp write or the detail scan are caught here and
-            ' logged nowhere. Only a failed read of logbook.lua reaches the outer handler that
+            ' logged as warnings. Only a failed read of logbook.lua reaches the outer handler that
             ' writes the warning and the placeholder labels.
             Try
                 'SEARCHES THROUGH *.lua FILE AND CLEANS UP BAD ENTRIES
@@ -118,11 +118,11 @@ Partial Public Class FORM_MAIN
                     LOGBOOK_SCAN_DETAILS()
 
                 Catch ex As Exception
-
+                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Scan logbook.lua Details: " & ex.Message)
                 End Try
 
             Catch ex As Exception
-
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Clean Up or Write logbook_temp.lua File: " & ex.Message)
             End Try
 
 
