@@ -20,18 +20,25 @@ Partial Public Class FORM_MAIN
         FILE_DIALOG_MAIN.Filter = "ED Config Files|*.lua"
         If FILE_DIALOG_MAIN.ShowDialog() = DialogResult.OK Then
             GAME_OPTIONS_EDITOR_USER_SELECTED_FILE = FILE_DIALOG_MAIN.FileName
+        Else
+            FILE_DIALOG_MAIN.FileName = ""
+            FILE_DIALOG_MAIN.Filter = ""
+            Exit Sub
         End If
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Checking User Loaded Server Settings File")
 
-        ' A cancelled dialog leaves the earlier selection in place, so this check and the import
-        ' use the last picked file.
+        ' A cancelled dialog ends the import above, so this check and the import
+        ' use the file just picked.
         If My.Computer.FileSystem.FileExists(GAME_OPTIONS_EDITOR_USER_SELECTED_FILE) Then
             SERVER_OPTIONS_EDITOR_SERVERSCANFILE_IMPORT = GAME_OPTIONS_EDITOR_USER_SELECTED_FILE
         Else
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to read User Loaded Preset")
+            FILE_DIALOG_MAIN.FileName = ""
+            FILE_DIALOG_MAIN.Filter = ""
+            Exit Sub
         End If
         Try
-            ' Runs even when the existence check failed. Any exception is logged as a parse
+            ' Runs only when the existence check passed. Any exception is logged as a parse
             ' failure instead of reaching the user.
             SERVER_OPTIONS_EDITOR_SCAN_IMPORT()
         Catch ex As Exception
