@@ -66,7 +66,7 @@ Partial Public Class FORM_MAIN
                         ' Reached when SearchFile or one of the string steps throws. The scan then
                         ' continues with the description.
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Read Server Name")
-                        SERVER_OPTIONS_EDITOR_NAME = "UNREAD"
+                        SERVER_OPTIONS_EDITOR_NAME_IMPORT = "UNREAD"
                     End Try
                 Catch ex As Exception
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Read Server Name")
@@ -92,7 +92,7 @@ Partial Public Class FORM_MAIN
                         SERVER_OPTIONS_EDITOR_DESC_IMPORT = SERVER_OPTIONS_EDITOR_DESC_IMPORT.Replace(",", "")
                     Catch ex As Exception
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Read Server Description")
-                        SERVER_OPTIONS_EDITOR_DESC = "UNREAD"
+                        SERVER_OPTIONS_EDITOR_DESC_IMPORT = "UNREAD"
                     End Try
                 Catch ex As Exception
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Read Server Description")
