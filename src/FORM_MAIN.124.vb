@@ -29,9 +29,15 @@ Partial Public Class FORM_MAIN
         Try
             ' Each *_NEW is built by replacing the old value inside that option's raw line with
             ' the control's value. String.Replace changes every occurrence, so the old value must
-            ' appear in the raw line only where the value sits. An empty old value makes Replace
-            ' throw, so the catch leaves NAME_NEW at whatever it held before this call.
-            SERVER_OPTIONS_EDITOR_NAME_NEW = SERVER_OPTIONS_EDITOR_NAME_RAW.Replace(SERVER_OPTIONS_EDITOR_NAME_OLD, SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text)
+            ' appear in the raw line only where the value sits; the name and password replace only
+            ' the last occurrence, which is the value, so a value that also occurs in the key
+            ' leaves the key intact. With no old name a whole line is built, as for the
+            ' description below.
+            If SERVER_OPTIONS_EDITOR_NAME_OLD = "" Then
+                SERVER_OPTIONS_EDITOR_NAME_NEW = "    [""name""] = """ & SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text & ""","
+            Else
+                SERVER_OPTIONS_EDITOR_NAME_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_NAME_RAW, SERVER_OPTIONS_EDITOR_NAME_OLD, SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text)
+            End If
         Catch ex As Exception
 
         End Try
@@ -54,7 +60,7 @@ Partial Public Class FORM_MAIN
                 ' built rather than using Replace.
                 SERVER_OPTIONS_EDITOR_PASS_NEW = "    [""password""] = """ & SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text & ""","
             Else
-                SERVER_OPTIONS_EDITOR_PASS_NEW = SERVER_OPTIONS_EDITOR_PASS_RAW.Replace(SERVER_OPTIONS_EDITOR_PASS_OLD, SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text)
+                SERVER_OPTIONS_EDITOR_PASS_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_PASS_RAW, SERVER_OPTIONS_EDITOR_PASS_OLD, SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text)
             End If
 
         Catch ex As Exception
@@ -748,5 +754,11 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Preset has Unsaved changes, Discarding")
         End If
     End Sub
+
+    Private Function REPLACE_LAST_VALUE(ByVal RAW As String, ByVal OLD As String, ByVal NEW_VALUE As String) As String
+        Dim POS As Integer = RAW.LastIndexOf(OLD, StringComparison.Ordinal)
+        If POS < 0 Then Return RAW
+        Return RAW.Remove(POS, OLD.Length).Insert(POS, NEW_VALUE)
+    End Function
 
 End Class
