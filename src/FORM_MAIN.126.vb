@@ -6,6 +6,8 @@ Partial Public Class FORM_MAIN
 
     Friend WithEvents SERVER_SETTINGS_GENERATE_DEFAULT_TEXTBOX As TextBox
 
+    Private PRESET_EDITOR_BACKUP_DONE As Boolean
+
 #Region "Server Options"
 
 #Region "Backup"
@@ -118,15 +120,17 @@ Partial Public Class FORM_MAIN
     End Sub
 
     Private Sub PRESET_EDITOR_BACKUP()
+        PRESET_EDITOR_BACKUP_DONE = False
         Try
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Backing up old Options.lua")
 
             Dim PRESET_EDITOR_IMPORTFILE = "Options.lua"
             PRESET_EDITOR_IMPORTFILE = PRESET_EDITOR_IMPORTFILE.Replace(".lua", "_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & ".lua")
-            ' Failures are caught and only logged as a warning, so in
-            ' GENERATE_PRESET_SETTINGS_FILE the delete that follows still runs even when this copy
+            ' Failures are caught and only logged as a warning; GENERATE_PRESET_SETTINGS_FILE
+            ' checks PRESET_EDITOR_BACKUP_DONE and skips the delete and rewrite when this copy
             ' did not succeed.
             FileCopy(GAME_OPTIONS_EDITOR_EDITORPRESETFILE, GAME_OPTIONS_EDITOR_EDITORPRESETFOLDER & "\" & PRESET_EDITOR_IMPORTFILE)
+            PRESET_EDITOR_BACKUP_DONE = True
 
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Backup old Options.lua")
@@ -185,6 +189,9 @@ Partial Public Class FORM_MAIN
                         If My.Computer.FileSystem.FileExists(GAME_OPTIONS_EDITOR_EDITORPRESETFILE) Then
                             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SAV & "Backing Up Options Settings File")
                             PRESET_EDITOR_BACKUP()
+                            If Not PRESET_EDITOR_BACKUP_DONE Then
+                                Throw New IOException("Options.lua could not be backed up")
+                            End If
                             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SAV & "Deleting Options Settings File")
                             My.Computer.FileSystem.DeleteFile(GAME_OPTIONS_EDITOR_EDITORPRESETFILE)
                         End If
