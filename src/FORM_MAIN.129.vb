@@ -77,6 +77,7 @@ Partial Public Class FORM_MAIN
             GAME_OPTIONS_EDITOR_IMPORT_PRESET_FILE = SELECTED_SAVEGPATH & "\Config\OptionsPresets\Custom1.lua"
         Else
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to read Custom 1.lua")
+            Exit Sub
         End If
         ' The scan and the import each have their own Try block. If the scan throws, the import is
         ' still attempted, and each failure gets its own log line.
@@ -100,6 +101,7 @@ Partial Public Class FORM_MAIN
             GAME_OPTIONS_EDITOR_IMPORT_PRESET_FILE = SELECTED_SAVEGPATH & "\Config\OptionsPresets\Custom2.lua"
         Else
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to read Custom 2.lua")
+            Exit Sub
         End If
         Try
             PRESET_EDITOR_IMPORT_SCAN()
@@ -121,6 +123,7 @@ Partial Public Class FORM_MAIN
             GAME_OPTIONS_EDITOR_IMPORT_PRESET_FILE = SELECTED_SAVEGPATH & "\Config\OptionsPresets\Custom3.lua"
         Else
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to read Custom 3.lua")
+            Exit Sub
         End If
         Try
             PRESET_EDITOR_IMPORT_SCAN()
@@ -148,9 +151,12 @@ Partial Public Class FORM_MAIN
         FILE_DIALOG_MAIN.Filter = "ED Config Files|*.lua"
         If FILE_DIALOG_MAIN.ShowDialog() = Windows.Forms.DialogResult.OK Then
             GAME_OPTIONS_EDITOR_USER_SELECTED_FILE = FILE_DIALOG_MAIN.FileName
+        Else
+            FILE_DIALOG_MAIN.FileName = ""
+            FILE_DIALOG_MAIN.Filter = ""
+            Exit Sub
         End If
-        ' This log line and the steps after it run whether the dialog returned OK or was
-        ' cancelled.
+        ' This log line and the steps after it run only when the dialog returned OK.
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Attempting to Parse User Loaded Preset")
         If My.Computer.FileSystem.FileExists(GAME_OPTIONS_EDITOR_USER_SELECTED_FILE) Then
             GAME_OPTIONS_EDITOR_IMPORT_PRESET_SCAN_FILE = GAME_OPTIONS_EDITOR_USER_SELECTED_FILE
