@@ -200,8 +200,8 @@ Partial Public Class FORM_MAIN
     End Sub
     ''' <summary>
     ''' Performance preset lowers terrain, shadow, mirror and reflection settings but keeps the TEXQ
-    ''' and FSAF combos at HIGH and 16X. After all assignments run, the camera, HUD and audio values
-    ''' end up the same as in the cinema preset.
+    ''' and FSAF combos at HIGH and 16X. After all assignments run, the HUD, audio and most camera
+    ''' values end up the same as in the cinema preset, but the pilot body and head stay off.
     ''' </summary>
     Public Sub PRESET_EDITOR_LOAD_SZ_PERFORMANCE_PRESET()
         Try
@@ -253,9 +253,9 @@ Partial Public Class FORM_MAIN
             OPTIONS_EDITOR_CAMERA_F5VIEW_SWITCH.Switched = True
             OPTIONS_EDITOR_CAMERA_F11VIEW_SWITCH.Switched = True
             OPTIONS_EDITOR_CAMERA_EXTVIEWFX_COMBOBOX.SelectedItem = "FLOATING"
-            OPTIONS_EDITOR_CAMERA_PILOTBODY_SWITCH.Switched = True
+            OPTIONS_EDITOR_CAMERA_PILOTBODY_SWITCH.Switched = False
             OPTIONS_EDITOR_CAMERA_PILOTSTICK_SWITCH.Switched = True
-            OPTIONS_EDITOR_CAMERA_PILOTHEAD_SWITCH.Switched = True
+            OPTIONS_EDITOR_CAMERA_PILOTHEAD_SWITCH.Switched = False
             OPTIONS_EDITOR_CAMERA_CHAT_SWITCH.Switched = False
             OPTIONS_EDITOR_CAMERA_INPUT_SWITCH.Switched = False
             OPTIONS_EDITOR_CAMERA_RTBDA_SWITCH.Switched = False
