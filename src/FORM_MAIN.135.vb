@@ -84,10 +84,11 @@ Partial Public Class FORM_MAIN
 
         GAME_OPTIONS_EDITOR_HEIGHT_NEW = OPTIONS_EDITOR_RENDER_USER_HEIGHT_TEXTBOX.Text
         GAME_OPTIONS_EDITOR_WIDTH_NEW = OPTIONS_EDITOR_RENDER_USER_WIDTH_TEXTBOX.Text
-        ' Both boxes must hold whole-number text, because Convert.ToInt32 throws on anything else.
+        ' Both boxes must hold whole-number text; anything else leaves the previous values in place.
         ' The handler only checks that neither box is empty.
-        Dim RENDER_ASPECT_HEIGHT As Integer = Convert.ToInt32(GAME_OPTIONS_EDITOR_HEIGHT_NEW)
-        Dim RENDER_ASPECT_WIDTH As Integer = Convert.ToInt32(GAME_OPTIONS_EDITOR_WIDTH_NEW)
+        Dim RENDER_ASPECT_HEIGHT As Integer
+        Dim RENDER_ASPECT_WIDTH As Integer
+        If Not Integer.TryParse(GAME_OPTIONS_EDITOR_HEIGHT_NEW, RENDER_ASPECT_HEIGHT) OrElse Not Integer.TryParse(GAME_OPTIONS_EDITOR_WIDTH_NEW, RENDER_ASPECT_WIDTH) Then Exit Sub
         ' Rounded to 13 decimals, 1920/1080 shows as 1.7777777777778.
         GAME_OPTIONS_EDITOR_ASPECT_NEW = Math.Round((GAME_OPTIONS_EDITOR_WIDTH_NEW / GAME_OPTIONS_EDITOR_HEIGHT_NEW), 13)
         OPTIONS_EDITOR_RENDER_USER_ASPECT_TEXTBOX.Text = GAME_OPTIONS_EDITOR_ASPECT_NEW
