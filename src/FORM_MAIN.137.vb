@@ -177,8 +177,8 @@ Partial Public Class FORM_MAIN
     ''' Uses fixed per-mode factors instead of the scale trackbar, which is hidden for DLSS.
     ''' Products stay Double and are not rounded. For example, 1920 x 1080 on Quality shows an input
     ''' of 1267.2 x 712.8. Empty or non-numeric width or height text throws in Convert.ToInt32. The
-    ''' empty Catch then leaves the previous text in place. A mode outside these four that is not
-    ''' Nothing also leaves the text unchanged.
+    ''' Catch then replaces the text with a notice. A mode outside these four that is not
+    ''' Nothing leaves the text unchanged.
     ''' </summary>
     Private Sub CALCULATE_DLSS_RESOLUTIONS()
         Try
@@ -212,11 +212,12 @@ Partial Public Class FORM_MAIN
                 OPTIONS_EDITOR_RENDER_UPSCALING_INPUT_OUTPUT.Text = "Profile Not Selected"
             End If
         Catch ex As Exception
+            OPTIONS_EDITOR_RENDER_UPSCALING_INPUT_OUTPUT.Text = "Width / Height Not Valid"
         End Try
     End Sub
     ''' <summary>
     ''' Builds the input and output text from the scale trackbar percentage and the width and height
-    ''' boxes. Non-numeric size text throws, and the empty Catch leaves the previous text.
+    ''' boxes. Non-numeric size text throws, and the Catch replaces the text with a notice.
     ''' </summary>
     Private Sub CALCULATE_FSR_RESOLUTIONS()
         Try
@@ -245,6 +246,7 @@ Partial Public Class FORM_MAIN
                 OPTIONS_EDITOR_RENDER_UPSCALING_INPUT_OUTPUT.Text = "Profile Scale Factor: " & User_Value_FSR_UPSCALING_RENDER & " | Profile Render Scale: " & User_Value_FSR_UPSCALING_SCALE & "%" & Environment.NewLine & "Input Res: " & User_Value_FSR_IMAGE_RESOLUTION_X & " x " & User_Value_FSR_IMAGE_RESOLUTION_y & ", Output Res: " & User_Value_FSR_UPSCALING_WIDTH & " x " & User_Value_FSR_UPSCALING_HEIGHT
             End If
         Catch ex As Exception
+            OPTIONS_EDITOR_RENDER_UPSCALING_INPUT_OUTPUT.Text = "Width / Height Not Valid"
         End Try
     End Sub
     ''' <summary>
