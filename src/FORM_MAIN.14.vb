@@ -79,7 +79,7 @@ Partial Public Class FORM_MAIN
 
 
                 OPTIONS_EDITOR_HOME_PRESET_HARDWARE_PROFILE_CHART.Series("Preset").IsValueShownAsLabel = False
-                OPTIONS_EDITOR_HOME_PRESET_HARDWARE_PROFILE_CHART.Titles(0).Visible = False
+                If OPTIONS_EDITOR_HOME_PRESET_HARDWARE_PROFILE_CHART.Titles.Count > 0 Then OPTIONS_EDITOR_HOME_PRESET_HARDWARE_PROFILE_CHART.Titles(0).Visible = False
                 OPTIONS_EDITOR_HOME_PRESET_HARDWARE_PROFILE_CHART.Legends(0).Enabled = False
 
                 OPTIONS_EDITOR_HOME_PRESET_HARDWARE_PROFILE_CHART.Legends(0).BackColor = Color.Transparent
@@ -133,7 +133,7 @@ Partial Public Class FORM_MAIN
 
 
                 OPTIONS_EDITOR_HOME_PRESET_HARDWARE_PROFILE_CHART.Series("Preset").IsValueShownAsLabel = False
-                OPTIONS_EDITOR_HOME_PRESET_HARDWARE_PROFILE_CHART.Titles(0).Visible = False
+                If OPTIONS_EDITOR_HOME_PRESET_HARDWARE_PROFILE_CHART.Titles.Count > 0 Then OPTIONS_EDITOR_HOME_PRESET_HARDWARE_PROFILE_CHART.Titles(0).Visible = False
                 OPTIONS_EDITOR_HOME_PRESET_HARDWARE_PROFILE_CHART.Legends(0).Enabled = False
 
                 OPTIONS_EDITOR_HOME_PRESET_HARDWARE_PROFILE_CHART.Legends(0).BackColor = Color.Transparent
