@@ -81,10 +81,12 @@ Partial Public Class FORM_MAIN
             ' gives a negative result and the aircraft counts as supported, while chart 2.8.0
             ' gives a positive one.
             If v2.CompareTo(v1) <= 0 Then
-                ' Image.FromFile keeps icon.png locked for as long as the Image exists. A missing
+                ' icon.png is copied into a new Bitmap and the file is released at once. A missing
                 ' folder, a missing file or an unreadable image lands in the Catch and falls back
                 ' to the default icon.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\" & "AV8BNA" & "\Skins\1\icon.png")
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\" & "AV8BNA" & "\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -196,7 +198,9 @@ Partial Public Class FORM_MAIN
             If v2.CompareTo(v1) <= 0 Then
                 ' The C-101 icon is under Themes rather than Skins. Any failure falls back to the
                 ' default icon.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\" & "C-101" & "\Themes\icon.png")
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\" & "C-101" & "\Themes\icon.png")
+                    ModuleICN = New Bitmap(ICN_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -294,7 +298,9 @@ Partial Public Class FORM_MAIN
             If v2.CompareTo(v1) <= 0 Then
                 ' The F-14 icon sits directly in Skins, not in a numbered subfolder. Any failure
                 ' falls back to the default icon.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\" & "F14" & "\Skins\icon.png")
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\" & "F14" & "\Skins\icon.png")
+                    ModuleICN = New Bitmap(ICN_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
