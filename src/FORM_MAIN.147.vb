@@ -73,9 +73,11 @@ Partial Public Class FORM_MAIN
             ' THE ICON IS READ FROM THE GAME FOLDER ONLY WHEN THE MODULE CAN RUN ON THE BUILD. A
             ' NEWER MODULE ALWAYS GETS THE DEFAULT ICON.
             If VERCOMP <= 0 Then
-                ' IMAGE.FROMFILE THROWS IF THE FILE IS MISSING OR IS NOT A VALID IMAGE. IT ALSO
-                ' KEEPS THE FILE LOCKED FOR AS LONG AS THE IMAGE IS ALIVE.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-15C\Skins\1\icon.png")
+                ' IMAGE.FROMFILE THROWS IF THE FILE IS MISSING OR IS NOT A VALID IMAGE. THE LOADED
+                ' IMAGE IS COPIED INTO A NEW BITMAP AND DISPOSED, SO THE FILE IS RELEASED AT ONCE.
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-15C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -224,7 +226,9 @@ Partial Public Class FORM_MAIN
         '' CHECK FOR ADDITIONAL ICON RESOURCE FROM ED
         Try
             If VERCOMP <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-15E\Skins\1\icon.png")
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-15E\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -353,7 +357,9 @@ Partial Public Class FORM_MAIN
         '' CHECK FOR ADDITIONAL ICON RESOURCE FROM ED
         Try
             If VERCOMP <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-16C\Skins\1\icon.png")
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-16C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -483,7 +489,9 @@ Partial Public Class FORM_MAIN
             If VERCOMP <= 0 Then
                 ' THIS IS ONLY READ WHEN THE MODULE RUNS ON THE BUILD. A MISSING OR BAD FILE FALLS
                 ' TO THE DEFAULT ICON IN THE CATCH.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
