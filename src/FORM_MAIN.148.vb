@@ -43,7 +43,7 @@ Partial Public Class FORM_MAIN
         ModuleID = " HEATBLUR_F-4E"
         ' A relative path with a leading backslash, in the same form as the icon paths joined to
         ' SELECTED_BUILDPATH below.
-        ModulePDFPATH = "\Mods\campaigns\F-4E\Doc"
+        ModulePDFPATH = "\Mods\aircraft\F-4E\Doc"
         ModulePROD_PAGE = "https://www.digitalcombatsimulator.com/en/shop/modules/phantom/"
         ModuleSTEAM_PAGE = "https://store.steampowered.com/app/2518950/DCS_F4E_Phantom_II_by_Heatblur_Simulations/"
         ModuleVID = "https://www.youtube.com/watch?v=O8W5dLtdikc"
@@ -73,7 +73,9 @@ Partial Public Class FORM_MAIN
             If DCS_BUILD_RELEASED <= 0 Then
                 ' A disk icon is only tried when the build is new enough. A missing or unreadable
                 ' file falls into the catch and leaves the default icon.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\Mods\aircraft\F-4E\Theme\icon.png") 'GRABS ICON FROM DIRECTORY
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\Mods\aircraft\F-4E\Theme\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE) 'GRABS ICON FROM DIRECTORY
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON 'USES DEFAULT DCS ICON
             End If
@@ -231,7 +233,9 @@ Partial Public Class FORM_MAIN
         Try
             If DCS_BUILD_RELEASED <= 0 Then
                 ' This icon comes from the DemoMods tree rather than Mods.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-5E\Theme\1\icon.png") 'GRABS ICON FROM DIRECTORY
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-5E\Theme\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE) 'GRABS ICON FROM DIRECTORY
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON 'USES DEFAULT DCS ICON
             End If
@@ -371,9 +375,13 @@ Partial Public Class FORM_MAIN
                 Try
                     ' Tries the remastered icon first, then the original F-5E demo icon. If both
                     ' fail, the outer catch sets the default icon.
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\Mods\aircraft\F-5E 2024\Theme\1\icon.png") 'GRABS ICON FROM DIRECTORY
+                    Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\Mods\aircraft\F-5E 2024\Theme\1\icon.png")
+                        ModuleICN = New Bitmap(ICON_FILE) 'GRABS ICON FROM DIRECTORY
+                    End Using
                 Catch ex As Exception
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-5E\Theme\1\icon.png") 'GRABS ICON FROM DIRECTORY
+                    Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-5E\Theme\1\icon.png")
+                        ModuleICN = New Bitmap(ICON_FILE) 'GRABS ICON FROM DIRECTORY
+                    End Using
                 End Try
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON 'USES DEFAULT DCS ICON
