@@ -53,8 +53,9 @@ Partial Public Class FORM_MAIN
         ' missing or unreadable file falls back to the bundled default instead of throwing.
         Try
             If VERSIONRESULT <= 0 Then
-                ModuleICN =
-                    Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-5E_FC\Theme\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-5E_FC\Theme\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -162,8 +163,9 @@ Partial Public Class FORM_MAIN
         ' the default icon.
         Try
             If VERSIONRESULT <= 0 Then
-                ModuleICN =
-                    Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-86\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-86\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -259,8 +261,9 @@ Partial Public Class FORM_MAIN
         ' be loaded.
         Try
             If VERSIONRESULT <= 0 Then
-                ModuleICN =
-                    Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-86_FC\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-86_FC\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -354,8 +357,9 @@ Partial Public Class FORM_MAIN
         ' be loaded.
         Try
             If VERSIONRESULT <= 0 Then
-                ModuleICN =
-                    Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\JF-17\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\JF-17\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
