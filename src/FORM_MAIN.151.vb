@@ -71,7 +71,9 @@ Partial Public Class FORM_MAIN
             Select Case VERSION_COMPARE
                 Case Is <= 0 ' SELECTED VERSION IS LOWER OR SAME AS CURRENT INSTALLED VERSION (AVAILABLE FOR DOWNLOAD)
                     ' FromFile keeps the icon file open until the Image is disposed.
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-15bis\Skins\1\icon.png")
+                    Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-15bis\Skins\1\icon.png")
+                        ModuleICN = New Bitmap(ICON_FILE)
+                    End Using
                 Case Else ' SELECTED VERSION IS HIGHER THAN CURRENT INSTALLED VERSION (UN-SELECTABLE)
                     ModuleICN = My.Resources.ED_DEFAULT_ICON
             End Select
@@ -190,7 +192,9 @@ Partial Public Class FORM_MAIN
         Try
             Select Case VERSION_COMPARE
                 Case Is <= 0 ' SELECTED VERSION IS LOWER OR SAME AS CURRENT INSTALLED VERSION (AVAILABLE FOR DOWNLOAD)
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-15bis_FC\Skins\1\icon.png")
+                    Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-15bis_FC\Skins\1\icon.png")
+                        ModuleICN = New Bitmap(ICON_FILE)
+                    End Using
                 Case Else ' SELECTED VERSION IS HIGHER THAN CURRENT INSTALLED VERSION (UN-SELECTABLE)
                     ModuleICN = My.Resources.ED_DEFAULT_ICON
             End Select
@@ -295,7 +299,9 @@ Partial Public Class FORM_MAIN
         Try
             Select Case VERSION_COMPARE
                 Case Is <= 0 ' SELECTED VERSION IS LOWER OR SAME AS CURRENT INSTALLED VERSION (AVAILABLE FOR DOWNLOAD)
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-19P\Skins\1\icon.png")
+                    Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-19P\Skins\1\icon.png")
+                        ModuleICN = New Bitmap(ICON_FILE)
+                    End Using
                 Case Else ' SELECTED VERSION IS HIGHER THAN CURRENT INSTALLED VERSION (UN-SELECTABLE)
                     ModuleICN = My.Resources.ED_DEFAULT_ICON
             End Select
@@ -399,7 +405,9 @@ Partial Public Class FORM_MAIN
         Try
             Select Case VERSION_COMPARE
                 Case Is <= 0 ' SELECTED VERSION IS LOWER OR SAME AS CURRENT INSTALLED VERSION (AVAILABLE FOR DOWNLOAD)
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-21bis\Skins\1\icon.png")
+                    Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-21bis\Skins\1\icon.png")
+                        ModuleICN = New Bitmap(ICON_FILE)
+                    End Using
                 Case Else ' SELECTED VERSION IS HIGHER THAN CURRENT INSTALLED VERSION (UN-SELECTABLE)
                     ModuleICN = My.Resources.ED_DEFAULT_ICON
             End Select
