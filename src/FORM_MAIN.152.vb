@@ -55,7 +55,9 @@ Partial Public Class FORM_MAIN
         ' at all.
         Try
             If INST_COMPARE <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-29\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-29\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -156,7 +158,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/e0c/DCS-Su-25-DVD-cover.jpg"
         Try
             If INST_COMPARE <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Su-25A\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Su-25A\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -245,7 +249,9 @@ Partial Public Class FORM_MAIN
             If INST_COMPARE <= 0 Then
                 ' The Su-25T icon is read from Mods rather than DemoMods, unlike the other modules
                 ' in this region.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\Mods\aircraft\Su-25T\Theme\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\Mods\aircraft\Su-25T\Theme\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -305,7 +311,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub MODULES_JETS_SU27_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_JETS_SU27_BUTTON_STEAM.Click, MODULES_JETS_SU27_BUTTON_SHOP.Click, MODULES_JETS_SU27_BUTTON_MAIN.MouseDown, MODULES_JETS_SU27_BUTTON_UNINSTALL.Click, MODULES_JETS_SU27_BUTTON_INSTALL.Click, MODULES_JETS_SU27_BUTTON_MANUALS.Click
         Dim CURR_VERSION As New Version(BUILD)
-        Dim INST_VERSION As New Version()
+        Dim INST_VERSION As New Version(VERSIONS_CHART_JETS_FCS_SU27_VERS)
         Dim INST_COMPARE As Integer = INST_VERSION.CompareTo(CURR_VERSION)
         Dim INST_VERSION_EAOS As New Version(VERSIONS_CHART_JETS_FCS_FCIII_EOSV)
         Dim INST_COMPARE_EAOS As Integer = INST_VERSION_EAOS.CompareTo(CURR_VERSION)
@@ -335,7 +341,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/6b4/DCS-Su-27-DVD-cover-2014_700x1000px.jpg"
         Try
             If INST_COMPARE <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Su-27\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Su-27\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
