@@ -66,8 +66,11 @@ Partial Public Class FORM_MAIN
             ' any load failure such as a missing or unreadable file, the bundled default icon is
             ' used.
             If VERSION_COMPARE = 0 OrElse VERSION_COMPARE < 0 Then
-                ' Image.FromFile keeps the file open until the image is disposed.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FW-190D9\Skins\1\icon.png")
+                ' Image.FromFile keeps the file open until the image is disposed, so a copy is kept
+                ' and the loaded image is released at once.
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FW-190D9\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -165,7 +168,9 @@ Partial Public Class FORM_MAIN
         ' Any failure loading the build icon falls back to the default icon.
         Try
             If VERSION_COMPARE = 0 OrElse VERSION_COMPARE < 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\I-16\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\I-16\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -257,7 +262,9 @@ Partial Public Class FORM_MAIN
         ' Any failure loading the build icon falls back to the default icon.
         Try
             If VERSION_COMPARE = 0 OrElse VERSION_COMPARE < 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MosquitoFBMkVI\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MosquitoFBMkVI\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -349,7 +356,9 @@ Partial Public Class FORM_MAIN
         ' Any failure loading the build icon falls back to the default icon.
         Try
             If VERSION_COMPARE = 0 OrElse VERSION_COMPARE < 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-47D-30\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-47D-30\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
