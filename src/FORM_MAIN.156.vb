@@ -59,7 +59,9 @@ Partial Public Class FORM_MAIN
                 ' Image.FromFile throws if the file is missing or isn't a valid image, and the
                 ' Catch then falls back to the default icon, so ModuleICN is never left unset
                 ' here. The disk is only read when the build supports the module.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Mi-24P\Skins\1\icon_active.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Mi-24P\Skins\1\icon_active.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -168,7 +170,9 @@ Partial Public Class FORM_MAIN
             If VersionComparison1 <= 0 Then
                 ' The icon is read only when the module is supported. A missing or unreadable file
                 ' falls back to the default icon.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Mi-8MTV2\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Mi-8MTV2\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -245,7 +249,7 @@ Partial Public Class FORM_MAIN
         ModuleNAME = "DCS: OH-58D Kiowa"
         ModuleDEV = "Polychop Sims"
         ModuleID = " POLYCHOPSIM_OH58D"
-        ModulePDFPATH = "\Mods\Aircraft\OD-58D\Doc"
+        ModulePDFPATH = "\Mods\Aircraft\OH-58D\Doc"
         ModulePROD_PAGE = "https://www.digitalcombatsimulator.com/en/shop/modules/kiowa/"
         ModuleSTEAM_PAGE = "https://store.steampowered.com/app/2948500/DCS_OH58D_Kiowa_Warrior_by_Polychop_Simulations/"
         ModuleVID = "https://www.youtube.com/watch?v=UPNiJVfNuyw"
@@ -271,7 +275,9 @@ Partial Public Class FORM_MAIN
             If VersionComparison1 <= 0 Then
                 ' Unlike the other modules, this icon path has no "1" folder under Skins. Any
                 ' failure to load it falls back to the default icon.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\OH-58D\Skins\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\OH-58D\Skins\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -374,7 +380,9 @@ Partial Public Class FORM_MAIN
             ' This follows the branch chosen above, so on a 1.5 install the icon depends on the
             ' 1.5 version entry.
             If VersionComparison1 <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\SA342\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\SA342\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
