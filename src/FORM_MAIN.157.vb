@@ -76,7 +76,9 @@ Partial Public Class FORM_MAIN
             If MODULES_THEATER_NORMANDY_BUTTON_MAIN.Text.Contains("• INSTALLED") Then
                 ' Image.FromFile keeps the file open until the image is disposed. A missing or
                 ' unreadable icon throws and falls through to the default icon.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Normandy\Theme\icon.png")
+                Using ICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Normandy\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICN)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -189,7 +191,9 @@ Partial Public Class FORM_MAIN
         ' icon file cannot be loaded.
         Try
             If MODULES_THEATER_PERSIAN_GULF_BUTTON_MAIN.Text.Contains("• INSTALLED") Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\PersianGulf\Theme\icon.png")
+                Using ICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\PersianGulf\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICN)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -290,7 +294,9 @@ Partial Public Class FORM_MAIN
             If MODULES_THEATER_THE_CHANNEL_BUTTON_MAIN.Text.Contains("• INSTALLED") Then
                 ' The path is relative to SELECTED_BUILDPATH. Any exception here leaves the
                 ' default icon in place.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\TheChannel\Theme\icon.png")
+                Using ICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\TheChannel\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICN)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -389,7 +395,9 @@ Partial Public Class FORM_MAIN
         Try
             If MODULES_THEATER_SYRIA_BUTTON_MAIN.Text.Contains("• INSTALLED") Then
                 ' Loaded only when the main button text carries the installed marker.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Syria\Theme\icon.png")
+                Using ICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Syria\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICN)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
