@@ -56,7 +56,9 @@ Partial Public Class FORM_MAIN
         ' returns keeps the file open until it is disposed.
         Try
             If MODULES_THEATER_MARIANAS_MODERN_BUTTON_MAIN.Text.Contains("• INSTALLED") Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\MarianaIslands\Theme\icon.png")
+                Using IconFile As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\MarianaIslands\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(IconFile)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -163,7 +165,9 @@ Partial Public Class FORM_MAIN
             If MODULES_THEATER_FALKLANDS_BUTTON_MAIN.Text.Contains("• INSTALLED") Then
                 ' The folder name must match the one in ModulePDFPATH above, or the icon falls
                 ' back to the default.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Falklands\Theme\icon.png")
+                Using IconFile As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Falklands\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(IconFile)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -252,7 +256,9 @@ Partial Public Class FORM_MAIN
         Try
             If MODULES_THEATER_SINAI_BUTTON_MAIN.Text.Contains("• INSTALLED") Then
                 ' The folder name must match ModulePDFPATH above.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Sinai\Theme\icon.png")
+                Using IconFile As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Sinai\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(IconFile)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -340,7 +346,9 @@ Partial Public Class FORM_MAIN
         Try
             If MODULES_THEATER_KOLA_BUTTON_MAIN.Text.Contains("• INSTALLED") Then
                 ' The folder name must match ModulePDFPATH above.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Kola\Theme\icon.png")
+                Using IconFile As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Kola\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(IconFile)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
