@@ -69,7 +69,9 @@ Partial Public Class FORM_MAIN
             If MODULES_THEATER_AFGHANISTAN_BUTTON_MAIN.Text.Contains("• INSTALLED") Then
                 ' SELECTED_BUILDPATH is joined by plain concatenation with a path that starts with
                 ' a backslash, so it must not end in one.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Afghanistan\Theme\icon.png")
+                Using ICON_FILE = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Afghanistan\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -175,7 +177,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/e6f/k7hyx955w03wy09jlsw2rthah6euibhz/dcs-world-iraq-terrain.jpg"
         Try
             If MODULES_THEATER_IRAQ_BUTTON_MAIN.Text.Contains("• INSTALLED") Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\IRAQ\Theme\icon.png")
+                Using ICON_FILE = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\IRAQ\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -265,7 +269,9 @@ Partial Public Class FORM_MAIN
             ' Unlike the theaters, this icon path is tried whenever the version fits, installed or
             ' not. A missing or unreadable file falls back to the default icon through the Catch.
             If y <= 0 Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\tech\CombinedArms\Skins\1\icon.png")
+                Using ICON_FILE = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\tech\CombinedArms\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -357,7 +363,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/574/DCS_DCS_WWII_Assets_pack_700x1000.jpg"
         Try
             If y <= 0 Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\CoreMods\WWII Units\Theme\icon.png")
+                Using ICON_FILE = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\CoreMods\WWII Units\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
