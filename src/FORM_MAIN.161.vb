@@ -70,7 +70,9 @@ Partial Public Class FORM_MAIN
             ' own icon can therefore show while the NS430 entry still reads "UPDATE REQUIRED".
             Select Case L39_RELEASE <= 0
                 Case True
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\L-39C\Theme\1\icon.png")
+                    Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\L-39C\Theme\1\icon.png")
+                        ModuleICN = New Bitmap(ICN_FILE)
+                    End Using
                 Case False
                     ModuleICN = My.Resources.ED_DEFAULT_ICON
             End Select
@@ -181,7 +183,9 @@ Partial Public Class FORM_MAIN
         Try
             Select Case MI8_RELEASE <= 0
                 Case True
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Mi-8MTV2\Skins\1\icon.png")
+                    Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Mi-8MTV2\Skins\1\icon.png")
+                        ModuleICN = New Bitmap(ICN_FILE)
+                    End Using
                 Case False
                     ModuleICN = My.Resources.ED_DEFAULT_ICON
             End Select
@@ -274,7 +278,9 @@ Partial Public Class FORM_MAIN
         Try
             Select Case C101_RELEASE <= 0
                 Case True
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\C-101\Themes\1\icon.png")
+                    Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\C-101\Themes\1\icon.png")
+                        ModuleICN = New Bitmap(ICN_FILE)
+                    End Using
                 Case False
                     ModuleICN = My.Resources.ED_DEFAULT_ICON
             End Select
@@ -367,7 +373,9 @@ Partial Public Class FORM_MAIN
         Try
             Select Case C101_RELEASE <= 0
                 Case True
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\C-101\Themes\1\icon.png")
+                    Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\C-101\Themes\1\icon.png")
+                        ModuleICN = New Bitmap(ICN_FILE)
+                    End Using
                 Case False
                     ModuleICN = My.Resources.ED_DEFAULT_ICON
             End Select
