@@ -69,7 +69,9 @@ Partial Public Class FORM_MAIN
                 ' The icon is read from the selected install only when the build meets the
                 ' aircraft minimum. Otherwise the built-in icon is used without touching disk.
                 Dim ObjectPbox As Image
-                ObjectPbox = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                    ObjectPbox = New Bitmap(ICON_FILE)
+                End Using
                 ModuleICN = ObjectPbox
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
@@ -199,7 +201,9 @@ Partial Public Class FORM_MAIN
             If DcsBuildRequirementCheck <= 0 Then
                 Dim ObjectPbox As Image
                 ' Both A-10C campaigns read the same skin icon from the install.
-                ObjectPbox = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                    ObjectPbox = New Bitmap(ICON_FILE)
+                End Using
                 ModuleICN = ObjectPbox
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
@@ -304,7 +308,9 @@ Partial Public Class FORM_MAIN
             'The ED Default Icon
             If DcsBuildRequirementCheck <= 0 Then
                 Dim ObjectPbox As Image
-                ObjectPbox = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-51D\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-51D\Skins\1\icon.png")
+                    ObjectPbox = New Bitmap(ICON_FILE)
+                End Using
                 ModuleICN = ObjectPbox
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
