@@ -50,7 +50,9 @@ Partial Public Class FORM_MAIN
             ' The icon is taken from the installed aircraft's skin folder only when the build
             ' supports that aircraft's version. Otherwise the bundled default icon is used.
             If UH1H_RESULT <= 0 Then
-                ModuleICN = Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png")
+                Using ICN_FILE = Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png")
+                    ModuleICN = New Drawing.Bitmap(ICN_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -130,7 +132,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/baf/DCS_Mi-8MTV2_Oilfield_Camp_700x1000.jpg"
         Try 'Module Icon
             If MI8MTV2_RESULT <= 0 Then
-                ModuleICN = Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Mi-8MTV2\Skins\1\icon.png")
+                Using ICN_FILE = Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Mi-8MTV2\Skins\1\icon.png")
+                    ModuleICN = New Drawing.Bitmap(ICN_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -213,7 +217,9 @@ Partial Public Class FORM_MAIN
         Try 'Module Icon
             ' Any supported A-10C version lets the icon load from the A-10C skin folder.
             If A10C_RESULT <= 0 Then
-                ModuleICN = Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                Using ICN_FILE = Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                    ModuleICN = New Drawing.Bitmap(ICN_FILE)
+                End Using
             Else 'In the event an Ugrade is ever required for specfic module functioning
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -302,7 +308,9 @@ Partial Public Class FORM_MAIN
         Try 'Module Icon
             ' The Spitfire icon loads only when the version chosen above is supported by BUILD.
             If SPIT20_RESULT <= 0 Then
-                ModuleICN = Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\SpitfireLFMkIX\Skins\1\icon.png")
+                Using ICN_FILE = Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\SpitfireLFMkIX\Skins\1\icon.png")
+                    ModuleICN = New Drawing.Bitmap(ICN_FILE)
+                End Using
             Else 'In the event an Ugrade is ever required for specfic module functioning
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
