@@ -90,7 +90,9 @@ Partial Public Class FORM_MAIN
             If COMPARE_JETS_VER <= 0 Then
                 ' A missing folder, a missing file or an unreadable image throws here and lands in
                 ' the Catch, so ModuleICN is always set when this block ends.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-15C\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-15C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -213,7 +215,9 @@ Environment.NewLine & "Low altitude navigation training, Learning aerial reconna
             ' The icon comes from the build path only when the chosen aircraft entry is not newer
             ' than the local build. Any load failure falls back to the default icon.
             If COMPARE_JETS_VER <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\L-39C\Theme\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\L-39C\Theme\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -323,7 +327,9 @@ Environment.NewLine & "Low altitude navigation training, Learning aerial reconna
             ' The icon file is read only when the chosen aircraft entry is not newer than the
             ' local build. Read failures fall back to the default icon.
             If COMPARE_JETS_VER <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\M-2000C\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\M-2000C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
