@@ -108,7 +108,9 @@ Partial Public Class FORM_MAIN
             ' The icon in the build folder is only tried when the build is at least the dependency
             ' version. Older builds get the default icon without the disk being read.
             If COMPARE2 <= 0 Then
-                ModuleICN = Bitmap.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\SpitfireLFMkIX\Skins\1\icon.png")
+                Using ICON_FILE As Image = Bitmap.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\SpitfireLFMkIX\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -222,7 +224,9 @@ Partial Public Class FORM_MAIN
             ' A failed load or an older build both end with the default icon, so the info panel
             ' always has an image.
             If COMPARE2 <= 0 Then
-                ModuleICN = Bitmap.FromFile(SELECTED_BUILDPATH & "\DemoMods\tech\CombinedArms\Skins\1\icon.png")
+                Using ICON_FILE As Image = Bitmap.FromFile(SELECTED_BUILDPATH & "\DemoMods\tech\CombinedArms\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -313,8 +317,8 @@ Partial Public Class FORM_MAIN
         ModuleVID = "https://www.youtube.com/watch?v=0HbBvdoyScE"
         ModuleREL = "Release Date: " & VERSIONS_CHART_CPN_P51D_BLUENOSED_DATE & " | Version: " & VERSIONS_CHART_CPN_P51D_BLUENOSED_VERS
         ModuleCAT = "DCS Series | Campaign | WWII Era"
-        ModuleSUM = "Battle of Krasnodar is a story-based campaign that will test your air-to-air and air-to-ground skills in a variety of missions while you confront US forces in the emerging conflict." & Environment.NewLine & Environment.NewLine &
-                    "Your Mig-21bis squadron is tasked to defend the region of Krasnodar from an invasion of UN troops that support the UN resolution for the Independence of Soviet Union provinces. The UN response is moderate; however, the Soviet forces in the region are facing supply problems due to the rapid destabilization of the Soviet Union. The resources are limited, and often the VVS forces suffer lack of support. As a frontline fighter squadron, you will have to move between airbases as the conflict evolves."
+        ModuleSUM = "The Blue Nosed Bastards of Bodney is a WWII campaign by Reflected Sims for the DCS: P-51D Mustang, " &
+                    "flown over the Normandy theater in the skies of Western Europe."
         ModuleMFG = "Eastern Hemisphere | Europe"
         ModuleRLE = "Historical WWII COnflict Region"
         ModulePRO = "1 Unit"
@@ -329,7 +333,9 @@ Partial Public Class FORM_MAIN
             If COMPARE2 <= 0 Then
                 ' Loaded only when the build is at least the P-51D chart version. Any load failure
                 ' falls through to the catch below.
-                ModuleICN = Bitmap.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-51D\Skins\1\icon.png")
+                Using ICON_FILE As Image = Bitmap.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-51D\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
