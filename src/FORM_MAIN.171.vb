@@ -82,9 +82,10 @@ Partial Public Class FORM_MAIN
             If OUTPUT_A10C <= 0 Then
 
                 ' Image.FromFile throws if the file is missing or is not a valid image, and the
-                ' Catch below handles that. The file stays locked for as long as the returned
-                ' image is alive.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                ' Catch below handles that. The file is released once the copy below is made.
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -275,7 +276,9 @@ Partial Public Class FORM_MAIN
             ' version. Read failures fall back to the default icon.
             If OUTPUT_FA18C <= 0 Then
 
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -451,7 +454,9 @@ Partial Public Class FORM_MAIN
             ' version. Read failures fall back to the default icon.
             If OUTPUT_BF109 <= 0 Then
 
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Bf-109K-4\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Bf-109K-4\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
