@@ -59,9 +59,11 @@ Partial Public Class FORM_MAIN
             ' below the installed build. Otherwise the default is used without touching the disk.
             If MODULE_ROTARYWING_BASE_DCS_UH1H <= 0 Then
                 ' Image.FromFile throws on a missing or unreadable file, and the Catch then falls
-                ' back to the default icon. The loaded image keeps the file open until it is
-                ' disposed.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png")
+                ' back to the default icon. The file image is copied and disposed at once, so the
+                ' file is not held open.
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -173,7 +175,9 @@ Partial Public Class FORM_MAIN
             ' The F-86 icon is tried only when the F-86F base version is at or below the installed
             ' build. A missing file falls back to the default in the Catch.
             If MODULE_JETS_BASE_DCS_F86F <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-86\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-86\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -279,7 +283,9 @@ Partial Public Class FORM_MAIN
             ' The icon is tried only when the FA-18C base version is at or below the installed
             ' build.
             If MODULE_JETS_BASE_DCS_F18C <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -387,7 +393,9 @@ Partial Public Class FORM_MAIN
             ' The FA-18C icon is tried only when its base version is at or below the installed
             ' build. Load failures fall back to the default.
             If MODULE_JETS_BASE_DCS_F18C <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
