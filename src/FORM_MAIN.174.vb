@@ -62,8 +62,10 @@ Partial Public Class FORM_MAIN
             ' is at or below BUILD. Otherwise, or when loading fails (missing file or unreadable
             ' image), the bundled default icon is used.
             If F5E_DOWNLOAD <= 0 Then
-                ' Image.FromFile keeps the file open for as long as the image lives.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-5E\Theme\1\icon.png")
+                ' Image.FromFile keeps the file open for as long as the image lives, so a copy is kept.
+                Using fileIcon As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-5E\Theme\1\icon.png")
+                    ModuleICN = New Bitmap(fileIcon)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -197,7 +199,9 @@ Partial Public Class FORM_MAIN
             ' A dependency at or below BUILD loads the installed F-16C skin icon. Any failure
             ' falls back to the default.
             If DEP <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-16C\Skins\1\icon.png")
+                Using fileIcon As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-16C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(fileIcon)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -316,7 +320,9 @@ Partial Public Class FORM_MAIN
             If DEP <= 0 Then
                 ' This icon path has no numbered subfolder, unlike the other campaigns in this
                 ' region.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F14\Skins\icon.png")
+                Using fileIcon As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F14\Skins\icon.png")
+                    ModuleICN = New Bitmap(fileIcon)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -432,7 +438,9 @@ Partial Public Class FORM_MAIN
             ' A dependency at or below BUILD loads the installed F/A-18C skin icon. Any failure
             ' falls back to the default.
             If DEP <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                Using fileIcon As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(fileIcon)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
