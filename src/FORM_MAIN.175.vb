@@ -78,7 +78,9 @@ Partial Public Class FORM_MAIN
         ' build.
         Try
             If JETS_DCS_AV8B_VERSION_CHECK <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AV8BNA\Skins\1\icon.png")
+                Using IconImage As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AV8BNA\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(IconImage)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -184,7 +186,9 @@ Partial Public Class FORM_MAIN
             ' If the icon file is missing or unreadable, the handler falls back to the default
             ' image.
             If JETS_DCS_A10C_VERSION_CHECK <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                Using IconImage As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(IconImage)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -268,7 +272,9 @@ Partial Public Class FORM_MAIN
 
         Try
             If ROTARY_WING_KA50_VERSION_CHECK <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Ka-50\Skins\1\icon.png")
+                Using IconImage As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Ka-50\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(IconImage)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -363,7 +369,9 @@ Partial Public Class FORM_MAIN
             ' If the icon file is missing or unreadable, the handler falls back to the default
             ' image.
             If PROP_DCS_P47D_VERSION_CHECK <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-47D-30\Skins\1\icon.png")
+                Using IconImage As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-47D-30\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(IconImage)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
