@@ -72,7 +72,9 @@ Partial Public Class FORM_MAIN
             ' is within the build. A missing or unreadable file throws and falls back to the
             ' default icon, so ModuleICN always ends up with an image.
             If JETS_DCS_MIG21_ResultCheck <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-21bis\Skins\1\icon.png")
+                Using ICN As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-21bis\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -215,7 +217,9 @@ Partial Public Class FORM_MAIN
             ' The A-10C II skin icon is read only when that aircraft's chart version is within the
             ' build; any load failure falls back to the default icon.
             If JETS_DCS_A10C_II_ResultCheck <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C_2\Skins\1\icon.png")
+                Using ICN As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C_2\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -343,7 +347,9 @@ Partial Public Class FORM_MAIN
             ' The UH-1H skin icon is read only when that aircraft's chart version is within the
             ' build; any load failure falls back to the default icon.
             If ROTARYWING_DCS_UH1H_ResultCheck <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png")
+                Using ICN As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -468,7 +474,9 @@ Partial Public Class FORM_MAIN
             ' The FA-18C skin icon is read only when that aircraft's chart version is within the
             ' build; any load failure falls back to the default icon.
             If JETS_DCS_F18C_ResultCheck <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                Using ICN As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
