@@ -262,7 +262,9 @@ Partial Public Class FORM_MAIN
             If DCS_REQ_VERS11 <= 0 Then
 
                 ' Image.FromFile keeps the file open for as long as the returned image exists.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AV8BNA\Skins\1\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AV8BNA\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
 
             Else
 
@@ -408,7 +410,9 @@ Partial Public Class FORM_MAIN
 
             If DCS_REQ_VERS11 <= 0 Then
 
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
 
             Else
 
