@@ -60,7 +60,9 @@ Partial Public Class FORM_MAIN
             If CORE_VerResult <= 0 Then
                 ' The relative part starts with a backslash, so SELECTED_BUILDPATH is joined
                 ' without a trailing separator. ModulePDFPATH follows the same rule.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -91,6 +93,7 @@ Partial Public Class FORM_MAIN
 
         'RIGHT CLICK MENU
         If MOUSE_BUTTON(e) = MouseButtons.Right Then
+            MODULE_MENU_TRAILER01.Text = "Youtube Video: " & ModuleNAME & " Launch Trailer"
             ' One context menu is shared by all campaigns, so both items are set on every open.
             ' Otherwise the enabled state from the last campaign would carry over.
             If MOD_VerResult <= 0 Then
@@ -202,7 +205,9 @@ Partial Public Class FORM_MAIN
 
         Try
             If CORE_VerResult <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -324,7 +329,9 @@ Partial Public Class FORM_MAIN
         Try
             If CORE_VerResult <= 0 Then
                 ' The Apache icon comes from its own skin folder inside the selected build.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AH-64D\Skins\1\icon.png")
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AH-64D\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
