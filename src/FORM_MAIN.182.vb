@@ -53,9 +53,11 @@ Partial Public Class FORM_MAIN
         ' exception falls back to the bundled default icon.
         Try
             ' The icon is read from the game folder only when the aircraft version is not newer
-            ' than the build. Image.FromFile keeps icon.png locked while the image is alive.
+            ' than the build. The file is copied into a new bitmap so icon.png is not kept locked.
             If AIRCRAFT_RESULT <= 0 Then
-                ModuleICN = Image.FromFile(CStr(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png"))
+                Using ICON_FILE As Image = Image.FromFile(CStr(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png"))
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -155,7 +157,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/a00/0fozwu70ojb3hn8kq093zfkhyj3p82m4/dcs-fa-18c-flaming-sunrise-campaign.jpg"
         Try
             If AIRCRAFT_RESULT <= 0 Then
-                ModuleICN = Image.FromFile(CStr(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png"))
+                Using ICON_FILE As Image = Image.FromFile(CStr(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png"))
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -240,7 +244,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/135/pxaxknqjte79zzin8n6feeaa7hiagxzn/dcs-uh-1h-the-huey-last-show-campaign.jpg"
         Try
             If AIRCRAFT_RESULT <= 0 Then
-                ModuleICN = Image.FromFile(CStr(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png"))
+                Using ICON_FILE As Image = Image.FromFile(CStr(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png"))
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
