@@ -65,11 +65,13 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/2ba/d3rsm7pxu2p2dk3e0zdwgf1zq4usijw9/dcs-mi-24p-the_border-prequel-campaign.png"    'Register Module Box Art
 
         ' Image.FromFile throws when the file is missing or is not a valid image, and either case
-        ' falls back to the default icon. The file under the build path stays locked while the
-        ' loaded image is alive.
+        ' falls back to the default icon. The file under the build path is copied into a new
+        ' bitmap and released at once.
         Try
             If CHECK_02 <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Mi-24P\Skins\1\icon_active.png")    'Register Module Icon
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Mi-24P\Skins\1\icon_active.png")
+                    ModuleICN = New Bitmap(ICN_FILE)    'Register Module Icon
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON    'Register Module Icon
             End If
@@ -196,7 +198,9 @@ Partial Public Class FORM_MAIN
 
         Try
             If CHECK_02 <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Ka-50\Skins\1\icon.png")    'Register Module Icon
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Ka-50\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN_FILE)    'Register Module Icon
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON    'Register Module Icon
             End If
@@ -310,7 +314,9 @@ Partial Public Class FORM_MAIN
 
         Try
             If CHECK_02 <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-16C\Skins\1\icon.png")    'Register Module Icon
+                Using ICN_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-16C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICN_FILE)    'Register Module Icon
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON    'Register Module Icon
             End If
