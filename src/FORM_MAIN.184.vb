@@ -66,7 +66,9 @@ Partial Public Class FORM_MAIN
             ' the default icon is always the fallback. SELECTED_BUILDPATH is joined by plain
             ' concatenation in front of a path that begins with a backslash.
             If ControlCAM_PROPELLER_P51D30_1 <= 0 Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-51D\Skins\1\icon.png")
+                Using iconFile As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-51D\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(iconFile)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -184,7 +186,9 @@ Partial Public Class FORM_MAIN
         Try
             ' Any failure loading the F-15C icon file falls back to the default icon.
             If CAM_JETS_FCS_F15C_1 <= 0 Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-15C\Skins\1\icon.png")
+                Using iconFile As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-15C\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(iconFile)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -290,7 +294,9 @@ Partial Public Class FORM_MAIN
         Try
             ' Any failure loading the FA-18C icon file falls back to the default icon.
             If FA18CInstust1 <= 0 Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                Using iconFile As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(iconFile)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
