@@ -73,7 +73,9 @@ Partial Public Class FORM_MAIN
             ' such as a missing file, falls back to the default icon.
             If MODULE_BUILD_COMPARE <= 0 Then
                 ' Image.FromFile keeps the file open until the image is disposed.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                Using IconFile As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(IconFile)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -170,7 +172,9 @@ Partial Public Class FORM_MAIN
 
         Try
             If MODULE_BUILD_COMPARE <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-16C\Skins\1\icon.png")
+                Using IconFile As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-16C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(IconFile)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -256,7 +260,9 @@ Partial Public Class FORM_MAIN
 
         Try
             If MODULE_BUILD_COMPARE <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AH-64D\Skins\1\icon.png")
+                Using IconFile As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AH-64D\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(IconFile)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
