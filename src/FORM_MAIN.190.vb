@@ -37,7 +37,9 @@ Partial Public Class FORM_MAIN
         Try
             ' Image.FromFile throws if the file or the save-game path is missing, and the catch
             ' falls back to the default icon.
-            ModuleICN = System.Drawing.Image.FromFile(SELECTED_SAVEGPATH & "\Mods\aircraft\A-4E-C\Skins\1\icon.png")
+            Using loadedIcon As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_SAVEGPATH & "\Mods\aircraft\A-4E-C\Skins\1\icon.png")
+                ModuleICN = New System.Drawing.Bitmap(loadedIcon)
+            End Using
         Catch ex As Exception
             ModuleICN = My.Resources.ED_DEFAULT_ICON
         End Try
@@ -117,7 +119,9 @@ Partial Public Class FORM_MAIN
         THEATER_CAMPAIGN_MODULE = False
         ModuleBOXART = My.Resources.ED_DEFAULT_BOX_ART
         Try
-            ModuleICN = System.Drawing.Image.FromFile(SELECTED_SAVEGPATH & "\Mods\aircraft\MB-339PAN\Skins\1\icon.png")
+            Using loadedIcon As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_SAVEGPATH & "\Mods\aircraft\MB-339PAN\Skins\1\icon.png")
+                ModuleICN = New System.Drawing.Bitmap(loadedIcon)
+            End Using
         Catch ex As Exception
             ModuleICN = My.Resources.ED_DEFAULT_ICON
         End Try
@@ -200,7 +204,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = My.Resources.ED_DEFAULT_BOX_ART
         Try
             ' The icon sits under Theme rather than Skins\1, unlike the other two add-ons.
-            ModuleICN = System.Drawing.Image.FromFile(SELECTED_SAVEGPATH & "\Mods\aircraft\VNAO_T45\Theme\icon.png")
+            Using loadedIcon As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_SAVEGPATH & "\Mods\aircraft\VNAO_T45\Theme\icon.png")
+                ModuleICN = New System.Drawing.Bitmap(loadedIcon)
+            End Using
         Catch ex As Exception
             ModuleICN = My.Resources.ED_DEFAULT_ICON
         End Try
