@@ -165,6 +165,7 @@ Partial Public Class FORM_MAIN
                 ' Start does not wait for the updater to finish, so the code below runs while it
                 ' is still working.
                 EXE_INSTALL.Start()
+                EXE_INSTALL.Dispose()
                 If SETTINGS_NOTIFICATIONS_SWITCH.Switched = True Then
                     NOTIFY_ICON_MAIN.BalloonTipText = "Installing Module(s)"
                     NOTIFY_ICON_MAIN.ShowBalloonTip(500)
