@@ -140,11 +140,16 @@ Partial Public Class FORM_MAIN
             ElseIf FC24_MODULE = True Then
                 If FC24_INSTALLED = True Then
                     INSTALL_STATUS = "• " & "INSTALLED BY FC 2024"
+                    INSTALLED_TAG = "IS_INSTALLED"
                 ElseIf FC3_INSTALLED = True Then
                     INSTALL_STATUS = "• " & "INSTALLED / DISABLED BY FC3"
+                    INSTALLED_TAG = "IS_INSTALLED"
                 Else
-                    INSTALL_STATUS = "• " & "INSTALLED"
+                    INSTALL_STATUS = "• " & "NOT INSTALLED"
+                    SELECTED_MODULE_BUTTON.Image = Nothing
+                    INSTALLED_TAG = "NOT_INSTALLED"
                 End If
+                SELECTED_MODULE_BUTTON.Text = "• " & SELECTED_MODULE_BADGES & Environment.NewLine & INSTALL_STATUS & Environment.NewLine & "• " & SELECTED_MODULE_DEVELOPER
 
 
             ElseIf DCS_MAC = True Then
