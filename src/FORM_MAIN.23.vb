@@ -149,6 +149,7 @@ Partial Public Class FORM_MAIN
             ' Any launch failure, including an empty path, is caught and logged rather than
             ' raised.
             SHELLAPP_TEAMSPEAK.Start()
+            SHELLAPP_TEAMSPEAK.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch TeamSpeak")
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
@@ -160,8 +161,8 @@ Partial Public Class FORM_MAIN
         ' Function to Check if TeamSpeak Installed
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking for TeamSpeak Client")
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking Default Path")
-        ' This must be set before either Replace below, because it is the text they strip from the
-        ' full path.
+        ' This must be set before the default-path Replace below, because it is the text it strips
+        ' from the full path.
         EXTERNAL_APPS_TEAMSPEAK_LAUNCHER = "ts3client_win64.exe"
         Try
             If My.Computer.FileSystem.FileExists(EXTERNAL_APPS_TEAMSPEAKDEFAULTPATH) Then
@@ -181,14 +182,15 @@ Partial Public Class FORM_MAIN
                 HOME_TS_LAUNCH.Text = "Teamspeak"
                 EXTERNAL_APPS_MENU_TEAMSPEAK_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_TEAMSPEAK_PATH & EXTERNAL_APPS_TEAMSPEAK_LAUNCHER
                 EXTERNAL_APPS_MENU_TEAMSPEAK.Image = EXTERNAL_APPS_TEAMSPEAKLAUNCHICONCODE.ToBitmap()
+                EXTERNAL_APPS_TEAMSPEAKLAUNCHICONCODE.Dispose()
             Else
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking User Path")
                 If My.Computer.FileSystem.FileExists(EXTERNAL_APPS_TEAMSPEAKUSERPATH) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "TeamSpeak Client Installed")
                     EXTERNAL_APPS_TEAMSPEAKDETECTED = True
-                    ' The browsed file must be named ts3client_win64.exe. Any other name is left
-                    ' in place by Replace, so PATH & LAUNCHER names a file that does not exist,
-                    ' and ExtractAssociatedIcon throws into the Catch below.
+                    ' The launcher name is taken from the browsed file, so PATH & LAUNCHER names
+                    ' the selected executable whatever it is called.
+                    EXTERNAL_APPS_TEAMSPEAK_LAUNCHER = Path.GetFileName(EXTERNAL_APPS_TEAMSPEAKUSERPATH)
                     EXTERNAL_APPS_TEAMSPEAK_PATH = EXTERNAL_APPS_TEAMSPEAKUSERPATH.Replace(EXTERNAL_APPS_TEAMSPEAK_LAUNCHER, "")
                     EXTERNAL_APPS_MENU_TEAMSPEAK.Tag = "Eligible"
                     EXTERNAL_APPS_TEAMSPEAKLAUNCHPATH = EXTERNAL_APPS_TEAMSPEAKUSERPATH
@@ -197,6 +199,7 @@ Partial Public Class FORM_MAIN
                     HOME_TS_LAUNCH.Visible = True
                     HOME_TS_LAUNCH.BackgroundImage = Nothing
                     HOME_TS_LAUNCH.Image = EXTERNAL_APPS_TEAMSPEAKLAUNCHICONCODE.ToBitmap()
+                    EXTERNAL_APPS_TEAMSPEAKLAUNCHICONCODE.Dispose()
                     HOME_TS_LAUNCH.Text = "Teamspeak"
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "TeamSpeak Client Not Installed")
@@ -261,6 +264,7 @@ Partial Public Class FORM_MAIN
             ' logged.
             SHELLAPP_TRACKIR5.StartInfo.WorkingDirectory = EXTERNAL_APPS_TRACKIR_PATH
             SHELLAPP_TRACKIR5.Start()
+            SHELLAPP_TRACKIR5.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch TrackIR 5")
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
