@@ -42,6 +42,7 @@ Partial Public Class FORM_MAIN
                 HOME_TIR_LAUNCH.Text = "Track IR"
                 EXTERNAL_APPS_MENU_TRACKIR_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_TRACKIR_PATH & EXTERNAL_APPS_TRACKIR_LAUNCHER
                 EXTERNAL_APPS_MENU_TRACKIR.Image = MENU_ICON.ToBitmap
+                MENU_ICON.Dispose()
             Else
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking User Path")
                 If My.Computer.FileSystem.FileExists(EXTERNAL_APPS_TRACKIRUSERPATH) Then
@@ -49,6 +50,7 @@ Partial Public Class FORM_MAIN
                     EXTERNAL_APPS_TRACKIRDETECTED = True
                     ' The user path is a full file path, so the same name removal is what turns it
                     ' into a folder here.
+                    EXTERNAL_APPS_TRACKIR_LAUNCHER = Path.GetFileName(EXTERNAL_APPS_TRACKIRUSERPATH)
                     EXTERNAL_APPS_TRACKIR_PATH = EXTERNAL_APPS_TRACKIRUSERPATH.Replace(EXTERNAL_APPS_TRACKIR_LAUNCHER, "")
                     EXTERNAL_APPS_MENU_TRACKIR.Tag = "Eligible"
                     EXTERNAL_APPS_TRACKIRLAUNCHPATH = EXTERNAL_APPS_TRACKIRUSERPATH
@@ -59,6 +61,7 @@ Partial Public Class FORM_MAIN
                     HOME_TIR_LAUNCH.Image = MENU_ICON.ToBitmap
                     EXTERNAL_APPS_MENU_TRACKIR_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_TRACKIR_PATH & EXTERNAL_APPS_TRACKIR_LAUNCHER
                     EXTERNAL_APPS_MENU_TRACKIR.Image = MENU_ICON.ToBitmap
+                    MENU_ICON.Dispose()
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "TrackIR Software Not Installed")
                     EXTERNAL_APPS_TRACKIRDETECTED = False
@@ -134,6 +137,7 @@ Partial Public Class FORM_MAIN
                 }
             }
             PROCESS_NAME.Start()
+            PROCESS_NAME.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch Tacview")
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
@@ -145,6 +149,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub EXTERNAL_APPS_TACVIEW_CHECK()
         Dim EXTERNAL_APPS_TACVIEWDEFAULT_PATH As String = "C:\Program Files (x86)\Tacview\"
+        Try
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking for Tacview Software")
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking Default Path")
         If My.Computer.FileSystem.DirectoryExists(EXTERNAL_APPS_TACVIEWDEFAULT_PATH) Then
@@ -166,7 +171,8 @@ Partial Public Class FORM_MAIN
             EXTERNAL_APPS_TACVIEW_PATH = EXTERNAL_APPS_TACVIEWDEFAULT_PATH
             EXTERNAL_APPS_MENU_TACVIEW.Tag = "Eligible"
             EXTERNAL_APPS_TACVIEWLAUNCHPATH = EXTERNAL_APPS_TACVIEWDEFAULT_PATH
-            ' Unlike the TrackIR check, this method has no exception handler.
+            ' As in the TrackIR check, a failure here is caught and logged by the handler at the
+            ' end of this method.
             Dim MENU_ICON As Icon = Icon.ExtractAssociatedIcon(EXTERNAL_APPS_TACVIEW_PATH & EXTERNAL_APPS_TACVIEW_LAUNCHER)
             HOME_TV_LAUNCH.Enabled = True
             HOME_TV_LAUNCH.Visible = True
@@ -175,6 +181,7 @@ Partial Public Class FORM_MAIN
             HOME_TV_LAUNCH.Text = "Tacview"
             EXTERNAL_APPS_MENU_TACVIEW_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_TACVIEW_PATH & EXTERNAL_APPS_TACVIEW_LAUNCHER
             EXTERNAL_APPS_MENU_TACVIEW.Image = MENU_ICON.ToBitmap
+            MENU_ICON.Dispose()
         Else
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking User Path")
             If My.Computer.FileSystem.DirectoryExists(EXTERNAL_APPS_TACVIEWUSERPATH) Then
@@ -204,6 +211,7 @@ Partial Public Class FORM_MAIN
                 HOME_TV_LAUNCH.Text = "Tacview"
                 EXTERNAL_APPS_MENU_TACVIEW_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_TACVIEW_PATH & EXTERNAL_APPS_TACVIEW_LAUNCHER
                 EXTERNAL_APPS_MENU_TACVIEW.Image = MENU_ICON.ToBitmap
+                MENU_ICON.Dispose()
             Else
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Tacview Software Not Installed")
                 EXTERNAL_APPS_TACVIEWDETECTED = False
@@ -219,6 +227,9 @@ Partial Public Class FORM_MAIN
                 EXTERNAL_APPS_MENU_TACVIEW.Image = Nothing
             End If
         End If
+        Catch ex As Exception
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Path or File Not Found Exception")
+        End Try
     End Sub
     ''' <summary>
     ''' Same toggle rule as the Tacview item: checking requires the executable to exist at path plus
