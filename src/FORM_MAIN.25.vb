@@ -21,6 +21,7 @@ Partial Public Class FORM_MAIN
             ' relative path resolve there.
             SRS.StartInfo.WorkingDirectory = EXTERNAL_APPS_SRS_PATH
             SRS.Start()
+            SRS.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch SRS For DCS")
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
@@ -47,6 +48,7 @@ Partial Public Class FORM_MAIN
                 ' Strips the launcher name to get the folder and keeps the trailing separator, so
                 ' appending the name rebuilds the full path. For example,
                 ' "C:\SRS\SR-ClientRadio.exe" becomes "C:\SRS\".
+                EXTERNAL_APPS_SRS_LAUNCHER = Path.GetFileName(EXTERNAL_APPS_SRSUSERPATH)
                 EXTERNAL_APPS_SRS_PATH = EXTERNAL_APPS_SRSUSERPATH.Replace(EXTERNAL_APPS_SRS_LAUNCHER, "")
                 EXTERNAL_APPS_MENU_SRS.Tag = "Eligible"
                 EXTERNAL_APPS_SRSLAUNCHPATH = EXTERNAL_APPS_SRSUSERPATH
@@ -60,6 +62,7 @@ Partial Public Class FORM_MAIN
                 HOME_SRS_LAUNCH.Text = "S.R.S."
                 EXTERNAL_APPS_MENU_SRS_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_SRS_PATH & EXTERNAL_APPS_SRS_LAUNCHER
                 EXTERNAL_APPS_MENU_SRS.Image = SRS_ICON.ToBitmap
+                SRS_ICON.Dispose()
 
             Else
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "SRS Software Not Installed")
@@ -132,6 +135,7 @@ Partial Public Class FORM_MAIN
             OPENCOMPOSITE.StartInfo.FileName = EXTERNAL_APPS_OpenComposite_USERPATH & EXTERNAL_APPS_OpenComposite_LAUNCHER
             OPENCOMPOSITE.StartInfo.WorkingDirectory = EXTERNAL_APPS_OpenComposite_USERPATH
             OPENCOMPOSITE.Start()
+            OPENCOMPOSITE.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch OpenComposite")
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
@@ -155,10 +159,10 @@ Partial Public Class FORM_MAIN
         EXTERNAL_APPS_OpenComposite_LAUNCHER = "OpenComposite.exe"
 
         Try
-            ' Only the folder's existence decides this branch. An empty path, as set by Clear,
-            ' gives False and hides the button. The exe itself is first touched by the icon
-            ' extraction below, and a failure there goes to the Catch.
-            If My.Computer.FileSystem.DirectoryExists(EXTERNAL_APPS_OpenComposite_USERPATH) = True Then
+            ' The folder and the exe inside it must both exist for this branch. An empty path, as
+            ' set by Clear, gives False and hides the button. A failure in the icon extraction
+            ' below goes to the Catch.
+            If My.Computer.FileSystem.DirectoryExists(EXTERNAL_APPS_OpenComposite_USERPATH) = True AndAlso My.Computer.FileSystem.FileExists(EXTERNAL_APPS_OpenComposite_USERPATH & EXTERNAL_APPS_OpenComposite_LAUNCHER) = True Then
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Open Composite Software Installed")
                 EXTERNAL_APPS_OpenComposite_DETECTED = True
                 EXTERNAL_APPS_MENU_OPENCOMPOSITE.Tag = "Eligible"
@@ -171,6 +175,7 @@ Partial Public Class FORM_MAIN
                 HOME_OPENCOMPOSITE_LAUNCH.Text = "Open Composite"
                 EXTERNAL_APPS_MENU_OPENCOMPOSITE_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_OpenComposite_USERPATH & EXTERNAL_APPS_OpenComposite_LAUNCHER
                 EXTERNAL_APPS_MENU_OPENCOMPOSITE.Image = OPENCOMPOSITE_ICON.ToBitmap
+                OPENCOMPOSITE_ICON.Dispose()
 
             Else
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Open Composite Software Not Installed")
@@ -181,6 +186,8 @@ Partial Public Class FORM_MAIN
                 HOME_OPENCOMPOSITE_LAUNCH.BackgroundImage = Nothing
                 HOME_OPENCOMPOSITE_LAUNCH.Image = Nothing
                 HOME_OPENCOMPOSITE_LAUNCH.Text = "Open Composite"
+                EXTERNAL_APPS_MENU_OPENCOMPOSITE_BROWSE.ToolTipText = "Current Program Directory: Not Set"
+                EXTERNAL_APPS_MENU_OPENCOMPOSITE.Image = Nothing
             End If
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Path or File Not Found Exception")
@@ -235,6 +242,7 @@ Partial Public Class FORM_MAIN
             XRTOOLKIT.StartInfo.FileName = EXTERNAL_APPS_OPENXRTOOLKIT_PATH & EXTERNAL_APPS_OPENXRTOOLKIT_LAUNCHER
             XRTOOLKIT.StartInfo.WorkingDirectory = EXTERNAL_APPS_OPENXRTOOLKIT_PATH
             XRTOOLKIT.Start()
+            XRTOOLKIT.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch OpenXR Toolkit")
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
