@@ -30,8 +30,8 @@ Partial Public Class FORM_MAIN
 
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking for OpenXR Toolkit")
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking User Path")
-        ' Set before the check because the folder derivation and the icon path below both depend
-        ' on this file name.
+        ' Set before the check; when the file is found, the browsed file's own name replaces it,
+        ' because the folder derivation and the icon path below both depend on that name.
         EXTERNAL_APPS_OPENXRTOOLKIT_LAUNCHER = "companion.exe"
         Try
             If My.Computer.FileSystem.FileExists(EXTERNAL_APPS_OpenXRTOOLKITUSERPATH) = True Then
@@ -41,6 +41,7 @@ Partial Public Class FORM_MAIN
                 ' leaves the folder with its trailing separator. For example,
                 ' "C:\Tools\companion.exe" becomes "C:\Tools\", and appending the launcher name
                 ' again rebuilds the full path for the icon and the tooltip.
+                EXTERNAL_APPS_OPENXRTOOLKIT_LAUNCHER = Path.GetFileName(EXTERNAL_APPS_OpenXRTOOLKITUSERPATH)
                 EXTERNAL_APPS_OPENXRTOOLKIT_PATH = EXTERNAL_APPS_OpenXRTOOLKITUSERPATH.Replace(EXTERNAL_APPS_OPENXRTOOLKIT_LAUNCHER, "")
                 ' The menu is tagged "Eligible" in both branches, so being eligible does not mean
                 ' the toolkit was detected. EXTERNAL_APPS_OpenXRTOOLKITDETECTED carries that.
@@ -56,6 +57,7 @@ Partial Public Class FORM_MAIN
                 HOME_OPENXR_TOOLKIT_LAUNCH.Text = "OpenXR Toolkit"
                 EXTERNAL_APPS_MENU_OPENXR_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_OPENXRTOOLKIT_PATH & EXTERNAL_APPS_OPENXRTOOLKIT_LAUNCHER
                 EXTERNAL_APPS_MENU_OPENXR.Image = ICON_00.ToBitmap
+                ICON_00.Dispose()
             Else
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "OpenXR Software Not Installed")
                 EXTERNAL_APPS_OpenXRTOOLKITDETECTED = False
@@ -188,6 +190,7 @@ Partial Public Class FORM_MAIN
             PROCESS_Out001.StartInfo.FileName = EXTERNAL_APPS_OCULUSLAUNCHPATH & EXTERNAL_APPS_OCULUSVR_LAUNCHER
             PROCESS_Out001.StartInfo.WorkingDirectory = EXTERNAL_APPS_OCULUSLAUNCHPATH
             PROCESS_Out001.Start()
+            PROCESS_Out001.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch OculusVR")
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
