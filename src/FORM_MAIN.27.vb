@@ -50,6 +50,7 @@ Partial Public Class FORM_MAIN
                 HOME_OVR_LAUNCH.Text = "Oculus VR"
                 EXTERNAL_APPS_MENU_OCULUS_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_OCULUSLAUNCHPATH & EXTERNAL_APPS_OCULUSVR_LAUNCHER
                 EXTERNAL_APPS_MENU_OCULUS.Image = OCULUSVR_ICON.ToBitmap
+                OCULUSVR_ICON.Dispose()
             Else
                 '--- NEXT FILE CHECK ALTERNATE USER DIRECTORY ---
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking User Path")
@@ -70,10 +71,11 @@ Partial Public Class FORM_MAIN
                     HOME_OVR_LAUNCH.Text = "Oculus VR"
                     EXTERNAL_APPS_MENU_OCULUS_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_OCULUSLAUNCHPATH & EXTERNAL_APPS_OCULUSVR_LAUNCHER
                     EXTERNAL_APPS_MENU_OCULUS.Image = OCULUSVR_ICON.ToBitmap
+                    OCULUSVR_ICON.Dispose()
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Oculus VR Not Detected")
                     '--- DISABLES OCULUS VR BUTTONS AND SETS ERRORS FOR ACCIDENTAL LAUNCHING ---
-                    EXTERNAL_APPS_MENU_OPENCOMPOSITE.Tag = "Not Eligible"
+                    EXTERNAL_APPS_MENU_OCULUS.Tag = "Not Eligible"
                     HOME_OVR_LAUNCH.Enabled = False
                     HOME_OVR_LAUNCH.Visible = False
                     HOME_OVR_LAUNCH.BackgroundImage = Nothing
@@ -107,7 +109,7 @@ Partial Public Class FORM_MAIN
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Oculus Mirror Enabled")
                 '--- SETS OPTION FOR EXTERNAL SOFTWARE SO THE MENU IS LOADED PROPERLY ---
                 EXTERNAL_APPS_OCULUSDETECTED = True
-                Dim OCULUSVR_ICON = Drawing.Icon.ExtractAssociatedIcon(EXTERNAL_APPS_DEFAULTOCULUSPATH & "\Support\oculus-client\OculusClient.exe")
+                Dim OCULUSVR_ICON = Drawing.Icon.ExtractAssociatedIcon(If(My.Computer.FileSystem.FileExists(EXTERNAL_APPS_DEFAULTOCULUSPATH & "\Support\oculus-client\OculusClient.exe"), EXTERNAL_APPS_DEFAULTOCULUSPATH & "\Support\oculus-client\OculusClient.exe", EXTERNAL_APPS_OCULUSMIRRORPATH & EXTERNAL_APPS_OCULUSMIRROR_LAUNCHER))
                 ADV_LAUNCH_OPTIONS_RENDER_API.Enabled = True
                 EXTERNAL_APPS_MENU_OCULUS_MIRROR_MODE.Enabled = True
                 EXTERNAL_APPS_MENU_OCULUS_MIRROR_SIZE.Enabled = True
@@ -117,6 +119,7 @@ Partial Public Class FORM_MAIN
                 HOME_OCULUS_MIR_LAUNCH.Visible = True
                 HOME_OCULUS_MIR_LAUNCH.BackgroundImage = Nothing
                 HOME_OCULUS_MIR_LAUNCH.Image = OCULUSVR_ICON.ToBitmap
+                OCULUSVR_ICON.Dispose()
                 HOME_OCULUS_MIR_LAUNCH.Text = "Oculus Mirror"
             Else
                 '--- NEXT FILE CHECK ALTERNATE USER DIRECTORY ---
@@ -132,9 +135,9 @@ Partial Public Class FORM_MAIN
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Oculus Mirror Enabled")
                     '--- SETS OPTION FOR EXTERNAL SOFTWARE SO THE MENU IS LOADED PROPERLY ---
                     EXTERNAL_APPS_OCULUSDETECTED = True
-                    ' The icon comes from the client in the default folder, even when the mirror
-                    ' was found in the user folder.
-                    Dim OCULUSVR_ICON = Drawing.Icon.ExtractAssociatedIcon(EXTERNAL_APPS_DEFAULTOCULUSPATH & "\Support\oculus-client\OculusClient.exe")
+                    ' The icon comes from the client in the default folder when it is installed
+                    ' there, otherwise from the mirror itself.
+                    Dim OCULUSVR_ICON = Drawing.Icon.ExtractAssociatedIcon(If(My.Computer.FileSystem.FileExists(EXTERNAL_APPS_DEFAULTOCULUSPATH & "\Support\oculus-client\OculusClient.exe"), EXTERNAL_APPS_DEFAULTOCULUSPATH & "\Support\oculus-client\OculusClient.exe", EXTERNAL_APPS_OCULUSMIRRORPATH & EXTERNAL_APPS_OCULUSMIRROR_LAUNCHER))
                     ADV_LAUNCH_OPTIONS_RENDER_API.Enabled = True
                     EXTERNAL_APPS_MENU_OCULUS_MIRROR_MODE.Enabled = True
                     EXTERNAL_APPS_MENU_OCULUS_MIRROR_SIZE.Enabled = True
@@ -144,6 +147,7 @@ Partial Public Class FORM_MAIN
                     HOME_OCULUS_MIR_LAUNCH.Visible = True
                     HOME_OCULUS_MIR_LAUNCH.BackgroundImage = Nothing
                     HOME_OCULUS_MIR_LAUNCH.Image = OCULUSVR_ICON.ToBitmap
+                    OCULUSVR_ICON.Dispose()
                     HOME_OCULUS_MIR_LAUNCH.Text = "Oculus Mirror"
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Oculus Diagnostics Not Installed")
