@@ -51,6 +51,7 @@ Partial Public Class FORM_MAIN
                 HOME_STEAMVR_LAUNCH.Text = "Steam VR"
                 EXTERNAL_APPS_MENU_STEAMVR_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_STEAMLAUNCHPATH & EXTERNAL_APPS_STEAMVR_LAUNCHER
                 EXTERNAL_APPS_MENU_STEAMVR.Image = STEAMVR_ICON.ToBitmap
+                STEAMVR_ICON.Dispose()
 
             ElseIf My.Computer.FileSystem.FileExists(DefLoc2 & "\steamapps\common\SteamVR\bin\win64\vrmonitor.exe") Then
 
@@ -68,6 +69,7 @@ Partial Public Class FORM_MAIN
                 HOME_STEAMVR_LAUNCH.Text = "Steam VR"
                 EXTERNAL_APPS_MENU_STEAMVR_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_STEAMLAUNCHPATH & EXTERNAL_APPS_STEAMVR_LAUNCHER
                 EXTERNAL_APPS_MENU_STEAMVR.Image = STEAMVR_ICON.ToBitmap
+                STEAMVR_ICON.Dispose()
 
             Else
 
@@ -90,6 +92,7 @@ Partial Public Class FORM_MAIN
                     HOME_STEAMVR_LAUNCH.Text = "Steam VR"
                     EXTERNAL_APPS_MENU_STEAMVR_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_STEAMLAUNCHPATH & EXTERNAL_APPS_STEAMVR_LAUNCHER
                     EXTERNAL_APPS_MENU_STEAMVR.Image = STEAMVR_ICON.ToBitmap
+                    STEAMVR_ICON.Dispose()
 
                 Else
 
@@ -136,6 +139,7 @@ Partial Public Class FORM_MAIN
             newProcess.StartInfo.WorkingDirectory = EXTERNAL_APPS_STEAMLAUNCHPATH
 
             newProcess.Start()
+            newProcess.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch SteamVR")
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
@@ -172,7 +176,7 @@ Partial Public Class FORM_MAIN
                 End If
             Else
 
-                If EXTERNAL_APPS_MENU_OLYMPUS.Checked = True Then
+                If EXTERNAL_APPS_MENU_OLYMPUS.Checked = False Then
 
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Olympus Module Not Detected")
                     Exit Sub
@@ -210,7 +214,7 @@ Partial Public Class FORM_MAIN
                 End If
             Else
 
-                If EXTERNAL_APPS_MENU_OLYMPUS_CLIENT.Checked = True Then
+                If EXTERNAL_APPS_MENU_OLYMPUS_CLIENT.Checked = False Then
 
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Olympus Module Not Detected")
                     Exit Sub
@@ -248,7 +252,7 @@ Partial Public Class FORM_MAIN
                 End If
             Else
 
-                If EXTERNAL_APPS_MENU_OLYMPUS_SERVER.Checked = True Then
+                If EXTERNAL_APPS_MENU_OLYMPUS_SERVER.Checked = False Then
 
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Olympus Module Not Detected")
                     Exit Sub
@@ -312,6 +316,7 @@ Partial Public Class FORM_MAIN
             newProcess.StartInfo.WorkingDirectory = SELECTED_SAVEGPATH & "\Mods\Services\Olympus\client"
 
             newProcess.Start()
+            newProcess.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch Olympus Client")
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
@@ -333,6 +338,7 @@ Partial Public Class FORM_MAIN
             newProcess.StartInfo.WorkingDirectory = SELECTED_SAVEGPATH & "\Mods\Services\Olympus\client"
 
             newProcess.Start()
+            newProcess.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch Olympus Server")
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
