@@ -44,7 +44,7 @@ Partial Public Class FORM_MAIN
                 If My.Computer.FileSystem.FileExists(EXTERNAL_APPS_OLYMPUS_USERPATH & EXTERNAL_APPS_OLYMPUS_LAUNCHER) Then
                     'Olympus Software Exists, Set UI Configuration
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Olympus Software Installed")
-                    EXTERNAL_APPS_MENU_OLYMPUS_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_OLYMPUS_PATH & EXTERNAL_APPS_OLYMPUS_LAUNCHER
+                    EXTERNAL_APPS_MENU_OLYMPUS_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_OLYMPUS_USERPATH & EXTERNAL_APPS_OLYMPUS_LAUNCHER
                     EXTERNAL_APPS_MENU_OLYMPUS.Image = My.Resources.ICON_SYSTRAY_OLYMPUS
                     EXTERNAL_APPS_MENU_OLYMPUS.Tag = "Eligible"
                     EXTERNAL_APPS_MENU_OLYMPUS_CLIENT.Tag = "Eligible"
@@ -194,8 +194,9 @@ Partial Public Class FORM_MAIN
             EXTERNAL_APPS_CUS_01_WORKDIR = FOLDER_DIALOG_MAIN.SelectedPath
         Else
             ' A cancelled folder dialog falls back to typed entry; pressing OK here unchanged
-            ' stores the literal text "Not Configured", while Cancel stores an empty string.
+            ' or Cancel stores an empty string.
             EXTERNAL_APPS_CUS_01_WORKDIR = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            If EXTERNAL_APPS_CUS_01_WORKDIR = "Not Configured" Then EXTERNAL_APPS_CUS_01_WORKDIR = ""
         End If
         EXTERNAL_APPS_MENU_CUS01_WORKDIR.ToolTipText = "Current Working Directory: " & EXTERNAL_APPS_CUS_01_WORKDIR
     End Sub
@@ -232,6 +233,7 @@ Partial Public Class FORM_MAIN
                 ' A missing file or invalid working directory makes Start throw, which is logged
                 ' below instead of surfacing to the user.
                 .Start()
+                .Dispose()
             End With
         Catch ex As Exception
             'Log Write
@@ -257,6 +259,8 @@ Partial Public Class FORM_MAIN
                 ' The icon is read before any control is changed, so if extraction throws, the
                 ' home button and menu keep their previous state and only the error is logged.
                 Dim H_INFO As Icon = Icon.ExtractAssociatedIcon(EXTERNAL_APPS_CUS_01_FILEPATH)
+                Dim H_OLD_HOME As System.Drawing.Image = HOME_C01_LAUNCH.Image
+                Dim H_OLD_MENU As System.Drawing.Image = EXTERNAL_APPS_MENU_CUS01.Image
                 'Home Launch
                 HOME_C01_LAUNCH.Visible = True
                 HOME_C01_LAUNCH.Enabled = True
@@ -270,6 +274,9 @@ Partial Public Class FORM_MAIN
                 EXTERNAL_APPS_MENU_CUS01.Tag = "Eligible"
                 EXTERNAL_APPS_MENU_CUS01_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_CUS_01_FILEPATH
                 EXTERNAL_APPS_MENU_CUS01.Image = H_INFO.ToBitmap
+                H_INFO.Dispose()
+                If H_OLD_HOME IsNot Nothing Then H_OLD_HOME.Dispose()
+                If H_OLD_MENU IsNot Nothing Then H_OLD_MENU.Dispose()
             Else
                 'Custom Application Doesn't Exist, Set UI Configuration
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Custom Application Not Installed")
