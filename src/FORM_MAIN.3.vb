@@ -122,7 +122,7 @@ Partial Public Class FORM_MAIN
         Next
         Dim extraClient As Control = Me.GetNextControl(Me, True)
         Do While extraClient IsNot Nothing
-            If TypeOf extraClient Is Panel AndAlso extraClient.Name.Contains("HOME_UPDATE_AVAILABLE_PANEL_") Then
+            If TypeOf extraClient Is Panel AndAlso extraClient.Name.Contains("HOME_UPDATE_AVAILABLE_PANEL_") AndAlso Not TAB_CONTROL_BUILDS_SERVER.Contains(extraClient) Then
                 SetContainer = extraClient
                 For Each selectedpanel As Control In SetContainer.Controls
                     If TypeOf selectedpanel Is Label Then
@@ -152,7 +152,7 @@ Partial Public Class FORM_MAIN
         Next
         Dim extraServer As Control = Me.GetNextControl(Me, True)
         Do While extraServer IsNot Nothing
-            If TypeOf extraServer Is Panel AndAlso extraServer.Name.Contains("HOME_UPDATE_AVAILABLE_PANEL_") Then
+            If TypeOf extraServer Is Panel AndAlso extraServer.Name.Contains("HOME_UPDATE_AVAILABLE_PANEL_") AndAlso TAB_CONTROL_BUILDS_SERVER.Contains(extraServer) Then
                 SetContainer = extraServer
                 For Each selectedpanel As Control In SetContainer.Controls
                     If TypeOf selectedpanel Is Label Then
