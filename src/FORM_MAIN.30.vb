@@ -34,13 +34,13 @@ Partial Public Class FORM_MAIN
     End Sub
 
     Public Sub EXTERNAL_APPS_Button_CUS_02_WORKDIR_Click(sender As Object, e As EventArgs) Handles EXTERNAL_APPS_MENU_CUS02_WORKDIR.Click
-        ' If the folder dialog is cancelled, the typed entry is used instead. Cancelling that too
-        ' stores an empty string, and accepting the default stores the text "Not Configured" as
-        ' the path.
+        ' If the folder dialog is cancelled, the typed entry is used instead. Cancelling that too,
+        ' or accepting the default "Not Configured" unchanged, stores an empty string.
         If FOLDER_DIALOG_MAIN.ShowDialog = DialogResult.OK Then
             EXTERNAL_APPS_CUS_02_WORKDIR = FOLDER_DIALOG_MAIN.SelectedPath
         Else
             EXTERNAL_APPS_CUS_02_WORKDIR = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            If EXTERNAL_APPS_CUS_02_WORKDIR = "Not Configured" Then EXTERNAL_APPS_CUS_02_WORKDIR = ""
         End If
 
         EXTERNAL_APPS_MENU_CUS02_WORKDIR.ToolTipText = "Current Working Directory: " & EXTERNAL_APPS_CUS_02_WORKDIR
@@ -69,6 +69,7 @@ Partial Public Class FORM_MAIN
             P.StartInfo.FileName = FILEPATH
             P.StartInfo.WorkingDirectory = WORK_DIRECTORY
             P.Start()
+            P.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch " & EXTERNAL_APPS_CUS_02_APPNAME)
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
@@ -88,6 +89,8 @@ Partial Public Class FORM_MAIN
                 ' the catch runs and the button and menu keep their previous state instead of
                 ' being left half updated.
                 Dim _icon As Icon = Icon.ExtractAssociatedIcon(EXTERNAL_APPS_CUS_02_FILEPATH)
+                Dim _oldButtonImage As System.Drawing.Image = HOME_C02_LAUNCH.Image
+                Dim _oldMenuImage As System.Drawing.Image = EXTERNAL_APPS_MENU_CUS02.Image
                 HOME_C02_LAUNCH.Visible = True
                 HOME_C02_LAUNCH.Enabled = True
                 HOME_C02_LAUNCH.Image = _icon.ToBitmap
@@ -100,6 +103,9 @@ Partial Public Class FORM_MAIN
                 EXTERNAL_APPS_MENU_CUS02_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_CUS_02_FILEPATH
                 ' ToBitmap is called again, so the menu and the button each get their own bitmap.
                 EXTERNAL_APPS_MENU_CUS02.Image = _icon.ToBitmap
+                _icon.Dispose()
+                If _oldButtonImage IsNot Nothing Then _oldButtonImage.Dispose()
+                If _oldMenuImage IsNot Nothing Then _oldMenuImage.Dispose()
 
             Else
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Custom Application Not Installed")
@@ -158,13 +164,13 @@ Partial Public Class FORM_MAIN
         EXTERNAL_APPS_CUS_03_CHECK()
     End Sub
     Public Sub EXTERNAL_APPS_CUS_03_WORKDIR_Click(sender As Object, e As EventArgs) Handles EXTERNAL_APPS_MENU_CUS03_WORKDIR.Click
-        ' If the folder dialog is cancelled, the typed entry is used instead. Cancelling that too
-        ' stores an empty string, and accepting the default stores the text "Not Configured" as
-        ' the path.
+        ' If the folder dialog is cancelled, the typed entry is used instead. Cancelling that too,
+        ' or accepting the default "Not Configured" unchanged, stores an empty string.
         If FOLDER_DIALOG_MAIN.ShowDialog = DialogResult.OK Then
             EXTERNAL_APPS_CUS_03_WORKDIR = FOLDER_DIALOG_MAIN.SelectedPath
         Else
             EXTERNAL_APPS_CUS_03_WORKDIR = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            If EXTERNAL_APPS_CUS_03_WORKDIR = "Not Configured" Then EXTERNAL_APPS_CUS_03_WORKDIR = ""
         End If
 
         EXTERNAL_APPS_MENU_CUS03_WORKDIR.ToolTipText = "Current Working Directory: " & EXTERNAL_APPS_CUS_03_WORKDIR
@@ -189,6 +195,7 @@ Partial Public Class FORM_MAIN
             P.StartInfo.FileName = FILEPATH
             P.StartInfo.WorkingDirectory = WORK_DIRECTORY
             P.Start()
+            P.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch " & EXTERNAL_APPS_CUS_03_APPNAME)
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
@@ -229,6 +236,8 @@ Partial Public Class FORM_MAIN
                 ' the catch runs and the button and menu keep their previous state instead of
                 ' being left half updated.
                 Dim _icon As Icon = Icon.ExtractAssociatedIcon(EXTERNAL_APPS_CUS_03_FILEPATH)
+                Dim _oldButtonImage As System.Drawing.Image = HOME_C03_LAUNCH.Image
+                Dim _oldMenuImage As System.Drawing.Image = EXTERNAL_APPS_MENU_CUS03.Image
                 HOME_C03_LAUNCH.Visible = True
                 HOME_C03_LAUNCH.Enabled = True
                 HOME_C03_LAUNCH.Image = _icon.ToBitmap
@@ -238,6 +247,9 @@ Partial Public Class FORM_MAIN
                 EXTERNAL_APPS_MENU_CUS03.Tag = "Eligible"
                 EXTERNAL_APPS_MENU_CUS03_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_CUS_03_FILEPATH
                 EXTERNAL_APPS_MENU_CUS03.Image = _icon.ToBitmap
+                _icon.Dispose()
+                If _oldButtonImage IsNot Nothing Then _oldButtonImage.Dispose()
+                If _oldMenuImage IsNot Nothing Then _oldMenuImage.Dispose()
 
             Else
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Custom Application Not Installed")
