@@ -76,6 +76,7 @@ Partial Public Class FORM_MAIN
                 ' not be the one that failed. Lines already written stay in the file.
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR &
                                             "UNABLE TO EXPORT APP SETTINGS FILE")
+                Exit Sub
                 '==============================================================================================================================
             End Try
             '==============================================================================================================================
@@ -84,7 +85,7 @@ Partial Public Class FORM_MAIN
             '==============================================================================================================================
             'Save settings
             My.Settings.Save()
-            ' This message is shown whether or not the export above succeeded.
+            ' This message is shown only when the export above succeeded.
             MessageBox.Show("Settings has been saved to the specified file", "Export Settings", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         End If
@@ -126,10 +127,11 @@ Partial Public Class FORM_MAIN
                 ' CurrentSettingImport holds the line being processed when the error was thrown.
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR &
                                             "UNABLE TO IMPORT APP SETTINGS FILE")
+                My.Settings.Reload()
+                Exit Sub
                 '==============================================================================================================================
             End Try
-            ' This runs even when the import stopped partway, so the settings read before the
-            ' failing line are still saved.
+            ' This runs only when every line of the file was imported.
             Try
                 UpdateUI()
                 'Save settings
