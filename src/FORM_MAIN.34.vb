@@ -20,10 +20,9 @@ Partial Public Class FORM_MAIN
     Private Sub SETTINGS_APP_SETTINGS_CLEAR_BUTTON_Click(sender As Object, e As EventArgs) Handles USER_SETTINGS_MANAGEMENT_CLEAR.Click
         'Clears User Settings / Resets Them To Default
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "User.Settings Clear / Reset Prompt")
-        ' The text of SERVER_SETTINGS_SERVER_CHANGES_TEXTBOX is shown under the question, after a
-        ' blank line, so whatever that box holds appears in the confirmation.
-        Dim DIAGRESULT As DialogResult = MessageBox.Show("Warning:" + System.Environment.NewLine + "User.Settings will be reset, all values returned to blank / default states." + System.Environment.NewLine + "Do you want to reset the App User.Settings back to the default state and restart?" + System.Environment.NewLine +
-                                                         System.Environment.NewLine + SERVER_SETTINGS_SERVER_CHANGES_TEXTBOX.Text,
+        ' The confirmation shows only the reset warning and the question, so it describes
+        ' nothing but the reset being confirmed.
+        Dim DIAGRESULT As DialogResult = MessageBox.Show("Warning:" + System.Environment.NewLine + "User.Settings will be reset, all values returned to blank / default states." + System.Environment.NewLine + "Do you want to reset the App User.Settings back to the default state and restart?",
                                                          "User.Settings Clear", MessageBoxButtons.YesNo)
 
         ' With YesNo buttons the dialog can only return Yes or No, so the reset runs only on an
