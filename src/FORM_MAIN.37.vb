@@ -37,7 +37,7 @@ Partial Public Class FORM_MAIN
         HOME_APP_STATUS.Text = "APP STATUS: GENERATING DXDIAG FILE"
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Generating DXDIAG file")
         PROCESS_DXDIAG.StartInfo.UseShellExecute = True
-        PROCESS_DXDIAG.StartInfo.Arguments = DXDIAG_SWITCH & DXDIAG_USER_APP_PATH & "\dxdiag.txt"
+        PROCESS_DXDIAG.StartInfo.Arguments = DXDIAG_SWITCH & """" & DXDIAG_USER_APP_PATH & "\dxdiag.txt" & """"
         PROCESS_DXDIAG.StartInfo.FileName = "dxdiag"
         PROCESS_DXDIAG.Start()
         ' Blocks until dxdiag has finished writing, so the report opened below is complete.
