@@ -19,6 +19,7 @@ Partial Public Class FORM_MAIN
     Public serv_min As Integer
     Public serv_sec As Integer
     Public UserSetTime As String
+    Private LastClockTick As DateTime
 
     Friend WithEvents MASTER_SIM_TIMER As System.Windows.Forms.Timer
     Friend WithEvents MASTER_CLOCK_TIMER As System.Windows.Forms.Timer
@@ -88,13 +89,25 @@ Partial Public Class FORM_MAIN
         TIME = CLKTIME
         ' "yyy" gives at least three year digits, so four-digit years print in full.
         CUR_DATE = Format(Now, "MM/dd/yyy") & " | "
+        Dim ClockNow As DateTime = DateTime.Now
+        Dim PrevTick As DateTime = LastClockTick
+        LastClockTick = ClockNow
 
         If ADV_UPD_OPTIONS_SCHEDULED_UPDATE_ALL.Switched Then
             ' UserSetTime must be in the same "hh:mm:ss tt" text as TIME, for example "07:30:00
-            ' PM", or it never matches. The check runs once per tick, so it can only fire when a
-            ' tick lands within that exact second.
-            If TIME = UserSetTime Then
-                CHECK_AND_UPDATE_ALL_SCHEDULED()
+            ' PM", or it never matches. The check fires when the set time falls between the
+            ' previous tick and this one.
+            Dim SetTime As DateTime
+            If PrevTick = DateTime.MinValue Then
+                If TIME = UserSetTime Then
+                    CHECK_AND_UPDATE_ALL_SCHEDULED()
+                End If
+            ElseIf DateTime.TryParseExact(UserSetTime, "hh:mm:ss tt", Nothing,
+                                          System.Globalization.DateTimeStyles.None, SetTime) Then
+                If (SetTime > PrevTick AndAlso SetTime <= ClockNow) OrElse
+                   (SetTime.AddDays(-1) > PrevTick AndAlso SetTime.AddDays(-1) <= ClockNow) Then
+                    CHECK_AND_UPDATE_ALL_SCHEDULED()
+                End If
             End If
         End If
     End Sub
@@ -233,10 +246,12 @@ Partial Public Class FORM_MAIN
             BUILD_SELECT()
         End If
 
-        ' These count checks run after the main If, so they overwrite the "1 Process" text. Only
-        ' an exact count of 2 changes the status line.
-        If dSimRunning.Count = 2 Then
+        ' These count checks run after the main If, so they overwrite the "1 Process" text. A
+        ' count of 2 or more changes the status line.
+        If dSimRunning.Count >= 2 Then
             HOME_SIM_STATUS.Text = "SIM STATUS: DCS WORLD RUNNING - MULTIPLE INSTANCES"
+        End If
+        If dSimRunning.Count = 2 Then
             HOME_PROCESS_DCS_BUTTON.Text = "D.C.S. | 2 Processes"
         ElseIf dSimRunning.Count = 3 Then
             HOME_PROCESS_DCS_BUTTON.Text = "D.C.S. | 3 Processes"
@@ -248,8 +263,10 @@ Partial Public Class FORM_MAIN
             HOME_PROCESS_DCS_BUTTON.Text = "D.C.S. | 5+ Processes"
         End If
 
-        If macSimRunning.Count = 2 Then
+        If macSimRunning.Count >= 2 Then
             HOME_SIM_STATUS.Text = "SIM STATUS: MODERN AIR COMBAT RUNNING - MULTIPLE INSTANCES"
+        End If
+        If macSimRunning.Count = 2 Then
             HOME_PROCESS_DCS_BUTTON.Text = "M.A.C. | 2 Processes"
         ElseIf macSimRunning.Count = 3 Then
             HOME_PROCESS_DCS_BUTTON.Text = "M.A.C. | 3 Processes"
@@ -323,7 +340,9 @@ Partial Public Class FORM_MAIN
                 CHECK_SERVER_PROCESSES()
             End If
         Else
-            PRESET_EDITOR_ENABLE()
+            If SimsRunning = 0 Then
+                PRESET_EDITOR_ENABLE()
+            End If
             SERVER_OPTIONS_EDITOR_ENABLE()
             CHECK_SERVER_PROCESSES()
             HOME_APP_STATUS.Text = "APP STATUS: IDLE"
