@@ -50,7 +50,7 @@ Partial Public Class FORM_MAIN
 
         ' From the threshold version up, the MT executable sits in \bin next to the ST one. Below
         ' it, the MT executable lives in \bin-mt.
-        If MASTER_BUILD_SELECTION_VERSION >= VERSIONS_CHART_SIM_MT_DISC Then                '' NEW 2.5.8.12695
+        If IS_BUILD_AT_OR_ABOVE_MT_DISC() Then                '' NEW 2.5.8.12695
             If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin\DCS.exe") Then
                 SELECTED_SIM_LAUNCHER_MT_NOW = "\bin\DCS.exe"       ''DCS.exe
             ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin\MAC.exe") Then
@@ -58,7 +58,7 @@ Partial Public Class FORM_MAIN
             ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin\DCS_server.exe") Then
                 SELECTED_SIM_LAUNCHER_MT_NOW = "\bin\DCS_server.exe"        'DCS_SERVER.EXE
             End If
-        ElseIf MASTER_BUILD_SELECTION_VERSION < VERSIONS_CHART_SIM_MT_DISC Then             '' OLD 2.5.8.12613
+        ElseIf Not IS_BUILD_AT_OR_ABOVE_MT_DISC() Then             '' OLD 2.5.8.12613
             If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin-mt\DCS.exe") Then
                 SELECTED_SIM_LAUNCHER_MT_NOW = "\bin-mt\DCS.exe"       ''DCS.exe
             ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin-mt\MAC.exe") Then
@@ -118,7 +118,7 @@ Partial Public Class FORM_MAIN
                     SHELL_MT_CMD.StartInfo.UseShellExecute = True
 
 
-                    If MASTER_BUILD_SELECTION_VERSION >= VERSIONS_CHART_SIM_MT_DISC Then                            ' NEW 2.5.8.12695
+                    If IS_BUILD_AT_OR_ABOVE_MT_DISC() Then                            ' NEW 2.5.8.12695
                         SHELL_MT_CMD.StartInfo.Arguments = LAUNCHER_STATUS & " " & SELECTED_VR_MODE_NOW & " " & SELECTED_BUILD_PARAM               ''PARAMS ARE INSIDE SELECTED BUILD PARAM
 
                     Else                       '' OLD 2.5.8.12613
@@ -128,7 +128,7 @@ Partial Public Class FORM_MAIN
 
                     SHELL_MT_CMD.StartInfo.FileName = SELECTED_BUILDPATH_NOW & SELECTED_SIM_LAUNCHER_MT_NOW
 
-                    If MASTER_BUILD_SELECTION_VERSION >= VERSIONS_CHART_SIM_MT_DISC Then                            ' NEW 2.5.8.12695
+                    If IS_BUILD_AT_OR_ABOVE_MT_DISC() Then                            ' NEW 2.5.8.12695
                         ' The working directory must be the folder holding the chosen executable,
                         ' which is \bin for builds at or above the threshold.
                         SHELL_MT_CMD.StartInfo.WorkingDirectory = SELECTED_BUILDPATH_NOW & "\bin\"
@@ -164,7 +164,7 @@ Partial Public Class FORM_MAIN
                     Dim SHELL_MT_CMD As New Process()
                     SHELL_MT_CMD.StartInfo.UseShellExecute = True
 
-                    If MASTER_BUILD_SELECTION_VERSION >= VERSIONS_CHART_SIM_MT_DISC Then                            ' NEW 2.5.8.12695
+                    If IS_BUILD_AT_OR_ABOVE_MT_DISC() Then                            ' NEW 2.5.8.12695
                         ' Same as the branch with params switched on, but without the build
                         ' parameters.
                         SHELL_MT_CMD.StartInfo.Arguments = LAUNCHER_STATUS & " " & SELECTED_VR_MODE_NOW
@@ -173,7 +173,7 @@ Partial Public Class FORM_MAIN
                     End If
 
                     SHELL_MT_CMD.StartInfo.FileName = SELECTED_BUILDPATH_NOW & SELECTED_SIM_LAUNCHER_MT_NOW
-                    If MASTER_BUILD_SELECTION_VERSION >= VERSIONS_CHART_SIM_MT_DISC Then                            ' NEW 2.5.8.12695
+                    If IS_BUILD_AT_OR_ABOVE_MT_DISC() Then                            ' NEW 2.5.8.12695
                         SHELL_MT_CMD.StartInfo.WorkingDirectory = SELECTED_BUILDPATH_NOW & "\bin\"
                     Else                       '' OLD 2.5.8.12613
                         SHELL_MT_CMD.StartInfo.WorkingDirectory = SELECTED_BUILDPATH_NOW & "\bin-mt\"
@@ -214,7 +214,7 @@ Partial Public Class FORM_MAIN
 
             ' The server build is recognised only by its executable name. Either the server timer
             ' or the sim timer is started, never both.
-            If SELECTED_SIM_LAUNCHER_MT_NOW.ToString.Contains("DCS_server.exe") = True Or SELECTED_SIM_LAUNCHER_ST_NOW.ToString.Contains("DCS_server.exe") = True Then
+            If If(SELECTED_SIM_LAUNCHER_MT_NOW, "").Contains("DCS_server.exe") = True Or If(SELECTED_SIM_LAUNCHER_ST_NOW, "").Contains("DCS_server.exe") = True Then
                 MASTER_SRV_TIMER.Start()
                 ' Both checks run once right away, so the status is set without waiting for the
                 ' first timer tick.
@@ -236,6 +236,15 @@ Partial Public Class FORM_MAIN
         End Try
 
     End Sub
+
+    Private Function IS_BUILD_AT_OR_ABOVE_MT_DISC() As Boolean
+        Dim CUR_VER As Version = Nothing
+        Dim DISC_VER As Version = Nothing
+        If Version.TryParse(MASTER_BUILD_SELECTION_VERSION, CUR_VER) AndAlso Version.TryParse(CStr(VERSIONS_CHART_SIM_MT_DISC), DISC_VER) Then
+            Return CUR_VER >= DISC_VER
+        End If
+        Return MASTER_BUILD_SELECTION_VERSION >= VERSIONS_CHART_SIM_MT_DISC
+    End Function
 
 #End Region
 End Class
