@@ -52,6 +52,7 @@ Partial Public Class FORM_MAIN
             Else
                 If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\dcs_local_source.txt") Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking Build Local Source File")
+                    BACKUP_LOCAL_SOURCE()
                 End If
             End If
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Local Source File Updated")
@@ -64,6 +65,9 @@ Partial Public Class FORM_MAIN
 
         Dim PROC1 As Process() = Process.GetProcessesByName("DCS_updater") 'ED Updater Process Detection
         Dim PROC2 As Process() = Process.GetProcessesByName("ED_updater")   'Attempting to avert mulitple updates
+        For Each P As Process In PROC1.Concat(PROC2)
+            P.Dispose()
+        Next
         ' GetProcessesByName takes names without ".exe". Either updater name counts. The switch
         ' lets the user launch anyway.
         If (PROC1.Count() + PROC2.Count()) > 0 And ADV_UPD_OPTIONS_MULTIPLE_UPDATERS_SWITCH.Switched = False Then
@@ -102,6 +106,7 @@ Partial Public Class FORM_MAIN
                 .StartInfo = DCSUPD
             }
             DCSUPDStart.Start() 'Start updater process
+            DCSUPDStart.Dispose()
             ' This blocks the UI thread for 500 ms so the new process can appear before the checks
             ' below.
             Threading.Thread.Sleep(500)
