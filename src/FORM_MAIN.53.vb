@@ -53,6 +53,7 @@ Partial Public Class FORM_MAIN
             Else
                 If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\dcs_local_source.txt") Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking Build Local Source File")
+                    BACKUP_LOCAL_SOURCE_NOW()
 
                 End If
             End If
