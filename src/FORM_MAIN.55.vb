@@ -50,6 +50,7 @@ Partial Public Class FORM_MAIN
             Else
                 If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\dcs_local_source.txt") Then 'check if file exists
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking Build Local Source File")
+                    BACKUP_LOCAL_SOURCE()
                 End If
             End If
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Local Source File Updated")
@@ -84,6 +85,7 @@ Partial Public Class FORM_MAIN
             }
         }
             CMD.Start() 'start updater
+            CMD.Dispose()
             ' This blocks the UI thread for 500 ms, giving the updater time to start before the
             ' timer and process check run.
             Thread.Sleep(500)
