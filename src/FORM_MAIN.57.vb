@@ -58,6 +58,7 @@ Partial Public Class FORM_MAIN
                 End If
             ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\dcs_local_source.txt") = True Then
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking Build Local Source File")
+                BACKUP_LOCAL_SOURCE()
             End If
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Local Source File Updated")
         Catch ex As Exception
