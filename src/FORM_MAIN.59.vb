@@ -93,6 +93,7 @@ Partial Public Class FORM_MAIN
                 Else
                     If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\dcs_local_source.txt") Then
                         HOME_LOG_TEXTBOX.AppendText((Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking Build Local Source File"))
+                        BACKUP_LOCAL_SOURCE()
                     End If
                 End If
                 ' This is logged on every path through the block that did not throw, including
