@@ -230,7 +230,7 @@ Partial Class FORM_MAIN
         Me.OPTIONS_EDITOR_SHADERS_BLUR_AMOUNT_TRACKBAR.ThemeAuthor = "Narwin"
         Me.OPTIONS_EDITOR_SHADERS_BLUR_AMOUNT_TRACKBAR.ThemeName = "MetroLight"
         Me.TOOLTIPS_MAIN.SetToolTip(Me.OPTIONS_EDITOR_SHADERS_BLUR_AMOUNT_TRACKBAR, "Sets the Motion Blur Amount (Avg to Large FPS Hit)(Increases Shader Load)")
-        Me.OPTIONS_EDITOR_SHADERS_BLUR_AMOUNT_TRACKBAR.Value = 9
+        Me.OPTIONS_EDITOR_SHADERS_BLUR_AMOUNT_TRACKBAR.Value = 10
         Me.OPTIONS_EDITOR_SHADERS_BLUR_AMOUNT_TRACKBAR.ValueColor = System.Drawing.Color.FromArgb(CType(CType(65, Byte), Integer), CType(CType(177, Byte), Integer), CType(CType(225, Byte), Integer))
         '
         'OPTIONS_EDITOR_SHADERS_MOTION_BLUR_COMBOBOX
