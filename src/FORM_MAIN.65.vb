@@ -258,6 +258,10 @@ Partial Public Class FORM_MAIN
             destinationname = USER_PROFILE_APP_PATH & "\Backup\"
         End If
 
+        If destinationname = "" Then
+            destinationname = sorcename
+        End If
+
         Dim fname As String = "\Config_BACKUP\"
         ' The folder name becomes "\Config_BACKUP_<source item text>_MMddyyyy_HHmm\". Because it
         ' only goes down to the minute, two backups of one build within the same minute land in
