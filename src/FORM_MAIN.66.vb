@@ -31,7 +31,7 @@ Partial Public Class FORM_MAIN
             LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " --webgui"
         End If
         If SERVER_SETTINGS_DEDSERV_CUSTWRITE_SWITCH.Switched = True Then
-            LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " " & "-w" & SERVER_SETTINGS_SERVER_WRITE_FOLDER_TEXTBOX.Text & ""
+            LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " " & "-w " & """" & SERVER_SETTINGS_SERVER_WRITE_FOLDER_TEXTBOX.Text & """"
         End If
 
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Disabling PRESET EDITOR")
@@ -54,6 +54,7 @@ Partial Public Class FORM_MAIN
                 ' only after the script has finished. A failure to write or start the script is
                 ' logged, and the launch still goes on.
                 makeshiftprocess.WaitForExit()
+                makeshiftprocess.Dispose()
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Custom Script Error, Script Skipped")
             End Try
@@ -80,6 +81,7 @@ Partial Public Class FORM_MAIN
             ' path points to.
             DCS_Server_Launcher.StartInfo.WorkingDirectory = SELECTED_BUILDPATH & "\" & "bin" & "\"
             DCS_Server_Launcher.Start()
+            DCS_Server_Launcher.Dispose()
 
             If SETTINGS_RESTORE_SWITCH.Switched = True Then
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Minimizing App Window")
@@ -129,7 +131,7 @@ Partial Public Class FORM_MAIN
             LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " --webgui"
         End If
         If SERVER_SETTINGS_DEDSERV_CUSTWRITE_SWITCH.Switched = True Then
-            LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " " & "-w" & SERVER_SETTINGS_SERVER_WRITE_FOLDER_TEXTBOX.Text & ""
+            LAUNCH_OPTIONS_STRING = LAUNCH_OPTIONS_STRING & " " & "-w " & """" & SERVER_SETTINGS_SERVER_WRITE_FOLDER_TEXTBOX.Text & """"
         End If
 
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Disabling PRESET EDITOR")
@@ -183,6 +185,7 @@ Partial Public Class FORM_MAIN
                 }
                 makeshiftprocess.Start()
                 makeshiftprocess.WaitForExit()
+                makeshiftprocess.Dispose()
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Custom Script Error, Script Skipped")
             End Try
@@ -225,6 +228,7 @@ Partial Public Class FORM_MAIN
             End If
 
             DCS_Server_Launcher.Start()
+            DCS_Server_Launcher.Dispose()
 
             If SETTINGS_RESTORE_SWITCH.Switched = True Then
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Minimizing App Window")
