@@ -28,14 +28,18 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Check Qt Platform")
 
             'Install Missing Qt Platform From Bundled Version
-            If Not My.Computer.FileSystem.DirectoryExists(SELECTED_BUILDPATH & "\bin\platforms") Then
+            If Not My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\platforms\qwindows.dll") Then
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Qt Platform Folder Missing")
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Creating Qt Platform Folder")
-                MkDir(SELECTED_BUILDPATH & "\bin\platforms")
+                If Not My.Computer.FileSystem.DirectoryExists(SELECTED_BUILDPATH & "\bin\platforms") Then MkDir(SELECTED_BUILDPATH & "\bin\platforms")
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Moving Qt Platform to Folder")
-                ' This FileCopy is outside any Try. If \bin\qwindows.dll is absent, the exception
-                ' leaves the sub with the new folder empty.
-                FileCopy(SELECTED_BUILDPATH & "\bin\qwindows.dll", SELECTED_BUILDPATH & "\bin\platforms\qwindows.dll")
+                ' If \bin\qwindows.dll is absent, the copy fails and the move is reported as
+                ' failed below.
+                Try
+                    FileCopy(SELECTED_BUILDPATH & "\bin\qwindows.dll", SELECTED_BUILDPATH & "\bin\platforms\qwindows.dll")
+                Catch ex As Exception
+                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Qt Platform")
+                End Try
             End If
 
             'Check if Qt Platform exists in subfolder - Update Qt Platform If older version is installed
@@ -63,7 +67,9 @@ Partial Public Class FORM_MAIN
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Version: " & QtPLATVersionB)
                 ' The \bin copy overwrites the platforms copy only when A is greater than B. A
                 ' failed read leaves "0.0.0" on that side.
-                If QtPLATVersionA > QtPLATVersionB Then
+                Dim QtVerA As Version = Nothing
+                Dim QtVerB As Version = Nothing
+                If If(Version.TryParse(QtPLATVersionA, QtVerA) And Version.TryParse(QtPLATVersionB, QtVerB), QtVerA > QtVerB, QtPLATVersionA > QtPLATVersionB) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Updating Qt Platform to Folder")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Current Version: " & QtPLATVersionB)
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Updated Version: " & QtPLATVersionA)
