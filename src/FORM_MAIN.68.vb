@@ -2,6 +2,7 @@ Partial Public Class FORM_MAIN
     Inherits MetroSet_UI.Forms.MetroSetForm
 
 #Region "--- GLOBAL VARIABLE DECLARATIONS ---"
+    Private LOG_SAVED_TEXT As String = ""
 
 #End Region
 
@@ -81,6 +82,7 @@ Partial Public Class FORM_MAIN
                 StreamMirror.StartInfo.FileName = EXTERNAL_APPS_OCULUSMIRRORPATH & EXTERNAL_APPS_OCULUSMIRROR_LAUNCHER
                 StreamMirror.StartInfo.WorkingDirectory = EXTERNAL_APPS_OCULUSMIRRORPATH
                 StreamMirror.Start()
+                StreamMirror.Dispose()
             Else
                 ' Only a mapped mode is tested here. A selection outside the listed items leaves
                 ' MIRRORMODE empty, so the notice below is shown instead of a launch.
@@ -98,6 +100,7 @@ Partial Public Class FORM_MAIN
                     MirrorWindows.StartInfo.FileName = EXTERNAL_APPS_OCULUSMIRRORPATH & EXTERNAL_APPS_OCULUSMIRROR_LAUNCHER
                     MirrorWindows.StartInfo.WorkingDirectory = EXTERNAL_APPS_OCULUSMIRRORPATH
                     MirrorWindows.Start()
+                    MirrorWindows.Dispose()
 
                     If SETTINGS_NOTIFICATIONS_SWITCH.Switched = True Then
                         NOTIFY_ICON_MAIN.BalloonTipText = "Launching Oculus Mirror Windows" & Environment.NewLine & "Selected Build: " & HOME_BUILDS.Text & Environment.NewLine & "Selected Preset: " & HOME_PRESETS.Text
@@ -155,6 +158,7 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Application Log File")
             ' The status lines above are appended first, so the new file ends with them.
             My.Computer.FileSystem.WriteAllText(USER_PROFILE_APP_PATH & "\ED Updater Utility v2.log", HOME_LOG_TEXTBOX.Text, True)
+            LOG_SAVED_TEXT = HOME_LOG_TEXTBOX.Text
             Process.Start(USER_PROFILE_APP_PATH & "\ED Updater Utility v2.log")
         End If
     End Sub
@@ -162,14 +166,18 @@ Partial Public Class FORM_MAIN
     Private Sub SAVE_LOG_FILE()
         If My.Computer.FileSystem.FileExists(USER_PROFILE_APP_PATH & "\ED Updater Utility v2.log") Then
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SAV & "Appending Application Log File")
-            ' WriteAllText with append set adds the whole text box to the file. Text already saved
-            ' is written again on every save.
-            My.Computer.FileSystem.WriteAllText(USER_PROFILE_APP_PATH & "\ED Updater Utility v2.log", HOME_LOG_TEXTBOX.Text, True)
+            ' Only the text added since the last save is appended to the file. The text saved last
+            ' is skipped only while the box still starts with it, so after the box is cleared the
+            ' whole box is written.
+            Dim LOG_BOX As String = HOME_LOG_TEXTBOX.Text
+            Dim LOG_NEW As String = If(LOG_BOX.StartsWith(LOG_SAVED_TEXT, StringComparison.Ordinal), LOG_BOX.Substring(LOG_SAVED_TEXT.Length), LOG_BOX)
+            My.Computer.FileSystem.WriteAllText(USER_PROFILE_APP_PATH & "\ED Updater Utility v2.log", LOG_NEW, True)
+            LOG_SAVED_TEXT = LOG_BOX
         Else
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SAV & "Saving Application Log File")
-            ' Both branches write the same way, because WriteAllText creates the file when it is
-            ' missing. Only the logged message differs.
+            ' WriteAllText creates the file when it is missing, so the whole box is written here.
             My.Computer.FileSystem.WriteAllText(USER_PROFILE_APP_PATH & "\ED Updater Utility v2.log", HOME_LOG_TEXTBOX.Text, True)
+            LOG_SAVED_TEXT = HOME_LOG_TEXTBOX.Text
         End If
     End Sub
 
