@@ -1,4 +1,7 @@
+Option Compare Text
 Imports MetroSet_UI.Forms
+Imports System.Runtime.InteropServices
+Imports System.Text
 
 Partial Public Class FORM_MAIN
     Inherits MetroSetForm
@@ -26,6 +29,12 @@ Partial Public Class FORM_MAIN
         ' below take their own snapshots, so a process that starts or exits in between can make
         ' this count and the visible slots disagree.
         processCount = Process_MT.Count + sim_processes.Count
+        For Each p As Process In sim_processes
+            p.Dispose()
+        Next
+        For Each p As Process In Process_MT
+            p.Dispose()
+        Next
 
         ' processCount cannot be negative, so exactly one of these two branches always runs.
         If processCount = 0 Then
@@ -60,17 +69,29 @@ Partial Public Class FORM_MAIN
 
         ' Images from the previous scan are cleared so a slot that stopped running does not keep a
         ' stale icon. A matched slot gets a fresh one below.
+        If Processes_Sim_Slot1.Image IsNot Nothing Then Processes_Sim_Slot1.Image.Dispose()
         Processes_Sim_Slot1.Image = Nothing
+        If Processes_Sim_Slot2.Image IsNot Nothing Then Processes_Sim_Slot2.Image.Dispose()
         Processes_Sim_Slot2.Image = Nothing
+        If Processes_Sim_Slot3.Image IsNot Nothing Then Processes_Sim_Slot3.Image.Dispose()
         Processes_Sim_Slot3.Image = Nothing
+        If Processes_Sim_Slot4.Image IsNot Nothing Then Processes_Sim_Slot4.Image.Dispose()
         Processes_Sim_Slot4.Image = Nothing
+        If Processes_Sim_Slot5.Image IsNot Nothing Then Processes_Sim_Slot5.Image.Dispose()
         Processes_Sim_Slot5.Image = Nothing
+        If Processes_Sim_Slot6.Image IsNot Nothing Then Processes_Sim_Slot6.Image.Dispose()
         Processes_Sim_Slot6.Image = Nothing
+        If Processes_Sim_Slot7.Image IsNot Nothing Then Processes_Sim_Slot7.Image.Dispose()
         Processes_Sim_Slot7.Image = Nothing
+        If Processes_Sim_Slot8.Image IsNot Nothing Then Processes_Sim_Slot8.Image.Dispose()
         Processes_Sim_Slot8.Image = Nothing
+        If Processes_Sim_Slot9.Image IsNot Nothing Then Processes_Sim_Slot9.Image.Dispose()
         Processes_Sim_Slot9.Image = Nothing
+        If Processes_Sim_Slot10.Image IsNot Nothing Then Processes_Sim_Slot10.Image.Dispose()
         Processes_Sim_Slot10.Image = Nothing
+        If Processes_Sim_Slot11.Image IsNot Nothing Then Processes_Sim_Slot11.Image.Dispose()
         Processes_Sim_Slot11.Image = Nothing
+        If Processes_Sim_Slot12.Image IsNot Nothing Then Processes_Sim_Slot12.Image.Dispose()
         Processes_Sim_Slot12.Image = Nothing
         ' The external row's image is cleared here and is never set below, so that row always
         ' shows no icon.
@@ -93,8 +114,8 @@ Partial Public Class FORM_MAIN
         Processes_Sim_EXTSRC.Visible = False
         Processes_Sim_None.Visible = True
 
-        ' This is a fresh list of all processes. The name test is an exact match on "DCS" without
-        ' the extension, so executables with any other name are skipped here.
+        ' This is a fresh list of all processes. The name test matches "DCS" without the
+        ' extension, ignoring case, so executables with any other name are skipped here.
         Dim procs() As Process = Process.GetProcesses
         For Each prog As Process In procs
             If PROC_NAME(prog) = ("DCS") Then
@@ -103,11 +124,16 @@ Partial Public Class FORM_MAIN
                     ' Modules(0) is the main module, so FileName is the full path of the running
                     ' executable. Reading another process's modules can raise Win32Exception, for
                     ' example when access is denied or when a 32-bit process inspects a 64-bit
-                    ' one. The path then becomes "n/a".
+                    ' one. The path is then read by the image name query, or becomes "n/a" if that
+                    ' also fails.
                     path = prog.Modules(0).FileName
                 Catch win32Ex As System.ComponentModel.Win32Exception
                     ' Access denied or other Win32 error
-                    path = "n/a"
+                    path = GetProcessImagePath(prog.Id)
+                Catch invalidEx As InvalidOperationException
+                    ' The process exited before its modules could be read
+                    prog.Dispose()
+                    Continue For
                 End Try
                 ' The match is on the whole module path, so each SLOTn_BUILDPATH must be stored
                 ' without a trailing backslash. For example, "D:\Sims\Open" gives
@@ -128,6 +154,7 @@ Partial Public Class FORM_MAIN
                     ' process list wins.
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH & "\bin\DCS.exe")
                     Processes_Sim_Slot1.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT1_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " RUNNING")
@@ -137,6 +164,7 @@ Partial Public Class FORM_MAIN
                     SLOT1_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH & "\bin-mt\DCS.exe")
                     Processes_Sim_Slot1.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT2_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " RUNNING")
@@ -146,6 +174,7 @@ Partial Public Class FORM_MAIN
                     SLOT2_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH & "\bin\DCS.exe")
                     Processes_Sim_Slot2.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT2_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " RUNNING")
@@ -155,6 +184,7 @@ Partial Public Class FORM_MAIN
                     SLOT2_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH & "\bin-mt\DCS.exe")
                     Processes_Sim_Slot2.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT3_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " RUNNING")
@@ -164,6 +194,7 @@ Partial Public Class FORM_MAIN
                     SLOT3_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH & "\bin\DCS.exe")
                     Processes_Sim_Slot3.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT3_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " RUNNING")
@@ -173,6 +204,7 @@ Partial Public Class FORM_MAIN
                     SLOT3_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH & "\bin-mt\DCS.exe")
                     Processes_Sim_Slot3.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT4_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " RUNNING")
@@ -182,6 +214,7 @@ Partial Public Class FORM_MAIN
                     SLOT4_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH & "\bin\DCS.exe")
                     Processes_Sim_Slot4.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT4_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " RUNNING")
@@ -191,6 +224,7 @@ Partial Public Class FORM_MAIN
                     SLOT4_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH & "\bin-mt\DCS.exe")
                     Processes_Sim_Slot4.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT5_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " RUNNING")
@@ -200,6 +234,7 @@ Partial Public Class FORM_MAIN
                     SLOT5_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH & "\bin\DCS.exe")
                     Processes_Sim_Slot5.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT5_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " RUNNING")
@@ -209,6 +244,7 @@ Partial Public Class FORM_MAIN
                     SLOT5_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH & "\bin-mt\DCS.exe")
                     Processes_Sim_Slot5.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT6_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " RUNNING")
@@ -218,6 +254,7 @@ Partial Public Class FORM_MAIN
                     SLOT6_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH & "\bin\DCS.exe")
                     Processes_Sim_Slot6.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT6_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " RUNNING")
@@ -227,6 +264,7 @@ Partial Public Class FORM_MAIN
                     SLOT6_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH & "\bin-mt\DCS.exe")
                     Processes_Sim_Slot6.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT7_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " RUNNING")
@@ -236,6 +274,7 @@ Partial Public Class FORM_MAIN
                     SLOT7_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH & "\bin\DCS.exe")
                     Processes_Sim_Slot7.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT7_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " RUNNING")
@@ -245,6 +284,7 @@ Partial Public Class FORM_MAIN
                     SLOT7_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH & "\bin-mt\DCS.exe")
                     Processes_Sim_Slot7.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT8_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " RUNNING")
@@ -254,6 +294,7 @@ Partial Public Class FORM_MAIN
                     SLOT8_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH & "\bin\DCS.exe")
                     Processes_Sim_Slot8.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT8_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " RUNNING")
@@ -263,6 +304,7 @@ Partial Public Class FORM_MAIN
                     SLOT8_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH & "\bin-mt\DCS.exe")
                     Processes_Sim_Slot8.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT9_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " RUNNING")
@@ -272,6 +314,7 @@ Partial Public Class FORM_MAIN
                     SLOT9_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH & "\bin\DCS.exe")
                     Processes_Sim_Slot9.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT9_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " RUNNING")
@@ -281,6 +324,7 @@ Partial Public Class FORM_MAIN
                     SLOT9_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH & "\bin-mt\DCS.exe")
                     Processes_Sim_Slot9.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT10_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " RUNNING")
@@ -290,6 +334,7 @@ Partial Public Class FORM_MAIN
                     SLOT10_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH & "\bin\DCS.exe")
                     Processes_Sim_Slot10.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT10_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " RUNNING")
@@ -299,6 +344,7 @@ Partial Public Class FORM_MAIN
                     SLOT10_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH & "\bin-mt\DCS.exe")
                     Processes_Sim_Slot10.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT11_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " RUNNING")
@@ -308,6 +354,7 @@ Partial Public Class FORM_MAIN
                     SLOT11_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH & "\bin\DCS.exe")
                     Processes_Sim_Slot11.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT11_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " RUNNING")
@@ -317,6 +364,7 @@ Partial Public Class FORM_MAIN
                     SLOT11_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH & "\bin-mt\DCS.exe")
                     Processes_Sim_Slot11.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT12_BUILDPATH & "\bin\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " RUNNING")
@@ -326,6 +374,7 @@ Partial Public Class FORM_MAIN
                     SLOT12_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH & "\bin\DCS.exe")
                     Processes_Sim_Slot12.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 ElseIf path = SLOT12_BUILDPATH & "\bin-mt\DCS.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " RUNNING")
@@ -335,6 +384,7 @@ Partial Public Class FORM_MAIN
                     SLOT12_STATUS = "Running"
                     Dim MyAppIcon As Icon = Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH & "\bin-mt\DCS.exe")
                     Processes_Sim_Slot12.Image = MyAppIcon.ToBitmap()
+                    MyAppIcon.Dispose()
 
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "EXTERNAL SOURCE RUNNING")
@@ -348,6 +398,7 @@ Partial Public Class FORM_MAIN
                     EXTERNAL_SRC_SIM = path
                 End If
             End If
+            prog.Dispose()
         Next
 
         ' This is a second process snapshot, taken after the DCS pass has finished. MAC processes
@@ -356,7 +407,7 @@ Partial Public Class FORM_MAIN
         ' while only the none row is visible.
         Dim PROCESS_MT_PROGS() As Process = Process.GetProcesses
         For Each prog As Process In PROCESS_MT_PROGS
-            ' Exact match on "MAC" without the extension; the lookup above used the same name.
+            ' Match on "MAC" without the extension, ignoring case; the lookup above used the same name.
             If PROC_NAME(prog) = ("MAC") Then
                 Dim path As String
                 Try
@@ -365,7 +416,11 @@ Partial Public Class FORM_MAIN
                     path = prog.Modules(0).FileName
                 Catch win32Ex As System.ComponentModel.Win32Exception
                     ' Access denied or other Win32 error
-                    path = "n/a"
+                    path = GetProcessImagePath(prog.Id)
+                Catch invalidEx As InvalidOperationException
+                    ' The process exited before its modules could be read
+                    prog.Dispose()
+                    Continue For
                 End Try
                 ' The MAC pass runs after the DCS pass. So when one slot has both a DCS and a MAC
                 ' process running, its label and icon end up showing the MAC one, and the log gets
@@ -380,6 +435,7 @@ Partial Public Class FORM_MAIN
                     ' later match for the same slot replaces it.
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH & "\bin\MAC.exe")
                     Processes_Sim_Slot1.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT1_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " RUNNING")
@@ -389,6 +445,7 @@ Partial Public Class FORM_MAIN
                     SLOT1_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH & "\bin-mt\MAC.exe")
                     Processes_Sim_Slot1.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT2_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " RUNNING")
@@ -398,6 +455,7 @@ Partial Public Class FORM_MAIN
                     SLOT2_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH & "\bin\MAC.exe")
                     Processes_Sim_Slot2.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT2_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " RUNNING")
@@ -407,6 +465,7 @@ Partial Public Class FORM_MAIN
                     SLOT2_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH & "\bin-mt\MAC.exe")
                     Processes_Sim_Slot2.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT3_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " RUNNING")
@@ -416,6 +475,7 @@ Partial Public Class FORM_MAIN
                     SLOT3_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH & "\bin\MAC.exe")
                     Processes_Sim_Slot3.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT3_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " RUNNING")
@@ -425,6 +485,7 @@ Partial Public Class FORM_MAIN
                     SLOT3_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH & "\bin-mt\MAC.exe")
                     Processes_Sim_Slot3.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT4_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " RUNNING")
@@ -434,6 +495,7 @@ Partial Public Class FORM_MAIN
                     SLOT4_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH & "\bin\MAC.exe")
                     Processes_Sim_Slot4.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT4_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " RUNNING")
@@ -443,6 +505,7 @@ Partial Public Class FORM_MAIN
                     SLOT4_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH & "\bin-mt\MAC.exe")
                     Processes_Sim_Slot4.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT5_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " RUNNING")
@@ -452,6 +515,7 @@ Partial Public Class FORM_MAIN
                     SLOT5_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH & "\bin\MAC.exe")
                     Processes_Sim_Slot5.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT5_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " RUNNING")
@@ -461,6 +525,7 @@ Partial Public Class FORM_MAIN
                     SLOT5_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH & "\bin-mt\MAC.exe")
                     Processes_Sim_Slot5.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT6_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " RUNNING")
@@ -470,6 +535,7 @@ Partial Public Class FORM_MAIN
                     SLOT6_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH & "\bin\MAC.exe")
                     Processes_Sim_Slot6.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT6_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " RUNNING")
@@ -479,6 +545,7 @@ Partial Public Class FORM_MAIN
                     SLOT6_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH & "\bin-mt\MAC.exe")
                     Processes_Sim_Slot6.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT7_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " RUNNING")
@@ -488,6 +555,7 @@ Partial Public Class FORM_MAIN
                     SLOT7_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH & "\bin\MAC.exe")
                     Processes_Sim_Slot7.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT7_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " RUNNING")
@@ -497,6 +565,7 @@ Partial Public Class FORM_MAIN
                     SLOT7_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH & "\bin-mt\MAC.exe")
                     Processes_Sim_Slot7.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT8_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " RUNNING")
@@ -506,6 +575,7 @@ Partial Public Class FORM_MAIN
                     SLOT8_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH & "\bin\MAC.exe")
                     Processes_Sim_Slot8.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT8_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " RUNNING")
@@ -515,6 +585,7 @@ Partial Public Class FORM_MAIN
                     SLOT8_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH & "\bin-mt\MAC.exe")
                     Processes_Sim_Slot8.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT9_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " RUNNING")
@@ -524,6 +595,7 @@ Partial Public Class FORM_MAIN
                     SLOT9_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH & "\bin\MAC.exe")
                     Processes_Sim_Slot9.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT9_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " RUNNING")
@@ -533,6 +605,7 @@ Partial Public Class FORM_MAIN
                     SLOT9_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH & "\bin-mt\MAC.exe")
                     Processes_Sim_Slot9.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT10_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " RUNNING")
@@ -542,6 +615,7 @@ Partial Public Class FORM_MAIN
                     SLOT10_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH & "\bin\MAC.exe")
                     Processes_Sim_Slot10.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT10_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " RUNNING")
@@ -551,6 +625,7 @@ Partial Public Class FORM_MAIN
                     SLOT10_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH & "\bin-mt\MAC.exe")
                     Processes_Sim_Slot10.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT11_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " RUNNING")
@@ -560,6 +635,7 @@ Partial Public Class FORM_MAIN
                     SLOT11_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH & "\bin\MAC.exe")
                     Processes_Sim_Slot11.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT11_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " RUNNING")
@@ -569,6 +645,7 @@ Partial Public Class FORM_MAIN
                     SLOT11_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH & "\bin-mt\MAC.exe")
                     Processes_Sim_Slot11.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT12_BUILDPATH & "\bin\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " RUNNING")
@@ -578,6 +655,7 @@ Partial Public Class FORM_MAIN
                     SLOT12_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH & "\bin\MAC.exe")
                     Processes_Sim_Slot12.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
 
                 ElseIf path = SLOT12_BUILDPATH & "\bin-mt\MAC.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " RUNNING")
@@ -587,8 +665,10 @@ Partial Public Class FORM_MAIN
                     SLOT12_STATUS = "Running"
                     Dim Multi_icon As Icon = Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH & "\bin-mt\MAC.exe")
                     Processes_Sim_Slot12.Image = Multi_icon.ToBitmap()
+                    Multi_icon.Dispose()
                 End If
             End If
+            prog.Dispose()
         Next
 
         ' These summaries are built after both scans, so Sim Status reflects this pass. The
@@ -609,5 +689,34 @@ Partial Public Class FORM_MAIN
         HOME_SLOT11_BUTTON.Text = "   " & SLOT11_BUILDNAME & Environment.NewLine & "      Sim Status: " & SLOT11_STATUS & ", Updater Status: " & SLOT11_UPDATER_STATUS & Environment.NewLine & "      Platform: " & SLOT11_PLATFORM & ", Branch: " & SLOT11_BRANCH & Environment.NewLine & "      Sim Version : " & SLOT11_BUILDVERSION & ", Updater Version : " & SLOT11_UPDATERVERSION & Environment.NewLine & "      Sim Path: " & SLOT11_BUILDPATH & Environment.NewLine & "      SG Path: " & SLOT11_SGPATH
         HOME_SLOT12_BUTTON.Text = "   " & SLOT12_BUILDNAME & Environment.NewLine & "      Sim Status: " & SLOT12_STATUS & ", Updater Status: " & SLOT12_UPDATER_STATUS & Environment.NewLine & "      Platform: " & SLOT12_PLATFORM & ", Branch: " & SLOT12_BRANCH & Environment.NewLine & "      Sim Version : " & SLOT12_BUILDVERSION & ", Updater Version : " & SLOT12_UPDATERVERSION & Environment.NewLine & "      Sim Path: " & SLOT12_BUILDPATH & Environment.NewLine & "      SG Path: " & SLOT12_SGPATH
     End Sub
+
+    <DllImport("kernel32.dll", SetLastError:=True)>
+    Private Shared Function OpenProcess(dwDesiredAccess As Integer, bInheritHandle As Boolean, dwProcessId As Integer) As IntPtr
+    End Function
+
+    <DllImport("kernel32.dll", SetLastError:=True, CharSet:=CharSet.Unicode)>
+    Private Shared Function QueryFullProcessImageName(hProcess As IntPtr, dwFlags As Integer, lpExeName As StringBuilder, ByRef lpdwSize As Integer) As Boolean
+    End Function
+
+    <DllImport("kernel32.dll", SetLastError:=True)>
+    Private Shared Function CloseHandle(hObject As IntPtr) As Boolean
+    End Function
+
+    ''' <summary>
+    ''' Returns the full executable path of a process through a limited query handle, or "n/a"
+    ''' when it cannot be read.
+    ''' </summary>
+    Private Shared Function GetProcessImagePath(processId As Integer) As String
+        Dim hProcess As IntPtr = OpenProcess(&H1000, False, processId)
+        If hProcess = IntPtr.Zero Then Return "n/a"
+        Try
+            Dim buffer As New StringBuilder(1024)
+            Dim size As Integer = buffer.Capacity
+            If QueryFullProcessImageName(hProcess, 0, buffer, size) Then Return buffer.ToString()
+            Return "n/a"
+        Finally
+            CloseHandle(hProcess)
+        End Try
+    End Function
 #End Region
 End Class
