@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.Management
 Imports System.Runtime.InteropServices
 Imports System.Threading
@@ -148,7 +149,7 @@ Partial Public Class FORM_MAIN
                     fullPath2 = "n/a"
                 End Try
                 If (fullPath2 = EXTERNAL_SRC_SIM) Then
-                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " TERMINATING SIM")
+                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "EXTERNAL SOURCE" & " TERMINATING SIM")
                     myProcess2.Kill()
                 End If
             End If
