@@ -39,19 +39,31 @@ Partial Public Class FORM_MAIN
         End If
 
         'Reset all icons to nothing
+        If PROCESSES_SERVER_SLOT1.Image IsNot Nothing Then PROCESSES_SERVER_SLOT1.Image.Dispose()
         PROCESSES_SERVER_SLOT1.Image = Nothing
         ' Clearing every image first keeps an icon from an earlier check off a slot whose server
         ' has since stopped. This is needed because only matched slots get a new image below.
+        If PROCESSES_SERVER_SLOT2.Image IsNot Nothing Then PROCESSES_SERVER_SLOT2.Image.Dispose()
         PROCESSES_SERVER_SLOT2.Image = Nothing
+        If PROCESSES_SERVER_SLOT3.Image IsNot Nothing Then PROCESSES_SERVER_SLOT3.Image.Dispose()
         PROCESSES_SERVER_SLOT3.Image = Nothing
+        If PROCESSES_SERVER_SLOT4.Image IsNot Nothing Then PROCESSES_SERVER_SLOT4.Image.Dispose()
         PROCESSES_SERVER_SLOT4.Image = Nothing
+        If PROCESSES_SERVER_SLOT5.Image IsNot Nothing Then PROCESSES_SERVER_SLOT5.Image.Dispose()
         PROCESSES_SERVER_SLOT5.Image = Nothing
+        If PROCESSES_SERVER_SLOT6.Image IsNot Nothing Then PROCESSES_SERVER_SLOT6.Image.Dispose()
         PROCESSES_SERVER_SLOT6.Image = Nothing
+        If PROCESSES_SERVER_SLOT7.Image IsNot Nothing Then PROCESSES_SERVER_SLOT7.Image.Dispose()
         PROCESSES_SERVER_SLOT7.Image = Nothing
+        If PROCESSES_SERVER_SLOT8.Image IsNot Nothing Then PROCESSES_SERVER_SLOT8.Image.Dispose()
         PROCESSES_SERVER_SLOT8.Image = Nothing
+        If PROCESSES_SERVER_SLOT9.Image IsNot Nothing Then PROCESSES_SERVER_SLOT9.Image.Dispose()
         PROCESSES_SERVER_SLOT9.Image = Nothing
+        If PROCESSES_SERVER_SLOT10.Image IsNot Nothing Then PROCESSES_SERVER_SLOT10.Image.Dispose()
         PROCESSES_SERVER_SLOT10.Image = Nothing
+        If PROCESSES_SERVER_SLOT11.Image IsNot Nothing Then PROCESSES_SERVER_SLOT11.Image.Dispose()
         PROCESSES_SERVER_SLOT11.Image = Nothing
+        If PROCESSES_SERVER_SLOT12.Image IsNot Nothing Then PROCESSES_SERVER_SLOT12.Image.Dispose()
         PROCESSES_SERVER_SLOT12.Image = Nothing
         PROCESSES_SERVER_EXTSRC.Image = Nothing
         'Set all menu items to visible false before testing
@@ -112,6 +124,7 @@ Partial Public Class FORM_MAIN
                     ' is known to be the running executable.
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH & "\bin\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT1.Image = b
                 ElseIf filePath = SLOT1_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " RUNNING")
@@ -122,6 +135,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH & "\bin-mt\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT1.Image = b
                 ElseIf filePath = SLOT2_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " RUNNING")
@@ -132,6 +146,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH & "\bin\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT2.Image = b
                 ElseIf filePath = SLOT2_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " RUNNING")
@@ -142,6 +157,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH & "\bin-mt\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT2.Image = b
                 ElseIf filePath = SLOT3_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " RUNNING")
@@ -152,6 +168,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH & "\bin\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT3.Image = b
                 ElseIf filePath = SLOT3_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " RUNNING")
@@ -162,6 +179,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH & "\bin-mt\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT3.Image = b
                 ElseIf filePath = SLOT4_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " RUNNING")
@@ -172,6 +190,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH & "\bin\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT4.Image = b
                 ElseIf filePath = SLOT4_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " RUNNING")
@@ -182,6 +201,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH & "\bin-mt\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT4.Image = b
                 ElseIf filePath = SLOT5_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " RUNNING")
@@ -192,6 +212,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH & "\bin\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT5.Image = b
                 ElseIf filePath = SLOT5_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " RUNNING")
@@ -202,6 +223,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH & "\bin-mt\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT5.Image = b
                 ElseIf filePath = SLOT6_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " RUNNING")
@@ -212,6 +234,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH & "\bin\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT6.Image = b
                 ElseIf filePath = SLOT6_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " RUNNING")
@@ -222,6 +245,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH & "\bin-mt\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT6.Image = b
                 ElseIf filePath = SLOT7_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " RUNNING")
@@ -232,6 +256,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH & "\bin\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT7.Image = b
                 ElseIf filePath = SLOT7_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " RUNNING")
@@ -242,6 +267,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH & "\bin-mt\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT7.Image = b
                 ElseIf filePath = SLOT8_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " RUNNING")
@@ -252,6 +278,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH & "\bin\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT8.Image = b
                 ElseIf filePath = SLOT8_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " RUNNING")
@@ -262,6 +289,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH & "\bin-mt\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT8.Image = b
                 ElseIf filePath = SLOT9_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " RUNNING")
@@ -272,6 +300,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH & "\bin\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT9.Image = b
                 ElseIf filePath = SLOT9_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " RUNNING")
@@ -282,6 +311,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH & "\bin-mt\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT9.Image = b
                 ElseIf filePath = SLOT10_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " RUNNING")
@@ -292,6 +322,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH & "\bin\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT10.Image = b
                 ElseIf filePath = SLOT10_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " RUNNING")
@@ -302,6 +333,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH & "\bin-mt\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT10.Image = b
                 ElseIf filePath = SLOT11_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " RUNNING")
@@ -312,6 +344,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH & "\bin\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT11.Image = b
                 ElseIf filePath = SLOT11_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " RUNNING")
@@ -322,6 +355,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH & "\bin-mt\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT11.Image = b
                 ElseIf filePath = SLOT12_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " RUNNING")
@@ -332,6 +366,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH & "\bin\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT12.Image = b
                 ElseIf filePath = SLOT12_BUILDPATH & "\bin-mt\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " RUNNING")
@@ -342,6 +377,7 @@ Partial Public Class FORM_MAIN
                     Dim b As Bitmap
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH & "\bin-mt\DCS_server.exe")
                     b = ico.ToBitmap
+                    ico.Dispose()
                     PROCESSES_SERVER_SLOT12.Image = b
                 Else
                     'If the file is found but process detection from the folder matching is not found MAKE SURE PROCESS RUNS DO NOT FLOAT
@@ -358,6 +394,12 @@ Partial Public Class FORM_MAIN
                     EXTERNAL_SRC_SERVER = filePath
                 End If
             End If
+        Next
+        For Each p As Process In processlist1
+            p.Dispose()
+        Next
+        For Each p As Process In proc
+            p.Dispose()
         Next
 
     End Sub
