@@ -63,11 +63,11 @@ Partial Public Class FORM_MAIN
 
                 ' ED_Updater is accepted from either the build's bin folder or the build root, and
                 ' both branches log and stop it the same way. The file name is compared as written
-                ' here, "ED_updater.exe", with the same case rule as the process name.
-                If FILENAME1 = SLOT1_BUILDPATH + "\bin\" + "ED_updater.exe" Then
+                ' here, "ED_Updater.exe", with the same case rule as the process name.
+                If FILENAME1 = SLOT1_BUILDPATH + "\bin\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
-                ElseIf FILENAME1 = SLOT1_BUILDPATH + "\" + "ED_updater.exe" Then
+                ElseIf FILENAME1 = SLOT1_BUILDPATH + "\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
                 End If
@@ -107,10 +107,10 @@ Partial Public Class FORM_MAIN
                     FILENAME1 = "n/a"
                 End Try
 
-                If FILENAME1 = SLOT2_BUILDPATH + "\bin\" + "ED_updater.exe" Then
+                If FILENAME1 = SLOT2_BUILDPATH + "\bin\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
-                ElseIf FILENAME1 = SLOT2_BUILDPATH + "\" + "ED_updater.exe" Then
+                ElseIf FILENAME1 = SLOT2_BUILDPATH + "\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
                 End If
@@ -149,10 +149,10 @@ Partial Public Class FORM_MAIN
                     FILENAME1 = "n/a"
                 End Try
 
-                If FILENAME1 = SLOT3_BUILDPATH + "\bin\" + "ED_updater.exe" Then
+                If FILENAME1 = SLOT3_BUILDPATH + "\bin\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
-                ElseIf FILENAME1 = SLOT3_BUILDPATH + "\" + "ED_updater.exe" Then
+                ElseIf FILENAME1 = SLOT3_BUILDPATH + "\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
                 End If
@@ -191,10 +191,10 @@ Partial Public Class FORM_MAIN
                     FILENAME1 = "n/a"
                 End Try
 
-                If FILENAME1 = SLOT4_BUILDPATH + "\bin\" + "ED_updater.exe" Then
+                If FILENAME1 = SLOT4_BUILDPATH + "\bin\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
-                ElseIf FILENAME1 = SLOT4_BUILDPATH + "\" + "ED_updater.exe" Then
+                ElseIf FILENAME1 = SLOT4_BUILDPATH + "\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
                 End If
@@ -231,10 +231,10 @@ Partial Public Class FORM_MAIN
                 Catch ex As Win32Exception
                     FILENAME1 = "n/a"
                 End Try
-                If FILENAME1 = SLOT5_BUILDPATH + "\bin\" + "ED_updater.exe" Then
+                If FILENAME1 = SLOT5_BUILDPATH + "\bin\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
-                ElseIf FILENAME1 = SLOT5_BUILDPATH + "\" + "ED_updater.exe" Then
+                ElseIf FILENAME1 = SLOT5_BUILDPATH + "\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
                 End If
@@ -271,10 +271,10 @@ Partial Public Class FORM_MAIN
                     FILENAME1 = "n/a"
                 End Try
 
-                If FILENAME1 = SLOT6_BUILDPATH + "\bin\" + "ED_updater.exe" Then
+                If FILENAME1 = SLOT6_BUILDPATH + "\bin\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
-                ElseIf FILENAME1 = SLOT6_BUILDPATH + "\" + "ED_updater.exe" Then
+                ElseIf FILENAME1 = SLOT6_BUILDPATH + "\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
                 End If
@@ -312,10 +312,10 @@ Partial Public Class FORM_MAIN
                     FILENAME1 = "n/a"
                 End Try
 
-                If FILENAME1 = SLOT7_BUILDPATH + "\bin\" + "ED_updater.exe" Then
+                If FILENAME1 = SLOT7_BUILDPATH + "\bin\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
-                ElseIf FILENAME1 = SLOT7_BUILDPATH + "\" + "ED_updater.exe" Then
+                ElseIf FILENAME1 = SLOT7_BUILDPATH + "\" + "ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " TERMINATING UPDATER")
                     modul.Kill()
                 End If
