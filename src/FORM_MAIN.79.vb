@@ -61,11 +61,11 @@ Partial Public Class FORM_MAIN
 
                 ' This updater is accepted in two places, the bin subfolder or the install root.
                 ' Any other location is left running.
-                If currentProcessPath = SLOT8_BUILDPATH & "\bin\ED_updater.exe" Then
+                If currentProcessPath = SLOT8_BUILDPATH & "\bin\ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine() & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " TERMINATING UPDATER")
                     p.Kill()
 
-                ElseIf currentProcessPath = SLOT8_BUILDPATH & "\ED_updater.exe" Then
+                ElseIf currentProcessPath = SLOT8_BUILDPATH & "\ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine() & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " TERMINATING UPDATER")
                     p.Kill()
 
@@ -116,11 +116,11 @@ Partial Public Class FORM_MAIN
                 End Try
 
 
-                If currentProcessPath = SLOT9_BUILDPATH & "\bin\ED_updater.exe" Then
+                If currentProcessPath = SLOT9_BUILDPATH & "\bin\ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine() & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " TERMINATING UPDATER")
                     p.Kill()
 
-                ElseIf currentProcessPath = SLOT9_BUILDPATH & "\ED_updater.exe" Then
+                ElseIf currentProcessPath = SLOT9_BUILDPATH & "\ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine() & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " TERMINATING UPDATER")
                     p.Kill()
                 End If
@@ -167,11 +167,11 @@ Partial Public Class FORM_MAIN
                 End Try
 
 
-                If currentProcessPath = SLOT10_BUILDPATH & "\bin\ED_updater.exe" Then
+                If currentProcessPath = SLOT10_BUILDPATH & "\bin\ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine() & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " TERMINATING UPDATER")
                     p.Kill()
 
-                ElseIf currentProcessPath = SLOT10_BUILDPATH & "\ED_updater.exe" Then
+                ElseIf currentProcessPath = SLOT10_BUILDPATH & "\ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine() & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " TERMINATING UPDATER")
                     p.Kill()
                 End If
@@ -218,11 +218,11 @@ Partial Public Class FORM_MAIN
                 End Try
 
 
-                If currentProcessPath = SLOT11_BUILDPATH & "\bin\ED_updater.exe" Then
+                If currentProcessPath = SLOT11_BUILDPATH & "\bin\ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine() & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " TERMINATING UPDATER")
                     p.Kill()
 
-                ElseIf currentProcessPath = SLOT11_BUILDPATH & "\ED_updater.exe" Then
+                ElseIf currentProcessPath = SLOT11_BUILDPATH & "\ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine() & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " TERMINATING UPDATER")
                     p.Kill()
 
@@ -270,11 +270,11 @@ Partial Public Class FORM_MAIN
                 End Try
 
 
-                If currentProcessPath = SLOT12_BUILDPATH & "\bin\ED_updater.exe" Then
+                If currentProcessPath = SLOT12_BUILDPATH & "\bin\ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine() & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " TERMINATING UPDATER")
                     p.Kill()
 
-                ElseIf currentProcessPath = SLOT12_BUILDPATH & "\ED_updater.exe" Then
+                ElseIf currentProcessPath = SLOT12_BUILDPATH & "\ED_Updater.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine() & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " TERMINATING UPDATER")
                     p.Kill()
                 End If
@@ -303,7 +303,7 @@ Partial Public Class FORM_MAIN
                 ' EXTERNAL_SRC_UPDATER is compared as the complete executable path, not a folder,
                 ' so nothing is appended to it.
                 If currentProcessPath = EXTERNAL_SRC_UPDATER Then
-                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine() & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " TERMINATING UPDATER")
+                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine() & CUR_DATE & TIME & CAT_CHK & "EXTERNAL SOURCE" & " TERMINATING UPDATER")
                     p.Kill()
 
                 End If
