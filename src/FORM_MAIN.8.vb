@@ -93,6 +93,8 @@ Partial Public Class FORM_MAIN
                     HOME_LOG_TEXTBOX.AppendText(System.Environment.NewLine & CUR_DATE & TIME & CAT_SYS & "AMD FSR SUPPORTED")
                 Else
 
+                    FSR_ENABLED = False
+
                     'LOG
                     HOME_LOG_TEXTBOX.AppendText(System.Environment.NewLine & CUR_DATE & TIME & CAT_SYS & "AMD FSR NOT SUPPORTED")
                 End If
@@ -137,6 +139,7 @@ Partial Public Class FORM_MAIN
             OPTIONS_EDITOR_RENDER_USER_UPSCALING_COMBOBOX.Visible = False
             OPTIONS_EDITOR_RENDER_UPSCALING_LABEL.Visible = False
             UPSCALING_ENABLED = False
+            FSR_ENABLED = False
         End If
 #End Region
 
@@ -383,11 +386,9 @@ Partial Public Class FORM_MAIN
 
             HOME_LOG_TEXTBOX.AppendText(System.Environment.NewLine & CUR_DATE & TIME & CAT_SYS & "SSS PRESET OPTIONS ENABLED")
             OPTIONS_EDITOR_SHADERS_USER_SSS_SWITCH.Enabled = True
-            OPTIONS_EDITOR_AUDIO_TURN_SWITCH.Visible = True
         Else
             SCRSPACESHAD_Enabled = False
             OPTIONS_EDITOR_SHADERS_USER_SSS_SWITCH.Enabled = False
-            OPTIONS_EDITOR_AUDIO_TURN_SWITCH.Visible = False
         End If
 #End Region
 
