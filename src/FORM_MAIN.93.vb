@@ -89,8 +89,7 @@ Partial Public Class FORM_MAIN
 
         SELECTED_BUILDVERSION_NOW_PARAMS = SLOT01_PARAMS
 
-        ' This handler leaves the launcher item's visibility unchanged when no version was
-        ' detected.
+        ' This handler hides the launcher item when no version was detected.
         If Not SELECTED_BUILDVERSION_NOW = "Not Detected" Then
 
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & CURRENT_SLOT_NAME & " Start Current Version Revision Check Test:")
@@ -129,6 +128,8 @@ Partial Public Class FORM_MAIN
 
             End Select
 
+        Else
+            MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
         End If
 
         ' Runs for every mouse button, before the menu opens or the slot switch starts.
@@ -199,7 +200,7 @@ Partial Public Class FORM_MAIN
                     Try
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
@@ -236,7 +237,7 @@ Partial Public Class FORM_MAIN
                     Try
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
