@@ -51,8 +51,8 @@ Partial Public Class FORM_MAIN
         SELECTED_BUILDVERSION_NOW = SLOT2_BUILDVERSION
         SELECTED_MODELVIEWER_NOW = SLOT2_MODELVIEWER
         SELECTED_BUILDVERSION_NOW_PARAMS = SLOT02_PARAMS
-        ' When the version is "Not Detected", this block is skipped and the launcher item keeps
-        ' whatever visibility the previous click left.
+        ' When the version is "Not Detected", this block is skipped and the launcher item is
+        ' hidden.
         If Not SELECTED_BUILDVERSION_NOW = "Not Detected" Then
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & CURRENT_SLOT_NAME & " Start Current Version Revision Check Test:")
             '----CHECK HOW NEW SIM EXECUTABLE--------------------------------------------------------------------------------------------------
@@ -85,6 +85,8 @@ Partial Public Class FORM_MAIN
                 MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
             End If
             '----COMPARE HOW NEW LAUNCHER EXECUTABLE AND DISABLE LAUNCH OPTION-----------------------------------------------------------------       
+        Else
+            MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
         End If
         ' This runs for every button, so the local source state is refreshed before either the
         ' menu opens or the build is selected.
@@ -141,9 +143,8 @@ Partial Public Class FORM_MAIN
                     Try
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        ' Any exception from the build select is logged as an unconfigured path,
-                        ' not only a missing folder.
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
+                        ' Any exception from the build select is logged with its own message.
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message)
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
@@ -179,7 +180,7 @@ Partial Public Class FORM_MAIN
                     Try
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
