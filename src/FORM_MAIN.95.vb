@@ -31,8 +31,7 @@ Partial Public Class FORM_MAIN
         SELECTED_MODELVIEWER_NOW                    = SLOT3_MODELVIEWER
         SELECTED_BUILDVERSION_NOW_PARAMS            = SLOT03_PARAMS
 
-        ' When no version is detected the check is skipped and the launcher item keeps whatever
-        ' visibility it had before.
+        ' When no version is detected the check is skipped and the launcher item is hidden.
         If Not SELECTED_BUILDVERSION_NOW = "Not Detected" Then
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & CURRENT_SLOT_NAME & " Start Current Version Revision Check Test:")
             ' The version needs at least four dot-separated numeric parts and any parts after the
@@ -64,6 +63,8 @@ Partial Public Class FORM_MAIN
             Else
                 MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
             End If
+        Else
+            MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
         End If
 
         ' Runs on every press of either mouse button, before the menu opens or a build is
@@ -123,7 +124,7 @@ Partial Public Class FORM_MAIN
                     Try
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message)
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
@@ -145,7 +146,7 @@ Partial Public Class FORM_MAIN
                     Try
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
