@@ -42,8 +42,8 @@ Partial Public Class FORM_MAIN
         SELECTED_MODELVIEWER_NOW = SLOT4_MODELVIEWER
         SELECTED_BUILDVERSION_NOW_PARAMS = SLOT04_PARAMS
 
-        ' A slot whose version reads "Not Detected" skips the check below. The launcher item then
-        ' keeps the visibility the last checked slot gave it.
+        ' A slot whose version reads "Not Detected" skips the check below. The launcher item is
+        ' then hidden.
         If Not (SELECTED_BUILDVERSION_NOW = "Not Detected") Then
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & CURRENT_SLOT_NAME & " Start Current Version Revision Check Test:")
             Dim FDC_CHECK_SIM_LAUNCHER As Object = SELECTED_BUILDVERSION_NOW
@@ -76,6 +76,8 @@ Partial Public Class FORM_MAIN
 
             End If
 
+        Else
+            MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
         End If
 
 
@@ -132,7 +134,7 @@ Partial Public Class FORM_MAIN
                     Try
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message)
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
@@ -156,7 +158,7 @@ Partial Public Class FORM_MAIN
                     Catch ex As Exception
                         ' The "- SWITCH" suffix marks the failure that followed an aborted scan,
                         ' apart from the plain left-click path.
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
