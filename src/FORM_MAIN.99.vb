@@ -35,8 +35,7 @@ Partial Public Class FORM_MAIN
         SELECTED_BUILDVERSION_NOW = SLOT7_BUILDVERSION
         SELECTED_MODELVIEWER_NOW = SLOT7_MODELVIEWER
         SELECTED_BUILDVERSION_NOW_PARAMS = SLOT07_PARAMS
-        ' When the version is "Not Detected", the launcher item keeps whatever visibility an
-        ' earlier slot left it with.
+        ' When the version is "Not Detected", the launcher item is hidden.
         If Not SELECTED_BUILDVERSION_NOW = "Not Detected" Then
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & CURRENT_SLOT_NAME & " Start Current Version Revision Check Test:")
             Dim TEXT1 = SELECTED_BUILDVERSION_NOW
@@ -64,6 +63,8 @@ Partial Public Class FORM_MAIN
             Else
                 MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
             End If
+        Else
+            MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
         End If
         ' This runs before the button is checked, so the local source state is refreshed for both
         ' menu and selection.
@@ -120,9 +121,9 @@ Partial Public Class FORM_MAIN
                 ' DirectoryExists returns False for an empty or unset path, so an unconfigured
                 ' slot only logs and stops.
                 If My.Computer.FileSystem.DirectoryExists(MASTER_BUILD_SELECTION_SIM_PATH) Then
-                    ' Any failure inside the selection is logged with the same "not configured"
-                    ' text, so the log does not tell the two causes apart.
-                    Try : MASTER_BUILD_MENU_BUILD_SELECT() : Catch ex As Exception : HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping") : End Try
+                    ' Any failure inside the selection is logged with its own message, so the log
+                    ' tells the two causes apart.
+                    Try : MASTER_BUILD_MENU_BUILD_SELECT() : Catch ex As Exception : HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message) : End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
                     Exit Sub
@@ -140,7 +141,7 @@ Partial Public Class FORM_MAIN
                 ' Forces a repaint of the form before the new selection starts.
                 Me.Update()
                 If My.Computer.FileSystem.DirectoryExists(MASTER_BUILD_SELECTION_SIM_PATH) Then
-                    Try : MASTER_BUILD_MENU_BUILD_SELECT() : Catch ex As Exception : HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH") : End Try
+                    Try : MASTER_BUILD_MENU_BUILD_SELECT() : Catch ex As Exception : HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH") : End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
                 End If
