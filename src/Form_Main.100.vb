@@ -68,9 +68,11 @@ Partial Public Class FORM_MAIN
                 MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
             End If
             '----------------------------
+        Else
+            MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
         End If
-        ' This runs for every button. When the version is "Not Detected", the launcher entry keeps
-        ' the visibility left by the previous slot.
+        ' This runs for every button. When the version is "Not Detected", the launcher entry is
+        ' hidden above.
         MASTER_BUILD_MENU_LOCAL_SOURCE_CHECK()
 
         If e.Button = MouseButtons.Right Then
@@ -129,11 +131,10 @@ Partial Public Class FORM_MAIN
                 ' only logs a skip.
                 If My.Computer.FileSystem.DirectoryExists(MASTER_BUILD_SELECTION_SIM_PATH) Then
                     Try
-                        ' Any exception from the selection is reported as an unconfigured path,
-                        ' whatever its cause.
+                        ' Any exception from the selection is reported with its own message.
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message)
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
@@ -169,7 +170,7 @@ Partial Public Class FORM_MAIN
                         ' The selection runs even though aborted threads may still be finishing.
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
