@@ -45,8 +45,8 @@ Partial Public Class FORM_MAIN
         SELECTED_BUILDVERSION_NOW = SLOT5_BUILDVERSION
         SELECTED_MODELVIEWER_NOW = SLOT5_MODELVIEWER
         SELECTED_BUILDVERSION_NOW_PARAMS = SLOT05_PARAMS
-        ' "Not Detected" marks a slot with no readable version. For that slot the launcher item's
-        ' visibility is left as an earlier click set it.
+        ' "Not Detected" marks a slot with no readable version. For that slot the launcher item is
+        ' hidden.
         If SELECTED_BUILDVERSION_NOW <> "Not Detected" Then
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & CURRENT_SLOT_NAME & " Start Current Version Revision Check Test:")
             Dim SELECTED_VERSION As Object = SELECTED_BUILDVERSION_NOW
@@ -78,6 +78,8 @@ Partial Public Class FORM_MAIN
             Else
                 MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
             End If
+        Else
+            MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
         End If
         ' This runs for every mouse button, after the selection fields hold slot 5's values and
         ' before the button is checked.
@@ -124,16 +126,16 @@ Partial Public Class FORM_MAIN
             ' menu opens at the pointer.
             MASTER_BUILD_MENU.Show(Cursor.Position)
         ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
-            If T1.IsAlive = False Or T2.IsAlive = True Or T3.IsAlive = True Or T4.IsAlive = True Or T5.IsAlive = True Or T6.IsAlive = True Then
+            If T1.IsAlive = False And T2.IsAlive = False And T3.IsAlive = False And T4.IsAlive = False And T5.IsAlive = False And T6.IsAlive = False Then
                 ' An empty or missing path fails this check, so the selection is skipped and only
                 ' a warning is logged.
                 If My.Computer.FileSystem.DirectoryExists(MASTER_BUILD_SELECTION_SIM_PATH) Then
                     Try
                         MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        ' Any exception from the selection is reported with the same text as a
-                        ' missing path, so the log cannot tell the two apart.
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
+                        ' Any exception from the selection is reported with its own message, so the
+                        ' log tells it apart from a missing path.
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message)
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
@@ -169,7 +171,7 @@ Partial Public Class FORM_MAIN
                     Catch ex As Exception
                         ' The " - SWITCH" suffix marks a failure on the path taken after scans
                         ' were aborted.
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
