@@ -80,6 +80,8 @@ Partial Public Class FORM_MAIN
                 Me.MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
 
             End If
+        Else
+            Me.MASTER_BUILD_MENU_LAUNCH_LAUNCHER.Visible = False
         End If
 
         ''' MASTER BUILD SELECT ADD LOCAL SOURCE ITEMS
@@ -133,10 +135,9 @@ Partial Public Class FORM_MAIN
             '' LAUNCH MODE
         ElseIf e.Button = MouseButtons.Left = True Then
 
-            ' Or does not short-circuit, so all six threads must be non-Nothing. The else branch
-            ' is reached only when T1 is alive and T2 through T6 have all finished; every other
-            ' combination goes straight to the launch.
-            If T1.IsAlive = False Or T2.IsAlive = True Or T3.IsAlive = True Or T4.IsAlive = True Or T5.IsAlive = True Or T6.IsAlive = True Then
+            ' And does not short-circuit, so all six threads must be non-Nothing. The else branch
+            ' is reached when any of T1 through T6 is alive.
+            If T1.IsAlive = False And T2.IsAlive = False And T3.IsAlive = False And T4.IsAlive = False And T5.IsAlive = False And T6.IsAlive = False Then
 
                 ' A slot with no existing build folder is logged and skipped instead of launched.
                 If My.Computer.FileSystem.DirectoryExists(MASTER_BUILD_SELECTION_SIM_PATH) Then
@@ -144,7 +145,7 @@ Partial Public Class FORM_MAIN
                     Try
                         Call MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message)
                     End Try
 
                 Else
@@ -175,7 +176,7 @@ Partial Public Class FORM_MAIN
                     Try
                         Call MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
 
                 Else
