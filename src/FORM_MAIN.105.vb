@@ -85,12 +85,12 @@ Partial Public Class FORM_MAIN
                 SLOT1_BUILDPATH = InputBox("Enter a Build Path For Slot #1", "Slot #1 Build Path Alternate Entry",
                                    "Not Configured")
             Else
-                SLOT1_BUILDPATH = InputBox("Enter a Build Path For Slot #1", "Slot #1 Build Path Altername Entry",
-                                   SLOT1_BUILDPATH)
+                SLOT1_BUILDPATH = PATH_OR_CURRENT(InputBox("Enter a Build Path For Slot #1", "Slot #1 Build Path Altername Entry",
+                                   SLOT1_BUILDPATH), SLOT1_BUILDPATH)
             End If
             ' InputBox returns an empty string both when the user clears the text and when they
-            ' press Cancel, so either way the slot is stored as Not Configured rather than as an
-            ' empty path.
+            ' press Cancel, so either way a configured path is kept and an unset slot stays Not
+            ' Configured rather than an empty path.
             If SLOT1_BUILDPATH = "" Then
                 SLOT1_BUILDPATH = "Not Configured"
             End If
@@ -102,8 +102,8 @@ Partial Public Class FORM_MAIN
                 SLOT2_BUILDPATH = InputBox("Enter a Build Path For Slot #2", "Slot #2 Build Path Alternate Entry",
                                    "Not Configured")
             Else
-                SLOT2_BUILDPATH = InputBox("Enter a Build Path For Slot #2", "Slot #2 Build Path Altername Entry",
-                                   SLOT2_BUILDPATH)
+                SLOT2_BUILDPATH = PATH_OR_CURRENT(InputBox("Enter a Build Path For Slot #2", "Slot #2 Build Path Altername Entry",
+                                   SLOT2_BUILDPATH), SLOT2_BUILDPATH)
             End If
             If SLOT2_BUILDPATH = "" Then
                 SLOT2_BUILDPATH = "Not Configured"
@@ -114,8 +114,8 @@ Partial Public Class FORM_MAIN
                 SLOT3_BUILDPATH = InputBox("Enter a Build Path For Slot #3", "Slot #3 Build Path Alternate Entry",
                                    "Not Configured")
             Else
-                SLOT3_BUILDPATH = InputBox("Enter a Build Path For Slot #3", "Slot #3 Build Path Altername Entry",
-                                   SLOT3_BUILDPATH)
+                SLOT3_BUILDPATH = PATH_OR_CURRENT(InputBox("Enter a Build Path For Slot #3", "Slot #3 Build Path Altername Entry",
+                                   SLOT3_BUILDPATH), SLOT3_BUILDPATH)
             End If
             If SLOT3_BUILDPATH = "" Then
                 SLOT3_BUILDPATH = "Not Configured"
@@ -126,8 +126,8 @@ Partial Public Class FORM_MAIN
                 SLOT4_BUILDPATH = InputBox("Enter a Build Path For Slot #4", "Slot #4 Build Path Alternate Entry",
                                    "Not Configured")
             Else
-                SLOT4_BUILDPATH = InputBox("Enter a Build Path For Slot #4", "Slot #4 Build Path Altername Entry",
-                                   SLOT4_BUILDPATH)
+                SLOT4_BUILDPATH = PATH_OR_CURRENT(InputBox("Enter a Build Path For Slot #4", "Slot #4 Build Path Altername Entry",
+                                   SLOT4_BUILDPATH), SLOT4_BUILDPATH)
             End If
             If SLOT4_BUILDPATH = "" Then
                 SLOT4_BUILDPATH = "Not Configured"
@@ -138,8 +138,8 @@ Partial Public Class FORM_MAIN
                 SLOT5_BUILDPATH = InputBox("Enter a Build Path For Slot #5", "Slot #5 Build Path Alternate Entry",
                                    "Not Configured")
             Else
-                SLOT5_BUILDPATH = InputBox("Enter a Build Path For Slot #5", "Slot #5 Build Path Altername Entry",
-                                   SLOT5_BUILDPATH)
+                SLOT5_BUILDPATH = PATH_OR_CURRENT(InputBox("Enter a Build Path For Slot #5", "Slot #5 Build Path Altername Entry",
+                                   SLOT5_BUILDPATH), SLOT5_BUILDPATH)
             End If
             If SLOT5_BUILDPATH = "" Then
                 SLOT5_BUILDPATH = "Not Configured"
@@ -150,8 +150,8 @@ Partial Public Class FORM_MAIN
                 SLOT6_BUILDPATH = InputBox("Enter a Build Path For Slot #6", "Slot #6 Build Path Alternate Entry",
                                    "Not Configured")
             Else
-                SLOT6_BUILDPATH = InputBox("Enter a Build Path For Slot #6", "Slot #6 Build Path Altername Entry",
-                                   SLOT6_BUILDPATH)
+                SLOT6_BUILDPATH = PATH_OR_CURRENT(InputBox("Enter a Build Path For Slot #6", "Slot #6 Build Path Altername Entry",
+                                   SLOT6_BUILDPATH), SLOT6_BUILDPATH)
             End If
             If SLOT6_BUILDPATH = "" Then
                 SLOT6_BUILDPATH = "Not Configured"
@@ -162,8 +162,8 @@ Partial Public Class FORM_MAIN
                 SLOT7_BUILDPATH = InputBox("Enter a Build Path For Slot #7", "Slot #7 Build Path Alternate Entry",
                                    "Not Configured")
             Else
-                SLOT7_BUILDPATH = InputBox("Enter a Build Path For Slot #7", "Slot #7 Build Path Altername Entry",
-                                   SLOT7_BUILDPATH)
+                SLOT7_BUILDPATH = PATH_OR_CURRENT(InputBox("Enter a Build Path For Slot #7", "Slot #7 Build Path Altername Entry",
+                                   SLOT7_BUILDPATH), SLOT7_BUILDPATH)
             End If
             If SLOT7_BUILDPATH = "" Then
                 SLOT7_BUILDPATH = "Not Configured"
@@ -174,8 +174,8 @@ Partial Public Class FORM_MAIN
                 SLOT8_BUILDPATH = InputBox("Enter a Build Path For Slot #8", "Slot #8 Build Path Alternate Entry",
                                    "Not Configured")
             Else
-                SLOT8_BUILDPATH = InputBox("Enter a Build Path For Slot #8", "Slot #8 Build Path Altername Entry",
-                                   SLOT8_BUILDPATH)
+                SLOT8_BUILDPATH = PATH_OR_CURRENT(InputBox("Enter a Build Path For Slot #8", "Slot #8 Build Path Altername Entry",
+                                   SLOT8_BUILDPATH), SLOT8_BUILDPATH)
             End If
             If SLOT8_BUILDPATH = "" Then
                 SLOT8_BUILDPATH = "Not Configured"
@@ -186,8 +186,8 @@ Partial Public Class FORM_MAIN
                 SLOT9_BUILDPATH = InputBox("Enter a Build Path For Slot #9", "Slot #9 Build Path Alternate Entry",
                                    "Not Configured")
             Else
-                SLOT9_BUILDPATH = InputBox("Enter a Build Path For Slot #9", "Slot #9 Build Path Altername Entry",
-                                   SLOT9_BUILDPATH)
+                SLOT9_BUILDPATH = PATH_OR_CURRENT(InputBox("Enter a Build Path For Slot #9", "Slot #9 Build Path Altername Entry",
+                                   SLOT9_BUILDPATH), SLOT9_BUILDPATH)
             End If
             If SLOT9_BUILDPATH = "" Then
                 SLOT9_BUILDPATH = "Not Configured"
@@ -198,8 +198,8 @@ Partial Public Class FORM_MAIN
                 SLOT10_BUILDPATH = InputBox("Enter a Build Path For Slot #10", "Slot #10 Build Path Alternate Entry",
                                    "Not Configured")
             Else
-                SLOT10_BUILDPATH = InputBox("Enter a Build Path For Slot #10", "Slot #10 Build Path Altername Entry",
-                                   SLOT10_BUILDPATH)
+                SLOT10_BUILDPATH = PATH_OR_CURRENT(InputBox("Enter a Build Path For Slot #10", "Slot #10 Build Path Altername Entry",
+                                   SLOT10_BUILDPATH), SLOT10_BUILDPATH)
             End If
             If SLOT10_BUILDPATH = "" Then
                 SLOT10_BUILDPATH = "Not Configured"
@@ -210,8 +210,8 @@ Partial Public Class FORM_MAIN
                 SLOT11_BUILDPATH = InputBox("Enter a Build Path For Slot #11", "Slot #11 Build Path Alternate Entry",
                                    "Not Configured")
             Else
-                SLOT11_BUILDPATH = InputBox("Enter a Build Path For Slot #11", "Slot #11 Build Path Altername Entry",
-                                   SLOT11_BUILDPATH)
+                SLOT11_BUILDPATH = PATH_OR_CURRENT(InputBox("Enter a Build Path For Slot #11", "Slot #11 Build Path Altername Entry",
+                                   SLOT11_BUILDPATH), SLOT11_BUILDPATH)
             End If
             If SLOT11_BUILDPATH = "" Then
                 SLOT11_BUILDPATH = "Not Configured"
@@ -222,8 +222,8 @@ Partial Public Class FORM_MAIN
                 SLOT12_BUILDPATH = InputBox("Enter a Build Path For Slot #12", "Slot #12 Build Path Alternate Entry",
                                    "Not Configured")
             Else
-                SLOT12_BUILDPATH = InputBox("Enter a Build Path For Slot #12", "Slot #12 Build Path Altername Entry",
-                                   SLOT12_BUILDPATH)
+                SLOT12_BUILDPATH = PATH_OR_CURRENT(InputBox("Enter a Build Path For Slot #12", "Slot #12 Build Path Altername Entry",
+                                   SLOT12_BUILDPATH), SLOT12_BUILDPATH)
             End If
             If SLOT12_BUILDPATH = "" Then
                 SLOT12_BUILDPATH = "Not Configured"
