@@ -70,12 +70,12 @@ Partial Public Class FORM_MINI
                 ' A slot with no path or a folder that no longer exists gets a log notice instead
                 ' of a switch.
                 If My.Computer.FileSystem.DirectoryExists(FORM_MAIN.MASTER_BUILD_SELECTION_SIM_PATH) = True Then
-                    ' Any exception from the switch is logged as the same notice with a "SWITCH"
+                    ' Any exception from the switch is logged with its message and a "SWITCH"
                     ' suffix. That suffix tells it apart from the missing-folder case.
                     Try
                         FORM_MAIN.MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & FORM_MAIN.CUR_DATE & FORM_MAIN.TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & FORM_MAIN.CUR_DATE & FORM_MAIN.TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & FORM_MAIN.CUR_DATE & FORM_MAIN.TIME & CAT_WRN & "Build Path Not Configured, Skipping")
