@@ -86,7 +86,7 @@ Partial Public Class FORM_MINI
                     Catch ex As Exception
                         ' The " - SWITCH" suffix marks a failure inside build select, apart from
                         ' the missing path message below.
-                        FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine + FORM_MAIN.CUR_DATE + FORM_MAIN.TIME + CAT_WRN + "Build Path Not Configured, Skipping - SWITCH")
+                        FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine + FORM_MAIN.CUR_DATE + FORM_MAIN.TIME + CAT_WRN + "Build Selection Failed: " + ex.Message + " - SWITCH")
                     End Try
                 Else
                     FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine + FORM_MAIN.CUR_DATE + FORM_MAIN.TIME + CAT_WRN + "Build Path Not Configured, Skipping")
