@@ -94,12 +94,12 @@ Partial Public Class FORM_MINI
                 ' A path that is not an existing directory is logged and skipped without selecting
                 ' the build.
                 If My.Computer.FileSystem.DirectoryExists(FORM_MAIN.MASTER_BUILD_SELECTION_SIM_PATH) Then
-                    ' Failures inside the build selection get the same warning with a " - SWITCH"
+                    ' Failures inside the build selection get their message with a " - SWITCH"
                     ' suffix, which tells them apart from a missing path.
                     Try
                         FORM_MAIN.MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & FORM_MAIN.CUR_DATE & FORM_MAIN.TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & FORM_MAIN.CUR_DATE & FORM_MAIN.TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & FORM_MAIN.CUR_DATE & FORM_MAIN.TIME & CAT_WRN & "Build Path Not Configured, Skipping")
