@@ -98,8 +98,8 @@ Partial Public Class FORM_MINI
                         FORM_MAIN.MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
                         ' The SWITCH suffix tells this failure apart from the missing-path message
-                        ' below. The exception text itself is not logged.
-                        FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & FORM_MAIN.CUR_DATE & FORM_MAIN.TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        ' below.
+                        FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & FORM_MAIN.CUR_DATE & FORM_MAIN.TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & FORM_MAIN.CUR_DATE & FORM_MAIN.TIME & CAT_WRN & "Build Path Not Configured, Skipping")
