@@ -82,7 +82,7 @@ Partial Public Class FORM_MINI
             ' Shown only after every caption is set, so no stale text from another slot appears.
             FORM_MAIN.MASTER_BUILD_MENU.Show(Cursor.Position)
         ElseIf e.Button = MouseButtons.Left Then
-            If Not FORM_MAIN.T1.IsAlive Or FORM_MAIN.T2.IsAlive Or FORM_MAIN.T3.IsAlive Or FORM_MAIN.T4.IsAlive Or FORM_MAIN.T5.IsAlive Or FORM_MAIN.T6.IsAlive Then
+            If Not (FORM_MAIN.T1.IsAlive Or FORM_MAIN.T2.IsAlive Or FORM_MAIN.T3.IsAlive Or FORM_MAIN.T4.IsAlive Or FORM_MAIN.T5.IsAlive Or FORM_MAIN.T6.IsAlive) Then
                 ' An empty or missing sim path fails this test, so an unconfigured slot only logs
                 ' a warning.
                 If My.Computer.FileSystem.DirectoryExists(FORM_MAIN.MASTER_BUILD_SELECTION_SIM_PATH) Then
@@ -91,7 +91,7 @@ Partial Public Class FORM_MINI
                         ' tells it apart from the missing-path case below.
                         FORM_MAIN.MASTER_BUILD_MENU_BUILD_SELECT()
                     Catch ex As Exception
-                        FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & FORM_MAIN.CUR_DATE & FORM_MAIN.TIME & CAT_WRN & "Build Path Not Configured, Skipping - SWITCH")
+                        FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & FORM_MAIN.CUR_DATE & FORM_MAIN.TIME & CAT_WRN & "Build Selection Failed: " & ex.Message & " - SWITCH")
                     End Try
                 Else
                     FORM_MAIN.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & FORM_MAIN.CUR_DATE & FORM_MAIN.TIME & CAT_WRN & "Build Path Not Configured, Skipping")
