@@ -183,6 +183,20 @@ Public Class OptionsEditorTests
     End Sub
 
     <Test>
+    Public Sub Slot10sFirstPresetNameIsLoadedFromItsOwnSetting()
+        Try
+            Main = Start(Sub()
+                             Settings()("SLOT10_PRESET01_NAME") = "Slot Ten"
+                             Settings()("SLOT11_PRESET01_NAME") = "Slot Eleven"
+                         End Sub)
+            Assert.AreEqual("Slot Ten", CStr(GetValue(Main, "SLOT10_PRESET01_NAME")))
+        Finally
+            Settings()("SLOT10_PRESET01_NAME") = "Preset #1"
+            Settings()("SLOT11_PRESET01_NAME") = "Preset #1"
+        End Try
+    End Sub
+
+    <Test>
     Public Sub PresetsAreRenamedAndRestoredFromTheirMenu()
         StartOnSlot1()
         ' A right click on the preset 1 button opens its menu for that preset.
