@@ -48,10 +48,14 @@ Partial Public Class FORM_MAIN
         Try
 
             Try
-                ' The OLD value is swapped inside the stored RAW line, not in the file. Replace
-                ' changes every occurrence of OLD within RAW. An empty or Nothing OLD throws, and
-                ' that is counted under Values Failed.
-                SERVER_OPTIONS_EDITOR_NAME_NEW = SERVER_OPTIONS_EDITOR_NAME_RAW.Replace(SERVER_OPTIONS_EDITOR_NAME_OLD, SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text)
+                ' The OLD value is swapped inside the stored RAW line, not in the file. Only the
+                ' last occurrence of OLD within RAW, the value, is replaced. With no stored name a
+                ' complete line is built, as for the description below.
+                If SERVER_OPTIONS_EDITOR_NAME_OLD = "" Then
+                    SERVER_OPTIONS_EDITOR_NAME_NEW = "    [""name""] = """ & SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text & ""","
+                Else
+                    SERVER_OPTIONS_EDITOR_NAME_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_NAME_RAW, SERVER_OPTIONS_EDITOR_NAME_OLD, SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text)
+                End If
                 ' UPDATED counts blocks that did not throw. It still rises when OLD was not found
                 ' in RAW and NEW equals RAW.
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
@@ -82,7 +86,7 @@ Partial Public Class FORM_MAIN
                 If SERVER_OPTIONS_EDITOR_PASS_OLD = "" Then
                     SERVER_OPTIONS_EDITOR_PASS_NEW = "    [""password""] = """ & SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text & ""","
                 Else
-                    SERVER_OPTIONS_EDITOR_PASS_NEW = SERVER_OPTIONS_EDITOR_PASS_RAW.Replace(SERVER_OPTIONS_EDITOR_PASS_OLD, SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text)
+                    SERVER_OPTIONS_EDITOR_PASS_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_PASS_RAW, SERVER_OPTIONS_EDITOR_PASS_OLD, SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text)
                 End If
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
