@@ -127,15 +127,19 @@ Public Class ServerAndToolsTests
         defaultName = defaultName.Replace("[""name""] = ", "").Replace("""", "").Replace(",", "")
         Assert.AreEqual(defaultName, OnUi(Function() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
 
-        ' Imported: the file picked before (the dialog is cancelled this time) fills the editor.
+        ' Imported: the file picked in the dialog fills the editor; a cancelled dialog imports nothing.
         Dim imported = Path.Combine(Si.SavedGames, "imported.lua")
         File.WriteAllText(imported, File.ReadAllText(backups().OrderBy(Function(b) b).First()).Replace("Stand-in Server", "Imported Server"))
-        SetValue(main, "GAME_OPTIONS_EDITOR_USER_SELECTED_FILE", imported)
-        Using CancelFileDialogs(main)
+        Using AnswerFileDialogs(main, imported)
             CallOn(main, "SERVER_PRESET_USER_BROWSE_BUTTON_Click", main.SERVER_SETTINGS_PRESETS_MENU_IMPORT, EventArgs.Empty)
         End Using
         Assert.AreEqual("Imported Server", OnUi(Function() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
         StringAssert.Contains("Imported Server", OnUi(Function() main.SERVER_SETTINGS_IMPORT_TEXTBOX.Text))
+        OnUi(Sub() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text = defaultName)
+        Using AnswerFileDialogs(main)
+            CallOn(main, "SERVER_PRESET_USER_BROWSE_BUTTON_Click", main.SERVER_SETTINGS_PRESETS_MENU_IMPORT, EventArgs.Empty)
+        End Using
+        Assert.AreEqual(defaultName, OnUi(Function() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
     End Sub
 
     <Test>
@@ -154,6 +158,26 @@ Public Class ServerAndToolsTests
     End Sub
 
     <Test>
+    Public Sub AnEmptyNameAndAPasswordFoundInItsKeyAreComparedAndSavedIntoTheirOwnLines()
+        Dim settingsFile = SgFile("Config", "serverSettings.lua")
+        File.WriteAllText(settingsFile, File.ReadAllText(settingsFile).Replace("= ""Stand-in Server""", "= """"").Replace("[""password""] = """"", "[""password""] = ""pass"""))
+        Dim main = StartOnSlot1()
+        SelectMainTab(main, "TAB_CONTROL_MAIN_SERVER_SETTINGS")
+        OnUi(Sub()
+                 main.SETTINGS_COMPARE_PROMPT_SWITCH.Switched = True
+                 main.SETTINGS_APP_COMPARE_SWITCH.Switched = True
+                 main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text = "My Server"
+                 main.SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text = "secret"
+             End Sub)
+        Answer = DialogResult.Yes
+        CallOn(main, "TAB_CONTROL_MAIN_SERVER_SETTINGS_Leave", main.TAB_CONTROL_MAIN_SERVER_SETTINGS, EventArgs.Empty)
+        For Each written In {Path.Combine(main.USER_PROFILE_APP_PATH.Replace("\", "/"), "COMPARE.LUA"), settingsFile}
+            StringAssert.Contains("    [""name""] = ""My Server"",", File.ReadAllText(written), written)
+            StringAssert.Contains("    [""password""] = ""secret"",", File.ReadAllText(written), written)
+        Next
+    End Sub
+
+    <Test>
     Public Sub TheServerEditorReadsTheFileOfTheSelectedProfileEvenIfItCameAfterTheSelection()
         Dim settingsFile = SgFile("Config", "serverSettings.lua")
         Dim content = File.ReadAllText(settingsFile)
@@ -164,19 +188,36 @@ Public Class ServerAndToolsTests
         Assert.AreEqual("Later Server", OnUi(Function() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
     End Sub
 
-    ''' <summary>Answers the program's file dialogs with Cancel until disposed.</summary>
-    Private Shared Function CancelFileDialogs(main As FORM_MAIN) As IDisposable
+    ''' <summary>Answers the program's file dialogs with Cancel until disposed, or with OK on the given file.</summary>
+    Private Shared Function AnswerFileDialogs(main As FORM_MAIN, Optional pick As String = Nothing) As IDisposable
         Dim timer = OnUi(Function()
                              Dim t As New System.Windows.Forms.Timer With {.Interval = 200}
                              AddHandler t.Tick, Sub()
                                                     For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                        If open.GetType().FullName.Contains("CommonDialog") Then open.DialogResult = DialogResult.Cancel
+                                                        If Not open.GetType().FullName.Contains("CommonDialog") Then Continue For
+                                                        If pick Is Nothing Then
+                                                            open.DialogResult = DialogResult.Cancel
+                                                        Else
+                                                            ' Mono's dialog gives OK only through its Open button, on the name in its file name box.
+                                                            Dim all = Descendants(open)
+                                                            all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = pick
+                                                            all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                                        End If
                                                     Next
                                                 End Sub
                              t.Start()
                              Return t
                          End Function)
         Return New Disposer(Sub() OnUi(Sub() timer.Dispose()))
+    End Function
+
+    Private Shared Function Descendants(parent As Control) As List(Of Control)
+        Dim all As New List(Of Control)
+        For Each child As Control In parent.Controls
+            all.Add(child)
+            all.AddRange(Descendants(child))
+        Next
+        Return all
     End Function
 
     Private Class Disposer
