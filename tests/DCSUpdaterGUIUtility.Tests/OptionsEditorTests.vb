@@ -150,6 +150,31 @@ Public Class OptionsEditorTests
     End Sub
 
     <Test>
+    Public Sub AMissingCustomPresetImportsNothing()
+        StartOnSlot1()
+        OpenEditor()
+        Dim presets = Path.Combine(SI.SavedGames, "Config", "OptionsPresets")
+        File.WriteAllText(Path.Combine(presets, "Custom1.lua"), File.ReadAllText(Path.Combine(presets, "Custom1.lua")).
+                          Replace("[""visibRange""] = ""High""", "[""visibRange""] = ""Low"""))
+        Click("PRESET_ED_CUSTOM_01_BUTTON_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_IMPORT_ED1)
+        OnUi(Sub() Main.OPTIONS_EDITOR_TERRAIN_USER_VISRNG_COMBOBOX.SelectedItem = "HIGH")
+        ' Without Custom2.lua the Custom 2 item must not import Custom 1 again.
+        File.Delete(Path.Combine(presets, "Custom2.lua"))
+        Click("PRESET_ED_CUSTOM_02_BUTTON_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_IMPORT_ED2)
+        Assert.AreEqual("HIGH", OnUi(Function() CStr(Main.OPTIONS_EDITOR_TERRAIN_USER_VISRNG_COMBOBOX.SelectedItem)))
+        StringAssert.Contains("Unable to read Custom 2.lua", LogText(Main))
+    End Sub
+
+    <Test>
+    Public Sub ALetterInTheResolutionBoxKeepsTheAspectRatio()
+        StartOnSlot1()
+        OpenEditor()
+        Dim aspect = OnUi(Function() Main.OPTIONS_EDITOR_RENDER_USER_ASPECT_TEXTBOX.Text)
+        OnUi(Sub() Main.OPTIONS_EDITOR_RENDER_USER_WIDTH_TEXTBOX.Text = "1920p")
+        Assert.AreEqual(aspect, OnUi(Function() Main.OPTIONS_EDITOR_RENDER_USER_ASPECT_TEXTBOX.Text))
+    End Sub
+
+    <Test>
     Public Sub ThePreviousValuesItemGivesBackWhatWasLoaded()
         StartOnSlot1()
         OpenEditor()
