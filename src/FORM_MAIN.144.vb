@@ -119,7 +119,9 @@ Partial Public Class FORM_MAIN
             ' missing or unreadable file falls back to the default icon, so the panel always gets
             ' an image.
             If VERSIONS_CHART_JETS_FCS_FCIII_VERS_V_CHECK <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Flaming Cliffs\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Flaming Cliffs\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
