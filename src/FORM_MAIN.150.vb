@@ -99,9 +99,11 @@ Partial Public Class FORM_MAIN
                 ' build 2.7.0 gives -1 and the icon loads; 2.8.1 against 2.7.0 gives 1 and the
                 ' default icon is used. Equal versions give 0 and count as current. A chart value
                 ' with fewer parts ranks lower: 2.7 against 2.7.0 gives -1. Image.FromFile throws
-                ' on a missing or unreadable file, and the Catch below covers that. The file stays
-                ' locked while the Image is alive.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\L-39C\Theme\icon.png")
+                ' on a missing or unreadable file, and the Catch below covers that. The file is
+                ' copied into a new bitmap and released at once.
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\L-39C\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
 
                 'Older Version
             Else
@@ -307,7 +309,9 @@ Partial Public Class FORM_MAIN
             If VERSIONS_CHART_VERSION_COMPARISON <= 0 Then
                 ' The icon sits under Skins rather than Theme as in the L-39 path. A wrong folder
                 ' is not reported; it just falls back to the default icon.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MB-339\Skins\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MB-339\Skins\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
 
                 'Older Version
             Else
@@ -493,7 +497,9 @@ Partial Public Class FORM_MAIN
             If VERSIONS_CHART_VERSION_COMPARISON <= 0 Then
                 ' The icon comes from the first numbered skin folder. If that folder is absent,
                 ' the Catch supplies the default icon.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Mirage-F1\Skins\1\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Mirage-F1\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
 
                 'Older Version
             Else
@@ -681,7 +687,9 @@ Partial Public Class FORM_MAIN
             'Current Version
             If VERSIONS_CHART_VERSION_COMPARISON <= 0 Then
                 ' Uses the Skins\1 layout, as in the Mirage F.1.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\M-2000C\Skins\1\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\M-2000C\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
 
                 'Older Version
             Else
