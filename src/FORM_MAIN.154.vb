@@ -52,7 +52,9 @@ Partial Public Class FORM_MAIN
         Try
             If (int <= 0) Then
                 ' Image.FromFile holds the file open for as long as the image lives.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-51D\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-51D\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -156,7 +158,9 @@ Partial Public Class FORM_MAIN
         Try
             If (int <= 0) Then
                 ' The icon is read from DemoMods, the same as for P-51D and Yak-52.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\SpitfireLFMkIX\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\SpitfireLFMkIX\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -248,7 +252,9 @@ Partial Public Class FORM_MAIN
         Try
             If (int <= 0) Then
                 ' Unlike the DemoMods tiles, this icon lives under Mods.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\Mods\aircraft\TF-51D\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\Mods\aircraft\TF-51D\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -339,7 +345,9 @@ Partial Public Class FORM_MAIN
         Try
             If (int <= 0) Then
                 ' A failed load falls back to the default icon in the Catch.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Yak-52\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Yak-52\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
