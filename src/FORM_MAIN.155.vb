@@ -50,7 +50,9 @@ Partial Public Class FORM_MAIN
         Try
             If VER_RES_RAW <= 0 Then
                 ' Image.FromFile keeps the file open for as long as the image exists.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AH-64D\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AH-64D\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -155,7 +157,9 @@ Partial Public Class FORM_MAIN
 
         Try
             If VER_RES_RAW <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\CH-47F\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\CH-47F\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -247,7 +251,9 @@ Partial Public Class FORM_MAIN
 
         Try
             If VER_RES_RAW <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Ka-50\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Ka-50\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -337,7 +343,9 @@ Partial Public Class FORM_MAIN
 
         Try
             If VER_RES_RAW <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Ka-50_3\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Ka-50_3\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
