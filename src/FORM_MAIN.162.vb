@@ -77,7 +77,9 @@ Partial Public Class FORM_MAIN
                 If RESULT <= 0 Then
                     ' The icon is read only when the build is at least the aircraft's version. A
                     ' missing file or a bad path falls through to the default icon in the Catch.
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\SA342\Skins\1\icon.png")
+                    Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\SA342\Skins\1\icon.png")
+                        ModuleICN = New Bitmap(ICON_FILE)
+                    End Using
                 Else
                     ModuleICN = My.Resources.ED_DEFAULT_ICON
                 End If
@@ -171,7 +173,9 @@ Partial Public Class FORM_MAIN
                 If RESULT <= 0 Then
                     ' This icon path has no numbered skin folder, unlike the SA342 and Su-27
                     ' paths.
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Christen Eagle II\Skins\icon.png")
+                    Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Christen Eagle II\Skins\icon.png")
+                        ModuleICN = New Bitmap(ICON_FILE)
+                    End Using
                 Else
                     ModuleICN = My.Resources.ED_DEFAULT_ICON
                 End If
@@ -247,7 +251,9 @@ Partial Public Class FORM_MAIN
             ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/807/DCS-site-cover-700x1000-1-EN.jpg"
             Try
                 If RESULT <= 0 Then
-                    ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Su-27\Skins\1\icon.png")
+                    Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Su-27\Skins\1\icon.png")
+                        ModuleICN = New Bitmap(ICON_FILE)
+                    End Using
                 Else
                     ModuleICN = My.Resources.ED_DEFAULT_ICON
                 End If
