@@ -48,7 +48,9 @@ Partial Public Class FORM_MAIN
             ' The aircraft's own icon is used only when the parent aircraft's required version
             ' fits the installed build. Otherwise the bundled default icon is used.
             If PARENT_COMPARE <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Ka-50\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Ka-50\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -152,7 +154,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/925/The_Enemy_Within_Final_1000x700.jpg"
         Try
             If PARENT_COMPARE <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -266,7 +270,9 @@ Partial Public Class FORM_MAIN
             ' The parent check here uses the F-15C chart version. The icon file is read from that
             ' aircraft's skin folder under the build path.
             If PARENT_COMPARE <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-15C\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-15C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
