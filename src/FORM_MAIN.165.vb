@@ -54,7 +54,9 @@ Partial Public Class FORM_MAIN
             ' check passes. A missing file, bad image or unset path falls through to the Catch and
             ' shows the same default icon.
             If DCS_A10C_VERS_CONFIRM_TEMP <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -161,7 +163,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/574/DCS_A-10C_AAT-Camp_700x1000.jpg"
         Try
             If DCS_A10C_VERS_CONFIRM_TEMP <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -243,7 +247,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/ae5/F-5E_ABFM_camp_700x1000_v2.jpg"
         Try
             If DCS_F5E_VERS_CONFIRM_TEMP <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-5E\Theme\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-5E\Theme\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
