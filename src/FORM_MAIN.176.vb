@@ -60,7 +60,9 @@ Partial Public Class FORM_MAIN ' MAIN APPLICATION FORM (MODULES, PATCHES AND MAN
             ' and the Catch falls back to the bundled icon, so the panel always gets an icon.
             ' Image.FromFile keeps the file open for as long as the image is alive.
             If MODULE_F14_COMPARED_RESULTS <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F14\Skins\icon.png") ' ED DEMO ICON 64 x 64
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F14\Skins\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE) ' ED DEMO ICON 64 x 64
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -170,7 +172,9 @@ Partial Public Class FORM_MAIN ' MAIN APPLICATION FORM (MODULES, PATCHES AND MAN
         Try
             ' This demo icon lies under a numbered Skins\1 subfolder, unlike the F-14 path.
             If MODULE_F18C_COMPARED_RESULTS <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png") ' ED DEMO ICON 64 x 64
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE) ' ED DEMO ICON 64 x 64
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -271,7 +275,9 @@ Partial Public Class FORM_MAIN ' MAIN APPLICATION FORM (MODULES, PATCHES AND MAN
         Try
             ' This demo icon also lies under a numbered Skins\1 subfolder.
             If MODULE_MIG21_COMPARED_RESULTS <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-21bis\Skins\1\icon.png") ' ED DEMO ICON 64 x 64
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MiG-21bis\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE) ' ED DEMO ICON 64 x 64
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
