@@ -81,7 +81,9 @@ Partial Public Class FORM_MAIN
             ' Image.FromFile throws if the file is missing or unreadable. The Catch then falls
             ' back to the built-in icon, so ModuleICN is never left unset.
             If F14B_V2_RESULT <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F14\Skins\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F14\Skins\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -212,7 +214,9 @@ Partial Public Class FORM_MAIN
             If PROP_V2_RESULT <= 0 Then
                 ' The Mosquito icon sits under skin folder 1. A missing file falls back to the
                 ' default icon.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MosquitoFBMkVI\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MosquitoFBMkVI\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -334,7 +338,9 @@ Partial Public Class FORM_MAIN
             If AV8B_V2_RESULT <= 0 Then
                 ' The Harrier icon path is the same for both build lines. Only the version gate
                 ' above differs.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AV8BNA\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AV8BNA\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
