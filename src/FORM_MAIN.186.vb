@@ -49,7 +49,9 @@ Partial Public Class FORM_MAIN
             ' unreadable image) falls back to the bundled default. Image.FromFile keeps the PNG
             ' open while the Image lives.
             If VERSIONS_CHART_ROTARYWING_DCS_UH1H_CHECK <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -151,7 +153,9 @@ Partial Public Class FORM_MAIN
             ' Build files supply the icon only when the build is not older than the aircraft
             ' chart; any failure uses the default.
             If VERSIONS_CHART_ROTARYWING_DCS_UH1H_CHECK <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -249,7 +253,9 @@ Partial Public Class FORM_MAIN
             ' The F-4E skin icon is used only when the build is at least as new as the aircraft
             ' chart, else the default.
             If VERSIONS_CHART_JETS_CHECK <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-4E\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-4E\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
