@@ -60,7 +60,9 @@ Partial Public Class FORM_MAIN
             If F18_V_C_BU <= 0 Then
                 ' Image.FromFile throws if the file is missing or not a valid image. The Catch
                 ' below turns that into the default icon, so ModuleICN is never left unset here.
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -178,7 +180,9 @@ Partial Public Class FORM_MAIN
             ' Loads the icon from the build only when the build is at or beyond the F-16C's
             ' version. A missing file falls back to the default in the Catch.
             If F16_V_C_BU <= 0 Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-16C\Skins\1\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-16C\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -280,7 +284,9 @@ Partial Public Class FORM_MAIN
             ' Uses the build's Mosquito icon only when the build is at or beyond the aircraft's
             ' version. Load failures fall back to the default.
             If DCS_V_C_BU <= 0 Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MosquitoFBMkVI\Skins\1\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\MosquitoFBMkVI\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
