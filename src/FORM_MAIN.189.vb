@@ -91,11 +91,13 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/3c8/xwoey8t2jxkw9jul7exhs2mudg76ok26/dcs-fa-18c-the-rampagers-campaign.jpg"
 
         ' Image.FromFile throws if the file is missing or not a valid image, so the default icon
-        ' covers both a missing file and a build too old to have it. The loaded file stays locked
-        ' while the Image is alive.
+        ' covers both a missing file and a build too old to have it. The loaded file is copied
+        ' into a new bitmap and released at once.
         Try
             If RESULT2 <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\FA-18C\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -189,7 +191,9 @@ Partial Public Class FORM_MAIN
         Try
             ' Utility icons are read from the saved-games path, while the campaign icon comes from
             ' the build path.
-            ModuleICN = Image.FromFile(SELECTED_SAVEGPATH & "\Mods\tech\Tacview\Theme\icon.png")
+            Using ICON_FILE As Image = Image.FromFile(SELECTED_SAVEGPATH & "\Mods\tech\Tacview\Theme\icon.png")
+                ModuleICN = New Bitmap(ICON_FILE)
+            End Using
         Catch ex As Exception
             ModuleICN = My.Resources.ED_DEFAULT_ICON
         End Try
@@ -275,7 +279,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = My.Resources.ED_DEFAULT_BOX_ART
 
         Try
-            ModuleICN = Image.FromFile(SELECTED_SAVEGPATH & "\Mods\Services\DCS-SRS\Theme\icon.png")
+            Using ICON_FILE As Image = Image.FromFile(SELECTED_SAVEGPATH & "\Mods\Services\DCS-SRS\Theme\icon.png")
+                ModuleICN = New Bitmap(ICON_FILE)
+            End Using
         Catch ex As Exception
             ModuleICN = My.Resources.ED_DEFAULT_ICON
         End Try
@@ -351,7 +357,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = My.Resources.ED_DEFAULT_BOX_ART
 
         Try
-            ModuleICN = Image.FromFile(SELECTED_SAVEGPATH & "\Mods\Services\Olympus\Theme\icon.png")
+            Using ICON_FILE As Image = Image.FromFile(SELECTED_SAVEGPATH & "\Mods\Services\Olympus\Theme\icon.png")
+                ModuleICN = New Bitmap(ICON_FILE)
+            End Using
         Catch ex As Exception
             ModuleICN = My.Resources.ED_DEFAULT_ICON
         End Try
