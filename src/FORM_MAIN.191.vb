@@ -52,10 +52,12 @@ Partial Public Class FORM_MAIN
 
         ModuleBOXART = My.Resources.ED_DEFAULT_BOX_ART
         ' The icon comes from the installed mod's first skin folder. If the path is unset or the
-        ' mod is missing, the default icon is used. Image.FromFile keeps the file locked while the
-        ' image is in use.
+        ' mod is missing, the default icon is used. The file is copied into a new bitmap and
+        ' released at once.
         Try
-            ModuleICN = Drawing.Image.FromFile(SELECTED_SAVEGPATH & "\Mods\aircraft\UH-60L\Skins\1\icon.png")
+            Using ICON_FILE As Drawing.Image = Drawing.Image.FromFile(SELECTED_SAVEGPATH & "\Mods\aircraft\UH-60L\Skins\1\icon.png")
+                ModuleICN = New Drawing.Bitmap(ICON_FILE)
+            End Using
         Catch ex As Exception
             ModuleICN = My.Resources.ED_DEFAULT_ICON
         End Try
