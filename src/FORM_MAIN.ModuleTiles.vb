@@ -40,7 +40,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = ""
         Try
             If TEST1 <= 0 Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\Uh-1H\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -132,7 +134,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = ""
         Try
             If MODULES_THEATER_CAUCASUS_BUTTON_MAIN.Text.Contains("• INSTALLED") Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Caucasus\Theme\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Caucasus\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -216,7 +220,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = ""
         Try
             If MODULES_THEATER_NEVADA_BUTTON_MAIN.Text.Contains("• INSTALLED") Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Nevada\Theme\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\Mods\terrains\Nevada\Theme\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
