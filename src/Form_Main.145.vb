@@ -54,7 +54,9 @@ Partial Public Class FORM_MAIN
             ' The build folder icon is read only when the module can run on the selected build. A
             ' missing or unreadable file falls back to the default icon through the Catch.
             If MODULERESULTS <= 0 Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10A\Skins\1\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10A\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -204,7 +206,9 @@ Partial Public Class FORM_MAIN
         Try
 
             If MODULERESULTS <= 0 Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -339,7 +343,9 @@ Partial Public Class FORM_MAIN
         Try
 
             If MODULERESULTS <= 0 Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C_2\Skins\1\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\A-10C_2\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -474,7 +480,9 @@ Partial Public Class FORM_MAIN
         Try
 
             If MODULERESULTS <= 0 Then
-                ModuleICN = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AJS37\Skins\1\icon.png")
+                Using ICON_FILE As System.Drawing.Image = System.Drawing.Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\AJS37\Skins\1\icon.png")
+                    ModuleICN = New System.Drawing.Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
