@@ -39,7 +39,9 @@ Partial Public Class FORM_MAIN
             If ldbCompare <= 0 Then
                 ' SELECTED_BUILDPATH is joined with a path that starts with a backslash, so it
                 ' must not end with a separator.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\CoreMods\aircraft\ChinaAssetPack\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\CoreMods\aircraft\ChinaAssetPack\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -113,7 +115,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/725/DCS_Super-Carrier_700x1000_v5.jpg"
         Try
             If ldbCompare <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\Mods\tech\Supercarrier\Skins\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\Mods\tech\Supercarrier\Skins\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -201,7 +205,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = My.Resources.ED_DEFAULT_BOX_ART
         Try
             If ldbCompare <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\Mods\tech\Supercarrier\Skins\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\Mods\tech\Supercarrier\Skins\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -255,7 +261,9 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = My.Resources.ED_DEFAULT_BOX_ART
         Try
             If ldbCompare <= 0 Then
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\CoreMods\tech\SouthAtlanticAssets\Theme\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\CoreMods\tech\SouthAtlanticAssets\Theme\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
@@ -375,7 +383,9 @@ Partial Public Class FORM_MAIN
         Try
             If ldbCompare <= 0 Then
                 ' The NS430 icon is read from DemoMods, while ModulePDFPATH points under Mods.
-                ModuleICN = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\NS430\Skins\1\icon.png")
+                Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\NS430\Skins\1\icon.png")
+                    ModuleICN = New Bitmap(ICON_FILE)
+                End Using
             Else
                 ModuleICN = My.Resources.ED_DEFAULT_ICON
             End If
