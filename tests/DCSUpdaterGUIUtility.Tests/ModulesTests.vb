@@ -16,11 +16,12 @@ Public Class ModulesTests
     End Sub
 
     ''' <summary>Starts the window with slot 1 selected; selecting a build runs the module scan on T1.</summary>
-    Private Function StartSelected() As FORM_MAIN
+    Private Function StartSelected(Optional install As StandIn = Nothing) As FORM_MAIN
+        If install Is Nothing Then install = Release
         Dim main = Start(Sub()
                              Dim s = Settings()
-                             s("SLOT1_MN_PATH") = Release.Install
-                             s("SLOT1_SG_PATH") = Release.SavedGames
+                             s("SLOT1_MN_PATH") = install.Install
+                             s("SLOT1_SG_PATH") = install.SavedGames
                              s("SLOT1_NAME") = "Release Build"
                          End Sub)
         CallOn(main, "MASTER_BUILD_MENU_SLOT01_INFO", main.HOME_SLOT1_BUTTON, Mouse(MouseButtons.Left))
@@ -79,6 +80,19 @@ Public Class ModulesTests
         ShowPage(f16)
         Assert.IsFalse(OnUi(Function() f16.Visible))
         OnUi(Sub() main.MODULE_FILTER_STATUS_INSTALLED.Checked = True)
+    End Sub
+
+    <Test>
+    Public Sub TheScanFindsTheF4EAndTheOH58DInTheirAircraftFolders()
+        Dim own = NewInstall("release")
+        For Each folder In {"F-4E", "OH-58D"}
+            IO.Directory.CreateDirectory(Path.Combine(own.Install, "Mods", "aircraft", folder))
+            IO.File.WriteAllText(Path.Combine(own.Install, "Mods", "aircraft", folder, "entry.lua"), "")
+        Next
+        Dim main = StartSelected(own)
+        For Each installed In {"MODULES_PANEL_JETS_F4E", "MODULES_PANEL_HELICOPTERS_OH58D"}
+            StringAssert.EndsWith(", IS_INSTALLED", OnUi(Function() CStr(Tile(main, installed).Tag)), installed)
+        Next
     End Sub
 
     <Test>
