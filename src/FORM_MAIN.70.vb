@@ -1,3 +1,4 @@
+Option Compare Text
 Partial Public Class FORM_MAIN
     Inherits MetroSet_UI.Forms.MetroSetForm
 
