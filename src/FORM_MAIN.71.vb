@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.ComponentModel
 
 Partial Public Class FORM_MAIN
@@ -29,8 +30,8 @@ Partial Public Class FORM_MAIN
 				Catch ex As Win32Exception : appDir = "n/a"
 				End Try
 
-				' BUILDPATH must have no trailing backslash and must match the module path's
-				' letter case under the default Option Compare Binary. For example, C:\Sims\Build
+				' BUILDPATH must have no trailing backslash; letter case is ignored under Option
+				' Compare Text. For example, C:\Sims\Build
 				' plus "\bin\DCS.exe" gives C:\Sims\Build\bin\DCS.exe. A Nothing path gives
 				' "\bin\DCS.exe", which matches no process.
 				If appDir = SLOT6_BUILDPATH & "\bin\DCS.exe" Then
