@@ -59,7 +59,7 @@ Partial Public Class FORM_MAIN
                 End Try
                 ' EXTERNAL_SRC_SERVER must hold the full path to the executable, not its folder.
                 If BUILD_MODULE = EXTERNAL_SRC_SERVER Then
-                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " TERMINATING SERVER")
+                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "EXTERNAL SOURCE" & " TERMINATING SERVER")
                     clsProcess2.Kill()
                 End If
             End If
