@@ -196,7 +196,7 @@ Partial Public Class FORM_MAIN
                 ' EXTERNAL_SRC_MODELVIEWER must hold the complete executable path. Only
                 ' ModelViewer2 processes are compared against it here.
                 If singleProcess_MouduleFileName = EXTERNAL_SRC_MODELVIEWER Then
-                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " TERMINATING MODEL VIEWER")
+                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "EXTERNAL SOURCE" & " TERMINATING MODEL VIEWER")
                     single_process.Kill()
                 End If
 
