@@ -202,6 +202,22 @@ Public Class UpdaterTests
     End Sub
 
     <Test>
+    Public Sub UpdateAllRunsAtTheScheduledTimeWhenNoClockTickLandsInThatSecond()
+        Dim main = StartWithSlots(Sub(s) s("APP_SETTING_SLOT1_UPDATE_ALL_SOURCE_BUILD") = "BUILD01")
+        ' The clock ticks by hand: once before the set second and once after it, as a late tick does.
+        OnUi(Sub()
+                 main.MASTER_CLOCK_TIMER.Stop()
+                 main.ADV_UPD_OPTIONS_SCHEDULED_UPDATE_ALL_TIME_PICKER.Value = Date.Now.AddSeconds(2)
+                 main.ADV_UPD_OPTIONS_SCHEDULED_UPDATE_ALL.Switched = True
+             End Sub)
+        CallOn(main, "MASTER_CLOCK_TIMER_Tick", main.MASTER_CLOCK_TIMER, EventArgs.Empty)
+        Threading.Thread.Sleep(3500)
+        CallOn(main, "MASTER_CLOCK_TIMER_Tick", main.MASTER_CLOCK_TIMER, EventArgs.Empty)
+        Assert.AreEqual({"--quiet update | " & Release.Install & "/bin"}, UpdaterCalls(Release.Install, seconds:=30))
+        Assert.IsTrue(WaitFor(Function() Not main.MASTER_UPDATE_ALL_TIMER.Enabled, 30))
+    End Sub
+
+    <Test>
     Public Sub ALocalSourceIsWrittenForTheUpdater()
         Dim main = SelectSlot(StartWithSlots(), 2)
         ' Slot 2's local source is build 1.
