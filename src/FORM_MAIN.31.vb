@@ -37,6 +37,7 @@ Partial Public Class FORM_MAIN
             ' opens instead. Cancelling that prompt returns an empty string, so the working folder
             ' ends up empty.
             EXTERNAL_APPS_CUS_04_WORKDIR = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            If EXTERNAL_APPS_CUS_04_WORKDIR = "Not Configured" Then EXTERNAL_APPS_CUS_04_WORKDIR = ""
         End If
         EXTERNAL_APPS_MENU_CUS04_WORKDIR.ToolTipText = "Current Working Directory: " & EXTERNAL_APPS_CUS_04_WORKDIR
     End Sub
@@ -70,6 +71,7 @@ Partial Public Class FORM_MAIN
                 ' A missing or empty path makes Start throw. The catch below logs one generic
                 ' message for every cause.
                 .Start()
+                .Dispose()
             End With
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch " & EXTERNAL_APPS_CUS_04_APPNAME)
@@ -95,6 +97,8 @@ Partial Public Class FORM_MAIN
                 ' The icon is read only after the existence check. A file that exists but can't be
                 ' read still lands in the catch below.
                 Dim NEW_APP_ICON_RAW As Icon = Icon.ExtractAssociatedIcon(EXTERNAL_APPS_CUS_04_FILEPATH)
+                Dim OLD_BUTTON_IMAGE As System.Drawing.Image = HOME_C04_LAUNCH.Image
+                Dim OLD_MENU_IMAGE As System.Drawing.Image = EXTERNAL_APPS_MENU_CUS04.Image
 
                 HOME_C04_LAUNCH.Visible = True
                 HOME_C04_LAUNCH.Enabled = True
@@ -109,6 +113,9 @@ Partial Public Class FORM_MAIN
                 EXTERNAL_APPS_MENU_CUS04.Tag = "Eligible"
                 EXTERNAL_APPS_MENU_CUS04_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_CUS_04_FILEPATH
                 EXTERNAL_APPS_MENU_CUS04.Image = NEW_APP_ICON_RAW.ToBitmap
+                NEW_APP_ICON_RAW.Dispose()
+                If OLD_BUTTON_IMAGE IsNot Nothing Then OLD_BUTTON_IMAGE.Dispose()
+                If OLD_MENU_IMAGE IsNot Nothing Then OLD_MENU_IMAGE.Dispose()
 
             Else
 
@@ -205,6 +212,7 @@ Partial Public Class FORM_MAIN
             EXTERNAL_APPS_CUS_05_WORKDIR = FOLDER_DIALOG_MAIN.SelectedPath
         Else
             EXTERNAL_APPS_CUS_05_WORKDIR = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            If EXTERNAL_APPS_CUS_05_WORKDIR = "Not Configured" Then EXTERNAL_APPS_CUS_05_WORKDIR = ""
         End If
         EXTERNAL_APPS_MENU_CUS05_WORKDIR.ToolTipText = "Current Working Directory: " & EXTERNAL_APPS_CUS_05_WORKDIR
     End Sub
@@ -229,6 +237,7 @@ Partial Public Class FORM_MAIN
                 .StartInfo.FileName = APP
                 .StartInfo.WorkingDirectory = WORKDIR
                 .Start()
+                .Dispose()
             End With
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch " & EXTERNAL_APPS_CUS_05_APPNAME)
@@ -246,6 +255,8 @@ Partial Public Class FORM_MAIN
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Custom Application Installed")
 
                 Dim NEW_APP_ICON_RAW As Icon = Icon.ExtractAssociatedIcon(EXTERNAL_APPS_CUS_05_FILEPATH)
+                Dim OLD_BUTTON_IMAGE As System.Drawing.Image = HOME_C05_LAUNCH.Image
+                Dim OLD_MENU_IMAGE As System.Drawing.Image = EXTERNAL_APPS_MENU_CUS05.Image
 
                 HOME_C05_LAUNCH.Visible = True
                 HOME_C05_LAUNCH.Enabled = True
@@ -256,6 +267,9 @@ Partial Public Class FORM_MAIN
                 EXTERNAL_APPS_MENU_CUS05.Tag = "Eligible"
                 EXTERNAL_APPS_MENU_CUS05_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_CUS_05_FILEPATH
                 EXTERNAL_APPS_MENU_CUS05.Image = NEW_APP_ICON_RAW.ToBitmap
+                NEW_APP_ICON_RAW.Dispose()
+                If OLD_BUTTON_IMAGE IsNot Nothing Then OLD_BUTTON_IMAGE.Dispose()
+                If OLD_MENU_IMAGE IsNot Nothing Then OLD_MENU_IMAGE.Dispose()
             Else
 
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Custom Application Not Installed")
