@@ -420,6 +420,29 @@ Public Class AppsSettingsTests
         StringAssert.Contains("added while expanded", OnUi(Function() main.HOME_LOG_TEXTBOX_LARGE.Text))
     End Sub
 
+    <Test>
+    Public Sub ATacviewFolderWithoutTheChosenExecutableLetsTheStartupFinish()
+        Dim install = NewInstall()
+        AppIn(install, "Tacview.exe")
+        Try
+            Dim main = StartWith(Sub() Settings()("TACVIEWPATH") = Path.Combine(install.Install, "bin") & "\")
+            StringAssert.Contains("Checking For Oculus Software", LogText(main))
+            Assert.IsTrue(OnUi(Function() main.MASTER_CLOCK_TIMER.Enabled))
+        Finally
+            Settings()("TACVIEWPATH") = ""
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub ATeamSpeakClientOfAnotherFileNameGetsItsButtonAndLaunches()
+        Dim install = NewInstall()
+        Dim teamspeak = AppIn(install, "ts3client_win32.exe")
+        Dim main = StartWith(Sub() Settings()("TEAMSPEAKPATH") = teamspeak)
+        Assert.IsTrue(OnUi(Function() main.HOME_TS_LAUNCH.Enabled))
+        Click(main.HOME_TS_LAUNCH)
+        CollectionAssert.Contains(Names(StandInLines(install.Install, "ts3client_win32.exe", 20)), "ts3client_win32.exe")
+    End Sub
+
     '==================================================================================== helpers
 
     ''' <summary>The mini window (FORM_MINI's default instance).</summary>
