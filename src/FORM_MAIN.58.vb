@@ -57,9 +57,10 @@ Partial Public Class FORM_MAIN
                     BACKUP_LOCAL_SOURCE()
                 End If
             Else
-                ' With the switch off, an existing file is only logged, never changed.
+                ' With the switch off, an existing file is backed up, so the updater does not use it.
                 If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\dcs_local_source.txt") Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking Build Local Source File")
+                    BACKUP_LOCAL_SOURCE()
                 End If
             End If
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Local Source File Updated")
