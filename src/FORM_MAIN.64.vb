@@ -69,9 +69,12 @@ Partial Public Class FORM_MAIN
                     End If
                 Else
 
-                    If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\" & "dcs_local_source.txt") Then
+                    If My.Computer.FileSystem.FileExists(SCHEDULED_UPDATER_BUILDPATH & "\" & "dcs_local_source.txt") Then
 
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking Build Local Source File")
+                        ' Backed up as BACKUP_LOCAL_SOURCE does, but in the build this run updates.
+                        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Backing up old Local Source File")
+                        Rename(SCHEDULED_UPDATER_BUILDPATH & "\" & "dcs_local_source.txt", SCHEDULED_UPDATER_BUILDPATH & "\" & "dcs_local_source_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & ".txt")
 
                     End If
 
