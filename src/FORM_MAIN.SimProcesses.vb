@@ -56,12 +56,16 @@ Partial Public Class FORM_MAIN
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "ModelViewer Detected")
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Check Qt Platform")
 
-            If Not My.Computer.FileSystem.DirectoryExists(SELECTED_BUILDPATH_NOW & "\bin\platforms") Then
+            If Not My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin\platforms\qwindows.dll") Then
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Qt Platform Folder Missing")
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Creating Qt Platform Folder")
-                MkDir(SELECTED_BUILDPATH_NOW & "\bin\platforms")
+                If Not My.Computer.FileSystem.DirectoryExists(SELECTED_BUILDPATH_NOW & "\bin\platforms") Then MkDir(SELECTED_BUILDPATH_NOW & "\bin\platforms")
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Moving Qt Platform to Folder")
-                FileCopy(SELECTED_BUILDPATH_NOW & "\bin\qwindows.dll", SELECTED_BUILDPATH_NOW & "\bin\platforms\qwindows.dll")
+                Try
+                    FileCopy(SELECTED_BUILDPATH_NOW & "\bin\qwindows.dll", SELECTED_BUILDPATH_NOW & "\bin\platforms\qwindows.dll")
+                Catch ex As Exception
+                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Qt Platform")
+                End Try
             End If
 
             If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin\platforms\qwindows.dll") Then
@@ -82,7 +86,9 @@ Partial Public Class FORM_MAIN
 
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Qt Platform Detected")
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Version: " & QtPLATVersionB)
-                If QtPLATVersionA > QtPLATVersionB Then
+                Dim QtVerA As Version = Nothing
+                Dim QtVerB As Version = Nothing
+                If If(Version.TryParse(QtPLATVersionA, QtVerA) And Version.TryParse(QtPLATVersionB, QtVerB), QtVerA > QtVerB, QtPLATVersionA > QtPLATVersionB) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Updating Qt Platform to Folder")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Current Version: " & QtPLATVersionB)
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Updated Version: " & QtPLATVersionA)
