@@ -163,12 +163,38 @@ Public Class SlotsTests
                                  Settings()("SLOT4_SG_PATH") = old.SavedGames
                                  Settings()("SLOT4_MT_ON") = "Enabled"
                              End Sub)
+            ' The scan reads the version of bin\DCS.exe, and every stand-in carries 2.9.10.4160: the slot
+            ' gets the version this install stands for.
+            SetValue(main, "SLOT4_BUILDVERSION", "2.5.8.12613")
             CallOn(main, "MASTER_BUILD_MENU_SLOT04_INFO", main.HOME_SLOT4_BUTTON, Mouse(MouseButtons.Right))
             CallOn(main, "MASTER_BUILD_MENU_LAUNCH_VROFF_Click", main.MASTER_BUILD_MENU_LAUNCH_VROFF, EventArgs.Empty)
             Dim calls = StandInLines(old.Install, "--manifest-name", 20).Select(Function(l) l.Split(ControlChars.Tab)).Where(Function(f) f(1) = "DCS.exe").ToArray()
             Assert.IsNotEmpty(calls, Lines(old))
             StringAssert.StartsWith("--manifest-name dcs_mt_manifest.bin --no-launcher --force_disable_VR", calls(0)(2))
             StringAssert.Contains("bin-mt", calls(0)(3))
+            Settle(main)
+        Finally
+            Settings()("SLOT4_MN_PATH") = ""
+            Settings()("SLOT4_SG_PATH") = ""
+            Settings()("SLOT4_MT_ON") = "Not Set"
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub ACurrentMultiThreadBuildStartsFromBin()
+        ' 2.9.10.4160 is past the 2.9.8.753 split, where the MT sim moved from bin-mt to bin.
+        Dim current = NewInstall("release", "2.9.10.4160")
+        Try
+            Dim main = Start(Sub()
+                                 Settings()("SLOT4_MN_PATH") = current.Install
+                                 Settings()("SLOT4_SG_PATH") = current.SavedGames
+                                 Settings()("SLOT4_MT_ON") = "Enabled"
+                             End Sub)
+            CallOn(main, "MASTER_BUILD_MENU_SLOT04_INFO", main.HOME_SLOT4_BUTTON, Mouse(MouseButtons.Right))
+            CallOn(main, "MASTER_BUILD_MENU_LAUNCH_VROFF_Click", main.MASTER_BUILD_MENU_LAUNCH_VROFF, EventArgs.Empty)
+            Dim calls = StandInLines(current.Install, "--force_disable_VR", 20).Select(Function(l) l.Split(ControlChars.Tab)).Where(Function(f) f(1) = "DCS.exe").ToArray()
+            Assert.IsNotEmpty(calls, Lines(current))
+            StringAssert.EndsWith("bin", calls(0)(3).TrimEnd("\"c, "/"c))
             Settle(main)
         Finally
             Settings()("SLOT4_MN_PATH") = ""

@@ -233,6 +233,18 @@ Public Class UpdaterTests
     End Sub
 
     <Test>
+    Public Sub AnOldLocalSourceIsSetAsideWhenTheSwitchIsOff()
+        Dim main = SelectSlot(StartWithSlots(), 2)
+        Dim leftover = Path.Combine(Beta.Install, "dcs_local_source.txt")
+        Dim oldSource = Path.Combine(Path.GetTempPath(), "old-source-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        File.WriteAllText(leftover, oldSource)
+        CallOn(main, "HOME_UPDATE_Click", main.HOME_LAUNCH_UPDATE, Mouse(MouseButtons.Left))
+        UpdaterCalls(Beta.Install)
+        Assert.IsFalse(File.Exists(leftover))
+        Assert.IsTrue(Directory.GetFiles(Beta.Install, "dcs_local_source_*.txt").Any(Function(f) File.ReadAllText(f) = oldSource))
+    End Sub
+
+    <Test>
     Public Sub TheBuildMenusUpdateWritesThatSlotsLocalSourceNotTheSelectedOnes()
         Dim main = SelectSlot(StartWithSlots(Sub(s) s("SLOT2_LOCAL_SOURCE_PATH") = Release.Install), 1)
         OnUi(Sub() main.ADV_UPD_OPTIONS_LOCALSOURCE.Switched = True)
