@@ -61,13 +61,7 @@ Partial Public Class FORM_MAIN
                 Catch ex As Exception
                     ' If the first move succeeded and the second failed, Config holds no
                     ' Options.lua, so the live file parked in Presets\Default is moved back.
-                    If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
-                        Try
-                            My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
-                        Catch ex2 As Exception
-                            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
-                        End Try
-                    End If
+                    PRESET_RESTORE_LIVE_OPTIONS()
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Preset #1 File")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Using Default Preset")
                 End Try
@@ -101,13 +95,7 @@ Partial Public Class FORM_MAIN
                     Thread.Sleep(1000)
                     My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Preset02\Options.lua", SELECTED_SAVEGPATH & "\Config\" & "Options.lua")
                 Catch ex As Exception
-                    If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
-                        Try
-                            My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
-                        Catch ex2 As Exception
-                            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
-                        End Try
-                    End If
+                    PRESET_RESTORE_LIVE_OPTIONS()
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Preset #2 File")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Using Default Preset")
                 End Try
@@ -139,13 +127,7 @@ Partial Public Class FORM_MAIN
                     Thread.Sleep(1000)
                     My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Preset03\Options.lua", SELECTED_SAVEGPATH & "\Config\" & "Options.lua")
                 Catch ex As Exception
-                    If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
-                        Try
-                            My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
-                        Catch ex2 As Exception
-                            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
-                        End Try
-                    End If
+                    PRESET_RESTORE_LIVE_OPTIONS()
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Preset #3 File")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Using Default Preset")
                 End Try
@@ -177,13 +159,7 @@ Partial Public Class FORM_MAIN
                     Thread.Sleep(1000)
                     My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Preset04\Options.lua", SELECTED_SAVEGPATH & "\Config\" & "Options.lua")
                 Catch ex As Exception
-                    If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
-                        Try
-                            My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
-                        Catch ex2 As Exception
-                            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
-                        End Try
-                    End If
+                    PRESET_RESTORE_LIVE_OPTIONS()
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Preset #4 File")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Using Default Preset")
                 End Try
@@ -215,13 +191,7 @@ Partial Public Class FORM_MAIN
                     Thread.Sleep(1000)
                     My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Preset05\Options.lua", SELECTED_SAVEGPATH & "\Config\" & "Options.lua")
                 Catch ex As Exception
-                    If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
-                        Try
-                            My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
-                        Catch ex2 As Exception
-                            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
-                        End Try
-                    End If
+                    PRESET_RESTORE_LIVE_OPTIONS()
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Preset #5 File")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Using Default Preset")
                 End Try
@@ -255,13 +225,7 @@ Partial Public Class FORM_MAIN
                     Thread.Sleep(1000)
                     My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\PresetVR\Options.lua", SELECTED_SAVEGPATH & "\Config\" & "Options.lua")
                 Catch ex As Exception
-                    If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
-                        Try
-                            My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
-                        Catch ex2 As Exception
-                            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
-                        End Try
-                    End If
+                    PRESET_RESTORE_LIVE_OPTIONS()
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Copy Preset VR File")
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Using Default Preset")
                 End Try
@@ -272,6 +236,20 @@ Partial Public Class FORM_MAIN
                 PRESETS_MENU_PRESET_VR.Checked = False
                 PRESETS_MENU_PRESET_DEF.Checked = True
             End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Moves the live Options.lua parked in Presets\Default back into Config when a preset swap
+    ''' stopped after the first move, so Config never stays without an Options.lua.
+    ''' </summary>
+    Private Sub PRESET_RESTORE_LIVE_OPTIONS()
+        If Not My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Options.lua") AndAlso My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
+            Try
+                My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Presets\Default\" & "Options.lua", SELECTED_SAVEGPATH & "\Config\Options.lua")
+            Catch ex As Exception
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Restore Options.lua from Presets\Default")
+            End Try
         End If
     End Sub
 
