@@ -456,23 +456,6 @@ Public Class AppsSettingsTests
         Return CType(Mini().GetType().GetProperty(name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Mini()), Button)
     End Function
 
-    ''' <summary>Answers the next input box (a plain form with a text box under Mono) with the given text and OK.</summary>
-    Private Shared Sub AnswerInputBox(text As String)
-        OnUi(Sub()
-                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
-                 AddHandler timer.Tick, Sub()
-                                            For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                If open.GetType() Is GetType(Form) AndAlso open.Controls.OfType(Of TextBox)().Any() Then
-                                                    timer.Stop()
-                                                    open.Controls.OfType(Of TextBox)().First().Text = text
-                                                    open.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-                                                End If
-                                            Next
-                                        End Sub
-                 timer.Start()
-             End Sub)
-    End Sub
-
     ''' <summary>
     ''' Answers the next file dialog with the given full path. Under Mono a file dialog is shown in a
     ''' form that keeps its dialog in "owner"; its file name box and Open/Save button are set and pressed.

@@ -263,6 +263,23 @@ Public Module Harness
         Return IO.File.ReadAllLines(log).Select(Function(l) l.Split(ControlChars.Tab)(2)).ToArray()
     End Function
 
+    ''' <summary>Answers the next input box (a plain form with a text box under Mono) with the given text and the given button (OK by default).</summary>
+    Public Sub AnswerInputBox(text As String, Optional button As String = "OK")
+        OnUi(Sub()
+                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+                 AddHandler timer.Tick, Sub()
+                                            For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                If open.GetType() Is GetType(Form) AndAlso open.Controls.OfType(Of TextBox)().Any() Then
+                                                    timer.Stop()
+                                                    open.Controls.OfType(Of TextBox)().First().Text = text
+                                                    open.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+                                                End If
+                                            Next
+                                        End Sub
+                 timer.Start()
+             End Sub)
+    End Sub
+
 End Module
 
 Public Class StandIn

@@ -347,28 +347,12 @@ Public Class SlotsTests
         Dim before = CStr(GetValue(main, "SLOT1_SGPATH"))
         CallOn(main, "MASTER_BUILD_MENU_SLOT01_INFO", main.HOME_SLOT1_BUTTON, Mouse(MouseButtons.Right))
         OnUi(Sub() main.MASTER_BUILD_MENU.Hide())
-        CancelInputBox()
+        AnswerInputBox("", "Cancel")
         CallOn(main, "MASTER_BUILD_MENU_PROFILE_PATH_MANUAL_Click", main.MASTER_BUILD_MENU_PROFILE_PATH_MANUAL, EventArgs.Empty)
         WaitFor(Function() Not main.T2.IsAlive, 60)
         Assert.AreNotEqual("Not Configured", before)
         Assert.AreEqual(before, CStr(GetValue(main, "SLOT1_SGPATH")))
         Assert.AreEqual(before, CStr(OnUi(Function() Settings()("SLOT1_SG_PATH"))))
-    End Sub
-
-    ''' <summary>Presses Cancel in the next InputBox.</summary>
-    Private Shared Sub CancelInputBox()
-        OnUi(Sub()
-                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
-                 AddHandler timer.Tick, Sub()
-                                            For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                If open.GetType() Is GetType(Form) AndAlso open.Controls.OfType(Of TextBox)().Any() Then
-                                                    timer.Stop()
-                                                    open.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
-                                                End If
-                                            Next
-                                        End Sub
-                 timer.Start()
-             End Sub)
     End Sub
 
     <Test>
