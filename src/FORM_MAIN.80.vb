@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.IO
 Imports Microsoft.Win32
 Imports System.ComponentModel
@@ -31,6 +32,8 @@ Partial Public Class FORM_MAIN
         Dim SLOT1_ModelViewer = Process.GetProcessesByName("ModelViewer")
         Dim SLOT1_ModelViewer2 = Process.GetProcessesByName("ModelViewer2")
         Dim SLOT1_ModelViewer_Count As Integer = SLOT1_ModelViewer.Count + SLOT1_ModelViewer2.Count
+        For Each p As Process In SLOT1_ModelViewer : p.Dispose() : Next
+        For Each p As Process In SLOT1_ModelViewer2 : p.Dispose() : Next
 
         If SLOT1_ModelViewer_Count = 0 Then
 
@@ -51,19 +54,31 @@ Partial Public Class FORM_MAIN
 
         ''Sets Menu Item Images As Null So They Are reset With Object properties Update
 
+        If PROCESSES_MDL_SLOT1.Image IsNot Nothing Then PROCESSES_MDL_SLOT1.Image.Dispose()
         PROCESSES_MDL_SLOT1.Image = Nothing
         ' Every item is cleared and hidden before the scan. Otherwise a slot whose viewer has
         ' exited since the last run would keep showing its old icon.
+        If PROCESSES_MDL_SLOT2.Image IsNot Nothing Then PROCESSES_MDL_SLOT2.Image.Dispose()
         PROCESSES_MDL_SLOT2.Image = Nothing
+        If PROCESSES_MDL_SLOT3.Image IsNot Nothing Then PROCESSES_MDL_SLOT3.Image.Dispose()
         PROCESSES_MDL_SLOT3.Image = Nothing
+        If PROCESSES_MDL_SLOT4.Image IsNot Nothing Then PROCESSES_MDL_SLOT4.Image.Dispose()
         PROCESSES_MDL_SLOT4.Image = Nothing
+        If PROCESSES_MDL_SLOT5.Image IsNot Nothing Then PROCESSES_MDL_SLOT5.Image.Dispose()
         PROCESSES_MDL_SLOT5.Image = Nothing
+        If PROCESSES_MDL_SLOT6.Image IsNot Nothing Then PROCESSES_MDL_SLOT6.Image.Dispose()
         PROCESSES_MDL_SLOT6.Image = Nothing
+        If PROCESSES_MDL_SLOT7.Image IsNot Nothing Then PROCESSES_MDL_SLOT7.Image.Dispose()
         PROCESSES_MDL_SLOT7.Image = Nothing
+        If PROCESSES_MDL_SLOT8.Image IsNot Nothing Then PROCESSES_MDL_SLOT8.Image.Dispose()
         PROCESSES_MDL_SLOT8.Image = Nothing
+        If PROCESSES_MDL_SLOT9.Image IsNot Nothing Then PROCESSES_MDL_SLOT9.Image.Dispose()
         PROCESSES_MDL_SLOT9.Image = Nothing
+        If PROCESSES_MDL_SLOT10.Image IsNot Nothing Then PROCESSES_MDL_SLOT10.Image.Dispose()
         PROCESSES_MDL_SLOT10.Image = Nothing
+        If PROCESSES_MDL_SLOT11.Image IsNot Nothing Then PROCESSES_MDL_SLOT11.Image.Dispose()
         PROCESSES_MDL_SLOT11.Image = Nothing
+        If PROCESSES_MDL_SLOT12.Image IsNot Nothing Then PROCESSES_MDL_SLOT12.Image.Dispose()
         PROCESSES_MDL_SLOT12.Image = Nothing
         PROCESSES_MDL_EXTSRC.Image = Nothing
 
@@ -123,7 +138,9 @@ Partial Public Class FORM_MAIN
                     ' The icon path is the same one just compared, so the icon comes from the
                     ' executable file that is running.
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH + "\bin\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT1.Image IsNot Nothing Then PROCESSES_MDL_SLOT1.Image.Dispose()
                     PROCESSES_MDL_SLOT1.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT1_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -131,7 +148,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT1.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH + "\bin-mt\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT1.Image IsNot Nothing Then PROCESSES_MDL_SLOT1.Image.Dispose()
                     PROCESSES_MDL_SLOT1.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT2_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -139,7 +158,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT2.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH + "\bin\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT2.Image IsNot Nothing Then PROCESSES_MDL_SLOT2.Image.Dispose()
                     PROCESSES_MDL_SLOT2.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT2_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -147,7 +168,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT2.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH + "\bin-mt\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT2.Image IsNot Nothing Then PROCESSES_MDL_SLOT2.Image.Dispose()
                     PROCESSES_MDL_SLOT2.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT3_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -155,7 +178,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT3.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH + "\bin\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT3.Image IsNot Nothing Then PROCESSES_MDL_SLOT3.Image.Dispose()
                     PROCESSES_MDL_SLOT3.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT3_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -163,7 +188,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT3.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH + "\bin-mt\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT3.Image IsNot Nothing Then PROCESSES_MDL_SLOT3.Image.Dispose()
                     PROCESSES_MDL_SLOT3.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT4_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -171,7 +198,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT4.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH + "\bin\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT4.Image IsNot Nothing Then PROCESSES_MDL_SLOT4.Image.Dispose()
                     PROCESSES_MDL_SLOT4.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT4_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -179,7 +208,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT4.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH + "\bin-mt\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT4.Image IsNot Nothing Then PROCESSES_MDL_SLOT4.Image.Dispose()
                     PROCESSES_MDL_SLOT4.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT5_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -187,7 +218,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT5.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH + "\bin\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT5.Image IsNot Nothing Then PROCESSES_MDL_SLOT5.Image.Dispose()
                     PROCESSES_MDL_SLOT5.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT5_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -195,7 +228,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT5.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH + "\bin-mt\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT5.Image IsNot Nothing Then PROCESSES_MDL_SLOT5.Image.Dispose()
                     PROCESSES_MDL_SLOT5.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT6_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -203,7 +238,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT6.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH + "\bin\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT6.Image IsNot Nothing Then PROCESSES_MDL_SLOT6.Image.Dispose()
                     PROCESSES_MDL_SLOT6.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT6_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -211,7 +248,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT6.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH + "\bin-mt\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT6.Image IsNot Nothing Then PROCESSES_MDL_SLOT6.Image.Dispose()
                     PROCESSES_MDL_SLOT6.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT7_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -219,7 +258,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT7.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH + "\bin\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT7.Image IsNot Nothing Then PROCESSES_MDL_SLOT7.Image.Dispose()
                     PROCESSES_MDL_SLOT7.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT7_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -227,7 +268,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT7.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH + "\bin-mt\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT7.Image IsNot Nothing Then PROCESSES_MDL_SLOT7.Image.Dispose()
                     PROCESSES_MDL_SLOT7.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT8_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -235,7 +278,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT8.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH + "\bin\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT8.Image IsNot Nothing Then PROCESSES_MDL_SLOT8.Image.Dispose()
                     PROCESSES_MDL_SLOT8.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT8_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -243,7 +288,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT8.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH + "\bin-mt\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT8.Image IsNot Nothing Then PROCESSES_MDL_SLOT8.Image.Dispose()
                     PROCESSES_MDL_SLOT8.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT9_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -251,7 +298,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT9.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH + "\bin\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT9.Image IsNot Nothing Then PROCESSES_MDL_SLOT9.Image.Dispose()
                     PROCESSES_MDL_SLOT9.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT9_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -259,7 +308,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT9.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH + "\bin-mt\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT9.Image IsNot Nothing Then PROCESSES_MDL_SLOT9.Image.Dispose()
                     PROCESSES_MDL_SLOT9.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT10_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -267,7 +318,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT10.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH + "\bin\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT10.Image IsNot Nothing Then PROCESSES_MDL_SLOT10.Image.Dispose()
                     PROCESSES_MDL_SLOT10.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT10_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -275,7 +328,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT10.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH + "\bin-mt\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT10.Image IsNot Nothing Then PROCESSES_MDL_SLOT10.Image.Dispose()
                     PROCESSES_MDL_SLOT10.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT11_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -283,7 +338,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT11.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH + "\bin\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT11.Image IsNot Nothing Then PROCESSES_MDL_SLOT11.Image.Dispose()
                     PROCESSES_MDL_SLOT11.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT11_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -291,7 +348,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT11.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH + "\bin-mt\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT11.Image IsNot Nothing Then PROCESSES_MDL_SLOT11.Image.Dispose()
                     PROCESSES_MDL_SLOT11.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT12_BUILDPATH + "\bin\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -299,7 +358,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT12.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH + "\bin\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT12.Image IsNot Nothing Then PROCESSES_MDL_SLOT12.Image.Dispose()
                     PROCESSES_MDL_SLOT12.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT12_BUILDPATH + "\bin-mt\ModelViewer.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -307,11 +368,14 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT12.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH + "\bin-mt\ModelViewer.exe")
+                    If PROCESSES_MDL_SLOT12.Image IsNot Nothing Then PROCESSES_MDL_SLOT12.Image.Dispose()
                     PROCESSES_MDL_SLOT12.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 End If
 
             End If
+            a.Dispose()
 
         Next
 
@@ -341,7 +405,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT1.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH + "\bin\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT1.Image IsNot Nothing Then PROCESSES_MDL_SLOT1.Image.Dispose()
                     PROCESSES_MDL_SLOT1.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT1_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -349,7 +415,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT1.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH + "\bin-mt\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT1.Image IsNot Nothing Then PROCESSES_MDL_SLOT1.Image.Dispose()
                     PROCESSES_MDL_SLOT1.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT2_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -357,7 +425,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT2.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH + "\bin\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT2.Image IsNot Nothing Then PROCESSES_MDL_SLOT2.Image.Dispose()
                     PROCESSES_MDL_SLOT2.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT2_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -365,7 +435,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT2.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH + "\bin-mt\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT2.Image IsNot Nothing Then PROCESSES_MDL_SLOT2.Image.Dispose()
                     PROCESSES_MDL_SLOT2.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT3_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -373,7 +445,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT3.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH + "\bin\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT3.Image IsNot Nothing Then PROCESSES_MDL_SLOT3.Image.Dispose()
                     PROCESSES_MDL_SLOT3.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT3_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -381,7 +455,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT3.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH + "\bin-mt\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT3.Image IsNot Nothing Then PROCESSES_MDL_SLOT3.Image.Dispose()
                     PROCESSES_MDL_SLOT3.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT4_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -389,7 +465,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT4.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH + "\bin\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT4.Image IsNot Nothing Then PROCESSES_MDL_SLOT4.Image.Dispose()
                     PROCESSES_MDL_SLOT4.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT4_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -397,7 +475,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT4.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH + "\bin-mt\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT4.Image IsNot Nothing Then PROCESSES_MDL_SLOT4.Image.Dispose()
                     PROCESSES_MDL_SLOT4.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT5_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -405,7 +485,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT5.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH + "\bin\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT5.Image IsNot Nothing Then PROCESSES_MDL_SLOT5.Image.Dispose()
                     PROCESSES_MDL_SLOT5.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT5_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -413,7 +495,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT5.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH + "\bin-mt\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT5.Image IsNot Nothing Then PROCESSES_MDL_SLOT5.Image.Dispose()
                     PROCESSES_MDL_SLOT5.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT6_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -421,7 +505,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT6.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH + "\bin\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT6.Image IsNot Nothing Then PROCESSES_MDL_SLOT6.Image.Dispose()
                     PROCESSES_MDL_SLOT6.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT6_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT6_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -429,7 +515,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT6.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH + "\bin-mt\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT6.Image IsNot Nothing Then PROCESSES_MDL_SLOT6.Image.Dispose()
                     PROCESSES_MDL_SLOT6.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT7_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -437,7 +525,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT7.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH + "\bin\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT7.Image IsNot Nothing Then PROCESSES_MDL_SLOT7.Image.Dispose()
                     PROCESSES_MDL_SLOT7.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT7_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT7_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -445,7 +535,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT7.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH + "\bin-mt\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT7.Image IsNot Nothing Then PROCESSES_MDL_SLOT7.Image.Dispose()
                     PROCESSES_MDL_SLOT7.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT8_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -453,7 +545,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT8.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH + "\bin\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT8.Image IsNot Nothing Then PROCESSES_MDL_SLOT8.Image.Dispose()
                     PROCESSES_MDL_SLOT8.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT8_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT8_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -461,7 +555,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT8.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH + "\bin-mt\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT8.Image IsNot Nothing Then PROCESSES_MDL_SLOT8.Image.Dispose()
                     PROCESSES_MDL_SLOT8.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT9_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -469,7 +565,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT9.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH + "\bin\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT9.Image IsNot Nothing Then PROCESSES_MDL_SLOT9.Image.Dispose()
                     PROCESSES_MDL_SLOT9.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT9_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT9_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -477,7 +575,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT9.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH + "\bin-mt\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT9.Image IsNot Nothing Then PROCESSES_MDL_SLOT9.Image.Dispose()
                     PROCESSES_MDL_SLOT9.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT10_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -485,7 +585,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT10.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH + "\bin\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT10.Image IsNot Nothing Then PROCESSES_MDL_SLOT10.Image.Dispose()
                     PROCESSES_MDL_SLOT10.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT10_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT10_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -493,7 +595,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT10.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH + "\bin-mt\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT10.Image IsNot Nothing Then PROCESSES_MDL_SLOT10.Image.Dispose()
                     PROCESSES_MDL_SLOT10.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT11_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -501,7 +605,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT11.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH + "\bin\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT11.Image IsNot Nothing Then PROCESSES_MDL_SLOT11.Image.Dispose()
                     PROCESSES_MDL_SLOT11.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT11_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT11_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -509,7 +615,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT11.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH + "\bin-mt\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT11.Image IsNot Nothing Then PROCESSES_MDL_SLOT11.Image.Dispose()
                     PROCESSES_MDL_SLOT11.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT12_BUILDPATH + "\bin\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -517,7 +625,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT12.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH + "\bin\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT12.Image IsNot Nothing Then PROCESSES_MDL_SLOT12.Image.Dispose()
                     PROCESSES_MDL_SLOT12.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 ElseIf FileNameModelViewer = SLOT12_BUILDPATH + "\bin-mt\ModelViewer2.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " MODEL VIEWER RUNNING")
@@ -525,7 +635,9 @@ Partial Public Class FORM_MAIN
                     PROCESSES_MDL_SLOT12.Visible = True
                     PROCESSES_MDL_NONE.Visible = False
                     Dim ToolbarIcon = System.Drawing.Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH + "\bin-mt\ModelViewer2.exe")
+                    If PROCESSES_MDL_SLOT12.Image IsNot Nothing Then PROCESSES_MDL_SLOT12.Image.Dispose()
                     PROCESSES_MDL_SLOT12.Image = ToolbarIcon.ToBitmap()
+                    ToolbarIcon.Dispose()
 
                 Else
                     '' Log For GUI
@@ -545,6 +657,7 @@ Partial Public Class FORM_MAIN
                 End If
 
             End If
+            a.Dispose()
 
         Next
 
