@@ -28,18 +28,19 @@ Partial Public Class FORM_MAIN
                     fileName = "n/a"
                 End Try
 
-                ' The match is a plain string comparison with no path normalization. The slot path
+                ' The match is a case-insensitive string comparison with no path normalization. The slot path
                 ' must be the build root with no trailing backslash, or the joined path gains a
                 ' doubled separator and never matches.
-                If fileName = SLOT1_BUILDPATH & "\bin\ModelViewer.exe" Then
+                If String.Equals(fileName, SLOT1_BUILDPATH & "\bin\ModelViewer.exe", StringComparison.OrdinalIgnoreCase) Then
                     ' The log line is written before Kill, so it still appears if Kill throws.
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
-                ElseIf fileName = SLOT1_BUILDPATH & "\bin-mt\ModelViewer.exe" Then
+                ElseIf String.Equals(fileName, SLOT1_BUILDPATH & "\bin-mt\ModelViewer.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
 
         ' ModelViewer2 runs under its own process name, so it needs a separate pass with a fresh
@@ -53,14 +54,15 @@ Partial Public Class FORM_MAIN
                     fileName = "n/a"
                 End Try
 
-                If fileName = SLOT1_BUILDPATH & "\bin\ModelViewer2.exe" Then
+                If String.Equals(fileName, SLOT1_BUILDPATH & "\bin\ModelViewer2.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
-                ElseIf fileName = SLOT1_BUILDPATH & "\bin-mt\ModelViewer2.exe" Then
+                ElseIf String.Equals(fileName, SLOT1_BUILDPATH & "\bin-mt\ModelViewer2.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT1_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
 
         ' Kill only requests termination and returns without waiting. The pause gives the killed
@@ -80,14 +82,15 @@ Partial Public Class FORM_MAIN
                     fileName = "n/a"
                 End Try
 
-                If fileName = SLOT2_BUILDPATH & "\bin\ModelViewer.exe" Then
+                If String.Equals(fileName, SLOT2_BUILDPATH & "\bin\ModelViewer.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
-                ElseIf fileName = SLOT2_BUILDPATH & "\bin-mt\ModelViewer.exe" Then
+                ElseIf String.Equals(fileName, SLOT2_BUILDPATH & "\bin-mt\ModelViewer.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
 
         For Each proc In Process.GetProcesses
@@ -99,14 +102,15 @@ Partial Public Class FORM_MAIN
                     fileName = "n/a"
                 End Try
 
-                If fileName = SLOT2_BUILDPATH & "\bin\ModelViewer2.exe" Then
+                If String.Equals(fileName, SLOT2_BUILDPATH & "\bin\ModelViewer2.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
-                ElseIf fileName = SLOT2_BUILDPATH & "\bin-mt\ModelViewer2.exe" Then
+                ElseIf String.Equals(fileName, SLOT2_BUILDPATH & "\bin-mt\ModelViewer2.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT2_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
 
         Threading.Thread.Sleep(500)
@@ -123,14 +127,15 @@ Partial Public Class FORM_MAIN
                     fileName = "n/a"
                 End Try
 
-                If fileName = SLOT3_BUILDPATH & "\bin\ModelViewer.exe" Then
+                If String.Equals(fileName, SLOT3_BUILDPATH & "\bin\ModelViewer.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
-                ElseIf fileName = SLOT3_BUILDPATH & "\bin-mt\ModelViewer.exe" Then
+                ElseIf String.Equals(fileName, SLOT3_BUILDPATH & "\bin-mt\ModelViewer.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
 
         For Each proc In Process.GetProcesses
@@ -142,14 +147,15 @@ Partial Public Class FORM_MAIN
                     fileName = "n/a"
                 End Try
 
-                If fileName = SLOT3_BUILDPATH & "\bin\ModelViewer2.exe" Then
+                If String.Equals(fileName, SLOT3_BUILDPATH & "\bin\ModelViewer2.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
-                ElseIf fileName = SLOT3_BUILDPATH & "\bin-mt\ModelViewer2.exe" Then
+                ElseIf String.Equals(fileName, SLOT3_BUILDPATH & "\bin-mt\ModelViewer2.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT3_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
 
         Threading.Thread.Sleep(500)
@@ -166,14 +172,15 @@ Partial Public Class FORM_MAIN
                     fileName = "n/a"
                 End Try
 
-                If fileName = SLOT4_BUILDPATH & "\bin\ModelViewer.exe" Then
+                If String.Equals(fileName, SLOT4_BUILDPATH & "\bin\ModelViewer.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
-                ElseIf fileName = SLOT4_BUILDPATH & "\bin-mt\ModelViewer.exe" Then
+                ElseIf String.Equals(fileName, SLOT4_BUILDPATH & "\bin-mt\ModelViewer.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
 
         For Each proc In Process.GetProcesses
@@ -185,14 +192,15 @@ Partial Public Class FORM_MAIN
                     fileName = "n/a"
                 End Try
 
-                If fileName = SLOT4_BUILDPATH & "\bin\ModelViewer2.exe" Then
+                If String.Equals(fileName, SLOT4_BUILDPATH & "\bin\ModelViewer2.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
-                ElseIf fileName = SLOT4_BUILDPATH & "\bin-mt\ModelViewer2.exe" Then
+                ElseIf String.Equals(fileName, SLOT4_BUILDPATH & "\bin-mt\ModelViewer2.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT4_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
 
         Threading.Thread.Sleep(500)
@@ -209,14 +217,15 @@ Partial Public Class FORM_MAIN
                     fileName = "n/a"
                 End Try
 
-                If fileName = SLOT5_BUILDPATH & "\bin\ModelViewer.exe" Then
+                If String.Equals(fileName, SLOT5_BUILDPATH & "\bin\ModelViewer.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
-                ElseIf fileName = SLOT5_BUILDPATH & "\bin-mt\ModelViewer.exe" Then
+                ElseIf String.Equals(fileName, SLOT5_BUILDPATH & "\bin-mt\ModelViewer.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
 
         For Each proc In Process.GetProcesses
@@ -228,14 +237,15 @@ Partial Public Class FORM_MAIN
                     fileName = "n/a"
                 End Try
 
-                If fileName = SLOT5_BUILDPATH & "\bin\ModelViewer2.exe" Then
+                If String.Equals(fileName, SLOT5_BUILDPATH & "\bin\ModelViewer2.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
-                ElseIf fileName = SLOT5_BUILDPATH & "\bin-mt\ModelViewer2.exe" Then
+                ElseIf String.Equals(fileName, SLOT5_BUILDPATH & "\bin-mt\ModelViewer2.exe", StringComparison.OrdinalIgnoreCase) Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT5_BUILDNAME & " TERMINATING MODEL VIEWER")
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
 
         Threading.Thread.Sleep(500)
