@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.ComponentModel
 Imports System.Management
 Imports System.Runtime.CompilerServices
@@ -30,9 +31,8 @@ Partial Public Class FORM_MAIN
                     modpath = "n/a"
                 End Try
                 ' Viewers from other installations share the process name, so only one started
-                ' from this slot's bin or bin-mt folder is closed. The = comparison is exact, so
-                ' the stored root must match the module path in case and carry no trailing
-                ' backslash.
+                ' from this slot's bin or bin-mt folder is closed. The = comparison ignores case
+                ' (Option Compare Text), but the stored root must carry no trailing backslash.
                 If modpath = SLOT6_BUILDPATH + "\bin\" + "ModelViewer.exe" Then
                     ' The message is the same for both executables and both folders.
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & (SLOT6_BUILDNAME) & " TERMINATING MODEL VIEWER")
@@ -45,6 +45,7 @@ Partial Public Class FORM_MAIN
                     _Process.Kill()
                 End If
             End If
+            _Process.Dispose()
         Next
 
         For Each _Process As Process In Process.GetProcesses
@@ -65,6 +66,7 @@ Partial Public Class FORM_MAIN
                     _Process.Kill()
                 End If
             End If
+            _Process.Dispose()
         Next
         ' Kill returns without waiting for the process to exit. The 500 ms pause, which blocks the
         ' UI thread, gives the killed viewers time to leave before the list is rebuilt.
@@ -92,6 +94,7 @@ Partial Public Class FORM_MAIN
                     _Process.Kill()
                 End If
             End If
+            _Process.Dispose()
         Next
 
         For Each _Process As Process In Process.GetProcesses
@@ -110,6 +113,7 @@ Partial Public Class FORM_MAIN
                     _Process.Kill()
                 End If
             End If
+            _Process.Dispose()
         Next
         Thread.Sleep(500)
         CHECK_SIM_MODELVIEWER_PROCESSES()
@@ -135,6 +139,7 @@ Partial Public Class FORM_MAIN
                     _Process.Kill()
                 End If
             End If
+            _Process.Dispose()
         Next
 
         For Each _Process As Process In Process.GetProcesses
@@ -153,6 +158,7 @@ Partial Public Class FORM_MAIN
                     _Process.Kill()
                 End If
             End If
+            _Process.Dispose()
         Next
         Thread.Sleep(500)
         CHECK_SIM_MODELVIEWER_PROCESSES()
@@ -178,6 +184,7 @@ Partial Public Class FORM_MAIN
                     _Process.Kill()
                 End If
             End If
+            _Process.Dispose()
         Next
 
         For Each _Process As Process In Process.GetProcesses
@@ -196,6 +203,7 @@ Partial Public Class FORM_MAIN
                     _Process.Kill()
                 End If
             End If
+            _Process.Dispose()
         Next
         Thread.Sleep(500)
         CHECK_SIM_MODELVIEWER_PROCESSES()
@@ -221,6 +229,7 @@ Partial Public Class FORM_MAIN
                     _Process.Kill()
                 End If
             End If
+            _Process.Dispose()
         Next
 
         For Each _Process As Process In Process.GetProcesses
@@ -239,6 +248,7 @@ Partial Public Class FORM_MAIN
                     _Process.Kill()
                 End If
             End If
+            _Process.Dispose()
         Next
         Thread.Sleep(500)
         CHECK_SIM_MODELVIEWER_PROCESSES()
