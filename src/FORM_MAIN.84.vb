@@ -14,37 +14,37 @@ Partial Public Class FORM_MAIN
                 ' if Config\Options.lua is missing.
                 My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options.lua",
                                             SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset01\Options.lua")
-                My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
+                My.Computer.FileSystem.CopyFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
                                             SELECTED_SCAN_SGPATH & "\Config\Options.lua")
             End If
             If Not My.Computer.FileSystem.FileExists(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset02\Options.lua") Then
                 My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options.lua",
                                             SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset02\Options.lua")
-                My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
+                My.Computer.FileSystem.CopyFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
                                             SELECTED_SCAN_SGPATH & "\Config\Options.lua")
             End If
             If Not My.Computer.FileSystem.FileExists(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset03\Options.lua") Then
                 My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options.lua",
                                             SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset03\Options.lua")
-                My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
+                My.Computer.FileSystem.CopyFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
                                             SELECTED_SCAN_SGPATH & "\Config\Options.lua")
             End If
             If Not My.Computer.FileSystem.FileExists(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset04\Options.lua") Then
                 My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options.lua",
                                             SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset04\Options.lua")
-                My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
+                My.Computer.FileSystem.CopyFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
                                             SELECTED_SCAN_SGPATH & "\Config\Options.lua")
             End If
             If Not My.Computer.FileSystem.FileExists(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset05\Options.lua") Then
                 My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options.lua",
                                             SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset05\Options.lua")
-                My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
+                My.Computer.FileSystem.CopyFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
                                             SELECTED_SCAN_SGPATH & "\Config\Options.lua")
             End If
             If Not My.Computer.FileSystem.FileExists(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\PresetVR\Options.lua") Then
                 My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options.lua",
                                             SELECTED_SCAN_SGPATH & "\Config\Options\Presets\PresetVR\Options.lua")
-                My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
+                My.Computer.FileSystem.CopyFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
                                             SELECTED_SCAN_SGPATH & "\Config\Options.lua")
             End If
 
