@@ -76,8 +76,8 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub DELETE_ALL_SHADERS_MULTI_THREAD()
         RECOMPILE_STATUS = "RUNNING"
-        MASTER_RPR_TIMER.Start()
-        HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Preparing to Purge Shader Files")
+        Me.Invoke(New MethodInvoker(AddressOf MASTER_RPR_TIMER.Start))
+        WORKER_LOG(CAT_APP, "Preparing to Purge Shader Files")
         ' A scheduled run writes the scheduled paths into the public SELECTED_ fields, so they
         ' keep those values after this method returns.
         If SCHEDULED_UPDATER_ALL_STATUS = True Then
@@ -87,7 +87,7 @@ Partial Public Class FORM_MAIN
         ' DirectoryExists returns False for an empty or unset path, so the terrain step is skipped
         ' rather than building paths from the root.
         If My.Computer.FileSystem.DirectoryExists(SELECTED_BUILDPATH) Then
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Attempting to Send Terrain Shaders to the Recycle Bin")
+            WORKER_LOG(CAT_APP, "Attempting to Send Terrain Shaders to the Recycle Bin")
 
             ' Each folder has its own Try so that a missing folder or a cancelled recycle dialog
             ' does not stop the remaining deletions. For example, a build path of C:\Sim gives
@@ -174,14 +174,14 @@ Partial Public Class FORM_MAIN
             End Try
             ' This line is logged whenever the build folder exists, even if every deletion above
             ' failed, because the exceptions are swallowed.
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Terrain Shaders Purged")
+            WORKER_LOG(CAT_APP, "Terrain Shaders Purged")
         Else
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Simulator Folder path missing or corrupt")
+            WORKER_LOG(CAT_APP, "Simulator Folder path missing or corrupt")
         End If
         ' Only fxo and metashaders2 under the profile folder are sent to the Recycle Bin. Nothing
         ' else in that folder is touched.
         If My.Computer.FileSystem.DirectoryExists(SELECTED_SAVEGPATH) Then
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Attempting to Send User Profile Shaders to the Recycle Bin")
+            WORKER_LOG(CAT_APP, "Attempting to Send User Profile Shaders to the Recycle Bin")
             Try
                 My.Computer.FileSystem.DeleteDirectory(SELECTED_SAVEGPATH & "\fxo\", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
             Catch ex As Exception
@@ -190,9 +190,9 @@ Partial Public Class FORM_MAIN
                 My.Computer.FileSystem.DeleteDirectory(SELECTED_SAVEGPATH & "\metashaders2\", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
             Catch ex As Exception
             End Try
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "User Profile Shaders Purged")
+            WORKER_LOG(CAT_APP, "User Profile Shaders Purged")
         Else
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "User Profile Folder Missing or corrupt")
+            WORKER_LOG(CAT_APP, "User Profile Folder Missing or corrupt")
         End If
         ' Scheduled runs only purge. The updater launch, the recompile message and the rescan are
         ' limited to manual runs.
@@ -201,7 +201,7 @@ Partial Public Class FORM_MAIN
             ' purge happens.
             If ADV_UPD_OPTIONS_RECOMPILE_SHADERS.Switched Then
                 Try
-                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Launching Updater to Recompile Shaders")
+                    WORKER_LOG(CAT_APP, "Launching Updater to Recompile Shaders")
                     Dim proc1 As New Process
                     proc1.StartInfo.UseShellExecute = True
                     proc1.StartInfo.Arguments = "repair"
@@ -210,29 +210,32 @@ Partial Public Class FORM_MAIN
                     ' SELECTED_BUILDPATH must still point at the build being repaired.
                     proc1.StartInfo.WorkingDirectory = SELECTED_BUILDPATH & "\bin\"
                     proc1.Start()
-                    MASTER_RPR_TIMER.Start()
+                    Me.Invoke(New MethodInvoker(AddressOf MASTER_RPR_TIMER.Start))
                     ' This blocks only the T10 thread until the updater exits. The process check
                     ' and the balloon run after the updater closes, not when it starts.
                     proc1.WaitForExit()
+                    proc1.Dispose()
                     Threading.Thread.Sleep(500)
-                    CHECK_SIM_UPDATER_PROCESSES()
-                    If SETTINGS_NOTIFICATIONS_SWITCH.Switched = True Then
-                        NOTIFY_ICON_MAIN.BalloonTipText = "Repairing " & SELECTED_PLATFORM & Environment.NewLine & "Selected Build: " & HOME_BUILDS.Text & Environment.NewLine & "Selected Preset: " & HOME_PRESETS.Text
-                        NOTIFY_ICON_MAIN.ShowBalloonTip(500)
-                    End If
+                    Me.Invoke(New MethodInvoker(AddressOf CHECK_SIM_UPDATER_PROCESSES))
+                    Me.Invoke(New MethodInvoker(Sub()
+                                                    If SETTINGS_NOTIFICATIONS_SWITCH.Switched = True Then
+                                                        NOTIFY_ICON_MAIN.BalloonTipText = "Repairing " & SELECTED_PLATFORM & Environment.NewLine & "Selected Build: " & HOME_BUILDS.Text & Environment.NewLine & "Selected Preset: " & HOME_PRESETS.Text
+                                                        NOTIFY_ICON_MAIN.ShowBalloonTip(500)
+                                                    End If
+                                                End Sub))
                 Catch ex As Exception
-                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")
-                    HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "DCS_Updater.EXE is Missing Or Corrupt")
+                    WORKER_LOG(CAT_ERR, "#### EXCEPTION ####")
+                    WORKER_LOG(CAT_WRN, "DCS_Updater.EXE is Missing Or Corrupt")
                 End Try
             End If
             ' This is written for every manual run, whether or not the updater was launched.
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "All Shaders Purged, Launching Repair to Recompile Shaders")
+            WORKER_LOG(CAT_APP, "All Shaders Purged, Launching Repair to Recompile Shaders")
         End If
         ' This status stays "RUNNING" from the start of the purge until after the updater has
         ' exited.
         RECOMPILE_STATUS = "Idle"
         If SCHEDULED_UPDATER_ALL_STATUS = False Then
-            FOLDER_SCAN_AND_VERIFY()
+            Me.Invoke(New MethodInvoker(AddressOf FOLDER_SCAN_AND_VERIFY))
         End If
     End Sub
 
