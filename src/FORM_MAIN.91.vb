@@ -3,6 +3,12 @@ Partial Public Class FORM_MAIN
     Inherits MetroSet_UI.Forms.MetroSetForm
 
     Dim SG_BACKUP_FOLDER
+    ' Subfolder values taken when each worker is started, so later clicks do not change the
+    ' folder a running worker acts on.
+    Private T5_SG_SUBFOLDER_BU As Object
+    Private T5_SG_SUBFOLDER_BU_NAME As Object
+    Private T6_SG_SUBFOLDER_BU As Object
+    Private T6_SG_SUBFOLDER_BU_NAME As Object
 
     Friend WithEvents BUILD_MANAGEMENT_MENU As ContextMenuStrip
 
@@ -44,6 +50,8 @@ Partial Public Class FORM_MAIN
             ' The duration counters are reset before the thread starts, so the logged duration
             ' covers this run only.
             Timer_SCAN_RESET()
+            T5_SG_SUBFOLDER_BU = SG_SUBFOLDER_BU
+            T5_SG_SUBFOLDER_BU_NAME = SG_SUBFOLDER_BU_NAME
             T5.Start()
             BUILD_MANAGEMENT_USER_PROFILE_STATUS.Visible = True
         Else
@@ -53,6 +61,8 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
     Sub SAVED_GAMES_FOLDER_BACKUP_MASTER()
+        Dim SG_SUBFOLDER_BU As Object = T5_SG_SUBFOLDER_BU
+        Dim SG_SUBFOLDER_BU_NAME As Object = T5_SG_SUBFOLDER_BU_NAME
         If Not (SG_BACKUP_FOLDER = "Not Configured") Then
             Try
                 BUILD_MANAGEMENT_USER_PROFILE_STATUS.Visible = True
@@ -72,20 +82,21 @@ Partial Public Class FORM_MAIN
                     ' The profile branch copies the whole saved-games path, because the subfolder
                     ' is "\". With D:\BU the target is D:\BU\Saved Games_MMddyyyy_HHmmss\. The
                     ' stamp is only unique to the second.
-                    My.Computer.FileSystem.CopyDirectory(SELECTED_SAVEGPATH & SG_SUBFOLDER_BU, SG_BACKUP_FOLDER & SG_SUBFOLDER_BU & "Saved Games_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & "\", FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                    My.Computer.FileSystem.CopyDirectory(SELECTED_SAVEGPATH & SG_SUBFOLDER_BU, SG_BACKUP_FOLDER & SG_SUBFOLDER_BU & "Saved Games_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & "\", FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
                 ElseIf SG_SUBFOLDER_BU_NAME = "TACVIEW" Then
                     ' Tacview ignores SG_SUBFOLDER_BU and reads Documents\Tacview under the user
                     ' profile path. The target is always <backup>\TACVIEW_<stamp>\.
-                    My.Computer.FileSystem.CopyDirectory(USER_PROFILE_DEF_PATH & "\Documents\Tacview\", SG_BACKUP_FOLDER & "\" & "TACVIEW_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & "\", FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                    My.Computer.FileSystem.CopyDirectory(USER_PROFILE_DEF_PATH & "\Documents\Tacview\", SG_BACKUP_FOLDER & "\" & "TACVIEW_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & "\", FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
                 Else
                     ' The subfolder path is reused under the backup folder, so "\Mods\Aircraft"
                     ' from D:\BU gives D:\BU\Mods\Aircraft_MMddyyyy_HHmmss\.
-                    ' UICancelOption.DoNothing means a cancelled shell dialog throws nothing, so
-                    ' the complete message below is still written.
-                    My.Computer.FileSystem.CopyDirectory(SELECTED_SAVEGPATH & SG_SUBFOLDER_BU, SG_BACKUP_FOLDER & SG_SUBFOLDER_BU & "_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & "\", FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                    ' UICancelOption.ThrowException makes a cancelled shell dialog throw, so only a
+                    ' finished copy reaches the complete message below.
+                    My.Computer.FileSystem.CopyDirectory(SELECTED_SAVEGPATH & SG_SUBFOLDER_BU, SG_BACKUP_FOLDER & SG_SUBFOLDER_BU & "_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & "\", FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
                 End If
 
                 BUILD_MANAGEMENT_USER_PROFILE_STATUS.Text = "Backup Complete"
+                MASTER_SCAN_TIMER.Stop()
                 ' This prints the counters as e.g. "0 hr : 2 min : 15 sec", read once the copy has
                 ' returned.
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Duration " & String.Format("{0} hr : {1} min : {2} sec", hr_scan, min_scan, sec_scan))
@@ -117,6 +128,8 @@ Partial Public Class FORM_MAIN
         If T6.IsAlive = False Then
             T6 = New Thread(AddressOf SAVED_GAMES_FOLDER_DELETE_MASTER)
             Timer_SCAN_RESET()
+            T6_SG_SUBFOLDER_BU = SG_SUBFOLDER_BU
+            T6_SG_SUBFOLDER_BU_NAME = SG_SUBFOLDER_BU_NAME
             T6.Start()
             BUILD_MANAGEMENT_USER_PROFILE_STATUS.Visible = True
         Else
@@ -126,6 +139,8 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
     Sub SAVED_GAMES_FOLDER_DELETE_MASTER()
+        Dim SG_SUBFOLDER_BU As Object = T6_SG_SUBFOLDER_BU
+        Dim SG_SUBFOLDER_BU_NAME As Object = T6_SG_SUBFOLDER_BU_NAME
         Try
             BUILD_MANAGEMENT_USER_PROFILE_STATUS.Visible = True
             Try
@@ -152,6 +167,7 @@ Partial Public Class FORM_MAIN
             End If
 
             BUILD_MANAGEMENT_USER_PROFILE_STATUS.Text = "Delete Complete"
+            MASTER_SCAN_TIMER.Stop()
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Duration " & String.Format("{0} hr : {1} min : {2} sec", hr_scan, min_scan, sec_scan))
             HOME_APP_STATUS.Text = "APP STATUS: IDLE"
             ' This keeps "Delete Complete" visible for one second before hiding the label.
