@@ -120,7 +120,7 @@ Partial Public Class FORM_MAIN
             ' VALUES DIFFER.
             Dim g_vender As New ManagementObjectSearcher("SELECT AdapterCompatibility FROM Win32_VideoController")
             For Each obj As ManagementObject In g_vender.Get()
-                SYS_HARDWARE_GPU00_VENDER = obj.GetPropertyValue("AdapterCompatibility").ToString()
+                SYS_HARDWARE_GPU00_VENDER = Convert.ToString(obj.GetPropertyValue("AdapterCompatibility"))
                 If String.IsNullOrEmpty(SYS_HARDWARE_GPU00_VENDER) = False Then Exit For
             Next
         Catch ex As ManagementException
@@ -132,7 +132,7 @@ Partial Public Class FORM_MAIN
         Try
             Dim g_vender As New ManagementObjectSearcher("SELECT AdapterCompatibility FROM Win32_VideoController where deviceid = 'videocontroller2'")
             For Each obj As ManagementObject In g_vender.Get()
-                SYS_HARDWARE_GPU01_VENDER = obj.GetPropertyValue("AdapterCompatibility").ToString()
+                SYS_HARDWARE_GPU01_VENDER = Convert.ToString(obj.GetPropertyValue("AdapterCompatibility"))
                 If String.IsNullOrEmpty(SYS_HARDWARE_GPU01_VENDER) = False Then Exit For
             Next
         Catch ex As ManagementException
@@ -144,7 +144,7 @@ Partial Public Class FORM_MAIN
         Try
             Dim g_vender As New ManagementObjectSearcher("SELECT AdapterCompatibility FROM Win32_VideoController where deviceid = 'videocontroller3'")
             For Each obj As ManagementObject In g_vender.Get()
-                SYS_HARDWARE_GPU02_VENDER = obj.GetPropertyValue("AdapterCompatibility").ToString()
+                SYS_HARDWARE_GPU02_VENDER = Convert.ToString(obj.GetPropertyValue("AdapterCompatibility"))
                 If String.IsNullOrEmpty(SYS_HARDWARE_GPU02_VENDER) = False Then Exit For
             Next
         Catch ex As ManagementException
