@@ -203,7 +203,7 @@ Partial Public Class Form_Main
             ' Builds at or above NEW_AA_MODES get a single anti-aliasing mode list. Older builds
             ' get separate MSAA and SSAA lists. Each build fills only one of the two sets of
             ' controls.
-            If BUILD >= NEW_AA_MODES Then
+            If BUILD_AT_LEAST(NEW_AA_MODES) Then
                 Try
                     If SG_AA_MODE_IMPORT = "OFF" Then
                         MetroSetComboBox_USER_NEW_AA_MODE.SelectedItem = "DISABLED"
@@ -223,7 +223,7 @@ Partial Public Class Form_Main
                 Catch ex As Exception
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Import Anti-Aliasing Mode")
                 End Try
-            ElseIf BUILD < NEW_AA_MODES Then
+            ElseIf Not BUILD_AT_LEAST(NEW_AA_MODES) Then
                 Try
                     ' On older builds, the MSAA index uses 0 for DISABLED, 1 for 2X and 2 for 4X.
                     If SG_MSAA_IMPORT = 0 Then
@@ -269,7 +269,7 @@ Partial Public Class Form_Main
             End Try
             ' Upscaling controls only exist from the UPSCALING build on. For older builds the list
             ' is forced to OFF and a support note is logged instead of a warning.
-            If BUILD >= UPSCALING Then
+            If BUILD_AT_LEAST(UPSCALING) Then
                 Try
                     If SG_UPSCALING_IMPORT = "OFF" Then
                         MetroSetComboBox_USER_UPSCALING.SelectedItem = "OFF"
@@ -319,7 +319,7 @@ Partial Public Class Form_Main
                         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Import DLSS Mode")
                     End Try
                 End If
-            ElseIf BUILD < UPSCALING Then
+            ElseIf Not BUILD_AT_LEAST(UPSCALING) Then
                 ' This branch has no Try, so an exception here would leave the method rather than
                 ' log a warning.
                 MetroSetComboBox_USER_UPSCALING.SelectedItem = "OFF"
@@ -377,7 +377,7 @@ Partial Public Class Form_Main
             Try
                 ' Flat shadow blur is applied only from the FLATSH_MOTIONBLUR build on. Older
                 ' builds log the unsupported setting under the warning category.
-                If BUILD >= FLATSH_MOTIONBLUR Then
+                If BUILD_AT_LEAST(FLATSH_MOTIONBLUR) Then
                     If SG_FLATSHAD_BLUR_IMPORT = 0 Then
                         MetroSetSwitch_BLUR_FLAT_SHADOWS.Switched = False
                     ElseIf SG_FLATSHAD_BLUR_IMPORT = 1 Then
@@ -464,7 +464,7 @@ Partial Public Class Form_Main
                 ' Newer builds have three motion blur levels: 0, 1 and 2. Older builds have only
                 ' DISABLED and ENABLED, so a 2 from a newer preset changes nothing on an older
                 ' build.
-                If BUILD >= FLATSH_MOTIONBLUR Then
+                If BUILD_AT_LEAST(FLATSH_MOTIONBLUR) Then
                     If SG_MOTIONBLR_IMPORT = 0 Then
                         MetroSetComboBox_MOTION_BLUR.SelectedItem = "DISABLED"
                     End If
@@ -474,7 +474,7 @@ Partial Public Class Form_Main
                     If SG_MOTIONBLR_IMPORT = 2 Then
                         MetroSetComboBox_MOTION_BLUR.SelectedItem = "HIGH"
                     End If
-                ElseIf BUILD < FLATSH_MOTIONBLUR Then
+                ElseIf Not BUILD_AT_LEAST(FLATSH_MOTIONBLUR) Then
                     If SG_MOTIONBLR_IMPORT = 0 Then
                         MetroSetComboBox_MOTION_BLUR.SelectedItem = "DISABLED"
                     End If
@@ -486,11 +486,11 @@ Partial Public Class Form_Main
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Import Motion Blur")
             End Try
             Try
-                If BUILD >= FLATSH_MOTIONBLUR Then
+                If BUILD_AT_LEAST(FLATSH_MOTIONBLUR) Then
                     ' The blur amount is scaled by 10 for the bar. For example, 0.5 becomes 5.
                     ' Older builds only log that the amount is not supported.
                     MetroSetTrackBar_BLUR_AMOUNT.Value = SG_MOTIONBLR_AMT_IMPORT * 10
-                ElseIf BUILD < FLATSH_MOTIONBLUR Then
+                ElseIf Not BUILD_AT_LEAST(FLATSH_MOTIONBLUR) Then
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SPT & "Motion Blur Amount Not Supported")
                 End If
             Catch ex As Exception
@@ -803,7 +803,7 @@ Partial Public Class Form_Main
                 End Try
                 ' The hand controller offset bars are filled only from the HAND_CONTROL_OFFSET
                 ' build on. Earlier builds leave them untouched without a log line.
-                If BUILD >= HAND_CONTROL_OFFSET Then
+                If BUILD_AT_LEAST(HAND_CONTROL_OFFSET) Then
                     Try
                         ' The imported offset is shifted up by 10 before it goes on the bar. For
                         ' example, an offset of -3 puts the bar at 7 and an offset of 4 puts it at
@@ -1110,5 +1110,17 @@ Partial Public Class Form_Main
 #End Region
 
     End Sub
+
+    ''' <summary>
+    ''' True when BUILD is at or above the given version, compared part by part as numbers.
+    ''' </summary>
+    Private Function BUILD_AT_LEAST(threshold As Object) As Boolean
+        Dim buildVersion As Version = Nothing
+        Dim thresholdVersion As Version = Nothing
+        If Version.TryParse(CStr(BUILD), buildVersion) AndAlso Version.TryParse(CStr(threshold), thresholdVersion) Then
+            Return buildVersion >= thresholdVersion
+        End If
+        Return String.CompareOrdinal(CStr(BUILD), CStr(threshold)) >= 0
+    End Function
 
 End Class
