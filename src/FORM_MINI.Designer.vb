@@ -522,7 +522,7 @@ Partial Class FORM_MINI
         Me.MINI_TAB_CONTROL_BUILDS_SERVER.Style = MetroSet_UI.Enums.Style.Light
         Me.MINI_TAB_CONTROL_BUILDS_SERVER.StyleManager = Nothing
         Me.MINI_TAB_CONTROL_BUILDS_SERVER.TabIndex = 1
-        Me.MINI_TAB_CONTROL_BUILDS_SERVER.Text = "Launcher"
+        Me.MINI_TAB_CONTROL_BUILDS_SERVER.Text = "Server"
         Me.MINI_TAB_CONTROL_BUILDS_SERVER.ThemeAuthor = "Narwin"
         Me.MINI_TAB_CONTROL_BUILDS_SERVER.ThemeName = "MetroLite"
         Me.MINI_TAB_CONTROL_BUILDS_SERVER.ToolTipText = Nothing
