@@ -37,6 +37,7 @@ Public Class FORM_SPLASH
 
         ' Factor drops below 1 only above 96 DPI. For example, 144 DPI gives 0.67.
         Factor = Math.Round((96 / CDbl(Graphic.DpiX.ToString)), 2)
+        Graphic.Dispose()
 
         If Factor < 1 Then
             Me.BackgroundImageLayout = ImageLayout.Center
