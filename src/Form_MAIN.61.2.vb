@@ -223,7 +223,7 @@ Partial Public Class Form_Main
         CheckBox_MT_MODE_ENABLE.Tag = "MT_DISABLED"
         ' Invoke runs the delegate on the thread that owns the form and waits for it to return
         ' before the next scan starts.
-        Invoke(New UPDATE_PRESETS(AddressOf UPDATE_PRESETS_Enable), True)
+        Invoke(New UPDATE_PRESETS(AddressOf UPDATE_PRESETS_Enable), False)
         MODULE_SCAN_AND_VERIFY()
         PRESET_EDITOR_DISABLE()
         SERVER_EDITOR_DISABLE()
