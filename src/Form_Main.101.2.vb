@@ -172,7 +172,9 @@ Partial Public Class Form_Main
             ' whatever the previous module left in them.
             If MetroSetSwitch_DEEPSCAN.Switched = True Then
                 ' If measuring or reading the version throws, the error is swallowed. The module
-                ' still shows as installed, with the old size and version text.
+                ' still shows as installed, with "Unknown" for any value that could not be read.
+                SELECTED_MODULE_SIZE = "Unknown"
+                SELECTED_MODULE_VERSION = "Unknown"
                 Try
                     Dim di As New IO.DirectoryInfo(SELECTED_MODULE_FOLDER)
                     Dim diSize As Long
