@@ -58,7 +58,7 @@ Partial Public Class Form_Main
                 Chart_PRESET_HARDWARE_PROFILE.ChartAreas("ChartArea1").AxisY.MajorGrid.LineColor = THEME_TEXT_COLOR
                 Chart_PRESET_HARDWARE_PROFILE.ChartAreas("ChartArea1").AxisY.MajorTickMark.LineColor = THEME_TEXT_COLOR
                 Chart_PRESET_HARDWARE_PROFILE.Series("Preset").IsValueShownAsLabel = False
-                Chart_PRESET_HARDWARE_PROFILE.Titles(0).Visible = False
+                If Chart_PRESET_HARDWARE_PROFILE.Titles.Count > 0 Then Chart_PRESET_HARDWARE_PROFILE.Titles(0).Visible = False
                 Chart_PRESET_HARDWARE_PROFILE.Legends(0).Enabled = False
                 Chart_PRESET_HARDWARE_PROFILE.Legends(0).BackColor = Color.Transparent
                 Chart_PRESET_HARDWARE_PROFILE.Legends(0).ForeColor = THEME_TEXT_COLOR
@@ -104,7 +104,7 @@ Partial Public Class Form_Main
                 Chart_PRESET_HARDWARE_PROFILE.ChartAreas("ChartArea1").AxisY.MajorGrid.LineColor = THEME_TEXT_COLOR
                 Chart_PRESET_HARDWARE_PROFILE.ChartAreas("ChartArea1").AxisY.MajorTickMark.LineColor = THEME_TEXT_COLOR
                 Chart_PRESET_HARDWARE_PROFILE.Series("Preset").IsValueShownAsLabel = False
-                Chart_PRESET_HARDWARE_PROFILE.Titles(0).Visible = False
+                If Chart_PRESET_HARDWARE_PROFILE.Titles.Count > 0 Then Chart_PRESET_HARDWARE_PROFILE.Titles(0).Visible = False
                 Chart_PRESET_HARDWARE_PROFILE.Legends(0).Enabled = False
                 Chart_PRESET_HARDWARE_PROFILE.Legends(0).BackColor = Color.Transparent
                 Chart_PRESET_HARDWARE_PROFILE.Legends(0).ForeColor = THEME_TEXT_COLOR
