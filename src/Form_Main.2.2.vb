@@ -110,11 +110,12 @@ Partial Public Class Form_Main
 
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SYS & "Display Type: " & DISP & ", Screen Resolution: " & SCRNW & " x " & SCRNH)
             ' DPI is read once from this form's Graphics, so every monitor line shows the same
-            ' DPI. The rounding happens before the multiply, so the scale is always a whole
-            ' multiple of 100%. For example, 96/120 = 0.8 rounds to 1 and is shown as 100%.
-            TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SYS & "Windows DPI-X:" & g.DpiX & " DPI, Windows DPI-Y:" & g.DpiY & " DPI, DPI Scale: " & (Round((96 / g.DpiX)) * 100) & "%")
+            ' DPI. The scale is DpiX relative to 96 DPI, rounded to a whole percent. For
+            ' example, 120 DPI is shown as 125%.
+            TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SYS & "Windows DPI-X:" & g.DpiX & " DPI, Windows DPI-Y:" & g.DpiY & " DPI, DPI Scale: " & Round(g.DpiX / 96 * 100) & "%")
 
         Next
+        g.Dispose()
     End Sub
 
     Sub HIGH_DPI_TEXT_SCALING()
@@ -123,6 +124,7 @@ Partial Public Class Form_Main
         ' 96 DPI is 100%. At 120 DPI this gives 0.8, and at 144 DPI it gives 0.667. A value of 1
         ' or more leaves the fonts unchanged.
         DPIScale = Round(96.00 / g.DpiX.ToString, 3)
+        g.Dispose()
         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SYS & "Windows Scaling: " & DPIScale)
 
         ' Each call shrinks the fonts again from their current size, so this must run only once
@@ -239,7 +241,7 @@ Partial Public Class Form_Main
         Try
             objWMIService = New ManagementObjectSearcher("SELECT AdapterRam FROM Win32_VideoController")
             For Each objInfo As ManagementObject In objWMIService.Get()
-                GraphicsCardMem = objInfo.GetPropertyValue("AdapterRam").ToString
+                GraphicsCardMem = CStr(objInfo.GetPropertyValue("AdapterRam"))
                 If Not String.IsNullOrEmpty(GraphicsCardMem) Then Exit For
             Next objInfo
             ' MESSAGE TO USER IF CODE CANNOT READ HARDWARE ALERT THE USER OTHERWISE NO ERROR
@@ -258,13 +260,17 @@ Partial Public Class Form_Main
             objWMIService = New ManagementObjectSearcher("SELECT Name FROM Win32_VideoController")
             ' WMI enumeration order decides which adapter counts as primary. The first non-empty
             ' name wins.
-            For Each objInfo As ManagementObject In objWMIService.Get()
-                GraphicsCardName = objInfo.GetPropertyValue("Name").ToString
-                If Not String.IsNullOrEmpty(GraphicsCardName) Then Exit For
-            Next objInfo
+            Using results As ManagementObjectCollection = objWMIService.Get()
+                For Each objInfo As ManagementObject In results
+                    GraphicsCardName = objInfo.GetPropertyValue("Name").ToString
+                    If Not String.IsNullOrEmpty(GraphicsCardName) Then Exit For
+                Next objInfo
+            End Using
             ' MESSAGE TO USER IF CODE CANNOT READ HARDWARE ALERT THE USER OTHERWISE NO ERROR
         Catch ex As ManagementException
             MessageBox.Show(ex.Message)
+        Finally
+            If objWMIService IsNot Nothing Then objWMIService.Dispose()
         End Try
         Return GraphicsCardName
     End Function
