@@ -31,8 +31,11 @@ Partial Public Class Form_Main
         ' Summary section not used in this app
         Dim CHANGELOG As String = sr.ReadLine()
 
-        ' Kept as a string. The check below compares the two strings as text, not as parsed
-        ' version numbers.
+        sr.Close()
+        resp.Close()
+
+        ' Kept as a string. The check below parses both strings as version numbers before
+        ' comparing them.
         Dim CURRENT_APP_VER As String = Me.[GetType]().Assembly.GetName().Version.ToString()
 
         Dim CURRENT_APP_BUILD As String = GetFileVersionInfo(My.Application.Info.DirectoryPath & "\" & "DCS Updater GUI Utility.exe").ToString
@@ -51,12 +54,14 @@ Partial Public Class Form_Main
 
         'SERIES OF IF STATEMENTS TO CHECK INSTALLED APP VERSION VS WEBSITE APP VERSION AND RUN APPROPRIATE ACTION
 
-        If ed_full_ver > CURRENT_APP_VER Then
+        Dim PUBLISHED_VER As Version = Nothing
+        Dim INSTALLED_VER As Version = Nothing
+        If Version.TryParse(ED_FULL_VER, PUBLISHED_VER) AndAlso Version.TryParse(CURRENT_APP_VER, INSTALLED_VER) AndAlso PUBLISHED_VER > INSTALLED_VER Then
 
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "ED Updater Utility Update Available: " & ED_FULL_VER)
 
             ' The title and header get the same text, with the latest version added when the
-            ' published string compares greater.
+            ' published version is greater.
             Me.Text = "DCS Updater / Launcher GUI Utility, Version: " & Me.[GetType]().Assembly.GetName().Version.ToString() & ", Build: " & GetFileVersionInfo(My.Application.Info.DirectoryPath & "\" & "DCS Updater GUI Utility.exe").ToString & ", * Update Available: Latest Version: " & ED_FULL_VER & " *"
 
             MetroSetLabel_HEADER_LABEL.Text = "DCS Updater / Launcher GUI Utility, Version: " & Me.[GetType]().Assembly.GetName().Version.ToString() & ", Build: " & GetFileVersionInfo(My.Application.Info.DirectoryPath & "\" & "DCS Updater GUI Utility.exe").ToString & ", * Update Available: Latest Version: " & ED_FULL_VER & " *"
@@ -166,6 +171,12 @@ Partial Public Class Form_Main
     Private TEAMSPEAK_PATH As String
     Private TEAMSPEAK_LAUNCHER As String
 
+    Private Sub SET_TS_BUTTON_IMAGE(NEW_IMAGE As Image)
+        Dim OLD_IMAGE As Image = Button_HOME_TS_LAUNCH.Image
+        Button_HOME_TS_LAUNCH.Image = NEW_IMAGE
+        If OLD_IMAGE IsNot Nothing Then OLD_IMAGE.Dispose()
+    End Sub
+
     ''' <summary>
     ''' OpenFileDialog1 is shared with the TrackIR browse button, so the name and filter are set
     ''' here and cleared after use.
@@ -219,6 +230,8 @@ Partial Public Class Form_Main
 
         End Try
 
+        teamspeak_classInstance.Dispose()
+
     End Sub
 
     ''' <summary>
@@ -257,7 +270,8 @@ Partial Public Class Form_Main
                 Dim TEAMSPEAK_ICON As Icon = Icon.ExtractAssociatedIcon(TEAMSPEAK_PATH & TEAMSPEAK_LAUNCHER) 'ICON
                 Button_HOME_TS_LAUNCH.Enabled = True 'TO SET A PARAM TO GET SHORTCUT PATH FOR ALL APPS/ ADD APPS AS OWN - CLICK AND CHECKBOX SUPPORT
                 Button_HOME_TS_LAUNCH.BackgroundImage = Nothing 'IMAGE REMOVE
-                Button_HOME_TS_LAUNCH.Image = TEAMSPEAK_ICON.ToBitmap 'ICON IMAGE
+                SET_TS_BUTTON_IMAGE(TEAMSPEAK_ICON.ToBitmap) 'ICON IMAGE
+                TEAMSPEAK_ICON.Dispose()
                 Button_HOME_TS_LAUNCH.Text = "Teamspeak" 'TEXT
 
             Else
@@ -271,9 +285,10 @@ Partial Public Class Form_Main
 
                     TEAMSPEAKDETECTED = True
 
-                    ' Same split as for the default path. The file name is removed by matching the
-                    ' text of TEAMSPEAK_LAUNCHER.
-                    TEAMSPEAK_PATH = TEAMSPEAKUSERPATH.Replace(TEAMSPEAK_LAUNCHER, "")
+                    ' Same split as for the default path. The folder and file name are taken from
+                    ' the chosen path.
+                    TEAMSPEAK_PATH = Path.GetDirectoryName(CStr(TEAMSPEAKUSERPATH)) & "\"
+                    TEAMSPEAK_LAUNCHER = Path.GetFileName(CStr(TEAMSPEAKUSERPATH))
 
                     CheckBox_TEAMSPEAK.Enabled = True
                     CheckBox_TEAMSPEAK.Visible = True
@@ -283,7 +298,8 @@ Partial Public Class Form_Main
                     Dim TEAMSPEAK_ICON As Icon = Icon.ExtractAssociatedIcon(TEAMSPEAK_PATH & TEAMSPEAK_LAUNCHER) 'ICON
                     Button_HOME_TS_LAUNCH.Enabled = True 'TO SET A PARAM TO GET SHORTCUT PATH FOR ALL APPS/ ADD APPS AS OWN - CLICK AND CHECKBOX SUPPORT
                     Button_HOME_TS_LAUNCH.BackgroundImage = Nothing 'IMAGE REMOVE
-                    Button_HOME_TS_LAUNCH.Image = TEAMSPEAK_ICON.ToBitmap 'ICON IMAGE
+                    SET_TS_BUTTON_IMAGE(TEAMSPEAK_ICON.ToBitmap) 'ICON IMAGE
+                    TEAMSPEAK_ICON.Dispose()
                     Button_HOME_TS_LAUNCH.Text = "Teamspeak" 'TEXT
 
                 Else
@@ -295,7 +311,7 @@ Partial Public Class Form_Main
                     CheckBox_TEAMSPEAK.Checked = False
                     CheckBox_TEAMSPEAK.Enabled = False
                     Button_HOME_TS_LAUNCH.BackgroundImage = Nothing 'IMAGE REMOVE
-                    Button_HOME_TS_LAUNCH.Image = Nothing 'ICON IMAGE
+                    SET_TS_BUTTON_IMAGE(Nothing) 'ICON IMAGE
                     Button_HOME_TS_LAUNCH.Text = "Teamspeak" 'TEXT
 
                 End If
@@ -360,6 +376,8 @@ Partial Public Class Form_Main
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "File, Param, Working Path or Path Missing")
 
         End Try
+
+        teamspeak_classInstance.Dispose()
 
     End Sub
 
