@@ -77,9 +77,10 @@ Partial Public Class Form_Main
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "TrackIR Software Installed")
                     TRACKIRDETECTED = True
 
-                    ' Replace is case-sensitive and removes every occurrence. This yields the
-                    ' folder only when the chosen file is named exactly TrackIR5.exe.
-                    TRACKIR_PATH = TRACKIRUSERPATH.Replace(TRACKIR_LAUNCHER, "")
+                    ' The folder keeps its trailing backslash and the launcher takes the chosen
+                    ' file's own name, whatever it is called.
+                    TRACKIR_LAUNCHER = Path.GetFileName(CStr(TRACKIRUSERPATH))
+                    TRACKIR_PATH = CStr(TRACKIRUSERPATH).Substring(0, CStr(TRACKIRUSERPATH).Length - CStr(TRACKIR_LAUNCHER).Length)
 
                     CheckBox_TRACKIR.Visible = True
                     CheckBox_TRACKIR.Enabled = True
@@ -171,8 +172,8 @@ Partial Public Class Form_Main
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Tacview Software Installed")
             TACVIEWDETECTED = True
 
-            ' This uses the same folder derivation as TRACKIR_CHECK, so the chosen file must be
-            ' named exactly Tacview64.exe.
+            ' This uses the same folder derivation as the default path in TRACKIR_CHECK, so the
+            ' file must be named exactly Tacview64.exe.
             TACVIEW_PATH = TACVIEWINSTALLPATH.Replace(TACVIEW_LAUNCHER, "")
 
             CheckBox_TACVIEW.Visible = True
@@ -191,7 +192,8 @@ Partial Public Class Form_Main
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Tacview Software Installed")
                 TACVIEWDETECTED = True
 
-                TACVIEW_PATH = TACVIEWUSERPATH.Replace(TACVIEW_LAUNCHER, "")
+                TACVIEW_LAUNCHER = Path.GetFileName(CStr(TACVIEWUSERPATH))
+                TACVIEW_PATH = CStr(TACVIEWUSERPATH).Substring(0, CStr(TACVIEWUSERPATH).Length - TACVIEW_LAUNCHER.Length)
 
                 CheckBox_TACVIEW.Visible = True
                 CheckBox_TACVIEW.Enabled = True
@@ -267,9 +269,10 @@ Partial Public Class Form_Main
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "SRS Software Installed")
                 SRSDETECTED = True
 
-                ' This uses the same folder derivation as TRACKIR_CHECK. It depends on the chosen
-                ' file being named exactly SR-ClientRadio.exe.
-                SRS_PATH = SRSUSERPATH.Replace(SRS_LAUNCHER, "")
+                ' The folder keeps its trailing backslash and the launcher takes the chosen
+                ' file's own name, whatever it is called.
+                SRS_LAUNCHER = Path.GetFileName(CStr(SRSUSERPATH))
+                SRS_PATH = CStr(SRSUSERPATH).Substring(0, CStr(SRSUSERPATH).Length - SRS_LAUNCHER.Length)
 
                 CheckBox_SRS.Visible = True
                 CheckBox_SRS.Enabled = True
