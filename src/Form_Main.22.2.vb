@@ -36,18 +36,18 @@ Partial Public Class Form_Main
             If My.Computer.FileSystem.FileExists(OpenXRUSERPATH) Then
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Open Composite Software Installed")
                 OpenXRDETECTED = True
-                ' Replace strips every case-sensitive match of the launcher name, so
-                ' "C:\VR\OpenComposite.exe" becomes "C:\VR\". The icon path is rebuilt by
-                ' appending the name again, so it matches the chosen file only when that file has
-                ' exactly this name.
-                OpenXR_USERPATH = OpenXRUSERPATH.Replace(OpenXR_LAUNCHER, "")
+                ' The chosen path is split into folder and file name, so "C:\VR\OpenComposite.exe"
+                ' becomes "C:\VR\" plus "OpenComposite.exe", whatever the file is called. Launch
+                ' joins them again; the icon is taken from the chosen file itself.
+                OpenXR_LAUNCHER = System.IO.Path.GetFileName(OpenXRUSERPATH)
+                OpenXR_USERPATH = OpenXRUSERPATH.Substring(0, OpenXRUSERPATH.Length - OpenXR_LAUNCHER.Length)
                 CheckBox_OpenComposite.Visible = True
                 CheckBox_OpenComposite.Enabled = True
                 OpenXRLAUNCHPATH = OpenXRUSERPATH
 
                 ' Any exception from here on lands in the Catch with the flag, checkbox and launch
                 ' path already set above.
-                Dim IconForForm As System.Drawing.Icon = System.Drawing.Icon.ExtractAssociatedIcon(OpenXR_USERPATH & OpenXR_LAUNCHER)
+                Dim IconForForm As System.Drawing.Icon = System.Drawing.Icon.ExtractAssociatedIcon(OpenXRUSERPATH)
                 Button_HOME_OPENCOMPOSITE_LAUNCH.Enabled = True
                 Button_HOME_OPENCOMPOSITE_LAUNCH.BackgroundImage = Nothing
                 Button_HOME_OPENCOMPOSITE_LAUNCH.Image = IconForForm.ToBitmap
@@ -62,6 +62,7 @@ Partial Public Class Form_Main
                 CheckBox_OpenComposite.Checked = False
                 CheckBox_OpenComposite.Enabled = False
 
+                Button_HOME_OPENCOMPOSITE_LAUNCH.Enabled = False
                 Button_HOME_OPENCOMPOSITE_LAUNCH.BackgroundImage = Nothing
                 Button_HOME_OPENCOMPOSITE_LAUNCH.Image = Nothing
                 Button_HOME_OPENCOMPOSITE_LAUNCH.Text = "Open Composite"
@@ -105,8 +106,8 @@ Partial Public Class Form_Main
             ' Start does not wait; only a failure to start is logged, not a later crash of the
             ' tool.
             oXRT_Process.StartInfo.UseShellExecute = True
-            ' Path and launcher name are set only by OPENXRTOOLKIT_CHECK when it finds the file.
-            ' Clearing the path does not reset them, so this still targets the last folder found.
+            ' Path and launcher name are set by OPENXRTOOLKIT_CHECK. Clearing the path empties the
+            ' folder and disables the launch button.
             oXRT_Process.StartInfo.FileName = OPENXRTOOLKIT_PATH & OPENXRTOOLKIT_LAUNCHER
             oXRT_Process.StartInfo.WorkingDirectory = OPENXRTOOLKIT_PATH
             oXRT_Process.Start()
@@ -131,10 +132,11 @@ Partial Public Class Form_Main
             If My.Computer.FileSystem.FileExists(OpenXRTOOLKITUSERPATH) Then
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "OpenXR Toolkit Software Installed")
                 OpenXRTOOLKITDETECTED = True
-                ' Same rule as the Open Composite check. "D:\Tools\companion.exe" becomes
-                ' "D:\Tools\", and both launch and icon later use this folder plus
-                ' "companion.exe".
-                OPENXRTOOLKIT_PATH = OpenXRTOOLKITUSERPATH.Replace(OPENXRTOOLKIT_LAUNCHER, "")
+                ' The chosen path is split into folder and file name, so "D:\Tools\companion.exe"
+                ' becomes "D:\Tools\" plus "companion.exe", and both launch and icon later join
+                ' them again.
+                OPENXRTOOLKIT_LAUNCHER = System.IO.Path.GetFileName(OpenXRTOOLKITUSERPATH)
+                OPENXRTOOLKIT_PATH = OpenXRTOOLKITUSERPATH.Substring(0, OpenXRTOOLKITUSERPATH.Length - OPENXRTOOLKIT_LAUNCHER.Length)
                 CheckBox_OPENXR_TOOLKIT.Visible = True
                 CheckBox_OPENXR_TOOLKIT.Enabled = True
                 OpenXRTOOLKITLAUNCHPATH = OpenXRTOOLKITUSERPATH
@@ -148,10 +150,12 @@ Partial Public Class Form_Main
 
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "OpenXR Software Not Installed")
                 OpenXRTOOLKITDETECTED = False
+                OPENXRTOOLKIT_PATH = ""
 
                 CheckBox_OPENXR_TOOLKIT.Checked = False
                 CheckBox_OPENXR_TOOLKIT.Enabled = False
 
+                Button_HOME_OPENXR_TOOLKIT.Enabled = False
                 Button_HOME_OPENXR_TOOLKIT.BackgroundImage = Nothing
                 Button_HOME_OPENXR_TOOLKIT.Image = Nothing
                 Button_HOME_OPENXR_TOOLKIT.Text = "OpenXR Toolkit"
