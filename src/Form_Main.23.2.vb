@@ -32,7 +32,7 @@ Partial Public Class Form_Main
                     CheckBox_OCULUS.Enabled = True
                     ' For the client, the user folder must be the Oculus root, because the check
                     ' above appends Support\oculus-client.
-                    OCULUSLAUNCHPATH = OCULUSUSERPATH & "\"
+                    OCULUSLAUNCHPATH = OCULUSUSERPATH & "\Support\oculus-client\"
                     OCULUSVR_LAUNCHER = "OculusClient.exe"
                     Dim Icon4 As Icon = Icon.ExtractAssociatedIcon(OCULUSUSERPATH & "\Support\oculus-client\OculusClient.exe")
                     Button_HOME_OVR_LAUNCH.Enabled = True
@@ -91,9 +91,9 @@ Partial Public Class Form_Main
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Oculus Diagnostics Installed")
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Oculus Mirror Enabled")
                     OCULUSDETECTED = True
-                    ' The icon is taken from the default client path even in this user-path
+                    ' The icon is taken from the mirror found in the user folder in this user-path
                     ' branch.
-                    Dim Icon4 As Icon = Icon.ExtractAssociatedIcon(DEFAULTOCULUSPATH & "\Support\oculus-client\OculusClient.exe")
+                    Dim Icon4 As Icon = Icon.ExtractAssociatedIcon(OCULUSUSERPATH & "\OculusMirror.exe")
                     MetroSetComboBox_RENDER_API.Enabled = True
                     MetroSetComboBox_RENDER_MODE.Enabled = True
                     MetroSetComboBox_RENDER_SIZE.Enabled = True
@@ -262,7 +262,8 @@ Partial Public Class Form_Main
             ' the default rather than leaving it blank.
             CUS_01_APPNAME = InputBox("Enter a App Name for Slot #1", "Custom App #1 Name", "Custom App #1")
         Else
-            CUS_01_APPNAME = InputBox("Enter a App Name For Slot #1", "Custom App #1 Name", CUS_01_APPNAME)
+            Dim NEWNAME As String = InputBox("Enter a App Name For Slot #1", "Custom App #1 Name", CUS_01_APPNAME)
+            If NEWNAME <> "" Then CUS_01_APPNAME = NEWNAME
         End If
 
         If CUS_01_APPNAME = "" Then
