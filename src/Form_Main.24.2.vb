@@ -112,7 +112,10 @@ Partial Public Class Form_Main
                 ' The background image is cleared first so the extracted icon is the only picture
                 ' on the button.
                 Button_HOME_C01_LAUNCH.BackgroundImage = Nothing
+                Dim OLDIMAGE As Image = Button_HOME_C01_LAUNCH.Image
                 Button_HOME_C01_LAUNCH.Image = FILEICON.ToBitmap
+                FILEICON.Dispose()
+                If OLDIMAGE IsNot Nothing Then OLDIMAGE.Dispose()
                 Button_HOME_C01_LAUNCH.Text = CUS_01_APPNAME
                 'Code for Checkbox
                 CheckBox_CUS_01.Visible = True
@@ -175,11 +178,12 @@ Partial Public Class Form_Main
         If CUS_02_APPNAME = "Custom App #2" Then
             CUS_02_APPNAME = InputBox("Enter a App Name for Slot #2", "Custom App #2 Name", "Custom App #2")
         Else
-            CUS_02_APPNAME = InputBox("Enter a App Name for Slot #2", "Custom App #2 Name", CUS_02_APPNAME)
+            Dim NEWNAME As String = InputBox("Enter a App Name for Slot #2", "Custom App #2 Name", CUS_02_APPNAME)
+            If NEWNAME <> "" Then CUS_02_APPNAME = NEWNAME
         End If
 
-        ' InputBox returns "" on Cancel, so cancelling the rename resets the slot to its default
-        ' name instead of keeping the previous one.
+        ' InputBox returns "" on Cancel. A default name stays the default; a name of the user's
+        ' own is kept above.
         If CUS_02_APPNAME = "" Then
             CUS_02_APPNAME = "Custom App #2"
         End If
@@ -274,7 +278,10 @@ Partial Public Class Form_Main
                 'Code for Homescreen Launch Button
                 Button_HOME_C02_LAUNCH.Enabled = True
                 Button_HOME_C02_LAUNCH.BackgroundImage = Nothing
+                Dim OLDIMAGE As Image = Button_HOME_C02_LAUNCH.Image
                 Button_HOME_C02_LAUNCH.Image = FILEICON.ToBitmap
+                FILEICON.Dispose()
+                If OLDIMAGE IsNot Nothing Then OLDIMAGE.Dispose()
                 Button_HOME_C02_LAUNCH.Text = CUS_02_APPNAME
                 'Code for Checkbox
                 CheckBox_CUS_02.Visible = True
@@ -379,7 +386,8 @@ Partial Public Class Form_Main
         If CUS_03_APPNAME = "Custom App #3" Then
             CUS_03_APPNAME = InputBox("Enter a App Name for Slot #3", "Custom App #3 Name", "Custom App #3")
         Else
-            CUS_03_APPNAME = InputBox("Enter a App Name For Slot #3", "Custom App #3 Name", CUS_03_APPNAME)
+            Dim NEWNAME As String = InputBox("Enter a App Name For Slot #3", "Custom App #3 Name", CUS_03_APPNAME)
+            If NEWNAME <> "" Then CUS_03_APPNAME = NEWNAME
         End If
 
         If CUS_03_APPNAME = "" Then
