@@ -121,10 +121,12 @@ Partial Public Class Form_Main
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
             CUS_04_WORKDIR = FolderBrowserDialog1.SelectedPath
         Else
-            ' Cancelling the folder dialog does not keep the old folder. It opens this prompt, and
-            ' cancelling the prompt as well stores "" because InputBox returns an empty string on
-            ' cancel.
-            CUS_04_WORKDIR = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            ' Cancelling the folder dialog opens this prompt. The old folder is kept if the prompt
+            ' is cancelled, left blank or left at its default text.
+            Dim NewWorkingPath As String = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            If NewWorkingPath <> "" AndAlso NewWorkingPath <> "Not Configured" Then
+                CUS_04_WORKDIR = NewWorkingPath
+            End If
         End If
         ToolTip1.SetToolTip(Button_CUS_04_WORKDIR, "Current Working Directory: " & CUS_04_WORKDIR)
     End Sub
@@ -164,6 +166,7 @@ Partial Public Class Form_Main
                 ' literal "Not Configured" if that prompt default was accepted.
                 .StartInfo.WorkingDirectory = (WorkingPath)
                 .Start()
+                .Dispose()
             End With
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch " & CUS_04_APPNAME)
@@ -253,7 +256,10 @@ Partial Public Class Form_Main
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
             CUS_05_WORKDIR = FolderBrowserDialog1.SelectedPath
         Else
-            CUS_05_WORKDIR = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            Dim NewWorkingPath As String = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            If NewWorkingPath <> "" AndAlso NewWorkingPath <> "Not Configured" Then
+                CUS_05_WORKDIR = NewWorkingPath
+            End If
         End If
         ToolTip1.SetToolTip(Button_CUS_05_WORKDIR, "Current Working Directory: " & CUS_05_WORKDIR)
     End Sub
@@ -287,6 +293,7 @@ Partial Public Class Form_Main
                 .StartInfo.FileName = (File)
                 .StartInfo.WorkingDirectory = (WorkingPath)
                 .Start()
+                .Dispose()
             End With
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Launch " & CUS_05_APPNAME)
