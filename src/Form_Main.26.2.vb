@@ -97,8 +97,8 @@ Partial Public Class Form_Main
     ''' Decides APP_UserP. An empty custom path gives the default Saved Games folder, an existing
     ''' folder is used as is, and a missing one is created and checked again, falling back to the
     ''' default and clearing the custom path if it still is not there. The switch is enabled and on
-    ''' only while the custom path is in use. Any exception is only logged and leaves APP_UserP and
-    ''' the switch as they were.
+    ''' only while the custom path is in use. Any exception is logged and falls back to the default
+    ''' folder, clearing the custom path and its saved setting.
     ''' </summary>
     Private Sub CUS_PROFILE_CHECK()
         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking for Custom Profile Folder")
@@ -145,6 +145,13 @@ Partial Public Class Form_Main
             End If
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Path or File Not Found Exception")
+            UserP_CUSTOM_PATH = ""
+            My.Settings.UserP_CUSTOM = UserP_CUSTOM_PATH
+            My.Settings.Save()
+            APP_UserP = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "\Saved Games\DCS Updater Utility\"
+            MetroSetSwitch_UserP_CUSTOM.Switched = False
+            MetroSetSwitch_UserP_CUSTOM.Enabled = False
+            MetroSetLabel_USER_PROFILE_PATH.Text = "User Profile Path: Disabled"
         End Try
     End Sub
 
