@@ -75,13 +75,28 @@ Partial Public Class Form_Main
         Dim Current_TIME As String
         Current_TIME = TimeOfDay.ToString("hh:mm:ss tt")
         TIME = Current_TIME
+        Static LastSec As Integer = -1
+        Dim NowSec As Integer = CInt(Math.Floor(Date.Now.TimeOfDay.TotalSeconds))
         If MetroSetSwitch_SCHEDULED_UPDATE_ALL.Switched Then
-            ' UserSetTime must use the same "hh:mm:ss tt" text as TIME, down to the second. Only a
-            ' tick that lands inside that exact second starts the scheduled update.
-            If TIME = UserSetTime Then
-                CHECK_AND_UPDATE_ALL_SCHEDULED()
+            ' UserSetTime must use the same "hh:mm:ss tt" text as TIME, down to the second. The
+            ' first tick at or after that second starts the scheduled update.
+            Dim SetAt As Date
+            If Date.TryParseExact(UserSetTime, "hh:mm:ss tt", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, SetAt) Then
+                Dim SetSec As Integer = CInt(Math.Floor(SetAt.TimeOfDay.TotalSeconds))
+                Dim Due As Boolean
+                If LastSec < 0 Then
+                    Due = (SetSec = NowSec)
+                ElseIf LastSec <= NowSec Then
+                    Due = (SetSec > LastSec AndAlso SetSec <= NowSec)
+                Else
+                    Due = (SetSec > LastSec OrElse SetSec <= NowSec)
+                End If
+                If Due Then
+                    CHECK_AND_UPDATE_ALL_SCHEDULED()
+                End If
             End If
         End If
+        LastSec = NowSec
     End Sub
 
     ''' <summary>
@@ -138,10 +153,12 @@ Partial Public Class Form_Main
         If sec = 60 Then
             sec = 0
             min = min + 1
-        ElseIf min = 60 Then
+        End If
+        If min = 60 Then
             min = 0
             hr = hr + 1
-        ElseIf hr = 24 Then
+        End If
+        If hr = 24 Then
             hr = 0
             min = 0
             sec = 0
@@ -289,6 +306,7 @@ Partial Public Class Form_Main
 
 
             ElseIf ProcessCount > 0 Then
+                Button_PROCESS_DCS_SERVER.Text = "SERVER | 1 Process"
                 If processDCS.Count > 0 Then
                     Label_STATUS.Text = "SIM STATUS: DCS WORLD / SERVER RUNNING"
                     Form_Mini.Label_STATUS.Text = "STATUS: DCS WORLD / SERVER RUNNING"
