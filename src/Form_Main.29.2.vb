@@ -212,7 +212,7 @@ Partial Public Class Form_Main
 
             Label_ELAPSED_UPD.Text = "Elapsed Time: " & String.Format("{0} hr : {1} min : {2} sec", hr_upd, min_upd, sec_upd)
 
-            Button_PROCESS_UPD.Text = "ED Updater | 1 Process"
+            Button_PROCESS_UPD.Text = "ED Updater | 0 Processes"
 
         Else
 
@@ -303,7 +303,7 @@ Partial Public Class Form_Main
 
             Label_APP_ELAPSED.Text = "Elapsed Time: " & String.Format("{0} hr : {1} min : {2} sec", hr_upd, min_upd, sec_upd)
 
-            Button_PROCESS_UPD.Text = "ED Updater | 1 Process"
+            Button_PROCESS_UPD.Text = If(cnt = 0, "ED Updater | 0 Processes", "ED Updater | 1 Process")
 
         ElseIf SCHEDULED_UPDATER_ALL_STATUS = False Then
 
