@@ -10,17 +10,20 @@ Partial Public Class Form_Main
         Try
 
 
-            Dim ObjectQuery1 As New ManagementObjectSearcher("SELECT AdapterCompatibility FROM Win32_VideoController")
-            For Each objectQueryCollection1 As ManagementObject In ObjectQuery1.Get
-                GraphicsCardMfg = objectQueryCollection1.GetPropertyValue("AdapterCompatibility").ToString
+            Using ObjectQuery1 As New ManagementObjectSearcher("SELECT AdapterCompatibility FROM Win32_VideoController")
+                Using Results1 As ManagementObjectCollection = ObjectQuery1.Get
+                    For Each objectQueryCollection1 As ManagementObject In Results1
+                        GraphicsCardMfg = Convert.ToString(objectQueryCollection1.GetPropertyValue("AdapterCompatibility"))
 
-                ' A blank maker leaves the loop running, so the first adapter reporting a
-                ' non-empty value wins.
-                If String.IsNullOrEmpty(GraphicsCardMfg) = False Then
-                    Exit For
-                End If
+                        ' A blank maker leaves the loop running, so the first adapter reporting a
+                        ' non-empty value wins.
+                        If String.IsNullOrEmpty(GraphicsCardMfg) = False Then
+                            Exit For
+                        End If
 
-            Next
+                    Next
+                End Using
+            End Using
 
         Catch ex As ManagementException
             ' After a query error, the function still returns whatever the field already held.
@@ -37,17 +40,20 @@ Partial Public Class Form_Main
 
 
             ' Get the manufacturer of the second graphics card, when the machine has two or more cards
-            Dim ObjectQuery1 As New ManagementObjectSearcher("SELECT AdapterCompatibility FROM Win32_VideoController where deviceid = 'videocontroller2'")
-            ' If no controller matches this DeviceID, the loop never runs and the field's earlier
-            ' value is returned.
-            For Each objectQueryCollection1 As ManagementObject In ObjectQuery1.Get
-                GraphicsCardMfg2 = objectQueryCollection1.GetPropertyValue("AdapterCompatibility").ToString
+            Using ObjectQuery1 As New ManagementObjectSearcher("SELECT AdapterCompatibility FROM Win32_VideoController where deviceid = 'videocontroller2'")
+                ' If no controller matches this DeviceID, the loop never runs and the field's earlier
+                ' value is returned.
+                Using Results1 As ManagementObjectCollection = ObjectQuery1.Get
+                    For Each objectQueryCollection1 As ManagementObject In Results1
+                        GraphicsCardMfg2 = Convert.ToString(objectQueryCollection1.GetPropertyValue("AdapterCompatibility"))
 
-                If String.IsNullOrEmpty(GraphicsCardMfg2) = False Then
-                    Exit For
-                End If
+                        If String.IsNullOrEmpty(GraphicsCardMfg2) = False Then
+                            Exit For
+                        End If
 
-            Next
+                    Next
+                End Using
+            End Using
 
         Catch ex As ManagementException
             MessageBox.Show(ex.Message)
