@@ -283,7 +283,7 @@ Partial Public Class Form_Main
         SLOT1_BUILDNAME = "SIM BUILD SLOT #1"
         My.Settings.SLOT1_NAME = SLOT1_BUILDNAME
         My.Settings.Save()
-        Button_SLOT1.Text = "   " & SLOT1_BUILDNAME & Environment.NewLine & "   Platform: " & SLOT1_PLATFORM & ", Sim Status: " & SLOT1_STATUS & Environment.NewLine & "   Branch: " & SLOT1_BRANCH & Environment.NewLine & "   Sim Version : " & SLOT1_BUILDVERSION & ", Updater Version : " & SLOT1_UPDATERVERSION & Environment.NewLine & "   Sim Path: " & SLOT1_BUILDPATH & Environment.NewLine & "   SG Path: " & SLOT1_SGPATH
+        Button_SLOT1.Text = "   " & SLOT1_BUILDNAME & Environment.NewLine & "   Sim Status: " & SLOT1_STATUS & ", Updater Status: " & SLOT1_UPDATER_STATUS & Environment.NewLine & "   Platform: " & SLOT1_PLATFORM & ", Branch: " & SLOT1_BRANCH & Environment.NewLine & "   Sim Version : " & SLOT1_BUILDVERSION & ", Updater Version : " & SLOT1_UPDATERVERSION & Environment.NewLine & "   Sim Path: " & SLOT1_BUILDPATH & Environment.NewLine & "   SG Path: " & SLOT1_SGPATH
         SG_SCAN()
         BUILD_NAMES_UPDATE()
 
