@@ -470,6 +470,7 @@ Partial Class Form_Main
         Me.Button_SHOP_NS430_C101CC.TabIndex = 1251
         Me.Button_SHOP_NS430_C101CC.TabStop = False
         Me.Button_SHOP_NS430_C101CC.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.ToolTip1.SetToolTip(Me.Button_SHOP_NS430_C101CC, "Module ED E-Shop Page")
         Me.Button_SHOP_NS430_C101CC.UseVisualStyleBackColor = False
         '
         'Button_STEAM_GPS_C101CC
