@@ -34,13 +34,15 @@ Partial Public Class Form_Main
         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_USI & "Disabling SERVER EDITOR")
 
         ' The first match wins: DCS.exe, then MAC.exe, then DCS_server.exe. If none exists, the
-        ' field keeps its earlier value, which is Nothing on the first launch.
+        ' field is cleared to Nothing.
         If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\DCS.exe") Then
             SELECTED_SIM_LAUNCHER_ST = "\bin\DCS.exe"
         ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\MAC.exe") Then
             SELECTED_SIM_LAUNCHER_ST = "\bin\MAC.exe"
         ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\DCS_server.exe") Then
             SELECTED_SIM_LAUNCHER_ST = "\bin\DCS_server.exe"
+        Else
+            SELECTED_SIM_LAUNCHER_ST = Nothing
         End If
 
         ' The MT build under bin-mt uses the same probe order.
@@ -50,9 +52,12 @@ Partial Public Class Form_Main
             SELECTED_SIM_LAUNCHER_MT = "\bin-mt\MAC.exe"
         ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin-mt\DCS_server.exe") Then
             SELECTED_SIM_LAUNCHER_MT = "\bin-mt\DCS_server.exe"
+        Else
+            SELECTED_SIM_LAUNCHER_MT = Nothing
         End If
 
         Try
+            If String.IsNullOrEmpty(If(CheckBox_MT_MODE_ENABLE.Checked And CheckBox_MT_MODE_ENABLE.Tag = "MT_ENABLED" = True, SELECTED_SIM_LAUNCHER_MT, SELECTED_SIM_LAUNCHER_ST)) Then Throw New FileNotFoundException("Sim executable not found", CStr(SELECTED_BUILDPATH))
             Dim SELECTED_LAUNCH_PARAMS As String = TextBox_LAUNCH_PARAMS.Text
 
             ' With the switch on, the box text is appended unquoted after the fixed flags, so
