@@ -28,6 +28,7 @@ Partial Public Class Form_Main
             ' trailing backslash.
             SIM.StartInfo.WorkingDirectory = SELECTED_BUILDPATH & "\bin\"
             SIM.Start()
+            SIM.Dispose()
             ' This blocks the UI thread for 500 ms, so the started updater gets half a second
             ' before the process check and timer run.
             System.Threading.Thread.Sleep(500)
@@ -38,9 +39,10 @@ Partial Public Class Form_Main
                 NotifyIcon1.ShowBalloonTip(500)
             End If
         Catch ex As Exception
-            ' Any failure in the prompt, launch or notification lands here. It is logged as a
-            ' missing updater and not rethrown, and if Start throws, no timer is started.
+            ' Any failure in the prompt, launch or notification lands here. It is logged with its
+            ' message and not rethrown, and if Start throws, no timer is started.
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")
+            TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & ex.Message)
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "DCS_Updater.EXE is Missing Or Corrupt")
         End Try
     End Sub
@@ -114,6 +116,7 @@ Partial Public Class Form_Main
             SIM.StartInfo.FileName = SELECTED_UPDATER
             SIM.StartInfo.WorkingDirectory = SELECTED_BUILDPATH & "\bin\"
             SIM.Start()
+            SIM.Dispose()
             System.Threading.Thread.Sleep(500)
             ' Repair starts Timer_REPAIR_CLEAN, not Timer_UPDATER. The two launch modes are told
             ' apart by which timer runs.
