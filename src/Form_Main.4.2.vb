@@ -318,8 +318,8 @@ Partial Public Class Form_Main
             End If
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Exception, Slot #1 Sim Path Empty or Invalid")
-            ' For slot 1 each failure adds 1. The later slots add their own number instead, so the
-            ' total is a weighted sum, not a count of failures.
+            ' Each path failure, in this slot and the later ones, adds 1, so the total is a count
+            ' of failures.
             LOAD_EX_COUNT = LOAD_EX_COUNT + 1
             SLOT1_BUILDPATH = "Not Configured"
         End Try
@@ -369,9 +369,8 @@ Partial Public Class Form_Main
             End If
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Exception, Slot #2 Sim Path Empty or Invalid")
-            ' Adds 2, the slot number, not 1; every slot's path failures add that slot's number.
-            ' For example, both paths of slot 3 failing add 6.
-            LOAD_EX_COUNT = LOAD_EX_COUNT + 2
+            ' Adds 1, like every other slot's path failures.
+            LOAD_EX_COUNT = LOAD_EX_COUNT + 1
             SLOT2_BUILDPATH = "Not Configured"
         End Try
         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_LOD & "Loading Saved Games Slot #2")
@@ -386,7 +385,7 @@ Partial Public Class Form_Main
             End If
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Exception, Slot #2 Build Path Empty or Invalid")
-            LOAD_EX_COUNT = LOAD_EX_COUNT + 2
+            LOAD_EX_COUNT = LOAD_EX_COUNT + 1
             SLOT2_SGPATH = "Not Configured"
         End Try
 
@@ -416,7 +415,7 @@ Partial Public Class Form_Main
             End If
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Exception, Slot #3 Sim Path Empty or Invalid")
-            LOAD_EX_COUNT = LOAD_EX_COUNT + 3
+            LOAD_EX_COUNT = LOAD_EX_COUNT + 1
             SLOT3_BUILDPATH = "Not Configured"
         End Try
 
@@ -432,7 +431,7 @@ Partial Public Class Form_Main
             End If
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Exception, Slot #3 Build Path Empty or Invalid")
-            LOAD_EX_COUNT = LOAD_EX_COUNT + 3
+            LOAD_EX_COUNT = LOAD_EX_COUNT + 1
             SLOT3_SGPATH = "Not Configured"
         End Try
 
@@ -462,7 +461,7 @@ Partial Public Class Form_Main
             End If
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Exception, Slot #4 Sim Path Empty or Invalid")
-            LOAD_EX_COUNT = LOAD_EX_COUNT + 4
+            LOAD_EX_COUNT = LOAD_EX_COUNT + 1
             SLOT4_BUILDPATH = "Not Configured"
         End Try
 
@@ -478,7 +477,7 @@ Partial Public Class Form_Main
             End If
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Exception, Slot #4 Build Path Empty or Invalid")
-            LOAD_EX_COUNT = LOAD_EX_COUNT + 4
+            LOAD_EX_COUNT = LOAD_EX_COUNT + 1
             SLOT4_SGPATH = "Not Configured"
         End Try
 
@@ -508,7 +507,7 @@ Partial Public Class Form_Main
             End If
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Exception, Slot #5 Sim Path Empty or Invalid")
-            LOAD_EX_COUNT = LOAD_EX_COUNT + 5
+            LOAD_EX_COUNT = LOAD_EX_COUNT + 1
             SLOT5_BUILDPATH = "Not Configured"
         End Try
 
@@ -524,7 +523,7 @@ Partial Public Class Form_Main
             End If
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Exception, Slot #5 Build Path Empty or Invalid")
-            LOAD_EX_COUNT = LOAD_EX_COUNT + 5
+            LOAD_EX_COUNT = LOAD_EX_COUNT + 1
             SLOT5_SGPATH = "Not Configured"
         End Try
 
@@ -554,7 +553,7 @@ Partial Public Class Form_Main
             End If
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Exception, Slot #6 Sim Path Empty or Invalid")
-            LOAD_EX_COUNT = LOAD_EX_COUNT + 6
+            LOAD_EX_COUNT = LOAD_EX_COUNT + 1
             SLOT6_BUILDPATH = "Not Configured"
         End Try
 
@@ -570,7 +569,7 @@ Partial Public Class Form_Main
             End If
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Exception, Slot #6 Build Path Empty or Invalid")
-            LOAD_EX_COUNT = LOAD_EX_COUNT + 6
+            LOAD_EX_COUNT = LOAD_EX_COUNT + 1
             SLOT6_SGPATH = "Not Configured"
         End Try
 
@@ -1041,8 +1040,7 @@ Partial Public Class Form_Main
         ' ///////// FINISHES LOADING USER SETTINGS ///////// 
         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Loading User.Settings Complete")
         ' The total covers only failures counted since the reset after the version lines. The
-        ' per-slot path blocks add the slot number rather than one, so a failing sim path in slot
-        ' 2 plus a failing saved-games path in slot 4 reads as 6.
+        ' per-slot path blocks add one for each failure.
         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Total Exceptions: " & LOAD_EX_COUNT)
 
         ' Loads alternative MT_MODE Setting
