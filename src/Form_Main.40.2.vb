@@ -53,8 +53,10 @@ Partial Public Class Form_Main
                         End If
                     End If
                 Else
-                    If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\dcs_local_source.txt") Then
-                        BACKUP_LOCAL_SOURCE()
+                    If My.Computer.FileSystem.FileExists(SCHEDULED_UPDATER_BUILDPATH & "\dcs_local_source.txt") Then
+                        ' Backed up as BACKUP_LOCAL_SOURCE does, but in the build this run updates.
+                        TextBox_LOG_NEWUI.AppendText(System.Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Backing up old Local Source File")
+                        Rename(SCHEDULED_UPDATER_BUILDPATH & "\dcs_local_source.txt", SCHEDULED_UPDATER_BUILDPATH & "\dcs_local_source_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & ".txt")
                     End If
                 End If
                 ' This is logged on every path that does not throw, including paths where nothing
@@ -87,6 +89,7 @@ Partial Public Class Form_Main
             ' This blocks the calling thread until the updater exits, so "Update Complete" marks
             ' the real end of the run.
             _SCHEDULED_UPDATER_SLOT.WaitForExit()
+            _SCHEDULED_UPDATER_SLOT.Dispose()
 
             TextBox_LOG_NEWUI.AppendText(System.Environment.NewLine & CUR_DATE & TIME & CAT_APP & SCHEDULED_UPDATER_SLOT & " Update Complete")
         Else
