@@ -207,7 +207,7 @@ Partial Public Class Form_Main
             SOURCE_FOLDER = SLOT6_SGPATH
         End If
 
-        If ComboBox_SOURCE.SelectedItem = "DCS Updater Utility" Then
+        If ComboBox_SOURCE.SelectedItem = "ED Updater Utility" Then
             SOURCE_FOLDER = APP_UserP & "\Backup\"
         End If
 
@@ -235,6 +235,10 @@ Partial Public Class Form_Main
             DESTINATION_FOLDER = APP_UserP & "\Backup\"
         End If
 
+        If DESTINATION_FOLDER = "" Then
+            DESTINATION_FOLDER = SOURCE_FOLDER
+        End If
+
         Dim FOLDERNAME As String = "\Config_BACKUP\"
 
         ' The source's build name is placed between "_BACKUP_" and the stamp. Backups of different
@@ -246,8 +250,8 @@ Partial Public Class Form_Main
         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Creating for Backup Folder")
         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Copying Config Files")
 
-        ' The backup is written into the destination's folder, not the source's. Both selections
-        ' must therefore resolve to a path.
+        ' The backup is written into the destination's folder, or beside the source's Config when
+        ' no destination is chosen.
         My.Computer.FileSystem.CopyDirectory((SOURCE_FOLDER & "\Config\"), (DESTINATION_FOLDER & FOLDERNAME), True)
 
         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Config Files Backup Complete")
