@@ -42,9 +42,13 @@ Partial Public Class Form_Main
             If My.Computer.FileSystem.DirectoryExists(SELECTED_BUILDPATH & "\bin\platforms") = False Then
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Qt Platform Folder Missing")
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Creating Qt Platform Folder")
-                MkDir(SELECTED_BUILDPATH & "\bin\platforms")
-                TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Moving Qt Platform to Folder")
-                FileCopy(SELECTED_BUILDPATH & "\bin\qwindows.dll", SELECTED_BUILDPATH & "\bin\platforms\qwindows.dll")
+                Try
+                    MkDir(SELECTED_BUILDPATH & "\bin\platforms")
+                    TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Moving Qt Platform to Folder")
+                    FileCopy(SELECTED_BUILDPATH & "\bin\qwindows.dll", SELECTED_BUILDPATH & "\bin\platforms\qwindows.dll")
+                Catch ex As Exception
+                    TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")
+                End Try
             End If
             'CHECK QT PLATFORM VERSION
             If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\platforms\qwindows.dll") = True Then
@@ -70,7 +74,7 @@ Partial Public Class Form_Main
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Qt Platform Detected")
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Version: " & QT_INSTALLED)
                 'COMPARE STORED VS NEW AND VERSIONS
-                If QT_CURRENT > QT_INSTALLED Then
+                If QtVersionIsNewer(QT_CURRENT, QT_INSTALLED) Then
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Updating Qt Platform to Folder")
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Current Version: " & QT_INSTALLED)
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Updated Version: " & QT_CURRENT)
@@ -201,7 +205,7 @@ Partial Public Class Form_Main
             Else
                 ' A render mode not listed above leaves RENDER_TYPE empty, and the notice is shown
                 ' instead of a launch.
-                If RENDER_TYPE <> "" And RENDER_TYPE <> "" Then
+                If RENDER_TYPE <> "" And RENDER_SIZE <> "" Then
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Launching Oculus Mirror")
                     Dim OCULUSMIRROR As New System.Diagnostics.Process()
                     OCULUSMIRROR.StartInfo.UseShellExecute = True
@@ -243,5 +247,14 @@ Partial Public Class Form_Main
         ' This copies only the current selection, so use Select All first to copy the whole log.
         TextBox_LOG_NEWUI.Copy()
     End Sub
+
+    Private Function QtVersionIsNewer(current As String, installed As String) As Boolean
+        Dim currentVersion As Version = Nothing
+        Dim installedVersion As Version = Nothing
+        If Version.TryParse(current, currentVersion) AndAlso Version.TryParse(installed, installedVersion) Then
+            Return currentVersion > installedVersion
+        End If
+        Return current > installed
+    End Function
 
 End Class
