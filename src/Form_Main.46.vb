@@ -36,19 +36,19 @@ Partial Public Class FORM_MAIN
             ' flag being False unless some slot held SIMULATOR, and without the reset a previous
             ' run's True would carry over.
             Dim T_DELAY As String = EXTERNAL_APPS_LAUNCH_SETTINGS_DELAY_TIME_VALUE.Text
-            ' Convert.ToInt32 throws FormatException for text that is not a whole number (letters,
-            ' decimals, spaces) and OverflowException outside the Int32 range. This method has no
-            ' handler for either, so parsing fails before any slot runs. The unit is milliseconds:
+            ' Text that is not a whole number (letters, decimals, spaces) or lies outside the Int32
+            ' range, and any value below -1, gives a delay of 0. The unit is milliseconds:
             ' "1500" gives 1.5 s between launches. Thread.Sleep accepts 0, treats -1 as an
             ' unbounded wait, and throws ArgumentOutOfRangeException for any other negative value.
-            Dim X_DELAY As Integer = Convert.ToInt32(T_DELAY)
+            Dim X_DELAY As Integer
+            If Not Integer.TryParse(T_DELAY, X_DELAY) OrElse X_DELAY < -1 Then X_DELAY = 0
             ' This entry is logged once, before any slot. Every log entry starts with
             ' Environment.NewLine, so entries stay one per line in the log box.
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Launching External Apps and Sim in User Order,")
-            ' This line logs the box text rather than X_DELAY. The two agree because the same text
-            ' was just parsed: "250" logs "Delay of 250 ms". Slot 1 never sleeps, so the longest
-            ' total wait is 19 delays. At 2000 ms that is 38 s, during which the form neither
-            ' repaints nor takes input.
+            ' This line logs the box text rather than X_DELAY. The two agree when the text parsed
+            ' as a whole number of -1 or more: "250" logs "Delay of 250 ms". Slot 1 never sleeps,
+            ' so the longest total wait is 19 delays. At 2000 ms that is 38 s, during which the
+            ' form neither repaints nor takes input.
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Delay of " & EXTERNAL_APPS_LAUNCH_SETTINGS_DELAY_TIME_VALUE.Text & " ms between Apps.")
 
             'Process App Launch in User Order.
