@@ -50,6 +50,7 @@ Partial Public Class Form_Main
 
             End If
 
+            p.Dispose()
         Next
 
         ' Kill returns before the process has exited. This pause blocks the UI thread and gives
@@ -91,6 +92,7 @@ Partial Public Class Form_Main
 
             End If
 
+            p.Dispose()
         Next
 
         Threading.Thread.Sleep(500)
@@ -129,6 +131,7 @@ Partial Public Class Form_Main
 
             End If
 
+            p.Dispose()
         Next
 
         Threading.Thread.Sleep(500)
