@@ -28,6 +28,8 @@ Partial Public Class Form_Main
         Dim DCS_UPDATER_PROCESSES = System.Diagnostics.Process.GetProcessesByName("DCS_updater")
         Dim ED_UPDATER_PROCESSES = System.Diagnostics.Process.GetProcessesByName("ED_updater")
         Dim RUNNING_UPDATER_PROCESSES_COUNT As Integer = DCS_UPDATER_PROCESSES.Count + ED_UPDATER_PROCESSES.Count
+        For Each p As Process In DCS_UPDATER_PROCESSES : p.Dispose() : Next
+        For Each p As Process In ED_UPDATER_PROCESSES : p.Dispose() : Next
         ' AutoSize stays False after this branch, so the ElseIf must turn it back on. Otherwise a
         ' menu once shrunk to 217 by 82 would keep that size when updaters appear.
         If RUNNING_UPDATER_PROCESSES_COUNT = 0 Then
@@ -147,6 +149,7 @@ Partial Public Class Form_Main
                         SLOT6_UPDATER_STATUS = "Updating"
                     End If
                 End If
+                p.Dispose()
             Next p
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "UNABLE TO READ DCS_updater.exe")
@@ -279,6 +282,7 @@ Partial Public Class Form_Main
                         SLOT6_UPDATER_STATUS = "Updating"
                     End If
                 End If
+                p.Dispose()
             Next p
         Catch ex As Exception
             ' Reached only for exceptions other than the Win32Exception handled per process. Slots
