@@ -45,6 +45,7 @@ Partial Public Class Form_Main
                     itm1.Kill()
                 End If
             End If
+            itm1.Dispose()
         Next
 
         ' Takes a fresh process snapshot, so it runs after every DCS_updater of this slot has been
@@ -68,6 +69,7 @@ Partial Public Class Form_Main
                     itm2.Kill()
                 End If
             End If
+            itm2.Dispose()
         Next
 
         ' Waits 500 ms on the UI thread so killed updaters have time to exit before
@@ -97,6 +99,7 @@ Partial Public Class Form_Main
                     itm1.Kill()
                 End If
             End If
+            itm1.Dispose()
         Next
 
         Dim AllProcesses_UPD2() As Process = Process.GetProcesses
@@ -116,6 +119,7 @@ Partial Public Class Form_Main
                     itm2.Kill()
                 End If
             End If
+            itm2.Dispose()
         Next
 
         Thread.Sleep(CInt(500))
@@ -142,6 +146,7 @@ Partial Public Class Form_Main
                     itm1.Kill()
                 End If
             End If
+            itm1.Dispose()
         Next
 
         Dim AllProcesses_UPD2() As Process = Process.GetProcesses
@@ -161,6 +166,7 @@ Partial Public Class Form_Main
                     itm2.Kill()
                 End If
             End If
+            itm2.Dispose()
         Next
 
         Thread.Sleep(CInt(500))
@@ -187,6 +193,7 @@ Partial Public Class Form_Main
                     itm1.Kill()
                 End If
             End If
+            itm1.Dispose()
         Next
 
         Dim AllProcesses_UPD2() As Process = Process.GetProcesses
@@ -206,6 +213,7 @@ Partial Public Class Form_Main
                     itm2.Kill()
                 End If
             End If
+            itm2.Dispose()
         Next
 
         Thread.Sleep(CInt(500))
@@ -232,6 +240,7 @@ Partial Public Class Form_Main
                     itm1.Kill()
                 End If
             End If
+            itm1.Dispose()
         Next
 
         Dim AllProcesses_UPD2() As Process = Process.GetProcesses
@@ -251,6 +260,7 @@ Partial Public Class Form_Main
                     itm2.Kill()
                 End If
             End If
+            itm2.Dispose()
         Next
 
         Thread.Sleep(CInt(500))
@@ -277,6 +287,7 @@ Partial Public Class Form_Main
                     itm1.Kill()
                 End If
             End If
+            itm1.Dispose()
         Next
 
         Dim AllProcesses_UPD2() As Process = Process.GetProcesses
@@ -296,6 +307,7 @@ Partial Public Class Form_Main
                     itm2.Kill()
                 End If
             End If
+            itm2.Dispose()
         Next
 
         Thread.Sleep(CInt(500))
