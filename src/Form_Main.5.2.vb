@@ -73,6 +73,8 @@ Partial Public Class Form_Main
         End If
     End Sub
 
+    Private LOG_FONT_CURRENT As Font
+
     Private Sub MAKE_LOG_LARGE()
         Dim log_font As New Font("Consolas", 12, FontStyle.Regular)
         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_USI & "Expanding Log")
@@ -82,7 +84,10 @@ Partial Public Class Form_Main
         ' Brought to the front so the enlarged log covers the controls it now overlaps;
         ' MAKE_LOG_SMALL sends it back again.
         TextBox_LOG_NEWUI.BringToFront()
+        Dim old_font As Font = LOG_FONT_CURRENT
         TextBox_LOG_NEWUI.Font = log_font
+        LOG_FONT_CURRENT = log_font
+        If old_font IsNot Nothing Then old_font.Dispose()
         ' Scrolling after the font change keeps the newest entry in view once line heights have
         ' changed.
         TextBox_LOG_NEWUI.ScrollToCaret()
@@ -97,7 +102,10 @@ Partial Public Class Form_Main
         TextBox_LOG_NEWUI.Height = 71
         TextBox_LOG_NEWUI.Width = 617
         TextBox_LOG_NEWUI.SendToBack()
+        Dim old_font As Font = LOG_FONT_CURRENT
         TextBox_LOG_NEWUI.Font = log_font
+        LOG_FONT_CURRENT = log_font
+        If old_font IsNot Nothing Then old_font.Dispose()
         TextBox_LOG_NEWUI.ScrollToCaret()
     End Sub
 
