@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.ComponentModel
 Imports System.IO
 Imports Newtonsoft.Json
@@ -33,6 +34,12 @@ Partial Public Class Form_Main
         ' processes again, so a viewer that starts or exits in between can leave the log and the
         ' menus disagreeing.
         Dim totalItems As Integer = mvProcs.Count + q.Count
+        For Each mp As Process In mvProcs
+            mp.Dispose()
+        Next
+        For Each qp As Process In q
+            qp.Dispose()
+        Next
         If totalItems = 0 Then
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "No Running Model Viewer Processes")
             ' AutoSize must be off for the fixed Width and Height below to take effect. With it
@@ -97,10 +104,10 @@ Partial Public Class Form_Main
                 End Try
 
                 ' The match is on the whole path string, so a slot's build path must be stored
-                ' exactly as the process reports it. It must also have no trailing backslash:
-                ' "D:\Sim\" builds "D:\Sim\\bin\ModelViewer.exe" and never matches. The first
-                ' matching branch wins, so if two slots share a build path, only the
-                ' lower-numbered slot is listed.
+                ' as the process reports it, though letter case may differ. It must also have no
+                ' trailing backslash: "D:\Sim\" builds "D:\Sim\\bin\ModelViewer.exe" and never
+                ' matches. The first matching branch wins, so if two slots share a build path,
+                ' only the lower-numbered slot is listed.
                 If (app = SLOT1_BUILDPATH + "\bin\ModelViewer.exe") Then
                     ' A line is logged for every matching process. Two viewers from one slot give
                     ' two log lines, but the slot item keeps only the label of the last one found.
@@ -220,6 +227,7 @@ Partial Public Class Form_Main
                 End If
 
             End If
+            P.Dispose()
         Next
 
         ' This second pass runs after the ModelViewer pass and writes the same slot items. If both
@@ -351,6 +359,7 @@ Partial Public Class Form_Main
 
                 End If
             End If
+            P.Dispose()
         Next
 
     End Sub
