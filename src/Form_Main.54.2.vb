@@ -15,8 +15,8 @@ Partial Public Class Form_Main
 
         RECOMPILE_STATUS = "RUNNING"
 
-        Timer_REPAIR_CLEAN.Start()
-        TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Preparing to Purge Shader Files")
+        Me.Invoke(New MethodInvoker(AddressOf Timer_REPAIR_CLEAN.Start))
+        Me.Invoke(New MethodInvoker(Sub() TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Preparing to Purge Shader Files")))
         'Clear Terrain Shaders
         If SCHEDULED_UPDATER_ALL_STATUS = True Then
             ' Scheduled runs overwrite the selected paths with the scheduled ones. The fields keep
@@ -28,7 +28,7 @@ Partial Public Class Form_Main
         ' If the build folder does not exist, no terrain deletion is attempted and only a log line
         ' is written.
         If My.Computer.FileSystem.DirectoryExists(SELECTED_BUILDPATH) Then
-            TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Attempting to Send Terrain Shaders to the Recycle Bin")
+            Me.Invoke(New MethodInvoker(Sub() TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Attempting to Send Terrain Shaders to the Recycle Bin")))
             ' Each folder gets its own Try so that one failure does not stop the rest. A failure
             ' can be a cache folder that is absent for an uninstalled terrain, or a cancel in the
             ' recycle-bin dialog shown by AllDialogs. Failures are swallowed without logging.
@@ -107,15 +107,15 @@ Partial Public Class Form_Main
             End Try
 
             ' This is logged even when every deletion above failed.
-            TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Terrain Shaders Purged")
+            Me.Invoke(New MethodInvoker(Sub() TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Terrain Shaders Purged")))
         Else
-            TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Simulator Folder path missing or corrupt")
+            Me.Invoke(New MethodInvoker(Sub() TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Simulator Folder path missing or corrupt")))
         End If
 
         ' User-profile caches are checked on their own, so they are still purged when the build
         ' path is missing.
         If My.Computer.FileSystem.DirectoryExists(SELECTED_SAVEGPATH) Then
-            TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Attempting to Send User Profile Shaders to the Recycle Bin")
+            Me.Invoke(New MethodInvoker(Sub() TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Attempting to Send User Profile Shaders to the Recycle Bin")))
             Try
                 My.Computer.FileSystem.DeleteDirectory(SELECTED_SAVEGPATH & "\fxo" & "\", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
             Catch ex As Exception
@@ -124,16 +124,16 @@ Partial Public Class Form_Main
                 My.Computer.FileSystem.DeleteDirectory(SELECTED_SAVEGPATH & "\metashaders2" & "\", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
             Catch ex As Exception
             End Try
-            TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "User Profile Shaders Purged")
+            Me.Invoke(New MethodInvoker(Sub() TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "User Profile Shaders Purged")))
         Else
-            TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "User Profile Folder Missing or corrupt")
+            Me.Invoke(New MethodInvoker(Sub() TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "User Profile Folder Missing or corrupt")))
         End If
         ' Scheduled runs skip the repair relaunch and the folder scan at the end.
         If SCHEDULED_UPDATER_ALL_STATUS = False Then
             If MetroSetSwitch_RECOMPILE_SHADERS.Switched = True Then
                 'Relaunch Updater to recompile Shaders
                 Try
-                    TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Launching Updater to Recompile Shaders")
+                    Me.Invoke(New MethodInvoker(Sub() TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Launching Updater to Recompile Shaders")))
                     ' The updater starts via the shell with the "repair" argument. Its working
                     ' directory is the build's bin folder, so SELECTED_BUILDPATH must be set
                     ' before this point.
@@ -146,34 +146,37 @@ Partial Public Class Form_Main
                         }
                     }
                     Process_parameter.Start()
-                    Timer_REPAIR_CLEAN.Start()
+                    Me.Invoke(New MethodInvoker(AddressOf Timer_REPAIR_CLEAN.Start))
                     ' This blocks the calling thread until the updater exits. The process check
                     ' and the notification below run only after the repair finishes.
                     Process_parameter.WaitForExit()
+                    Process_parameter.Dispose()
                     Thread.Sleep(500)
-                    CHECK_SIM_UPDATER_PROCESSES()
-                    If MetroSetSwitch_NOTIFICATIONS.Switched = True Then
-                        ' The balloon reports the platform, build and preset as shown on the
-                        ' buttons at the time the repair completes.
-                        NotifyIcon1.BalloonTipText = "Repairing " & SELECTED_PLATFORM & Environment.NewLine &
-                            "Selected Build: " & Button_BUILDS.Text & Environment.NewLine &
-                            "Selected Preset: " & Button_PRESETS.Text
-                        NotifyIcon1.ShowBalloonTip(500)
-                    End If
+                    Me.Invoke(New MethodInvoker(AddressOf CHECK_SIM_UPDATER_PROCESSES))
+                    Me.Invoke(New MethodInvoker(Sub()
+                                                    If MetroSetSwitch_NOTIFICATIONS.Switched = True Then
+                                                        ' The balloon reports the platform, build and preset as shown on the
+                                                        ' buttons at the time the repair completes.
+                                                        NotifyIcon1.BalloonTipText = "Repairing " & SELECTED_PLATFORM & Environment.NewLine &
+                                                            "Selected Build: " & Button_BUILDS.Text & Environment.NewLine &
+                                                            "Selected Preset: " & Button_PRESETS.Text
+                                                        NotifyIcon1.ShowBalloonTip(500)
+                                                    End If
+                                                End Sub))
                 Catch exc As Exception 'ERROR EXCEPTION TEXT
-                    TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")
-                    TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "DCS_Updater.EXE is Missing Or Corrupt")
+                    Me.Invoke(New MethodInvoker(Sub() TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")))
+                    Me.Invoke(New MethodInvoker(Sub() TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "DCS_Updater.EXE is Missing Or Corrupt")))
                 End Try
             End If
             ' This line is written for every non-scheduled run, whether or not the recompile
             ' switch was on.
-            TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "All Shaders Purged, Launching Repair to Recompile Shaders")
+            Me.Invoke(New MethodInvoker(Sub() TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "All Shaders Purged, Launching Repair to Recompile Shaders")))
 
         End If
         RECOMPILE_STATUS = "Idle"
 
         If SCHEDULED_UPDATER_ALL_STATUS = False Then
-            FOLDER_SCAN_AND_VERIFY()
+            Me.Invoke(New MethodInvoker(AddressOf FOLDER_SCAN_AND_VERIFY))
         End If
     End Sub
     Private Sub Button_SCAN_DETAILS_Click(sender As Object, e As EventArgs) Handles Button_SCAN_DETAILS.Click
