@@ -3,6 +3,13 @@ Imports System.Threading
 Partial Public Class Form_Main
     Inherits MetroSet_UI.Forms.MetroSetForm
 
+    ' Subfolder values taken when each worker is started, so later clicks do not change the
+    ' folder a running worker acts on.
+    Private T5_SG_SUBFOLDER_BU As String
+    Private T5_SG_SUBFOLDER_BU_NAME As String
+    Private T6_SG_SUBFOLDER_BU As String
+    Private T6_SG_SUBFOLDER_BU_NAME As String
+
     ''' <summary>
     ''' MouseDown is handled instead of Click because Click is not raised for the right button. Left
     ''' opens the folder picker and right allows typed entry.
@@ -38,6 +45,8 @@ Partial Public Class Form_Main
         ' a delete running on T6 does not block a backup.
         If Not (Me.T5.IsAlive) Then
             Me.T5 = New System.Threading.Thread(AddressOf SAVED_GAMES_FOLDER_BACKUP_MASTER)
+            T5_SG_SUBFOLDER_BU = SG_SUBFOLDER_BU
+            T5_SG_SUBFOLDER_BU_NAME = SG_SUBFOLDER_BU_NAME
             T5.Start()
             MetroSetLabel_SCANSG_STATUS.Visible = True
         Else
@@ -48,6 +57,8 @@ Partial Public Class Form_Main
     End Sub
 
     Sub SAVED_GAMES_FOLDER_BACKUP_MASTER()
+        Dim SG_SUBFOLDER_BU As String = T5_SG_SUBFOLDER_BU
+        Dim SG_SUBFOLDER_BU_NAME As String = T5_SG_SUBFOLDER_BU_NAME
         ' "Not Configured" is the sentinel for an unset destination. A backup is refused while it
         ' is set, but a delete does not need a destination and has no such check.
         If Not SG_BACKUP_FOLDER = "Not Configured" Then
@@ -73,19 +84,20 @@ Partial Public Class Form_Main
                     ' Here SG_SUBFOLDER_BU is "\", so the source is the saved-games root itself
                     ' and the copy lands in a "Saved Games_" folder stamped with the date and time
                     ' directly under the backup folder.
-                    My.Computer.FileSystem.CopyDirectory(SELECTED_SAVEGPATH & SG_SUBFOLDER_BU, SG_BACKUP_FOLDER & SG_SUBFOLDER_BU & "Saved Games_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & "\", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                    My.Computer.FileSystem.CopyDirectory(SELECTED_SAVEGPATH & SG_SUBFOLDER_BU, SG_BACKUP_FOLDER & SG_SUBFOLDER_BU & "Saved Games_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & "\", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
                 ElseIf SG_SUBFOLDER_BU_NAME = "TACVIEW" Then
-                    My.Computer.FileSystem.CopyDirectory(UserP & "\Documents\Tacview\", SG_BACKUP_FOLDER & "\" & "TACVIEW_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & "\", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                    My.Computer.FileSystem.CopyDirectory(UserP & "\Documents\Tacview\", SG_BACKUP_FOLDER & "\" & "TACVIEW_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & "\", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
                 Else
                     ' Every subfolder value starts with a backslash, so paths are joined by plain
                     ' concatenation. For example, with backup folder D:\BU and "\Logs", the
                     ' destination is D:\BU\Logs_ followed by an 8-digit date, an underscore and a
                     ' 6-digit time.
-                    My.Computer.FileSystem.CopyDirectory(SELECTED_SAVEGPATH & SG_SUBFOLDER_BU, SG_BACKUP_FOLDER & SG_SUBFOLDER_BU & "_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & "\", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                    My.Computer.FileSystem.CopyDirectory(SELECTED_SAVEGPATH & SG_SUBFOLDER_BU, SG_BACKUP_FOLDER & SG_SUBFOLDER_BU & "_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & "\", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
                 End If
-                ' With UICancelOption.DoNothing, cancelling the shell dialog raises no exception,
-                ' so a cancelled copy still reaches this line and reports completion.
+                ' With UICancelOption.ThrowException, cancelling the shell dialog raises an
+                ' exception, so only a finished copy reaches this line and reports completion.
                 MetroSetLabel_SCANSG_STATUS.Text = "Backup Complete"
+                Timer_SCAN.Stop()
                 ' The duration is whatever hr_scan, min_scan and sec_scan hold at this moment.
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Duration " & String.Format("{0} hr : {1} min : {2} sec", hr_scan, min_scan, sec_scan))
                 Label_APP_STATUS.Text = "APP STATUS: IDLE"
@@ -96,8 +108,6 @@ Partial Public Class Form_Main
             Catch ex As Exception
                 'Catch for Major Failure
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "UNABLE TO COPY FOLDER, SOURCE OR DESTINATION ERROR")
-                ' Timer_SCAN is stopped here only on failure. The success path leaves it to other
-                ' code.
                 Timer_SCAN.Stop()
                 Label_APP_STATUS.Text = "APP STATUS: IDLE"
                 Thread.Sleep(1000)
@@ -115,6 +125,8 @@ Partial Public Class Form_Main
             ' Timer_SCAN_RESET runs on the UI thread before the worker starts. The backup path has
             ' no such call.
             Timer_SCAN_RESET()
+            T6_SG_SUBFOLDER_BU = SG_SUBFOLDER_BU
+            T6_SG_SUBFOLDER_BU_NAME = SG_SUBFOLDER_BU_NAME
             T6.Start()
             MetroSetLabel_SCANSG_STATUS.Visible = True
         Else
@@ -125,6 +137,8 @@ Partial Public Class Form_Main
     End Sub
 
     Sub SAVED_GAMES_FOLDER_DELETE_MASTER()
+        Dim SG_SUBFOLDER_BU As String = T6_SG_SUBFOLDER_BU
+        Dim SG_SUBFOLDER_BU_NAME As String = T6_SG_SUBFOLDER_BU_NAME
         Try
             MetroSetLabel_SCANSG_STATUS.Visible = True
             Try
@@ -151,6 +165,7 @@ Partial Public Class Form_Main
                 My.Computer.FileSystem.DeleteDirectory(SELECTED_SAVEGPATH & SG_SUBFOLDER_BU, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
             End If
             MetroSetLabel_SCANSG_STATUS.Text = "Delete Complete"
+            Timer_SCAN.Stop()
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_NFO & "Duration " & String.Format("{0} hr : {1} min : {2} sec", hr_scan, min_scan, sec_scan))
             Label_APP_STATUS.Text = "APP STATUS: IDLE"
             Thread.Sleep(1000)
@@ -279,7 +294,7 @@ Partial Public Class Form_Main
         SAVED_GAMES_BACKUP_INTERPOSER()
         Exit Sub
     End Sub
-    Private Sub MetroSetDefaultButton_SG_USERMODS_DEL_Click(sender As Object, e As EventArgs) Handles Button_SG_USERAC_DEL.Click
+    Private Sub MetroSetDefaultButton_SG_USERMODS_DEL_Click(sender As Object, e As EventArgs) Handles Button_SG_USERMODS_DEL.Click
         SG_SUBFOLDER_BU = "\Mods"
         SG_SUBFOLDER_BU_NAME = "USER MODS"
         SAVED_GAMES_DELETE_INTERPOSER()
