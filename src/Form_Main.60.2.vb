@@ -267,12 +267,15 @@ Partial Public Class Form_Main
 
                 ' Built from SELECTED_SAVEGPATH, which equals SLOT1_SGPATH at this point.
                 ' SERVERSCANFILE is assigned and the server editor enabled only when the file
-                ' exists.
+                ' exists; otherwise the editor is disabled and SERVERSCANFILE cleared.
                 SERVERFILE = SELECTED_SAVEGPATH & "\Config\serverSettings.lua"
                 If My.Computer.FileSystem.FileExists(SERVERFILE) Then
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_USI & "Enabling SERVER EDITOR")
                     SERVERSCANFILE = SERVERFILE
                     SERVER_EDITOR_ENABLE()
+                Else
+                    SERVERSCANFILE = ""
+                    SERVER_EDITOR_DISABLE()
                 End If
 
                 LOGBOOKFILE = SELECTED_SAVEGPATH & "\MissionEditor\logbook.lua"
@@ -349,6 +352,7 @@ Partial Public Class Form_Main
             SELECTED_UPDATER = SLOT2_UPDATER
             SELECTED_MODELVIEWER = SLOT2_MODELVIEWER
             SELECTED_PLATFORM = SLOT2_PLATFORM
+            SELECTED_BRANCH = SLOT2_BRANCH
             SELECTED_LOCAL_SOURCE = SLOT2_LOCAL_SOURCE_PATH
             SYSTRAY_BUILD02ToolStripMenuItem.Checked = True
             Button_BUILDS.Text = "Selected Build: " & SLOT2_BUILDNAME & " (" & SLOT2_BUILDVERSION & ")"
@@ -538,12 +542,15 @@ Partial Public Class Form_Main
                     End If
                 End If
 
-                ' SERVERSCANFILE and the server editor change only when serverSettings.lua exists.
+                ' Without serverSettings.lua the server editor is disabled and SERVERSCANFILE cleared.
                 SERVERFILE = SELECTED_SAVEGPATH & "\Config\serverSettings.lua"
                 If My.Computer.FileSystem.FileExists(SERVERFILE) Then
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Enabling SERVER EDITOR")
                     SERVERSCANFILE = SERVERFILE
                     SERVER_EDITOR_ENABLE()
+                Else
+                    SERVERSCANFILE = ""
+                    SERVER_EDITOR_DISABLE()
                 End If
 
                 LOGBOOKFILE = SELECTED_SAVEGPATH & "\MissionEditor\logbook.lua"
@@ -611,6 +618,7 @@ Partial Public Class Form_Main
             SELECTED_UPDATER = SLOT3_UPDATER
             SELECTED_MODELVIEWER = SLOT3_MODELVIEWER
             SELECTED_PLATFORM = SLOT3_PLATFORM
+            SELECTED_BRANCH = SLOT3_BRANCH
             SELECTED_LOCAL_SOURCE = SLOT3_LOCAL_SOURCE_PATH
             SYSTRAY_BUILD03ToolStripMenuItem.Checked = True
             Button_BUILDS.Text = "Selected Build: " & SLOT3_BUILDNAME & " (" & SLOT3_BUILDVERSION & ")"
@@ -793,12 +801,15 @@ Partial Public Class Form_Main
                     End If
                 End If
 
-                ' SERVERSCANFILE and the server editor change only when serverSettings.lua exists.
+                ' Without serverSettings.lua the server editor is disabled and SERVERSCANFILE cleared.
                 SERVERFILE = SELECTED_SAVEGPATH & "\Config\serverSettings.lua"
                 If My.Computer.FileSystem.FileExists(SERVERFILE) Then
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Enabling SERVER EDITOR")
                     SERVERSCANFILE = SERVERFILE
                     SERVER_EDITOR_ENABLE()
+                Else
+                    SERVERSCANFILE = ""
+                    SERVER_EDITOR_DISABLE()
                 End If
 
                 LOGBOOKFILE = SELECTED_SAVEGPATH & "\MissionEditor\logbook.lua"
@@ -865,6 +876,7 @@ Partial Public Class Form_Main
             SELECTED_UPDATER = SLOT4_UPDATER
             SELECTED_MODELVIEWER = SLOT4_MODELVIEWER
             SELECTED_PLATFORM = SLOT4_PLATFORM
+            SELECTED_BRANCH = SLOT4_BRANCH
             SELECTED_LOCAL_SOURCE = SLOT4_LOCAL_SOURCE_PATH
             SYSTRAY_BUILD04ToolStripMenuItem.Checked = True
             Button_BUILDS.Text = "Selected Build: " & SLOT4_BUILDNAME & " (" & SLOT4_BUILDVERSION & ")"
@@ -1047,12 +1059,15 @@ Partial Public Class Form_Main
                     End If
                 End If
 
-                ' SERVERSCANFILE and the server editor change only when serverSettings.lua exists.
+                ' Without serverSettings.lua the server editor is disabled and SERVERSCANFILE cleared.
                 SERVERFILE = SELECTED_SAVEGPATH & "\Config\serverSettings.lua"
                 If My.Computer.FileSystem.FileExists(SERVERFILE) Then
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Enabling SERVER EDITOR")
                     SERVERSCANFILE = SERVERFILE
                     SERVER_EDITOR_ENABLE()
+                Else
+                    SERVERSCANFILE = ""
+                    SERVER_EDITOR_DISABLE()
                 End If
 
                 LOGBOOKFILE = SELECTED_SAVEGPATH & "\MissionEditor\logbook.lua"
@@ -1119,6 +1134,7 @@ Partial Public Class Form_Main
             SELECTED_UPDATER = SLOT5_UPDATER
             SELECTED_MODELVIEWER = SLOT5_MODELVIEWER
             SELECTED_PLATFORM = SLOT5_PLATFORM
+            SELECTED_BRANCH = SLOT5_BRANCH
             SELECTED_LOCAL_SOURCE = SLOT5_LOCAL_SOURCE_PATH
             SYSTRAY_BUILD05ToolStripMenuItem.Checked = True
             Button_BUILDS.Text = "Selected Build: " & SLOT5_BUILDNAME & " (" & SLOT5_BUILDVERSION & ")"
@@ -1277,12 +1293,15 @@ Partial Public Class Form_Main
                 End If
 
                 ' In this block the server settings file is probed before the saved preset is
-                ' restored. SERVERSCANFILE and the server editor change only when the file exists.
+                ' restored. Without the file the server editor is disabled and SERVERSCANFILE cleared.
                 SERVERFILE = SELECTED_SAVEGPATH & "\Config\serverSettings.lua"
                 If My.Computer.FileSystem.FileExists(SERVERFILE) Then
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Enabling SERVER EDITOR")
                     SERVERSCANFILE = SERVERFILE
                     SERVER_EDITOR_ENABLE()
+                Else
+                    SERVERSCANFILE = ""
+                    SERVER_EDITOR_DISABLE()
                 End If
 
                 ' An unknown value or a missing Options.lua selects no preset here.
@@ -1376,6 +1395,7 @@ Partial Public Class Form_Main
             SELECTED_UPDATER = SLOT6_UPDATER
             SELECTED_MODELVIEWER = SLOT6_MODELVIEWER
             SELECTED_PLATFORM = SLOT6_PLATFORM
+            SELECTED_BRANCH = SLOT6_BRANCH
             SELECTED_LOCAL_SOURCE = SLOT6_LOCAL_SOURCE_PATH
             SYSTRAY_BUILD06ToolStripMenuItem.Checked = True
             Button_BUILDS.Text = "Selected Build: " & SLOT6_BUILDNAME & " (" & SLOT6_BUILDVERSION & ")"
@@ -1557,12 +1577,15 @@ Partial Public Class Form_Main
                     End If
                 End If
 
-                ' SERVERSCANFILE and the server editor change only when serverSettings.lua exists.
+                ' Without serverSettings.lua the server editor is disabled and SERVERSCANFILE cleared.
                 SERVERFILE = SELECTED_SAVEGPATH & "\Config\serverSettings.lua"
                 If My.Computer.FileSystem.FileExists(SERVERFILE) Then
                     TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Enabling SERVER EDITOR")
                     SERVERSCANFILE = SERVERFILE
                     SERVER_EDITOR_ENABLE()
+                Else
+                    SERVERSCANFILE = ""
+                    SERVER_EDITOR_DISABLE()
                 End If
 
                 LOGBOOKFILE = SELECTED_SAVEGPATH & "\MissionEditor\logbook.lua"
@@ -1619,6 +1642,9 @@ Partial Public Class Form_Main
             MODULE_SCAN_AND_VERIFY()
         End If
 
+        ' Keeps the mini form's multi-threading box in step with the slot just applied.
+        Form_Mini.CheckBox_MT_MODE_ENABLE.Text = CheckBox_MT_MODE_ENABLE.Text
+        Form_Mini.CheckBox_MT_MODE_ENABLE.CheckState = CheckBox_MT_MODE_ENABLE.CheckState
         ' Runs after all six slot blocks, so this file check decides what DCS_MAC holds on return,
         ' whatever a slot block set earlier. It tests SELECTED_BUILDPATH plus "\Bin\MAC.exe"
         ' directly, not the launcher path.
