@@ -19,6 +19,7 @@ Partial Public Class Form_Main
                 ' that is not the default.
                 SLOT01_PRESET02_NAME = "Preset #2"
             End If
+            Dim SLOT01_PRESET02_PREV As String = SLOT01_PRESET02_NAME
             'Check Preset Name for Default
             If SLOT01_PRESET02_NAME = "Preset #2" Then
                 'Assign New Name
@@ -49,9 +50,9 @@ Partial Public Class Form_Main
             'Check Preset Name For No Entry
             If SLOT01_PRESET02_NAME = "" Then
                 ' InputBox returns "" both for a blank entry and for Cancel. Either way the slot
-                ' is reset to "Preset #2" and that default is saved, even if a custom name was set
-                ' before the dialog opened.
-                SLOT01_PRESET02_NAME = "Preset #2"
+                ' keeps the name it had before the dialog opened, which is "Preset #2" when no
+                ' custom name was set.
+                SLOT01_PRESET02_NAME = SLOT01_PRESET02_PREV
             End If
             'Save New Name
             My.Settings.SLOT1_PRESET02_NAME = SLOT01_PRESET02_NAME
@@ -78,6 +79,7 @@ Partial Public Class Form_Main
                 ' A change to one block has to be made in all six to keep the slots consistent.
                 SLOT02_PRESET02_NAME = "Preset #2"
             End If
+            Dim SLOT02_PRESET02_PREV As String = SLOT02_PRESET02_NAME
             'Check Preset Name for Default
             If SLOT02_PRESET02_NAME = "Preset #2" Then
                 'Assign New Name
@@ -99,7 +101,7 @@ Partial Public Class Form_Main
             End If
             'Check Preset Name For No Entry
             If SLOT02_PRESET02_NAME = "" Then
-                SLOT02_PRESET02_NAME = "Preset #2"
+                SLOT02_PRESET02_NAME = SLOT02_PRESET02_PREV
             End If
             'Save New Name
             My.Settings.SLOT2_PRESET02_NAME = SLOT02_PRESET02_NAME
@@ -120,6 +122,7 @@ Partial Public Class Form_Main
             If SLOT03_PRESET02_NAME = "" Then
                 SLOT03_PRESET02_NAME = "Preset #2"
             End If
+            Dim SLOT03_PRESET02_PREV As String = SLOT03_PRESET02_NAME
             'Check Preset Name for Default
             If SLOT03_PRESET02_NAME = "Preset #2" Then
                 'Assign New Name
@@ -141,7 +144,7 @@ Partial Public Class Form_Main
             End If
             'Check Preset Name For No Entry
             If SLOT03_PRESET02_NAME = "" Then
-                SLOT03_PRESET02_NAME = "Preset #2"
+                SLOT03_PRESET02_NAME = SLOT03_PRESET02_PREV
             End If
             'Save New Name
             My.Settings.SLOT3_PRESET02_NAME = SLOT03_PRESET02_NAME
@@ -162,6 +165,7 @@ Partial Public Class Form_Main
             If SLOT04_PRESET02_NAME = "" Then
                 SLOT04_PRESET02_NAME = "Preset #2"
             End If
+            Dim SLOT04_PRESET02_PREV As String = SLOT04_PRESET02_NAME
             'Check Preset Name for Default
             If SLOT04_PRESET02_NAME = "Preset #2" Then
                 'Assign New Name
@@ -183,7 +187,7 @@ Partial Public Class Form_Main
             End If
             'Check Preset Name For No Entry
             If SLOT04_PRESET02_NAME = "" Then
-                SLOT04_PRESET02_NAME = "Preset #2"
+                SLOT04_PRESET02_NAME = SLOT04_PRESET02_PREV
             End If
             'Save New Name
             My.Settings.SLOT4_PRESET02_NAME = SLOT04_PRESET02_NAME
@@ -203,6 +207,7 @@ Partial Public Class Form_Main
             If SLOT05_PRESET02_NAME = "" Then
                 SLOT05_PRESET02_NAME = "Preset #2"
             End If
+            Dim SLOT05_PRESET02_PREV As String = SLOT05_PRESET02_NAME
             'Check Preset Name for Default
             If SLOT05_PRESET02_NAME = "Preset #2" Then
                 'Assign New Name
@@ -224,7 +229,7 @@ Partial Public Class Form_Main
             End If
             'Check Preset Name For No Entry
             If SLOT05_PRESET02_NAME = "" Then
-                SLOT05_PRESET02_NAME = "Preset #2"
+                SLOT05_PRESET02_NAME = SLOT05_PRESET02_PREV
             End If
             'Save New Name
             My.Settings.SLOT5_PRESET02_NAME = SLOT05_PRESET02_NAME
@@ -245,6 +250,7 @@ Partial Public Class Form_Main
             If SLOT06_PRESET02_NAME = "" Then
                 SLOT06_PRESET02_NAME = "Preset #2"
             End If
+            Dim SLOT06_PRESET02_PREV As String = SLOT06_PRESET02_NAME
             'Check Preset Name for Default
             If SLOT06_PRESET02_NAME = "Preset #2" Then
                 'Assign New Name
@@ -266,7 +272,7 @@ Partial Public Class Form_Main
             End If
             'Check Preset Name For No Entry
             If SLOT06_PRESET02_NAME = "" Then
-                SLOT06_PRESET02_NAME = "Preset #2"
+                SLOT06_PRESET02_NAME = SLOT06_PRESET02_PREV
             End If
             'Save New Name
             My.Settings.SLOT6_PRESET02_NAME = SLOT06_PRESET02_NAME
