@@ -49,8 +49,12 @@ Partial Public Class Form_Main
                     PRESET_01_MenuItem.Text &
                     ")")
                 ' The live file must leave Config before a preset can take its name, so this move
-                ' has to come first. MoveFile here has no overwrite flag, so Default\Options.lua
-                ' must not exist yet.
+                ' has to come first. MoveFile here has no overwrite flag, so a Default\Options.lua
+                ' left by an earlier swap is first renamed aside with a date stamp and kept.
+                If My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
+                    Rename(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua",
+                           SELECTED_SAVEGPATH & "\Config\Presets\Default\Options_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & ".lua")
+                End If
                 My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Options.lua",
                                                 SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua")
                 ' Blocks the calling thread for one second between the two moves. When called from
@@ -86,6 +90,10 @@ Partial Public Class Form_Main
                     Environment.NewLine & CUR_DATE & TIME & CAT_LOD & "Loading Preset from Preset #2" & " ( Name: " &
                     PRESET_02_MenuItem.Text &
                     ")")
+                If My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
+                    Rename(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua",
+                           SELECTED_SAVEGPATH & "\Config\Presets\Default\Options_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & ".lua")
+                End If
                 My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Options.lua",
                                                 SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua")
                 Thread.Sleep(1000)
@@ -99,7 +107,7 @@ Partial Public Class Form_Main
                 TextBox_LOG_NEWUI.AppendText(
                     Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Please Check Folder Settings")
 
-                PRESET_01_MenuItem.Checked = False
+                PRESET_02_MenuItem.Checked = False
                 SYSTRAY_PRESET_DF_MenuItem.Checked = True
             End If
         End If
@@ -113,6 +121,10 @@ Partial Public Class Form_Main
                     Environment.NewLine & CUR_DATE & TIME & CAT_LOD & "Loading Preset from Preset #3" & " ( Name: " &
                     PRESET_03_MenuItem.Text &
                     ")")
+                If My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
+                    Rename(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua",
+                           SELECTED_SAVEGPATH & "\Config\Presets\Default\Options_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & ".lua")
+                End If
                 My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Options.lua",
                                                 SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua")
                 Thread.Sleep(1000)
@@ -126,7 +138,7 @@ Partial Public Class Form_Main
                 TextBox_LOG_NEWUI.AppendText(
                     Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Please Check Folder Settings")
 
-                PRESET_01_MenuItem.Checked = False
+                PRESET_03_MenuItem.Checked = False
                 SYSTRAY_PRESET_DF_MenuItem.Checked = True
             End If
         End If
@@ -140,6 +152,10 @@ Partial Public Class Form_Main
                     Environment.NewLine & CUR_DATE & TIME & CAT_LOD & "Loading Preset from Preset #4" & " ( Name: " &
                     PRESET_04_MenuItem.Text &
                     ")")
+                If My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
+                    Rename(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua",
+                           SELECTED_SAVEGPATH & "\Config\Presets\Default\Options_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & ".lua")
+                End If
                 My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Options.lua",
                                                 SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua")
                 Thread.Sleep(1000)
@@ -153,7 +169,7 @@ Partial Public Class Form_Main
                 TextBox_LOG_NEWUI.AppendText(
                     Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Please Check Folder Settings")
 
-                PRESET_01_MenuItem.Checked = False
+                PRESET_04_MenuItem.Checked = False
                 SYSTRAY_PRESET_DF_MenuItem.Checked = True
             End If
         End If
@@ -167,6 +183,10 @@ Partial Public Class Form_Main
                     Environment.NewLine & CUR_DATE & TIME & CAT_LOD & "Loading Preset from Preset VR" & " ( Name: " &
                     PRESET_VR_MenuItem.Text &
                     ")")
+                If My.Computer.FileSystem.FileExists(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua") Then
+                    Rename(SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua",
+                           SELECTED_SAVEGPATH & "\Config\Presets\Default\Options_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & ".lua")
+                End If
                 My.Computer.FileSystem.MoveFile(SELECTED_SAVEGPATH & "\Config\Options.lua",
                                                 SELECTED_SAVEGPATH & "\Config\Presets\Default\Options.lua")
                 Thread.Sleep(1000)
