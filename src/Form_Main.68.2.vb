@@ -77,7 +77,7 @@ Partial Public Class Form_Main
     Public Shared Function SearchFile(ByVal strFilePath As String,
     ByVal strSearchTerm As String) As String
 
-        Dim FileReader As System.IO.StreamReader
+        Dim FileReader As System.IO.StreamReader = Nothing
 
         Try
             'Create a New StreamReader Object To Read Our File
@@ -110,6 +110,7 @@ Partial Public Class Form_Main
         Catch ex As Exception
             ' Any failure, such as a missing or locked file, gives the same empty result as a file
             ' with no matching line. Callers cannot tell the two apart.
+            If FileReader IsNot Nothing Then FileReader.Close()
             Return String.Empty
         End Try
 
@@ -131,10 +132,9 @@ Partial Public Class Form_Main
     ''' folder, without their extensions.
     ''' </summary>
     Private Sub MONITOR_SETUP_SCAN()
+        ' The list is cleared on every scan, whether or not the install folder exists.
+        MetroSetComboBox_USER_MONITOR.Items.Clear()
         If My.Computer.FileSystem.DirectoryExists(SELECTED_BUILDPATH & "\Config\MonitorSetup\") Then
-            ' The list is cleared only when the install folder exists. If it is missing, the
-            ' saved-games entries are added after whatever the list already held.
-            MetroSetComboBox_USER_MONITOR.Items.Clear()
 
             Dim VR_BF_MS As New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Config\MonitorSetup\")
 
@@ -320,8 +320,8 @@ Partial Public Class Form_Main
 
         Try
             RichTextBox_LOGBOOK.Text = File.ReadAllText(SELECTED_SAVEGPATH & "\MissionEditor\logbook.lua")
-            ' Failures after the logbook has been read are swallowed without a log entry, and the
-            ' labels keep their previous text.
+            ' Failures after the logbook has been read are logged, and the labels show the empty
+            ' layout.
             Try
                 ' Longer runs are replaced first: replacing the 12-space run first would turn a
                 ' 20-space indent into "Stage3" plus 8 leftover spaces, and the 20- and 16-space
@@ -336,9 +336,13 @@ Partial Public Class Form_Main
                 Try
                     LOGBOOK_SCAN_DETAILS()
                 Catch ex As Exception
+                    TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Scan logbook.lua Details")
+                    LOGBOOK_NODATA()
                 End Try
 
             Catch ex2 As Exception
+                TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Write logbook_temp.lua File")
+                LOGBOOK_NODATA()
             End Try
 
         Catch ex As Exception
