@@ -220,7 +220,7 @@ Partial Public Class Form_Main
 
         ' Everything below this point is gated on BUILD and compared against build-threshold
         ' values. Each feature gets its visibility or list contents from that comparison.
-        If BUILD >= UPSCALING Then
+        If BuildAtLeast(BUILD, UPSCALING) Then
             MetroSetComboBox_USER_UPSCALING.Enabled = True
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Upsampling Available")
             If RTX_ENABLED = True Then
@@ -400,6 +400,15 @@ Partial Public Class Form_Main
         Next
 
     End Sub
+
+    Private Shared Function BuildAtLeast(build As Object, threshold As Object) As Boolean
+        Dim b As Version = Nothing
+        Dim t As Version = Nothing
+        If Version.TryParse(Convert.ToString(build), b) AndAlso Version.TryParse(Convert.ToString(threshold), t) Then
+            Return b >= t
+        End If
+        Return String.CompareOrdinal(Convert.ToString(build), Convert.ToString(threshold)) >= 0
+    End Function
 
 
 End Class
