@@ -10,11 +10,14 @@ Partial Public Class Form_Main
     ''' </summary>
     Sub PRESET_SERVER_LOAD()
         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Loading Server Settings to UI")
-        ' This read sits outside every Try in the method. A missing or unreadable SERVERSCANFILE
-        ' therefore throws to the caller before any field is filled, and the "Server Settings Not
-        ' Loaded" warning is not logged.
-        TextBox_SERVER_OPTIONS_A.Text = File.ReadAllText(SERVERSCANFILE)
         Try
+            ' This read has its own Try. A missing or unreadable SERVERSCANFILE logs a warning
+            ' and the remaining settings still load.
+            Try
+                TextBox_SERVER_OPTIONS_A.Text = File.ReadAllText(SERVERSCANFILE)
+            Catch ex As Exception
+                TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Load Server Scan File")
+            End Try
             ' Each setting has its own Try so that one failure logs a single warning and the
             ' remaining settings still load. A new setting needs its own block for the same
             ' reason.
