@@ -48,7 +48,11 @@ Partial Public Class Form_Main
         PRESET_SERVER_SAVE()
     End Sub
     Private Sub Button_SERVER_OPTIONS_BACKUP_Click(sender As Object, e As EventArgs) Handles Button_SERVER_OPTIONS_BACKUP.Click
-        PRESET_SERVER_BACKUP()
+        Try
+            PRESET_SERVER_BACKUP()
+        Catch ex As Exception
+            TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Backup old serverSettings.lua")
+        End Try
     End Sub
 #End Region
 #Region "Generate Presets Sim Settings"
