@@ -150,7 +150,7 @@ Partial Public Class Form_Main
             SG_VRHANDCONTRJT_ENABLED_USER = MetroSetSwitch_USER_VR_HANDCON_JOINTTHROTTLE.Switched
             SG_VRHANDCONTRGO_ENABLED_USER = MetroSetSwitch_USER_VR_HANDCON_GRIPONLY.Switched
             If BUILD >= ENABLE_TOUCH_OPTIONS Then
-                SG_VRHANDCONTRPT_ENABLED_USER = MetroSetComboBox_HANDCONTROLLER_POINTER
+                SG_VRHANDCONTRPT_ENABLED_USER = MetroSetComboBox_HANDCONTROLLER_POINTER.SelectedItem
             End If
             ' The three hand controller offsets are set together only from HAND_CONTROL_OFFSET
             ' onward. Otherwise all three keep their previous values.
