@@ -77,6 +77,7 @@ Partial Public Class Form_Main
             IMPORT_PRESET_FILE = SELECTED_SAVEGPATH & "\Config\OptionsPresets\Custom1.lua"
         Else
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to read Custom 1.lua")
+            Exit Sub
         End If
         ' The scan and the import sit in separate Try blocks, so the import still runs after a
         ' failed scan and each failure logs its own message.
@@ -102,6 +103,7 @@ Partial Public Class Form_Main
             IMPORT_PRESET_FILE = SELECTED_SAVEGPATH & "\Config\OptionsPresets\Custom2.lua"
         Else
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to read Custom 2.lua")
+            Exit Sub
         End If
         Try
             IMPORT_PRESET_SCAN()
@@ -125,6 +127,7 @@ Partial Public Class Form_Main
             IMPORT_PRESET_FILE = SELECTED_SAVEGPATH & "\Config\OptionsPresets\Custom3.lua"
         Else
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to read Custom 3.lua")
+            Exit Sub
         End If
         Try
             IMPORT_PRESET_SCAN()
@@ -148,11 +151,14 @@ Partial Public Class Form_Main
         OpenFileDialog1.Filter = "ED Config Files|*.lua"
         If OpenFileDialog1.ShowDialog = DialogResult.OK Then
             USER_SELECTED_FILE = OpenFileDialog1.FileName
+        Else
+            OpenFileDialog1.FileName = ""
+            OpenFileDialog1.Filter = ""
+            Exit Sub
         End If
-        ' Written after the dialog closes, whether or not a file was chosen.
+        ' Written after the dialog closes with a file chosen.
         TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Attempting to Parse User Loaded Preset")
-        ' If the dialog was cancelled, USER_SELECTED_FILE still holds the previous pick, so that
-        ' earlier file is parsed again when it still exists.
+        ' Reached only when a file was chosen, so USER_SELECTED_FILE holds the current pick.
         If My.Computer.FileSystem.FileExists(USER_SELECTED_FILE) Then
             IMPORT_PRESET_SCAN_FILE = USER_SELECTED_FILE
             IMPORT_PRESET_FILE = USER_SELECTED_FILE
