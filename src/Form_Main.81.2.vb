@@ -163,7 +163,7 @@ Partial Public Class Form_Main
                 MetroSetComboBox_USER_CIVTRF.SelectedItem = SG_CIVTRAF_USER
                 MetroSetTrackBar_USER_GRASS.Value = SG_CLTRDIST_USER
                 MetroSetTrackBar_USER_SMOKE.Value = SG_CHIMNEY_USER
-                SG_BIRDS_USER = MetroSetTrackBar_USER_BIRDS.Value
+                MetroSetTrackBar_USER_BIRDS.Value = SG_BIRDS_USER
             Catch e As Exception
                 TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Load User Prev. Values for Terrain / Scenery")
 
