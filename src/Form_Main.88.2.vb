@@ -20,7 +20,7 @@ Partial Public Class Form_Main
             ' "0,1" depending on locale.
             MetroSetLabel_USER_PRELOAD_VALUE.Text = CStr(MetroSetTrackBar_USER_PRELOAD.Value / 1000) + " km² (LOW)"
         End If
-        If MetroSetTrackBar_USER_PRELOAD.Value > 30000 Then
+        If MetroSetTrackBar_USER_PRELOAD.Value >= 30000 Then
             MetroSetLabel_USER_PRELOAD_VALUE.Text = CStr(MetroSetTrackBar_USER_PRELOAD.Value / 1000) + " km² (MEDIUM)"
         End If
         If MetroSetTrackBar_USER_PRELOAD.Value > 60000 Then
