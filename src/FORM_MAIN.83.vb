@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.ComponentModel
 Imports System.Threading
 Imports MetroSet_UI.Forms
@@ -71,6 +72,7 @@ Partial Public Class FORM_MAIN
 
             End If
 
+            single_process.Dispose()
         Next
 
 
@@ -101,6 +103,7 @@ Partial Public Class FORM_MAIN
 
             End If
 
+            single_process.Dispose()
         Next
 
 
@@ -141,6 +144,7 @@ Partial Public Class FORM_MAIN
 
             End If
 
+            single_process.Dispose()
         Next
 
 
@@ -169,6 +173,7 @@ Partial Public Class FORM_MAIN
 
             End If
 
+            single_process.Dispose()
         Next
 
 
@@ -202,6 +207,7 @@ Partial Public Class FORM_MAIN
 
             End If
 
+            single_process.Dispose()
         Next
 
         ' Same half-second wait on the UI thread before the recheck, since Kill does not wait for
