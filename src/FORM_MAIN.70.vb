@@ -54,6 +54,7 @@ Partial Public Class FORM_MAIN
                     p1.Kill()
                 End If
             End If
+            p1.Dispose()
         Next
         ' This is a second pass with a fresh process list, using the same rule for MAC.exe. It
         ' writes the same log text as the DCS pass.
@@ -73,6 +74,7 @@ Partial Public Class FORM_MAIN
                     p1.Kill()
                 End If
             End If
+            p1.Dispose()
         Next
         ' Kill starts termination and returns without waiting. The pause gives the stopped
         ' processes time to exit, so the rescan is less likely to still list them.
@@ -99,6 +101,7 @@ Partial Public Class FORM_MAIN
                     p1.Kill()
                 End If
             End If
+            p1.Dispose()
         Next
         For Each p1 As Process In Process.GetProcesses()
             If PROC_NAME(p1) = "MAC" Then
@@ -116,6 +119,7 @@ Partial Public Class FORM_MAIN
                     p1.Kill()
                 End If
             End If
+            p1.Dispose()
         Next
         Threading.Thread.Sleep(500)
         CHECK_SIM_PROCESSES()
@@ -140,6 +144,7 @@ Partial Public Class FORM_MAIN
                     p1.Kill()
                 End If
             End If
+            p1.Dispose()
         Next
         For Each p1 As Process In Process.GetProcesses()
             If PROC_NAME(p1) = "MAC" Then
@@ -157,6 +162,7 @@ Partial Public Class FORM_MAIN
                     p1.Kill()
                 End If
             End If
+            p1.Dispose()
         Next
         Threading.Thread.Sleep(500)
         CHECK_SIM_PROCESSES()
@@ -181,6 +187,7 @@ Partial Public Class FORM_MAIN
                     p1.Kill()
                 End If
             End If
+            p1.Dispose()
         Next
         For Each p1 As Process In Process.GetProcesses()
             If PROC_NAME(p1) = "MAC" Then
@@ -198,6 +205,7 @@ Partial Public Class FORM_MAIN
                     p1.Kill()
                 End If
             End If
+            p1.Dispose()
         Next
         Threading.Thread.Sleep(500)
         CHECK_SIM_PROCESSES()
@@ -222,6 +230,7 @@ Partial Public Class FORM_MAIN
                     p1.Kill()
                 End If
             End If
+            p1.Dispose()
         Next
         For Each p1 As Process In Process.GetProcesses()
             If PROC_NAME(p1) = "MAC" Then
@@ -239,6 +248,7 @@ Partial Public Class FORM_MAIN
                     p1.Kill()
                 End If
             End If
+            p1.Dispose()
         Next
         Threading.Thread.Sleep(500)
         CHECK_SIM_PROCESSES()
