@@ -45,6 +45,7 @@ Partial Public Class FORM_MAIN
 					simProcess.Kill()
 				End If
 			End If
+			simProcess.Dispose()
 		Next
 		' A fresh process list is taken for the MAC companion processes, using the same path
 		' rules.
@@ -64,6 +65,7 @@ Partial Public Class FORM_MAIN
 					simProcess.Kill()
 				End If
 			End If
+			simProcess.Dispose()
 		Next
 		' Kill returns before the process has exited. This pause gives the killed processes time
 		' to go before the recheck, and it holds the UI thread while it waits.
@@ -92,6 +94,7 @@ Partial Public Class FORM_MAIN
 					simProcess.Kill()
 				End If
 			End If
+			simProcess.Dispose()
 		Next
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
 			If PROC_NAME(simProcess) = "MAC" Then
@@ -109,6 +112,7 @@ Partial Public Class FORM_MAIN
 					simProcess.Kill()
 				End If
 			End If
+			simProcess.Dispose()
 		Next
 		System.Threading.Thread.Sleep(500)
 		CHECK_SIM_PROCESSES()
@@ -135,6 +139,7 @@ Partial Public Class FORM_MAIN
 					simProcess.Kill()
 				End If
 			End If
+			simProcess.Dispose()
 		Next
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
 			If PROC_NAME(simProcess) = "MAC" Then
@@ -152,6 +157,7 @@ Partial Public Class FORM_MAIN
 					simProcess.Kill()
 				End If
 			End If
+			simProcess.Dispose()
 		Next
 		System.Threading.Thread.Sleep(500)
 		CHECK_SIM_PROCESSES()
@@ -178,6 +184,7 @@ Partial Public Class FORM_MAIN
 					simProcess.Kill()
 				End If
 			End If
+			simProcess.Dispose()
 		Next
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
 			If PROC_NAME(simProcess) = "MAC" Then
@@ -195,6 +202,7 @@ Partial Public Class FORM_MAIN
 					simProcess.Kill()
 				End If
 			End If
+			simProcess.Dispose()
 		Next
 		System.Threading.Thread.Sleep(500)
 		CHECK_SIM_PROCESSES()
@@ -221,6 +229,7 @@ Partial Public Class FORM_MAIN
 					simProcess.Kill()
 				End If
 			End If
+			simProcess.Dispose()
 		Next
 		For Each simProcess As Process In System.Diagnostics.Process.GetProcesses()
 			If PROC_NAME(simProcess) = "MAC" Then
@@ -238,6 +247,7 @@ Partial Public Class FORM_MAIN
 					simProcess.Kill()
 				End If
 			End If
+			simProcess.Dispose()
 		Next
 		System.Threading.Thread.Sleep(500)
 		CHECK_SIM_PROCESSES()
