@@ -49,6 +49,7 @@ Partial Public Class FORM_MAIN
                     myProcess11.Kill()
                 End If
             End If
+            myProcess11.Dispose()
         Next
 
         ' Slot 1.1
@@ -70,6 +71,7 @@ Partial Public Class FORM_MAIN
                     myProcess111.Kill()
                 End If
             End If
+            myProcess111.Dispose()
         Next
 
         ' SLEEP 500ms FOR PROCESSES TERMINATION
@@ -104,6 +106,7 @@ Partial Public Class FORM_MAIN
                     myProcess12.Kill()
                 End If
             End If
+            myProcess12.Dispose()
         Next
 
         ' Slot 1.2
@@ -124,6 +127,7 @@ Partial Public Class FORM_MAIN
                     myProcess121.Kill()
                 End If
             End If
+            myProcess121.Dispose()
         Next
 
         ' SLEEP 500ms FOR PROCESSES TERMINATION
@@ -153,6 +157,7 @@ Partial Public Class FORM_MAIN
                     myProcess2.Kill()
                 End If
             End If
+            myProcess2.Dispose()
         Next
 
         ' SLEEP 500ms FOR PROCESSES TERMINATION
