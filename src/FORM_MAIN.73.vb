@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.ComponentModel
 Imports System.IO
 Imports System.Security
