@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.ComponentModel
 Imports System.IO.Compression
 Imports System.Security.Cryptography
@@ -51,6 +52,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
         ' Kill only requests termination and returns. The half-second pause gives the process time
         ' to exit so the rescan does not still list it. The pause runs on the UI thread, so the
@@ -79,6 +81,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
         Thread.Sleep(500%)
         CHECK_SERVER_PROCESSES()
@@ -104,6 +107,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
         Thread.Sleep(500%)
         CHECK_SERVER_PROCESSES()
@@ -129,6 +133,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
         Thread.Sleep(500%)
         CHECK_SERVER_PROCESSES()
@@ -154,6 +159,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
         Thread.Sleep(500%)
         CHECK_SERVER_PROCESSES()
@@ -179,6 +185,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
         Thread.Sleep(500%)
         CHECK_SERVER_PROCESSES()
@@ -204,6 +211,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
         Thread.Sleep(500%)
         CHECK_SERVER_PROCESSES()
@@ -229,6 +237,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
         Thread.Sleep(500%)
         CHECK_SERVER_PROCESSES()
@@ -254,6 +263,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
         Thread.Sleep(500%)
         CHECK_SERVER_PROCESSES()
@@ -279,6 +289,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
         Thread.Sleep(500%)
         CHECK_SERVER_PROCESSES()
@@ -304,6 +315,7 @@ Partial Public Class FORM_MAIN : Inherits MetroSetForm
                     proc.Kill()
                 End If
             End If
+            proc.Dispose()
         Next
         Thread.Sleep(500%)
         CHECK_SERVER_PROCESSES()
