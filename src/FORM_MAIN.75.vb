@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.ComponentModel
 Imports System.Threading
 Imports MetroSet_UI.Forms
@@ -28,7 +29,7 @@ Partial Public Class FORM_MAIN
                 Catch ex As Win32Exception
                     BUILD_MODULE = "n/a"
                 End Try
-                ' Only an exact full-path match is killed, so servers from other builds stay up.
+                ' Only a full-path match is killed, so servers from other builds stay up.
                 ' SLOT12_BUILDPATH must not end with a backslash.
                 If BUILD_MODULE = SLOT12_BUILDPATH & "\bin\DCS_server.exe" Then
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & SLOT12_BUILDNAME & " TERMINATING SERVER")
@@ -39,6 +40,7 @@ Partial Public Class FORM_MAIN
                     clsProcess2.Kill()
                 End If
             End If
+            clsProcess2.Dispose()
         Next
         ' Kill does not wait for the exit, so this pause gives the server time to end before the
         ' list is checked again. It blocks the form for half a second.
@@ -63,6 +65,7 @@ Partial Public Class FORM_MAIN
                     clsProcess2.Kill()
                 End If
             End If
+            clsProcess2.Dispose()
         Next
         Thread.Sleep(500)
         CHECK_SERVER_PROCESSES()
