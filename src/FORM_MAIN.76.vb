@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.ComponentModel
 Imports System.Runtime.InteropServices
 Imports Newtonsoft.Json
@@ -18,7 +19,7 @@ Partial Public Class FORM_MAIN
         'FIND RUNNING DCS_updater.exe PROCESS
         Try
             For Each runningProcess In Process.GetProcesses()
-                ' ProcessName carries no ".exe" extension, and this comparison is case-sensitive.
+                ' ProcessName carries no ".exe" extension, and this comparison ignores case.
                 If PROC_NAME(runningProcess) = "DCS_updater" Then
                     Dim filePathOfProcess As String
                     Try
@@ -32,7 +33,7 @@ Partial Public Class FORM_MAIN
                     Catch ex As Win32Exception
                         filePathOfProcess = "n/a"
                     End Try
-                    ' This is an exact, case-sensitive string match. The slot path must be the
+                    ' This is a whole-path string match that ignores case. The slot path must be the
                     ' install root with no trailing backslash: "D:\DCS World" gives "D:\DCS
                     ' World\bin\DCS_updater.exe". An unset slot gives "\bin\DCS_updater.exe",
                     ' which never equals a full path. These are separate Ifs, not ElseIf, so two
@@ -93,6 +94,7 @@ Partial Public Class FORM_MAIN
                         AppActivate(Process.GetProcessesByName("DCS_updater")(0).Id)
                     End If
                 End If
+                runningProcess.Dispose()
             Next
         Catch ex As Exception
             ' Any exception inside the loop ends the whole DCS_updater scan. One example is the
@@ -161,6 +163,7 @@ Partial Public Class FORM_MAIN
                         AppActivate(Process.GetProcessesByName("ED_updater")(0).Id)
                     End If
                 End If
+                runningProcess.Dispose()
             Next
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "UNABLE TO READ ED_updater.exe")
