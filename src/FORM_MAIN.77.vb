@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.ComponentModel
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 Imports System.Runtime.InteropServices
@@ -29,6 +30,8 @@ Partial Public Class FORM_MAIN
 
         ' For example, two DCS_updater processes and one ED_updater process give total = 3.
         Dim total = PROCESSUPDATER.Count + PROCESSSLOWEDMASTER.Count
+        For Each p As Process In PROCESSUPDATER : p.Dispose() : Next
+        For Each p As Process In PROCESSSLOWEDMASTER : p.Dispose() : Next
 
         ' With nothing to list, the menu gets a fixed size for the lone "none" item. Otherwise it
         ' grows to fit the item texts, which hold full paths. A count can't be negative, so the
@@ -60,17 +63,29 @@ Partial Public Class FORM_MAIN
         SLOT12_UPDATER_STATUS = "Idle"
 
         ' Icons are cleared so an item reused later doesn't show the icon from a previous call.
+        If PROCESSES_UPD_SLOT1.Image IsNot Nothing Then PROCESSES_UPD_SLOT1.Image.Dispose()
         PROCESSES_UPD_SLOT1.Image = Nothing
+        If PROCESSES_UPD_SLOT2.Image IsNot Nothing Then PROCESSES_UPD_SLOT2.Image.Dispose()
         PROCESSES_UPD_SLOT2.Image = Nothing
+        If PROCESSES_UPD_SLOT3.Image IsNot Nothing Then PROCESSES_UPD_SLOT3.Image.Dispose()
         PROCESSES_UPD_SLOT3.Image = Nothing
+        If PROCESSES_UPD_SLOT4.Image IsNot Nothing Then PROCESSES_UPD_SLOT4.Image.Dispose()
         PROCESSES_UPD_SLOT4.Image = Nothing
+        If PROCESSES_UPD_SLOT5.Image IsNot Nothing Then PROCESSES_UPD_SLOT5.Image.Dispose()
         PROCESSES_UPD_SLOT5.Image = Nothing
+        If PROCESSES_UPD_SLOT6.Image IsNot Nothing Then PROCESSES_UPD_SLOT6.Image.Dispose()
         PROCESSES_UPD_SLOT6.Image = Nothing
+        If PROCESSES_UPD_SLOT7.Image IsNot Nothing Then PROCESSES_UPD_SLOT7.Image.Dispose()
         PROCESSES_UPD_SLOT7.Image = Nothing
+        If PROCESSES_UPD_SLOT8.Image IsNot Nothing Then PROCESSES_UPD_SLOT8.Image.Dispose()
         PROCESSES_UPD_SLOT8.Image = Nothing
+        If PROCESSES_UPD_SLOT9.Image IsNot Nothing Then PROCESSES_UPD_SLOT9.Image.Dispose()
         PROCESSES_UPD_SLOT9.Image = Nothing
+        If PROCESSES_UPD_SLOT10.Image IsNot Nothing Then PROCESSES_UPD_SLOT10.Image.Dispose()
         PROCESSES_UPD_SLOT10.Image = Nothing
+        If PROCESSES_UPD_SLOT11.Image IsNot Nothing Then PROCESSES_UPD_SLOT11.Image.Dispose()
         PROCESSES_UPD_SLOT11.Image = Nothing
+        If PROCESSES_UPD_SLOT12.Image IsNot Nothing Then PROCESSES_UPD_SLOT12.Image.Dispose()
         PROCESSES_UPD_SLOT12.Image = Nothing
         PROCESSES_UPD_EXTSRC.Image = Nothing
 
@@ -120,7 +135,7 @@ Partial Public Class FORM_MAIN
                     End Try
 
                     ' This is plain string equality on the full path. The configured build path
-                    ' must be spelled exactly as the system reports it, with no trailing
+                    ' must be spelled as the system reports it (case aside), with no trailing
                     ' backslash, or the process counts as external. For example, SLOT1_BUILDPATH
                     ' "D:\Sims\Stable" matches only "D:\Sims\Stable\bin\DCS_updater.exe". Slots
                     ' are tried from 1 to 12 and the first equal path wins, so if two slots share
@@ -146,7 +161,9 @@ Partial Public Class FORM_MAIN
                         ' because the process runs from it. Any exception here leaves the outer
                         ' Try and stops the rest of this scan.
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH & "\bin\DCS_updater.exe")
+                        If PROCESSES_UPD_SLOT1.Image IsNot Nothing Then PROCESSES_UPD_SLOT1.Image.Dispose()
                         PROCESSES_UPD_SLOT1.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT2_BUILDPATH & "\bin\DCS_updater.exe" Then
 
@@ -163,7 +180,9 @@ Partial Public Class FORM_MAIN
                         SLOT2_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH & "\bin\DCS_updater.exe")
+                        If PROCESSES_UPD_SLOT2.Image IsNot Nothing Then PROCESSES_UPD_SLOT2.Image.Dispose()
                         PROCESSES_UPD_SLOT2.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT3_BUILDPATH & "\bin\DCS_updater.exe" Then
 
@@ -177,7 +196,9 @@ Partial Public Class FORM_MAIN
                         SLOT3_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH & "\bin\DCS_updater.exe")
+                        If PROCESSES_UPD_SLOT3.Image IsNot Nothing Then PROCESSES_UPD_SLOT3.Image.Dispose()
                         PROCESSES_UPD_SLOT3.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT4_BUILDPATH & "\bin\DCS_updater.exe" Then
 
@@ -191,7 +212,9 @@ Partial Public Class FORM_MAIN
                         SLOT4_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH & "\bin\DCS_updater.exe")
+                        If PROCESSES_UPD_SLOT4.Image IsNot Nothing Then PROCESSES_UPD_SLOT4.Image.Dispose()
                         PROCESSES_UPD_SLOT4.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT5_BUILDPATH & "\bin\DCS_updater.exe" Then
 
@@ -205,7 +228,9 @@ Partial Public Class FORM_MAIN
                         SLOT5_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH & "\bin\DCS_updater.exe")
+                        If PROCESSES_UPD_SLOT5.Image IsNot Nothing Then PROCESSES_UPD_SLOT5.Image.Dispose()
                         PROCESSES_UPD_SLOT5.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT6_BUILDPATH & "\bin\DCS_updater.exe" Then
 
@@ -219,7 +244,9 @@ Partial Public Class FORM_MAIN
                         SLOT6_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH & "\bin\DCS_updater.exe")
+                        If PROCESSES_UPD_SLOT6.Image IsNot Nothing Then PROCESSES_UPD_SLOT6.Image.Dispose()
                         PROCESSES_UPD_SLOT6.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT7_BUILDPATH & "\bin\DCS_updater.exe" Then
 
@@ -233,7 +260,9 @@ Partial Public Class FORM_MAIN
                         SLOT7_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH & "\bin\DCS_updater.exe")
+                        If PROCESSES_UPD_SLOT7.Image IsNot Nothing Then PROCESSES_UPD_SLOT7.Image.Dispose()
                         PROCESSES_UPD_SLOT7.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT8_BUILDPATH & "\bin\DCS_updater.exe" Then
 
@@ -247,7 +276,9 @@ Partial Public Class FORM_MAIN
                         SLOT8_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH & "\bin\DCS_updater.exe")
+                        If PROCESSES_UPD_SLOT8.Image IsNot Nothing Then PROCESSES_UPD_SLOT8.Image.Dispose()
                         PROCESSES_UPD_SLOT8.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT9_BUILDPATH & "\bin\DCS_updater.exe" Then
 
@@ -261,7 +292,9 @@ Partial Public Class FORM_MAIN
                         SLOT9_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH & "\bin\DCS_updater.exe")
+                        If PROCESSES_UPD_SLOT9.Image IsNot Nothing Then PROCESSES_UPD_SLOT9.Image.Dispose()
                         PROCESSES_UPD_SLOT9.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT10_BUILDPATH & "\bin\DCS_updater.exe" Then
 
@@ -275,7 +308,9 @@ Partial Public Class FORM_MAIN
                         SLOT10_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH & "\bin\DCS_updater.exe")
+                        If PROCESSES_UPD_SLOT10.Image IsNot Nothing Then PROCESSES_UPD_SLOT10.Image.Dispose()
                         PROCESSES_UPD_SLOT10.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT11_BUILDPATH & "\bin\DCS_updater.exe" Then
 
@@ -289,7 +324,9 @@ Partial Public Class FORM_MAIN
                         SLOT11_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH & "\bin\DCS_updater.exe")
+                        If PROCESSES_UPD_SLOT11.Image IsNot Nothing Then PROCESSES_UPD_SLOT11.Image.Dispose()
                         PROCESSES_UPD_SLOT11.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT12_BUILDPATH & "\bin\DCS_updater.exe" Then
 
@@ -303,7 +340,9 @@ Partial Public Class FORM_MAIN
                         SLOT12_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH & "\bin\DCS_updater.exe")
+                        If PROCESSES_UPD_SLOT12.Image IsNot Nothing Then PROCESSES_UPD_SLOT12.Image.Dispose()
                         PROCESSES_UPD_SLOT12.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     Else
 
@@ -323,6 +362,7 @@ Partial Public Class FORM_MAIN
                         EXTERNAL_SRC_UPDATER = STRPATH
                     End If
                 End If
+                Process.Dispose()
             Next
         Catch er As Exception
             ' Any exception ends the DCS_updater scan early. Matches already made stay in place,
@@ -367,7 +407,9 @@ Partial Public Class FORM_MAIN
                         SLOT1_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH & "\bin\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT1.Image IsNot Nothing Then PROCESSES_UPD_SLOT1.Image.Dispose()
                         PROCESSES_UPD_SLOT1.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT1_BUILDPATH & "\ED_updater.exe" Then
 
@@ -386,7 +428,9 @@ Partial Public Class FORM_MAIN
                         ' The icon comes from the build root, matching the path that was compared
                         ' just above.
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT1_BUILDPATH & "\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT1.Image IsNot Nothing Then PROCESSES_UPD_SLOT1.Image.Dispose()
                         PROCESSES_UPD_SLOT1.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT2_BUILDPATH & "\bin\ED_updater.exe" Then
 
@@ -400,7 +444,9 @@ Partial Public Class FORM_MAIN
                         SLOT2_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH & "\bin\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT2.Image IsNot Nothing Then PROCESSES_UPD_SLOT2.Image.Dispose()
                         PROCESSES_UPD_SLOT2.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT2_BUILDPATH & "\ED_updater.exe" Then
 
@@ -414,7 +460,9 @@ Partial Public Class FORM_MAIN
                         SLOT2_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT2_BUILDPATH & "\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT2.Image IsNot Nothing Then PROCESSES_UPD_SLOT2.Image.Dispose()
                         PROCESSES_UPD_SLOT2.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT3_BUILDPATH & "\bin\ED_updater.exe" Then
 
@@ -428,7 +476,9 @@ Partial Public Class FORM_MAIN
                         SLOT3_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH & "\bin\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT3.Image IsNot Nothing Then PROCESSES_UPD_SLOT3.Image.Dispose()
                         PROCESSES_UPD_SLOT3.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT3_BUILDPATH & "\ED_updater.exe" Then
 
@@ -442,7 +492,9 @@ Partial Public Class FORM_MAIN
                         SLOT3_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT3_BUILDPATH & "\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT3.Image IsNot Nothing Then PROCESSES_UPD_SLOT3.Image.Dispose()
                         PROCESSES_UPD_SLOT3.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT4_BUILDPATH & "\bin\ED_updater.exe" Then
 
@@ -456,7 +508,9 @@ Partial Public Class FORM_MAIN
                         SLOT4_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH & "\bin\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT4.Image IsNot Nothing Then PROCESSES_UPD_SLOT4.Image.Dispose()
                         PROCESSES_UPD_SLOT4.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT4_BUILDPATH & "\ED_updater.exe" Then
 
@@ -470,7 +524,9 @@ Partial Public Class FORM_MAIN
                         SLOT4_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT4_BUILDPATH & "\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT4.Image IsNot Nothing Then PROCESSES_UPD_SLOT4.Image.Dispose()
                         PROCESSES_UPD_SLOT4.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT5_BUILDPATH & "\bin\ED_updater.exe" Then
 
@@ -484,7 +540,9 @@ Partial Public Class FORM_MAIN
                         SLOT5_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH & "\bin\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT5.Image IsNot Nothing Then PROCESSES_UPD_SLOT5.Image.Dispose()
                         PROCESSES_UPD_SLOT5.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT5_BUILDPATH & "\ED_updater.exe" Then
 
@@ -498,7 +556,9 @@ Partial Public Class FORM_MAIN
                         SLOT5_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT5_BUILDPATH & "\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT5.Image IsNot Nothing Then PROCESSES_UPD_SLOT5.Image.Dispose()
                         PROCESSES_UPD_SLOT5.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT6_BUILDPATH & "\bin\ED_updater.exe" Then
 
@@ -512,7 +572,9 @@ Partial Public Class FORM_MAIN
                         SLOT6_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH & "\bin\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT6.Image IsNot Nothing Then PROCESSES_UPD_SLOT6.Image.Dispose()
                         PROCESSES_UPD_SLOT6.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT6_BUILDPATH & "\ED_updater.exe" Then
 
@@ -526,7 +588,9 @@ Partial Public Class FORM_MAIN
                         SLOT6_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT6_BUILDPATH & "\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT6.Image IsNot Nothing Then PROCESSES_UPD_SLOT6.Image.Dispose()
                         PROCESSES_UPD_SLOT6.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT7_BUILDPATH & "\bin\ED_updater.exe" Then
 
@@ -540,7 +604,9 @@ Partial Public Class FORM_MAIN
                         SLOT7_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH & "\bin\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT7.Image IsNot Nothing Then PROCESSES_UPD_SLOT7.Image.Dispose()
                         PROCESSES_UPD_SLOT7.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT7_BUILDPATH & "\ED_updater.exe" Then
 
@@ -554,7 +620,9 @@ Partial Public Class FORM_MAIN
                         SLOT7_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT7_BUILDPATH & "\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT7.Image IsNot Nothing Then PROCESSES_UPD_SLOT7.Image.Dispose()
                         PROCESSES_UPD_SLOT7.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT8_BUILDPATH & "\bin\ED_updater.exe" Then
 
@@ -568,7 +636,9 @@ Partial Public Class FORM_MAIN
                         SLOT8_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH & "\bin\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT8.Image IsNot Nothing Then PROCESSES_UPD_SLOT8.Image.Dispose()
                         PROCESSES_UPD_SLOT8.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT8_BUILDPATH & "\ED_updater.exe" Then
 
@@ -582,7 +652,9 @@ Partial Public Class FORM_MAIN
                         SLOT8_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT8_BUILDPATH & "\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT8.Image IsNot Nothing Then PROCESSES_UPD_SLOT8.Image.Dispose()
                         PROCESSES_UPD_SLOT8.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT9_BUILDPATH & "\bin\ED_updater.exe" Then
 
@@ -596,7 +668,9 @@ Partial Public Class FORM_MAIN
                         SLOT9_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH & "\bin\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT9.Image IsNot Nothing Then PROCESSES_UPD_SLOT9.Image.Dispose()
                         PROCESSES_UPD_SLOT9.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT9_BUILDPATH & "\ED_updater.exe" Then
 
@@ -611,7 +685,9 @@ Partial Public Class FORM_MAIN
                         SLOT9_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT9_BUILDPATH & "\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT9.Image IsNot Nothing Then PROCESSES_UPD_SLOT9.Image.Dispose()
                         PROCESSES_UPD_SLOT9.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT10_BUILDPATH & "\bin\ED_updater.exe" Then
 
@@ -625,7 +701,9 @@ Partial Public Class FORM_MAIN
                         SLOT10_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH & "\bin\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT10.Image IsNot Nothing Then PROCESSES_UPD_SLOT10.Image.Dispose()
                         PROCESSES_UPD_SLOT10.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT10_BUILDPATH & "\ED_updater.exe" Then
 
@@ -640,7 +718,9 @@ Partial Public Class FORM_MAIN
                         SLOT10_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT10_BUILDPATH & "\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT10.Image IsNot Nothing Then PROCESSES_UPD_SLOT10.Image.Dispose()
                         PROCESSES_UPD_SLOT10.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT11_BUILDPATH & "\bin\ED_updater.exe" Then
 
@@ -654,7 +734,9 @@ Partial Public Class FORM_MAIN
                         SLOT11_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH & "\bin\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT11.Image IsNot Nothing Then PROCESSES_UPD_SLOT11.Image.Dispose()
                         PROCESSES_UPD_SLOT11.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
 
                     ElseIf STRPATH = SLOT11_BUILDPATH & "\ED_updater.exe" Then
@@ -670,7 +752,9 @@ Partial Public Class FORM_MAIN
                         SLOT11_UPDATER_STATUS = "Updating"
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT11_BUILDPATH & "\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT11.Image IsNot Nothing Then PROCESSES_UPD_SLOT11.Image.Dispose()
                         PROCESSES_UPD_SLOT11.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT12_BUILDPATH & "\bin\ED_updater.exe" Then
 
@@ -685,7 +769,9 @@ Partial Public Class FORM_MAIN
 
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH & "\bin\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT12.Image IsNot Nothing Then PROCESSES_UPD_SLOT12.Image.Dispose()
                         PROCESSES_UPD_SLOT12.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
 
                     ElseIf STRPATH = SLOT12_BUILDPATH & "\ED_updater.exe" Then
 
@@ -700,9 +786,12 @@ Partial Public Class FORM_MAIN
 
 
                         Dim ICONFILE = System.Drawing.Icon.ExtractAssociatedIcon(SLOT12_BUILDPATH & "\ED_updater.exe")
+                        If PROCESSES_UPD_SLOT12.Image IsNot Nothing Then PROCESSES_UPD_SLOT12.Image.Dispose()
                         PROCESSES_UPD_SLOT12.Image = ICONFILE.ToBitmap
+                        ICONFILE.Dispose()
                     End If
                 End If
+                Process.Dispose()
             Next
         Catch er As Exception
             ' As in the first pass, an exception here stops only the ED_updater scan. The status
