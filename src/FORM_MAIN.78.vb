@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.Threading
 Imports System.Windows.Forms.DataVisualization
 Imports System.Windows.Forms.DataVisualization.Charting
@@ -25,8 +26,7 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub PROCESSES_UPD_SLOT1_Click(sender As Object, e As EventArgs) Handles PROCESSES_UPD_SLOT1.Click
         For Each modul As Process In Process.GetProcesses
-            ' ProcessName carries no ".exe". Under the default Option Compare Binary, this match
-            ' is case-sensitive.
+            ' ProcessName carries no ".exe". Under Option Compare Text, this match ignores case.
             If PROC_NAME(modul) = "DCS_updater" Then
                 Dim FILENAME1 As String
                 Try
@@ -50,6 +50,7 @@ Partial Public Class FORM_MAIN
                     modul.Kill()
                 End If
             End If
+            modul.Dispose()
         Next
         ' A fresh process list is taken for the second updater name.
         For Each modul As Process In Process.GetProcesses
@@ -73,6 +74,7 @@ Partial Public Class FORM_MAIN
                 End If
 
             End If
+            modul.Dispose()
         Next
         ' Gives stopped processes time to exit so the rescan is less likely to still list them. It
         ' blocks the UI thread meanwhile.
@@ -97,6 +99,7 @@ Partial Public Class FORM_MAIN
                     modul.Kill()
                 End If
             End If
+            modul.Dispose()
         Next
         For Each modul As Process In Process.GetProcesses
             If PROC_NAME(modul) = "ED_Updater" Then
@@ -116,6 +119,7 @@ Partial Public Class FORM_MAIN
                 End If
 
             End If
+            modul.Dispose()
         Next
 
         Thread.Sleep(500)
@@ -139,6 +143,7 @@ Partial Public Class FORM_MAIN
                     modul.Kill()
                 End If
             End If
+            modul.Dispose()
         Next
         For Each modul As Process In Process.GetProcesses
             If PROC_NAME(modul) = "ED_Updater" Then
@@ -158,6 +163,7 @@ Partial Public Class FORM_MAIN
                 End If
 
             End If
+            modul.Dispose()
         Next
         Thread.Sleep(500)
         CHECK_SIM_UPDATER_PROCESSES()
@@ -180,6 +186,7 @@ Partial Public Class FORM_MAIN
                     modul.Kill()
                 End If
             End If
+            modul.Dispose()
         Next
 
         For Each modul As Process In Process.GetProcesses
@@ -200,6 +207,7 @@ Partial Public Class FORM_MAIN
                 End If
 
             End If
+            modul.Dispose()
         Next
         Thread.Sleep(500)
         CHECK_SIM_UPDATER_PROCESSES()
@@ -222,6 +230,7 @@ Partial Public Class FORM_MAIN
                     modul.Kill()
                 End If
             End If
+            modul.Dispose()
         Next
         For Each modul As Process In Process.GetProcesses
             If PROC_NAME(modul) = "ED_Updater" Then
@@ -239,6 +248,7 @@ Partial Public Class FORM_MAIN
                     modul.Kill()
                 End If
             End If
+            modul.Dispose()
         Next
         Thread.Sleep(500)
         CHECK_SIM_UPDATER_PROCESSES()
@@ -261,6 +271,7 @@ Partial Public Class FORM_MAIN
                     modul.Kill()
                 End If
             End If
+            modul.Dispose()
         Next
         For Each modul As Process In Process.GetProcesses
             If PROC_NAME(modul) = "ED_Updater" Then
@@ -280,6 +291,7 @@ Partial Public Class FORM_MAIN
                 End If
 
             End If
+            modul.Dispose()
         Next
         Thread.Sleep(500)
         CHECK_SIM_UPDATER_PROCESSES()
@@ -302,6 +314,7 @@ Partial Public Class FORM_MAIN
                     modul.Kill()
                 End If
             End If
+            modul.Dispose()
         Next
         For Each modul As Process In Process.GetProcesses
             If PROC_NAME(modul) = "ED_Updater" Then
@@ -321,6 +334,7 @@ Partial Public Class FORM_MAIN
                 End If
 
             End If
+            modul.Dispose()
         Next
         Thread.Sleep(500)
         CHECK_SIM_UPDATER_PROCESSES()
