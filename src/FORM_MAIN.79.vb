@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.ComponentModel
 Imports System.Management
 Imports MetroSet_UI.Forms
@@ -31,7 +32,7 @@ Partial Public Class FORM_MAIN
                 End Try
 
 
-                ' The match is an exact string comparison against the full executable path.
+                ' The match compares the full executable path, ignoring case.
                 ' SLOT8_BUILDPATH must be the install root with no trailing backslash: "D:\DCS"
                 ' gives "D:\DCS\bin\DCS_updater.exe", while "D:\DCS\" gives
                 ' "D:\DCS\\bin\DCS_updater.exe" and matches nothing.
@@ -45,6 +46,7 @@ Partial Public Class FORM_MAIN
 
                 End If
             End If
+            p.Dispose()
         Next
 
         ' A fresh process list is taken here, so processes that exited in the first pass are not
@@ -71,6 +73,7 @@ Partial Public Class FORM_MAIN
 
                 End If
             End If
+            p.Dispose()
         Next
 
         ' Kill only requests termination and returns before the process is gone. This pause blocks
@@ -103,6 +106,7 @@ Partial Public Class FORM_MAIN
 
                 End If
             End If
+            p.Dispose()
         Next
 
         For Each p As Process In Process.GetProcesses()
@@ -125,6 +129,7 @@ Partial Public Class FORM_MAIN
                     p.Kill()
                 End If
             End If
+            p.Dispose()
         Next
 
         System.Threading.Thread.Sleep(500)
@@ -154,6 +159,7 @@ Partial Public Class FORM_MAIN
 
                 End If
             End If
+            p.Dispose()
         Next
 
         For Each p As Process In Process.GetProcesses()
@@ -176,6 +182,7 @@ Partial Public Class FORM_MAIN
                     p.Kill()
                 End If
             End If
+            p.Dispose()
         Next
 
         System.Threading.Thread.Sleep(500)
@@ -205,6 +212,7 @@ Partial Public Class FORM_MAIN
 
                 End If
             End If
+            p.Dispose()
         Next
 
         For Each p As Process In Process.GetProcesses()
@@ -228,6 +236,7 @@ Partial Public Class FORM_MAIN
 
                 End If
             End If
+            p.Dispose()
         Next
 
         System.Threading.Thread.Sleep(500)
@@ -257,6 +266,7 @@ Partial Public Class FORM_MAIN
 
                 End If
             End If
+            p.Dispose()
         Next
 
         For Each p As Process In Process.GetProcesses()
@@ -279,6 +289,7 @@ Partial Public Class FORM_MAIN
                     p.Kill()
                 End If
             End If
+            p.Dispose()
         Next
 
         System.Threading.Thread.Sleep(500)
@@ -308,6 +319,7 @@ Partial Public Class FORM_MAIN
 
                 End If
             End If
+            p.Dispose()
         Next
 
         System.Threading.Thread.Sleep(500)
