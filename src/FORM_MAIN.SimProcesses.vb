@@ -29,6 +29,8 @@ Partial Public Class FORM_MAIN
             HOME_PROCESS_DCS_BUTTON.Text = "ED SIM | 0 Processes"
 
         End If
+        For Each p As Process In DCS_PROCESS : p.Dispose() : Next
+        For Each p As Process In MAC_PROCESS : p.Dispose() : Next
 
         HOME_APP_STATUS.Text = "APP STATUS: IDLE"
 
