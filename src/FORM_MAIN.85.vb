@@ -25,6 +25,7 @@ Partial Public Class FORM_MAIN
             HOME_PROCESS_DCS_SERVER_BUTTON.Text = "SERVER | 0 Processes"
 
         End If
+        For Each p As Process In SERVER_PROCESS : p.Dispose() : Next
 
         ' Runs on both branches, so the status label always ends as IDLE when this returns.
         HOME_APP_STATUS.Text = "APP STATUS: IDLE"
@@ -55,6 +56,9 @@ Partial Public Class FORM_MAIN
             HOME_PROCESS_UPD_BUTTON.Text = "Updater | 0 Processes"
 
         End If
+        For Each p As Process In UPDATER_DCS : p.Dispose() : Next
+        For Each p As Process In UPDATER_ED : p.Dispose() : Next
+        For Each p As Process In UPDATER_MAC : p.Dispose() : Next
 
         HOME_APP_STATUS.Text = "APP STATUS: IDLE"
 
@@ -83,6 +87,8 @@ Partial Public Class FORM_MAIN
             HOME_PROCESS_MDL_BUTTON.Text = "Mdl Vwr | 0 Processes"
 
         End If
+        For Each p As Process In MODVWR_ED_1 : p.Dispose() : Next
+        For Each p As Process In MODVWR_ED_2 : p.Dispose() : Next
 
         HOME_APP_STATUS.Text = "APP STATUS: IDLE"
 
