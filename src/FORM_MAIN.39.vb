@@ -23,6 +23,9 @@ Partial Public Class FORM_MAIN
         Dim UPDPROCEDARRAY() As Process = Process.GetProcessesByName("ED_Updater")
         Dim UPDPROCMACARRAY() As Process = Process.GetProcessesByName("MAC_Updater")
         Dim PROCCOUNT As Integer = UPDPROCDCSARRAY.Count + UPDPROCEDARRAY.Count + UPDPROCMACARRAY.Count
+        For Each p As Process In UPDPROCDCSARRAY : p.Dispose() : Next
+        For Each p As Process In UPDPROCEDARRAY : p.Dispose() : Next
+        For Each p As Process In UPDPROCMACARRAY : p.Dispose() : Next
 
         ' The updater, repair, update-all and custom-install timers share these counters. Each of
         ' them that is running adds one second per tick to the same total.
@@ -155,6 +158,9 @@ Partial Public Class FORM_MAIN
         Dim UPDPROCEDARRAY() As Process = Process.GetProcessesByName("ED_Updater")
         Dim UPDPROCMACARRAY() As Process = Process.GetProcessesByName("MAC_Updater")
         Dim PROCCOUNT As Integer = UPDPROCDCSARRAY.Count + UPDPROCEDARRAY.Count + UPDPROCMACARRAY.Count
+        For Each p As Process In UPDPROCDCSARRAY : p.Dispose() : Next
+        For Each p As Process In UPDPROCEDARRAY : p.Dispose() : Next
+        For Each p As Process In UPDPROCMACARRAY : p.Dispose() : Next
 
         sec_upd += 1
         If sec_upd = 60 Then
@@ -254,6 +260,9 @@ Partial Public Class FORM_MAIN
         Dim UPDPROCEDARRAY() As Process = Process.GetProcessesByName("ED_Updater")
         Dim UPDPROCMACARRAY() As Process = Process.GetProcessesByName("MAC_Updater")
         Dim PROCCOUNT As Integer = UPDPROCDCSARRAY.Count + UPDPROCEDARRAY.Count + UPDPROCMACARRAY.Count
+        For Each p As Process In UPDPROCDCSARRAY : p.Dispose() : Next
+        For Each p As Process In UPDPROCEDARRAY : p.Dispose() : Next
+        For Each p As Process In UPDPROCMACARRAY : p.Dispose() : Next
 
         sec_upd += 1
         If sec_upd = 60 Then
@@ -338,6 +347,9 @@ Partial Public Class FORM_MAIN
         Dim UPDPROCCUSTOMARRAY() As Process = Process.GetProcessesByName("MAC_updater")
         Dim UPDPROCEDARRAY() As Process = Process.GetProcessesByName("ED_updater")
         Dim PROCCOUNT As Integer = UPDPROCDCSARRAY.Count + UPDPROCCUSTOMARRAY.Count + UPDPROCEDARRAY.Count
+        For Each p As Process In UPDPROCDCSARRAY : p.Dispose() : Next
+        For Each p As Process In UPDPROCCUSTOMARRAY : p.Dispose() : Next
+        For Each p As Process In UPDPROCEDARRAY : p.Dispose() : Next
 
         sec_upd += 1
         If sec_upd = 60 Then
@@ -413,6 +425,8 @@ Partial Public Class FORM_MAIN
         Dim MDLPROCARRAY() As Process = Process.GetProcessesByName("ModelViewer")
         Dim MDL2PROCARRAY() As Process = Process.GetProcessesByName("ModelViewer2")
         Dim PROCCOUNT As Integer = MDLPROCARRAY.Count + MDL2PROCARRAY.Count
+        For Each p As Process In MDLPROCARRAY : p.Dispose() : Next
+        For Each p As Process In MDL2PROCARRAY : p.Dispose() : Next
 
         sec_mv += 1
         If sec_mv = 60 Then
