@@ -147,6 +147,19 @@ Public Class AppsSettingsTests
     End Sub
 
     <Test>
+    Public Sub AStoredDelayThatIsNotAWholeNumberStillLaunchesTheOrder()
+        Dim install = NewInstall()
+        Dim main = StartWithSlot1(install, Sub()
+                                               Settings()("APP_SETTING_EXTERNAL_APPS_ORDER_SLOT01") = "SIMULATOR"
+                                               Settings()("APP_SETTING_EXTERNAL_APPS_DELAY") = "1.5"
+                                               Settings()("EXT_APP_LAUNCH") = "True"
+                                           End Sub)
+        Click(main.HOME_LAUNCH)
+        CollectionAssert.Contains(Names(StandInLines(install.Install, "DCS.exe", 20)), "DCS.exe")
+        StringAssert.Contains("Launching App in Slot 1", LogText(main))
+    End Sub
+
+    <Test>
     Public Sub TheTacview32BitItemChoosesTheExecutableLaunched()
         Dim install = NewInstall()
         AppIn(install, "Tacview.exe")
