@@ -280,11 +280,14 @@ Public Class ServerAndToolsTests
         Dim copies = Directory.GetDirectories(backupFolder, "Tracks_*")
         Assert.AreEqual(1, copies.Length, LogText(main))
         Assert.AreEqual("stand-in content of Tracks" & vbLf, File.ReadAllText(Path.Combine(copies(0), "stand-in.txt")))
+        ' The elapsed-time timer the backup started stops with it.
+        Assert.IsFalse(OnUi(Function() main.MASTER_SCAN_TIMER.Enabled))
 
         CallOn(main, "SG_TRACKS_DEL_Click", main.BUILD_MANAGEMENT_MENU_TRACKS_DELETE, EventArgs.Empty)
         Assert.IsTrue(WaitFor(Function() Not main.T6.IsAlive, 30))
         Assert.IsFalse(Directory.Exists(SgFile("Tracks")), LogText(main))
         Assert.IsTrue(Directory.Exists(SgFile("Config")))
+        Assert.IsFalse(OnUi(Function() main.MASTER_SCAN_TIMER.Enabled))
     End Sub
 
     <Test>
