@@ -136,41 +136,41 @@ Partial Public Class Form_Main
         ' Nothing is moved unless a Default copy is stored.
         If My.Computer.FileSystem.FileExists(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua") Then
             ' For a preset folder without Options.lua, the live Options.lua is parked there first.
-            ' Then Default is moved into place. This order matters: MoveFile does not overwrite,
-            ' so Default cannot move into \Config while the live file is still there.
+            ' Then Default is copied into place. This order matters: neither call overwrites,
+            ' so Default cannot go into \Config while the live file is still there.
             If Not My.Computer.FileSystem.FileExists(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset01\Options.lua") _
                 Then
                 My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options.lua",
                                                 SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset01\Options.lua")
-                My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
+                My.Computer.FileSystem.CopyFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
                                                 SELECTED_SCAN_SGPATH & "\Config\Options.lua")
             End If
             If Not My.Computer.FileSystem.FileExists(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset02\Options.lua") _
                 Then
                 My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options.lua",
                                                 SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset02\Options.lua")
-                My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
+                My.Computer.FileSystem.CopyFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
                                                 SELECTED_SCAN_SGPATH & "\Config\Options.lua")
             End If
             If Not My.Computer.FileSystem.FileExists(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset03\Options.lua") _
                 Then
                 My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options.lua",
                                                 SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset03\Options.lua")
-                My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
+                My.Computer.FileSystem.CopyFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
                                                 SELECTED_SCAN_SGPATH & "\Config\Options.lua")
             End If
             If Not My.Computer.FileSystem.FileExists(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset04\Options.lua") _
                 Then
                 My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options.lua",
                                                 SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Preset04\Options.lua")
-                My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
+                My.Computer.FileSystem.CopyFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
                                                 SELECTED_SCAN_SGPATH & "\Config\Options.lua")
             End If
             If Not My.Computer.FileSystem.FileExists(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\PresetVR\Options.lua") _
                 Then
                 My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options.lua",
                                                 SELECTED_SCAN_SGPATH & "\Config\Options\Presets\PresetVR\Options.lua")
-                My.Computer.FileSystem.MoveFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
+                My.Computer.FileSystem.CopyFile(SELECTED_SCAN_SGPATH & "\Config\Options\Presets\Default\Options.lua",
                                                 SELECTED_SCAN_SGPATH & "\Config\Options.lua")
             End If
         End If
