@@ -14,6 +14,7 @@ Public Class Splash_Form
         ' At 144 DPI this gives 96/144 = 0.67, so a 10.75 point label drops to Floor(7.2) = 7
         ' points.
         Dim DPIFACTOR As Double = Math.Round((96 / CDbl(graphicDPI.DpiX.ToString)), 2)
+        graphicDPI.Dispose()
 
         If DPIFACTOR < 1 Then
             BackgroundImageLayout = ImageLayout.Center
