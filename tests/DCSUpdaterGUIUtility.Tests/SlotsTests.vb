@@ -313,6 +313,26 @@ Public Class SlotsTests
     End Sub
 
     <Test>
+    Public Sub ARightClickOnAMiniWindowSlotShowsThatSlotsParametersAndAutoProfile()
+        Try
+            Dim main = Start(Sub()
+                                 Settings()("APP_SETTING_ADVANCED_LAUNCH_SLOT01_PARAMS") = "--slot-one"
+                                 Settings()("APP_SETTING_ADVANCED_LAUNCH_SLOT02_PARAMS") = "--slot-two"
+                                 Settings()("SLOT02_AUTO_SG") = "True"
+                             End Sub)
+            CallOn(Mini(), "Button_MINI_SLOT2_Click", Mini().MINI_HOME_SLOT2_BUTON, Mouse(MouseButtons.Right))
+            OnUi(Sub() main.MASTER_BUILD_MENU.Hide())
+            Assert.AreEqual("--slot-two", OnUi(Function() main.MASTER_BUILD_MENU_LAUNCH_PARAMETERS_VALUE.Text))
+            Assert.IsTrue(OnUi(Function() main.MASTER_BUILD_MENU_PROFILE_PATH_AUTO.Checked))
+            Assert.AreEqual("--slot-one", GetValue(main, "SLOT01_PARAMS"))
+        Finally
+            Settings()("APP_SETTING_ADVANCED_LAUNCH_SLOT01_PARAMS") = ""
+            Settings()("APP_SETTING_ADVANCED_LAUNCH_SLOT02_PARAMS") = ""
+            Settings()("SLOT02_AUTO_SG") = "False"
+        End Try
+    End Sub
+
+    <Test>
     Public Sub TheBuildMenuItemOfSlot12SelectsSlot12()
         Try
             Dim main = Start(Sub()
