@@ -158,7 +158,7 @@ Partial Public Class FORM_MAIN
             ' puts the default name back.
             EXTERNAL_APPS_CUS_01_APPNAME = InputBox("Enter a App Name for Slot #1", "Custom App #1 Name", "Custom App #1")
         Else
-            EXTERNAL_APPS_CUS_01_APPNAME = InputBox("Enter a App Name For Slot #1", "Custom App #1 Name", EXTERNAL_APPS_CUS_01_APPNAME)
+            EXTERNAL_APPS_CUS_01_APPNAME = PATH_OR_CURRENT(InputBox("Enter a App Name For Slot #1", "Custom App #1 Name", EXTERNAL_APPS_CUS_01_APPNAME), EXTERNAL_APPS_CUS_01_APPNAME)
         End If
         'Check If App Name Was Assigned Value. If Not Default to Custom App #1
         If EXTERNAL_APPS_CUS_01_APPNAME = "" Then EXTERNAL_APPS_CUS_01_APPNAME = "Custom App #1"
@@ -350,7 +350,7 @@ Partial Public Class FORM_MAIN
             ' below.
             EXTERNAL_APPS_CUS_02_APPNAME = InputBox("Enter a App Name for Slot #2", "Custom App #2 Name", "Custom App #2")
         Else
-            EXTERNAL_APPS_CUS_02_APPNAME = InputBox("Enter a App Name for Slot #2", "Custom App #2 Name", EXTERNAL_APPS_CUS_02_APPNAME)
+            EXTERNAL_APPS_CUS_02_APPNAME = PATH_OR_CURRENT(InputBox("Enter a App Name for Slot #2", "Custom App #2 Name", EXTERNAL_APPS_CUS_02_APPNAME), EXTERNAL_APPS_CUS_02_APPNAME)
         End If
         'Check If App Name Was Assigned Value. If Not Default to Custom App #2
         If EXTERNAL_APPS_CUS_02_APPNAME = "" Then EXTERNAL_APPS_CUS_02_APPNAME = "Custom App #2"
