@@ -210,7 +210,7 @@ Partial Public Class FORM_MAIN
         If EXTERNAL_APPS_CUS_03_APPNAME = "Custom App #3" Then
             EXTERNAL_APPS_CUS_03_APPNAME = InputBox("Enter a App Name for Slot #3", "Custom App #3 Name", "Custom App #3")
         Else
-            EXTERNAL_APPS_CUS_03_APPNAME = InputBox("Enter a App Name For Slot #3", "Custom App #3 Name", EXTERNAL_APPS_CUS_03_APPNAME)
+            EXTERNAL_APPS_CUS_03_APPNAME = PATH_OR_CURRENT(InputBox("Enter a App Name For Slot #3", "Custom App #3 Name", EXTERNAL_APPS_CUS_03_APPNAME), EXTERNAL_APPS_CUS_03_APPNAME)
         End If
         If (EXTERNAL_APPS_CUS_03_APPNAME = "") Then
             EXTERNAL_APPS_CUS_03_APPNAME = "Custom App #3"
@@ -312,7 +312,7 @@ Partial Public Class FORM_MAIN
         If EXTERNAL_APPS_CUS_04_APPNAME = "Custom App #4" Then
             EXTERNAL_APPS_CUS_04_APPNAME = InputBox("Enter a App Name for Slot #4", "Custom App #4 Name", "Custom App #4")
         Else
-            EXTERNAL_APPS_CUS_04_APPNAME = InputBox("Enter a App Name For Slot #4", "Custom App #4 Name", EXTERNAL_APPS_CUS_04_APPNAME)
+            EXTERNAL_APPS_CUS_04_APPNAME = PATH_OR_CURRENT(InputBox("Enter a App Name For Slot #4", "Custom App #4 Name", EXTERNAL_APPS_CUS_04_APPNAME), EXTERNAL_APPS_CUS_04_APPNAME)
         End If
         If (EXTERNAL_APPS_CUS_04_APPNAME = "") Then
             EXTERNAL_APPS_CUS_04_APPNAME = "Custom App #4"
