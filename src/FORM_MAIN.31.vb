@@ -179,10 +179,11 @@ Partial Public Class FORM_MAIN
         If EXTERNAL_APPS_CUS_05_APPNAME = "Custom App #5" Then
             EXTERNAL_APPS_CUS_05_APPNAME = InputBox("Enter a App Name for Slot #5", "Custom App #5 Name", "Custom App #5")
         Else
-            EXTERNAL_APPS_CUS_05_APPNAME = InputBox("Enter a App Name For Slot #5", "Custom App #5 Name", EXTERNAL_APPS_CUS_05_APPNAME)
+            EXTERNAL_APPS_CUS_05_APPNAME = PATH_OR_CURRENT(InputBox("Enter a App Name For Slot #5", "Custom App #5 Name", EXTERNAL_APPS_CUS_05_APPNAME), EXTERNAL_APPS_CUS_05_APPNAME)
         End If
 
-        ' Cancelling the prompt returns an empty string, which falls back to "Custom App #5" here.
+        ' Cancelling the prompt for the default name returns an empty string, which falls back to
+        ' "Custom App #5" here; a name of the user's own is kept above.
         If EXTERNAL_APPS_CUS_05_APPNAME = "" Then
             EXTERNAL_APPS_CUS_05_APPNAME = "Custom App #5"
         End If
