@@ -109,8 +109,9 @@ Partial Public Class FORM_MAIN
         If FILE_DIALOG_MAIN.ShowDialog = DialogResult.OK Then
             EXTERNAL_APPS_OpenComposite_USERPATH = FILE_DIALOG_MAIN.FileName
             ' Keeps only the folder and its trailing separator, so the check and launch can append
-            ' the launcher name. For example, "D:\OC\OpenComposite.exe" becomes "D:\OC\".
-            EXTERNAL_APPS_OpenComposite_USERPATH = EXTERNAL_APPS_OpenComposite_USERPATH.Replace("OpenComposite.exe", "")
+            ' the launcher name. For example, "D:\OC\OpenComposite.exe" becomes "D:\OC\", whatever the
+            ' letter case of the chosen file's name.
+            EXTERNAL_APPS_OpenComposite_USERPATH = Path.GetDirectoryName(EXTERNAL_APPS_OpenComposite_USERPATH) & "\"
             EXTERNAL_APPS_OPENCOMPOSITE_CHECK()
         End If
         ' Both browse handlers share this dialog, so its name and filter are reset after every
