@@ -456,6 +456,14 @@ Public Class AppsSettingsTests
         CollectionAssert.Contains(Names(StandInLines(install.Install, "ts3client_win32.exe", 20)), "ts3client_win32.exe")
     End Sub
 
+    <Test>
+    Public Sub CancelInTheRenamePromptKeepsACustomAppsOwnName()
+        Dim main = StartWith(Sub() Settings()("CUS_01_NAME") = "Flight Notes")
+        AnswerInputBox("", "Cancel")
+        Click(main.EXTERNAL_APPS_MENU_CUS01_RENAME)
+        Assert.AreEqual("Flight Notes", GetValue(main, "EXTERNAL_APPS_CUS_01_APPNAME"))
+    End Sub
+
     '==================================================================================== helpers
 
     ''' <summary>The mini window (FORM_MINI's default instance).</summary>
