@@ -61,6 +61,7 @@ Partial Public Class FORM_MAIN
             Else
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "OpenXR Software Not Installed")
                 EXTERNAL_APPS_OpenXRTOOLKITDETECTED = False
+                EXTERNAL_APPS_OPENXRTOOLKIT_PATH = ""
                 EXTERNAL_APPS_MENU_OPENXR.Tag = "Eligible"
                 ' The launch button is hidden and disabled whenever the file is missing, so it
                 ' cannot start a path that does not exist.
