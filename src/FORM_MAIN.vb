@@ -30,10 +30,13 @@ Partial Public Class FORM_MAIN
             ' ONE ROW COMES BACK PER PROCESSOR SOCKET. THE LOOP KEEPS THE FIRST NON EMPTY VALUE
             ' AND STOPS, SO ON A MULTI SOCKET BOARD ONLY THE FIRST SOCKET IS COUNTED.
             Dim c_count As New ManagementObjectSearcher("SELECT NumberOfCores FROM Win32_Processor")
-            For Each obj As ManagementObject In c_count.Get()
+            Dim c_count_rows As ManagementObjectCollection = c_count.Get()
+            For Each obj As ManagementObject In c_count_rows
                 SYS_HARDWARE_CPU_LOGICAL_CORES = obj.GetPropertyValue("NumberOfCores").ToString()
                 If String.IsNullOrEmpty(SYS_HARDWARE_CPU_LOGICAL_CORES) = False Then Exit For
             Next
+            c_count_rows.Dispose()
+            c_count.Dispose()
         Catch ex As ManagementException
             ' CUR_DATE, TIME AND CAT_SCN ARE JOINED WITH NO SEPARATOR, AND ANY OF THEM LEFT AS
             ' Nothing ADDS AN EMPTY STRING.
@@ -48,10 +51,13 @@ Partial Public Class FORM_MAIN
         Try
             ' CurrentClockSpeed IS IN MHZ, SO A VALUE OF 3600 MEANS 3.6 GHZ.
             Dim c_name As New ManagementObjectSearcher("SELECT CurrentClockSpeed FROM Win32_Processor")
-            For Each obj As ManagementObject In c_name.Get()
+            Dim c_name_rows As ManagementObjectCollection = c_name.Get()
+            For Each obj As ManagementObject In c_name_rows
                 SYS_HARDWARE_CPU_SPEED = obj.GetPropertyValue("CurrentClockSpeed").ToString()
                 If String.IsNullOrEmpty(SYS_HARDWARE_CPU_SPEED) = False Then Exit For
             Next
+            c_name_rows.Dispose()
+            c_name.Dispose()
         Catch ex As ManagementException
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Unable to Detect CPU Frequency")
         End Try
@@ -61,10 +67,13 @@ Partial Public Class FORM_MAIN
     Private Function GET_CPU_MAX_SPEED() As String
         Try
             Dim c_name As New ManagementObjectSearcher("SELECT MaxClockSpeed FROM Win32_Processor")
-            For Each obj As ManagementObject In c_name.Get()
+            Dim c_name_rows As ManagementObjectCollection = c_name.Get()
+            For Each obj As ManagementObject In c_name_rows
                 SYS_HARDWARE_CPU_MAX_SPEED = obj.GetPropertyValue("MaxClockSpeed").ToString()
                 If String.IsNullOrEmpty(SYS_HARDWARE_CPU_MAX_SPEED) = False Then Exit For
             Next
+            c_name_rows.Dispose()
+            c_name.Dispose()
         Catch ex As ManagementException
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Unable to Detect CPU Max Frequency")
         End Try
@@ -78,10 +87,13 @@ Partial Public Class FORM_MAIN
             ' IN WMI ORDER, WHICH MAY BE THE SAME CARD THAT THE VideoController2 OR
             ' VideoController3 LOOKUPS FIND.
             Dim g_name As New ManagementObjectSearcher("SELECT Name FROM Win32_VideoController")
-            For Each obj As ManagementObject In g_name.Get()
+            Dim g_name_rows As ManagementObjectCollection = g_name.Get()
+            For Each obj As ManagementObject In g_name_rows
                 SYS_HARDWARE_GPU00_NAME = obj.GetPropertyValue("Name").ToString()
                 If String.IsNullOrEmpty(SYS_HARDWARE_GPU00_NAME) = False Then Exit For
             Next
+            g_name_rows.Dispose()
+            g_name.Dispose()
         Catch ex As ManagementException
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Unable to Detect GPU_01 Name")
         End Try
@@ -92,10 +104,13 @@ Partial Public Class FORM_MAIN
             ' IF NO ADAPTER HAS THIS DEVICEID, THE LOOP NEVER RUNS AND THE FIELD STAYS Nothing ON
             ' THE FIRST CALL. NO LOG LINE IS WRITTEN FOR THAT CASE.
             Dim g_name As New ManagementObjectSearcher("SELECT Name FROM Win32_VideoController where deviceid = 'videocontroller2'")
-            For Each obj As ManagementObject In g_name.Get()
+            Dim g_name_rows As ManagementObjectCollection = g_name.Get()
+            For Each obj As ManagementObject In g_name_rows
                 SYS_HARDWARE_GPU01_NAME = obj.GetPropertyValue("Name").ToString()
                 If String.IsNullOrEmpty(SYS_HARDWARE_GPU01_NAME) = False Then Exit For
             Next
+            g_name_rows.Dispose()
+            g_name.Dispose()
         Catch ex As ManagementException
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Unable to Detect GPU_02 Name")
         End Try
@@ -104,10 +119,13 @@ Partial Public Class FORM_MAIN
     Private Function GET_GPU02_NAME() As String
         Try
             Dim g_name As New ManagementObjectSearcher("SELECT Name FROM Win32_VideoController where deviceid = 'videocontroller3'")
-            For Each obj As ManagementObject In g_name.Get()
+            Dim g_name_rows As ManagementObjectCollection = g_name.Get()
+            For Each obj As ManagementObject In g_name_rows
                 SYS_HARDWARE_GPU02_NAME = obj.GetPropertyValue("Name").ToString()
                 If String.IsNullOrEmpty(SYS_HARDWARE_GPU02_NAME) = False Then Exit For
             Next
+            g_name_rows.Dispose()
+            g_name.Dispose()
         Catch ex As ManagementException
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Unable to Detect GPU_03 Name")
         End Try
@@ -119,10 +137,13 @@ Partial Public Class FORM_MAIN
             ' SO IT MAY COME FROM A DIFFERENT ADAPTER THAN GPU00_NAME IF THE ORDER OR THE EMPTY
             ' VALUES DIFFER.
             Dim g_vender As New ManagementObjectSearcher("SELECT AdapterCompatibility FROM Win32_VideoController")
-            For Each obj As ManagementObject In g_vender.Get()
+            Dim g_vender_rows As ManagementObjectCollection = g_vender.Get()
+            For Each obj As ManagementObject In g_vender_rows
                 SYS_HARDWARE_GPU00_VENDER = Convert.ToString(obj.GetPropertyValue("AdapterCompatibility"))
                 If String.IsNullOrEmpty(SYS_HARDWARE_GPU00_VENDER) = False Then Exit For
             Next
+            g_vender_rows.Dispose()
+            g_vender.Dispose()
         Catch ex As ManagementException
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Unable to Detect GPU_01 Vendor")
         End Try
@@ -131,10 +152,13 @@ Partial Public Class FORM_MAIN
     Private Function GET_GPU01_MFG() As String
         Try
             Dim g_vender As New ManagementObjectSearcher("SELECT AdapterCompatibility FROM Win32_VideoController where deviceid = 'videocontroller2'")
-            For Each obj As ManagementObject In g_vender.Get()
+            Dim g_vender_rows As ManagementObjectCollection = g_vender.Get()
+            For Each obj As ManagementObject In g_vender_rows
                 SYS_HARDWARE_GPU01_VENDER = Convert.ToString(obj.GetPropertyValue("AdapterCompatibility"))
                 If String.IsNullOrEmpty(SYS_HARDWARE_GPU01_VENDER) = False Then Exit For
             Next
+            g_vender_rows.Dispose()
+            g_vender.Dispose()
         Catch ex As ManagementException
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Unable to Detect GPU_02 Vendor")
         End Try
@@ -143,10 +167,13 @@ Partial Public Class FORM_MAIN
     Private Function GET_GPU02_MFG() As String
         Try
             Dim g_vender As New ManagementObjectSearcher("SELECT AdapterCompatibility FROM Win32_VideoController where deviceid = 'videocontroller3'")
-            For Each obj As ManagementObject In g_vender.Get()
+            Dim g_vender_rows As ManagementObjectCollection = g_vender.Get()
+            For Each obj As ManagementObject In g_vender_rows
                 SYS_HARDWARE_GPU02_VENDER = Convert.ToString(obj.GetPropertyValue("AdapterCompatibility"))
                 If String.IsNullOrEmpty(SYS_HARDWARE_GPU02_VENDER) = False Then Exit For
             Next
+            g_vender_rows.Dispose()
+            g_vender.Dispose()
         Catch ex As ManagementException
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Unable to Detect GPU_03 Vendor")
         End Try
