@@ -178,9 +178,11 @@ Partial Public Class FORM_MAIN
                 HOME_TS_LAUNCH.Enabled = True
                 HOME_TS_LAUNCH.Visible = True
                 HOME_TS_LAUNCH.BackgroundImage = Nothing
+                If HOME_TS_LAUNCH.Image IsNot Nothing Then HOME_TS_LAUNCH.Image.Dispose()
                 HOME_TS_LAUNCH.Image = EXTERNAL_APPS_TEAMSPEAKLAUNCHICONCODE.ToBitmap()
                 HOME_TS_LAUNCH.Text = "Teamspeak"
                 EXTERNAL_APPS_MENU_TEAMSPEAK_BROWSE.ToolTipText = "Current Program Directory: " & EXTERNAL_APPS_TEAMSPEAK_PATH & EXTERNAL_APPS_TEAMSPEAK_LAUNCHER
+                If EXTERNAL_APPS_MENU_TEAMSPEAK.Image IsNot Nothing Then EXTERNAL_APPS_MENU_TEAMSPEAK.Image.Dispose()
                 EXTERNAL_APPS_MENU_TEAMSPEAK.Image = EXTERNAL_APPS_TEAMSPEAKLAUNCHICONCODE.ToBitmap()
                 EXTERNAL_APPS_TEAMSPEAKLAUNCHICONCODE.Dispose()
             Else
@@ -198,6 +200,7 @@ Partial Public Class FORM_MAIN
                     HOME_TS_LAUNCH.Enabled = True
                     HOME_TS_LAUNCH.Visible = True
                     HOME_TS_LAUNCH.BackgroundImage = Nothing
+                    If HOME_TS_LAUNCH.Image IsNot Nothing Then HOME_TS_LAUNCH.Image.Dispose()
                     HOME_TS_LAUNCH.Image = EXTERNAL_APPS_TEAMSPEAKLAUNCHICONCODE.ToBitmap()
                     EXTERNAL_APPS_TEAMSPEAKLAUNCHICONCODE.Dispose()
                     HOME_TS_LAUNCH.Text = "Teamspeak"
@@ -210,9 +213,11 @@ Partial Public Class FORM_MAIN
                     HOME_TS_LAUNCH.Enabled = False
                     HOME_TS_LAUNCH.Visible = False
                     HOME_TS_LAUNCH.BackgroundImage = Nothing
+                    If HOME_TS_LAUNCH.Image IsNot Nothing Then HOME_TS_LAUNCH.Image.Dispose()
                     HOME_TS_LAUNCH.Image = Nothing
                     HOME_TS_LAUNCH.Text = "Teamspeak"
                     EXTERNAL_APPS_MENU_TEAMSPEAK_BROWSE.ToolTipText = "Current Program Directory: Not Set"
+                    If EXTERNAL_APPS_MENU_TEAMSPEAK.Image IsNot Nothing Then EXTERNAL_APPS_MENU_TEAMSPEAK.Image.Dispose()
                     EXTERNAL_APPS_MENU_TEAMSPEAK.Image = Nothing
                 End If
             End If
