@@ -464,6 +464,22 @@ Public Class AppsSettingsTests
         Assert.AreEqual("Flight Notes", GetValue(main, "EXTERNAL_APPS_CUS_01_APPNAME"))
     End Sub
 
+    <Test>
+    Public Sub AToolkitPathClearedInTheMenuIsNotStartedWithTheSim()
+        Dim install = NewInstall()
+        Dim toolkit = AppIn(install, "companion.exe")
+        Dim main = StartWithSlot1(install, Sub()
+                                               Settings()("OpenXRTOOLKITUSERPATH") = toolkit
+                                               Settings()("APP_SETTING_EXTERNAL_APPS_ORDER_SLOT01") = "OPENXR"
+                                               Settings()("APP_SETTING_EXTERNAL_APPS_ORDER_SLOT02") = "SIMULATOR"
+                                               Settings()("APP_SETTING_EXTERNAL_APPS_DELAY") = "500"
+                                               Settings()("EXT_APP_LAUNCH") = "True"
+                                           End Sub)
+        Click(main.EXTERNAL_APPS_MENU_OPENXR_CLEAR)
+        Click(main.HOME_LAUNCH)
+        CollectionAssert.DoesNotContain(Names(StandInLines(install.Install, "DCS.exe", 20)), "companion.exe")
+    End Sub
+
     '==================================================================================== helpers
 
     ''' <summary>The mini window (FORM_MINI's default instance).</summary>
