@@ -124,10 +124,12 @@ Partial Public Class FORM_MAIN
         If sec_scan = 60 Then
             sec_scan = 0
             min_scan += 1
-        ElseIf min_scan = 60 Then
+        End If
+        If min_scan = 60 Then
             min_scan = 0
             hr_scan += 1
-        ElseIf hr_scan = 24 Then
+        End If
+        If hr_scan = 24 Then
             hr_scan = 0
             min_scan = 0
             sec_scan = 0
@@ -161,17 +163,21 @@ Partial Public Class FORM_MAIN
         Dim SimsRunning As Integer
         ' Either sim counts as running, and all instances of both are added together.
         SimsRunning = dSimRunning.Count + macSimRunning.Count
+        For Each p As Process In dSimRunning : p.Dispose() : Next
+        For Each p As Process In macSimRunning : p.Dispose() : Next
 
-        ' Only one carry happens per tick. A minute count that reaches 60 is carried on the next
-        ' tick that does not also roll the seconds. The same holds for hours into days.
+        ' A carry runs on through minutes, hours and days on the same tick, so the count never
+        ' shows 60 minutes or 24 hours.
         sec += 1
         If sec = 60 Then
             sec = 0
             min += 1
-        ElseIf min = 60 Then
+        End If
+        If min = 60 Then
             min = 0
             hr += 1
-        ElseIf hr = 24 Then
+        End If
+        If hr = 24 Then
             hr = 0
             min = 0
             sec = 0
@@ -294,15 +300,20 @@ Partial Public Class FORM_MAIN
         Dim dSrvRunning = Process.GetProcessesByName("DCS_server")
         Dim SimsRunning As Integer
         SimsRunning = dSimRunning.Count + macSimRunning.Count
+        For Each p As Process In dSimRunning : p.Dispose() : Next
+        For Each p As Process In macSimRunning : p.Dispose() : Next
+        For Each p As Process In dSrvRunning : p.Dispose() : Next
 
         serv_sec += 1
         If serv_sec = 60 Then
             serv_sec = 0
             serv_min += 1
-        ElseIf serv_min = 60 Then
+        End If
+        If serv_min = 60 Then
             serv_min = 0
             serv_hr += 1
-        ElseIf serv_hr = 24 Then
+        End If
+        If serv_hr = 24 Then
             serv_hr = 0
             serv_min = 0
             serv_sec = 0
@@ -322,6 +333,7 @@ Partial Public Class FORM_MAIN
                 HOME_ELAPSED_SIM_LABEL.Text = "Elapsed Time: " & String.Format("{0} hr : {1} min : {2} sec",
                                                                               serv_hr, serv_min, serv_sec)
             ElseIf SimsRunning > 0 Then
+                HOME_PROCESS_DCS_SERVER_BUTTON.Text = "SERVER | 1 Process"
                 If dSimRunning.Count > 0 Then
                     HOME_SIM_STATUS.Text = "SIM STATUS: DCS WORLD / SERVER RUNNING"
                     SYSTEM_TRAY_SIM_STATUS.Text = "SIM STATUS: DCS WORLD / SERVER RUNNING"
