@@ -33,20 +33,18 @@ Partial Public Class FORM_MAIN
         If sec_upd = 60 Then
             sec_upd = 0
             min_upd += 1
-        Else
-            If min_upd = 60 Then
-                min_upd = 0
-                hr_upd += 1
-            Else
-                If hr_upd = 24 Then
-                    hr_upd = 0
-                    min_upd = 0
-                    sec_upd = 0
-                    ' Days are counted only in day_upd. The elapsed labels do not show them, so a
-                    ' run past 24 hours shows 0 hr again.
-                    day_upd += 1
-                End If
-            End If
+        End If
+        If min_upd = 60 Then
+            min_upd = 0
+            hr_upd += 1
+        End If
+        If hr_upd = 24 Then
+            hr_upd = 0
+            min_upd = 0
+            sec_upd = 0
+            ' Days are counted only in day_upd. The elapsed labels do not show them, so a
+            ' run past 24 hours shows 0 hr again.
+            day_upd += 1
         End If
 
         ' Whatever interval the timer was started with, every tick after the first comes one
@@ -166,18 +164,16 @@ Partial Public Class FORM_MAIN
         If sec_upd = 60 Then
             sec_upd = 0
             min_upd += 1
-        Else
-            If min_upd = 60 Then
-                min_upd = 0
-                hr_upd += 1
-            Else
-                If hr_upd = 24 Then
-                    hr_upd = 0
-                    min_upd = 0
-                    sec_upd = 0
-                    day_upd += 1
-                End If
-            End If
+        End If
+        If min_upd = 60 Then
+            min_upd = 0
+            hr_upd += 1
+        End If
+        If hr_upd = 24 Then
+            hr_upd = 0
+            min_upd = 0
+            sec_upd = 0
+            day_upd += 1
         End If
 
         MASTER_RPR_TIMER.Interval = 1000
@@ -199,7 +195,7 @@ Partial Public Class FORM_MAIN
             HOME_ELAPSED_MODELVIEWER_LABEL.Visible = False
             HOME_ELAPSED_UPDATER_LABEL.Visible = True
             HOME_ELAPSED_UPDATER_LABEL.Text = "Elapsed Time: " + String.Format("{0} hr : {1} min : {2} sec", hr_upd, min_upd, sec_upd)
-            HOME_PROCESS_UPD_BUTTON.Text = "Updater | 1 Process"
+            HOME_PROCESS_UPD_BUTTON.Text = "Updater | 0 Processes"
         Else
             HOME_SIM_STATUS.Text = "SIM STATUS: IDLE"
             HOME_APP_STATUS.Text = "APP STATUS: IDLE"
@@ -252,7 +248,7 @@ Partial Public Class FORM_MAIN
 
     ''' <summary>
     ''' Times an update of all builds. The run ends on SCHEDULED_UPDATER_ALL_STATUS, not on the
-    ''' process count. PROCCOUNT here only changes the button text for 2 or more processes.
+    ''' process count. PROCCOUNT here only changes the button text.
     ''' </summary>
     Private Sub MASTER_UPDATE_ALL_TIMER_Tick(sender As Object, e As EventArgs) Handles MASTER_UPDATE_ALL_TIMER.Tick
 
@@ -268,18 +264,16 @@ Partial Public Class FORM_MAIN
         If sec_upd = 60 Then
             sec_upd = 0
             min_upd += 1
-        Else
-            If min_upd = 60 Then
-                min_upd = 0
-                hr_upd += 1
-            Else
-                If hr_upd = 24 Then
-                    hr_upd = 0
-                    min_upd = 0
-                    sec_upd = 0
-                    day_upd += 1
-                End If
-            End If
+        End If
+        If min_upd = 60 Then
+            min_upd = 0
+            hr_upd += 1
+        End If
+        If hr_upd = 24 Then
+            hr_upd = 0
+            min_upd = 0
+            sec_upd = 0
+            day_upd += 1
         End If
 
         MASTER_UPDATE_ALL_TIMER.Interval = 1000
@@ -292,7 +286,7 @@ Partial Public Class FORM_MAIN
             HOME_ELAPSED_UPDATER_LABEL.Visible = True
             HOME_ELAPSED_UPDATER_LABEL.Text = "Elapsed Time: " + String.Format("{0} hr : {1} min : {2} sec", hr_upd, min_upd, sec_upd)
             HOME_ELAPSED_APP.Text = "Elapsed Time: " + String.Format("{0} hr : {1} min : {2} sec", hr_upd, min_upd, sec_upd)
-            HOME_PROCESS_UPD_BUTTON.Text = "Updater | 1 Process"
+            HOME_PROCESS_UPD_BUTTON.Text = If(PROCCOUNT = 0, "Updater | 0 Processes", "Updater | 1 Process")
         ElseIf SCHEDULED_UPDATER_ALL_STATUS = False Then
             CHECK_SIM_UPDATER_PROCESSES()
             HOME_SIM_STATUS.Text = "SIM STATUS: IDLE"
@@ -355,18 +349,16 @@ Partial Public Class FORM_MAIN
         If sec_upd = 60 Then
             sec_upd = 0
             min_upd += 1
-        Else
-            If min_upd = 60 Then
-                min_upd = 0
-                hr_upd += 1
-            Else
-                If hr_upd = 24 Then
-                    hr_upd = 0
-                    min_upd = 0
-                    sec_upd = 0
-                    day_upd += 1
-                End If
-            End If
+        End If
+        If min_upd = 60 Then
+            min_upd = 0
+            hr_upd += 1
+        End If
+        If hr_upd = 24 Then
+            hr_upd = 0
+            min_upd = 0
+            sec_upd = 0
+            day_upd += 1
         End If
 
         MASTER_CUST_INSTALL_TIMER.Interval = 1000
@@ -379,7 +371,7 @@ Partial Public Class FORM_MAIN
             HOME_ELAPSED_MODELVIEWER_LABEL.Visible = False
             HOME_ELAPSED_UPDATER_LABEL.Visible = True
             HOME_ELAPSED_UPDATER_LABEL.Text = "Elapsed Time: " + String.Format("{0} hr : {1} min : {2} sec", hr_upd, min_upd, sec_upd)
-            HOME_PROCESS_UPD_BUTTON.Text = "Updater | 1 Process"
+            HOME_PROCESS_UPD_BUTTON.Text = If(PROCCOUNT = 0, "Updater | 0 Processes", "Updater | 1 Process")
         Else
             HOME_SIM_STATUS.Text = "SIM STATUS: IDLE"
             HOME_APP_STATUS.Text = "APP STATUS: IDLE"
@@ -432,18 +424,16 @@ Partial Public Class FORM_MAIN
         If sec_mv = 60 Then
             sec_mv = 0
             min_mv += 1
-        Else
-            If min_mv = 60 Then
-                min_mv = 0
-                hr_mv += 1
-            Else
-                If hr_mv = 24 Then
-                    hr_mv = 0
-                    min_mv = 0
-                    sec_mv = 0
-                    day_mv += 1
-                End If
-            End If
+        End If
+        If min_mv = 60 Then
+            min_mv = 0
+            hr_mv += 1
+        End If
+        If hr_mv = 24 Then
+            hr_mv = 0
+            min_mv = 0
+            sec_mv = 0
+            day_mv += 1
         End If
 
         MASTER_MDL_TIMER.Interval = 1000
