@@ -63,6 +63,28 @@ Public Class ServerAndToolsTests
     End Sub
 
     <Test>
+    Public Sub AServerBesideARunningSimCountsAsOneServerProcess()
+        Dim main = StartOnSlot1()
+        ' Processes named as the sim's and the server's.
+        Dim dir = Path.Combine(Path.GetTempPath(), "srv-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(dir)
+        File.Copy("/bin/sleep", Path.Combine(dir, "DCS"))
+        File.Copy("/bin/sleep", Path.Combine(dir, "DCS_server"))
+        Using sim = Process.Start(New ProcessStartInfo(Path.Combine(dir, "DCS"), "60") With {.UseShellExecute = False}),
+              server = Process.Start(New ProcessStartInfo(Path.Combine(dir, "DCS_server"), "60") With {.UseShellExecute = False})
+            Try
+                Assert.IsTrue(WaitFor(Function() Process.GetProcessesByName("DCS").Length > 0 AndAlso Process.GetProcessesByName("DCS_server").Length > 0, 10))
+                CallOn(main, "MASTER_SRV_TIMER_Tick", main.MASTER_SRV_TIMER, EventArgs.Empty)
+                Assert.AreEqual("SIM STATUS: DCS WORLD / SERVER RUNNING", OnUi(Function() main.HOME_SIM_STATUS.Text))
+                Assert.AreEqual("SERVER | 1 Process", OnUi(Function() main.HOME_PROCESS_DCS_SERVER_BUTTON.Text))
+            Finally
+                sim.Kill()
+                server.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Test>
     Public Sub TheBuildMenuStartsTheServerOfItsSlot()
         ' The build menu's launch probes <install>\bin itself and starts the file it found there.
         Dim main = StartOnSlot1()

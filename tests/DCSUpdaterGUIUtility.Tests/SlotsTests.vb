@@ -252,6 +252,20 @@ Public Class SlotsTests
     End Sub
 
     <Test>
+    Public Sub ASimClosingAsItsMinutesReachSixtyLogsAWholeHour()
+        Dim main = StartWithSlots()
+        ' The sim timer one tick before the hour; with no DCS process this tick ends the session.
+        OnUi(Sub()
+                 main.hr = 0
+                 main.min = 59
+                 main.sec = 59
+             End Sub)
+        CallOn(main, "MASTER_SIM_TIMER_Tick", main.MASTER_SIM_TIMER, EventArgs.Empty)
+        StringAssert.Contains("Duration 1 hr : 0 min : 0 sec", LogText(main))
+        Settle(main)
+    End Sub
+
+    <Test>
     Public Sub TheProcessPanelSeesTheLaunchedSimAndForceCloseEndsIt()
         Dim main = SelectSlot(StartWithSlots(), 1)
         Environment.SetEnvironmentVariable("STANDIN_SECONDS", "20")

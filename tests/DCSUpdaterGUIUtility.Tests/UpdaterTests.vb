@@ -218,6 +218,23 @@ Public Class UpdaterTests
     End Sub
 
     <Test>
+    Public Sub TheUpdaterCountShowsNoProcessWhileARepairOrUpdateAllRunsWithoutOne()
+        Dim main = StartWithSlots()
+        ' No updater process runs: the repair is in its shader clean, the update all between builds.
+        Dim recompile = GetValue(main, "RECOMPILE_STATUS")
+        Dim updateAll = GetValue(main, "SCHEDULED_UPDATER_ALL_STATUS")
+        SetValue(main, "RECOMPILE_STATUS", "RUNNING")
+        CallOn(main, "MASTER_RPR_TIMER_Tick", main.MASTER_RPR_TIMER, EventArgs.Empty)
+        Assert.AreEqual("Updater | 0 Processes", OnUi(Function() main.HOME_PROCESS_UPD_BUTTON.Text))
+        SetValue(main, "RECOMPILE_STATUS", recompile)
+        OnUi(Sub() main.HOME_PROCESS_UPD_BUTTON.Text = "")
+        SetValue(main, "SCHEDULED_UPDATER_ALL_STATUS", True)
+        CallOn(main, "MASTER_UPDATE_ALL_TIMER_Tick", main.MASTER_UPDATE_ALL_TIMER, EventArgs.Empty)
+        Assert.AreEqual("Updater | 0 Processes", OnUi(Function() main.HOME_PROCESS_UPD_BUTTON.Text))
+        SetValue(main, "SCHEDULED_UPDATER_ALL_STATUS", updateAll)
+    End Sub
+
+    <Test>
     Public Sub ALocalSourceIsWrittenForTheUpdater()
         Dim main = SelectSlot(StartWithSlots(), 2)
         ' Slot 2's local source is build 1.
