@@ -194,9 +194,9 @@ Partial Public Class FORM_MAIN
             EXTERNAL_APPS_CUS_01_WORKDIR = FOLDER_DIALOG_MAIN.SelectedPath
         Else
             ' A cancelled folder dialog falls back to typed entry; pressing OK here unchanged
-            ' or Cancel stores an empty string.
-            EXTERNAL_APPS_CUS_01_WORKDIR = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
-            If EXTERNAL_APPS_CUS_01_WORKDIR = "Not Configured" Then EXTERNAL_APPS_CUS_01_WORKDIR = ""
+            ' or Cancel keeps the current folder.
+            Dim NEW_WORKDIR As String = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            If NEW_WORKDIR <> "" And NEW_WORKDIR <> "Not Configured" Then EXTERNAL_APPS_CUS_01_WORKDIR = NEW_WORKDIR
         End If
         EXTERNAL_APPS_MENU_CUS01_WORKDIR.ToolTipText = "Current Working Directory: " & EXTERNAL_APPS_CUS_01_WORKDIR
     End Sub
