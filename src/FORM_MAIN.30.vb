@@ -35,12 +35,12 @@ Partial Public Class FORM_MAIN
 
     Public Sub EXTERNAL_APPS_Button_CUS_02_WORKDIR_Click(sender As Object, e As EventArgs) Handles EXTERNAL_APPS_MENU_CUS02_WORKDIR.Click
         ' If the folder dialog is cancelled, the typed entry is used instead. Cancelling that too,
-        ' or accepting the default "Not Configured" unchanged, stores an empty string.
+        ' or accepting the default "Not Configured" unchanged, keeps the current folder.
         If FOLDER_DIALOG_MAIN.ShowDialog = DialogResult.OK Then
             EXTERNAL_APPS_CUS_02_WORKDIR = FOLDER_DIALOG_MAIN.SelectedPath
         Else
-            EXTERNAL_APPS_CUS_02_WORKDIR = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
-            If EXTERNAL_APPS_CUS_02_WORKDIR = "Not Configured" Then EXTERNAL_APPS_CUS_02_WORKDIR = ""
+            Dim NEW_WORKDIR As String = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            If NEW_WORKDIR <> "" And NEW_WORKDIR <> "Not Configured" Then EXTERNAL_APPS_CUS_02_WORKDIR = NEW_WORKDIR
         End If
 
         EXTERNAL_APPS_MENU_CUS02_WORKDIR.ToolTipText = "Current Working Directory: " & EXTERNAL_APPS_CUS_02_WORKDIR
@@ -165,12 +165,12 @@ Partial Public Class FORM_MAIN
     End Sub
     Public Sub EXTERNAL_APPS_CUS_03_WORKDIR_Click(sender As Object, e As EventArgs) Handles EXTERNAL_APPS_MENU_CUS03_WORKDIR.Click
         ' If the folder dialog is cancelled, the typed entry is used instead. Cancelling that too,
-        ' or accepting the default "Not Configured" unchanged, stores an empty string.
+        ' or accepting the default "Not Configured" unchanged, keeps the current folder.
         If FOLDER_DIALOG_MAIN.ShowDialog = DialogResult.OK Then
             EXTERNAL_APPS_CUS_03_WORKDIR = FOLDER_DIALOG_MAIN.SelectedPath
         Else
-            EXTERNAL_APPS_CUS_03_WORKDIR = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
-            If EXTERNAL_APPS_CUS_03_WORKDIR = "Not Configured" Then EXTERNAL_APPS_CUS_03_WORKDIR = ""
+            Dim NEW_WORKDIR As String = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            If NEW_WORKDIR <> "" And NEW_WORKDIR <> "Not Configured" Then EXTERNAL_APPS_CUS_03_WORKDIR = NEW_WORKDIR
         End If
 
         EXTERNAL_APPS_MENU_CUS03_WORKDIR.ToolTipText = "Current Working Directory: " & EXTERNAL_APPS_CUS_03_WORKDIR
