@@ -34,10 +34,10 @@ Partial Public Class FORM_MAIN
             EXTERNAL_APPS_CUS_04_WORKDIR = FOLDER_DIALOG_MAIN.SelectedPath
         Else
             ' If the folder dialog is cancelled, a text prompt prefilled with "Not Configured"
-            ' opens instead. Cancelling that prompt returns an empty string, so the working folder
-            ' ends up empty.
-            EXTERNAL_APPS_CUS_04_WORKDIR = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
-            If EXTERNAL_APPS_CUS_04_WORKDIR = "Not Configured" Then EXTERNAL_APPS_CUS_04_WORKDIR = ""
+            ' opens instead. Cancelling that prompt, or accepting it unchanged, keeps the working
+            ' folder.
+            Dim NEW_WORKDIR As String = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            If NEW_WORKDIR <> "" And NEW_WORKDIR <> "Not Configured" Then EXTERNAL_APPS_CUS_04_WORKDIR = NEW_WORKDIR
         End If
         EXTERNAL_APPS_MENU_CUS04_WORKDIR.ToolTipText = "Current Working Directory: " & EXTERNAL_APPS_CUS_04_WORKDIR
     End Sub
@@ -212,8 +212,8 @@ Partial Public Class FORM_MAIN
         If FOLDER_DIALOG_MAIN.ShowDialog = DialogResult.OK Then
             EXTERNAL_APPS_CUS_05_WORKDIR = FOLDER_DIALOG_MAIN.SelectedPath
         Else
-            EXTERNAL_APPS_CUS_05_WORKDIR = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
-            If EXTERNAL_APPS_CUS_05_WORKDIR = "Not Configured" Then EXTERNAL_APPS_CUS_05_WORKDIR = ""
+            Dim NEW_WORKDIR As String = InputBox("Enter a New Working Path For the App", "New Working Path Alternate Entry", "Not Configured")
+            If NEW_WORKDIR <> "" And NEW_WORKDIR <> "Not Configured" Then EXTERNAL_APPS_CUS_05_WORKDIR = NEW_WORKDIR
         End If
         EXTERNAL_APPS_MENU_CUS05_WORKDIR.ToolTipText = "Current Working Directory: " & EXTERNAL_APPS_CUS_05_WORKDIR
     End Sub
