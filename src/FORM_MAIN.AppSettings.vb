@@ -9,7 +9,8 @@ Partial Public Class FORM_MAIN
     ''' Decides USER_PROFILE_APP_PATH. An empty custom path gives the default Saved Games folder, an
     ''' existing folder is used as is, and a missing one is created and checked again, falling back
     ''' to the default and clearing the custom path if it still is not there. The switch is enabled
-    ''' and on only while the custom path is in use. Any exception is only logged.
+    ''' and on only while the custom path is in use. An exception is logged and falls back to the
+    ''' default in the same way.
     ''' </summary>
     Private Sub CUS_PROFILE_CHECK()
         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "Checking for Custom Profile Folder")
@@ -47,6 +48,11 @@ Partial Public Class FORM_MAIN
             End If
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Path or File Not Found Exception")
+            USER_PROFILE_CUSTOM_PATH = ""
+            USER_PROFILE_APP_PATH = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "\Saved Games\DCS Updater Utility\"
+            SETTINGS_UserP_CUSTOM_SWITCH.Switched = False
+            SETTINGS_UserP_CUSTOM_SWITCH.Enabled = False
+            SETTINGS_USER_PROFILE_PATH.Text = "User Profile Path: Disabled"
         End Try
     End Sub
 
