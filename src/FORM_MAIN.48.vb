@@ -9,7 +9,7 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' STARTS THE SELECTED BUILD. IT SETS THE STATUS, SAVES SETTINGS, PICKS THE ST AND MT
     ''' EXECUTABLES, STARTS THE PROCESS, THEN STARTS SERVER OR SIM MONITORING. ANY EXCEPTION INSIDE
-    ''' THE TRY IS LOGGED AS A MISSING OR CORRUPT SIM.
+    ''' THE TRY IS LOGGED WITH ITS TYPE AND MESSAGE.
     ''' </summary>
     Sub LAUNCHDCSMAIN()
 
@@ -34,12 +34,14 @@ Partial Public Class FORM_MAIN
         'EXTRAPOLATE PLATFORM
         If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\DCS.exe") Then
             ' THE FIRST FILE FOUND WINS, IN THE ORDER DCS.EXE, MAC.EXE, DCS_SERVER.EXE. IF NONE
-            ' EXISTS, THE FIELD KEEPS WHATEVER VALUE IT HAD BEFORE.
+            ' EXISTS, THE FIELD IS CLEARED AND THE LAUNCH BELOW STOPS.
             SELECTED_SIM_LAUNCHER_ST = "\bin\DCS.exe"
         ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\MAC.exe") Then
             SELECTED_SIM_LAUNCHER_ST = "\bin\MAC.exe"
         ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\DCS_server.exe") Then
             SELECTED_SIM_LAUNCHER_ST = "\bin\DCS_server.exe"
+        Else
+            SELECTED_SIM_LAUNCHER_ST = Nothing
         End If
 
         ' MULTI-THREAD-ONLY BUILDS LOOK FOR THE MT EXECUTABLE IN \BIN. OTHER BUILDS LOOK IN
@@ -52,6 +54,8 @@ Partial Public Class FORM_MAIN
                 SELECTED_SIM_LAUNCHER_MT = "\bin\MAC.exe"
             ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\DCS_server.exe") Then
                 SELECTED_SIM_LAUNCHER_MT = "\bin\DCS_server.exe"
+            Else
+                SELECTED_SIM_LAUNCHER_MT = Nothing
             End If
 
         Else
@@ -62,12 +66,15 @@ Partial Public Class FORM_MAIN
                 SELECTED_SIM_LAUNCHER_MT = "\bin-mt\MAC.exe"
             ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin-mt\DCS_server.exe") Then
                 SELECTED_SIM_LAUNCHER_MT = "\bin-mt\DCS_server.exe"
+            Else
+                SELECTED_SIM_LAUNCHER_MT = Nothing
             End If
 
         End If
 
         'FIRE
         Try
+            If String.IsNullOrEmpty(If(HOME_MT_MODE_TOGGLE.Checked = True And HOME_MT_MODE_TOGGLE.Tag = "MT_ENABLED", SELECTED_SIM_LAUNCHER_MT, SELECTED_SIM_LAUNCHER_ST)) Then Throw New IO.FileNotFoundException("Sim executable not found", CStr(SELECTED_BUILDPATH))
 
             Dim LAUNCHER_B As String
             Dim LAUNCHER_B_PARAMS As Object
@@ -229,10 +236,10 @@ Partial Public Class FORM_MAIN
         Catch ex As Exception
 
             'LOG OUTPUT - EXCEPTION
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")
-            ' EVERY EXCEPTION GETS THIS SAME MESSAGE, INCLUDING A FAILED PROCESS.START OR A FAILED
-            ' MONITORING CHECK. THE EXCEPTION TEXT ITSELF IS NOT WRITTEN TO THE LOG.
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "ED Sim is Missing Or Corrupt")
+            ' A FAILED PROCESS.START AND A FAILED MONITORING CHECK BOTH LAND HERE, SO THE
+            ' EXCEPTION'S OWN TEXT TELLS THEM APART.
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION #### " & ex.GetType().Name & ": " & ex.Message)
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "ED Sim Launch Or Process Check Failed")
 
         End Try
 
