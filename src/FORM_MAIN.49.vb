@@ -57,7 +57,7 @@ Partial Public Class FORM_MAIN
         'ENABLE MT MODE BASED ON MT SIM OPTION
         If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\DCS.exe") Then
             ' The first match wins, in the order DCS.exe, MAC.exe, DCS_server.exe. If none exists,
-            ' SELECTED_SIM_LAUNCHER_ST keeps whatever value it already had.
+            ' SELECTED_SIM_LAUNCHER_ST is cleared and the launch below stops.
             SELECTED_SIM_LAUNCHER_ST = "\bin\DCS.exe"
         Else
             If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\MAC.exe") Then
@@ -65,6 +65,8 @@ Partial Public Class FORM_MAIN
             Else
                 If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\DCS_server.exe") Then
                     SELECTED_SIM_LAUNCHER_ST = "\bin\DCS_server.exe"
+                Else
+                    SELECTED_SIM_LAUNCHER_ST = Nothing
                 End If
             End If
         End If
@@ -80,6 +82,8 @@ Partial Public Class FORM_MAIN
                 Else
                     If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\DCS_server.exe") Then
                         SELECTED_SIM_LAUNCHER_MT = "\bin\DCS_server.exe"
+                    Else
+                        SELECTED_SIM_LAUNCHER_MT = Nothing
                     End If
                 End If
             End If
@@ -92,6 +96,8 @@ Partial Public Class FORM_MAIN
                 Else
                     If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin-mt\DCS_server.exe") Then
                         SELECTED_SIM_LAUNCHER_MT = "\bin-mt\DCS_server.exe"
+                    Else
+                        SELECTED_SIM_LAUNCHER_MT = Nothing
                     End If
                 End If
             End If
@@ -176,6 +182,7 @@ Partial Public Class FORM_MAIN
 
         'APPEND PARAM TO COMMAND LINE
         Try
+            If String.IsNullOrEmpty(If(HOME_MT_MODE_TOGGLE.Checked = True And HOME_MT_MODE_TOGGLE.Tag = "MT_ENABLED", SELECTED_SIM_LAUNCHER_MT, SELECTED_SIM_LAUNCHER_ST)) Then Throw New IO.FileNotFoundException("Sim executable not found", CStr(SELECTED_BUILDPATH))
             Dim launchparams = SELECTED_LAUNCHER_PARAMS
             Dim nolauncher = "--no-launcher"
 
@@ -293,9 +300,9 @@ Partial Public Class FORM_MAIN
         Catch ex As Exception
             ' Reached when Process.Start fails, for example on a missing executable or an empty
             ' launcher path. Anything thrown by the minimize, notify or timer steps lands here
-            ' too, and every case is logged as a missing or corrupt sim.
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "ED Sim is Missing Or Corrupt")
+            ' too, so the exception's own type and message are logged.
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION #### " & ex.GetType().Name & ": " & ex.Message)
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "ED Sim Launch Or Process Check Failed")
 
         End Try
 
