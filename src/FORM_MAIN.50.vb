@@ -37,13 +37,15 @@ Partial Public Class FORM_MAIN
 
 
         ' The first match wins: DCS.exe, then MAC.exe, then DCS_server.exe. If none exists,
-        ' SELECTED_SIM_LAUNCHER_ST keeps its earlier value.
+        ' SELECTED_SIM_LAUNCHER_ST is cleared and the launch below stops.
         If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\DCS.exe") Then
             SELECTED_SIM_LAUNCHER_ST = "\bin\DCS.exe"
         ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\MAC.exe") Then
             SELECTED_SIM_LAUNCHER_ST = "\bin\MAC.exe"
         ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\DCS_server.exe") Then
             SELECTED_SIM_LAUNCHER_ST = "\bin\DCS_server.exe"
+        Else
+            SELECTED_SIM_LAUNCHER_ST = Nothing
         End If
 
         ' In multi-thread-only builds the MT executable lives in \bin, not \bin-mt. Those builds
@@ -55,6 +57,8 @@ Partial Public Class FORM_MAIN
                 SELECTED_SIM_LAUNCHER_MT = "\bin\MAC.exe"
             ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin\DCS_server.exe") Then
                 SELECTED_SIM_LAUNCHER_MT = "\bin\DCS_server.exe"
+            Else
+                SELECTED_SIM_LAUNCHER_MT = Nothing
             End If
         Else
             If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin-mt\DCS.exe") Then
@@ -63,6 +67,8 @@ Partial Public Class FORM_MAIN
                 SELECTED_SIM_LAUNCHER_MT = "\bin-mt\MAC.exe"
             ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH & "\bin-mt\DCS_server.exe") Then
                 SELECTED_SIM_LAUNCHER_MT = "\bin-mt\DCS_server.exe"
+            Else
+                SELECTED_SIM_LAUNCHER_MT = Nothing
             End If
         End If
 
@@ -87,6 +93,7 @@ Partial Public Class FORM_MAIN
 
         Try
             Dim params As Object = SELECTED_LAUNCHER_PARAMS
+            If String.IsNullOrEmpty(If(HOME_MT_MODE_TOGGLE.Checked = True And HOME_MT_MODE_TOGGLE.Tag = "MT_ENABLED", SELECTED_SIM_LAUNCHER_MT, SELECTED_SIM_LAUNCHER_ST)) Then Throw New IO.FileNotFoundException("Sim executable not found", CStr(SELECTED_BUILDPATH))
             Dim LAUNCH_NOLAUNCH_PARAM As String = "--no-launcher"
 
             'RUN FUNCTION CODE HERE
@@ -209,11 +216,10 @@ Partial Public Class FORM_MAIN
             End If
 
         Catch ex As Exception
-            ' Every exception from the launch, notification or monitoring steps gets this same
-            ' "missing or corrupt" message, whatever its cause. The script step has its own
-            ' handler above.
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "ED Sim is Missing Or Corrupt")
+            ' Every exception from the launch, notification or monitoring steps lands here and is
+            ' logged with its own type and message. The script step has its own handler above.
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION #### " & ex.GetType().Name & ": " & ex.Message)
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "ED Sim Launch Or Process Check Failed")
         End Try
     End Sub
 
