@@ -143,6 +143,7 @@ Partial Public Class FORM_MAIN
                 PROCESS_START_COMMAND.StartInfo.FileName = SELECTED_UPDATER
                 PROCESS_START_COMMAND.StartInfo.WorkingDirectory = SELECTED_BUILDPATH & "\bin\"
                 PROCESS_START_COMMAND.Start()
+                PROCESS_START_COMMAND.Dispose()
                 Threading.Thread.Sleep(500)
                 MASTER_UPD_TIMER.Start()
                 CHECK_SIM_UPDATER_PROCESSES()
@@ -155,6 +156,7 @@ Partial Public Class FORM_MAIN
 
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")
+                HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & ex.Message)
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "DCS_Updater.EXE is Missing Or Corrupt")
             End Try
         End If
