@@ -85,6 +85,7 @@ Partial Public Class FORM_MAIN
                                 }
                                 }
             PROC.Start()
+            PROC.Dispose()
             ' Blocks the UI thread for 500 ms after the start, before the timer and the process
             ' check run.
             Thread.Sleep(500)
@@ -99,6 +100,7 @@ Partial Public Class FORM_MAIN
 
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & ex.Message)
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "DCS_Updater.EXE is Missing Or Corrupt")
         End Try
     End Sub
