@@ -114,6 +114,7 @@ Partial Public Class FORM_MAIN
             Do Until p.WaitForExit(200)
                 Application.DoEvents()
             Loop
+            p.Dispose()
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & SCHEDULED_UPDATER_SLOT & " Update Complete")
         Else
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & SCHEDULED_UPDATER_SLOT & " Empty, Skipping")
