@@ -84,9 +84,9 @@ Partial Public Class FORM_MAIN
                 StreamMirror.Start()
                 StreamMirror.Dispose()
             Else
-                ' Only a mapped mode is tested here. A selection outside the listed items leaves
-                ' MIRRORMODE empty, so the notice below is shown instead of a launch.
-                If MIRRORMODE <> "" And MIRRORMODE <> "" Then
+                ' A mode or size selection outside the listed items leaves MIRRORMODE or SIZEMODE
+                ' empty, so the notice below is shown instead of a launch.
+                If MIRRORMODE <> "" And SIZEMODE <> "" Then
                     Dim REALOCMSIZE As String = SIZEMODE
                     ' For example, "1080P" with "Render Right Eye Only" gives "--Size 1920 1080
                     ' --RightEyeOnly --IncludeSystemGui".
