@@ -178,6 +178,7 @@ Partial Public Class FORM_MAIN
     End Sub
 
     Private Sub MAKE_LOG_LARGE()
+        Dim old_font As Font = EXPANDED_LOG_FONT
         HOME_LOG_TEXTBOX.AppendText(NewLine & CUR_DATE & TIME & CAT_USI & "Expanding Log")
 
         ' A blank scale is handled like "1.00". Any value other than blank, "1.00" or "1.25" keeps
@@ -207,11 +208,14 @@ Partial Public Class FORM_MAIN
         HOME_LOG_TEXTBOX_LARGE.Show()
         HOME_LOG_TEXTBOX_LARGE.BringToFront()
         HOME_LOG_TEXTBOX_LARGE.Font = EXPANDED_LOG_FONT
+        If old_font IsNot Nothing AndAlso old_font IsNot EXPANDED_LOG_FONT Then old_font.Dispose()
         ' The large log gets a full copy of the small log on each expand. MAKE_LOG_SMALL clears
         ' it, so the text does not double on the next expand.
         HOME_LOG_TEXTBOX_LARGE.AppendText(HOME_LOG_TEXTBOX.Text)
         HOME_LOG_TEXTBOX_LARGE.ScrollToCaret()
     End Sub
+
+    Private LOG_FONT_SMALL As Font
 
     Private Sub MAKE_LOG_SMALL()
         Dim log_font_small As New Font("Consolas", 7, FontStyle.Regular)
@@ -224,6 +228,8 @@ Partial Public Class FORM_MAIN
         HOME_LOG_TEXTBOX_LARGE.Width = 617
         HOME_LOG_TEXTBOX_LARGE.SendToBack()
         HOME_LOG_TEXTBOX_LARGE.Font = log_font_small
+        If LOG_FONT_SMALL IsNot Nothing Then LOG_FONT_SMALL.Dispose()
+        LOG_FONT_SMALL = log_font_small
         HOME_LOG_TEXTBOX_LARGE.ScrollToCaret()
 
         HOME_LOG_TEXTBOX_LARGE.Clear()
