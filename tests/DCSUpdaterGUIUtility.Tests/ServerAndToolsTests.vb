@@ -345,6 +345,23 @@ Public Class ServerAndToolsTests
         Assert.AreEqual("from Main", File.ReadAllText(Path.Combine(beta.SavedGames, "Config", "marker.cfg")))
     End Sub
 
+    <Test>
+    Public Sub AConfigBackupWithNoDestinationIsWrittenBesideTheSource()
+        Dim main = Start(Sub()
+                             Dim s = Settings()
+                             s("SLOT1_MN_PATH") = Si.Install
+                             s("SLOT1_SG_PATH") = Si.SavedGames
+                             s("SLOT1_NAME") = "Main"
+                         End Sub)
+        File.WriteAllText(SgFile("Config", "marker.cfg"), "from Main")
+        OnUi(Sub() main.BUILD_MANAGEMENT_SOURCE_COMBOBOX.SelectedItem = "Main")
+        Assert.IsTrue(OnUi(Function() main.BUILD_MANAGEMENT_CONFIG_BACKUP_FOLDER.Enabled))
+        CallOn(main, "BUILD_MANAGEMENT_CONFIG_BACKUP_FOLDER_Click", main.BUILD_MANAGEMENT_CONFIG_BACKUP_FOLDER, EventArgs.Empty)
+        Dim copies = Directory.GetDirectories(Si.SavedGames, "Config_BACKUP_Main_*")
+        Assert.AreEqual(1, copies.Length, LogText(main))
+        Assert.AreEqual("from Main", File.ReadAllText(Path.Combine(copies(0), "marker.cfg")))
+    End Sub
+
     ' ------------------------------------------------------------------ J17 advanced launch options
 
     <Test>
