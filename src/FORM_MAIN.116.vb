@@ -78,8 +78,9 @@ Partial Public Class FORM_MAIN
     ''' tell these cases apart.
     ''' </summary>
     Public Shared Function SearchFile(ByVal strFilePath As String, ByVal strSearchTerm As String) As String
+        Dim objFileToSearch As System.IO.StreamReader = Nothing
         Try
-            Dim objFileToSearch As New System.IO.StreamReader(strFilePath)
+            objFileToSearch = New System.IO.StreamReader(strFilePath)
             Dim strbuffer As String = String.Empty
             Dim strLineFound As String = String.Empty
 
@@ -98,6 +99,7 @@ Partial Public Class FORM_MAIN
 
             Return strLineFound
         Catch ex As Exception
+            If objFileToSearch IsNot Nothing Then objFileToSearch.Close()
             Return String.Empty
         End Try
 
@@ -118,10 +120,9 @@ Partial Public Class FORM_MAIN
 
     End Function
     Private Sub MONITOR_SETUP_SCAN()
-        ' The list is cleared only when the build folder exists. Otherwise the profile entries
-        ' below are appended to whatever the combo box already holds.
+        ' The list is cleared on every scan, whether or not the build folder exists.
+        OPTIONS_EDITOR_RENDER_USER_MONITOR_COMBOBOX.Items.Clear()
         If My.Computer.FileSystem.DirectoryExists(SELECTED_BUILDPATH & "\Config\MonitorSetup\") Then
-            OPTIONS_EDITOR_RENDER_USER_MONITOR_COMBOBOX.Items.Clear()
             Dim MonitorINFO As New DirectoryInfo(SELECTED_BUILDPATH & "\Config\MonitorSetup\")
             For Each fil As FileInfo In MonitorINFO.GetFiles()
                 Dim strf = DelExtension(fil.Name)
