@@ -96,9 +96,9 @@ Partial Public Class FORM_MAIN
             HOME_LOGBOOK_RICHTEXT_BOX.Text = System.IO.File.ReadAllText(SELECTED_SAVEGPATH & "\MissionEditor\logbook.lua")
 
 
-            ' Failures in the clean-up, the temp write or the detail scan are caught here and
-            ' logged as warnings. Only a failed read of logbook.lua reaches the outer handler that
-            ' writes the warning and the placeholder labels.
+            ' Failures in the clean-up, the temp write or the detail scan are caught here, logged
+            ' as warnings, and the labels get the placeholder text. A failed read of logbook.lua
+            ' reaches the outer handler, which does the same.
             Try
                 'SEARCHES THROUGH *.lua FILE AND CLEANS UP BAD ENTRIES
                 HOME_LOGBOOK_RICHTEXT_BOX.Text = HOME_LOGBOOK_RICHTEXT_BOX.Text.Replace(vbTab & vbTab & vbTab & vbTab & vbTab, Chr(34) & "Stage5" & Chr(34))
@@ -119,10 +119,12 @@ Partial Public Class FORM_MAIN
 
                 Catch ex As Exception
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Scan logbook.lua Details: " & ex.Message)
+                    LOGBOOK_NODATA()
                 End Try
 
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Clean Up or Write logbook_temp.lua File: " & ex.Message)
+                LOGBOOK_NODATA()
             End Try
 
 
