@@ -81,7 +81,11 @@ Partial Public Class FORM_MAIN
     End Sub
 
     Private Sub SERVER_OPTIONS_BACKUP_Click(sender As Object, e As EventArgs) Handles SERVER_SETTINGS_PRESETS_MENU_BACKUP.Click
-        Call SERVER_OPTIONS_EDITOR_BACKUP()
+        Try
+            Call SERVER_OPTIONS_EDITOR_BACKUP()
+        Catch ex As Exception
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable to Backup old serverSettings.lua")
+        End Try
     End Sub
 
     Private Sub SERVER_OPTIONS_GENERATE_Click(sender As Object, e As EventArgs) Handles SERVER_SETTINGS_PRESETS_MENU_GENERATE.Click
