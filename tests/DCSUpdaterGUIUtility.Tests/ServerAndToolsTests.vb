@@ -210,6 +210,16 @@ Public Class ServerAndToolsTests
         Assert.AreEqual("Later Server", OnUi(Function() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
     End Sub
 
+    <Test>
+    Public Sub ABackupWithNoServerSettingsFileIsLoggedAndCopiesNothing()
+        Dim main = StartOnSlot1()
+        SelectMainTab(main, "TAB_CONTROL_MAIN_SERVER_SETTINGS")
+        File.Delete(SgFile("Config", "serverSettings.lua"))
+        CallOn(main, "SERVER_OPTIONS_BACKUP_Click", main.SERVER_SETTINGS_PRESETS_MENU_BACKUP, EventArgs.Empty)
+        StringAssert.Contains("Unable to Backup old serverSettings.lua", LogText(main))
+        Assert.IsEmpty(Directory.GetFiles(SgFile("Config"), "serverSettings_*.lua"))
+    End Sub
+
     ''' <summary>Answers the program's file dialogs with Cancel until disposed, or with OK on the given file.</summary>
     Private Shared Function AnswerFileDialogs(main As FORM_MAIN, Optional pick As String = Nothing) As IDisposable
         Dim timer = OnUi(Function()
