@@ -30,7 +30,7 @@ Public Class StartupTests
     <Test>
     Public Sub TheStartAndItsProcessChecksBearProcessesThatEndWhileTheyWalkTheList()
         ' Short-lived processes start and end all the while, as on a busy machine.
-        Dim churn = Process.Start(New ProcessStartInfo("bash", "-c ""end=$((SECONDS+60)); while [ $SECONDS -lt $end ]; do sleep 0.01; done""") With {.UseShellExecute = False})
+        Dim churn = Process.Start(New ProcessStartInfo("bash", "-c ""end=$((SECONDS+300)); while [ $SECONDS -lt $end ]; do sleep 0.01; done""") With {.UseShellExecute = False})
         Try
             For i = 1 To 2
                 Dim main = Start()
