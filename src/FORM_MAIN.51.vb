@@ -39,12 +39,14 @@ Partial Public Class FORM_MAIN
 
         If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin\DCS.exe") Then
             ' The first file found wins, in the order DCS.exe, MAC.exe, DCS_server.exe. If none
-            ' exists, the field keeps whatever value it held before this call.
+            ' exists, the field is cleared and the launch below stops.
             SELECTED_SIM_LAUNCHER_ST_NOW = "\bin\DCS.exe"       ''DCS.exe
         ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin\MAC.exe") Then
             SELECTED_SIM_LAUNCHER_ST_NOW = "\bin\MAC.exe"          'MAC SUPPORT 1
         ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin\DCS_server.exe") Then
             SELECTED_SIM_LAUNCHER_ST_NOW = "\bin\DCS_server.exe"        'DCS_SERVER.EXE
+        Else
+            SELECTED_SIM_LAUNCHER_ST_NOW = Nothing
         End If
 
 
@@ -57,6 +59,8 @@ Partial Public Class FORM_MAIN
                 SELECTED_SIM_LAUNCHER_MT_NOW = "\bin\MAC.exe"          'MAC SUPPORT 1
             ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin\DCS_server.exe") Then
                 SELECTED_SIM_LAUNCHER_MT_NOW = "\bin\DCS_server.exe"        'DCS_SERVER.EXE
+            Else
+                SELECTED_SIM_LAUNCHER_MT_NOW = Nothing
             End If
         ElseIf Not IS_BUILD_AT_OR_ABOVE_MT_DISC() Then             '' OLD 2.5.8.12613
             If My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin-mt\DCS.exe") Then
@@ -65,6 +69,8 @@ Partial Public Class FORM_MAIN
                 SELECTED_SIM_LAUNCHER_MT_NOW = "\bin-mt\MAC.exe"          'MAC SUPPORT 1
             ElseIf My.Computer.FileSystem.FileExists(SELECTED_BUILDPATH_NOW & "\bin-mt\DCS_server.exe") Then
                 SELECTED_SIM_LAUNCHER_MT_NOW = "\bin-mt\DCS_server.exe"        'DCS_SERVER.EXE
+            Else
+                SELECTED_SIM_LAUNCHER_MT_NOW = Nothing
             End If
         End If
 
@@ -91,7 +97,7 @@ Partial Public Class FORM_MAIN
 
 
         Try
-
+            If String.IsNullOrEmpty(If(SELECTED_SIM_LAUNCHER_MT_MODE = "Enabled", SELECTED_SIM_LAUNCHER_MT_NOW, SELECTED_SIM_LAUNCHER_ST_NOW)) Then Throw New IO.FileNotFoundException("Sim executable not found", CStr(SELECTED_BUILDPATH_NOW))
 
             Dim SELECTED_BUILD_PARAM As Object
             SELECTED_BUILD_PARAM = SELECTED_BUILDVERSION_NOW_PARAMS
@@ -231,8 +237,8 @@ Partial Public Class FORM_MAIN
             ' Any exception from the launch steps ends up here, including a missing or unstartable
             ' executable. When that happens, minimizing, the notification and the watchers are all
             ' skipped.
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")
-            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "ED Sim is Missing Or Corrupt")
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION #### " & ex.GetType().Name & ": " & ex.Message)
+            HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "ED Sim Launch Or Process Check Failed")
         End Try
 
     End Sub
