@@ -159,6 +159,7 @@ Partial Public Class Form_Main
             ' Start returns as soon as the updater is launched; this method does not wait for the
             ' install to finish.
             PROC.Start()
+            PROC.Dispose()
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Error Installing " & ModuleNAME)
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Check Updater Path")
@@ -192,6 +193,7 @@ Partial Public Class Form_Main
             PROC.StartInfo.FileName = SELECTED_UPDATER
             PROC.StartInfo.WorkingDirectory = (SELECTED_BUILDPATH & "\Bin\")
             PROC.Start()
+            PROC.Dispose()
         Catch ex As Exception
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Error Installing " & ModuleNAME)
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Check Updater Path")
