@@ -5,8 +5,8 @@
 Public Class Form_Mini
 
     ''' <summary>
-    ''' Field initializers run once when the form is constructed, so these stamps hold that moment,
-    ''' and every log line this form writes reuses them unchanged.
+    ''' Field initializers run once when the form is constructed, so these stamps hold that moment;
+    ''' log lines this form writes take the date and time at the moment they are written.
     ''' </summary>
     Private CurTime As Object = TimeOfDay.ToString("hh:mm:ss tt")
     Private TIME As Object = CurTime
@@ -29,7 +29,7 @@ Public Class Form_Mini
     Private Sub Button_HOME_MINI_Click(sender As Object, e As EventArgs) Handles Button_HOME_MINI.Click
         Form_Main.Show()
         Me.Hide()
-        Form_Main.TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Launching Full UI")
+        Form_Main.TextBox_LOG_NEWUI.AppendText(Environment.NewLine & Format(Now, "MM/dd/yyy") & " | " & TimeOfDay.ToString("hh:mm:ss tt") & CAT_APP & "Launching Full UI")
     End Sub
     Private Sub Button_HOME_LAUNCH_Click(sender As Object, e As EventArgs) Handles Button_HOME_LAUNCH.Click
         Form_Main.LAUNCHDCSMAIN()
