@@ -198,6 +198,7 @@ Partial Public Class FORM_MAIN
             PROC.StartInfo.WorkingDirectory = SELECTED_BUILDPATH & "\bin\"
             ' Start does not wait for the updater; MASTER_UPD_TIMER watches it.
             PROC.Start()
+            PROC.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Error Installing " & ModuleNAME)
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Check Updater Path")
@@ -227,6 +228,7 @@ Partial Public Class FORM_MAIN
             PROC.StartInfo.FileName = SELECTED_UPDATER
             PROC.StartInfo.WorkingDirectory = SELECTED_BUILDPATH & "\bin\"
             PROC.Start()
+            PROC.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "Error Un-Installing " & ModuleNAME)
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Check Updater Path")
@@ -311,6 +313,7 @@ Partial Public Class FORM_MAIN
             EXE_INSTALL.StartInfo.FileName = SELECTED_UPDATER
             EXE_INSTALL.StartInfo.WorkingDirectory = SELECTED_BUILDPATH & "\bin\"
             EXE_INSTALL.Start()
+            EXE_INSTALL.Dispose()
         Catch ex As Exception
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_ERR & "#### EXCEPTION ####")
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "DCS_Updater.EXE is Missing Or Corrupt")
