@@ -6,8 +6,8 @@ Imports System.Threading
 Imports DCS_Updater_GUI_Utility
 
 ''' <summary>
-''' External apps and their launch order (J18), the network and versions panel (J21), the settings
-''' tab (J22), the tray menu (J23), the log console (J24), the mini window (J25) and the links (J26).
+''' External apps and their launch order, the network and versions panel, the settings tab, the
+''' tray menu, the log console, the mini window and the links.
 ''' The servers the panel pings and reads are set to this machine (127.0.0.1); nothing leaves it.
 ''' </summary>
 <TestFixture>
@@ -97,10 +97,10 @@ Public Class AppsSettingsTests
         Return listener
     End Function
 
-    '==================================================================================== J18
+    '==================================================================================== external apps
 
     <Test>
-    Public Sub J18_ExternalAppsLaunchInTheSavedOrderAroundTheSim()
+    Public Sub ExternalAppsLaunchInTheSavedOrderAroundTheSim()
         Dim install = NewInstall()
         Dim teamspeak = AppIn(install, "ts3client_win64.exe")
         Dim first = AppIn(install, "FirstApp.exe")
@@ -175,10 +175,10 @@ Public Class AppsSettingsTests
         End Try
     End Sub
 
-    '==================================================================================== J21
+    '==================================================================================== network and versions
 
     <Test>
-    Public Sub J21_TheVersionsPanelPingsTheServersAndReadsTheVersionsTheyPublish()
+    Public Sub TheVersionsPanelPingsTheServersAndReadsTheVersionsTheyPublish()
         Dim page As New StringBuilder()
         For line = 0 To 60
             page.Append(If(line = 51, "<p>Latest stable version is 2.9.10.4160</p>", If(line = 56, "<p>Latest released DCS_updater is 2.9.10.100</p>", "<div>" & line & "</div>")) & vbLf)
@@ -211,10 +211,10 @@ Public Class AppsSettingsTests
         CollectionAssert.AreEquivalent({"/", "/DCS%20Updater%20Utility/Updater_Versions.txt"}, requested)
     End Sub
 
-    '==================================================================================== J22
+    '==================================================================================== settings tab
 
     <Test>
-    Public Sub J22_TheSettingsTabAppliesThemeScaleOpacityAndProfileFolder()
+    Public Sub TheSettingsTabAppliesThemeScaleOpacityAndProfileFolder()
         Dim main = StartWith()
         Dim appDir = main.USER_PROFILE_APP_PATH.Replace("\", "/")
 
@@ -256,10 +256,10 @@ Public Class AppsSettingsTests
         Assert.AreEqual(custom, Settings()("UserP_CUSTOM"))
     End Sub
 
-    '==================================================================================== J23
+    '==================================================================================== tray menu
 
     <Test>
-    Public Sub J23_TrayItemsReachTheirJobs()
+    Public Sub TrayItemsReachTheirJobs()
         Dim install = NewInstall()
         Dim main = StartWithSlot1(install)
 
@@ -280,10 +280,10 @@ Public Class AppsSettingsTests
         Assert.IsTrue(OnUi(Function() main.Visible AndAlso Not Mini().Visible))
     End Sub
 
-    '==================================================================================== J24
+    '==================================================================================== log console
 
     <Test>
-    Public Sub J24_TheLogRollsOverAndItsMenuSavesClearsCopiesExpandsAndHides()
+    Public Sub TheLogRollsOverAndItsMenuSavesClearsCopiesExpandsAndHides()
         Dim main = StartWith()
         Dim logFile = Path.Combine(main.USER_PROFILE_APP_PATH.Replace("\", "/"), "ED Updater Utility v2.log")
         Dim oldLog = Path.Combine(main.USER_PROFILE_APP_PATH.Replace("\", "/"), "ED Updater Utility v2.old.log")
@@ -316,10 +316,10 @@ Public Class AppsSettingsTests
         Assert.IsFalse(OnUi(Function() main.HOME_LOG_TEXTBOX.Visible))
     End Sub
 
-    '==================================================================================== J25
+    '==================================================================================== mini window
 
     <Test>
-    Public Sub J25_TheMiniWindowLaunchesTheChosenSlotAndReturnsToTheMainWindow()
+    Public Sub TheMiniWindowLaunchesTheChosenSlotAndReturnsToTheMainWindow()
         Dim install = NewInstall()
         Dim main = StartWithSlot1(install)
 
@@ -333,10 +333,10 @@ Public Class AppsSettingsTests
         Assert.IsTrue(OnUi(Function() main.Visible AndAlso Not Mini().Visible))
     End Sub
 
-    '==================================================================================== J26
+    '==================================================================================== links
 
     <Test, Explicit("Under Mono, Process.Start of a URL through the shell does not reach xdg-open yet")>
-    Public Sub J26_HelpDonateAndProductLinksOpenTheirPagesThroughTheShell()
+    Public Sub HelpDonateAndProductLinksOpenTheirPagesThroughTheShell()
         Dim main = StartWith()
         Dim opened = ShellOpens(Sub()
                                     Click(main.HELP_MENU_MANUAL)

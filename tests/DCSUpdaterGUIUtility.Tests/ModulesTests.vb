@@ -1,7 +1,7 @@
 Imports DCS_Updater_GUI_Utility
 
 ''' <summary>
-''' Module catalogue (job J15): scan and status filters, install and uninstall through the selected
+''' Module catalogue: scan and status filters, install and uninstall through the selected
 ''' build's updater, several checked tiles in one call, manuals and shop. Slot 1 points at a release
 ''' stand-in, which has P-51D, FA-18C, F-16C, A-10C and the Caucasus installed.
 ''' </summary>

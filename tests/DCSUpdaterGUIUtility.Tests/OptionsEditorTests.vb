@@ -2,7 +2,7 @@ Imports System.Threading
 Imports DCS_Updater_GUI_Utility
 
 ''' <summary>
-''' J12 (the Options.lua editor) and J13 (the home graphics presets), through the window's own
+''' The Options.lua editor and the home graphics presets, through the window's own
 ''' handlers on a stand-in slot 1.
 ''' </summary>
 <TestFixture>

@@ -3,7 +3,7 @@ Imports DCS_Updater_GUI_Utility
 
 ''' <summary>
 ''' Dedicated server, server settings editor, logbook, build management, advanced launch options and
-''' dxdiag (jobs J10, J11, J14, J16, J17, J27): slot 1 points at a new stand-in install and profile,
+''' dxdiag: slot 1 points at a new stand-in install and profile,
 ''' selected by a left click on its button.
 ''' </summary>
 <TestFixture>
@@ -44,7 +44,7 @@ Public Class ServerAndToolsTests
         OnUi(Sub() main.TAB_CONTROL_MAIN.SelectedTab = CType(main.Controls.Find(page, True)(0), TabPage))
     End Sub
 
-    ' ------------------------------------------------------------------ J10 dedicated server
+    ' ------------------------------------------------------------------ dedicated server
 
     <Test>
     Public Sub TheServerStartsWithTheArgumentsItsSwitchesBuild()
@@ -112,7 +112,7 @@ Public Class ServerAndToolsTests
         StringAssert.DoesNotContain("WebGUI is Missing Or Corrupt", log)
     End Sub
 
-    ' ------------------------------------------------------------------ J11 server settings editor
+    ' ------------------------------------------------------------------ server settings editor
 
     <Test>
     Public Sub TheServerEditorShowsSavesBacksUpGeneratesAndImports()
@@ -263,7 +263,7 @@ Public Class ServerAndToolsTests
         End Sub
     End Class
 
-    ' ------------------------------------------------------------------ J14 logbook
+    ' ------------------------------------------------------------------ logbook
 
     <Test>
     Public Sub TheLogbookShowsThePilotAndFlightFiguresAndRereadsThemAfterAChange()
@@ -289,7 +289,7 @@ Public Class ServerAndToolsTests
         Assert.IsFalse(File.Exists(SgFile("MissionEditor", "logbook_temp.lua")))
     End Sub
 
-    ' ------------------------------------------------------------------ J16 build and profile management
+    ' ------------------------------------------------------------------ build and profile management
 
     <Test>
     Public Sub FolderSizesShowABackupCopiesAProfileFolderAndADeleteRemovesIt()
@@ -372,7 +372,7 @@ Public Class ServerAndToolsTests
         Assert.AreEqual("from Main", File.ReadAllText(Path.Combine(copies(0), "marker.cfg")))
     End Sub
 
-    ' ------------------------------------------------------------------ J17 advanced launch options
+    ' ------------------------------------------------------------------ advanced launch options
 
     <Test>
     Public Sub AutoexecAndScriptsShowSaveAndBackUp()
@@ -416,7 +416,7 @@ Public Class ServerAndToolsTests
         Assert.IsTrue(lines.Any(Function(l) l.Contains(expected)), String.Join(vbLf, lines))
     End Sub
 
-    ' ------------------------------------------------------------------ J27 dxdiag
+    ' ------------------------------------------------------------------ dxdiag
 
     <Test, Explicit("Under Mono, Process.Start of the report through the shell throws on the worker thread until it reaches xdg-open")>
     Public Sub DxdiagWritesItsReportThroughTheStandIn()

@@ -1,7 +1,7 @@
 Imports DCS_Updater_GUI_Utility
 
 ''' <summary>
-''' Slots, build selection, launch, process monitor and model viewer (jobs J2, J3, J4, J19, J20):
+''' Slots, build selection, launch, process monitor and model viewer:
 ''' slot 1 points at a release stand-in, slot 2 at an open beta one, slot 3 has no path.
 ''' </summary>
 <TestFixture>

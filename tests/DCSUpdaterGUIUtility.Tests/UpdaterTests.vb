@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports DCS_Updater_GUI_Utility
 
 ''' <summary>
-''' Updater jobs (J5 to J9): update, repair, clean, settings, branch and version through a slot's
+''' Updater jobs: update, repair, clean, settings, branch and version through a slot's
 ''' updater, update all now and at a set time, local source, new install, language. Slot 1 holds a
 ''' release stand-in, slot 2 an open beta one, slot 3 an install whose updater is missing.
 ''' </summary>
