@@ -317,7 +317,8 @@ Partial Public Class FORM_MAIN
     End Sub
 
     ''' <summary>
-    ''' The same six-line status the branch handlers in FORM_MAIN.59.vb build.
+    ''' The same six-line status the branch handlers in
+    ''' FORM_MAIN.LaunchUpdateUserAndNewInstallBranch.vb build.
     ''' </summary>
     Private Sub NEW_INSTALL_STATUS_UPDATE()
         If InvokeRequired Then
