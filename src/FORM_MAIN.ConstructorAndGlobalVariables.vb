@@ -160,7 +160,7 @@ Partial Public Class FORM_MAIN
     ''' All twelve fields are filled at construction whether or not their jobs ever run. An
     ''' unstarted Thread object creates no operating system thread until Start is called.
     ''' </summary>
-    Public T11 As New Threading.Thread(AddressOf CHECK_AND_UPDATE_ALL_SCHEDULED_FUNCTION_SUB_FUNCTION_NEW_ORDER) ' SCHEDULER THREAD MASTER
+    Public T11 As New Threading.Thread(AddressOf CHECK_AND_UPDATE_ALL_SCHEDULED_IN_ORDER) ' SCHEDULER THREAD MASTER
     Public T12 As New Threading.Thread(AddressOf BUILD_SELECT_MULTI_THREAD) '             SCAN GITHUB FOR SELECTED BUILD VERSION CHANGES
     '======================================================================================
     ' TIME AND DATE VARIABLES

@@ -213,7 +213,7 @@ Partial Public Class FORM_MAIN
     ''' This handler is wired to SLOT01 despite its name. Slots 02 to 20 each have their own handler
     ''' following the same three steps.
     ''' </summary>
-    Private Sub EXTERNAL_APPS_LAUNCH_SETTINGS_MouseHover(sender As Object, e As EventArgs) Handles EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT01.MouseHover
+    Private Sub EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT01_MouseHover(sender As Object, e As EventArgs) Handles EXTERNAL_APPS_LAUNCH_SETTINGS_SLOT01.MouseHover
 
         ' The selection key is "SLOT" plus a two-digit number, "SLOT01" through "SLOT20". Anything
         ' matching on it must expect the leading zero.

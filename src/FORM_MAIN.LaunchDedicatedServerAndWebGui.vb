@@ -262,7 +262,7 @@ Partial Public Class FORM_MAIN
         End Try
     End Sub
 
-    Private Sub Button_LAUNCH_WEBGUI_LAUNCH_WEBGUI_Click(sender As Object, e As EventArgs) Handles SERVER_SETTINGS_LAUNCH_WEBGUI_BUTTON.Click
+    Private Sub SERVER_SETTINGS_LAUNCH_WEBGUI_BUTTON_Click(sender As Object, e As EventArgs) Handles SERVER_SETTINGS_LAUNCH_WEBGUI_BUTTON.Click
         LAUNCHWEBGUI()
     End Sub
 

@@ -325,7 +325,7 @@ Partial Public Class FORM_MAIN
     ''' Checked is read after the click has taken effect, so the two branches cover the default item
     ''' being turned off or on.
     ''' </summary>
-    Private Sub DefaultToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_DEF.Click
+    Private Sub PRESETS_MENU_PRESET_DEF_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_DEF.Click
 
         ' Turning the default item off leaves the listed items unchecked and the label showing
         ' "None".

@@ -11,7 +11,7 @@ Partial Public Class FORM_MAIN
         MASTER_PRESET_MENU_RESTORE_FUNCTIONk()
     End Sub
 
-    Private Sub Preset5ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_05.Click
+    Private Sub PRESETS_MENU_PRESET_05_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_05.Click
 
         If PRESETS_MENU_PRESET_05.Checked = False Then
 

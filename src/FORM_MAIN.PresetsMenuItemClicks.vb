@@ -7,7 +7,7 @@ Partial Public Class FORM_MAIN
     ''' Clicking an unticked item makes it the only ticked one. Clicking the ticked item again falls
     ''' back to Default. Either way, exactly one of the six items is ticked when this returns.
     ''' </summary>
-    Private Sub VRHeadsetToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_VR.Click
+    Private Sub PRESETS_MENU_PRESET_VR_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_VR.Click
 
         ' Toggle the checked state
         If PRESETS_MENU_PRESET_VR.Checked = False Then
@@ -47,7 +47,7 @@ Partial Public Class FORM_MAIN
     ''' The test reads Checked as it stands when Click is raised. If CheckOnClick were turned on for
     ''' these items, Checked would already be flipped by then and both branches would swap.
     ''' </summary>
-    Private Sub Preset1ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_01.Click
+    Private Sub PRESETS_MENU_PRESET_01_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_01.Click
 
         ' Toggle the checked state
         If PRESETS_MENU_PRESET_01.Checked = False Then
@@ -87,7 +87,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub Preset2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_02.Click
+    Private Sub PRESETS_MENU_PRESET_02_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_02.Click
 
         ' Toggle the checked state
         If PRESETS_MENU_PRESET_02.Checked = False Then
@@ -120,7 +120,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub Preset3ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_03.Click
+    Private Sub PRESETS_MENU_PRESET_03_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_03.Click
 
         ' Toggle the checked state
         If PRESETS_MENU_PRESET_03.Checked = False Then
@@ -155,7 +155,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub Preset4ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_04.Click
+    Private Sub PRESETS_MENU_PRESET_04_Click(sender As Object, e As EventArgs) Handles PRESETS_MENU_PRESET_04.Click
 
         ' Toggle the checked state
         If PRESETS_MENU_PRESET_04.Checked = False Then

@@ -143,7 +143,7 @@ Partial Public Class FORM_MAIN
         End If
     End Sub
 
-    Private Sub MODULES_JETS_BF109K4_CHECKBOX_CheckedChanged(sender As Object) Handles MODULES_PROPELLER_BF109K4_CHECKBOX.CheckedChanged
+    Private Sub MODULES_PROPELLER_BF109K4_CHECKBOX_CheckedChanged(sender As Object) Handles MODULES_PROPELLER_BF109K4_CHECKBOX.CheckedChanged
         ' When checked, the tile's main button border takes the theme highlight colour; when
         ' unchecked, it returns to the button text colour. The two branches cover both states, so
         ' the border always follows the box.

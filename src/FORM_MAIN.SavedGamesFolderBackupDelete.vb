@@ -214,12 +214,12 @@ Partial Public Class FORM_MAIN
         SG_SUBFOLDER_BU_NAME = "FXO"
         SAVED_GAMES_DELETE_INTERPOSER()
     End Sub
-    Private Sub SG_SHADERS2_BU_Click(sender As Object, e As EventArgs) Handles BUILD_MANAGEMENT_MENU_METASHADERS_BACKUP.Click
+    Private Sub SG_METASHADERS_BU_Click(sender As Object, e As EventArgs) Handles BUILD_MANAGEMENT_MENU_METASHADERS_BACKUP.Click
         SG_SUBFOLDER_BU = "\metashaders2"
         SG_SUBFOLDER_BU_NAME = "METASHADERS"
         SAVED_GAMES_BACKUP_INTERPOSER()
     End Sub
-    Private Sub SG_SHADERS2_DEL_Click(sender As Object, e As EventArgs) Handles BUILD_MANAGEMENT_MENU_METASHADERS_DELETE.Click
+    Private Sub SG_METASHADERS_DEL_Click(sender As Object, e As EventArgs) Handles BUILD_MANAGEMENT_MENU_METASHADERS_DELETE.Click
         SG_SUBFOLDER_BU = "\metashaders2"
         SG_SUBFOLDER_BU_NAME = "METASHADERS"
         SAVED_GAMES_DELETE_INTERPOSER()

@@ -21,7 +21,7 @@ Partial Public Class FORM_MAIN
     ''' strictly in order 1 to 12. This method sets form controls directly, so it has to run on the
     ''' thread that owns the form.
     ''' </summary>
-    Private Sub CHECK_AND_UPDATE_ALL_SCHEDULED_FUNCTION_SUB_FUNCTION_NEW_ORDER()
+    Private Sub CHECK_AND_UPDATE_ALL_SCHEDULED_IN_ORDER()
 
 
         'Scheduled Update All Process

@@ -25,7 +25,7 @@ Partial Public Class FORM_MAIN
     ''' always show the same state. If either item also toggled itself on click, the two flips would
     ''' cancel out.
     ''' </summary>
-    Private Sub SETTINGS_LAUNCH_EXT_CHECKBOX_Click(sender As Object, e As EventArgs) Handles SYSTEM_TRAY_EXTERNAL_APPS.Click
+    Private Sub SYSTEM_TRAY_EXTERNAL_APPS_Click(sender As Object, e As EventArgs) Handles SYSTEM_TRAY_EXTERNAL_APPS.Click
 
         If SYSTEM_TRAY_EXTERNAL_APPS.Checked = True Then
             EXTERNAL_APPS_LAUNCH_SETTINGS_LAUNCH_ENABLE.Checked = False

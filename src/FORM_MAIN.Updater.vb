@@ -25,7 +25,7 @@ Partial Public Class FORM_MAIN
         hr_upd = 0
         day_upd = 0
         MASTER_UPDATE_ALL_TIMER.Start()
-        CHECK_AND_UPDATE_ALL_SCHEDULED_FUNCTION_SUB_FUNCTION_NEW_ORDER()
+        CHECK_AND_UPDATE_ALL_SCHEDULED_IN_ORDER()
     End Sub
 
     Private Sub ADV_UPD_OPTIONS_UPDATE_ALL_BUTTON_Click(sender As Object, e As EventArgs) Handles ADV_UPD_OPTIONS_UPDATE_ALL_BUTTON.Click

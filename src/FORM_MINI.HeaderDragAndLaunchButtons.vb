@@ -7,18 +7,18 @@ Partial Public Class FORM_MINI
     ''' point instead of jumping. For example, with the cursor at X 500 and Left at 420 the offset
     ''' is 80, and moving the cursor to 600 puts Left at 520.
     ''' </summary>
-    Private Sub APP_MINI_HEADER_LABEL_MouseDown(sender As Object, e As MouseEventArgs) Handles MINI_HOME_TELDEVIK_LOGO.MouseDown
+    Private Sub MINI_HOME_TELDEVIK_LOGO_MouseDown(sender As Object, e As MouseEventArgs) Handles MINI_HOME_TELDEVIK_LOGO.MouseDown
         ' Drag state lives on FORM_MAIN, so both windows share the same flag and offsets.
         FORM_MAIN.MOUSE_Drag = True
         FORM_MAIN.MOUSE_X = MousePosition.X - Me.Left
         FORM_MAIN.MOUSE_Y = MousePosition.Y - Me.Top
     End Sub
 
-    Private Sub APP_MINI_HEADER_LABEL_MouseUp(sender As Object, e As MouseEventArgs) Handles MINI_HOME_TELDEVIK_LOGO.MouseUp
+    Private Sub MINI_HOME_TELDEVIK_LOGO_MouseUp(sender As Object, e As MouseEventArgs) Handles MINI_HOME_TELDEVIK_LOGO.MouseUp
         FORM_MAIN.MOUSE_Drag = False
     End Sub
 
-    Private Sub APP_MiINI_HEADER_LABEL_MouseMove(sender As Object, e As MouseEventArgs) Handles MINI_HOME_TELDEVIK_LOGO.MouseMove
+    Private Sub MINI_HOME_TELDEVIK_LOGO_MouseMove(sender As Object, e As MouseEventArgs) Handles MINI_HOME_TELDEVIK_LOGO.MouseMove
         If FORM_MAIN.MOUSE_Drag = True Then
             Me.Top = Control.MousePosition.Y - FORM_MAIN.MOUSE_Y
             Me.Left = Control.MousePosition.X - FORM_MAIN.MOUSE_X

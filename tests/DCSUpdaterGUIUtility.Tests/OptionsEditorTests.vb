@@ -73,7 +73,7 @@ Public Class OptionsEditorTests
         StartOnSlot1()
         WritePreset("Preset05", File.ReadAllText(OptionsLua).Replace("[""visibRange""] = ""High""", "[""visibRange""] = ""Ultra"""))
         OpenEditor()
-        Click("Preset5ToolStripMenuItem_Click", Main.PRESETS_MENU_PRESET_05)
+        Click("PRESETS_MENU_PRESET_05_Click", Main.PRESETS_MENU_PRESET_05)
         Assert.IsTrue(OnUi(Function() Main.PRESETS_MENU_PRESET_05.Checked))
         Assert.AreEqual("ULTRA", OnUi(Function() CStr(Main.OPTIONS_EDITOR_TERRAIN_USER_VISRNG_COMBOBOX.SelectedItem)))
         Assert.AreEqual("Selected Preset: Preset #5", OnUi(Function() Main.HOME_PRESETS.Text))
