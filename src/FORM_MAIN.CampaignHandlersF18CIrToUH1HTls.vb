@@ -16,15 +16,15 @@ Partial Public Class FORM_MAIN
             MODULES_CAMPAIGNS_F18C_IR_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F18C_IR_BUTTON_UNINSTALL.Click, _
             MODULES_CAMPAIGNS_F18C_IR_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_IR_BUTTON_SHOP.Click, _
             MODULES_CAMPAIGNS_F18C_IR_BUTTON_MAIN.MouseDown
-        ' CStr(Nothing) gives an empty string, and New Version rejects it with an exception, so an
-        ' unset BUILD is not treated as version zero.
-        Dim CURRENT_BUILD As New Version(CStr(BUILD))
-        Dim CAMPAIGN_VERSION As New Version(CStr(VERSIONS_CHART_CPN_F18C_IRC_VERS))
+        ' New Version rejects an unset BUILD with an exception, so it is not treated as version
+        ' zero.
+        Dim CURRENT_BUILD As New Version(BUILD)
+        Dim CAMPAIGN_VERSION As New Version(VERSIONS_CHART_CPN_F18C_IRC_VERS)
         ' CompareTo gives a negative number, zero or a positive number. A campaign version of
         ' 2.8.6 against build 2.8.7 gives a negative number, which the checks below treat as
         ' usable with this build. Missing parts count as lower, so "2.8" sorts before "2.8.0".
         Dim CAMPAIGN_RESULT As Integer = CAMPAIGN_VERSION.CompareTo(CURRENT_BUILD)
-        Dim AIRCRAFT_VERSION As New Version(CStr(VERSIONS_CHART_JETS_DCS_FA18C_VERS))
+        Dim AIRCRAFT_VERSION As New Version(VERSIONS_CHART_JETS_DCS_FA18C_VERS)
         ' Gating the aircraft the same way decides only which icon is loaded, not whether the
         ' campaign can be installed.
         Dim AIRCRAFT_RESULT As Integer = AIRCRAFT_VERSION.CompareTo(CURRENT_BUILD)
@@ -132,10 +132,10 @@ Partial Public Class FORM_MAIN
             MODULES_CAMPAIGNS_F18C_FS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_FS_BUTTON_MANUALS.Click, _
             MODULES_CAMPAIGNS_F18C_FS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_FS_BUTTON_STEAM.Click, _
             MODULES_CAMPAIGNS_F18C_FS_BUTTON_MAIN.MouseDown
-        Dim CURRENT_BUILD As New Version(CStr(BUILD))
-        Dim CAMPAIGN_VERSION As New Version(CStr(VERSIONS_CHART_CPN_F18C_FS_VERS))
+        Dim CURRENT_BUILD As New Version(BUILD)
+        Dim CAMPAIGN_VERSION As New Version(VERSIONS_CHART_CPN_F18C_FS_VERS)
         Dim CAMPAIGN_RESULT As Integer = CAMPAIGN_VERSION.CompareTo(CURRENT_BUILD)
-        Dim AIRCRAFT_VERSION As New Version(CStr(VERSIONS_CHART_JETS_DCS_FA18C_VERS))
+        Dim AIRCRAFT_VERSION As New Version(VERSIONS_CHART_JETS_DCS_FA18C_VERS)
         Dim AIRCRAFT_RESULT As Integer = AIRCRAFT_VERSION.CompareTo(CURRENT_BUILD)
         ModuleNAME = "Flaming Sunrise"
         ModuleDEV = "Sandman Sims"
@@ -217,10 +217,10 @@ Partial Public Class FORM_MAIN
             MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_MANUALS.Click, _
             MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_STEAM.Click, _
             MODULES_CAMPAIGNS_UH1H_TLS_BUTTON_MAIN.MouseDown
-        Dim CURRENT_BUILD As New Version(CStr(BUILD))
-        Dim CAMPAIGN_VERSION As New Version(CStr(VERSIONS_CHART_CPN_UH1H_TLS_VERS))
+        Dim CURRENT_BUILD As New Version(BUILD)
+        Dim CAMPAIGN_VERSION As New Version(VERSIONS_CHART_CPN_UH1H_TLS_VERS)
         Dim CAMPAIGN_RESULT As Integer = CAMPAIGN_VERSION.CompareTo(CURRENT_BUILD)
-        Dim AIRCRAFT_VERSION As New Version(CStr(VERSIONS_CHART_ROTARYWING_DCS_UH1H_VERS))
+        Dim AIRCRAFT_VERSION As New Version(VERSIONS_CHART_ROTARYWING_DCS_UH1H_VERS)
         Dim AIRCRAFT_RESULT As Integer = AIRCRAFT_VERSION.CompareTo(CURRENT_BUILD)
         ModuleNAME = "The Last Show"
         ModuleDEV = "SorelRo"

@@ -17,8 +17,8 @@ Partial Public Class FORM_MAIN
 
         ' Version parsing sits outside the Try block. If BUILD or a chart value is not in
         ' "major.minor[.build[.revision]]" form, the handler throws before any field is set.
-        Dim bver As New Version(CStr(BUILD))
-        Dim bcpnMI8 As New Version(CStr(VERSIONS_CHART_CPN_MI8_BORDER_VERS))
+        Dim bver As New Version(BUILD)
+        Dim bcpnMI8 As New Version(VERSIONS_CHART_CPN_MI8_BORDER_VERS)
         ' A result of zero or less means the campaign's required version is at or below the
         ' current build. Components compare as numbers, so 2.5.10 is newer than 2.5.9. A missing
         ' component ranks below zero, so 2.5 is older than 2.5.0.
@@ -26,7 +26,7 @@ Partial Public Class FORM_MAIN
 
         ' This comparison uses the aircraft module's chart version, not the campaign's. It only
         ' decides whether the icon is read from the build folder.
-        Dim bjetsMI8 As New Version(CStr(VERSIONS_CHART_ROTARYWING_DCS_MI8MTV2_VERS))
+        Dim bjetsMI8 As New Version(VERSIONS_CHART_ROTARYWING_DCS_MI8MTV2_VERS)
         Dim bmi8iscmp As Integer = bjetsMI8.CompareTo(bver)
 
         ModuleNAME = "The Border"
@@ -156,13 +156,13 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub CPN_A10C_SS_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_A10C_SS_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_A10C_SS_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_A10C_SS_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_A10C_SS_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_A10C_SS_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_A10C_SS_BUTTON_STEAM.Click
 
-        Dim bver As New Version(CStr(BUILD))
-        Dim bcpnA10CSS As New Version(CStr(VERSIONS_CHART_CPN_A10C_SS_VERS))
+        Dim bver As New Version(BUILD)
+        Dim bcpnA10CSS As New Version(VERSIONS_CHART_CPN_A10C_SS_VERS)
         Dim a10cis As Integer = bcpnA10CSS.CompareTo(bver)
 
         ' The A-10C aircraft version only chooses between the installed icon file and the default
         ' icon.
-        Dim bjetsA10C As New Version(CStr(VERSIONS_CHART_JETS_DCS_A10C_VERS))
+        Dim bjetsA10C As New Version(VERSIONS_CHART_JETS_DCS_A10C_VERS)
         Dim jetsIS As Integer = bjetsA10C.CompareTo(bver)
 
         ModuleNAME = "Stone Shield"
@@ -277,14 +277,14 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub CPN_F5E_AACM_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F5E_AACM_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F5E_AACM_BUTTON_UNINSTALL.Click
 
-        Dim bver As New Version(CStr(BUILD))
-        Dim bcpnaa As New Version(CStr(VERSIONS_CHART_CPN_F5E_AAM_VERS))
+        Dim bver As New Version(BUILD)
+        Dim bcpnaa As New Version(VERSIONS_CHART_CPN_F5E_AAM_VERS)
         Dim aaIS As Integer = bcpnaa.CompareTo(bver)
 
         ' Starts from the 2.0 chart entry. Only a flag equal to False swaps in the 1.5 entry.
-        Dim bjetsF5E04 As New Version(CStr(VERSIONS_CHART_JETS_DCS_F5E_20_VERS))
+        Dim bjetsF5E04 As New Version(VERSIONS_CHART_JETS_DCS_F5E_20_VERS)
         If DCS_WORLD_EDGE4_VERSION = False Then
-            bjetsF5E04 = New Version(CStr(VERSIONS_CHART_JETS_DCS_F5E_15_VERS))
+            bjetsF5E04 = New Version(VERSIONS_CHART_JETS_DCS_F5E_15_VERS)
         End If
         ' This result only chooses the icon; install status and menu items use aaIS.
         Dim jetsIS As Integer = bjetsF5E04.CompareTo(bver)

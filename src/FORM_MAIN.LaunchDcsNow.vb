@@ -246,7 +246,7 @@ Partial Public Class FORM_MAIN
     Private Function IS_BUILD_AT_OR_ABOVE_MT_DISC() As Boolean
         Dim CUR_VER As Version = Nothing
         Dim DISC_VER As Version = Nothing
-        If Version.TryParse(MASTER_BUILD_SELECTION_VERSION, CUR_VER) AndAlso Version.TryParse(CStr(VERSIONS_CHART_SIM_MT_DISC), DISC_VER) Then
+        If Version.TryParse(MASTER_BUILD_SELECTION_VERSION, CUR_VER) AndAlso Version.TryParse(VERSIONS_CHART_SIM_MT_DISC, DISC_VER) Then
             Return CUR_VER >= DISC_VER
         End If
         Return MASTER_BUILD_SELECTION_VERSION >= VERSIONS_CHART_SIM_MT_DISC

@@ -57,7 +57,7 @@ Partial Public Class FORM_MAIN
             Dim fullVersion As String = major & "." & minor & "." & build & "." & revision
             ' Throws if any of the four parts is not a non-negative integer that fits in an Int32.
             Dim currentVersion As Version = New Version(fullVersion)
-            Dim launcherVersion As Version = New Version(CStr(VERSIONS_CHART_SIM_LAUNCHER))
+            Dim launcherVersion As Version = New Version(VERSIONS_CHART_SIM_LAUNCHER)
             If launcherVersion.CompareTo(currentVersion) <= 0 Then
                 ' Any branch whose name contains "Dedicated Server" never offers the embedded
                 ' launcher, whatever its version.

@@ -71,7 +71,7 @@ Partial Public Class FORM_MAIN
             Dim LOCAL_CONVERT_SW_VERSION_LAUNCHER As New Version(LOCAL_CONVERSION)
             ' The chart value must also parse as a Version. If it does not, the constructor throws
             ' and the rest of this handler does not run.
-            Dim REPO_CONVERT_SW_VERSION_LAUNCHER As New Version(CStr(VERSIONS_CHART_SIM_LAUNCHER))
+            Dim REPO_CONVERT_SW_VERSION_LAUNCHER As New Version(VERSIONS_CHART_SIM_LAUNCHER)
 
             'Current Version SELECTED_BUILDVERSION_NOW
             'Comparison Version VERSIONS_CHART_SIM_LAUNCHER

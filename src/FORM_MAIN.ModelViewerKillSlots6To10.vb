@@ -24,7 +24,7 @@ Partial Public Class FORM_MAIN
                     ' Modules(0) is the main module, so FileName is the full path of the running
                     ' executable. Reading it throws Win32Exception when access is denied or when
                     ' the target process differs in bitness from this one.
-                    modpath = CType(_Process, Process).Modules(0).FileName
+                    modpath = _Process.Modules(0).FileName
                 Catch ex As Win32Exception
                     ' "n/a" never equals a path built below, so a process whose path cannot be
                     ' read is left running and not logged.
@@ -54,7 +54,7 @@ Partial Public Class FORM_MAIN
             If PROC_NAME(_Process) = "ModelViewer2" Then
                 Dim modpath As String
                 Try
-                    modpath = CType(_Process, Process).Modules(0).FileName
+                    modpath = _Process.Modules(0).FileName
                 Catch ex As Win32Exception
                     modpath = "n/a"
                 End Try
@@ -82,7 +82,7 @@ Partial Public Class FORM_MAIN
             If PROC_NAME(_Process) = "ModelViewer" Then
                 Dim modpath As String
                 Try
-                    modpath = CType(_Process, Process).Modules(0).FileName
+                    modpath = _Process.Modules(0).FileName
                 Catch ex As Win32Exception
                     modpath = "n/a"
                 End Try
@@ -101,7 +101,7 @@ Partial Public Class FORM_MAIN
             If PROC_NAME(_Process) = "ModelViewer2" Then
                 Dim modpath As String
                 Try
-                    modpath = CType(_Process, Process).Modules(0).FileName
+                    modpath = _Process.Modules(0).FileName
                 Catch ex As Win32Exception
                     modpath = "n/a"
                 End Try
@@ -127,7 +127,7 @@ Partial Public Class FORM_MAIN
             If PROC_NAME(_Process) = "ModelViewer" Then
                 Dim modpath As String
                 Try
-                    modpath = CType(_Process, Process).Modules(0).FileName
+                    modpath = _Process.Modules(0).FileName
                 Catch ex As Win32Exception
                     modpath = "n/a"
                 End Try
@@ -146,7 +146,7 @@ Partial Public Class FORM_MAIN
             If PROC_NAME(_Process) = "ModelViewer2" Then
                 Dim modpath As String
                 Try
-                    modpath = CType(_Process, Process).Modules(0).FileName
+                    modpath = _Process.Modules(0).FileName
                 Catch ex As Win32Exception
                     modpath = "n/a"
                 End Try
@@ -172,7 +172,7 @@ Partial Public Class FORM_MAIN
             If PROC_NAME(_Process) = "ModelViewer" Then
                 Dim modpath As String
                 Try
-                    modpath = CType(_Process, Process).Modules(0).FileName
+                    modpath = _Process.Modules(0).FileName
                 Catch ex As Win32Exception
                     modpath = "n/a"
                 End Try
@@ -191,7 +191,7 @@ Partial Public Class FORM_MAIN
             If PROC_NAME(_Process) = "ModelViewer2" Then
                 Dim modpath As String
                 Try
-                    modpath = CType(_Process, Process).Modules(0).FileName
+                    modpath = _Process.Modules(0).FileName
                 Catch ex As Win32Exception
                     modpath = "n/a"
                 End Try
@@ -217,7 +217,7 @@ Partial Public Class FORM_MAIN
             If PROC_NAME(_Process) = "ModelViewer" Then
                 Dim modpath As String
                 Try
-                    modpath = CType(_Process, Process).Modules(0).FileName
+                    modpath = _Process.Modules(0).FileName
                 Catch ex As Win32Exception
                     modpath = "n/a"
                 End Try
@@ -236,7 +236,7 @@ Partial Public Class FORM_MAIN
             If PROC_NAME(_Process) = "ModelViewer2" Then
                 Dim modpath As String
                 Try
-                    modpath = CType(_Process, Process).Modules(0).FileName
+                    modpath = _Process.Modules(0).FileName
                 Catch ex As Win32Exception
                     modpath = "n/a"
                 End Try

@@ -87,8 +87,8 @@ Partial Public Class FORM_MAIN
             ' Both strings are parsed by System.Version, which throws on text that is not two to
             ' four numeric parts. That throw lands in the Catch below, so every assignment after
             ' this point, including all terrain and camera values, is skipped.
-            Dim runningver As New Version(CStr(BUILD))
-            Dim rainqualver As New Version(CStr(VERSIONS_CHART_OPTIONS_RAINQUAL))
+            Dim runningver As New Version(BUILD)
+            Dim rainqualver As New Version(VERSIONS_CHART_OPTIONS_RAINQUAL)
             If rainqualver.CompareTo(runningver) <= 0 Then
                 OPTIONS_EDITOR_SHADERS_RAINDROPS_COMBOBOX.SelectedItem = "HIGH"
             End If
@@ -142,8 +142,8 @@ Partial Public Class FORM_MAIN
             OPTIONS_EDITOR_SHADERS_USER_RAINDROPS_SWITCH.Switched = True
             ' Same parse rule as in the ultra preset: a build string that System.Version cannot
             ' read skips every terrain, camera and audio value below.
-            Dim runningver As New Version(CStr(BUILD))
-            Dim rainqualver As New Version(CStr(VERSIONS_CHART_OPTIONS_RAINQUAL))
+            Dim runningver As New Version(BUILD)
+            Dim rainqualver As New Version(VERSIONS_CHART_OPTIONS_RAINQUAL)
             If rainqualver.CompareTo(runningver) <= 0 Then
                 OPTIONS_EDITOR_SHADERS_RAINDROPS_COMBOBOX.SelectedItem = "HIGH"
             End If
@@ -223,8 +223,8 @@ Partial Public Class FORM_MAIN
             OPTIONS_EDITOR_SHADERS_USER_RAINDROPS_SWITCH.Switched = False
             ' Same version parse and comparison as the other presets; a parse failure here skips
             ' all terrain, camera and audio values below.
-            Dim runningver As New Version(CStr(BUILD))
-            Dim rainqualver As New Version(CStr(VERSIONS_CHART_OPTIONS_RAINQUAL))
+            Dim runningver As New Version(BUILD)
+            Dim rainqualver As New Version(VERSIONS_CHART_OPTIONS_RAINQUAL)
             If rainqualver.CompareTo(runningver) <= 0 Then
                 OPTIONS_EDITOR_SHADERS_RAINDROPS_COMBOBOX.SelectedItem = "HIGH"
             End If

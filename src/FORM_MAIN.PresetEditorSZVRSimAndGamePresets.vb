@@ -40,8 +40,8 @@ Partial Public Class FORM_MAIN
             ' Both version texts must parse as System.Version, such as "2.7.1". If either one does
             ' not parse, this constructor throws. Control then jumps to the Catch, so no setting
             ' below this point is applied and a warning is logged instead.
-            Dim SYSTEM_BUILD As New Version(CStr(BUILD))
-            Dim MIN_BUILD As New Version(CStr(VERSIONS_CHART_OPTIONS_RAINQUAL))
+            Dim SYSTEM_BUILD As New Version(BUILD)
+            Dim MIN_BUILD As New Version(VERSIONS_CHART_OPTIONS_RAINQUAL)
             ' Raindrop quality is set only when the running build is at or above the minimum.
             ' Versions compare field by field, and a missing field ranks lower. So a minimum of
             ' "2.7" passes a build of "2.7.0", but a minimum of "2.7.0" fails a build of "2.7". On
