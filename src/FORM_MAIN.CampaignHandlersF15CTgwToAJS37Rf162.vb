@@ -38,8 +38,8 @@ Partial Public Class FORM_MAIN
         Dim CPN_BUILD_VERS_RESULT As Integer = CPN_BUILD_VERS.CompareTo(BUILD_VERS)
 
         ' Compare the versions.
-        Dim AJS_BUILD_VERS_INFO As New Version(VERSIONS_CHART_JETS_FCS_F15C_VERS)
-        Dim AJS_BUILD_VERS_RESULT As Integer = AJS_BUILD_VERS_INFO.CompareTo(BUILD_VERS)
+        Dim AIRCRAFT_VERS As New Version(VERSIONS_CHART_JETS_FCS_F15C_VERS)
+        Dim AIRCRAFT_VERS_RESULT As Integer = AIRCRAFT_VERS.CompareTo(BUILD_VERS)
 
 
         ModuleNAME = "The Georgian War"
@@ -70,7 +70,7 @@ Partial Public Class FORM_MAIN
             ' or below the build. Any failure, such as a missing file or an unset path, falls back
             ' to the bundled default icon. Image.FromFile keeps the file open while the image is
             ' alive.
-            If AJS_BUILD_VERS_RESULT <= 0 Then
+            If AIRCRAFT_VERS_RESULT <= 0 Then
                 Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\F-15C\Skins\1\icon.png")
                     ModuleICN = New Bitmap(ICON_FILE)
                 End Using
@@ -176,8 +176,8 @@ Partial Public Class FORM_MAIN
         Dim CPN_BUILD_VERS_RESULT As Integer = CPN_BUILD_VERS.CompareTo(BUILD_VERS)
 
         ' Compare the versions.
-        Dim AJS_BUILD_VERS_INFO As New Version(VERSIONS_CHART_PROPELLER_DCS_P51D30_VERS)
-        Dim AJS_BUILD_VERS_RESULT As Integer = AJS_BUILD_VERS_INFO.CompareTo(BUILD_VERS)
+        Dim AIRCRAFT_VERS As New Version(VERSIONS_CHART_PROPELLER_DCS_P51D30_VERS)
+        Dim AIRCRAFT_VERS_RESULT As Integer = AIRCRAFT_VERS.CompareTo(BUILD_VERS)
 
 
         ModuleNAME = "Operation Charnwood"
@@ -200,7 +200,7 @@ Partial Public Class FORM_MAIN
         ModuleBOXART = "https://www.digitalcombatsimulator.com/upload/iblock/3c7/DCS_P51D_Charnwood_Campaign-2017_700x1000_v1.jpg"
 
         Try
-            If AJS_BUILD_VERS_RESULT <= 0 Then
+            If AIRCRAFT_VERS_RESULT <= 0 Then
                 Using ICON_FILE As Image = Image.FromFile(SELECTED_BUILDPATH & "\DemoMods\aircraft\P-51D\Skins\1\icon.png")
                     ModuleICN = New Bitmap(ICON_FILE)
                 End Using

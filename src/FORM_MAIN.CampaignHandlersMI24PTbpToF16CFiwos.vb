@@ -24,16 +24,16 @@ Partial Public Class FORM_MAIN
         ' BUILD and the chart entries are untyped, so each must hold a string that Version can
         ' parse: two to four dot-separated numbers. An empty, missing or malformed value throws
         ' here, outside the Try below, so the handler stops before any Module field is set.
-        Dim HIGHEST_CHECK As Version = New Version(BUILD)
+        Dim BUILD_VERS As Version = New Version(BUILD)
         Dim MODULE_VERS_CHECK As Version = New Version(VERSIONS_CHART_CPN_MI24P_TBC_VERS)
         ' CHECK_01 is zero or negative when the campaign's version is not newer than the running
         ' build. For example, 2.9.0.46801 against 2.9.1.48111 gives -1, so the campaign is
         ' offered. A component left out counts as lower, so 2.9 sorts below 2.9.0.
-        Dim CHECK_01 As Integer = MODULE_VERS_CHECK.CompareTo(HIGHEST_CHECK)
-        Dim DCS_BUILD_VERS_CHECK As Version = New Version(VERSIONS_CHART_ROTARYWING_DCS_MI24P_VERS)
+        Dim CHECK_01 As Integer = MODULE_VERS_CHECK.CompareTo(BUILD_VERS)
+        Dim AIRCRAFT_VERS_CHECK As Version = New Version(VERSIONS_CHART_ROTARYWING_DCS_MI24P_VERS)
         ' CHECK_02 compares the Mi-24P entry with the build and only decides whether the icon
         ' comes from the install folder or from resources.
-        Dim CHECK_02 As Integer = DCS_BUILD_VERS_CHECK.CompareTo(HIGHEST_CHECK)
+        Dim CHECK_02 As Integer = AIRCRAFT_VERS_CHECK.CompareTo(BUILD_VERS)
 
         ' Every Module field is form-wide and shared by all campaigns. Each handler overwrites the
         ' whole set before the menu, the info panel or an action routine runs, so those routines
@@ -164,13 +164,13 @@ Partial Public Class FORM_MAIN
 
         ' Same version rules as the Mi-24P handler. A bad BUILD or Ka-50 chart entry throws before
         ' any field is set.
-        Dim HIGHEST_CHECK As Version = New Version(BUILD)
+        Dim BUILD_VERS As Version = New Version(BUILD)
         Dim MODULE_VERS_CHECK As Version = New Version(VERSIONS_CHART_CPN_KA50_MAD_VERS)
-        Dim CHECK_01 As Integer = MODULE_VERS_CHECK.CompareTo(HIGHEST_CHECK)
+        Dim CHECK_01 As Integer = MODULE_VERS_CHECK.CompareTo(BUILD_VERS)
         ' Here the Ka-50 entry decides whether the icon comes from the install folder or from
         ' resources.
-        Dim DCS_BUILD_VERS_CHECK As Version = New Version(VERSIONS_CHART_ROTARYWING_DCS_KA50V2_VERS)
-        Dim CHECK_02 As Integer = DCS_BUILD_VERS_CHECK.CompareTo(HIGHEST_CHECK)
+        Dim AIRCRAFT_VERS_CHECK As Version = New Version(VERSIONS_CHART_ROTARYWING_DCS_KA50V2_VERS)
+        Dim CHECK_02 As Integer = AIRCRAFT_VERS_CHECK.CompareTo(BUILD_VERS)
 
         ModuleNAME = "Mutually Assured Destruction (KA-50)"         'Register Module Name
         ModuleDEV = "Stone Sky"         'Register Module Developer
@@ -281,13 +281,13 @@ Partial Public Class FORM_MAIN
 
         ' Same version rules as the Mi-24P handler. A bad BUILD or F-16CM chart entry throws
         ' before any field is set.
-        Dim HIGHEST_CHECK As Version = New Version(BUILD)
+        Dim BUILD_VERS As Version = New Version(BUILD)
         Dim MODULE_VERS_CHECK As Version = New Version(VERSIONS_CHART_CPN_F16C_FIRST_VERS)
-        Dim CHECK_01 As Integer = MODULE_VERS_CHECK.CompareTo(HIGHEST_CHECK)
+        Dim CHECK_01 As Integer = MODULE_VERS_CHECK.CompareTo(BUILD_VERS)
         ' Here the F-16CM entry decides whether the icon comes from the install folder or from
         ' resources.
-        Dim DCS_BUILD_VERS_CHECK As Version = New Version(VERSIONS_CHART_JETS_DCS_F16CM_VERS)
-        Dim CHECK_02 As Integer = DCS_BUILD_VERS_CHECK.CompareTo(HIGHEST_CHECK)
+        Dim AIRCRAFT_VERS_CHECK As Version = New Version(VERSIONS_CHART_JETS_DCS_F16CM_VERS)
+        Dim CHECK_02 As Integer = AIRCRAFT_VERS_CHECK.CompareTo(BUILD_VERS)
 
         ModuleNAME = "First in Weasels Over Syria"         'Register Module Name
         ModuleDEV = "Ground Pounder Sims"         'Register Module Developer

@@ -23,24 +23,23 @@ Partial Public Class FORM_MAIN
     Private Sub CPN_P51D_DEB_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_P51D_DE_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_P51D_DE_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_P51D_DE_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_P51D_DE_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_P51D_DE_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_P51D_DE_BUTTON_SHOP.Click
 
         'PASS KEY VARIABLES
-        Dim Operating_System_Version_String_Current = BUILD
         ' BUILD must hold text that Version can parse: two to four dot-separated non-negative
         ' integers. Anything else throws here, outside the Try, so nothing below runs and the
         ' fields keep the previous campaign's values.
-        Dim Operating_System_Version_String_Current_Version1 As Version = New Version(Operating_System_Version_String_Current)
+        Dim BUILD_VERS As Version = New Version(BUILD)
         Dim ControlCPN_P51D_DEB = VERSIONS_CHART_CPN_P51D_DEBDEN_VERS
         Dim ControlCPN_P51D_DEB_Version As Version = New Version(ControlCPN_P51D_DEB)
         ' CompareTo is negative when the campaign version is below the game build, zero when equal
         ' and positive when above. For example, campaign 2.9.3 against build 2.9.5 gives -1, so
         ' the campaign is available, while 2.9.6 gives 1, so an update is required. Fewer parts
         ' sort lower: 2.9 compares below 2.9.0.
-        Dim ControlCPN_P51D_DEB_Ust1 As Integer = ControlCPN_P51D_DEB_Version.CompareTo(Operating_System_Version_String_Current_Version1)
+        Dim ControlCPN_P51D_DEB_Ust1 As Integer = ControlCPN_P51D_DEB_Version.CompareTo(BUILD_VERS)
 
         Dim ControlCAM_PROPELLER_P51D30 = VERSIONS_CHART_PROPELLER_DCS_P51D30_VERS
         Dim ControlCAM_PROPELLER_P51D30_Version As Version = New Version(ControlCAM_PROPELLER_P51D30)
         ' This compares the aircraft module's version with the build. It only picks the icon and
         ' has no effect on install status or the menu.
-        Dim ControlCAM_PROPELLER_P51D30_1 As Integer = ControlCAM_PROPELLER_P51D30_Version.CompareTo(Operating_System_Version_String_Current_Version1)
+        Dim ControlCAM_PROPELLER_P51D30_1 As Integer = ControlCAM_PROPELLER_P51D30_Version.CompareTo(BUILD_VERS)
 
         ModuleNAME = "Debden Eagles"
         ModuleDEV = "Reflected Sims"
@@ -149,19 +148,18 @@ Partial Public Class FORM_MAIN
     Private Sub CPN_F15C_ACM_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F15C_AACM_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_STEAM.Click, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F15C_AACM_BUTTON_SHOP.Click
 
         'PASS BUILD VERSION VARIABLE AND MODULE VERSION VARIABLES TO CHECK IF NEED TO DOWNLOAD OR UPDATE
-        Dim Operating_System_Version_String_Current = BUILD
         ' As above, BUILD and the chart version must both parse as Version, or this throws before
         ' any field is set.
-        Dim Operating_System_Version_String_Current_Version1 As Version = New Version(Operating_System_Version_String_Current)
+        Dim BUILD_VERS As Version = New Version(BUILD)
         Dim CpnF15CVersion = VERSIONS_CHART_CPN_F15C_AACM_VERS
         Dim CpnF15CVersionValue As Version = New Version(CpnF15CVersion)
         ' A result of zero or less means the campaign version is at or below the installed build
         ' and the campaign counts as available.
-        Dim CpnF15CInstust1 As Integer = CpnF15CVersionValue.CompareTo(Operating_System_Version_String_Current_Version1)
+        Dim CpnF15CInstust1 As Integer = CpnF15CVersionValue.CompareTo(BUILD_VERS)
 
         Dim CAM_JETS_FCS_F15C_Version = VERSIONS_CHART_JETS_FCS_F15C_VERS
         Dim CAM_JETS_FCS_F15C_VersionValue As Version = New Version(CAM_JETS_FCS_F15C_Version)
-        Dim CAM_JETS_FCS_F15C_1 As Integer = CAM_JETS_FCS_F15C_VersionValue.CompareTo(Operating_System_Version_String_Current_Version1)
+        Dim CAM_JETS_FCS_F15C_1 As Integer = CAM_JETS_FCS_F15C_VersionValue.CompareTo(BUILD_VERS)
         ModuleNAME = "Aggressors A.C.M. (F-15C)"
         ModuleDEV = "Maple Flag"
         ModuleID = " MAPLEFLAG_F-15C_AGGRESSORS_ACM_campaign"
@@ -259,17 +257,16 @@ Partial Public Class FORM_MAIN
     Private Sub CPN_F18C_OGL_MODULE_INFO(sender As Object, e As EventArgs) Handles MODULES_CAMPAIGNS_F18C_OGL_BUTTON_MAIN.MouseDown, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_INSTALL.Click, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_UNINSTALL.Click, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_MANUALS.Click, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_SHOP.Click, MODULES_CAMPAIGNS_F18C_OGL_BUTTON_STEAM.Click
 
         'PASS BUILD VERSION VARIABLE AND MODULE VERSION VARIABLES TO CHECK IF NEED TO DOWNLOAD OR UPDATE
-        Dim Operating_System_Version_String_Current = BUILD
-        Dim Operating_System_Version_String_Current_Version1 As Version = New Version(Operating_System_Version_String_Current)
+        Dim BUILD_VERS As Version = New Version(BUILD)
         Dim CpnF18COGLVersion = VERSIONS_CHART_CPN_F18C_OGL_VERS
         Dim CpnF18COGLVersionValue As Version = New Version(CpnF18COGLVersion)
         ' A result of zero or less means available; a positive result means the build is older
         ' than the campaign and an update is required.
-        Dim CpnF18COGLInstust1 As Integer = CpnF18COGLVersionValue.CompareTo(Operating_System_Version_String_Current_Version1)
+        Dim CpnF18COGLInstust1 As Integer = CpnF18COGLVersionValue.CompareTo(BUILD_VERS)
 
         Dim FA18CVersion = VERSIONS_CHART_JETS_DCS_FA18C_VERS
         Dim FA18CVersionValue As Version = New Version(FA18CVersion)
-        Dim FA18CInstust1 As Integer = FA18CVersionValue.CompareTo(Operating_System_Version_String_Current_Version1)
+        Dim FA18CInstust1 As Integer = FA18CVersionValue.CompareTo(BUILD_VERS)
         ModuleNAME = "Operation Green Line"
         ModuleDEV = "Badger 633"
         ModuleID = " BADGER633_FA18C_OPERATION_GREEN_LINE_campaign"

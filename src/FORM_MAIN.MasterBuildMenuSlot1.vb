@@ -93,14 +93,12 @@ Partial Public Class FORM_MAIN
         If Not SELECTED_BUILDVERSION_NOW = "Not Detected" Then
 
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & CURRENT_SLOT_NAME & " Start Current Version Revision Check Test:")
-            Dim var_public_to_var
-            var_public_to_var = SELECTED_BUILDVERSION_NOW
             ' The version must have at least four dot-separated parts. Only the first four are
             ' kept, so 2.9.1.4.5 becomes 2.9.1.4.
-            Dim FirstText As String = Split(var_public_to_var, ".")(0)
-            Dim SecondText As String = Split(var_public_to_var, ".")(1)
-            Dim ThirdText As String = Split(var_public_to_var, ".")(2)
-            Dim Fourthtext As String = Split(var_public_to_var, ".")(3)
+            Dim FirstText As String = Split(SELECTED_BUILDVERSION_NOW, ".")(0)
+            Dim SecondText As String = Split(SELECTED_BUILDVERSION_NOW, ".")(1)
+            Dim ThirdText As String = Split(SELECTED_BUILDVERSION_NOW, ".")(2)
+            Dim Fourthtext As String = Split(SELECTED_BUILDVERSION_NOW, ".")(3)
             Dim NewMergedText As String = FirstText + "." + SecondText + "." + ThirdText + "." + Fourthtext
             ' New Version throws FormatException if any part is not numeric. The same applies to
             ' VERSIONS_CHART_SIM_LAUNCHER.

@@ -42,18 +42,17 @@ Partial Public Class FORM_MAIN
         If Not SELECTED_BUILDVERSION_NOW = "Not Detected" Then
             'CHECK SIM LAUNCHER AVAILABLE
             HOME_LOG_TEXTBOX.AppendText((Environment.NewLine & CUR_DATE) & TIME & CAT_SCN & CURRENT_SLOT_NAME & " Start Current Version Revision Check Test:")
-            Dim SELECTED_BUILDVERSION_NOW_WITHOUT_BUILD As Object = SELECTED_BUILDVERSION_NOW
             ' The version must have at least four dot-separated parts, or indexing the Split
             ' result throws. Parts past the fourth are dropped, so "2.9.3.51704.1" becomes
             ' "2.9.3.51704".
-            Dim SELECTED_BUILDVERSIONV1 As String = Split(SELECTED_BUILDVERSION_NOW_WITHOUT_BUILD, ".")(0)
-            Dim SELECTED_BUILDVERSIONV2 As String = Split(SELECTED_BUILDVERSION_NOW_WITHOUT_BUILD, ".")(1)
-            Dim SELECTED_BUILDVERSIONV3 As String = Split(SELECTED_BUILDVERSION_NOW_WITHOUT_BUILD, ".")(2)
-            Dim SELECTED_BUILDVERSIONV4 As String = Split(SELECTED_BUILDVERSION_NOW_WITHOUT_BUILD, ".")(3)
-            Dim SELECTED_BUILDVERSION_NOW_LEADING_ZEROS As String = SELECTED_BUILDVERSIONV1 + "." + SELECTED_BUILDVERSIONV2 + "." + SELECTED_BUILDVERSIONV3 + "." + SELECTED_BUILDVERSIONV4
+            Dim SELECTED_BUILDVERSIONV1 As String = Split(SELECTED_BUILDVERSION_NOW, ".")(0)
+            Dim SELECTED_BUILDVERSIONV2 As String = Split(SELECTED_BUILDVERSION_NOW, ".")(1)
+            Dim SELECTED_BUILDVERSIONV3 As String = Split(SELECTED_BUILDVERSION_NOW, ".")(2)
+            Dim SELECTED_BUILDVERSIONV4 As String = Split(SELECTED_BUILDVERSION_NOW, ".")(3)
+            Dim SELECTED_BUILDVERSION_NOW_FOUR_PARTS As String = SELECTED_BUILDVERSIONV1 + "." + SELECTED_BUILDVERSIONV2 + "." + SELECTED_BUILDVERSIONV3 + "." + SELECTED_BUILDVERSIONV4
             ' Version parses each part as an integer, so leading zeros are ignored ("046" reads as
             ' 46). A part that is not a number throws, and nothing in this handler catches it.
-            Dim CHECK_VERSION As New Version(SELECTED_BUILDVERSION_NOW_LEADING_ZEROS) ' Convert to a version number to compare
+            Dim CHECK_VERSION As New Version(SELECTED_BUILDVERSION_NOW_FOUR_PARTS) ' Convert to a version number to compare
             Dim CHECK_SIM_LAUNCHER_AVAIL As New Version(VERSIONS_CHART_SIM_LAUNCHER)
             ' A result of zero or less means the installed build is at or above
             ' VERSIONS_CHART_SIM_LAUNCHER, so the launcher item may be shown.

@@ -46,19 +46,18 @@ Partial Public Class FORM_MAIN
         ' then hidden.
         If Not (SELECTED_BUILDVERSION_NOW = "Not Detected") Then
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & CURRENT_SLOT_NAME & " Start Current Version Revision Check Test:")
-            Dim FDC_CHECK_SIM_LAUNCHER As Object = SELECTED_BUILDVERSION_NOW
             ' The installed version needs at least four dot-separated parts, or indexing throws
             ' here. Parts past the fourth are dropped: "2.9.1.48335.1" becomes "2.9.1.48335".
-            Dim VERSIONS_CHART_SIM_LAUNCHER_SPLIT_FDC As String() = CStr(FDC_CHECK_SIM_LAUNCHER).Split(".")
-            Dim VERSIONS_CHART_SIM_LAUNCHER_CONVERT_ALL_1 As String = VERSIONS_CHART_SIM_LAUNCHER_SPLIT_FDC(0)
-            Dim VERSIONS_CHART_SIM_LAUNCHER_CONVERT_ALL_2 As String = VERSIONS_CHART_SIM_LAUNCHER_SPLIT_FDC(1)
-            Dim VERSIONS_CHART_SIM_LAUNCHER_CONVERT_ALL_3 As String = VERSIONS_CHART_SIM_LAUNCHER_SPLIT_FDC(2)
-            Dim VERSIONS_CHART_SIM_LAUNCHER_CONVERT_ALL_4 As String = VERSIONS_CHART_SIM_LAUNCHER_SPLIT_FDC(3)
-            Dim VERSIONS_CHART_SIM_LAUNCHER_CONVERT_FOR_TEST As String = VERSIONS_CHART_SIM_LAUNCHER_CONVERT_ALL_1 + "." + VERSIONS_CHART_SIM_LAUNCHER_CONVERT_ALL_2 + "." + VERSIONS_CHART_SIM_LAUNCHER_CONVERT_ALL_3 + "." + VERSIONS_CHART_SIM_LAUNCHER_CONVERT_ALL_4
-            Dim INSTALLED_VER As Version = New Version(VERSIONS_CHART_SIM_LAUNCHER_CONVERT_FOR_TEST)
+            Dim INSTALLED_VER_PARTS As String() = SELECTED_BUILDVERSION_NOW.Split(".")
+            Dim INSTALLED_VER_PART_1 As String = INSTALLED_VER_PARTS(0)
+            Dim INSTALLED_VER_PART_2 As String = INSTALLED_VER_PARTS(1)
+            Dim INSTALLED_VER_PART_3 As String = INSTALLED_VER_PARTS(2)
+            Dim INSTALLED_VER_PART_4 As String = INSTALLED_VER_PARTS(3)
+            Dim INSTALLED_VER_TEXT As String = INSTALLED_VER_PART_1 + "." + INSTALLED_VER_PART_2 + "." + INSTALLED_VER_PART_3 + "." + INSTALLED_VER_PART_4
+            Dim INSTALLED_VER As Version = New Version(INSTALLED_VER_TEXT)
             ' The reference version must itself parse as a Version string. It is read from a field
             ' this handler never sets.
-            Dim REMOTE_VER As Version = New Version(CStr(VERSIONS_CHART_SIM_LAUNCHER))
+            Dim REMOTE_VER As Version = New Version(VERSIONS_CHART_SIM_LAUNCHER)
             If REMOTE_VER.CompareTo(INSTALLED_VER) <= 0 Then
 
                 ' Dedicated server branches never get the embedded launcher item, whatever their

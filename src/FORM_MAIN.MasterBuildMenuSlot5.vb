@@ -61,10 +61,10 @@ Partial Public Class FORM_MAIN
             SELECTED_BUILDVERSION_NOW_REV_MINOR = Split(SELECTED_VERSION, ".", -1)(1)
             SELECTED_BUILDVERSION_NOW_REV_BUILD = Split(SELECTED_VERSION, ".", -1)(2)
             SELECTED_BUILDVERSION_NOW_REV_PATCH = Split(SELECTED_VERSION, ".", -1)(3)
-            Dim VERSIONS_CHART_SIM_NOW As String = SELECTED_BUILDVERSION_NOW_REV_MAJOR + "." + SELECTED_BUILDVERSION_NOW_REV_MINOR + "." + SELECTED_BUILDVERSION_NOW_REV_BUILD + "." + SELECTED_BUILDVERSION_NOW_REV_PATCH
+            Dim SELECTED_BUILDVERSION_NOW_REV As String = SELECTED_BUILDVERSION_NOW_REV_MAJOR + "." + SELECTED_BUILDVERSION_NOW_REV_MINOR + "." + SELECTED_BUILDVERSION_NOW_REV_BUILD + "." + SELECTED_BUILDVERSION_NOW_REV_PATCH
             ' Each of the four parts must be numeric for the Version constructor to accept the
             ' rebuilt string.
-            Dim VERSION1 As New Version(VERSIONS_CHART_SIM_NOW)
+            Dim VERSION1 As New Version(SELECTED_BUILDVERSION_NOW_REV)
             Dim VERSION2 As New Version(VERSIONS_CHART_SIM_LAUNCHER)
             If VERSION2.CompareTo(VERSION1) <= 0 Then
                 ' Dedicated server builds never get the embedded launcher entry, whatever their

@@ -47,11 +47,11 @@ Partial Public Class FORM_MAIN
             Dim TEXT1_3 = Split(TEXT1, ".")(2)
             Dim TEXT1_4 = Split(TEXT1, ".")(3)
             Dim TEXT1_5 = TEXT1_1 & "." & TEXT1_2 & "." & TEXT1_3 & "." & TEXT1_4
-            Dim VERSIONS_CHART_SIM_LAUNCHER_V1 = New Version(TEXT1_5)
+            Dim INSTALLED_VER = New Version(TEXT1_5)
             Dim VERSIONS_CHART_SIM_LAUNCHER_V2 = New Version(VERSIONS_CHART_SIM_LAUNCHER)
             ' The embedded launcher item is offered only when the installed version is equal to or
             ' newer than the minimum in VERSIONS_CHART_SIM_LAUNCHER.
-            If VERSIONS_CHART_SIM_LAUNCHER_V2.CompareTo(VERSIONS_CHART_SIM_LAUNCHER_V1) <= 0 Then
+            If VERSIONS_CHART_SIM_LAUNCHER_V2.CompareTo(INSTALLED_VER) <= 0 Then
                 ' Contains is called on the branch, so SLOT7_BRANCH must hold a string before this
                 ' point.
                 If Not MASTER_BUILD_SELECTION_BRANCH.Contains("Dedicated Server") Then

@@ -84,9 +84,7 @@ Partial Public Class FORM_MAIN
         ' The interval is set again on every tick, so only the first tick can use a different
         ' interval.
         MASTER_CLOCK_TIMER.Interval = 1000
-        Dim CLKTIME As String
-        CLKTIME = TimeOfDay.ToString("hh:mm:ss tt")
-        TIME = CLKTIME
+        TIME = TimeOfDay.ToString("hh:mm:ss tt")
         ' "yyy" gives at least three year digits, so four-digit years print in full.
         CUR_DATE = Format(Now, "MM/dd/yyy") & " | "
         Dim ClockNow As DateTime = DateTime.Now

@@ -29,13 +29,13 @@ Partial Public Class FORM_MAIN
         ' own process snapshot, so a viewer that starts or exits in between can leave the count
         ' and the listed items out of step. Names are given without the .exe extension, as
         ' GetProcessesByName expects.
-        Dim SLOT1_ModelViewer = Process.GetProcessesByName("ModelViewer")
-        Dim SLOT1_ModelViewer2 = Process.GetProcessesByName("ModelViewer2")
-        Dim SLOT1_ModelViewer_Count As Integer = SLOT1_ModelViewer.Count + SLOT1_ModelViewer2.Count
-        For Each p As Process In SLOT1_ModelViewer : p.Dispose() : Next
-        For Each p As Process In SLOT1_ModelViewer2 : p.Dispose() : Next
+        Dim MODELVIEWER_PROCESSES = Process.GetProcessesByName("ModelViewer")
+        Dim MODELVIEWER2_PROCESSES = Process.GetProcessesByName("ModelViewer2")
+        Dim MODELVIEWER_PROCESS_COUNT As Integer = MODELVIEWER_PROCESSES.Count + MODELVIEWER2_PROCESSES.Count
+        For Each p As Process In MODELVIEWER_PROCESSES : p.Dispose() : Next
+        For Each p As Process In MODELVIEWER2_PROCESSES : p.Dispose() : Next
 
-        If SLOT1_ModelViewer_Count = 0 Then
+        If MODELVIEWER_PROCESS_COUNT = 0 Then
 
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_CHK & "No Running Model Viewer Processes")
 
@@ -45,7 +45,7 @@ Partial Public Class FORM_MAIN
             PROCESSES_MDL_MENU.Width = 300
             PROCESSES_MDL_MENU.Height = 82
 
-        ElseIf SLOT1_ModelViewer_Count > 0 Then
+        ElseIf MODELVIEWER_PROCESS_COUNT > 0 Then
             ' AutoSize lets the menu widen to fit the path text of the listed items, and it drops
             ' the fixed size left by an earlier empty scan.
             PROCESSES_MDL_MENU.AutoSize = True

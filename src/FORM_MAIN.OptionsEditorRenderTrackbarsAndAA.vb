@@ -84,16 +84,16 @@ Partial Public Class FORM_MAIN
 
     Private Sub OPTIONS_EDITOR_RENDER_USER_NEW_AA_MODE_COMBOBOX_SelectedValueChanged(sender As Object, e As EventArgs) Handles OPTIONS_EDITOR_RENDER_USER_NEW_AA_MODE_COMBOBOX.SelectedValueChanged
         If TAB_CONTROL_OPTIONS_RENDERING.Visible = True Then
-            Dim VERSICOMPAREPOLO1 As New Version(BUILD)
-            Dim VERSICOMPAREPOLO2 As New Version(VERSIONS_CHART_OPTIONS_NEW_AA_MODES)
+            Dim AA_BUILD_VERSION As New Version(BUILD)
+            Dim NEW_AA_MODES_VERSION As New Version(VERSIONS_CHART_OPTIONS_NEW_AA_MODES)
             ' VERSIONS_CHART_OPTIONS_NEW_AA_MODES compared to BUILD gives zero or less when the
             ' installed build is at or past that version, so this combobox only counts on those
             ' builds. New Version throws if either string is not a valid version.
-            Dim VERSICOMPAREPOLO As Integer = VERSICOMPAREPOLO2.CompareTo(VERSICOMPAREPOLO1)
+            Dim NEW_AA_MODES_COMPARE As Integer = NEW_AA_MODES_VERSION.CompareTo(AA_BUILD_VERSION)
             ' If neither version is at or past the other, nothing is changed and
             ' CALCULATE_RENDERING is not called. A selection not listed below keeps the previous
             ' RENDER_NEWAAMODE values.
-            If VERSICOMPAREPOLO <= 0 Then
+            If NEW_AA_MODES_COMPARE <= 0 Then
                 If OPTIONS_EDITOR_RENDER_USER_NEW_AA_MODE_COMBOBOX.SelectedItem = "DISABLED" Then
                     RENDER_NEWAAMODE_CPU = 0
                     RENDER_NEWAAMODE_RAM = 0
@@ -152,14 +152,14 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub PTIONS_EDITOR_RENDER_USER_AA_MODES_SelectedValueChanged(Sender As Object, e As EventArgs) Handles OPTIONS_EDITOR_RENDER_USER_SSAA_COMBOBOX.SelectedValueChanged, OPTIONS_EDITOR_RENDER_USER_MSAA.SelectedValueChanged
         If TAB_CONTROL_OPTIONS_RENDERING.Visible = True Then
-            Dim VERSICOMPAREPOLO1 As New Version(BUILD)
-            Dim VERSICOMPAREPOLO2 As New Version(VERSIONS_CHART_OPTIONS_NEW_AA_MODES)
-            Dim VERSICOMPAREPOLO As Integer = VERSICOMPAREPOLO2.CompareTo(VERSICOMPAREPOLO1)
+            Dim AA_BUILD_VERSION As New Version(BUILD)
+            Dim NEW_AA_MODES_VERSION As New Version(VERSIONS_CHART_OPTIONS_NEW_AA_MODES)
+            Dim NEW_AA_MODES_COMPARE As Integer = NEW_AA_MODES_VERSION.CompareTo(AA_BUILD_VERSION)
             ' This is the reverse of the check in the new anti-aliasing handler: SSAA and MSAA
             ' figures are only updated when the build is older than
             ' VERSIONS_CHART_OPTIONS_NEW_AA_MODES. So only one of the two groups changes for any
             ' build.
-            If VERSICOMPAREPOLO > 0 Then
+            If NEW_AA_MODES_COMPARE > 0 Then
                 If OPTIONS_EDITOR_RENDER_USER_SSAA_COMBOBOX.SelectedItem = "DISABLED" Then
                     RENDER_SSAA_CPU = 0
                     RENDER_SSAA_RAM = 0

@@ -255,7 +255,6 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub OPTIONS_EDITOR_RENDER_USER_UPSCALING_SCALE_TRACKBAR_Scroll(ByVal Sender As Object) Handles OPTIONS_EDITOR_RENDER_USER_UPSCALING_SCALE_TRACKBAR.Scroll
         OPTIONS_EDITOR_RENDER_UPSCALING_SCALE_VALUE.Text = (OPTIONS_EDITOR_RENDER_USER_UPSCALING_SCALE_TRACKBAR.Value / 100) & "x"
-        Dim CURRENT_FPS_111 = OPTIONS_EDITOR_RENDER_USER_UPSCALING_SCALE_TRACKBAR.Value
         ' These figures rise with the scale, except the shader figure, which falls. At 66 the
         ' expressions give CPU 6.6, RAM and HDD 1.32, GPU and render 52.8, GPU memory 44, and
         ' shader 100 - 59.4 = 40.6.

@@ -5,12 +5,12 @@ Partial Public Class FORM_MAIN
     ''' <summary>
     ''' Copies the current option controls into the user preset fields, one category at a time. Each
     ''' category has its own Try, so a failure in one category logs a warning and the later
-    ''' categories still run. CurrentAppVer is built outside every Try, so if BUILD does not parse
+    ''' categories still run. CurrentBuildVer is built outside every Try, so if BUILD does not parse
     ''' as a version the exception leaves this method before any category is copied.
     ''' </summary>
     Private Sub PRESET_EDITOR_SAVE_VALUES_USER() 'Function to Save User Preset
         'Grab Current Version Number
-        Dim CurrentAppVer As New System.Version(BUILD)
+        Dim CurrentBuildVer As New System.Version(BUILD)
 
         ' --- [Render Options] -------------------------------------------------
 
@@ -50,7 +50,7 @@ Partial Public Class FORM_MAIN
             ' lower than zero, so a build of "2.9" does not reach a chart entry of "2.9.0" and the
             ' value is skipped. A skipped field keeps whatever value it held before, because
             ' nothing clears it.
-            If CurrentFileVersionAANew.CompareTo(CurrentAppVer) <= 0 Then
+            If CurrentFileVersionAANew.CompareTo(CurrentBuildVer) <= 0 Then
                 GAME_OPTIONS_EDITOR_AA_MODE_USER = OPTIONS_EDITOR_RENDER_USER_NEW_AA_MODE_COMBOBOX.SelectedItem
             End If
             'Legacy MSAA Options
@@ -64,7 +64,7 @@ Partial Public Class FORM_MAIN
             Dim CurrentUpscalingVersion As New System.Version(VERSIONS_CHART_OPTIONS_UPSCALING)
             ' The four upscaling values are copied together or not at all, so the mode, scale,
             ' sharpness and DLSS mode always come from the same pass.
-            If CurrentUpscalingVersion.CompareTo(CurrentAppVer) <= 0 Then
+            If CurrentUpscalingVersion.CompareTo(CurrentBuildVer) <= 0 Then
                 GAME_OPTIONS_EDITOR_UPSCALING_USER = OPTIONS_EDITOR_RENDER_USER_UPSCALING_COMBOBOX.SelectedItem
                 GAME_OPTIONS_EDITOR_UPSCALING_SCALE_USER = OPTIONS_EDITOR_RENDER_USER_UPSCALING_SCALE_TRACKBAR.Value
                 GAME_OPTIONS_EDITOR_UPSCALING_SHARP_USER = OPTIONS_EDITOR_RENDER_UPSCALING_SHARPNESS_TRACKBAR.Value
@@ -93,7 +93,7 @@ Partial Public Class FORM_MAIN
             ' category is skipped, including the SSAO, reflection and post-effect values copied
             ' after it.
             Dim CurrentMotionBlurFlatShaVersion As New System.Version(VERSIONS_CHART_OPTIONS_FLATSH_MOTIONBLUR)
-            If CurrentMotionBlurFlatShaVersion.CompareTo(CurrentAppVer) <= 0 Then
+            If CurrentMotionBlurFlatShaVersion.CompareTo(CurrentBuildVer) <= 0 Then
                 GAME_OPTIONS_EDITOR_FLATSHAD_BLUR_USER = OPTIONS_EDITOR_SHADERS_BLUR_FLAT_SHADOWS_SWITCH.Switched
             End If
             GAME_OPTIONS_EDITOR_SSAO_USER = OPTIONS_EDITOR_SHADERS_USER_SSAO_SWITCH.Switched
@@ -110,12 +110,12 @@ Partial Public Class FORM_MAIN
             ' This uses the same chart entry as the flat shadow blur gate, so the blur amount and
             ' flat shadow blur are always copied on the same builds.
             Dim CurrentMotionBlurAmtVersion As New System.Version(VERSIONS_CHART_OPTIONS_FLATSH_MOTIONBLUR)
-            If CurrentMotionBlurAmtVersion.CompareTo(CurrentAppVer) <= 0 Then
+            If CurrentMotionBlurAmtVersion.CompareTo(CurrentBuildVer) <= 0 Then
                 GAME_OPTIONS_EDITOR_MOTIONBLR_AMT_USER = OPTIONS_EDITOR_SHADERS_BLUR_AMOUNT_TRACKBAR.Value
             End If
 
             Dim CurrentColorGradeVersion As New System.Version(VERSIONS_CHART_OPTIONS_COLORGRADING)
-            If CurrentColorGradeVersion.CompareTo(CurrentAppVer) <= 0 Then
+            If CurrentColorGradeVersion.CompareTo(CurrentBuildVer) <= 0 Then
                 GAME_OPTIONS_EDITOR_COLORGRADINGLUT_USER = OPTIONS_EDITOR_SHADERS_COLORGRADE_COMBOBOX.SelectedItem
             End If
 
@@ -136,7 +136,7 @@ Partial Public Class FORM_MAIN
 
             'Terrain LOD Multiplier
             Dim CurrentTRNLodVersion As New System.Version(VERSIONS_CHART_OPTIONS_TERRAIN_LOD_MULTIPLIER)
-            If CurrentTRNLodVersion.CompareTo(CurrentAppVer) <= 0 Then
+            If CurrentTRNLodVersion.CompareTo(CurrentBuildVer) <= 0 Then
                 GAME_OPTIONS_EDITOR_TERRAINLOD_USER = OPTIONS_EDITOR_RENDER_USER_TRN_LOD_MULTI_TRACKBAR.Value
             End If
 
@@ -193,7 +193,7 @@ Partial Public Class FORM_MAIN
             ' The pointer setting and the offsets below use separate chart entries. A build can
             ' meet one gate and not the other, so the pointer can update while the offsets keep
             ' their old values.
-            If CurrentVRHandContrVer.CompareTo(CurrentAppVer) <= 0 Then
+            If CurrentVRHandContrVer.CompareTo(CurrentBuildVer) <= 0 Then
                 GAME_OPTIONS_EDITOR_VRHANDCONTRPT_ENABLED_USER = OPTIONS_EDITOR_VR_HANDCONTROLLER_POINTER_COMBOBOX.SelectedItem
             End If
 
@@ -201,7 +201,7 @@ Partial Public Class FORM_MAIN
             Dim CurrentVRHandContrOffVer As New System.Version(VERSIONS_CHART_OPTIONS_HAND_CONTROL_OFFSET)
             ' The X, Y and Z offsets are copied together under one gate, so they are never mixed
             ' between passes.
-            If CurrentVRHandContrOffVer.CompareTo(CurrentAppVer) <= 0 Then
+            If CurrentVRHandContrOffVer.CompareTo(CurrentBuildVer) <= 0 Then
                 GAME_OPTIONS_EDITOR_VRHANDCONTRXOFF_ENABLED_USER = OPTIONS_EDITOR_VR_HANDCONTR_XOFFSET_TRACKBAR.Value
                 GAME_OPTIONS_EDITOR_VRHANDCONTRYOFF_ENABLED_USER = OPTIONS_EDITOR_VR_HANDCONTR_YOFFSET_TRACKBAR.Value
                 GAME_OPTIONS_EDITOR_VRHANDCONTRZOFF_ENABLED_USER = OPTIONS_EDITOR_VR_HANDCONTR_ZOFFSET_TRACKBAR.Value
@@ -255,7 +255,7 @@ Partial Public Class FORM_MAIN
             'HUD Overlay
             Dim CurrentOverlaysVersion As New System.Version(VERSIONS_CHART_OPTIONS_OVERLAYS)
             ' The three overlay switches share one gate and are copied together.
-            If CurrentOverlaysVersion.CompareTo(CurrentAppVer) <= 0 Then
+            If CurrentOverlaysVersion.CompareTo(CurrentBuildVer) <= 0 Then
                 GAME_OPTIONS_EDITOR_CAMERA_OVERLAY_TACTMAP_USER = OPTIONS_EDITOR_OVERLAY_TAC_MAP_SWITCH.Switched
                 GAME_OPTIONS_EDITOR_CAMERA_OVERLAY_COMPTAPE_USER = OPTIONS_EDITOR_OVERLAY_COMPASS_TAPE_SWITCH.Switched
                 GAME_OPTIONS_EDITOR_CAMERA_OVERLAY_ACMODE_USER = OPTIONS_EDITOR_OVERLAY_AC_MODE_SWITCH.Switched

@@ -125,12 +125,9 @@ Partial Public Class FORM_MAIN
         If My.Computer.FileSystem.DirectoryExists(SELECTED_BUILDPATH & "\Config\MonitorSetup\") Then
             Dim MonitorINFO As New DirectoryInfo(SELECTED_BUILDPATH & "\Config\MonitorSetup\")
             For Each fil As FileInfo In MonitorINFO.GetFiles()
-                Dim strf = DelExtension(fil.Name)
-                Dim str As String = fil.ToString
-                Dim strl As String = str.ToLower
                 ' Entries are lowercased and stripped of their last extension. Duplicates are not
                 ' removed, so a name found in both folders appears twice.
-                OPTIONS_EDITOR_RENDER_USER_MONITOR_COMBOBOX.Items.Add(DelExtension(strl))
+                OPTIONS_EDITOR_RENDER_USER_MONITOR_COMBOBOX.Items.Add(DelExtension(fil.ToString.ToLower))
             Next
         End If
         ' Profile setups are added after the build ones, so they always sit at the end of the
@@ -138,10 +135,7 @@ Partial Public Class FORM_MAIN
         If My.Computer.FileSystem.DirectoryExists(SELECTED_SAVEGPATH & "\Config\MonitorSetup\") Then
             Dim ProfileMonitorINFO As New DirectoryInfo(SELECTED_SAVEGPATH & "\Config\MonitorSetup\")
             For Each fil As FileInfo In ProfileMonitorINFO.GetFiles()
-                Dim strf = DelExtension(fil.Name)
-                Dim str As String = fil.ToString
-                Dim strl As String = str.ToLower
-                OPTIONS_EDITOR_RENDER_USER_MONITOR_COMBOBOX.Items.Add(DelExtension(strl))
+                OPTIONS_EDITOR_RENDER_USER_MONITOR_COMBOBOX.Items.Add(DelExtension(fil.ToString.ToLower))
 
             Next
         End If

@@ -12,13 +12,13 @@ Partial Public Class FORM_MAIN
 
 #Region "Backup"
     Public Sub SERVER_OPTIONS_EDITOR_BACKUP()
-        Dim SERVER_OPTIONS_EDITOR_IMPORTFILE = "serverSettings.lua"
+        Dim SERVER_OPTIONS_EDITOR_BACKUPFILE = "serverSettings.lua"
         ' Produces serverSettings_MMddyyyy_HHmmss.lua next to the original. The stamp has
         ' one-second resolution, so two backups in the same second target the same name.
-        SERVER_OPTIONS_EDITOR_IMPORTFILE = SERVER_OPTIONS_EDITOR_IMPORTFILE.Replace(".lua", "_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & ".lua")
+        SERVER_OPTIONS_EDITOR_BACKUPFILE = SERVER_OPTIONS_EDITOR_BACKUPFILE.Replace(".lua", "_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & ".lua")
         ' Errors are not caught here. In GENERATE_SERVER_SETTINGS_FILE a failed copy jumps to its
         ' Catch before the delete runs, so the old file survives.
-        FileCopy(SELECTED_SAVEGPATH & "\Config\serverSettings.lua", SELECTED_SAVEGPATH & "\Config\" & SERVER_OPTIONS_EDITOR_IMPORTFILE)
+        FileCopy(SELECTED_SAVEGPATH & "\Config\serverSettings.lua", SELECTED_SAVEGPATH & "\Config\" & SERVER_OPTIONS_EDITOR_BACKUPFILE)
     End Sub
 #End Region
 
@@ -128,12 +128,12 @@ Partial Public Class FORM_MAIN
         Try
             HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Backing up old Options.lua")
 
-            Dim PRESET_EDITOR_IMPORTFILE = "Options.lua"
-            PRESET_EDITOR_IMPORTFILE = PRESET_EDITOR_IMPORTFILE.Replace(".lua", "_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & ".lua")
+            Dim PRESET_EDITOR_BACKUPFILE = "Options.lua"
+            PRESET_EDITOR_BACKUPFILE = PRESET_EDITOR_BACKUPFILE.Replace(".lua", "_" & DateTime.Now.ToString("MMddyyyy_HHmmss") & ".lua")
             ' Failures are caught and only logged as a warning; GENERATE_PRESET_SETTINGS_FILE
             ' checks PRESET_EDITOR_BACKUP_DONE and skips the delete and rewrite when this copy
             ' did not succeed.
-            FileCopy(GAME_OPTIONS_EDITOR_EDITORPRESETFILE, GAME_OPTIONS_EDITOR_EDITORPRESETFOLDER & "\" & PRESET_EDITOR_IMPORTFILE)
+            FileCopy(GAME_OPTIONS_EDITOR_EDITORPRESETFILE, GAME_OPTIONS_EDITOR_EDITORPRESETFOLDER & "\" & PRESET_EDITOR_BACKUPFILE)
             PRESET_EDITOR_BACKUP_DONE = True
 
         Catch ex As Exception

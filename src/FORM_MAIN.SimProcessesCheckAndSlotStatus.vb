@@ -19,10 +19,8 @@ Partial Public Class FORM_MAIN
         ' These two lookups only decide the log line and how the menu is sized. Slot matching
         ' below works from its own full process list. Process names are given without the ".exe"
         ' extension.
-        Dim process_name As String = "DCS"
-        Dim sim_processes As Process() = Process.GetProcessesByName(process_name)
-        Dim Process_MT_Name As String = "MAC"
-        Dim Process_MT As Process() = Process.GetProcessesByName(Process_MT_Name)
+        Dim sim_processes As Process() = Process.GetProcessesByName("DCS")
+        Dim Process_MT As Process() = Process.GetProcessesByName("MAC")
         Dim processCount As Integer
 
         ' This is the sum of both name lookups; for example, two DCS and one MAC give 3. The loops

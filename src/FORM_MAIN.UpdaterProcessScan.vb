@@ -25,13 +25,13 @@ Partial Public Class FORM_MAIN
         ' These two counts only set the menu size and choose the opening log line. The scans below
         ' read the process list again, so a process that starts or exits in between can make the
         ' count and the listed items disagree.
-        Dim PROCESSUPDATER = Process.GetProcessesByName("DCS_updater")
-        Dim PROCESSSLOWEDMASTER = Process.GetProcessesByName("ED_updater")
+        Dim DCS_UPDATER_PROCESSES = Process.GetProcessesByName("DCS_updater")
+        Dim ED_UPDATER_PROCESSES = Process.GetProcessesByName("ED_updater")
 
         ' For example, two DCS_updater processes and one ED_updater process give total = 3.
-        Dim total = PROCESSUPDATER.Count + PROCESSSLOWEDMASTER.Count
-        For Each p As Process In PROCESSUPDATER : p.Dispose() : Next
-        For Each p As Process In PROCESSSLOWEDMASTER : p.Dispose() : Next
+        Dim total = DCS_UPDATER_PROCESSES.Count + ED_UPDATER_PROCESSES.Count
+        For Each p As Process In DCS_UPDATER_PROCESSES : p.Dispose() : Next
+        For Each p As Process In ED_UPDATER_PROCESSES : p.Dispose() : Next
 
         ' With nothing to list, the menu gets a fixed size for the lone "none" item. Otherwise it
         ' grows to fit the item texts, which hold full paths. A count can't be negative, so the
