@@ -204,145 +204,142 @@ Partial Public Class FORM_MAIN
         Catch ex As Exception
 
         End Try
-        ' The path, not the variable names, decides which terrain is read. From here the blocks
-        ' measure Normandy, then PersianGulf, TheChannel, Syria, MarianaIslands, Falklands and
-        ' Sinai.
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_MetaCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache As Long
-            dir_EA_Build_Modules_Terrains_Nevada_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Normandy\misc\metacache\")
-            dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_MetaCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_Normandy_MetaCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_NormandySize_MetaCache As Long
+            dir_EA_Build_Modules_Terrains_Normandy_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Normandy\misc\metacache\")
+            dir_EA_Build_Modules_Terrains_NormandySize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_Normandy_MetaCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_NormandySize_MetaCache) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize As Long
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Normandy\misc\shadercache\")
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_ShaderCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_Normandy_ShaderCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_Normandy_ShaderCacheSize As Long
+            dir_EA_Build_Modules_Terrains_Normandy_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Normandy\misc\shadercache\")
+            dir_EA_Build_Modules_Terrains_Normandy_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_Normandy_ShaderCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_Normandy_ShaderCacheSize) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_MetaCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache As Long
-            dir_EA_Build_Modules_Terrains_Nevada_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\PersianGulf\misc\metacache\")
-            dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_MetaCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_PersianGulf_MetaCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_PersianGulfSize_MetaCache As Long
+            dir_EA_Build_Modules_Terrains_PersianGulf_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\PersianGulf\misc\metacache\")
+            dir_EA_Build_Modules_Terrains_PersianGulfSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_PersianGulf_MetaCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_PersianGulfSize_MetaCache) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize As Long
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\PersianGulf\misc\shadercache\")
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_ShaderCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_PersianGulf_ShaderCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_PersianGulf_ShaderCacheSize As Long
+            dir_EA_Build_Modules_Terrains_PersianGulf_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\PersianGulf\misc\shadercache\")
+            dir_EA_Build_Modules_Terrains_PersianGulf_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_PersianGulf_ShaderCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_PersianGulf_ShaderCacheSize) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_MetaCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache As Long
-            dir_EA_Build_Modules_Terrains_Nevada_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\TheChannel\misc\metacache\")
-            dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_MetaCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_TheChannel_MetaCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_TheChannelSize_MetaCache As Long
+            dir_EA_Build_Modules_Terrains_TheChannel_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\TheChannel\misc\metacache\")
+            dir_EA_Build_Modules_Terrains_TheChannelSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_TheChannel_MetaCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_TheChannelSize_MetaCache) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize As Long
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\TheChannel\misc\shadercache\")
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_ShaderCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_TheChannel_ShaderCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_TheChannel_ShaderCacheSize As Long
+            dir_EA_Build_Modules_Terrains_TheChannel_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\TheChannel\misc\shadercache\")
+            dir_EA_Build_Modules_Terrains_TheChannel_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_TheChannel_ShaderCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_TheChannel_ShaderCacheSize) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_MetaCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache As Long
-            dir_EA_Build_Modules_Terrains_Nevada_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Syria\misc\metacache\")
-            dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_MetaCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_Syria_MetaCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_SyriaSize_MetaCache As Long
+            dir_EA_Build_Modules_Terrains_Syria_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Syria\misc\metacache\")
+            dir_EA_Build_Modules_Terrains_SyriaSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_Syria_MetaCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_SyriaSize_MetaCache) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize As Long
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Syria\misc\shadercache\")
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_ShaderCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_Syria_ShaderCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_Syria_ShaderCacheSize As Long
+            dir_EA_Build_Modules_Terrains_Syria_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Syria\misc\shadercache\")
+            dir_EA_Build_Modules_Terrains_Syria_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_Syria_ShaderCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_Syria_ShaderCacheSize) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_MetaCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache As Long
-            dir_EA_Build_Modules_Terrains_Nevada_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\MarianaIslands\misc\metacache\")
-            dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_MetaCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_MarianaIslands_MetaCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_MarianaIslandsSize_MetaCache As Long
+            dir_EA_Build_Modules_Terrains_MarianaIslands_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\MarianaIslands\misc\metacache\")
+            dir_EA_Build_Modules_Terrains_MarianaIslandsSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_MarianaIslands_MetaCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_MarianaIslandsSize_MetaCache) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize As Long
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\MarianaIslands\misc\shadercache\")
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_ShaderCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_MarianaIslands_ShaderCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_MarianaIslands_ShaderCacheSize As Long
+            dir_EA_Build_Modules_Terrains_MarianaIslands_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\MarianaIslands\misc\shadercache\")
+            dir_EA_Build_Modules_Terrains_MarianaIslands_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_MarianaIslands_ShaderCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_MarianaIslands_ShaderCacheSize) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_MetaCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache As Long
-            dir_EA_Build_Modules_Terrains_Nevada_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Falklands\misc\metacache\")
-            dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_MetaCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_Falklands_MetaCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_FalklandsSize_MetaCache As Long
+            dir_EA_Build_Modules_Terrains_Falklands_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Falklands\misc\metacache\")
+            dir_EA_Build_Modules_Terrains_FalklandsSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_Falklands_MetaCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_FalklandsSize_MetaCache) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize As Long
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Falklands\misc\shadercache\")
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_ShaderCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_Falklands_ShaderCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_Falklands_ShaderCacheSize As Long
+            dir_EA_Build_Modules_Terrains_Falklands_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Falklands\misc\shadercache\")
+            dir_EA_Build_Modules_Terrains_Falklands_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_Falklands_ShaderCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_Falklands_ShaderCacheSize) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_MetaCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache As Long
-            dir_EA_Build_Modules_Terrains_Nevada_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Sinai\misc\metacache\")
-            dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_MetaCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_NevadaSize_MetaCache) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_Sinai_MetaCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_SinaiSize_MetaCache As Long
+            dir_EA_Build_Modules_Terrains_Sinai_MetaCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Sinai\misc\metacache\")
+            dir_EA_Build_Modules_Terrains_SinaiSize_MetaCache = DirectorySize(dir_EA_Build_Modules_Terrains_Sinai_MetaCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_SinaiSize_MetaCache) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
         End Try
         Try
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCache As System.IO.DirectoryInfo
-            Dim dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize As Long
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Sinai\misc\shadercache\")
-            dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_Nevada_ShaderCache, True)
-            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_Nevada_ShaderCacheSize) / 1073741824.0, 2)
+            Dim dir_EA_Build_Modules_Terrains_Sinai_ShaderCache As System.IO.DirectoryInfo
+            Dim dir_EA_Build_Modules_Terrains_Sinai_ShaderCacheSize As Long
+            dir_EA_Build_Modules_Terrains_Sinai_ShaderCache = New System.IO.DirectoryInfo(SELECTED_BUILDPATH & "\Mods\terrains\Sinai\misc\shadercache\")
+            dir_EA_Build_Modules_Terrains_Sinai_ShaderCacheSize = DirectorySize(dir_EA_Build_Modules_Terrains_Sinai_ShaderCache, True)
+            CurrentFolder = Math.Round(CDbl(dir_EA_Build_Modules_Terrains_Sinai_ShaderCacheSize) / 1073741824.0, 2)
             TERRAIN_SHADER_CACHE = CurrentFolder + TERRAIN_SHADER_CACHE
         Catch ex As Exception
 
