@@ -56,7 +56,7 @@ Partial Public Class FORM_MAIN
         PRESET_EDITOR_LOAD_SIM_PRESET()
     End Sub
 
-    Private Sub PRESET_SZ_USER_BUTTON_Click(Sender As Object, e As EventArgs) Handles OPTIONS_SETTINGS_PRESETS_MENU_USERPREV.Click
+    Private Sub PRESET_USER_PREV_BUTTON_Click(Sender As Object, e As EventArgs) Handles OPTIONS_SETTINGS_PRESETS_MENU_USERPREV.Click
         PRESET_EDITOR_LOAD_USER_PROFILE()
     End Sub
 

@@ -199,8 +199,8 @@ Partial Public Class FORM_MAIN
 
         Try
             BUILD_MANAGEMENT_USER_PROFILE_STATUS.Text = "Scanning Mods / Services Folder"
-            Dim get_SavedGMres = New DirectoryInfo(SELECTED_SAVEGPATH & "\Mods\Services")
-            Dim Size As Long = DirectorySize(get_SavedGMres, True)
+            Dim get_SavedGMsvc = New DirectoryInfo(SELECTED_SAVEGPATH & "\Mods\Services")
+            Dim Size As Long = DirectorySize(get_SavedGMsvc, True)
             CurrentFolder = Math.Round(Size / 1073741824, 2)
             PercentFolder = (CurrentFolder / TotalSaveGameModsFolder) * 100
             BUILD_MANAGEMENT_USER_RSC_SIZE.Text = CurrentFolder & " GB"

@@ -183,7 +183,7 @@ Public Class OptionsEditorTests
                     Replace("[""permitCrash""] = true", "[""permitCrash""] = false"))
         Click("PRESET_IMPORT_VR_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_IMPORT_VR)
         Assert.IsFalse(OnUi(Function() Main.OPTIONS_EDITOR_DIFFICULTY_RESPAWN_SWITCH.Switched))
-        Click("PRESET_SZ_USER_BUTTON_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_USERPREV)
+        Click("PRESET_USER_PREV_BUTTON_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_USERPREV)
         Assert.AreEqual("HIGH", OnUi(Function() CStr(Main.OPTIONS_EDITOR_TERRAIN_USER_VISRNG_COMBOBOX.SelectedItem)))
         Assert.IsTrue(OnUi(Function() Main.OPTIONS_EDITOR_DIFFICULTY_RESPAWN_SWITCH.Switched))
     End Sub
