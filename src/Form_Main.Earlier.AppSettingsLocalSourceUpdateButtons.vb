@@ -50,16 +50,16 @@ Partial Public Class Form_Main
                 UserP_CUSTOM_PATH = InputBox("Enter a Custom User Path For the Sim", "Custom User Path: ", UserP_CUSTOM_PATH)
             End If
 
-            ' The label below is chosen from NEW_INSTALL_PATH, so its placeholder text is turned
+            ' The label below is chosen from the typed path, so its placeholder text is turned
             ' into an empty string first to count as unset.
-            If NEW_INSTALL_PATH = "Not Configured" Then
-                NEW_INSTALL_PATH = ""
+            If UserP_CUSTOM_PATH = "Not Configured" Then
+                UserP_CUSTOM_PATH = ""
             End If
 
             My.Settings.UserP_CUSTOM = UserP_CUSTOM_PATH
             My.Settings.Save()
 
-            If NEW_INSTALL_PATH = "" Then
+            If UserP_CUSTOM_PATH = "" Then
                 MetroSetLabel_USER_PROFILE_PATH.Text = "User Profile Path: Disabled"
             Else
                 MetroSetLabel_USER_PROFILE_PATH.Text = "User Profile Path: " & UserP_CUSTOM_PATH

@@ -328,7 +328,7 @@ Partial Public Class Form_Main
 
 
         ' Each option adds its own leading space, so flags can be appended in any order. The later
-        ' switches add a flag when they are off, not on.
+        ' rendering switches add a flag when they are off, not on.
         If MetroSetSwitch_DEDSERV_STD.Switched Then
             LAUNCHER_ARGS = LAUNCHER_ARGS & " --server"
         End If
@@ -338,12 +338,12 @@ Partial Public Class Form_Main
         If MetroSetSwitch_DEDSERV_VRRENDERING.Switched = False Then
             LAUNCHER_ARGS = LAUNCHER_ARGS & " --force_disable_VR"
         End If
-        If MetroSetSwitch_DEDSERV_WEBGUIMODE.Switched = False Then
+        If MetroSetSwitch_DEDSERV_WEBGUIMODE.Switched Then
             LAUNCHER_ARGS = LAUNCHER_ARGS & " --webgui"
         End If
 
         If MetroSetSwitch_DEDSERV_CUSTWRITE.Switched Then
-            LAUNCHER_ARGS = LAUNCHER_ARGS & " -w" & TextBox_WRITE_FOLDER.Text
+            LAUNCHER_ARGS = LAUNCHER_ARGS & " -w " & """" & TextBox_WRITE_FOLDER.Text & """"
         End If
 
 

@@ -193,8 +193,8 @@ Partial Public Class Form_Main
             Dim SG_RESC_SIZE As Long = DirectorySize(SG_RESC, True)
             CurrentFolder = Math.Round(SG_RESC_SIZE / (1024 ^ 3), 2)
             PercentFolder = (CurrentFolder / TotalSaveGameModsFolder) * 100
-            MetroSetLabel_SIZE_SERV.Text = CurrentFolder & " GB"
-            MetroSetLabel_PERCENT_USERSVCMOD.Text = Math.Round(PercentFolder, 2) & "%"
+            MetroSetLabel_SIZE_RESR.Text = CurrentFolder & " GB"
+            MetroSetLabel_PERCENT_USERRESRC.Text = Math.Round(PercentFolder, 2) & "%"
         Catch ex As Exception
         End Try
 
@@ -205,8 +205,8 @@ Partial Public Class Form_Main
             Dim SG_SERV_SIZE As Long = DirectorySize(SG_SERV, True)
             CurrentFolder = Math.Round(SG_SERV_SIZE / (1024 ^ 3), 2)
             PercentFolder = (CurrentFolder / TotalSaveGameModsFolder) * 100
-            MetroSetLabel_SIZE_RESR.Text = CurrentFolder & " GB"
-            MetroSetLabel_PERCENT_USERRESRC.Text = Math.Round(PercentFolder, 2) & "%"
+            MetroSetLabel_SIZE_SERV.Text = CurrentFolder & " GB"
+            MetroSetLabel_PERCENT_USERSVCMOD.Text = Math.Round(PercentFolder, 2) & "%"
         Catch ex As Exception
         End Try
 

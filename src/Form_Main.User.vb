@@ -64,10 +64,11 @@ Partial Public Class Form_Main
     Public Sub ASPECT_RATIO_CALCULATE()
         SG_HEIGHT_NEW = TextBox_USER_HEIGHT.Text
         SG_WIDTH_NEW = TextBox_USER_WIDTH.Text
-        ' Text that is not a whole number, or is outside the Int32 range, throws here.
+        ' Both boxes must hold whole-number text; anything else leaves the previous values in place.
         ' SG_HEIGHT_NEW and SG_WIDTH_NEW already hold the box text by then.
-        Dim SG_HEIGHT_INT As Integer = Convert.ToInt32(SG_HEIGHT_NEW)
-        Dim SG_WIDTH_INT As Integer = Convert.ToInt32(SG_WIDTH_NEW)
+        Dim SG_HEIGHT_INT As Integer
+        Dim SG_WIDTH_INT As Integer
+        If Not Integer.TryParse(SG_HEIGHT_NEW, SG_HEIGHT_INT) OrElse Not Integer.TryParse(SG_WIDTH_NEW, SG_WIDTH_INT) Then Exit Sub
         ' Rounded to 13 decimals, for example 1920 / 1080 gives 1.7777777777778.
         SG_ASPECT_NEW = Math.Round(SG_WIDTH_NEW / SG_HEIGHT_NEW, 13)
         TextBox_USER_ASPECT.Text = SG_ASPECT_NEW
