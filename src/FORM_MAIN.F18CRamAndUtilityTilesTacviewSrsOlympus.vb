@@ -83,7 +83,7 @@ Partial Public Class FORM_MAIN
         ModuleSRV = "Active"
         ModuleOPER = "DCS: Syria" & Environment.NewLine & "DCS: Mosquito FB VI" & Environment.NewLine & "DCS: Super Carrier"
 
-        ModuleCHECKBOX = MODULES_CAMPAIGNS_MOS_FFC_CHECKBOX
+        ModuleCHECKBOX = MODULES_CAMPAIGNS_F18C_RAM_CHECKBOX
 
         THEATER_CAMPAIGN_MODULE = True
         ' ModuleBOXART is untyped. Here it holds a URL string, while the utility handlers store an

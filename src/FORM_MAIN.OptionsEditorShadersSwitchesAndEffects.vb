@@ -119,21 +119,21 @@ Partial Public Class FORM_MAIN
     Private Sub OPTIONS_EDITOR_SHADERS_USER_SSS_SWITCH_Switched(sender As Object) Handles OPTIONS_EDITOR_SHADERS_USER_SSS_SWITCH.SwitchedChanged
         If TAB_CONTROL_OPTIONS_SHADERS.Visible = True Then
             If OPTIONS_EDITOR_SHADERS_USER_SSS_SWITCH.Switched = True Then
-                SHADERS_SSAO_CPU = 40
-                SHADERS_SSAO_RAM = 30
-                SHADERS_SSAO_HDD = 20
-                SHADERS_SSAO_GPU = 35
-                SHADERS_SSAO_GPU_MEM = 65
-                SHADERS_SSAO_SHADER = 99
-                SHADERS_SSAO_RENDER = 40
+                SHADERS_SSS_CPU = 40
+                SHADERS_SSS_RAM = 30
+                SHADERS_SSS_HDD = 20
+                SHADERS_SSS_GPU = 35
+                SHADERS_SSS_GPU_MEM = 65
+                SHADERS_SSS_SHADER = 99
+                SHADERS_SSS_RENDER = 40
             Else
-                SHADERS_SSAO_CPU = 0
-                SHADERS_SSAO_RAM = 0
-                SHADERS_SSAO_HDD = 0
-                SHADERS_SSAO_GPU = 0
-                SHADERS_SSAO_GPU_MEM = 0
-                SHADERS_SSAO_SHADER = 0
-                SHADERS_SSAO_RENDER = 0
+                SHADERS_SSS_CPU = 0
+                SHADERS_SSS_RAM = 0
+                SHADERS_SSS_HDD = 0
+                SHADERS_SSS_GPU = 0
+                SHADERS_SSS_GPU_MEM = 0
+                SHADERS_SSS_SHADER = 0
+                SHADERS_SSS_RENDER = 0
             End If
 
             CALCULATE_RENDERING()
@@ -330,31 +330,31 @@ Partial Public Class FORM_MAIN
     Private Sub OPTIONS_EDITOR_SHADERS_USER_DOF_COMBOBOX_SelectedValueChanged(sender As Object, e As EventArgs) Handles OPTIONS_EDITOR_SHADERS_USER_DOF_COMBOBOX.SelectedValueChanged
         If TAB_CONTROL_OPTIONS_SHADERS.Visible = True Then
             If OPTIONS_EDITOR_SHADERS_USER_DOF_COMBOBOX.SelectedItem = "DISABLED" Then
-                SHADERS_HBLR_CPU = 0
-                SHADERS_HBLR_RAM = 0
-                SHADERS_HBLR_HDD = 0
-                SHADERS_HBLR_GPU = 0
-                SHADERS_HBLR_GPU_MEM = 0
-                SHADERS_HBLR_SHADER = 0
-                SHADERS_HBLR_RENDER = 0
+                SHADERS_DOFQ_CPU = 0
+                SHADERS_DOFQ_RAM = 0
+                SHADERS_DOFQ_HDD = 0
+                SHADERS_DOFQ_GPU = 0
+                SHADERS_DOFQ_GPU_MEM = 0
+                SHADERS_DOFQ_SHADER = 0
+                SHADERS_DOFQ_RENDER = 0
             End If
             If OPTIONS_EDITOR_SHADERS_USER_DOF_COMBOBOX.SelectedItem = "SIMPLE" Then
-                SHADERS_HBLR_CPU = 25
-                SHADERS_HBLR_RAM = 25
-                SHADERS_HBLR_HDD = 25
-                SHADERS_HBLR_GPU = 50
-                SHADERS_HBLR_GPU_MEM = 50
-                SHADERS_HBLR_SHADER = 50
-                SHADERS_HBLR_RENDER = 35
+                SHADERS_DOFQ_CPU = 25
+                SHADERS_DOFQ_RAM = 25
+                SHADERS_DOFQ_HDD = 25
+                SHADERS_DOFQ_GPU = 50
+                SHADERS_DOFQ_GPU_MEM = 50
+                SHADERS_DOFQ_SHADER = 50
+                SHADERS_DOFQ_RENDER = 35
             End If
             If OPTIONS_EDITOR_SHADERS_USER_DOF_COMBOBOX.SelectedItem = "BOKEH" Then
-                SHADERS_HBLR_CPU = 30
-                SHADERS_HBLR_RAM = 30
-                SHADERS_HBLR_HDD = 25
-                SHADERS_HBLR_GPU = 60
-                SHADERS_HBLR_GPU_MEM = 60
-                SHADERS_HBLR_SHADER = 99
-                SHADERS_HBLR_RENDER = 35
+                SHADERS_DOFQ_CPU = 30
+                SHADERS_DOFQ_RAM = 30
+                SHADERS_DOFQ_HDD = 25
+                SHADERS_DOFQ_GPU = 60
+                SHADERS_DOFQ_GPU_MEM = 60
+                SHADERS_DOFQ_SHADER = 99
+                SHADERS_DOFQ_RENDER = 35
             End If
             CALCULATE_RENDERING()
         End If

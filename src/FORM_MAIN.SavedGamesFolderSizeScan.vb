@@ -191,8 +191,8 @@ Partial Public Class FORM_MAIN
             Dim Size As Long = DirectorySize(get_SavedGMres, True)
             CurrentFolder = Math.Round(Size / 1073741824, 2)
             PercentFolder = (CurrentFolder / TotalSaveGameModsFolder) * 100
-            BUILD_MANAGEMENT_USER_SVC_SIZE.Text = CurrentFolder & " GB"
-            BUILD_MANAGEMENT_USER_SVC_PER.Text = Math.Round(PercentFolder, 2) & "%"
+            BUILD_MANAGEMENT_USER_RSC_SIZE.Text = CurrentFolder & " GB"
+            BUILD_MANAGEMENT_USER_RSC_PER.Text = Math.Round(PercentFolder, 2) & "%"
         Catch ex As Exception
 
         End Try
@@ -203,8 +203,8 @@ Partial Public Class FORM_MAIN
             Dim Size As Long = DirectorySize(get_SavedGMsvc, True)
             CurrentFolder = Math.Round(Size / 1073741824, 2)
             PercentFolder = (CurrentFolder / TotalSaveGameModsFolder) * 100
-            BUILD_MANAGEMENT_USER_RSC_SIZE.Text = CurrentFolder & " GB"
-            BUILD_MANAGEMENT_USER_RSC_PER.Text = Math.Round(PercentFolder, 2) & "%"
+            BUILD_MANAGEMENT_USER_SVC_SIZE.Text = CurrentFolder & " GB"
+            BUILD_MANAGEMENT_USER_SVC_PER.Text = Math.Round(PercentFolder, 2) & "%"
         Catch ex As Exception
 
         End Try

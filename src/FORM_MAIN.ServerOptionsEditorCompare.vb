@@ -34,55 +34,55 @@ Partial Public Class FORM_MAIN
             ' leaves the key intact. With no old name a whole line is built, as for the
             ' description below.
             If SERVER_OPTIONS_EDITOR_NAME_OLD = "" Then
-                SERVER_OPTIONS_EDITOR_NAME_NEW = "    [""name""] = """ & SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text & ""","
+                SERVER_OPTIONS_EDITOR_NAME_NEW = "    [""name""] = """ & LUA_ESCAPE(SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text) & ""","
             Else
-                SERVER_OPTIONS_EDITOR_NAME_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_NAME_RAW, SERVER_OPTIONS_EDITOR_NAME_OLD, SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text)
+                SERVER_OPTIONS_EDITOR_NAME_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_NAME_RAW, SERVER_OPTIONS_EDITOR_NAME_OLD, LUA_ESCAPE(SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_NAME_NEW = SERVER_OPTIONS_EDITOR_NAME_RAW
         End Try
         Try
             ' In VB, Nothing also compares equal to "". Replace cannot search for an empty string,
             ' so when there is no old description a whole line is built instead. That line then
             ' stands in for DESC_RAW at the merge step.
             If SERVER_OPTIONS_EDITOR_DESC_OLD = "" Then
-                SERVER_OPTIONS_EDITOR_DESC_NEW = "    [""description""] = """ & SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text & ""","
+                SERVER_OPTIONS_EDITOR_DESC_NEW = "    [""description""] = """ & LUA_ESCAPE(SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text) & ""","
             Else
-                ' The description textbox text is inserted exactly as typed.
-                SERVER_OPTIONS_EDITOR_DESC_NEW = SERVER_OPTIONS_EDITOR_DESC_RAW.Replace(SERVER_OPTIONS_EDITOR_DESC_OLD, SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text)
+                ' The description textbox text is inserted with its backslashes and quotes escaped.
+                SERVER_OPTIONS_EDITOR_DESC_NEW = SERVER_OPTIONS_EDITOR_DESC_RAW.Replace(SERVER_OPTIONS_EDITOR_DESC_OLD, LUA_ESCAPE(SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text))
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_DESC_NEW = SERVER_OPTIONS_EDITOR_DESC_RAW
         End Try
         Try
             If SERVER_OPTIONS_EDITOR_PASS_OLD = "" Then
                 ' This follows the description rule: with no old password, a complete line is
                 ' built rather than using Replace.
-                SERVER_OPTIONS_EDITOR_PASS_NEW = "    [""password""] = """ & SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text & ""","
+                SERVER_OPTIONS_EDITOR_PASS_NEW = "    [""password""] = """ & LUA_ESCAPE(SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text) & ""","
             Else
-                SERVER_OPTIONS_EDITOR_PASS_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_PASS_RAW, SERVER_OPTIONS_EDITOR_PASS_OLD, SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text)
+                SERVER_OPTIONS_EDITOR_PASS_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_PASS_RAW, SERVER_OPTIONS_EDITOR_PASS_OLD, LUA_ESCAPE(SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text))
             End If
 
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_PASS_NEW = SERVER_OPTIONS_EDITOR_PASS_RAW
         End Try
         Try
             ' The port, ping and player values go in as typed. Nothing here checks that they are
-            ' numbers. An empty old value throws and leaves the previous *_NEW in place.
+            ' numbers. An empty old value throws and sets *_NEW back to *_RAW.
             SERVER_OPTIONS_EDITOR_PORT_NEW = SERVER_OPTIONS_EDITOR_PORT_RAW.Replace(SERVER_OPTIONS_EDITOR_PORT_OLD, SERVER_SETTINGS_SERVER_PORT_TEXTBOX.Text)
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_PORT_NEW = SERVER_OPTIONS_EDITOR_PORT_RAW
         End Try
         Try
             SERVER_OPTIONS_EDITOR_PING_NEW = SERVER_OPTIONS_EDITOR_PING_RAW.Replace(SERVER_OPTIONS_EDITOR_PING_OLD, SERVER_SETTINGS_SERVER_PING_TEXTBOX.Text)
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_PING_NEW = SERVER_OPTIONS_EDITOR_PING_RAW
         End Try
         Try
             SERVER_OPTIONS_EDITOR_PLYR_NEW = SERVER_OPTIONS_EDITOR_PLYR_RAW.Replace(SERVER_OPTIONS_EDITOR_PLYR_OLD, SERVER_SETTINGS_SERVER_PLAYERS_TEXTBOX.Text)
 
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_PLYR_NEW = SERVER_OPTIONS_EDITOR_PLYR_RAW
         End Try
 
         Try
@@ -98,7 +98,7 @@ Partial Public Class FORM_MAIN
             End If
 
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_RSMD_NEW = SERVER_OPTIONS_EDITOR_RSMD_RAW
         End Try
         Try
             ' Switched is a Boolean, so one of the two branches always runs. Each switch writes
@@ -110,7 +110,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_PUBL_NEW = SERVER_OPTIONS_EDITOR_PUBL_RAW.Replace(SERVER_OPTIONS_EDITOR_PUBL_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_PUBL_NEW = SERVER_OPTIONS_EDITOR_PUBL_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_PAUSELOAD_SWITCH.Switched = True Then
@@ -119,7 +119,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_PAUSE_NEW = SERVER_OPTIONS_EDITOR_PAUSE_RAW.Replace(SERVER_OPTIONS_EDITOR_PAUSE_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_PAUSE_NEW = SERVER_OPTIONS_EDITOR_PAUSE_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_PAUSECLIENT_SWITCH.Switched = True Then
@@ -128,7 +128,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_PAUSEUSERS_NEW = SERVER_OPTIONS_EDITOR_PAUSEUSERS_RAW.Replace(SERVER_OPTIONS_EDITOR_PAUSEUSERS_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_PAUSEUSERS_NEW = SERVER_OPTIONS_EDITOR_PAUSEUSERS_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_MSNLOOP_SWITCH.Switched = True Then
@@ -137,7 +137,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_MSNLOOP_NEW = SERVER_OPTIONS_EDITOR_MSNLOOP_RAW.Replace(SERVER_OPTIONS_EDITOR_MSNLOOP_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_MSNLOOP_NEW = SERVER_OPTIONS_EDITOR_MSNLOOP_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_MSNSHFL_SWITCH.Switched = True Then
@@ -147,7 +147,7 @@ Partial Public Class FORM_MAIN
             End If
 
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_MSNSHFL_NEW = SERVER_OPTIONS_EDITOR_MSNSHFL_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_POOL_SWITCH.Switched = True Then
@@ -157,7 +157,7 @@ Partial Public Class FORM_MAIN
             End If
 
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_PLYPL_NEW = SERVER_OPTIONS_EDITOR_PLYPL_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_TRIAL_SWITCH.Switched = True Then
@@ -167,7 +167,7 @@ Partial Public Class FORM_MAIN
             End If
 
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_TRIAL_NEW = SERVER_OPTIONS_EDITOR_TRIAL_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_RADIO_SWITCH.Switched = True Then
@@ -177,7 +177,7 @@ Partial Public Class FORM_MAIN
             End If
 
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_DYNR_NEW = SERVER_OPTIONS_EDITOR_DYNR_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_EXPORT_SENSORS_SWITCH.Switched = True Then
@@ -186,7 +186,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SNSR_NEW = SERVER_OPTIONS_EDITOR_SNSR_RAW.Replace(SERVER_OPTIONS_EDITOR_SNSR_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_SNSR_NEW = SERVER_OPTIONS_EDITOR_SNSR_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_EXPORT_OBJ_SWITCH.Switched = True Then
@@ -195,7 +195,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_OBJE_NEW = SERVER_OPTIONS_EDITOR_OBJE_RAW.Replace(SERVER_OPTIONS_EDITOR_OBJE_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_OBJE_NEW = SERVER_OPTIONS_EDITOR_OBJE_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_EXPORT_SHIP_SWITCH.Switched = True Then
@@ -204,7 +204,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_OWNE_NEW = SERVER_OPTIONS_EDITOR_OWNE_RAW.Replace(SERVER_OPTIONS_EDITOR_OWNE_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_OWNE_NEW = SERVER_OPTIONS_EDITOR_OWNE_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_LIVERY_SWITCH.Switched = True Then
@@ -213,7 +213,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_LVRY_NEW = SERVER_OPTIONS_EDITOR_LVRY_RAW.Replace(SERVER_OPTIONS_EDITOR_LVRY_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_LVRY_NEW = SERVER_OPTIONS_EDITOR_LVRY_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_TAIL_SWITCH.Switched = True Then
@@ -222,7 +222,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_TAIL_NEW = SERVER_OPTIONS_EDITOR_TAIL_RAW.Replace(SERVER_OPTIONS_EDITOR_TAIL_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_TAIL_NEW = SERVER_OPTIONS_EDITOR_TAIL_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_SCRNSHOT_SWITCH.Switched = True Then
@@ -232,7 +232,7 @@ Partial Public Class FORM_MAIN
             End If
 
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_SCRS_NEW = SERVER_OPTIONS_EDITOR_SCRS_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_VOICE_SWITCH.Switched = True Then
@@ -242,7 +242,7 @@ Partial Public Class FORM_MAIN
             End If
 
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_VOICE_NEW = SERVER_OPTIONS_EDITOR_VOICE_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_PURECL_SWITCH.Switched = True Then
@@ -251,7 +251,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_PURECLIENT_NEW = SERVER_OPTIONS_EDITOR_PURECLIENT_RAW.Replace(SERVER_OPTIONS_EDITOR_PURECLIENT_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_PURECLIENT_NEW = SERVER_OPTIONS_EDITOR_PURECLIENT_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_PUREMD_SWITCH.Switched = True Then
@@ -260,7 +260,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_PUREMODEL_NEW = SERVER_OPTIONS_EDITOR_PUREMODEL_RAW.Replace(SERVER_OPTIONS_EDITOR_PUREMODEL_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_PUREMODEL_NEW = SERVER_OPTIONS_EDITOR_PUREMODEL_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_PURETX_SWITCH.Switched = True Then
@@ -269,7 +269,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_PURETEX_NEW = SERVER_OPTIONS_EDITOR_PURETEX_RAW.Replace(SERVER_OPTIONS_EDITOR_PURETEX_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_PURETEX_NEW = SERVER_OPTIONS_EDITOR_PURETEX_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_PURESC_SWITCH.Switched = True Then
@@ -278,7 +278,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_PURESCRIPT_NEW = SERVER_OPTIONS_EDITOR_PURESCRIPT_RAW.Replace(SERVER_OPTIONS_EDITOR_PURESCRIPT_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_PURESCRIPT_NEW = SERVER_OPTIONS_EDITOR_PURESCRIPT_RAW
         End Try
 
         Try
@@ -288,7 +288,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_EVENTCONN_NEW = SERVER_OPTIONS_EDITOR_EVENTCONN_RAW.Replace(SERVER_OPTIONS_EDITOR_EVENTCONN_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_EVENTCONN_NEW = SERVER_OPTIONS_EDITOR_EVENTCONN_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_EVENT_ROL_SWITCH.Switched = True Then
@@ -297,7 +297,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_EVENTROLE_NEW = SERVER_OPTIONS_EDITOR_EVENTROLE_RAW.Replace(SERVER_OPTIONS_EDITOR_EVENTROLE_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_EVENTROLE_NEW = SERVER_OPTIONS_EDITOR_EVENTROLE_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_EVENT_EJT_SWITCH.Switched = True Then
@@ -306,7 +306,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_EVENTEJECT_NEW = SERVER_OPTIONS_EDITOR_EVENTEJECT_RAW.Replace(SERVER_OPTIONS_EDITOR_EVENTEJECT_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_EVENTEJECT_NEW = SERVER_OPTIONS_EDITOR_EVENTEJECT_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_EVENT_KIL_SWITCH.Switched = True Then
@@ -315,7 +315,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_EVENTKILL_NEW = SERVER_OPTIONS_EDITOR_EVENTKILL_RAW.Replace(SERVER_OPTIONS_EDITOR_EVENTKILL_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_EVENTKILL_NEW = SERVER_OPTIONS_EDITOR_EVENTKILL_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_EVENT_CRH_SWITCH.Switched = True Then
@@ -324,7 +324,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_EVENTCRASH_NEW = SERVER_OPTIONS_EDITOR_EVENTCRASH_RAW.Replace(SERVER_OPTIONS_EDITOR_EVENTCRASH_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_EVENTCRASH_NEW = SERVER_OPTIONS_EDITOR_EVENTCRASH_RAW
         End Try
         Try
             If SERVER_SETTINGS_SERV_EVENT_TOF_SWITCH.Switched = True Then
@@ -333,7 +333,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_EVENTTAKEOFF_NEW = SERVER_OPTIONS_EDITOR_EVENTTAKEOFF_RAW.Replace(SERVER_OPTIONS_EDITOR_EVENTTAKEOFF_OLD, "false")
             End If
         Catch ex As Exception
-
+            SERVER_OPTIONS_EDITOR_EVENTTAKEOFF_NEW = SERVER_OPTIONS_EDITOR_EVENTTAKEOFF_RAW
         End Try
         ' Strings are immutable, so each Replace below produces a new TEXT_NEW and TEXT_SERVOPTS
         ' stays as loaded. The merge works on the textbox contents, not on the file on disk.
@@ -759,6 +759,11 @@ Partial Public Class FORM_MAIN
         Dim POS As Integer = RAW.LastIndexOf(OLD, StringComparison.Ordinal)
         If POS < 0 Then Return RAW
         Return RAW.Remove(POS, OLD.Length).Insert(POS, NEW_VALUE)
+    End Function
+
+    ' Typed text goes inside a Lua string literal, so a backslash or a double quote is escaped.
+    Private Function LUA_ESCAPE(ByVal TEXT As String) As String
+        Return TEXT.Replace("\", "\\").Replace("""", "\""")
     End Function
 
 End Class

@@ -52,15 +52,16 @@ Partial Public Class FORM_MAIN
                 ' last occurrence of OLD within RAW, the value, is replaced. With no stored name a
                 ' complete line is built, as for the description below.
                 If SERVER_OPTIONS_EDITOR_NAME_OLD = "" Then
-                    SERVER_OPTIONS_EDITOR_NAME_NEW = "    [""name""] = """ & SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text & ""","
+                    SERVER_OPTIONS_EDITOR_NAME_NEW = "    [""name""] = """ & LUA_ESCAPE(SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text) & ""","
                 Else
-                    SERVER_OPTIONS_EDITOR_NAME_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_NAME_RAW, SERVER_OPTIONS_EDITOR_NAME_OLD, SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text)
+                    SERVER_OPTIONS_EDITOR_NAME_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_NAME_RAW, SERVER_OPTIONS_EDITOR_NAME_OLD, LUA_ESCAPE(SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
                 End If
                 ' UPDATED counts blocks that did not throw. It still rises when OLD was not found
                 ' in RAW and NEW equals RAW.
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Name")
+                SERVER_OPTIONS_EDITOR_NAME_NEW = SERVER_OPTIONS_EDITOR_NAME_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -69,13 +70,14 @@ Partial Public Class FORM_MAIN
                 ' complete line is built instead. For example, "Training" gives
                 ' ["description"] = "Training",
                 If SERVER_OPTIONS_EDITOR_DESC_OLD = "" Then
-                    SERVER_OPTIONS_EDITOR_DESC_NEW = "    [""description""] = """ & SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text & ""","
+                    SERVER_OPTIONS_EDITOR_DESC_NEW = "    [""description""] = """ & LUA_ESCAPE(SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text) & ""","
                 Else
-                    SERVER_OPTIONS_EDITOR_DESC_NEW = SERVER_OPTIONS_EDITOR_DESC_RAW.Replace(SERVER_OPTIONS_EDITOR_DESC_OLD, SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text)
+                    SERVER_OPTIONS_EDITOR_DESC_NEW = SERVER_OPTIONS_EDITOR_DESC_RAW.Replace(SERVER_OPTIONS_EDITOR_DESC_OLD, LUA_ESCAPE(SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text))
                 End If
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Description")
+                SERVER_OPTIONS_EDITOR_DESC_NEW = SERVER_OPTIONS_EDITOR_DESC_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -84,13 +86,14 @@ Partial Public Class FORM_MAIN
                 ' Same rule as the description: with no stored password a complete line is built.
                 ' For example, "abc" gives     ["password"] = "abc",
                 If SERVER_OPTIONS_EDITOR_PASS_OLD = "" Then
-                    SERVER_OPTIONS_EDITOR_PASS_NEW = "    [""password""] = """ & SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text & ""","
+                    SERVER_OPTIONS_EDITOR_PASS_NEW = "    [""password""] = """ & LUA_ESCAPE(SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text) & ""","
                 Else
-                    SERVER_OPTIONS_EDITOR_PASS_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_PASS_RAW, SERVER_OPTIONS_EDITOR_PASS_OLD, SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text)
+                    SERVER_OPTIONS_EDITOR_PASS_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_PASS_RAW, SERVER_OPTIONS_EDITOR_PASS_OLD, LUA_ESCAPE(SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text))
                 End If
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Password")
+                SERVER_OPTIONS_EDITOR_PASS_NEW = SERVER_OPTIONS_EDITOR_PASS_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -100,6 +103,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Port")
+                SERVER_OPTIONS_EDITOR_PORT_NEW = SERVER_OPTIONS_EDITOR_PORT_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -109,6 +113,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Ping")
+                SERVER_OPTIONS_EDITOR_PING_NEW = SERVER_OPTIONS_EDITOR_PING_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -119,6 +124,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Players Max")
+                SERVER_OPTIONS_EDITOR_PLYR_NEW = SERVER_OPTIONS_EDITOR_PLYR_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -137,6 +143,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Resume Mode")
+                SERVER_OPTIONS_EDITOR_RSMD_NEW = SERVER_OPTIONS_EDITOR_RSMD_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -151,6 +158,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Public Mode")
+                SERVER_OPTIONS_EDITOR_PUBL_NEW = SERVER_OPTIONS_EDITOR_PUBL_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -163,6 +171,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Pause On Load")
+                SERVER_OPTIONS_EDITOR_PAUSE_NEW = SERVER_OPTIONS_EDITOR_PAUSE_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -175,6 +184,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Pause No Clients")
+                SERVER_OPTIONS_EDITOR_PAUSEUSERS_NEW = SERVER_OPTIONS_EDITOR_PAUSEUSERS_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -187,6 +197,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Mission Loop")
+                SERVER_OPTIONS_EDITOR_MSNLOOP_NEW = SERVER_OPTIONS_EDITOR_MSNLOOP_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -199,6 +210,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Mission Shuffle")
+                SERVER_OPTIONS_EDITOR_MSNSHFL_NEW = SERVER_OPTIONS_EDITOR_MSNSHFL_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -211,6 +223,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Player Pool")
+                SERVER_OPTIONS_EDITOR_PLYPL_NEW = SERVER_OPTIONS_EDITOR_PLYPL_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -223,6 +236,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Trial Clients")
+                SERVER_OPTIONS_EDITOR_TRIAL_NEW = SERVER_OPTIONS_EDITOR_TRIAL_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -235,6 +249,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Dynamic Radio")
+                SERVER_OPTIONS_EDITOR_DYNR_NEW = SERVER_OPTIONS_EDITOR_DYNR_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -247,6 +262,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Sensors Export")
+                SERVER_OPTIONS_EDITOR_SNSR_NEW = SERVER_OPTIONS_EDITOR_SNSR_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -259,6 +275,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Object Export")
+                SERVER_OPTIONS_EDITOR_OBJE_NEW = SERVER_OPTIONS_EDITOR_OBJE_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -271,6 +288,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server OwnShip Export")
+                SERVER_OPTIONS_EDITOR_OWNE_NEW = SERVER_OPTIONS_EDITOR_OWNE_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -283,6 +301,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Allow Livery Change")
+                SERVER_OPTIONS_EDITOR_LVRY_NEW = SERVER_OPTIONS_EDITOR_LVRY_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -295,6 +314,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Allow Tail Number")
+                SERVER_OPTIONS_EDITOR_TAIL_NEW = SERVER_OPTIONS_EDITOR_TAIL_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -308,6 +328,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Allow Screenshot")
+                SERVER_OPTIONS_EDITOR_SCRS_NEW = SERVER_OPTIONS_EDITOR_SCRS_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -320,6 +341,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Voice Chat")
+                SERVER_OPTIONS_EDITOR_VOICE_NEW = SERVER_OPTIONS_EDITOR_VOICE_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -332,6 +354,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Pure Client")
+                SERVER_OPTIONS_EDITOR_PURECLIENT_NEW = SERVER_OPTIONS_EDITOR_PURECLIENT_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -344,6 +367,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Pure Models")
+                SERVER_OPTIONS_EDITOR_PUREMODEL_NEW = SERVER_OPTIONS_EDITOR_PUREMODEL_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -356,6 +380,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Pure Textures")
+                SERVER_OPTIONS_EDITOR_PURETEX_NEW = SERVER_OPTIONS_EDITOR_PURETEX_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -369,6 +394,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Pure Scripts")
+                SERVER_OPTIONS_EDITOR_PURESCRIPT_NEW = SERVER_OPTIONS_EDITOR_PURESCRIPT_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -381,6 +407,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Event Connect")
+                SERVER_OPTIONS_EDITOR_EVENTCONN_NEW = SERVER_OPTIONS_EDITOR_EVENTCONN_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -393,6 +420,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Event Role")
+                SERVER_OPTIONS_EDITOR_EVENTROLE_NEW = SERVER_OPTIONS_EDITOR_EVENTROLE_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -405,6 +433,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Event Eject")
+                SERVER_OPTIONS_EDITOR_EVENTEJECT_NEW = SERVER_OPTIONS_EDITOR_EVENTEJECT_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -417,6 +446,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Event Kill")
+                SERVER_OPTIONS_EDITOR_EVENTKILL_NEW = SERVER_OPTIONS_EDITOR_EVENTKILL_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -429,6 +459,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Event Crash")
+                SERVER_OPTIONS_EDITOR_EVENTCRASH_NEW = SERVER_OPTIONS_EDITOR_EVENTCRASH_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -441,6 +472,7 @@ Partial Public Class FORM_MAIN
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Update Server Event Take Off")
+                SERVER_OPTIONS_EDITOR_EVENTTAKEOFF_NEW = SERVER_OPTIONS_EDITOR_EVENTTAKEOFF_RAW
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_FAIL += 1
             End Try
 
@@ -449,9 +481,8 @@ Partial Public Class FORM_MAIN
             Dim SERVER_SETTINGS_FILE As String = Server_Setting_File_Content
             Try
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Updating Server Settings File")
-                ' If a first-stage block threw, its NEW variable keeps its earlier value. That is
-                ' the line from a previous save, or Nothing if none was built yet. Replace with
-                ' Nothing as the new value deletes the RAW line from the text.
+                ' If a first-stage block threw, its NEW variable was set back to its RAW line, so
+                ' that setting's line is left as it stands.
                 Try
                     ' Each RAW line must still appear in the file text exactly as stored, or that
                     ' setting is left unchanged. An empty RAW makes Contains return True and

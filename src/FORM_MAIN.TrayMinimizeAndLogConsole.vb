@@ -109,9 +109,11 @@ Partial Public Class FORM_MAIN
                     HOME_LOG_TEXTBOX_LARGE.AppendText(NewLine & RecentLogEntry)
                 End If
             Catch ex As Exception
-                ' This append raises TextChanged again, so the error line is itself passed back
-                ' through LOG_WRITER_MAIN.
+                ' The handler is off for this append, so the error line is not passed back through
+                ' LOG_WRITER_MAIN to the same file, which would fail and append again.
+                RemoveHandler HOME_LOG_TEXTBOX.TextChanged, AddressOf HOME_LOG_TEXTBOX_TextChanged
                 HOME_LOG_TEXTBOX.AppendText(NewLine & CUR_DATE & TIME & CAT_ERR & "Unable to Write to Log, File is in use by another process")
+                AddHandler HOME_LOG_TEXTBOX.TextChanged, AddressOf HOME_LOG_TEXTBOX_TextChanged
 
             End Try
         End If

@@ -283,6 +283,20 @@ Public Class AppsSettingsTests
     '==================================================================================== log console
 
     <Test>
+    Public Sub ALogFileThatCannotBeWrittenIsReportedOnce()
+        Dim main = StartWith()
+        Dim logFile = Path.Combine(main.USER_PROFILE_APP_PATH.Replace("\", "/"), "ED Updater Utility v2.log")
+        File.Delete(logFile)
+        Directory.CreateDirectory(logFile)
+        Try
+            OnUi(Sub() main.HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & "a line"))
+            Assert.AreEqual(2, LogText(main).Split({"Unable to Write to Log"}, StringSplitOptions.None).Length)
+        Finally
+            Directory.Delete(logFile)
+        End Try
+    End Sub
+
+    <Test>
     Public Sub TheLogRollsOverAndItsMenuSavesClearsCopiesExpandsAndHides()
         Dim main = StartWith()
         Dim logFile = Path.Combine(main.USER_PROFILE_APP_PATH.Replace("\", "/"), "ED Updater Utility v2.log")

@@ -142,6 +142,14 @@ Public Class ModulesTests
         CallOn(main, "MODULES_THEATER_CAUCASUS_MODULE_INFO", main.MODULES_THEATER_CAUCASUS_BUTTON_MAIN, Mouse(MouseButtons.Left))
         Assert.AreEqual("DCS: Caucasus Theater (2.5 Remaster) | Eagle Dynamics", OnUi(Function() main.MODULE_INFO_TITLE.Text))
         Assert.AreEqual("INSTALLED", OnUi(Function() main.MODULE_INFO_STATE.Text))
+
+        ' The menu's select item ticks the checkbox of the tile it was opened on.
+        ShowPage(main.MODULES_CAMPAIGNS_F18C_RAM_BUTTON_MAIN)
+        CallOn(main, "CPN_F18C_RAM_MODULE_INFO", main.MODULES_CAMPAIGNS_F18C_RAM_BUTTON_MAIN, Mouse(MouseButtons.Right))
+        OnUi(Sub() main.MODULE_MAIN_MENU.Close())
+        CallOn(main, "MODULE_MENU_SELECT_Click", main.MODULE_MENU_SELECT, EventArgs.Empty)
+        Assert.IsTrue(OnUi(Function() main.MODULES_CAMPAIGNS_F18C_RAM_CHECKBOX.Checked))
+        Assert.IsFalse(OnUi(Function() main.MODULES_CAMPAIGNS_MOS_FFC_CHECKBOX.Checked))
     End Sub
 
     <Test>

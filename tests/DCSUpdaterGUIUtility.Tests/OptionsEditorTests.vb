@@ -178,14 +178,33 @@ Public Class OptionsEditorTests
     Public Sub ThePreviousValuesItemGivesBackWhatWasLoaded()
         StartOnSlot1()
         OpenEditor()
+        File.WriteAllText(OptionsLua, File.ReadAllText(OptionsLua).Replace("[""immortal""] = false", "[""immortal""] = true"))
+        Click("EDITOR_LOAD_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_LOAD)
         WritePreset("PresetVR", File.ReadAllText(OptionsLua).
                     Replace("[""visibRange""] = ""High""", "[""visibRange""] = ""Low""").
+                    Replace("[""immortal""] = true", "[""immortal""] = false").
                     Replace("[""permitCrash""] = true", "[""permitCrash""] = false"))
         Click("PRESET_IMPORT_VR_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_IMPORT_VR)
         Assert.IsFalse(OnUi(Function() Main.OPTIONS_EDITOR_DIFFICULTY_RESPAWN_SWITCH.Switched))
         Click("PRESET_USER_PREV_BUTTON_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_USERPREV)
         Assert.AreEqual("HIGH", OnUi(Function() CStr(Main.OPTIONS_EDITOR_TERRAIN_USER_VISRNG_COMBOBOX.SelectedItem)))
         Assert.IsTrue(OnUi(Function() Main.OPTIONS_EDITOR_DIFFICULTY_RESPAWN_SWITCH.Switched))
+        Assert.IsTrue(OnUi(Function() Main.OPTIONS_EDITOR_DIFFICULTY_IMMORTAL_SWITCH.Switched))
+    End Sub
+
+    <Test>
+    Public Sub EachShaderEffectAddsItsOwnLoad()
+        StartOnSlot1()
+        OpenEditor()
+        OnUi(Sub()
+                 Main.TAB_CONTROL_OPTIONS_EDITOR.SelectedTab = Main.TAB_CONTROL_OPTIONS_SHADERS
+                 Main.OPTIONS_EDITOR_SHADERS_USER_SSLR_SWITCH.Switched = True
+                 Main.OPTIONS_EDITOR_SHADERS_USER_SSS_SWITCH.Switched = True
+                 Main.OPTIONS_EDITOR_SHADERS_USER_HEATBLUR_COMBOBOX.SelectedItem = "HIGH"
+                 Main.OPTIONS_EDITOR_SHADERS_USER_DOF_COMBOBOX.SelectedItem = "SIMPLE"
+             End Sub)
+        Dim loads = {"SHADERS_SSAO_CPU", "SHADERS_SSS_CPU", "SHADERS_HBLR_CPU", "SHADERS_DOFQ_CPU"}.Select(Function(n) CStr(GetValue(Main, n)))
+        Assert.AreEqual({"40", "40", "30", "25"}, loads.ToArray())
     End Sub
 
     <Test>

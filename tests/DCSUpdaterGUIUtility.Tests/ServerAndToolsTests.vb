@@ -200,6 +200,20 @@ Public Class ServerAndToolsTests
     End Sub
 
     <Test>
+    Public Sub ALineTheSaveCannotUpdateStaysAndTypedQuotesAndBackslashesAreEscaped()
+        Dim settingsFile = SgFile("Config", "serverSettings.lua")
+        File.WriteAllText(settingsFile, File.ReadAllText(settingsFile).Replace("[""port""] = ""10308""", "[""port""] = """""))
+        Dim main = StartOnSlot1()
+        SelectMainTab(main, "TAB_CONTROL_MAIN_SERVER_SETTINGS")
+        OnUi(Sub() main.SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text = "Say ""hi"" at C:\Missions")
+        CallOn(main, "SERVER_OPTIONS_SAVE_Click", main.SERVER_SETTINGS_PRESETS_MENU_SAVE, EventArgs.Empty)
+        Dim saved = File.ReadAllText(settingsFile)
+        ' The empty port has no old value to replace: its line stays as it was.
+        StringAssert.Contains("    [""port""] = """",", saved)
+        StringAssert.Contains("    [""description""] = ""Say \""hi\"" at C:\\Missions"",", saved)
+    End Sub
+
+    <Test>
     Public Sub TheServerEditorReadsTheFileOfTheSelectedProfileEvenIfItCameAfterTheSelection()
         Dim settingsFile = SgFile("Config", "serverSettings.lua")
         Dim content = File.ReadAllText(settingsFile)
@@ -299,9 +313,15 @@ Public Class ServerAndToolsTests
         Assert.IsTrue(WaitFor(Function() Not main.T3.IsAlive AndAlso main.BUILD_MANAGEMENT_DCS_INSTALL_SIZE.Text <> "", 30))
         Assert.AreEqual("0 GB", Text(main, "BUILD_MANAGEMENT_DCS_INSTALL_SIZE"))
         StringAssert.Contains("BUILD STATISTICS CHART RENDER COMPLETE", LogText(main))
+        Directory.CreateDirectory(SgFile("Mods", "Resource"))
+        Using big = File.Create(SgFile("Mods", "Resource", "big.bin"))
+            big.SetLength(20 * 1024 * 1024)
+        End Using
         CallOn(main, "Button_SCANSG_DETAILS_Click", main.BUILD_MANAGEMENT_SCANSG_DETAILS, EventArgs.Empty)
         Assert.IsTrue(WaitFor(Function() Not main.T4.IsAlive, 30))
         StringAssert.Contains("USER PROFILE STATISTICS CHART RENDER COMPLETE", LogText(main))
+        Assert.AreEqual("0.02 GB", Text(main, "BUILD_MANAGEMENT_USER_RSC_SIZE"))
+        Assert.AreNotEqual("0.02 GB", Text(main, "BUILD_MANAGEMENT_USER_SVC_SIZE"))
 
         ' The backup folder is what the folder dialog would have set.
         Dim backupFolder = Path.Combine(Path.GetTempPath(), "sg-backup-" & Guid.NewGuid().ToString("N").Substring(0, 8))
