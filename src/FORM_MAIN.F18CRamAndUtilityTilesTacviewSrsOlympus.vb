@@ -81,7 +81,7 @@ Partial Public Class FORM_MAIN
         ModuleRLE = "Transcontinental Region"
         ModulePRO = "1 Unit"
         ModuleSRV = "Active"
-        ModuleOPER = "DCS: Syria" & Environment.NewLine & "DCS: Mosquito FB VI" & Environment.NewLine & "DCS: Super Carrier"
+        ModuleOPER = "DCS: Syria" & Environment.NewLine & "DCS: F/A-18C Hornet" & Environment.NewLine & "DCS: Super Carrier"
 
         ModuleCHECKBOX = MODULES_CAMPAIGNS_F18C_RAM_CHECKBOX
 

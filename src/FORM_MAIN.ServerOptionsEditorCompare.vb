@@ -29,9 +29,9 @@ Partial Public Class FORM_MAIN
         Try
             ' Each *_NEW is built by replacing the old value inside that option's raw line with
             ' the control's value. String.Replace changes every occurrence, so the old value must
-            ' appear in the raw line only where the value sits; the name and password replace only
-            ' the last occurrence, which is the value, so a value that also occurs in the key
-            ' leaves the key intact. With no old name a whole line is built, as for the
+            ' appear in the raw line only where the value sits; the name, description and password
+            ' replace only the last occurrence, which is the value, so a value that also occurs in
+            ' the key leaves the key intact. With no old name a whole line is built, as for the
             ' description below.
             If SERVER_OPTIONS_EDITOR_NAME_OLD = "" Then
                 SERVER_OPTIONS_EDITOR_NAME_NEW = "    [""name""] = """ & LUA_ESCAPE(SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text) & ""","
@@ -42,14 +42,14 @@ Partial Public Class FORM_MAIN
             SERVER_OPTIONS_EDITOR_NAME_NEW = SERVER_OPTIONS_EDITOR_NAME_RAW
         End Try
         Try
-            ' In VB, Nothing also compares equal to "". Replace cannot search for an empty string,
-            ' so when there is no old description a whole line is built instead. That line then
+            ' In VB, Nothing also compares equal to "". An empty old value can't be found in the
+            ' line, so when there is no old description a whole line is built instead. That line then
             ' stands in for DESC_RAW at the merge step.
             If SERVER_OPTIONS_EDITOR_DESC_OLD = "" Then
                 SERVER_OPTIONS_EDITOR_DESC_NEW = "    [""description""] = """ & LUA_ESCAPE(SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text) & ""","
             Else
                 ' The description textbox text is inserted with its backslashes and quotes escaped.
-                SERVER_OPTIONS_EDITOR_DESC_NEW = SERVER_OPTIONS_EDITOR_DESC_RAW.Replace(SERVER_OPTIONS_EDITOR_DESC_OLD, LUA_ESCAPE(SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text))
+                SERVER_OPTIONS_EDITOR_DESC_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_DESC_RAW, SERVER_OPTIONS_EDITOR_DESC_OLD, LUA_ESCAPE(SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text))
             End If
         Catch ex As Exception
             SERVER_OPTIONS_EDITOR_DESC_NEW = SERVER_OPTIONS_EDITOR_DESC_RAW

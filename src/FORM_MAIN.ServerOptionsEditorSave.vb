@@ -66,13 +66,13 @@ Partial Public Class FORM_MAIN
             End Try
 
             Try
-                ' String.Replace throws on an empty old value, so with no stored description a
-                ' complete line is built instead. For example, "Training" gives
+                ' An empty stored description has no value to replace, so a complete line is
+                ' built instead. For example, "Training" gives
                 ' ["description"] = "Training",
                 If SERVER_OPTIONS_EDITOR_DESC_OLD = "" Then
                     SERVER_OPTIONS_EDITOR_DESC_NEW = "    [""description""] = """ & LUA_ESCAPE(SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text) & ""","
                 Else
-                    SERVER_OPTIONS_EDITOR_DESC_NEW = SERVER_OPTIONS_EDITOR_DESC_RAW.Replace(SERVER_OPTIONS_EDITOR_DESC_OLD, LUA_ESCAPE(SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text))
+                    SERVER_OPTIONS_EDITOR_DESC_NEW = REPLACE_LAST_VALUE(SERVER_OPTIONS_EDITOR_DESC_RAW, SERVER_OPTIONS_EDITOR_DESC_OLD, LUA_ESCAPE(SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text))
                 End If
                 SERVER_OPTIONS_EDITOR_SETTINGS_SAVE_UPDATED += 1
             Catch ex As Exception

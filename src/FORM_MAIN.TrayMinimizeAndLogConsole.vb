@@ -54,9 +54,10 @@ Partial Public Class FORM_MAIN
     'This area restricts entry to only numbers in all text boxes where numbers should be entered. 
     '********************************************************
     Private Sub RESTRICT_NON_NUMERICAL_KEYS_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles SERVER_SETTINGS_SERVER_PORT_TEXTBOX.KeyPress, SERVER_SETTINGS_SERVER_PLAYERS_TEXTBOX.KeyPress, SERVER_SETTINGS_SERVER_PING_TEXTBOX.KeyPress, OPTIONS_EDITOR_RENDER_USER_WIDTH_TEXTBOX.KeyPress, OPTIONS_EDITOR_RENDER_USER_HEIGHT_TEXTBOX.KeyPress, OPTIONS_EDITOR_RENDER_USER_ASPECT_TEXTBOX.KeyPress, ADV_UPD_OPTIONS_VERSION_TEXTBOX.KeyPress, MASTER_BUILD_MENU_UPDATE_CUSTOM_VERSION.KeyPress, OPTIONS_EDITOR_RENDER_MAX_FPS.KeyPress, EXTERNAL_APPS_LAUNCH_SETTINGS_DELAY_TIME_VALUE.KeyPress, EXTERNAL_APPS_MENU_OCULUS_MIRROR_SIZE_MENU_WIDTH_VALUE.KeyPress, EXTERNAL_APPS_MENU_OCULUS_MIRROR_SIZE_MENU_HEIGHT_VALUE.KeyPress
-        ' Every non-digit key is rejected, including Backspace, minus signs and decimal points.
-        ' Typed input is therefore limited to unsigned whole numbers.
-        If Not Char.IsDigit(e.KeyChar) Then
+        ' Every non-digit key is rejected, including Backspace and minus signs. A decimal point is
+        ' let through only in the two version boxes and the aspect ratio box, whose values are
+        ' dotted; the other boxes take unsigned whole numbers.
+        If Not Char.IsDigit(e.KeyChar) AndAlso Not (e.KeyChar = "."c AndAlso (sender Is ADV_UPD_OPTIONS_VERSION_TEXTBOX OrElse sender Is MASTER_BUILD_MENU_UPDATE_CUSTOM_VERSION OrElse sender Is OPTIONS_EDITOR_RENDER_USER_ASPECT_TEXTBOX)) Then
             e.Handled = True
         End If
     End Sub

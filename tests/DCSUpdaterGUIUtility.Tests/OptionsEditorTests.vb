@@ -178,18 +178,17 @@ Public Class OptionsEditorTests
     Public Sub ThePreviousValuesItemGivesBackWhatWasLoaded()
         StartOnSlot1()
         OpenEditor()
-        File.WriteAllText(OptionsLua, File.ReadAllText(OptionsLua).Replace("[""immortal""] = false", "[""immortal""] = true"))
-        Click("EDITOR_LOAD_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_LOAD)
         WritePreset("PresetVR", File.ReadAllText(OptionsLua).
                     Replace("[""visibRange""] = ""High""", "[""visibRange""] = ""Low""").
-                    Replace("[""immortal""] = true", "[""immortal""] = false").
+                    Replace("[""immortal""] = false", "[""immortal""] = true").
                     Replace("[""permitCrash""] = true", "[""permitCrash""] = false"))
         Click("PRESET_IMPORT_VR_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_IMPORT_VR)
         Assert.IsFalse(OnUi(Function() Main.OPTIONS_EDITOR_DIFFICULTY_RESPAWN_SWITCH.Switched))
         Click("PRESET_USER_PREV_BUTTON_Click", Main.OPTIONS_SETTINGS_PRESETS_MENU_USERPREV)
         Assert.AreEqual("HIGH", OnUi(Function() CStr(Main.OPTIONS_EDITOR_TERRAIN_USER_VISRNG_COMBOBOX.SelectedItem)))
         Assert.IsTrue(OnUi(Function() Main.OPTIONS_EDITOR_DIFFICULTY_RESPAWN_SWITCH.Switched))
-        Assert.IsTrue(OnUi(Function() Main.OPTIONS_EDITOR_DIFFICULTY_IMMORTAL_SWITCH.Switched))
+        ' The stand-in's immortal = false comes back, apart from its setGlobal = true.
+        Assert.IsFalse(OnUi(Function() Main.OPTIONS_EDITOR_DIFFICULTY_IMMORTAL_SWITCH.Switched))
     End Sub
 
     <Test>

@@ -202,7 +202,8 @@ Public Class ServerAndToolsTests
     <Test>
     Public Sub ALineTheSaveCannotUpdateStaysAndTypedQuotesAndBackslashesAreEscaped()
         Dim settingsFile = SgFile("Config", "serverSettings.lua")
-        File.WriteAllText(settingsFile, File.ReadAllText(settingsFile).Replace("[""port""] = ""10308""", "[""port""] = """""))
+        ' A description that also occurs in its key ("script" in "description") changes only the value.
+        File.WriteAllText(settingsFile, File.ReadAllText(settingsFile).Replace("[""port""] = ""10308""", "[""port""] = """"").Replace("= ""Stand-in server""", "= ""script"""))
         Dim main = StartOnSlot1()
         SelectMainTab(main, "TAB_CONTROL_MAIN_SERVER_SETTINGS")
         OnUi(Sub() main.SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text = "Say ""hi"" at C:\Missions")

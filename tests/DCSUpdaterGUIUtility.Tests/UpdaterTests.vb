@@ -150,9 +150,16 @@ Public Class UpdaterTests
         ' From slot 2's build menu, while slot 1 stays selected.
         PointAtSlot(main, 2)
         OnUi(Sub()
-                 main.MASTER_BUILD_MENU_UPDATE_CUSTOM_VERSION.Text = "2.9.9.2280"
+                 main.MASTER_BUILD_MENU_UPDATE_CUSTOM_VERSION.Text = ""
                  main.MASTER_BUILD_MENU_UPDATE_CUSTOM_BRANCH.Text = "release"
              End Sub)
+        ' The version is typed: each key goes through the box's key filter first.
+        For Each c In "2.9.9.2280"
+            Dim key As New KeyPressEventArgs(c)
+            CallOn(main, "RESTRICT_NON_NUMERICAL_KEYS_KeyPress", main.MASTER_BUILD_MENU_UPDATE_CUSTOM_VERSION, key)
+            Dim typed = c.ToString()
+            If Not key.Handled Then OnUi(Sub() main.MASTER_BUILD_MENU_UPDATE_CUSTOM_VERSION.AppendText(typed))
+        Next
         CallOn(main, "MASTER_BUILD_MENU_UPDATE_CUSTOM_Click", main.MASTER_BUILD_MENU_UPDATE_CUSTOM_LAUNCH, EventArgs.Empty)
         Dim calls = UpdaterCalls(Beta.Install)
         Dim log = LogText(main)
