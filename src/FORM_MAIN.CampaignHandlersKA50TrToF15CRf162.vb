@@ -95,9 +95,9 @@ Partial Public Class FORM_MAIN
             MODULE_INFO_PANEL_OPEN()
         End If
         ' The action is chosen by which button holds focus, not by sender. A button takes focus
-        ' when clicked, so its own Click lands in the matching branch. A MouseDown on the title
-        ' label or main button leaves focus where it was, so a previously focused action button
-        ' can run again here.
+        ' when clicked, so its own Click lands in the matching branch. The action routines then
+        ' move focus to the modules tab (the shop and Steam ones only when a page is set), so a
+        ' later MouseDown on the title label or main button runs no action again.
         If MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.Focused = True Then
             MODULE_INSTALL()
         ElseIf MODULES_CAMPAIGNS_KA50_TR_BUTTON_UNINSTALL.Focused = True Then

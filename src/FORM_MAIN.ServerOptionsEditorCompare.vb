@@ -766,4 +766,13 @@ Partial Public Class FORM_MAIN
         Return TEXT.Replace("\", "\\").Replace("""", "\""")
     End Function
 
+    ' The string value of a line such as ["name"] = "Alpha, Bravo", as the file writes it: the key,
+    ' the "=" with any spacing, the line's comma and the enclosing quotes go. A line with no "="
+    ' (the "UNREAD" marker) comes back as it is.
+    Private Function LUA_STRING_VALUE(ByVal LINE As String) As String
+        Dim VALUE As String = LINE.Substring(LINE.IndexOf("=") + 1).Trim().TrimEnd(","c).TrimEnd()
+        If VALUE.Length > 1 AndAlso VALUE.StartsWith("""") AndAlso VALUE.EndsWith("""") Then VALUE = VALUE.Substring(1, VALUE.Length - 2)
+        Return VALUE
+    End Function
+
 End Class

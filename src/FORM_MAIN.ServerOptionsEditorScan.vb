@@ -54,7 +54,7 @@ Partial Public Class FORM_MAIN
                     SERVER_OPTIONS_EDITOR_NAME = SearchFile(SERVER_OPTIONS_EDITOR_SERVERSCANFILE, "[""name""]") 'OK
                     ' In Visual Basic, comparing a String with = Nothing is also true for the
                     ' empty string, so both a missing result and "" become "UNREAD". That marker
-                    ' has no quotes or commas, so it passes through the cleanup below unchanged.
+                    ' has no "=" and no quotes, so it passes through the cleanup below unchanged.
                     ' It is then counted as scanned, not failed, and the raw copy holds "UNREAD"
                     ' rather than Nothing.
                     If SERVER_OPTIONS_EDITOR_NAME = Nothing Then
@@ -64,18 +64,11 @@ Partial Public Class FORM_MAIN
                     SERVER_OPTIONS_EDITOR_NAME_RAW = SERVER_OPTIONS_EDITOR_NAME
                     'Trim UnNecessary Data
                     SERVER_OPTIONS_EDITOR_NAME = SERVER_OPTIONS_EDITOR_NAME.Trim
-                    ' The key prefix has to be removed before the quotes are stripped, because the
-                    ' prefix itself contains quotes. Once the next step has run, this text would
-                    ' no longer match. It only matches with exactly one space on each side of the
-                    ' equals sign, and Replace is case-sensitive. Any other spacing or casing
-                    ' leaves the key text inside the value.
-                    SERVER_OPTIONS_EDITOR_NAME = SERVER_OPTIONS_EDITOR_NAME.Replace("[""name""] = ", "")
-                    SERVER_OPTIONS_EDITOR_NAME = SERVER_OPTIONS_EDITOR_NAME.Replace("""", "")
-                    ' Worked example: if the text is ["name"] = "My Server", it loses the prefix,
-                    ' then the quotes, then the comma, and ends as My Server. Every quote and
-                    ' comma is removed, not only the outer ones, so a value of "Alpha, Bravo" ends
-                    ' as Alpha Bravo.
-                    SERVER_OPTIONS_EDITOR_NAME = SERVER_OPTIONS_EDITOR_NAME.Replace(",", "")
+                    ' Worked example: ["name"] = "My Server", loses the key, the "=" with any
+                    ' spacing, the enclosing quotes and the line's comma, and ends as My Server.
+                    ' Quotes, commas and escapes inside the value stay, so "Alpha, Bravo" ends as
+                    ' Alpha, Bravo, in the file's own form that the save looks for.
+                    SERVER_OPTIONS_EDITOR_NAME = LUA_STRING_VALUE(SERVER_OPTIONS_EDITOR_NAME)
                     ' This is reached only when every step above succeeds. Any exception skips it
                     ' and adds to FAIL instead, so each setting adds exactly one to either SCANNED
                     ' or FAIL. Thirty-two settings are read, so after a full pass SCANNED + FAIL
@@ -105,9 +98,7 @@ Partial Public Class FORM_MAIN
                     ' later.
                     SERVER_OPTIONS_EDITOR_DESC_RAW = SERVER_OPTIONS_EDITOR_DESC
                     SERVER_OPTIONS_EDITOR_DESC = SERVER_OPTIONS_EDITOR_DESC.Trim
-                    SERVER_OPTIONS_EDITOR_DESC = SERVER_OPTIONS_EDITOR_DESC.Replace("[""description""] = ", "")
-                    SERVER_OPTIONS_EDITOR_DESC = SERVER_OPTIONS_EDITOR_DESC.Replace("""", "")
-                    SERVER_OPTIONS_EDITOR_DESC = SERVER_OPTIONS_EDITOR_DESC.Replace(",", "")
+                    SERVER_OPTIONS_EDITOR_DESC = LUA_STRING_VALUE(SERVER_OPTIONS_EDITOR_DESC)
                     SERVER_OPTIONS_EDITOR_SETTINGS_SCANNED += 1
                 Catch ex As Exception
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Read Server Description")
@@ -121,18 +112,14 @@ Partial Public Class FORM_MAIN
                 'Server Passowrd
                 HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Retrieving Server Information / Password")
                 Try
-                    ' The log never contains the password value, only the fixed step text. Because
-                    ' all quotes and commas are stripped, a password containing either character
-                    ' comes out shorter than in the file.
+                    ' The log never contains the password value, only the fixed step text.
                     SERVER_OPTIONS_EDITOR_PASS = SearchFile(SERVER_OPTIONS_EDITOR_SERVERSCANFILE, "[""password""]") 'Ok
                     If SERVER_OPTIONS_EDITOR_PASS = Nothing Then
                         SERVER_OPTIONS_EDITOR_PASS = "UNREAD"
                     End If
                     SERVER_OPTIONS_EDITOR_PASS_RAW = SERVER_OPTIONS_EDITOR_PASS
                     SERVER_OPTIONS_EDITOR_PASS = SERVER_OPTIONS_EDITOR_PASS.Trim
-                    SERVER_OPTIONS_EDITOR_PASS = SERVER_OPTIONS_EDITOR_PASS.Replace("[""password""] = ", "")
-                    SERVER_OPTIONS_EDITOR_PASS = SERVER_OPTIONS_EDITOR_PASS.Replace("""", "")
-                    SERVER_OPTIONS_EDITOR_PASS = SERVER_OPTIONS_EDITOR_PASS.Replace(",", "")
+                    SERVER_OPTIONS_EDITOR_PASS = LUA_STRING_VALUE(SERVER_OPTIONS_EDITOR_PASS)
                     SERVER_OPTIONS_EDITOR_SETTINGS_SCANNED += 1
                 Catch ex As Exception
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Read Server Password")

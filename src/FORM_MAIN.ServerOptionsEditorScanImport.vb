@@ -33,16 +33,14 @@ Partial Public Class FORM_MAIN
                 Try
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Retrieving Server Information / Name")
                     Try
-                        ' The search key is passed with its brackets and double quotes. It must
-                        ' match the prefix removed below exactly, because String.Replace compares
-                        ' ordinally and is case-sensitive.
+                        ' The search key is passed with its brackets and double quotes. SearchFile
+                        ' compares ordinally and is case-sensitive.
                         Dim SERVER_OPTIONS_SERVERNAME As String = SearchFile(SERVER_OPTIONS_EDITOR_SERVERSCANFILE_IMPORT, "[""name""]")
                         ' In Visual Basic, comparing a String with = Nothing is true both for
                         ' Nothing and for an empty string, so either result becomes "UNREAD".
                         If SERVER_OPTIONS_SERVERNAME = Nothing Then
-                            ' "UNREAD" contains no quote, no comma and no key prefix. It passes
-                            ' through every cleanup step unchanged and reaches the _IMPORT field
-                            ' as is.
+                            ' "UNREAD" contains no "=" and no quote. It passes through the cleanup
+                            ' below unchanged and reaches the _IMPORT field as is.
                             SERVER_OPTIONS_SERVERNAME = "UNREAD"
                         Else
                         End If
@@ -50,18 +48,10 @@ Partial Public Class FORM_MAIN
                         ' Trim runs on the whole line first, removing the indentation in front of
                         ' the key and any trailing spaces or line break after the comma.
                         SERVER_OPTIONS_EDITOR_NAME_IMPORT = SERVER_OPTIONS_EDITOR_NAME_IMPORT.Trim()
-                        ' The prefix is removed only when the file has exactly one space on each
-                        ' side of "=". With other spacing, such as ["name"]="X", the key text
-                        ' stays inside the value. Example: ["name"] = "My Server", becomes "My
-                        ' Server", at this step.
-                        SERVER_OPTIONS_EDITOR_NAME_IMPORT = SERVER_OPTIONS_EDITOR_NAME_IMPORT.Replace("[""name""] = ", "")
-                        ' Every double quote in the value is removed, not only the enclosing pair.
-                        ' "My Server", becomes My Server, here.
-                        SERVER_OPTIONS_EDITOR_NAME_IMPORT = SERVER_OPTIONS_EDITOR_NAME_IMPORT.Replace("""", "")
-                        ' Every comma is removed too, including any that belong to the value
-                        ' itself. My Server, becomes My Server, and a name written as Alpha, Bravo
-                        ' is stored as Alpha Bravo.
-                        SERVER_OPTIONS_EDITOR_NAME_IMPORT = SERVER_OPTIONS_EDITOR_NAME_IMPORT.Replace(",", "")
+                        ' The key, the "=" with any spacing, the enclosing quotes and the line's
+                        ' comma go; quotes, commas and escapes inside the value stay. Example:
+                        ' ["name"]="Alpha, Bravo", gives Alpha, Bravo.
+                        SERVER_OPTIONS_EDITOR_NAME_IMPORT = LUA_STRING_VALUE(SERVER_OPTIONS_EDITOR_NAME_IMPORT)
                     Catch ex As Exception
                         ' Reached when SearchFile or one of the string steps throws. The scan then
                         ' continues with the description.
@@ -77,7 +67,7 @@ Partial Public Class FORM_MAIN
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Retrieving Server Information / Description")
                     Try
                         ' The description goes through the same cleanup as the name, so quotes and
-                        ' commas written inside the description text are dropped as well.
+                        ' commas written inside the description text stay as well.
                         Dim SERVER_OPTIONS_SERVERDESC As String = SearchFile(SERVER_OPTIONS_EDITOR_SERVERSCANFILE_IMPORT, "[""description""]")
                         If SERVER_OPTIONS_SERVERDESC = Nothing Then
                             SERVER_OPTIONS_SERVERDESC = "UNREAD"
@@ -85,11 +75,7 @@ Partial Public Class FORM_MAIN
                         End If
                         SERVER_OPTIONS_EDITOR_DESC_IMPORT = SERVER_OPTIONS_SERVERDESC
                         SERVER_OPTIONS_EDITOR_DESC_IMPORT = SERVER_OPTIONS_EDITOR_DESC_IMPORT.Trim()
-                        ' The prefix here includes the key and " = ", so the same one-space rule
-                        ' around "=" applies as for the name.
-                        SERVER_OPTIONS_EDITOR_DESC_IMPORT = SERVER_OPTIONS_EDITOR_DESC_IMPORT.Replace("[""description""] = ", "")
-                        SERVER_OPTIONS_EDITOR_DESC_IMPORT = SERVER_OPTIONS_EDITOR_DESC_IMPORT.Replace("""", "")
-                        SERVER_OPTIONS_EDITOR_DESC_IMPORT = SERVER_OPTIONS_EDITOR_DESC_IMPORT.Replace(",", "")
+                        SERVER_OPTIONS_EDITOR_DESC_IMPORT = LUA_STRING_VALUE(SERVER_OPTIONS_EDITOR_DESC_IMPORT)
                     Catch ex As Exception
                         HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_WRN & "Unable To Read Server Description")
                         SERVER_OPTIONS_EDITOR_DESC_IMPORT = "UNREAD"
@@ -101,8 +87,8 @@ Partial Public Class FORM_MAIN
                 Try
                     HOME_LOG_TEXTBOX.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SCN & "Retrieving Server Information / Password")
                     Try
-                        ' The password is cleaned like every other value. Any comma or double
-                        ' quote that is part of the password is removed from the stored text.
+                        ' The password is cleaned like the name, so a comma or double quote that
+                        ' is part of the password stays in the stored text.
                         Dim SERVER_OPTIONS_PASSWRD As String = SearchFile(SERVER_OPTIONS_EDITOR_SERVERSCANFILE_IMPORT, "[""password""]")
                         If SERVER_OPTIONS_PASSWRD = Nothing Then
                             SERVER_OPTIONS_PASSWRD = "UNREAD"
@@ -110,9 +96,7 @@ Partial Public Class FORM_MAIN
                         End If
                         SERVER_OPTIONS_EDITOR_PASS_IMPORT = SERVER_OPTIONS_PASSWRD
                         SERVER_OPTIONS_EDITOR_PASS_IMPORT = SERVER_OPTIONS_EDITOR_PASS_IMPORT.Trim()
-                        SERVER_OPTIONS_EDITOR_PASS_IMPORT = SERVER_OPTIONS_EDITOR_PASS_IMPORT.Replace("[""password""] = ", "")
-                        SERVER_OPTIONS_EDITOR_PASS_IMPORT = SERVER_OPTIONS_EDITOR_PASS_IMPORT.Replace("""", "")
-                        SERVER_OPTIONS_EDITOR_PASS_IMPORT = SERVER_OPTIONS_EDITOR_PASS_IMPORT.Replace(",", "")
+                        SERVER_OPTIONS_EDITOR_PASS_IMPORT = LUA_STRING_VALUE(SERVER_OPTIONS_EDITOR_PASS_IMPORT)
                     Catch ex As Exception
                         ' When this read fails, SERVER_OPTIONS_EDITOR_PASS_IMPORT is not assigned
                         ' and keeps whatever it held before this scan. The same holds for every

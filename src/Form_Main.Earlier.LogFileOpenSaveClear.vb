@@ -3,6 +3,7 @@ Partial Public Class Form_Main
 
 
 #Region " Form Button Actions "
+    Private LOG_SAVED_TEXT As String = ""
 
     Private Sub OPEN_LOG_FILE()
         ' An existing file is opened as is; screen text is written only when the file is missing.
@@ -16,18 +17,24 @@ Partial Public Class Form_Main
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_APP & "Opening Application Log File")
             ' Creates the file, including the two entries just appended on screen.
             My.Computer.FileSystem.WriteAllText(APP_UserP & ("\ED Updater Utility v2.log"), TextBox_LOG_NEWUI.Text, True)
+            LOG_SAVED_TEXT = TextBox_LOG_NEWUI.Text
             Process.Start(APP_UserP & ("\ED Updater Utility v2.log"))
         End If
     End Sub
     Private Sub SAVE_LOG_FILE()
         If My.Computer.FileSystem.FileExists(APP_UserP & ("\ED Updater Utility v2.log")) Then
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SAV & "Appending Application Log File")
-            ' The whole screen text is appended each time, not only lines added since the last
-            ' save.
-            My.Computer.FileSystem.WriteAllText(APP_UserP & ("\ED Updater Utility v2.log"), TextBox_LOG_NEWUI.Text, True)
+            ' Only the text added since the last save is appended. The text saved last is skipped
+            ' only while the box still starts with it, so after the box is cleared the whole box
+            ' is written.
+            Dim LOG_BOX As String = TextBox_LOG_NEWUI.Text
+            Dim LOG_NEW As String = If(LOG_BOX.StartsWith(LOG_SAVED_TEXT, StringComparison.Ordinal), LOG_BOX.Substring(LOG_SAVED_TEXT.Length), LOG_BOX)
+            My.Computer.FileSystem.WriteAllText(APP_UserP & ("\ED Updater Utility v2.log"), LOG_NEW, True)
+            LOG_SAVED_TEXT = LOG_BOX
         Else
             TextBox_LOG_NEWUI.AppendText(Environment.NewLine & CUR_DATE & TIME & CAT_SAV & "Saving Application Log File")
             My.Computer.FileSystem.WriteAllText(APP_UserP & ("\ED Updater Utility v2.log"), TextBox_LOG_NEWUI.Text, True)
+            LOG_SAVED_TEXT = TextBox_LOG_NEWUI.Text
             Exit Sub
         End If
     End Sub

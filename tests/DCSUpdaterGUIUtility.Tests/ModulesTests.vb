@@ -115,6 +115,12 @@ Public Class ModulesTests
         CallOn(main, "MODULES_THEATER_NEVADA_MODULE_INFO", main.MODULES_THEATER_NEVADA_BUTTON_UNINSTALL, Mouse(MouseButtons.Left))
         Assert.IsNotEmpty(UpdaterCalls("uninstall NEVADA_terrain"))
         StringAssert.Contains("Un-Installing DCS: Nevada / NTTR Theater", LogText(main))
+        ' A press on a campaign's title label runs none of its buttons, though one still has focus.
+        ShowPage(main.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL)
+        OnUi(Sub() main.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL.Focus())
+        CallOn(main, "CPN_KA50_TR_MODULE_INFO", main.MODULES_CAMPAIGNS_KA50_TR_BUTTON_INSTALL, Mouse(MouseButtons.Left))
+        CallOn(main, "CPN_KA50_TR_MODULE_INFO", main.MODULES_CAMPAIGNS_KA50_TR_LABEL_TITLE, Mouse(MouseButtons.Left))
+        Assert.AreEqual(1, Text.RegularExpressions.Regex.Matches(LogText(main), "Installing The Republic Campaign").Count)
     End Sub
 
     <Test>

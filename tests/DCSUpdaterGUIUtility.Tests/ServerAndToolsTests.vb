@@ -151,12 +151,12 @@ Public Class ServerAndToolsTests
 
         ' Imported: the file picked in the dialog fills the editor; a cancelled dialog imports nothing.
         Dim imported = Path.Combine(Si.SavedGames, "imported.lua")
-        File.WriteAllText(imported, File.ReadAllText(backups().OrderBy(Function(b) b).First()).Replace("Stand-in Server", "Imported Server"))
+        File.WriteAllText(imported, File.ReadAllText(backups().OrderBy(Function(b) b).First()).Replace("Stand-in Server", "Imported, Server"))
         Using AnswerFileDialogs(main, imported)
             CallOn(main, "SERVER_PRESET_USER_BROWSE_BUTTON_Click", main.SERVER_SETTINGS_PRESETS_MENU_IMPORT, EventArgs.Empty)
         End Using
-        Assert.AreEqual("Imported Server", OnUi(Function() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
-        StringAssert.Contains("Imported Server", OnUi(Function() main.SERVER_SETTINGS_IMPORT_TEXTBOX.Text))
+        Assert.AreEqual("Imported, Server", OnUi(Function() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
+        StringAssert.Contains("Imported, Server", OnUi(Function() main.SERVER_SETTINGS_IMPORT_TEXTBOX.Text))
         OnUi(Sub() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text = defaultName)
         Using AnswerFileDialogs(main)
             CallOn(main, "SERVER_PRESET_USER_BROWSE_BUTTON_Click", main.SERVER_SETTINGS_PRESETS_MENU_IMPORT, EventArgs.Empty)
@@ -203,15 +203,22 @@ Public Class ServerAndToolsTests
     Public Sub ALineTheSaveCannotUpdateStaysAndTypedQuotesAndBackslashesAreEscaped()
         Dim settingsFile = SgFile("Config", "serverSettings.lua")
         ' A description that also occurs in its key ("script" in "description") changes only the value.
-        File.WriteAllText(settingsFile, File.ReadAllText(settingsFile).Replace("[""port""] = ""10308""", "[""port""] = """"").Replace("= ""Stand-in server""", "= ""script"""))
+        ' A name with a comma, written with no spaces around "=", is read whole.
+        File.WriteAllText(settingsFile, File.ReadAllText(settingsFile).Replace("[""port""] = ""10308""", "[""port""] = """"").Replace("= ""Stand-in server""", "= ""script""").Replace("[""name""] = ""Stand-in Server""", "[""name""]=""Alpha, Bravo"""))
         Dim main = StartOnSlot1()
         SelectMainTab(main, "TAB_CONTROL_MAIN_SERVER_SETTINGS")
+        Assert.AreEqual("Alpha, Bravo", OnUi(Function() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text))
+        OnUi(Sub() main.SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text = "Alpha, Charlie")
         OnUi(Sub() main.SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text = "Say ""hi"" at C:\Missions")
         CallOn(main, "SERVER_OPTIONS_SAVE_Click", main.SERVER_SETTINGS_PRESETS_MENU_SAVE, EventArgs.Empty)
         Dim saved = File.ReadAllText(settingsFile)
         ' The empty port has no old value to replace: its line stays as it was.
         StringAssert.Contains("    [""port""] = """",", saved)
         StringAssert.Contains("    [""description""] = ""Say \""hi\"" at C:\\Missions"",", saved)
+        StringAssert.Contains("[""name""]=""Alpha, Charlie"",", saved)
+        ' Read back, the escaped description shows as it was typed.
+        CallOn(main, "SERVER_OPTIONS_REFRESH_Click", main.SERVER_SETTINGS_PRESETS_MENU_REFRESH, EventArgs.Empty)
+        Assert.AreEqual("Say ""hi"" at C:\Missions", OnUi(Function() main.SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text))
     End Sub
 
     <Test>
