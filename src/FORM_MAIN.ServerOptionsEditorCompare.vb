@@ -766,6 +766,11 @@ Partial Public Class FORM_MAIN
         Return TEXT.Replace("\", "\\").Replace("""", "\""")
     End Function
 
+    ' The reverse of LUA_ESCAPE, for showing a value read from the file in its box.
+    Private Function LUA_UNESCAPE(ByVal TEXT As String) As String
+        Return TEXT.Replace("\\", "\").Replace("\""", """")
+    End Function
+
     ' The string value of a line such as ["name"] = "Alpha, Bravo", as the file writes it: the key,
     ' the "=" with any spacing, the line's comma and the enclosing quotes go. A line with no "="
     ' (the "UNREAD" marker) comes back as it is.

@@ -58,7 +58,7 @@ Partial Public Class FORM_MAIN
                     ' in the Else branch. Without it, a field that reads fine now would stay
                     ' greyed out.
                     SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Enabled = True
-                    SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text = SERVER_OPTIONS_EDITOR_NAME_IMPORT.Replace("\\", "\").Replace("\""", """")
+                    SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text = LUA_UNESCAPE(SERVER_OPTIONS_EDITOR_NAME_IMPORT)
                     ' An empty name stays empty. Only the ping box swaps in a default.
                     If SERVER_SETTINGS_SERVER_NAME_TEXTBOX.TextLength = 0 Then
                         SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text = ""
@@ -79,7 +79,7 @@ Partial Public Class FORM_MAIN
             Try
                 If Not SERVER_OPTIONS_EDITOR_DESC_IMPORT = "UNREAD" Then
                     SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Enabled = True
-                    SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text = SERVER_OPTIONS_EDITOR_DESC_IMPORT.Replace("\\", "\").Replace("\""", """")
+                    SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text = LUA_UNESCAPE(SERVER_OPTIONS_EDITOR_DESC_IMPORT)
                     If SERVER_SETTINGS_SERVER_DESC_TEXTBOX.TextLength = 0 Then
                         SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text = ""
                     End If
@@ -95,7 +95,7 @@ Partial Public Class FORM_MAIN
                 If Not SERVER_OPTIONS_EDITOR_PASS_IMPORT = "UNREAD" Then
                     SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Enabled = True
                     ' The stored value is placed in the box with the file's escapes undone.
-                    SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text = SERVER_OPTIONS_EDITOR_PASS_IMPORT.Replace("\\", "\").Replace("\""", """")
+                    SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text = LUA_UNESCAPE(SERVER_OPTIONS_EDITOR_PASS_IMPORT)
                     If SERVER_SETTINGS_SERVER_PASS_TEXTBOX.TextLength = 0 Then
                         SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text = ""
                     End If

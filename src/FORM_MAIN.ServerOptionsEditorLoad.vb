@@ -41,7 +41,7 @@ Partial Public Class FORM_MAIN
                     SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Enabled = True
                     ' The box shows the text with the file's escaped backslashes and quotes
                     ' undone; NAME_OLD keeps the file's own form, which the save looks for.
-                    SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text = SERVER_OPTIONS_EDITOR_NAME.Replace("\\", "\").Replace("\""", """")
+                    SERVER_SETTINGS_SERVER_NAME_TEXTBOX.Text = LUA_UNESCAPE(SERVER_OPTIONS_EDITOR_NAME)
                     ' For this and the other text fields, an empty value stays empty. Only ping
                     ' gets a fallback.
                     If SERVER_SETTINGS_SERVER_NAME_TEXTBOX.TextLength = 0 Then
@@ -68,7 +68,7 @@ Partial Public Class FORM_MAIN
             Try
                 If Not SERVER_OPTIONS_EDITOR_DESC = "UNREAD" Then
                     SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Enabled = True
-                    SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text = SERVER_OPTIONS_EDITOR_DESC.Replace("\\", "\").Replace("\""", """")
+                    SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text = LUA_UNESCAPE(SERVER_OPTIONS_EDITOR_DESC)
                     If SERVER_SETTINGS_SERVER_DESC_TEXTBOX.TextLength = 0 Then
                         SERVER_SETTINGS_SERVER_DESC_TEXTBOX.Text = ""
                     End If
@@ -88,7 +88,7 @@ Partial Public Class FORM_MAIN
             Try
                 If Not SERVER_OPTIONS_EDITOR_PASS = "UNREAD" Then
                     SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Enabled = True
-                    SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text = SERVER_OPTIONS_EDITOR_PASS.Replace("\\", "\").Replace("\""", """")
+                    SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text = LUA_UNESCAPE(SERVER_OPTIONS_EDITOR_PASS)
                     If SERVER_SETTINGS_SERVER_PASS_TEXTBOX.TextLength = 0 Then
                         SERVER_SETTINGS_SERVER_PASS_TEXTBOX.Text = ""
                     End If
